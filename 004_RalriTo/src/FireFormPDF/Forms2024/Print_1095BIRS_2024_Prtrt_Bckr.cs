@@ -1,0 +1,199 @@
+namespace FireFormPDF.Forms2024
+{
+    using System;
+    using System.Collections.Generic;
+    using System.IO;
+    using System.Linq;
+    using FireFormCode;
+    using FireFormInterfaces;
+
+
+    /// <summary>
+    /// Implements logic for printing form 1095B_Irs_2024 Prtrt Bckr.pdf
+    /// </summary>
+    [FormType("1095-B")]
+    [FormYear(2024)]
+    [Print("1095BIRS-2024-Prtrt-Bckr.pdf")]
+    public class Print_1095BIRS_2024_Prtrt_Bckr : IPrint, IPhysicalPrint
+    {
+        public const string RESOURCE_NAME = "95580339-aff8-47f8-a54a-c19963b6dbeb";
+        /// <summary>
+        /// With 0, the VariableForm branch runs no copies, so each record gives an empty field
+        /// list. The other branch still puts each record on its own page.
+        /// </summary>
+        public const int FORMS_PER_PAGE = 0;
+        /// <summary>
+        /// Returns just those items from the list that are applicable to this print instance
+        /// </summary>
+        /// <param name="objects"></param>
+        /// <returns></returns>
+        public List<IForm1095B> ExtractOperableItems(List<object> objects)
+        {
+            Type type = typeof(IForm1095B);
+            // Keeps the input order and drops objects that do not implement IForm1095B.
+            var result = objects.Where(q => type.IsAssignableFrom(q.GetType()))
+                .Select(q => (IForm1095B)q)
+                .ToList();
+            return result;
+        }
+        /// <summary>
+        /// Takes in a list of forms, outputs a memory stream
+        /// </summary>
+        /// <param name="forms"></param>
+        /// <param name="parameters"></param>
+        /// <returns></returns>
+        /// <exception cref="Exception"></exception>
+        public System.IO.Stream PrintToPDF(List<object> forms, PrintParameters parameters)
+        {
+            var operableForms = ExtractOperableItems(forms);
+            // An empty or all-foreign input is rejected here, before any template is opened.
+            if (operableForms.Count == 0) {
+                throw new Exception("No printable forms found");
+            }
+
+            List<List<FieldData>> allForms = new();
+
+            foreach (IForm1095B form in operableForms) {
+                Form1095B F = form as Form1095B;
+                List<FieldData> oneForm = F.ToFieldData();
+                allForms.Add(oneForm);
+            }
+
+            List<List<FieldData>> totalForms = FillFormsData(allForms, FORMS_PER_PAGE, (parameters.FormKind == PrintParameters.FormKindEnum.VariableForm), parameters.DefaultData);
+
+            // This logic creates a pdf based on the completed forms
+            System.Reflection.Assembly a = System.Reflection.Assembly.GetExecutingAssembly();
+            // The template is loaded by this resource name, so the name must match the embedded
+            // PDF in the assembly.
+            Stream ms = a.GetManifestResourceStream(RESOURCE_NAME);
+
+            Generate g = new Generate(ms, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.MonochromeBWDraft);
+            foreach (var x in totalForms) {
+                g.ApplyDataToPage(x);
+            }
+
+            // Generate writes only to a path, so the PDF goes through a temp file. The file is
+            // read fully into memory and deleted before the stream is returned.
+            string temp1 = System.IO.Path.GetTempFileName();
+            g.Save(temp1);
+            MemoryStream mem = new MemoryStream(System.IO.File.ReadAllBytes(temp1));
+            // Rewinds the stream so the caller reads from the first byte.
+            mem.Position = 0;
+            System.IO.File.Delete(temp1);
+            return mem;
+        }
+
+
+        /// <summary>
+        /// Prints a group of forms either to a printer or to the default PDF viewing device
+        /// </summary>
+        /// <param name="forms">An array of FormData records to be printed</param>
+        public void Print(List<object> forms, PrintParameters parameters)
+        {
+            var operableForms = ExtractOperableItems(forms);
+            if (operableForms.Count == 0) {
+                throw new Exception("No printable forms found");
+            }
+
+            List<List<FieldData>> allForms = new();
+
+            foreach (IForm1095B form in operableForms) {
+                Form1095B F = form as Form1095B;
+                List<FieldData> oneForm = F.ToFieldData();
+                allForms.Add(oneForm);
+            }
+
+            List<List<FieldData>> totalForms = FillFormsData(allForms, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.VariableForm, parameters.DefaultData);
+
+            // This logic creates a pdf based on the completed forms
+            System.Reflection.Assembly a = System.Reflection.Assembly.GetExecutingAssembly();
+            Stream ms = a.GetManifestResourceStream(RESOURCE_NAME);
+
+            Generate g = new Generate(ms, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.MonochromeBWDraft);
+            foreach (var x in totalForms) {
+                g.ApplyDataToPage(x);
+            }
+
+            // Render the PDF
+            var filenames = g.SaveToFiles();
+            // The pre-printed offsets shift the output to line up with paper that already carries
+            // the form.
+            var r = new Render(filenames, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            r.PrintPdf();
+        }
+
+        /// <summary>
+        /// Groups each record's fields into pages. Returns one field list per page, in record
+        /// order, and never changes the input records.
+        /// </summary>
+        private List<List<FieldData>> FillFormsData(List<List<FieldData>> data, int numberOfFormsPerPage, bool sameRecipientPerPage, List<FieldData> defaultData)
+        {
+            List<List<FieldData>> allForms = new();
+            if (sameRecipientPerPage) {
+                foreach (var d in data) {
+                    List<FieldData> oneItem = new();
+                    for (var i = 1; i <= numberOfFormsPerPage; i++) {
+                        foreach (var datum in d) {
+                            FieldData newData = datum.Clone();
+                            // The "#" marks a field that repeats on each copy of the form, and the
+                            // copy number is appended to make it unique.
+                            if (newData.Name.Contains("#")) {
+                                newData.Name = newData.Name + i.ToString();
+                            }
+
+                            oneItem.Add(newData);
+                        }
+
+                        if (defaultData.Count > 0) {
+                            oneItem.AddRange(defaultData);
+                        }
+                    }
+
+                    allForms.Add(oneItem);
+                }
+            }
+            else {
+                var formNo = 1;
+                List<FieldData> oneForm = new();
+                foreach (var d in data) {
+                    foreach (var datum in d) {
+                        FieldData newData = datum.Clone();
+                        if (newData.Name.Contains("#")) {
+                            // Here formNo is always 1, because with 0 forms per page every record
+                            // closes its page at once. So "Name#" becomes "Name#1".
+                            newData.Name = newData.Name + formNo.ToString();
+                        }
+
+                        oneForm.Add(newData);
+                    }
+
+                    if (defaultData.Count > 0) {
+
+                        // Only defaults whose name ends in the current slot number are added. With
+                        // slot 1, both "Box1" and "Box11" match.
+                        var items = defaultData.Where(q => q.Name.EndsWith(formNo.ToString())).ToList();
+                        oneForm.AddRange(items);
+                    }
+
+                    // Closes the page once it holds the set number of forms. Resetting to 0 and
+                    // then adding 1 means the next page starts again at slot 1.
+                    if (formNo >= numberOfFormsPerPage) {
+                        allForms.Add(oneForm);
+                        formNo = 0;
+                        oneForm = new();
+                    }
+
+                    formNo += 1;
+
+                }
+
+                // Adds the last partly filled page. A page with no fields is dropped.
+                if (oneForm.Count > 0) {
+                    allForms.Add(oneForm);
+                }
+            }
+
+            return allForms;
+        }
+    }
+}

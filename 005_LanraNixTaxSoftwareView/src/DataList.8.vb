@@ -1,0 +1,106 @@
+Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.TaxSoftware.ViewModel
+Partial Friend Class DataList
+    Inherits System.Windows.Forms.Form
+
+    Private Sub dgvRecipFormsNotReadyForFiling_CellClick(sender As Object, e As DataGridViewCellEventArgs) _
+         Handles dgvRecipFormsNotReadyForFiling.CellClick
+
+        ' Clicks are ignored while no filer is selected or the filer Id is 0, so the buttons and
+        ' editors keep their current state.
+        If Not SelectedFiler Is Nothing AndAlso
+           Not SelectedFiler.Id = 0 Then
+
+            ' When UnsavedPopup returns 6, the click is undone. The previous recipient is
+            ' reselected and nothing is loaded. If that recipient is not in this grid, the clicked
+            ' row stays current.
+            If UnsavedPopup() = 6 Then
+                For Each row As DataGridViewRow In dgvRecipFormsNotReadyForFiling.Rows
+                    ' Column 0 holds the recipient Id. This works because _selectedRecipientId
+                    ' still holds the previous recipient, since it is only updated below.
+                    If row.Cells(0).Value = _selectedRecipientId Then
+                        dgvRecipFormsNotReadyForFiling.CurrentCell = row.Cells(1)
+                        Exit For
+                    End If
+                Next
+                Exit Sub
+            End If
+
+            ' Clearing the other grid keeps a single recipient highlighted across both lists.
+            dgvRecipFormsReadyForFiling.ClearSelection()
+            ' This must come after the unsaved check so that cancelling can still find the prior
+            ' recipient.
+            _selectedRecipientId = DgvGetRecipientVm(sender)
+
+            If Not SelectedFiler Is Nothing Then
+                CurrentFilerId = SelectedFiler.Id
+            End If
+
+            ' Save and print are enabled, delete is shown but disabled, and cancel is hidden.
+            cmdCompPrint.Enabled = True
+            btnSave.Enabled = True
+            cmdDelete.Enabled = False
+            cmdDelete.Visible = True
+            CmdCancel.Enabled = False
+            CmdCancel.Visible = False
+
+            ' Only the editor for the selected form type is reloaded. If no case matches, the
+            ' buttons above have already changed but no editor loads. The editors are typed As
+            ' Object, so these calls bind at run time and a wrong member name fails only when
+            ' reached.
+            Select Case SelectedIrsForm
+                Case IrsFormType.IrsForm1095B
+                    IrsForm1095Buc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1095C
+                    IrsForm1095Cuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1098
+                    IrsForm1098Uc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1098E
+                    IrsForm1098Euc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1098T
+                    IrsForm1098Tuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099A
+                    IrsForm1099Auc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099B
+                    IrsForm1099Buc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099C
+                    IrsForm1099Cuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099Div
+                    IrsForm1099DivUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099G
+                    IrsForm1099Guc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099Int
+                    IrsForm1099IntUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099Misc
+                    IrsForm1099MiscUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099Nec
+                    IrsForm1099NecUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099Patr
+                    IrsForm1099PatrUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099R
+                    IrsForm1099Ruc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm1099S
+                    IrsForm1099Suc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsForm5498
+                    IrsForm5498Uc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsFormW2
+                    UcIrsFormW2.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsFormW2C
+                    IrsFormW2Cuc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsFormW2G
+                    IrsFormW2GUc1.SetNewViewModel(_selectedRecipientId, CurrentFilerId)
+                Case IrsFormType.IrsFormW3C
+                    IrsFormW3Cuc1.SetViewModel(_selectedRecipientId, CurrentFilerId)
+            End Select
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Refresh only repaints the grids; it does not reload their rows.
+    ''' </summary>
+    Private Sub DataList_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        dgvRecipFormsNotReadyForFiling.Refresh()
+        dgvRecipFormsReadyForFiling.Refresh()
+    End Sub
+
+End Class

@@ -1,0 +1,554 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSetReports
+    Inherits Global.System.Data.DataSet
+    
+    
+    Partial Public Class viewForm1099intPerRecipientPerFilerDataTable
+        Inherits Global.System.Data.TypedTableBase(Of viewForm1099intPerRecipientPerFilerRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnCOMPFEDID = MyBase.Columns("COMPFEDID")
+            Me.columnP_NAME = MyBase.Columns("P_NAME")
+            Me.columnP_NAME2 = MyBase.Columns("P_NAME2")
+            Me.columnLocation = MyBase.Columns("Location")
+            Me.columnFEDERALID = MyBase.Columns("FEDERALID")
+            Me.columnP_ADDRLN1 = MyBase.Columns("P_ADDRLN1")
+            Me.columnP_ADDRLN2 = MyBase.Columns("P_ADDRLN2")
+            Me.columnFilerCity = MyBase.Columns("FilerCity")
+            Me.columnFilerState = MyBase.Columns("FilerState")
+            Me.columnFilerZip = MyBase.Columns("FilerZip")
+            Me.columnPhone = MyBase.Columns("Phone")
+            Me.columnR_SSN = MyBase.Columns("R_SSN")
+            Me.columnR_FNAME = MyBase.Columns("R_FNAME")
+            Me.columnR_MNAME = MyBase.Columns("R_MNAME")
+            Me.columnR_LNAME = MyBase.Columns("R_LNAME")
+            Me.columnR_SUFFIX = MyBase.Columns("R_SUFFIX")
+            Me.columnR_NAME2 = MyBase.Columns("R_NAME2")
+            Me.columnRecAddress1 = MyBase.Columns("RecAddress1")
+            Me.columnRecAddress2 = MyBase.Columns("RecAddress2")
+            Me.columnRecCity = MyBase.Columns("RecCity")
+            Me.columnRecState = MyBase.Columns("RecState")
+            Me.columnRecZip = MyBase.Columns("RecZip")
+            Me.columnPERSID = MyBase.Columns("PERSID")
+            Me.columnID_CLIENT = MyBase.Columns("ID_CLIENT")
+            Me.columnACCT_NO = MyBase.Columns("ACCT_NO")
+            Me.columnFATCA = MyBase.Columns("FATCA")
+            Me.columnTIN_2 = MyBase.Columns("TIN_2")
+            Me.columnPayerRTN = MyBase.Columns("PayerRTN")
+            Me.columnInterestIncome = MyBase.Columns("InterestIncome")
+            Me.columnEarlyWithdrawal = MyBase.Columns("EarlyWithdrawal")
+            Me.columnUSSavingsAndTreas = MyBase.Columns("USSavingsAndTreas")
+            Me.columnFederalIncome = MyBase.Columns("FederalIncome")
+            Me.columnInvestment = MyBase.Columns("Investment")
+            Me.columnForeignTax = MyBase.Columns("ForeignTax")
+            Me.columnForeignOrUSpossession = MyBase.Columns("ForeignOrUSpossession")
+            Me.columnTaxExempt = MyBase.Columns("TaxExempt")
+            Me.columnSpecifiedPrivate = MyBase.Columns("SpecifiedPrivate")
+            Me.columnMarketDiscount = MyBase.Columns("MarketDiscount")
+            Me.columnBondPremium = MyBase.Columns("BondPremium")
+            Me.columnBondPremiumOnTreasury = MyBase.Columns("BondPremiumOnTreasury")
+            Me.columnBondPremiumOnTaxExempt = MyBase.Columns("BondPremiumOnTaxExempt")
+            Me.columnTaxExemptAndCUSIPNo = MyBase.Columns("TaxExemptAndCUSIPNo")
+            Me.columnState1 = MyBase.Columns("State1")
+            Me.columnState2 = MyBase.Columns("State2")
+            Me.columnStateIDNo1 = MyBase.Columns("StateIDNo1")
+            Me.columnStateIDNo2 = MyBase.Columns("StateIDNo2")
+            Me.columnStateTaxWithheld1 = MyBase.Columns("StateTaxWithheld1")
+            Me.columnStateTaxWithheld2 = MyBase.Columns("StateTaxWithheld2")
+            Me.columnIsVoid = MyBase.Columns("IsVoid")
+            Me.columnIsCorrected = MyBase.Columns("IsCorrected")
+            Me.columnFINISHED = MyBase.Columns("FINISHED")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnCOMPFEDID = New Global.System.Data.DataColumn("COMPFEDID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOMPFEDID)
+            Me.columnP_NAME = New Global.System.Data.DataColumn("P_NAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_NAME)
+            Me.columnP_NAME2 = New Global.System.Data.DataColumn("P_NAME2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_NAME2)
+            Me.columnLocation = New Global.System.Data.DataColumn("Location", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocation)
+            Me.columnFEDERALID = New Global.System.Data.DataColumn("FEDERALID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFEDERALID)
+            Me.columnP_ADDRLN1 = New Global.System.Data.DataColumn("P_ADDRLN1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_ADDRLN1)
+            Me.columnP_ADDRLN2 = New Global.System.Data.DataColumn("P_ADDRLN2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_ADDRLN2)
+            Me.columnFilerCity = New Global.System.Data.DataColumn("FilerCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFilerCity)
+            Me.columnFilerState = New Global.System.Data.DataColumn("FilerState", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFilerState)
+            Me.columnFilerZip = New Global.System.Data.DataColumn("FilerZip", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFilerZip)
+            Me.columnPhone = New Global.System.Data.DataColumn("Phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPhone)
+            Me.columnR_SSN = New Global.System.Data.DataColumn("R_SSN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_SSN)
+            Me.columnR_FNAME = New Global.System.Data.DataColumn("R_FNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_FNAME)
+            Me.columnR_MNAME = New Global.System.Data.DataColumn("R_MNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_MNAME)
+            Me.columnR_LNAME = New Global.System.Data.DataColumn("R_LNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_LNAME)
+            Me.columnR_SUFFIX = New Global.System.Data.DataColumn("R_SUFFIX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_SUFFIX)
+            Me.columnR_NAME2 = New Global.System.Data.DataColumn("R_NAME2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnR_NAME2)
+            Me.columnRecAddress1 = New Global.System.Data.DataColumn("RecAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecAddress1)
+            Me.columnRecAddress2 = New Global.System.Data.DataColumn("RecAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecAddress2)
+            Me.columnRecCity = New Global.System.Data.DataColumn("RecCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecCity)
+            Me.columnRecState = New Global.System.Data.DataColumn("RecState", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecState)
+            Me.columnRecZip = New Global.System.Data.DataColumn("RecZip", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecZip)
+            Me.columnPERSID = New Global.System.Data.DataColumn("PERSID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPERSID)
+            Me.columnID_CLIENT = New Global.System.Data.DataColumn("ID_CLIENT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID_CLIENT)
+            Me.columnACCT_NO = New Global.System.Data.DataColumn("ACCT_NO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnACCT_NO)
+            Me.columnFATCA = New Global.System.Data.DataColumn("FATCA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFATCA)
+            Me.columnTIN_2 = New Global.System.Data.DataColumn("TIN_2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTIN_2)
+            Me.columnPayerRTN = New Global.System.Data.DataColumn("PayerRTN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPayerRTN)
+            Me.columnInterestIncome = New Global.System.Data.DataColumn("InterestIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInterestIncome)
+            Me.columnEarlyWithdrawal = New Global.System.Data.DataColumn("EarlyWithdrawal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEarlyWithdrawal)
+            Me.columnUSSavingsAndTreas = New Global.System.Data.DataColumn("USSavingsAndTreas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUSSavingsAndTreas)
+            Me.columnFederalIncome = New Global.System.Data.DataColumn("FederalIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFederalIncome)
+            Me.columnInvestment = New Global.System.Data.DataColumn("Investment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvestment)
+            Me.columnForeignTax = New Global.System.Data.DataColumn("ForeignTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForeignTax)
+            Me.columnForeignOrUSpossession = New Global.System.Data.DataColumn("ForeignOrUSpossession", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForeignOrUSpossession)
+            Me.columnTaxExempt = New Global.System.Data.DataColumn("TaxExempt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaxExempt)
+            Me.columnSpecifiedPrivate = New Global.System.Data.DataColumn("SpecifiedPrivate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSpecifiedPrivate)
+            Me.columnMarketDiscount = New Global.System.Data.DataColumn("MarketDiscount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketDiscount)
+            Me.columnBondPremium = New Global.System.Data.DataColumn("BondPremium", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBondPremium)
+            Me.columnBondPremiumOnTreasury = New Global.System.Data.DataColumn("BondPremiumOnTreasury", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBondPremiumOnTreasury)
+            Me.columnBondPremiumOnTaxExempt = New Global.System.Data.DataColumn("BondPremiumOnTaxExempt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBondPremiumOnTaxExempt)
+            Me.columnTaxExemptAndCUSIPNo = New Global.System.Data.DataColumn("TaxExemptAndCUSIPNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaxExemptAndCUSIPNo)
+            Me.columnState1 = New Global.System.Data.DataColumn("State1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnState1)
+            Me.columnState2 = New Global.System.Data.DataColumn("State2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnState2)
+            Me.columnStateIDNo1 = New Global.System.Data.DataColumn("StateIDNo1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateIDNo1)
+            Me.columnStateIDNo2 = New Global.System.Data.DataColumn("StateIDNo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateIDNo2)
+            Me.columnStateTaxWithheld1 = New Global.System.Data.DataColumn("StateTaxWithheld1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateTaxWithheld1)
+            Me.columnStateTaxWithheld2 = New Global.System.Data.DataColumn("StateTaxWithheld2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateTaxWithheld2)
+            Me.columnIsVoid = New Global.System.Data.DataColumn("IsVoid", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsVoid)
+            Me.columnIsCorrected = New Global.System.Data.DataColumn("IsCorrected", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsCorrected)
+            Me.columnFINISHED = New Global.System.Data.DataColumn("FINISHED", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFINISHED)
+            Me.columnCOMPFEDID.AutoIncrement = true
+            Me.columnCOMPFEDID.AutoIncrementSeed = -1
+            Me.columnCOMPFEDID.AutoIncrementStep = -1
+            Me.columnCOMPFEDID.AllowDBNull = false
+            Me.columnP_NAME.MaxLength = 50
+            Me.columnP_NAME2.MaxLength = 50
+            Me.columnLocation.MaxLength = 4
+            Me.columnFEDERALID.MaxLength = 30
+            Me.columnP_ADDRLN1.MaxLength = 40
+            Me.columnP_ADDRLN2.MaxLength = 40
+            Me.columnFilerCity.MaxLength = 29
+            Me.columnFilerState.MaxLength = 23
+            Me.columnPhone.MaxLength = 15
+            Me.columnR_SSN.MaxLength = 30
+            Me.columnR_FNAME.MaxLength = 40
+            Me.columnR_MNAME.MaxLength = 30
+            Me.columnR_LNAME.MaxLength = 40
+            Me.columnR_SUFFIX.MaxLength = 3
+            Me.columnR_NAME2.MaxLength = 50
+            Me.columnRecAddress1.MaxLength = 40
+            Me.columnRecAddress2.MaxLength = 40
+            Me.columnRecCity.MaxLength = 29
+            Me.columnRecState.MaxLength = 23
+            Me.columnPERSID.AutoIncrement = true
+            Me.columnPERSID.AutoIncrementSeed = -1
+            Me.columnPERSID.AutoIncrementStep = -1
+            Me.columnPERSID.AllowDBNull = false
+            Me.columnID_CLIENT.AllowDBNull = false
+            Me.columnID_CLIENT.MaxLength = 2
+            Me.columnACCT_NO.MaxLength = 20
+            Me.columnFATCA.AllowDBNull = false
+            Me.columnTIN_2.AllowDBNull = false
+            Me.columnPayerRTN.MaxLength = 20
+            Me.columnForeignOrUSpossession.MaxLength = 16
+            Me.columnTaxExemptAndCUSIPNo.MaxLength = 20
+            Me.columnState1.MaxLength = 10
+            Me.columnState2.MaxLength = 10
+            Me.columnStateIDNo1.MaxLength = 15
+            Me.columnStateIDNo2.MaxLength = 15
+            Me.columnIsVoid.AllowDBNull = false
+            Me.columnIsCorrected.AllowDBNull = false
+            Me.columnFINISHED.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewviewForm1099intPerRecipientPerFilerRow() As viewForm1099intPerRecipientPerFilerRow
+            Return CType(Me.NewRow,viewForm1099intPerRecipientPerFilerRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New viewForm1099intPerRecipientPerFilerRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(viewForm1099intPerRecipientPerFilerRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.viewForm1099intPerRecipientPerFilerRowChangedEvent) Is Nothing) Then
+                RaiseEvent viewForm1099intPerRecipientPerFilerRowChanged(Me, New viewForm1099intPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099intPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.viewForm1099intPerRecipientPerFilerRowChangingEvent) Is Nothing) Then
+                RaiseEvent viewForm1099intPerRecipientPerFilerRowChanging(Me, New viewForm1099intPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099intPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.viewForm1099intPerRecipientPerFilerRowDeletedEvent) Is Nothing) Then
+                RaiseEvent viewForm1099intPerRecipientPerFilerRowDeleted(Me, New viewForm1099intPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099intPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.viewForm1099intPerRecipientPerFilerRowDeletingEvent) Is Nothing) Then
+                RaiseEvent viewForm1099intPerRecipientPerFilerRowDeleting(Me, New viewForm1099intPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099intPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveviewForm1099intPerRecipientPerFilerRow(ByVal row As viewForm1099intPerRecipientPerFilerRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSetReports = New DataSetReports()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "viewForm1099intPerRecipientPerFilerDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class IrsForm1099IntTotalsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of IrsForm1099IntTotalsRow)
+        
+        Private columnId As Global.System.Data.DataColumn
+        
+        Private columnP_NAME As Global.System.Data.DataColumn
+        
+        Private columnFINISHED As Global.System.Data.DataColumn
+        
+        Private columnP_NAME2 As Global.System.Data.DataColumn
+        
+        Private columnLocation As Global.System.Data.DataColumn
+        
+        Private columnFEDERALID As Global.System.Data.DataColumn
+        
+        Private columnInterest As Global.System.Data.DataColumn
+        
+        Private columnPenalty As Global.System.Data.DataColumn
+        
+        Private columnSavingBonds As Global.System.Data.DataColumn
+        
+        Private columnFederalTax As Global.System.Data.DataColumn
+        
+        Private columnInvestment As Global.System.Data.DataColumn
+        
+        Private columnForeignTax As Global.System.Data.DataColumn
+        
+        Private columnTaxExempt As Global.System.Data.DataColumn
+        
+        Private columnPrivate As Global.System.Data.DataColumn
+        
+        Private columnMarket As Global.System.Data.DataColumn
+        
+        Private columnBondPremium As Global.System.Data.DataColumn
+        
+        Private columnTreasury As Global.System.Data.DataColumn
+        
+        Private columnTaxExemptBond As Global.System.Data.DataColumn
+        
+        Private columnStateTax1 As Global.System.Data.DataColumn
+        
+        Private columnStateTax2 As Global.System.Data.DataColumn
+        
+        Private columnCountOfCOMPFEDID As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "IrsForm1099IntTotals"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property P_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FINISHEDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFINISHED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property P_NAME2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_NAME2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FEDERALIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFEDERALID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property InterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInterest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PenaltyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPenalty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SavingBondsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSavingBonds
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FederalTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFederalTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property InvestmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvestment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ForeignTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForeignTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TaxExemptColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxExempt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PrivateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrivate
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event IrsForm1099IntTotalsRowChanging As IrsForm1099IntTotalsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event IrsForm1099IntTotalsRowChanged As IrsForm1099IntTotalsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event IrsForm1099IntTotalsRowDeleting As IrsForm1099IntTotalsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event IrsForm1099IntTotalsRowDeleted As IrsForm1099IntTotalsRowChangeEventHandler
+        
+    End Class
+    
+End Class

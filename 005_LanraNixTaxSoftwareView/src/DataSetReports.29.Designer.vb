@@ -1,0 +1,462 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSetReports
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class IrsForm1099IntTotalsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of IrsForm1099IntTotalsRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MarketColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarket
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BondPremiumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBondPremium
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TreasuryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTreasury
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TaxExemptBondColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxExemptBond
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StateTax1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateTax1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StateTax2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStateTax2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CountOfCOMPFEDIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountOfCOMPFEDID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As IrsForm1099IntTotalsRow
+            Get
+                Return CType(Me.Rows(index),IrsForm1099IntTotalsRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddIrsForm1099IntTotalsRow(ByVal row As IrsForm1099IntTotalsRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddIrsForm1099IntTotalsRow( _
+                    ByVal P_NAME As String,  _
+                    ByVal FINISHED As Boolean,  _
+                    ByVal P_NAME2 As String,  _
+                    ByVal Location As String,  _
+                    ByVal FEDERALID As String,  _
+                    ByVal Interest As Object,  _
+                    ByVal Penalty As Object,  _
+                    ByVal SavingBonds As Object,  _
+                    ByVal FederalTax As Object,  _
+                    ByVal Investment As Object,  _
+                    ByVal ForeignTax As Object,  _
+                    ByVal TaxExempt As Object,  _
+                    ByVal _Private As Object,  _
+                    ByVal Market As Object,  _
+                    ByVal BondPremium As Object,  _
+                    ByVal Treasury As Object,  _
+                    ByVal TaxExemptBond As Object,  _
+                    ByVal StateTax1 As Object,  _
+                    ByVal StateTax2 As Object,  _
+                    ByVal CountOfCOMPFEDID As Object) As IrsForm1099IntTotalsRow
+            Dim rowIrsForm1099IntTotalsRow As IrsForm1099IntTotalsRow = CType(Me.NewRow,IrsForm1099IntTotalsRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, P_NAME, FINISHED, P_NAME2, Location, FEDERALID, Interest, Penalty, SavingBonds, FederalTax, Investment, ForeignTax, TaxExempt, _Private, Market, BondPremium, Treasury, TaxExemptBond, StateTax1, StateTax2, CountOfCOMPFEDID}
+            rowIrsForm1099IntTotalsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowIrsForm1099IntTotalsRow)
+            Return rowIrsForm1099IntTotalsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As IrsForm1099IntTotalsDataTable = CType(MyBase.Clone,IrsForm1099IntTotalsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New IrsForm1099IntTotalsDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnId = MyBase.Columns("Id")
+            Me.columnP_NAME = MyBase.Columns("P_NAME")
+            Me.columnFINISHED = MyBase.Columns("FINISHED")
+            Me.columnP_NAME2 = MyBase.Columns("P_NAME2")
+            Me.columnLocation = MyBase.Columns("Location")
+            Me.columnFEDERALID = MyBase.Columns("FEDERALID")
+            Me.columnInterest = MyBase.Columns("Interest")
+            Me.columnPenalty = MyBase.Columns("Penalty")
+            Me.columnSavingBonds = MyBase.Columns("SavingBonds")
+            Me.columnFederalTax = MyBase.Columns("FederalTax")
+            Me.columnInvestment = MyBase.Columns("Investment")
+            Me.columnForeignTax = MyBase.Columns("ForeignTax")
+            Me.columnTaxExempt = MyBase.Columns("TaxExempt")
+            Me.columnPrivate = MyBase.Columns("Private")
+            Me.columnMarket = MyBase.Columns("Market")
+            Me.columnBondPremium = MyBase.Columns("BondPremium")
+            Me.columnTreasury = MyBase.Columns("Treasury")
+            Me.columnTaxExemptBond = MyBase.Columns("TaxExemptBond")
+            Me.columnStateTax1 = MyBase.Columns("StateTax1")
+            Me.columnStateTax2 = MyBase.Columns("StateTax2")
+            Me.columnCountOfCOMPFEDID = MyBase.Columns("CountOfCOMPFEDID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnId = New Global.System.Data.DataColumn("Id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId)
+            Me.columnP_NAME = New Global.System.Data.DataColumn("P_NAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_NAME)
+            Me.columnFINISHED = New Global.System.Data.DataColumn("FINISHED", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFINISHED)
+            Me.columnP_NAME2 = New Global.System.Data.DataColumn("P_NAME2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnP_NAME2)
+            Me.columnLocation = New Global.System.Data.DataColumn("Location", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocation)
+            Me.columnFEDERALID = New Global.System.Data.DataColumn("FEDERALID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFEDERALID)
+            Me.columnInterest = New Global.System.Data.DataColumn("Interest", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInterest)
+            Me.columnPenalty = New Global.System.Data.DataColumn("Penalty", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPenalty)
+            Me.columnSavingBonds = New Global.System.Data.DataColumn("SavingBonds", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSavingBonds)
+            Me.columnFederalTax = New Global.System.Data.DataColumn("FederalTax", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFederalTax)
+            Me.columnInvestment = New Global.System.Data.DataColumn("Investment", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvestment)
+            Me.columnForeignTax = New Global.System.Data.DataColumn("ForeignTax", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForeignTax)
+            Me.columnTaxExempt = New Global.System.Data.DataColumn("TaxExempt", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaxExempt)
+            Me.columnPrivate = New Global.System.Data.DataColumn("Private", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrivate.ExtendedProperties.Add("Generator_ColumnPropNameInTable", "PrivateColumn")
+            Me.columnPrivate.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "columnPrivate")
+            Me.columnPrivate.ExtendedProperties.Add("Generator_UserColumnName", "Private")
+            MyBase.Columns.Add(Me.columnPrivate)
+            Me.columnMarket = New Global.System.Data.DataColumn("Market", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarket)
+            Me.columnBondPremium = New Global.System.Data.DataColumn("BondPremium", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBondPremium)
+            Me.columnTreasury = New Global.System.Data.DataColumn("Treasury", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTreasury)
+            Me.columnTaxExemptBond = New Global.System.Data.DataColumn("TaxExemptBond", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaxExemptBond)
+            Me.columnStateTax1 = New Global.System.Data.DataColumn("StateTax1", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateTax1)
+            Me.columnStateTax2 = New Global.System.Data.DataColumn("StateTax2", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStateTax2)
+            Me.columnCountOfCOMPFEDID = New Global.System.Data.DataColumn("CountOfCOMPFEDID", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountOfCOMPFEDID)
+            Me.columnId.AutoIncrement = true
+            Me.columnId.AutoIncrementSeed = -1
+            Me.columnId.AutoIncrementStep = -1
+            Me.columnId.AllowDBNull = false
+            Me.columnP_NAME.MaxLength = 50
+            Me.columnFINISHED.AllowDBNull = false
+            Me.columnP_NAME2.MaxLength = 50
+            Me.columnLocation.MaxLength = 4
+            Me.columnFEDERALID.MaxLength = 30
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewIrsForm1099IntTotalsRow() As IrsForm1099IntTotalsRow
+            Return CType(Me.NewRow,IrsForm1099IntTotalsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New IrsForm1099IntTotalsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(IrsForm1099IntTotalsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.IrsForm1099IntTotalsRowChangedEvent) Is Nothing) Then
+                RaiseEvent IrsForm1099IntTotalsRowChanged(Me, New IrsForm1099IntTotalsRowChangeEvent(CType(e.Row,IrsForm1099IntTotalsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.IrsForm1099IntTotalsRowChangingEvent) Is Nothing) Then
+                RaiseEvent IrsForm1099IntTotalsRowChanging(Me, New IrsForm1099IntTotalsRowChangeEvent(CType(e.Row,IrsForm1099IntTotalsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.IrsForm1099IntTotalsRowDeletedEvent) Is Nothing) Then
+                RaiseEvent IrsForm1099IntTotalsRowDeleted(Me, New IrsForm1099IntTotalsRowChangeEvent(CType(e.Row,IrsForm1099IntTotalsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.IrsForm1099IntTotalsRowDeletingEvent) Is Nothing) Then
+                RaiseEvent IrsForm1099IntTotalsRowDeleting(Me, New IrsForm1099IntTotalsRowChangeEvent(CType(e.Row,IrsForm1099IntTotalsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveIrsForm1099IntTotalsRow(ByVal row As IrsForm1099IntTotalsRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSetReports = New DataSetReports()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "IrsForm1099IntTotalsDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class viewForm1099sPerRecipientPerFilerDataTable
+        Inherits Global.System.Data.TypedTableBase(Of viewForm1099sPerRecipientPerFilerRow)
+        
+        Private columnCOMPFEDID As Global.System.Data.DataColumn
+        
+        Private columnFEDERALID As Global.System.Data.DataColumn
+        
+        Private columnP_NAME As Global.System.Data.DataColumn
+        
+        Private columnP_NAME2 As Global.System.Data.DataColumn
+        
+        Private columnLocation As Global.System.Data.DataColumn
+        
+        Private columnP_ADDRLN1 As Global.System.Data.DataColumn
+        
+        Private columnP_ADDRLN2 As Global.System.Data.DataColumn
+        
+        Private columnFilerCity As Global.System.Data.DataColumn
+        
+        Private columnFilerState As Global.System.Data.DataColumn
+        
+        Private columnFilerZip As Global.System.Data.DataColumn
+        
+        Private columnPhone As Global.System.Data.DataColumn
+        
+        Private columnR_SSN As Global.System.Data.DataColumn
+        
+        Private columnR_FNAME As Global.System.Data.DataColumn
+        
+        Private columnR_LNAME As Global.System.Data.DataColumn
+        
+        Private columnR_MNAME As Global.System.Data.DataColumn
+        
+        Private columnR_SUFFIX As Global.System.Data.DataColumn
+        
+        Private columnR_NAME2 As Global.System.Data.DataColumn
+        
+        Private columnPERSID As Global.System.Data.DataColumn
+        
+        Private columnRecAddress1 As Global.System.Data.DataColumn
+        
+        Private columnRecAddress2 As Global.System.Data.DataColumn
+        
+        Private columnRecCity As Global.System.Data.DataColumn
+        
+        Private columnRecState As Global.System.Data.DataColumn
+        
+        Private columnRecZip As Global.System.Data.DataColumn
+        
+        Private columnFINISHED As Global.System.Data.DataColumn
+        
+        Private columnID_CLIENT As Global.System.Data.DataColumn
+        
+        Private columnACCT_NO As Global.System.Data.DataColumn
+        
+        Private columnClosingDate As Global.System.Data.DataColumn
+        
+        Private columnAmtGrossProceeds As Global.System.Data.DataColumn
+        
+        Private columnDescription1 As Global.System.Data.DataColumn
+        
+        Private columnDescription2 As Global.System.Data.DataColumn
+        
+        Private columnDescription3 As Global.System.Data.DataColumn
+        
+        Private columnIsServices As Global.System.Data.DataColumn
+        
+        Private columnIsForeigner As Global.System.Data.DataColumn
+        
+        Private columnAmtRealEstateTax As Global.System.Data.DataColumn
+        
+        Private columnIsVoid As Global.System.Data.DataColumn
+        
+        Private columnIsCorrected As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "viewForm1099sPerRecipientPerFiler"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+    End Class
+    
+End Class

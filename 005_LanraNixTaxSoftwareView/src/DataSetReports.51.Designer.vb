@@ -1,0 +1,520 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSetReports
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class viewForm1099PatrPerRecipientPerFilerDataTable
+        Inherits Global.System.Data.TypedTableBase(Of viewForm1099PatrPerRecipientPerFilerRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnCOMPFEDID = New Global.System.Data.DataColumn("COMPFEDID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnCOMPFEDID)
+            Me.columnFEDERALID = New Global.System.Data.DataColumn("FEDERALID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnFEDERALID)
+            Me.columnP_NAME = New Global.System.Data.DataColumn("P_NAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnP_NAME)
+            Me.columnP_NAME2 = New Global.System.Data.DataColumn("P_NAME2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnP_NAME2)
+            Me.columnLocation = New Global.System.Data.DataColumn("Location", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnLocation)
+            Me.columnP_ADDRLN1 = New Global.System.Data.DataColumn("P_ADDRLN1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnP_ADDRLN1)
+            Me.columnP_ADDRLN2 = New Global.System.Data.DataColumn("P_ADDRLN2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnP_ADDRLN2)
+            Me.columnFilerCity = New Global.System.Data.DataColumn("FilerCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnFilerCity)
+            Me.columnFilerState = New Global.System.Data.DataColumn("FilerState", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnFilerState)
+            Me.columnFilerZip = New Global.System.Data.DataColumn("FilerZip", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnFilerZip)
+            Me.columnPhone = New Global.System.Data.DataColumn("Phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnPhone)
+            Me.columnR_SSN = New Global.System.Data.DataColumn("R_SSN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnR_SSN)
+            Me.columnR_FNAME = New Global.System.Data.DataColumn("R_FNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnR_FNAME)
+            Me.columnR_LNAME = New Global.System.Data.DataColumn("R_LNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnR_LNAME)
+            Me.columnR_MNAME = New Global.System.Data.DataColumn("R_MNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnR_MNAME)
+            Me.columnR_SUFFIX = New Global.System.Data.DataColumn("R_SUFFIX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnR_SUFFIX)
+            Me.columnR_NAME2 = New Global.System.Data.DataColumn("R_NAME2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnR_NAME2)
+            Me.columnPERSID = New Global.System.Data.DataColumn("PERSID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnPERSID)
+            Me.columnRecAddress1 = New Global.System.Data.DataColumn("RecAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnRecAddress1)
+            Me.columnRecAddress2 = New Global.System.Data.DataColumn("RecAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnRecAddress2)
+            Me.columnRecCity = New Global.System.Data.DataColumn("RecCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnRecCity)
+            Me.columnRecState = New Global.System.Data.DataColumn("RecState", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnRecState)
+            Me.columnRecZip = New Global.System.Data.DataColumn("RecZip", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnRecZip)
+            Me.columnFINISHED = New Global.System.Data.DataColumn("FINISHED", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnFINISHED)
+            Me.columnID_CLIENT = New Global.System.Data.DataColumn("ID_CLIENT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnID_CLIENT)
+            Me.columnACCT_NO = New Global.System.Data.DataColumn("ACCT_NO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnACCT_NO)
+            Me.columnIsVoid = New Global.System.Data.DataColumn("IsVoid", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnIsVoid)
+            Me.columnIsCorrected = New Global.System.Data.DataColumn("IsCorrected", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnIsCorrected)
+            Me.columnIsSecondNoticed = New Global.System.Data.DataColumn("IsSecondNoticed", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnIsSecondNoticed)
+            Me.columnFederalTax = New Global.System.Data.DataColumn("FederalTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnFederalTax)
+            Me.columnPatronage = New Global.System.Data.DataColumn("Patronage", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnPatronage)
+            Me.columnNonPatronage = New Global.System.Data.DataColumn("NonPatronage", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnNonPatronage)
+            Me.columnPerUnit = New Global.System.Data.DataColumn("PerUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnPerUnit)
+            Me.columnRedemption = New Global.System.Data.DataColumn("Redemption", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnRedemption)
+            Me.columnDomestic = New Global.System.Data.DataColumn("Domestic", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnDomestic)
+            Me.columnInvestment = New Global.System.Data.DataColumn("Investment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnInvestment)
+            Me.columnWorkCredit = New Global.System.Data.DataColumn("WorkCredit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnWorkCredit)
+            Me.columnAdjustment = New Global.System.Data.DataColumn("Adjustment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAdjustment)
+            Me.columnOtherCredits = New Global.System.Data.DataColumn("OtherCredits", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnOtherCredits)
+            Me.columnOtherDesc = New Global.System.Data.DataColumn("OtherDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnOtherDesc)
+            Me.columnQualifiedPayment = New Global.System.Data.DataColumn("QualifiedPayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnQualifiedPayment)
+            Me.columnAmtNonqualified = New Global.System.Data.DataColumn("AmtNonqualified", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAmtNonqualified)
+            Me.columnIsCoop = New Global.System.Data.DataColumn("IsCoop", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnIsCoop)
+            Me.columnCOMPFEDID.AutoIncrement = true
+            Me.columnCOMPFEDID.AutoIncrementSeed = -1
+            Me.columnCOMPFEDID.AutoIncrementStep = -1
+            Me.columnCOMPFEDID.AllowDBNull = false
+            Me.columnFEDERALID.MaxLength = 30
+            Me.columnP_NAME.MaxLength = 50
+            Me.columnP_NAME2.MaxLength = 50
+            Me.columnLocation.MaxLength = 4
+            Me.columnP_ADDRLN1.MaxLength = 40
+            Me.columnP_ADDRLN2.MaxLength = 40
+            Me.columnFilerCity.MaxLength = 29
+            Me.columnFilerState.MaxLength = 23
+            Me.columnPhone.MaxLength = 15
+            Me.columnR_SSN.MaxLength = 30
+            Me.columnR_FNAME.MaxLength = 40
+            Me.columnR_LNAME.MaxLength = 40
+            Me.columnR_MNAME.MaxLength = 30
+            Me.columnR_SUFFIX.MaxLength = 3
+            Me.columnR_NAME2.MaxLength = 50
+            Me.columnPERSID.AutoIncrement = true
+            Me.columnPERSID.AutoIncrementSeed = -1
+            Me.columnPERSID.AutoIncrementStep = -1
+            Me.columnPERSID.AllowDBNull = false
+            Me.columnRecAddress1.MaxLength = 40
+            Me.columnRecAddress2.MaxLength = 40
+            Me.columnRecCity.MaxLength = 29
+            Me.columnRecState.MaxLength = 23
+            Me.columnFINISHED.AllowDBNull = false
+            Me.columnID_CLIENT.AllowDBNull = false
+            Me.columnID_CLIENT.MaxLength = 2
+            Me.columnACCT_NO.MaxLength = 20
+            Me.columnIsVoid.AllowDBNull = false
+            Me.columnIsCorrected.AllowDBNull = false
+            Me.columnIsSecondNoticed.AllowDBNull = false
+            Me.columnOtherDesc.MaxLength = 39
+            Me.columnIsCoop.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewviewForm1099PatrPerRecipientPerFilerRow() As viewForm1099PatrPerRecipientPerFilerRow
+            Return CType(Me.NewRow,viewForm1099PatrPerRecipientPerFilerRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New viewForm1099PatrPerRecipientPerFilerRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(viewForm1099PatrPerRecipientPerFilerRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.viewForm1099PatrPerRecipientPerFilerRowChangedEvent) Is Nothing) Then
+                RaiseEvent viewForm1099PatrPerRecipientPerFilerRowChanged(Me, New viewForm1099PatrPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099PatrPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.viewForm1099PatrPerRecipientPerFilerRowChangingEvent) Is Nothing) Then
+                RaiseEvent viewForm1099PatrPerRecipientPerFilerRowChanging(Me, New viewForm1099PatrPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099PatrPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.viewForm1099PatrPerRecipientPerFilerRowDeletedEvent) Is Nothing) Then
+                RaiseEvent viewForm1099PatrPerRecipientPerFilerRowDeleted(Me, New viewForm1099PatrPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099PatrPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.viewForm1099PatrPerRecipientPerFilerRowDeletingEvent) Is Nothing) Then
+                RaiseEvent viewForm1099PatrPerRecipientPerFilerRowDeleting(Me, New viewForm1099PatrPerRecipientPerFilerRowChangeEvent(CType(e.Row,viewForm1099PatrPerRecipientPerFilerRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveviewForm1099PatrPerRecipientPerFilerRow(ByVal row As viewForm1099PatrPerRecipientPerFilerRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DataSetReports = New DataSetReports()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "viewForm1099PatrPerRecipientPerFilerDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class IrsForm1099PatrTotalsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of IrsForm1099PatrTotalsRow)
+        
+        Private columnId As Global.System.Data.DataColumn
+        
+        Private columnP_NAME As Global.System.Data.DataColumn
+        
+        Private columnFINISHED As Global.System.Data.DataColumn
+        
+        Private columnP_NAME2 As Global.System.Data.DataColumn
+        
+        Private columnLocation As Global.System.Data.DataColumn
+        
+        Private columnFEDERALID As Global.System.Data.DataColumn
+        
+        Private columnCountOfCOMPFEDID As Global.System.Data.DataColumn
+        
+        Private columnFederalTax As Global.System.Data.DataColumn
+        
+        Private columnPatronage As Global.System.Data.DataColumn
+        
+        Private columnNonPatronage As Global.System.Data.DataColumn
+        
+        Private columnPerUnit As Global.System.Data.DataColumn
+        
+        Private columnRedemption As Global.System.Data.DataColumn
+        
+        Private columnDomestic As Global.System.Data.DataColumn
+        
+        Private columnInvestment As Global.System.Data.DataColumn
+        
+        Private columnWorkCredit As Global.System.Data.DataColumn
+        
+        Private columnAdjustment As Global.System.Data.DataColumn
+        
+        Private columnOtherCredits As Global.System.Data.DataColumn
+        
+        Private columnAmtNonqualified As Global.System.Data.DataColumn
+        
+        Private columnQualifiedPayements As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "IrsForm1099PatrTotals"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property P_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FINISHEDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFINISHED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property P_NAME2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_NAME2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FEDERALIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFEDERALID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CountOfCOMPFEDIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCountOfCOMPFEDID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FederalTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFederalTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PatronageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPatronage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NonPatronageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNonPatronage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PerUnitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerUnit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RedemptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRedemption
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DomesticColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDomestic
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property InvestmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvestment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property WorkCreditColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWorkCredit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AdjustmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAdjustment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OtherCreditsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherCredits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AmtNonqualifiedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAmtNonqualified
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property QualifiedPayementsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQualifiedPayements
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As IrsForm1099PatrTotalsRow
+            Get
+                Return CType(Me.Rows(index),IrsForm1099PatrTotalsRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event IrsForm1099PatrTotalsRowChanging As IrsForm1099PatrTotalsRowChangeEventHandler
+        
+    End Class
+    
+End Class

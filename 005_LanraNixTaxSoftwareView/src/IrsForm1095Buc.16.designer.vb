@@ -1,0 +1,51 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkIs29June As CheckBox
+    Friend WithEvents lblL34_Suffix As Label
+    Friend WithEvents lblL34_LastName As Label
+    Friend WithEvents lblL34_MI As Label
+    Friend WithEvents chkIs27Oct As CheckBox
+    Friend WithEvents chkIs27Nov As CheckBox
+    Public WithEvents txtL28_Name As TextBox
+    Public WithEvents Label66 As Label
+    Public WithEvents txtL28_TIN As TextBox
+    Public WithEvents DtpL28_Dob As TextBox
+    Friend WithEvents chkIs28AllMonths As CheckBox
+    Friend WithEvents chkIs28Jan As CheckBox
+    Friend WithEvents chkIs28June As CheckBox
+    Friend WithEvents chkIs28Feb As CheckBox
+    Friend WithEvents chkIs28Mar As CheckBox
+    Friend WithEvents lblL34_FirstName As Label
+    Friend WithEvents chkIs29Feb As CheckBox
+    Friend WithEvents chkIs28April As CheckBox
+    Friend WithEvents lblL33_Suffix As Label
+    Friend WithEvents lblL33_LastName As Label
+    Friend WithEvents lblL33_MI As Label
+    Friend WithEvents lblL33_FirstName As Label
+    Friend WithEvents lblL32_Suffix As Label
+    Friend WithEvents lblL32_LastName As Label
+    Friend WithEvents lblL32_MI As Label
+    Friend WithEvents chkIs29Jan As CheckBox
+    Friend WithEvents chkIs29AllMonths As CheckBox
+    Friend WithEvents lblL32_FirstName As Label
+    Friend WithEvents chkIs28May As CheckBox
+    Public WithEvents DtpL29_Dob As TextBox
+    Friend WithEvents lblL31_Suffix As Label
+    Friend WithEvents lblL31_LastName As Label
+    Friend WithEvents lblL31_MI As Label
+    Friend WithEvents lblL31_FirstName As Label
+    Friend WithEvents lblL30_Suffix As Label
+    Friend WithEvents chkIs28July As CheckBox
+    Friend WithEvents lblL30_LastName As Label
+    Public WithEvents txtL29_TIN As TextBox
+    Friend WithEvents chkIs28Dec As CheckBox
+    Friend WithEvents lblL30_MI As Label
+    Friend WithEvents lblL30_FirstName As Label
+    Friend WithEvents lblL29_Suffix As Label
+    Friend WithEvents lblL29_LastName As Label
+    Friend WithEvents lblL27_FirstName As Label
+    Public WithEvents Label99 As Label
+    Friend WithEvents chkIs28Nov As CheckBox
+    Friend WithEvents chkIs28Oct As CheckBox
+End Class

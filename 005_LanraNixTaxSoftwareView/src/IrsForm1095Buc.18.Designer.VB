@@ -1,0 +1,54 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkIs22Sep As CheckBox
+    Friend WithEvents Panel193 As Panel
+    Friend WithEvents chkIs22Aug As CheckBox
+    Friend WithEvents Panel194 As Panel
+    Friend WithEvents chkIs22Dec As CheckBox
+    Friend WithEvents Panel195 As Panel
+    Friend WithEvents chkIs22July As CheckBox
+    Friend WithEvents Panel196 As Panel
+    Friend WithEvents chkIs22May As CheckBox
+    Friend WithEvents Panel197 As Panel
+    Friend WithEvents chkIs22April As CheckBox
+    Friend WithEvents Panel198 As Panel
+    Friend WithEvents chkIs22Mar As CheckBox
+    Friend WithEvents Panel199 As Panel
+    Friend WithEvents chkIs22Feb As CheckBox
+    Friend WithEvents Panel200 As Panel
+    Friend WithEvents chkIs22June As CheckBox
+    Friend WithEvents Panel201 As Panel
+    Friend WithEvents chkIs22Jan As CheckBox
+    Friend WithEvents Panel202 As Panel
+    Friend WithEvents chkIs22AllMonths As CheckBox
+    Friend WithEvents Panel312 As Panel
+    Public WithEvents Label95 As Label
+    Friend WithEvents Panel328 As Panel
+    Public WithEvents txtL32_Name As TextBox
+    Public WithEvents Label96 As Label
+    Friend WithEvents chkIs31July As CheckBox
+    Friend WithEvents Panel329 As Panel
+    Friend WithEvents chkIs31Nov As CheckBox
+    Friend WithEvents chkIs31Dec As CheckBox
+    Friend WithEvents Panel330 As Panel
+    Friend WithEvents chkIs31Oct As CheckBox
+    Friend WithEvents chkIs31Aug As CheckBox
+    Friend WithEvents Panel331 As Panel
+    Friend WithEvents chkIs31Sep As CheckBox
+    Friend WithEvents chkIs31May As CheckBox
+    Friend WithEvents Panel332 As Panel
+    Friend WithEvents Panel333 As Panel
+    Friend WithEvents Panel334 As Panel
+    Friend WithEvents Panel335 As Panel
+    Friend WithEvents Panel336 As Panel
+    Friend WithEvents chkIs31April As CheckBox
+    Friend WithEvents Panel337 As Panel
+    Friend WithEvents chkIs31Mar As CheckBox
+    Public WithEvents txtL31_Name As TextBox
+    Friend WithEvents Panel338 As Panel
+    Friend WithEvents chkIs31Feb As CheckBox
+    Public WithEvents txtL31_TIN As TextBox
+    Friend WithEvents Panel339 As Panel
+    Friend WithEvents chkIs31June As CheckBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents DtpL31_Dob As TextBox
+    Friend WithEvents Panel340 As Panel
+    Friend WithEvents chkIs31Jan As CheckBox
+    Friend WithEvents chkIs31AllMonths As CheckBox
+    Friend WithEvents Panel341 As Panel
+    Friend WithEvents Panel342 As Panel
+    Friend WithEvents Panel343 As Panel
+    Friend WithEvents Panel344 As Panel
+    Public WithEvents Label97 As Label
+    Friend WithEvents Panel345 As Panel
+    Friend WithEvents chkIs30Nov As CheckBox
+    Public WithEvents txtL32_TIN As TextBox
+    Friend WithEvents Panel317 As Panel
+    Friend WithEvents chkIs32Dec As CheckBox
+    Friend WithEvents Panel318 As Panel
+    Friend WithEvents chkIs32July As CheckBox
+    Friend WithEvents chkIs32Aug As CheckBox
+    Friend WithEvents Panel316 As Panel
+    Friend WithEvents Panel320 As Panel
+    Friend WithEvents chkIs32April As CheckBox
+    Friend WithEvents chkIs32Sep As CheckBox
+    Friend WithEvents Panel315 As Panel
+    Friend WithEvents Panel321 As Panel
+    Friend WithEvents chkIs32Mar As CheckBox
+    Friend WithEvents Panel322 As Panel
+    Friend WithEvents chkIs32Feb As CheckBox
+    Friend WithEvents chkIs32Oct As CheckBox
+    Friend WithEvents Panel314 As Panel
+    Friend WithEvents Panel323 As Panel
+    Friend WithEvents chkIs32June As CheckBox
+    Friend WithEvents Panel324 As Panel
+    Friend WithEvents chkIs32Jan As CheckBox
+    Friend WithEvents chkIs32Nov As CheckBox
+    Friend WithEvents Panel313 As Panel
+    Friend WithEvents Panel325 As Panel
+    Friend WithEvents chkIs32AllMonths As CheckBox
+    Friend WithEvents Panel326 As Panel
+    Public WithEvents DtpL32_Dob As TextBox
+    Friend WithEvents Panel319 As Panel
+    Friend WithEvents chkIs32May As CheckBox
+    Friend WithEvents Panel327 As Panel
+    Friend WithEvents Panel72 As Panel
+    Friend WithEvents Panel71 As Panel
+    Friend WithEvents Panel73 As Panel
+    Friend WithEvents Panel70 As Panel
+    Friend WithEvents Panel74 As Panel
+    Friend WithEvents Panel363 As Panel
+    Friend WithEvents chkIs29Sep As CheckBox
+    Friend WithEvents Panel364 As Panel
+    Friend WithEvents chkIs29Aug As CheckBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents txtL21_Name As TextBox
+    Public WithEvents Label72 As Label
+    Friend WithEvents Panel168 As Panel
+    Friend WithEvents chkIs20June As CheckBox
+    Friend WithEvents chkIs23Feb As CheckBox
+    Friend WithEvents chkIs23Mar As CheckBox
+    Friend WithEvents chkIs23April As CheckBox
+    Friend WithEvents chkIs23May As CheckBox
+    Friend WithEvents Panel145 As Panel
+    Friend WithEvents chkIs19Aug As CheckBox
+    Friend WithEvents chkIs23July As CheckBox
+    Friend WithEvents Panel48 As Panel
+    Friend WithEvents chkIs19Oct As CheckBox
+    Friend WithEvents Panel144 As Panel
+    Friend WithEvents chkIs19Sep As CheckBox
+    Friend WithEvents chkIs23Dec As CheckBox
+    Friend WithEvents Panel47 As Panel
+    Friend WithEvents chkIs19Nov As CheckBox
+    Friend WithEvents chkIs23Aug As CheckBox
+    Friend WithEvents Panel172 As Panel
+    Public WithEvents txtL20_TIN As TextBox
+    Friend WithEvents Panel173 As Panel
+    Public WithEvents txtL20_Name As TextBox
+    Public WithEvents Label69 As Label
+    Friend WithEvents chkIs23Sep As CheckBox
+    Friend WithEvents Panel169 As Panel
+    Friend WithEvents chkIs20Jan As CheckBox
+    Friend WithEvents Panel170 As Panel
+    Friend WithEvents chkIs20AllMonths As CheckBox
+    Friend WithEvents Panel171 As Panel
+    Public WithEvents DtpL20_Dob As TextBox
+    Friend WithEvents chkIs23Oct As CheckBox
+    Friend WithEvents Panel233 As Panel
+    Friend WithEvents chkIs24Oct As CheckBox
+    Friend WithEvents Panel238 As Panel
+    Friend WithEvents chkIs24May As CheckBox
+    Friend WithEvents Panel250 As Panel
+    Friend WithEvents chkIs24July As CheckBox
+    Friend WithEvents Panel204 As Panel
+    Public WithEvents txtL22_TIN As TextBox
+    Friend WithEvents Panel237 As Panel
+    Friend WithEvents Panel251 As Panel
+    Friend WithEvents chkIs24Dec As CheckBox
+    Friend WithEvents Panel205 As Panel
+    Public WithEvents txtL22_Name As TextBox
+    Public WithEvents Label73 As Label
+    Friend WithEvents Panel236 As Panel
+End Class

@@ -1,0 +1,56 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Panel252 As Panel
+    Friend WithEvents Panel174 As Panel
+    Friend WithEvents chkIs21Nov As CheckBox
+    Friend WithEvents Panel178 As Panel
+    Friend WithEvents chkIs21Dec As CheckBox
+    Friend WithEvents chkIs24Aug As CheckBox
+    Friend WithEvents Panel175 As Panel
+    Friend WithEvents chkIs21Oct As CheckBox
+    Friend WithEvents Panel235 As Panel
+    Friend WithEvents Panel254 As Panel
+    Friend WithEvents Panel176 As Panel
+    Friend WithEvents chkIs21Sep As CheckBox
+    Friend WithEvents chkIs24Sep As CheckBox
+    Friend WithEvents Panel255 As Panel
+    Friend WithEvents Panel177 As Panel
+    Friend WithEvents chkIs21Aug As CheckBox
+    Friend WithEvents Panel234 As Panel
+    Friend WithEvents Panel245 As Panel
+    Friend WithEvents Panel253 As Panel
+    Friend WithEvents Panel256 As Panel
+    Friend WithEvents Panel179 As Panel
+    Friend WithEvents chkIs21July As CheckBox
+    Friend WithEvents Panel184 As Panel
+    Friend WithEvents chkIs21June As CheckBox
+    Friend WithEvents Panel244 As Panel
+    Friend WithEvents Panel180 As Panel
+    Friend WithEvents chkIs21May As CheckBox
+    Friend WithEvents chkIs24June As CheckBox
+    Friend WithEvents Panel181 As Panel
+    Friend WithEvents chkIs21April As CheckBox
+    Friend WithEvents Panel187 As Panel
+    Public WithEvents DtpL21_Dob As TextBox
+    Friend WithEvents Panel242 As Panel
+    Friend WithEvents Panel182 As Panel
+    Friend WithEvents chkIs21Mar As CheckBox
+    Friend WithEvents Panel257 As Panel
+    Friend WithEvents Panel183 As Panel
+    Friend WithEvents chkIs21Feb As CheckBox
+    Friend WithEvents Panel186 As Panel
+    Friend WithEvents chkIs21AllMonths As CheckBox
+    Friend WithEvents chkIs24Feb As CheckBox
+    Friend WithEvents Panel185 As Panel
+    Friend WithEvents chkIs21Jan As CheckBox
+    Friend WithEvents Panel246 As Panel
+    Friend WithEvents Panel188 As Panel
+    Public WithEvents txtL21_TIN As TextBox
+    Friend WithEvents Panel243 As Panel
+    Friend WithEvents chkIs24Mar As CheckBox
+    Friend WithEvents Panel240 As Panel
+    Friend WithEvents Panel247 As Panel
+    Friend WithEvents chkIs24April As CheckBox
+    Friend WithEvents Panel239 As Panel
+End Class

@@ -1,0 +1,57 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkIs19July As CheckBox
+    Friend WithEvents Panel148 As Panel
+    Friend WithEvents chkIs19May As CheckBox
+    Friend WithEvents Panel150 As Panel
+    Friend WithEvents chkIs19Mar As CheckBox
+    Friend WithEvents Panel152 As Panel
+    Friend WithEvents chkIs19June As CheckBox
+    Friend WithEvents Panel153 As Panel
+    Friend WithEvents chkIs19Jan As CheckBox
+    Friend WithEvents Panel155 As Panel
+    Public WithEvents DtpL19_Dob As TextBox
+    Friend WithEvents Panel156 As Panel
+    Public WithEvents txtL19_TIN As TextBox
+    Friend WithEvents Panel151 As Panel
+    Friend WithEvents chkIs19Feb As CheckBox
+    Friend WithEvents Panel157 As Panel
+    Public WithEvents txtL19_Name As TextBox
+    Public WithEvents Label67 As Label
+    Friend WithEvents Panel259 As Panel
+    Friend WithEvents Panel154 As Panel
+    Friend WithEvents chkIs19AllMonths As CheckBox
+    Friend WithEvents Panel26 As Panel
+    Friend WithEvents chkIs18Nov As CheckBox
+    Friend WithEvents Panel28 As Panel
+    Friend WithEvents chkIs18Oct As CheckBox
+    Friend WithEvents Panel265 As Panel
+    Friend WithEvents Panel29 As Panel
+    Friend WithEvents chkIs18Sep As CheckBox
+    Public WithEvents Label80 As Label
+    Friend WithEvents Panel32 As Panel
+    Friend WithEvents chkIs18Aug As CheckBox
+    Friend WithEvents Panel264 As Panel
+    Friend WithEvents Panel33 As Panel
+    Friend WithEvents chkIs18Dec As CheckBox
+    Public WithEvents Label79 As Label
+    Friend WithEvents Panel34 As Panel
+    Friend WithEvents chkIs18July As CheckBox
+    Friend WithEvents Panel263 As Panel
+    Friend WithEvents Panel35 As Panel
+    Friend WithEvents chkIs18May As CheckBox
+    Public WithEvents Label78 As Label
+    Friend WithEvents Panel36 As Panel
+    Friend WithEvents chkIs18April As CheckBox
+    Friend WithEvents Panel262 As Panel
+    Friend WithEvents Panel39 As Panel
+    Friend WithEvents chkIs18Mar As CheckBox
+    Public WithEvents Label77 As Label
+    Friend WithEvents Panel261 As Panel
+    Friend WithEvents Panel40 As Panel
+    Friend WithEvents chkIs18Feb As CheckBox
+    Friend WithEvents Panel46 As Panel
+    Public WithEvents txtL18_Name As TextBox
+    Public WithEvents Label65 As Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class IrsForm1095Buc
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents chkIs34Sep As CheckBox
+    Friend WithEvents Panel284 As Panel
+    Friend WithEvents chkIs34Aug As CheckBox
+    Friend WithEvents Panel285 As Panel
+    Friend WithEvents chkIs34Dec As CheckBox
+    Friend WithEvents Panel286 As Panel
+    Friend WithEvents chkIs34July As CheckBox
+    Friend WithEvents Panel287 As Panel
+    Friend WithEvents chkIs34May As CheckBox
+    Friend WithEvents Panel288 As Panel
+    Friend WithEvents chkIs34April As CheckBox
+    Friend WithEvents Panel289 As Panel
+    Friend WithEvents chkIs34Mar As CheckBox
+    Friend WithEvents Panel290 As Panel
+    Friend WithEvents chkIs34Feb As CheckBox
+    Friend WithEvents Panel291 As Panel
+    Friend WithEvents chkIs34June As CheckBox
+    Friend WithEvents Panel292 As Panel
+    Friend WithEvents chkIs34Jan As CheckBox
+    Friend WithEvents Panel293 As Panel
+    Friend WithEvents chkIs34AllMonths As CheckBox
+    Friend WithEvents Panel294 As Panel
+    Public WithEvents DtpL34_Dob As TextBox
+    Friend WithEvents Panel295 As Panel
+    Public WithEvents txtL34_TIN As TextBox
+    Friend WithEvents Panel296 As Panel
+    Public WithEvents txtL34_Name As TextBox
+    Public WithEvents Label94 As Label
+    Friend WithEvents Panel297 As Panel
+    Friend WithEvents chkIs33Nov As CheckBox
+    Friend WithEvents Panel298 As Panel
+    Friend WithEvents chkIs33Oct As CheckBox
+    Friend WithEvents Panel299 As Panel
+    Friend WithEvents chkIs33Sep As CheckBox
+    Friend WithEvents Panel300 As Panel
+    Friend WithEvents chkIs33Aug As CheckBox
+    Friend WithEvents Panel301 As Panel
+    Friend WithEvents chkIs33Dec As CheckBox
+    Friend WithEvents Panel302 As Panel
+    Friend WithEvents chkIs33July As CheckBox
+    Friend WithEvents Panel303 As Panel
+    Friend WithEvents chkIs33May As CheckBox
+    Friend WithEvents Panel304 As Panel
+    Friend WithEvents chkIs33April As CheckBox
+    Friend WithEvents Panel305 As Panel
+    Friend WithEvents chkIs33Mar As CheckBox
+    Friend WithEvents Panel306 As Panel
+    Friend WithEvents chkIs33Feb As CheckBox
+    Friend WithEvents Panel307 As Panel
+End Class

@@ -1,0 +1,57 @@
+Partial Class IrsForm1099Auc
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents txtFilerAddressLine2 As TextBox
+    Public WithEvents Label41 As Label
+    Public WithEvents txtRecipientAddressCityStateZip As TextBox
+    Public WithEvents Label26 As Label
+    Public WithEvents txtFilerAddressCityStateZip As TextBox
+    Public WithEvents txtFilerPhone As TextBox
+    Public WithEvents Label58 As Label
+    Public WithEvents Label59 As Label
+    Public WithEvents txtDesc1 As TextBox
+    Friend WithEvents chkIsLiabilities As CheckBox
+    Public WithEvents Label51 As Label
+    Public WithEvents Label52 As Label
+    Public WithEvents txtRecipientAddressLine1 As TextBox
+    Public WithEvents txtRecipientAddressLine2 As TextBox
+    Public WithEvents Label56 As Label
+    Public WithEvents txtFederalNum As TextBox
+    Public WithEvents Label33 As Label
+    Public WithEvents txtFilerAddressLine1 As TextBox
+    Public WithEvents txtCompanyName As TextBox
+    Public WithEvents txtRecipientNameSuffix As TextBox
+    Friend WithEvents Panel5 As Panel
+    Public WithEvents Label43 As Label
+    Public WithEvents txtRecipientNameFirst As TextBox
+    Public WithEvents txtRecipientNameLast As TextBox
+    Public WithEvents txtRecipientNameMiddleInitial As TextBox
+    Public WithEvents txtTaxpayerNo As TextBox
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents chkIsVoid As CheckBox
+    Friend WithEvents Panel16 As Panel
+    Friend WithEvents Panel20 As Panel
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents Panel21 As Panel
+    Public WithEvents Label6 As Label
+    Public WithEvents Label1 As Label
+    Friend WithEvents Panel24 As Panel
+    Public WithEvents Label22 As Label
+    Public WithEvents Label19 As Label
+    Friend WithEvents chkIsCorrected As CheckBox
+    Friend WithEvents Panel6 As Panel
+    Public WithEvents txtAccountNumber As TextBox
+    Public WithEvents Label38 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel9 As Panel
+    Public WithEvents lblInstruction As Label
+    Public WithEvents lbNotice As Label
+    Public WithEvents Label36 As Label
+    Public WithEvents Label2 As Label
+    Public WithEvents Label3 As Label
+    Public WithEvents Label4 As Label
+    Public WithEvents Label8 As Label
+    Friend WithEvents Panel2 As Panel
+    Public WithEvents txtFilerName As TextBox
+    Friend WithEvents Panel1 As Panel
+End Class

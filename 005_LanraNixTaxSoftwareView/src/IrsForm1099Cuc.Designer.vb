@@ -1,0 +1,64 @@
+Partial Class IrsForm1099Cuc
+    Inherits System.Windows.Forms.UserControl
+
+
+    Public WithEvents Label51 As System.Windows.Forms.Label
+    Public WithEvents Label52 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents txtAmtDebt As System.Windows.Forms.TextBox
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Public WithEvents Label60 As System.Windows.Forms.Label
+    Public WithEvents Label58 As System.Windows.Forms.Label
+    Public WithEvents Label59 As System.Windows.Forms.Label
+    Public WithEvents txtAmtFairMarket As System.Windows.Forms.TextBox
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Public WithEvents Label61 As System.Windows.Forms.Label
+    Public WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Public WithEvents txtAmtInterest As System.Windows.Forms.TextBox
+    Public WithEvents txtTaxpayerNo As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientNameSuffix As System.Windows.Forms.TextBox
+    Public WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Public WithEvents txtFederalNum As System.Windows.Forms.TextBox
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents txtCompanyName As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientNameFirst As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientNameLast As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientNameMiddleInitial As System.Windows.Forms.TextBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents txtAccountNumber As System.Windows.Forms.TextBox
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Public WithEvents txtRecipientAddressLine1 As System.Windows.Forms.TextBox
+    Public WithEvents txtRecipientAddressLine2 As System.Windows.Forms.TextBox
+    Public WithEvents Label56 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Public WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents txtDescription1 As System.Windows.Forms.TextBox
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents txtFilerName As System.Windows.Forms.TextBox
+    Friend WithEvents chkIsCorrected As System.Windows.Forms.CheckBox
+    Public WithEvents txtFilerAddressLine2 As System.Windows.Forms.TextBox
+    Public WithEvents txtFilerAddressCityStateZip As System.Windows.Forms.TextBox
+    Friend WithEvents chkIsVoid As System.Windows.Forms.CheckBox
+    Public WithEvents lblInstruction As System.Windows.Forms.Label
+    Public WithEvents lbNotice As System.Windows.Forms.Label
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+End Class

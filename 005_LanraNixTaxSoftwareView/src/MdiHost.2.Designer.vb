@@ -1,0 +1,52 @@
+Partial Class MdiHost
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MainCommonDialogSave As SaveFileDialog
+    Friend WithEvents MainCommonDialogOpen As OpenFileDialog
+    Friend WithEvents MainCommonDialogPreview As PrintPreviewDialog
+    Friend WithEvents MainCommonDialogPrint As Drawing.Printing.PrintDocument
+    Public WithEvents MainMenuStrip1 As MenuStrip
+    Public WithEvents mnuFile As ToolStripMenuItem
+    Public WithEvents mnuExit As ToolStripMenuItem
+    Public WithEvents mnuData As ToolStripMenuItem
+    Public WithEvents mnuManageFilersAndRecipients As ToolStripMenuItem
+    Public WithEvents mnuPayeeErr As ToolStripMenuItem
+    Friend WithEvents FTECalculator As ToolStripMenuItem
+    Public WithEvents mnuTaxForm As ToolStripMenuItem
+    Public WithEvents mnuNonEmpForm As ToolStripMenuItem
+    Public WithEvents mnuSepTax6 As ToolStripSeparator
+    Public WithEvents mnuACA As ToolStripMenuItem
+    Public WithEvents mnuSepTax7 As ToolStripSeparator
+    Public WithEvents mnuPrint As ToolStripMenuItem
+    Public WithEvents mnuTaxPrint As ToolStripMenuItem
+    Public WithEvents mnuCalvitro As ToolStripMenuItem
+    Public WithEvents mnuCalvitroAccount As ToolStripMenuItem
+    Public WithEvents mnuElectronicFiling As ToolStripMenuItem
+    Public WithEvents mnuCalvitroProgress As ToolStripMenuItem
+    Public WithEvents mnuCalvitroSite As ToolStripMenuItem
+    Public WithEvents mnuCalvitroSettings As ToolStripMenuItem
+    Public WithEvents mnuBenefit As ToolStripMenuItem
+    Public WithEvents mnuReports As ToolStripMenuItem
+    Public WithEvents mnuMaintenance As ToolStripMenuItem
+    Public WithEvents mnuBakRes As ToolStripMenuItem
+    Public WithEvents mnuDivider1 As ToolStripSeparator
+    Public WithEvents mnuImportLastYear As ToolStripMenuItem
+    Public WithEvents mnuImportCurrentYear As ToolStripMenuItem
+    Public WithEvents mnuDivider2 As ToolStripSeparator
+    Public WithEvents mnuTaxPrinter As ToolStripMenuItem
+    Public WithEvents mnuDivider3 As ToolStripSeparator
+    Public WithEvents mnuUpdate As ToolStripMenuItem
+    Public WithEvents mnuDivider4 As ToolStripSeparator
+    Public WithEvents mnuRegister As ToolStripMenuItem
+    Public WithEvents mnuHelp As ToolStripMenuItem
+    Public WithEvents mnuUserGuide As ToolStripMenuItem
+    Public WithEvents mnuTutorial As ToolStripMenuItem
+    Public WithEvents mnuVideo As ToolStripMenuItem
+    Public WithEvents mnuInstructions As ToolStripMenuItem
+    Public WithEvents mnuDeadlines As ToolStripMenuItem
+    Public WithEvents mnuRequest As ToolStripMenuItem
+    Public WithEvents mnuAboutTaxSoftware As ToolStripMenuItem
+    Friend WithEvents mnuPopup1 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemNonEmp As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemEmp As ToolStripMenuItem
+End Class

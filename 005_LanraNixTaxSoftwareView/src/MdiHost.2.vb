@@ -1,0 +1,43 @@
+Imports System.Windows.Forms
+Imports LanraNix.TaxSoftware.ViewModel
+
+Partial Class MdiHost
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+
+#Region "Data members"
+
+
+    Public CurrMdiHostVm As New MdiHostVm
+    ''' <summary>
+    ''' 86400000 milliseconds is one day: 24 × 60 × 60 × 1000.
+    ''' </summary>
+    Private ReadOnly _interval As Object = 86400000
+
+#End Region
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+
+#Region "Private methods"
+
+    <STAThread()>
+    Public Shared Sub Main()
+        ' Run blocks until this form closes, so the application ends when the main window does.
+        Application.Run(My.Forms.MdiHost)
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,80 @@
+Partial Class rpt_info1095b1
+
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+
+    Private WithEvents XrLabel106 As DevExpress.XtraReports.UI.XRLabel
+
+    Private WithEvents L23_FirstName7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_TIN7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_Dob7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23AllMonths7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Jan7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Feb7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Mar7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23April7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23May7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23June7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23July7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Aug7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Sep7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Oct7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Nov7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Dec7 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Line30 As DevExpress.XtraReports.UI.XRShape
+    Private WithEvents Textbox46 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_FirstName8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_TIN8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_Dob8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23AllMonths8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Jan8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Feb8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Mar8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23April8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23May8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23June8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23July8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Aug8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Sep8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Oct8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Nov8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Dec8 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Line31 As DevExpress.XtraReports.UI.XRShape
+    Private WithEvents Textbox47 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_FirstName9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_TIN9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_Dob9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23AllMonths9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Jan9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Feb9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Mar9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23April9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23May9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23June9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23July9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Aug9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Sep9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Oct9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Nov9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Dec9 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Line32 As DevExpress.XtraReports.UI.XRShape
+    Private WithEvents Textbox49 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_FirstName10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_TIN10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents L23_Dob10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23AllMonths10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Jan10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Feb10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Mar10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23April10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23May10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23June10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23July10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Aug10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Sep10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Oct10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Nov10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Is23Dec10 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents Line33 As DevExpress.XtraReports.UI.XRShape
+    Private WithEvents Textbox50 As DevExpress.XtraReports.UI.XRLabel
+End Class

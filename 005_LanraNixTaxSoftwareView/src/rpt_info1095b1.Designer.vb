@@ -1,0 +1,84 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class rpt_info1095b1
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents XrLabel37 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrShape18 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrLabel38 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel39 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel40 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel41 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel42 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel43 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel44 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel45 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel46 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel47 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel48 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel49 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel50 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel51 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel52 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel53 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel54 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrShape19 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrLabel55 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel56 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel57 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel58 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel59 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel60 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel61 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel62 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel63 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel64 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel65 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel66 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel67 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel68 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel69 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel70 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel71 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrShape20 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrLabel72 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel73 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel74 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel75 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel76 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel77 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel78 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel79 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel80 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel81 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel82 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel83 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel84 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel85 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel86 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel87 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel88 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrShape21 As DevExpress.XtraReports.UI.XRShape
+    Friend WithEvents XrLabel89 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel90 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel91 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel92 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel93 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel94 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel95 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel96 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel97 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel98 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel99 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel100 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel101 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel102 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel103 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel104 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel105 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrShape22 As DevExpress.XtraReports.UI.XRShape
+End Class

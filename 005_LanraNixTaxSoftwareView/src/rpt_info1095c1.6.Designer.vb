@@ -1,0 +1,496 @@
+Imports DevExpress.XtraReports.UI
+Partial Public Class rpt_info1095c1
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'NOTE: The following procedure is required by the report Designer
+    'It can be modified using the report Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart7()
+        Dim shapeLine2 As DevExpress.XtraPrinting.Shape.ShapeLine = New DevExpress.XtraPrinting.Shape.ShapeLine()
+        Dim shapeLine3 As DevExpress.XtraPrinting.Shape.ShapeLine = New DevExpress.XtraPrinting.Shape.ShapeLine()
+        Me.L23_FirstName6.LocationFloat = New DevExpress.Utils.PointFloat(35.38!, 514.5!)
+        Me.L23_FirstName6.Multiline = True
+        Me.L23_FirstName6.Name = "L23_FirstName6"
+        Me.L23_FirstName6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_FirstName6.SizeF = New System.Drawing.SizeF(145.0!, 20.0!)
+        Me.L23_FirstName6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.L23_TIN6.BorderColor = System.Drawing.Color.Black
+        Me.L23_TIN6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_TIN6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_TIN6.BorderWidth = 1.0!
+        Me.L23_TIN6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L22_TIN]")})
+        Me.L23_TIN6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_TIN6.KeepTogether = True
+        Me.L23_TIN6.LocationFloat = New DevExpress.Utils.PointFloat(186.0!, 514.5!)
+        Me.L23_TIN6.Multiline = True
+        Me.L23_TIN6.Name = "L23_TIN6"
+        Me.L23_TIN6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_TIN6.SizeF = New System.Drawing.SizeF(71.0!, 20.0!)
+        Me.L23_TIN6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.L23_Dob6.BorderColor = System.Drawing.Color.Black
+        Me.L23_Dob6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_Dob6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_Dob6.BorderWidth = 1.0!
+        Me.L23_Dob6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L22_Dob]")})
+        Me.L23_Dob6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_Dob6.KeepTogether = True
+        Me.L23_Dob6.LocationFloat = New DevExpress.Utils.PointFloat(261.0!, 515.0!)
+        Me.L23_Dob6.Multiline = True
+        Me.L23_Dob6.Name = "L23_Dob6"
+        Me.L23_Dob6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_Dob6.SizeF = New System.Drawing.SizeF(67.48004!, 20.0!)
+        Me.L23_Dob6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.Is23AllMonths6.BorderColor = System.Drawing.Color.Black
+        Me.Is23AllMonths6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23AllMonths6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23AllMonths6.BorderWidth = 1.0!
+        Me.Is23AllMonths6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22AllMonths], 'X', '')")})
+        Me.Is23AllMonths6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23AllMonths6.KeepTogether = True
+        Me.Is23AllMonths6.LocationFloat = New DevExpress.Utils.PointFloat(331.0!, 514.5!)
+        Me.Is23AllMonths6.Multiline = True
+        Me.Is23AllMonths6.Name = "Is23AllMonths6"
+        Me.Is23AllMonths6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23AllMonths6.SizeF = New System.Drawing.SizeF(40.0!, 20.0!)
+        Me.Is23AllMonths6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Jan6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Jan6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Jan6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Jan6.BorderWidth = 1.0!
+        Me.Is23Jan6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Jan], 'X', '')")})
+        Me.Is23Jan6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Jan6.KeepTogether = True
+        Me.Is23Jan6.LocationFloat = New DevExpress.Utils.PointFloat(374.0!, 514.5!)
+        Me.Is23Jan6.Multiline = True
+        Me.Is23Jan6.Name = "Is23Jan6"
+        Me.Is23Jan6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Jan6.SizeF = New System.Drawing.SizeF(22.0!, 20.0!)
+        Me.Is23Jan6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Feb6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Feb6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Feb6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Feb6.BorderWidth = 1.0!
+        Me.Is23Feb6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Feb], 'X', '')")})
+        Me.Is23Feb6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Feb6.KeepTogether = True
+        Me.Is23Feb6.LocationFloat = New DevExpress.Utils.PointFloat(402.0!, 515.0!)
+        Me.Is23Feb6.Multiline = True
+        Me.Is23Feb6.Name = "Is23Feb6"
+        Me.Is23Feb6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Feb6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Feb6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Mar6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Mar6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Mar6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Mar6.BorderWidth = 1.0!
+        Me.Is23Mar6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Mar], 'X', '')")})
+        Me.Is23Mar6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Mar6.KeepTogether = True
+        Me.Is23Mar6.LocationFloat = New DevExpress.Utils.PointFloat(431.0!, 514.5!)
+        Me.Is23Mar6.Multiline = True
+        Me.Is23Mar6.Name = "Is23Mar6"
+        Me.Is23Mar6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Mar6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Mar6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23April6.BorderColor = System.Drawing.Color.Black
+        Me.Is23April6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23April6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23April6.BorderWidth = 1.0!
+        Me.Is23April6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22April], 'X', '')")})
+        Me.Is23April6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23April6.KeepTogether = True
+        Me.Is23April6.LocationFloat = New DevExpress.Utils.PointFloat(456.06!, 514.5!)
+        Me.Is23April6.Multiline = True
+        Me.Is23April6.Name = "Is23April6"
+        Me.Is23April6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23April6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23April6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23May6.BorderColor = System.Drawing.Color.Black
+        Me.Is23May6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23May6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23May6.BorderWidth = 1.0!
+        Me.Is23May6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22May], 'X', '')")})
+        Me.Is23May6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23May6.KeepTogether = True
+        Me.Is23May6.LocationFloat = New DevExpress.Utils.PointFloat(484.5!, 514.5!)
+        Me.Is23May6.Multiline = True
+        Me.Is23May6.Name = "Is23May6"
+        Me.Is23May6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23May6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23May6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23June6.BorderColor = System.Drawing.Color.Black
+        Me.Is23June6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23June6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23June6.BorderWidth = 1.0!
+        Me.Is23June6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22June], 'X', '')")})
+        Me.Is23June6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23June6.KeepTogether = True
+        Me.Is23June6.LocationFloat = New DevExpress.Utils.PointFloat(512.5!, 514.5!)
+        Me.Is23June6.Multiline = True
+        Me.Is23June6.Name = "Is23June6"
+        Me.Is23June6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23June6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23June6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23July6.BorderColor = System.Drawing.Color.Black
+        Me.Is23July6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23July6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23July6.BorderWidth = 1.0!
+        Me.Is23July6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22July], 'X', '')")})
+        Me.Is23July6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23July6.KeepTogether = True
+        Me.Is23July6.LocationFloat = New DevExpress.Utils.PointFloat(542.0!, 514.5!)
+        Me.Is23July6.Multiline = True
+        Me.Is23July6.Name = "Is23July6"
+        Me.Is23July6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23July6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23July6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Aug6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Aug6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Aug6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Aug6.BorderWidth = 1.0!
+        Me.Is23Aug6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Aug], 'X', '')")})
+        Me.Is23Aug6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Aug6.KeepTogether = True
+        Me.Is23Aug6.LocationFloat = New DevExpress.Utils.PointFloat(570.0!, 514.5!)
+        Me.Is23Aug6.Multiline = True
+        Me.Is23Aug6.Name = "Is23Aug6"
+        Me.Is23Aug6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Aug6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Aug6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Sep6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Sep6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Sep6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Sep6.BorderWidth = 1.0!
+        Me.Is23Sep6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Sep], 'X', '')")})
+        Me.Is23Sep6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Sep6.KeepTogether = True
+        Me.Is23Sep6.LocationFloat = New DevExpress.Utils.PointFloat(599.0!, 514.5!)
+        Me.Is23Sep6.Multiline = True
+        Me.Is23Sep6.Name = "Is23Sep6"
+        Me.Is23Sep6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Sep6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Sep6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Oct6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Oct6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Oct6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Oct6.BorderWidth = 1.0!
+        Me.Is23Oct6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Oct], 'X', '')")})
+        Me.Is23Oct6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Oct6.KeepTogether = True
+        Me.Is23Oct6.LocationFloat = New DevExpress.Utils.PointFloat(627.0!, 514.5!)
+        Me.Is23Oct6.Multiline = True
+        Me.Is23Oct6.Name = "Is23Oct6"
+        Me.Is23Oct6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Oct6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Oct6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Nov6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Nov6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Nov6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Nov6.BorderWidth = 1.0!
+        Me.Is23Nov6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Nov], 'X', '')")})
+        Me.Is23Nov6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Nov6.KeepTogether = True
+        Me.Is23Nov6.LocationFloat = New DevExpress.Utils.PointFloat(654.28!, 514.5!)
+        Me.Is23Nov6.Multiline = True
+        Me.Is23Nov6.Name = "Is23Nov6"
+        Me.Is23Nov6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Nov6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Nov6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Dec6.BorderColor = System.Drawing.Color.Black
+        Me.Is23Dec6.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Dec6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Dec6.BorderWidth = 1.0!
+        Me.Is23Dec6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is22Dec], 'X', '')")})
+        Me.Is23Dec6.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Dec6.KeepTogether = True
+        Me.Is23Dec6.LocationFloat = New DevExpress.Utils.PointFloat(682.67!, 514.5!)
+        Me.Is23Dec6.Multiline = True
+        Me.Is23Dec6.Name = "Is23Dec6"
+        Me.Is23Dec6.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Dec6.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Dec6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Line28.Angle = 270
+        Me.Line28.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Line28.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.Line28.ForeColor = System.Drawing.Color.Black
+        Me.Line28.LocationFloat = New DevExpress.Utils.PointFloat(12.84998!, 537.5!)
+        Me.Line28.Name = "Line28"
+        Me.Line28.Shape = shapeLine2
+        Me.Line28.SizeF = New System.Drawing.SizeF(698.82!, 2.0!)
+        Me.Line28.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Textbox62.BorderColor = System.Drawing.Color.Black
+        Me.Textbox62.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Textbox62.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Textbox62.BorderWidth = 1.0!
+        Me.Textbox62.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.Textbox62.KeepTogether = True
+        Me.Textbox62.LocationFloat = New DevExpress.Utils.PointFloat(13.79!, 540.0!)
+        Me.Textbox62.Multiline = True
+        Me.Textbox62.Name = "Textbox62"
+        Me.Textbox62.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Textbox62.SizeF = New System.Drawing.SizeF(20.0!, 20.0!)
+        Me.Textbox62.Text = "23"
+        Me.Textbox62.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.L23_FirstName7.BorderColor = System.Drawing.Color.Black
+        Me.L23_FirstName7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_FirstName7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_FirstName7.BorderWidth = 1.0!
+        Me.L23_FirstName7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L23_FirstName] + ' ' + [L23_MI] + ' ' + [L23_LastName]")})
+        Me.L23_FirstName7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_FirstName7.KeepTogether = True
+        Me.L23_FirstName7.LocationFloat = New DevExpress.Utils.PointFloat(36.1!, 540.0!)
+        Me.L23_FirstName7.Multiline = True
+        Me.L23_FirstName7.Name = "L23_FirstName7"
+        Me.L23_FirstName7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_FirstName7.SizeF = New System.Drawing.SizeF(145.0!, 20.0!)
+        Me.L23_FirstName7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.L23_TIN7.BorderColor = System.Drawing.Color.Black
+        Me.L23_TIN7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_TIN7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_TIN7.BorderWidth = 1.0!
+        Me.L23_TIN7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L23_TIN]")})
+        Me.L23_TIN7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_TIN7.KeepTogether = True
+        Me.L23_TIN7.LocationFloat = New DevExpress.Utils.PointFloat(186.0!, 540.0!)
+        Me.L23_TIN7.Multiline = True
+        Me.L23_TIN7.Name = "L23_TIN7"
+        Me.L23_TIN7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_TIN7.SizeF = New System.Drawing.SizeF(71.0!, 20.0!)
+        Me.L23_TIN7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.L23_Dob7.BorderColor = System.Drawing.Color.Black
+        Me.L23_Dob7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_Dob7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_Dob7.BorderWidth = 1.0!
+        Me.L23_Dob7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L23_Dob]")})
+        Me.L23_Dob7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_Dob7.KeepTogether = True
+        Me.L23_Dob7.LocationFloat = New DevExpress.Utils.PointFloat(261.0!, 540.0!)
+        Me.L23_Dob7.Multiline = True
+        Me.L23_Dob7.Name = "L23_Dob7"
+        Me.L23_Dob7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_Dob7.SizeF = New System.Drawing.SizeF(67.48004!, 20.0!)
+        Me.L23_Dob7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.Is23AllMonths7.BorderColor = System.Drawing.Color.Black
+        Me.Is23AllMonths7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23AllMonths7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23AllMonths7.BorderWidth = 1.0!
+        Me.Is23AllMonths7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23AllMonths], 'X', '')")})
+        Me.Is23AllMonths7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23AllMonths7.KeepTogether = True
+        Me.Is23AllMonths7.LocationFloat = New DevExpress.Utils.PointFloat(331.0!, 540.0!)
+        Me.Is23AllMonths7.Multiline = True
+        Me.Is23AllMonths7.Name = "Is23AllMonths7"
+        Me.Is23AllMonths7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23AllMonths7.SizeF = New System.Drawing.SizeF(40.0!, 20.0!)
+        Me.Is23AllMonths7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Jan7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Jan7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Jan7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Jan7.BorderWidth = 1.0!
+        Me.Is23Jan7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Jan], 'X', '')")})
+        Me.Is23Jan7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Jan7.KeepTogether = True
+        Me.Is23Jan7.LocationFloat = New DevExpress.Utils.PointFloat(374.0!, 540.0!)
+        Me.Is23Jan7.Multiline = True
+        Me.Is23Jan7.Name = "Is23Jan7"
+        Me.Is23Jan7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Jan7.SizeF = New System.Drawing.SizeF(22.0!, 20.0!)
+        Me.Is23Jan7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Feb7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Feb7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Feb7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Feb7.BorderWidth = 1.0!
+        Me.Is23Feb7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Feb], 'X', '')")})
+        Me.Is23Feb7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Feb7.KeepTogether = True
+        Me.Is23Feb7.LocationFloat = New DevExpress.Utils.PointFloat(402.0!, 540.0!)
+        Me.Is23Feb7.Multiline = True
+        Me.Is23Feb7.Name = "Is23Feb7"
+        Me.Is23Feb7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Feb7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Feb7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Mar7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Mar7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Mar7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Mar7.BorderWidth = 1.0!
+        Me.Is23Mar7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Mar], 'X', '')")})
+        Me.Is23Mar7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Mar7.KeepTogether = True
+        Me.Is23Mar7.LocationFloat = New DevExpress.Utils.PointFloat(430.0!, 540.0!)
+        Me.Is23Mar7.Multiline = True
+        Me.Is23Mar7.Name = "Is23Mar7"
+        Me.Is23Mar7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Mar7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Mar7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23April7.BorderColor = System.Drawing.Color.Black
+        Me.Is23April7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23April7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23April7.BorderWidth = 1.0!
+        Me.Is23April7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23April], 'X', '')")})
+        Me.Is23April7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23April7.KeepTogether = True
+        Me.Is23April7.LocationFloat = New DevExpress.Utils.PointFloat(456.78!, 540.0!)
+        Me.Is23April7.Multiline = True
+        Me.Is23April7.Name = "Is23April7"
+        Me.Is23April7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23April7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23April7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23May7.BorderColor = System.Drawing.Color.Black
+        Me.Is23May7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23May7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23May7.BorderWidth = 1.0!
+        Me.Is23May7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23May], 'X', '')")})
+        Me.Is23May7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23May7.KeepTogether = True
+        Me.Is23May7.LocationFloat = New DevExpress.Utils.PointFloat(485.22!, 540.0!)
+        Me.Is23May7.Multiline = True
+        Me.Is23May7.Name = "Is23May7"
+        Me.Is23May7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23May7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23May7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23June7.BorderColor = System.Drawing.Color.Black
+        Me.Is23June7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23June7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23June7.BorderWidth = 1.0!
+        Me.Is23June7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23June], 'X', '')")})
+        Me.Is23June7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23June7.KeepTogether = True
+        Me.Is23June7.LocationFloat = New DevExpress.Utils.PointFloat(513.22!, 540.0!)
+        Me.Is23June7.Multiline = True
+        Me.Is23June7.Name = "Is23June7"
+        Me.Is23June7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23June7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23June7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23July7.BorderColor = System.Drawing.Color.Black
+        Me.Is23July7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23July7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23July7.BorderWidth = 1.0!
+        Me.Is23July7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23July], 'X', '')")})
+        Me.Is23July7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23July7.KeepTogether = True
+        Me.Is23July7.LocationFloat = New DevExpress.Utils.PointFloat(542.0!, 540.0!)
+        Me.Is23July7.Multiline = True
+        Me.Is23July7.Name = "Is23July7"
+        Me.Is23July7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23July7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23July7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Aug7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Aug7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Aug7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Aug7.BorderWidth = 1.0!
+        Me.Is23Aug7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Aug], 'X', '')")})
+        Me.Is23Aug7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Aug7.KeepTogether = True
+        Me.Is23Aug7.LocationFloat = New DevExpress.Utils.PointFloat(571.0!, 540.0!)
+        Me.Is23Aug7.Multiline = True
+        Me.Is23Aug7.Name = "Is23Aug7"
+        Me.Is23Aug7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Aug7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Aug7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Sep7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Sep7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Sep7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Sep7.BorderWidth = 1.0!
+        Me.Is23Sep7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Sep], 'X', '')")})
+        Me.Is23Sep7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Sep7.KeepTogether = True
+        Me.Is23Sep7.LocationFloat = New DevExpress.Utils.PointFloat(598.45!, 540.0!)
+        Me.Is23Sep7.Multiline = True
+        Me.Is23Sep7.Name = "Is23Sep7"
+        Me.Is23Sep7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Sep7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Sep7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Oct7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Oct7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Oct7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Oct7.BorderWidth = 1.0!
+        Me.Is23Oct7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Oct], 'X', '')")})
+        Me.Is23Oct7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Oct7.KeepTogether = True
+        Me.Is23Oct7.LocationFloat = New DevExpress.Utils.PointFloat(626.39!, 540.0!)
+        Me.Is23Oct7.Multiline = True
+        Me.Is23Oct7.Name = "Is23Oct7"
+        Me.Is23Oct7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Oct7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Oct7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Nov7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Nov7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Nov7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Nov7.BorderWidth = 1.0!
+        Me.Is23Nov7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Nov], 'X', '')")})
+        Me.Is23Nov7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Nov7.KeepTogether = True
+        Me.Is23Nov7.LocationFloat = New DevExpress.Utils.PointFloat(655.0!, 540.0!)
+        Me.Is23Nov7.Multiline = True
+        Me.Is23Nov7.Name = "Is23Nov7"
+        Me.Is23Nov7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Nov7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Nov7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Is23Dec7.BorderColor = System.Drawing.Color.Black
+        Me.Is23Dec7.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Is23Dec7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Is23Dec7.BorderWidth = 1.0!
+        Me.Is23Dec7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif([Is23Dec], 'X', '')")})
+        Me.Is23Dec7.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Is23Dec7.KeepTogether = True
+        Me.Is23Dec7.LocationFloat = New DevExpress.Utils.PointFloat(683.39!, 540.0!)
+        Me.Is23Dec7.Multiline = True
+        Me.Is23Dec7.Name = "Is23Dec7"
+        Me.Is23Dec7.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Is23Dec7.SizeF = New System.Drawing.SizeF(24.0!, 20.0!)
+        Me.Is23Dec7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Line29.Angle = 270
+        Me.Line29.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Line29.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.Line29.ForeColor = System.Drawing.Color.Black
+        Me.Line29.LocationFloat = New DevExpress.Utils.PointFloat(12.84998!, 562.5!)
+        Me.Line29.Name = "Line29"
+        Me.Line29.Shape = shapeLine3
+        Me.Line29.SizeF = New System.Drawing.SizeF(698.82!, 2.0!)
+        Me.Line29.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Textbox63.BorderColor = System.Drawing.Color.Black
+        Me.Textbox63.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.Textbox63.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Textbox63.BorderWidth = 1.0!
+        Me.Textbox63.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.Textbox63.KeepTogether = True
+        Me.Textbox63.LocationFloat = New DevExpress.Utils.PointFloat(13.79!, 565.0!)
+        Me.Textbox63.Multiline = True
+        Me.Textbox63.Name = "Textbox63"
+        Me.Textbox63.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.Textbox63.SizeF = New System.Drawing.SizeF(20.0!, 20.0!)
+        Me.Textbox63.Text = "24"
+        Me.Textbox63.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.L23_FirstName8.BorderColor = System.Drawing.Color.Black
+        Me.L23_FirstName8.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_FirstName8.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_FirstName8.BorderWidth = 1.0!
+        Me.L23_FirstName8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L24_FirstName] + ' ' + [L24_MI] + ' ' + [L24_LastName]")})
+        Me.L23_FirstName8.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_FirstName8.KeepTogether = True
+        Me.L23_FirstName8.LocationFloat = New DevExpress.Utils.PointFloat(36.1!, 565.0!)
+        Me.L23_FirstName8.Multiline = True
+        Me.L23_FirstName8.Name = "L23_FirstName8"
+        Me.L23_FirstName8.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_FirstName8.SizeF = New System.Drawing.SizeF(145.0!, 20.0!)
+        Me.L23_FirstName8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.L23_TIN8.BorderColor = System.Drawing.Color.Black
+        Me.L23_TIN8.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.[Default]
+        Me.L23_TIN8.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.L23_TIN8.BorderWidth = 1.0!
+        Me.L23_TIN8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[L24_TIN]")})
+        Me.L23_TIN8.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.L23_TIN8.KeepTogether = True
+        Me.L23_TIN8.LocationFloat = New DevExpress.Utils.PointFloat(186.0!, 565.0!)
+        Me.L23_TIN8.Multiline = True
+        Me.L23_TIN8.Name = "L23_TIN8"
+        Me.L23_TIN8.Padding = New DevExpress.XtraPrinting.PaddingInfo(3, 3, 3, 3, 100.0!)
+        Me.L23_TIN8.SizeF = New System.Drawing.SizeF(71.0!, 20.0!)
+        Me.L23_TIN8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+    End Sub
+End Class
