@@ -11,7 +11,7 @@ passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   out=$($xvfb mono "$runner" "$dll" -noshadow 2>&1) || status=1
   echo "$out"
-  line=$(echo "$out" | grep -E '^ *Total: [0-9]+' | tail -1)
+  line=$(echo "$out" | grep -E 'Total: [0-9]+, Errors' | tail -1 || true)
   total=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); bad=$(echo "$line" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
   errs=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
   [ -n "$line" ] || { echo "no test summary from $dll"; status=1; continue; }

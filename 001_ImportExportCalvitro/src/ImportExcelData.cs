@@ -194,9 +194,8 @@ namespace ImportExport.Calvitro
                                     // the property at its zero value without any message.
                                     if (setValues.Count == 1)
                                     {
-                                        // Looks the header up in row 2, regardless of the
-                                        // configured header row constant.
-                                        string referenceText = GetColumnFromReference(setValues[0].CellReference) + 2.ToString();
+                                        // Looks the header up in the column-name row.
+                                        string referenceText = GetColumnFromReference(setValues[0].CellReference) + ImportConstants.ColumnNameRow.ToString();
 
                                         // Takes the text after the first dot, so "Status.Open"
                                         // yields "Open"; a value containing dots would be cut at
