@@ -1,10 +1,10 @@
 namespace RalriTo.Forms2024
 {
-    using WelmeTixInterfaces;
-    using WelmeTixInterfaces.Forms2024;
-    using WelmeTixValidations;
+    using FireFormInterfaces;
+    using FireFormInterfaces.Forms2024;
+    using FireFormValidations;
 
-    public partial class Form1095B : IForm1095B, IId, IFormValidation, IWelmeTixPayer, IWelmeTixRecipient
+    public partial class Form1095B : IForm1095B, IId, IFormValidation, IFireFormPayer, IFireFormRecipient
     {
         /// <summary>
         /// Runs every Part II and Part IV rule in turn. In each ValidateTrue call the first

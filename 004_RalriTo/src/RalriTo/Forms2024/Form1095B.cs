@@ -14,7 +14,7 @@ namespace RalriTo.Forms2024
 	[FormYear(2024)]
 	[FormType("1095-B")]
 	[DataObject]
-	[DataOperationClass(typeof(Form1095B.Form1095BDatabaseOperations))]
+	[DataOperationClass(typeof(_1095_B_DatabaseOperations))]
 	public partial class Form1095B : IForm1095B, IId, IFormValidation, IFireFormPayer, IFireFormRecipient
 	{
 		private string _Issuer_EIN_;

@@ -1,7 +1,7 @@
 using System;
 using System.Collections.Generic;
-using WelmeTixInterfaces;
-using WelmeTixCode;
+using FireFormInterfaces;
+using FireFormCode;
 
 namespace RalriTo.Forms2024
 {
