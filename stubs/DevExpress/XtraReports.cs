@@ -1,4 +1,5 @@
 // Stand-in for DevExpress (not the vendor's code): DevExpress.XtraReports.UI members used by 005's reports.
+using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Drawing.Drawing2D;
@@ -194,6 +195,9 @@ namespace DevExpress.XtraReports.UI
         public string DisplayName { get; set; }
         public ItemCollection<IComponent> ComponentStorage { get; } = new ItemCollection<IComponent>();
         public ItemCollection<XRControlStyle> StyleSheet { get; } = new ItemCollection<XRControlStyle>();
+        public IReadOnlyList<string> PreviewLines { get; private set; } = new string[0];
+        public void CreateDocument() => PreviewLines = ReportListing.Lines(this);
+        public void ShowPreviewDialog() { CreateDocument(); ReportListing.Show(this); }
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
     }
