@@ -145,6 +145,7 @@ Public Class UpdateChecker
 
     Private Sub ClearFolder(ByRef folderPath As String)
         Dim dir As DirectoryInfo = New DirectoryInfo(folderPath)
+        dir.Create()
 
         For Each fi As FileInfo In dir.GetFiles()
             fi.Delete()

@@ -19,13 +19,14 @@ Public Class UpdateCheckerSettings
 
     Public Sub New()
         AutoUpdateURLs(UpdateCheckerURLSource.MainURL) = "https://updates.vendor.example/Service.asmx"
+        AutoUpdateURLs(UpdateCheckerURLSource.QaURL) = My.MySettings.Default.LanraNix_TaxSoftware_UpdateCheck_UpdatesService_Service
         DoNotCheckUntil = System.DateTime.Today.AddDays(-1)
     End Sub
 
     Public Sub LoadSettings()
         Dim DoNotCheckUntil As Date = Date.Today.AddDays(-1)
         Me.DoNotCheckUntil = DoNotCheckUntil
-        _autoupdatesource = UpdateCheckerURLSource.MainURL
+        _autoupdatesource = Registry.GetValue(CsUserRoot & CsKeybase & CsProductId, CsAutoUpdateSource, UpdateCheckerURLSource.MainURL)
         AutoUpdateUrl = AutoUpdateURLs(Convert.ToInt32(_autoupdatesource))
     End Sub
 
