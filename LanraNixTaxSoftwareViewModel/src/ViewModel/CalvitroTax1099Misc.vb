@@ -1,0 +1,14 @@
+' CalvitroTax1099Misc: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+
+Namespace ViewModel
+    Public Class CalvitroTax1099Misc
+        Private ReadOnly _currentMdiHostVm As MdiHostVm
+
+        Public Sub New(currentMdiHostVm As MdiHostVm)
+            _currentMdiHostVm = currentMdiHostVm
+        End Sub
+
+        Public Shared Property BPrintError As Boolean
+    End Class
+End Namespace

@@ -1,0 +1,50 @@
+' IrsForm1099GVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+
+Namespace ViewModel
+    Public Class IrsForm1099GVm
+        Inherits BaseIrsFormVm
+
+        Public Sub New(currentRecipientVm As RecipientVm)
+            MyBase.New(currentRecipientVm)
+        End Sub
+
+        Public Property AmtAgriculture As String
+
+        Public Property AmtFederalTax As String
+
+        Public Property AmtGrants As String
+
+        Public Property AmtMarketGain As String
+
+        Public Property AmtRtaa As String
+
+        Public Property AmtStateRefunds As String
+
+        Public Property AmtUnemployment As String
+
+        Public Property Box2TaxYear As String
+
+        Public ReadOnly Property F1099GInstruction As Object
+            Get
+                Throw New NotImplementedException()
+            End Get
+        End Property
+
+        Public Function IsPrinted1099G(arg1 As String) As String
+            Throw New NotImplementedException()
+        End Function
+
+        Public Property IsSecondTaxIdNotice As Boolean
+
+        Public Property IsTradeIncome As Boolean
+
+        Public Property State1 As String
+
+        Public Property State2 As String
+
+        Public Property StateIdNo1 As String
+
+        Public Property StateIdNo2 As String
+    End Class
+End Namespace

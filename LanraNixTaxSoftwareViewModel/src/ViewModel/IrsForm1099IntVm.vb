@@ -1,0 +1,78 @@
+' IrsForm1099IntVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+
+Namespace ViewModel
+    Public Class IrsForm1099IntVm
+        Inherits BaseIrsFormVm
+
+        Public Sub New(currentRecipientVm As RecipientVm)
+            MyBase.New(currentRecipientVm)
+        End Sub
+
+        Public Property BondPremium As String
+
+        Public Property BondPremiumOnTaxExempt As String
+
+        Public Property BondPremiumOnTreasury As String
+
+        Public Property EarlyWithdrawal As String
+
+        Public ReadOnly Property F1099IntInstruction As Object
+            Get
+                Throw New NotImplementedException()
+            End Get
+        End Property
+
+        Public Property FederalIncome As String
+
+        Public Property ForeignOrUSpossession As String
+
+        Public Property ForeignTax As String
+
+        Public Property InterestIncome As String
+
+        Public Property Investment As String
+
+        Public Function IsEfiled1099Int(arg1 As String) As String
+            Throw New NotImplementedException()
+        End Function
+
+        Public Property IsFatcaFilingRequirement As Boolean
+
+        Public Function IsPrinted1099Int(arg1 As String) As String
+            Throw New NotImplementedException()
+        End Function
+
+        Public Property IsSecondTaxIdNotice As Boolean
+
+        Public Property IsStateFiling1 As Boolean
+
+        Public Property IsStateFiling2 As Boolean
+
+        Public Property MarketDiscount As String
+
+        Public Property PayerRtn As String
+
+        Public ReadOnly Property SecondStateDataMessage As Object
+            Get
+                Throw New NotImplementedException()
+            End Get
+        End Property
+
+        Public Property SpecifiedPrivate As String
+
+        Public Property State1 As String
+
+        Public Property State2 As String
+
+        Public Property StateIdNo1 As String
+
+        Public Property StateIdNo2 As String
+
+        Public Property TaxExempt As String
+
+        Public Property TaxExemptAndCusipNo As String
+
+        Public Property UsSavingsAndTreas As String
+    End Class
+End Namespace

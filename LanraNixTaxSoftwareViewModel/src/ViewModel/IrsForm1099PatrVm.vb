@@ -1,0 +1,52 @@
+' IrsForm1099PatrVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+
+Namespace ViewModel
+    Public Class IrsForm1099PatrVm
+        Inherits BaseIrsFormVm
+
+        Public Sub New(currentRecipientVm As RecipientVm)
+            MyBase.New(currentRecipientVm)
+        End Sub
+
+        Public Property AmtAdjustment As String
+
+        Public Property AmtDomestic As String
+
+        Public Property AmtFederalTax As String
+
+        Public Property AmtInvestment As String
+
+        Public Property AmtNonPatronage As String
+
+        Public Property AmtNonqualified As String
+
+        Public Property AmtOtherCredits As String
+
+        Public Property AmtPatronage As String
+
+        Public Property AmtPerUnit As String
+
+        Public Property AmtQualified As String
+
+        Public Property AmtRedemption As String
+
+        Public Property AmtWorkCredit As String
+
+        Public ReadOnly Property F1099PatrInstruction As Object
+            Get
+                Throw New NotImplementedException()
+            End Get
+        End Property
+
+        Public Property IsCoop As Boolean
+
+        Public Function IsPrinted1099Patr(arg1 As String) As String
+            Throw New NotImplementedException()
+        End Function
+
+        Public Property IsSecondTaxIdNotice As Boolean
+
+        Public Property OtherCredits As String
+    End Class
+End Namespace

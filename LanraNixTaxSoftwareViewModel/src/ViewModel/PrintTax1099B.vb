@@ -1,0 +1,47 @@
+' PrintTax1099B: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+Imports System.Windows.Forms
+
+Namespace ViewModel
+    Public Class PrintTax1099B
+        Private ReadOnly _currentMdiHostVm As MdiHostVm
+
+        Public Sub New(currentMdiHostVm As MdiHostVm)
+            _currentMdiHostVm = currentMdiHostVm
+        End Sub
+
+        Public Shared Property BPrintError As Boolean
+
+        Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Prepare1099B(compID As String, recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099B(output As String, copy As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099BInstructions(arg1 As String, arg2 As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintLast4Ssn()
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintOnSecondForm(addPrint As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetNotPrinted99B(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetPrinted99B(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+    End Class
+End Namespace

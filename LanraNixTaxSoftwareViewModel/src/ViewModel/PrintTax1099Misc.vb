@@ -1,0 +1,55 @@
+' PrintTax1099Misc: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+Imports System.Windows.Forms
+
+Namespace ViewModel
+    Public Class PrintTax1099Misc
+        Private ReadOnly _currentMdiHostVm As MdiHostVm
+
+        Public Sub New(currentMdiHostVm As MdiHostVm)
+            _currentMdiHostVm = currentMdiHostVm
+        End Sub
+
+        Public Shared Property BPrintError As Boolean
+
+        Public Sub Combined1099Misc(compId As String, recipId As String, transId As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Prepare1099Misc(compId As String, recipId As String, transId As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099Misc(output As String, formType As String, twipUpDown As String, twipLeftRight As String, printType As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099MiscInstructions(arg1 As String, arg2 As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintLast4Ssn()
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintOnSecondForm(addPrint As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintTotal(compID As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetNotPrinted99Misc(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetPrinted99Misc(recipId As String, transId As String)
+            Throw New NotImplementedException()
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,55 @@
+' PrintTax1099R: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+Imports System.Windows.Forms
+
+Namespace ViewModel
+    Public Class PrintTax1099R
+        Private ReadOnly _currentMdiHostVm As MdiHostVm
+
+        Public Sub New(currentMdiHostVm As MdiHostVm)
+            _currentMdiHostVm = currentMdiHostVm
+        End Sub
+
+        Public Shared Property BPrintError As Boolean
+
+        Public Sub Combined1099R(compID As String, recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Prepare1099R(compID As String, recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099R(output As String, boxNum As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099RInstructions(arg1 As String, arg2 As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintLast4Ssn()
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintOnSecondForm(addPrint As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintTotal(compID As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetNotPrinted99R(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetPrinted99R(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+    End Class
+End Namespace

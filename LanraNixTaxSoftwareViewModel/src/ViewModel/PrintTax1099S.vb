@@ -1,0 +1,55 @@
+' PrintTax1099S: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+Imports System.Windows.Forms
+
+Namespace ViewModel
+    Public Class PrintTax1099S
+        Private ReadOnly _currentMdiHostVm As MdiHostVm
+
+        Public Sub New(currentMdiHostVm As MdiHostVm)
+            _currentMdiHostVm = currentMdiHostVm
+        End Sub
+
+        Public Shared Property bPrintError As Boolean
+
+        Public Sub Combined1099S(compID As String, recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Prepare1099S(compID As String, recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099S(output As String, areaTaxType As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub Print1099SInstructions(arg1 As String, arg2 As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintLast4Ssn()
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintOnBlankForm(addPrint As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub PrintTotal(compID As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetNotPrinted1099S(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+
+        Public Sub SetPrinted1099S(recipId As String, trans As String)
+            Throw New NotImplementedException()
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,10 @@
+' Validator1099G: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+
+Namespace ViewModel
+    Public Class Validator1099G
+        Public Function Valid(vm As IrsForm1099GVm) As Object
+            Throw New NotImplementedException()
+        End Function
+    End Class
+End Namespace

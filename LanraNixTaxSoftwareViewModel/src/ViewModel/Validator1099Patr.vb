@@ -1,0 +1,11 @@
+' Validator1099Patr: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+Imports System.Collections.Generic
+
+Namespace ViewModel
+    Public Class Validator1099Patr
+        Public Function Valid(vm As IrsForm1099PatrVm) As Dictionary(Of String, String)
+            Throw New NotImplementedException()
+        End Function
+    End Class
+End Namespace

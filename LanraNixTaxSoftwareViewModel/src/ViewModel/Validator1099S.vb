@@ -1,0 +1,11 @@
+' Validator1099S: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+Imports System
+Imports System.Collections.Generic
+
+Namespace ViewModel
+    Public Class Validator1099S
+        Public Function Valid(vm As IrsForm1099Svm) As Dictionary(Of String, String)
+            Throw New NotImplementedException()
+        End Function
+    End Class
+End Namespace
