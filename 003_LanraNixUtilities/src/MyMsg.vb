@@ -130,23 +130,24 @@ Public Module MyMsg
         _mTop = CInt(CLng(lTop))
 
         Dim lStyle As Integer
+        Dim lFlags As Integer = CInt(lFlagType) And Not &HF
         ' The three-caption case is tested first, so passing all three texts always gives
         ' Yes/No/Cancel rather than a shorter layout.
         If sText1 <> String.Empty AndAlso sText2 <> String.Empty AndAlso sText3 <> String.Empty Then
             _strYes = CStr(sText1)
             _strNo = CStr(sText2)
             _strCancel = CStr(sText3)
-            lStyle = CInt(MsgBoxStyle.YesNoCancel) + CInt(lFlagType) + CInt(lDefaultButton)
+            lStyle = CInt(MsgBoxStyle.YesNoCancel) + lFlags + CInt(lDefaultButton)
         ElseIf sText1 <> String.Empty AndAlso sText2 <> String.Empty Then
             _strYes = CStr(sText1)
             _strNo = CStr(sText2)
-            lStyle = CInt(MsgBoxStyle.YesNo) + CInt(lFlagType) + CInt(lDefaultButton)
+            lStyle = CInt(MsgBoxStyle.YesNo) + lFlags + CInt(lDefaultButton)
         ElseIf sText1 <> String.Empty Then
             _strYes = CStr(sText1)
-            lStyle = 6 + CInt(lFlagType) + CInt(lDefaultButton)
+            lStyle = 6 + lFlags + CInt(lDefaultButton)
         ElseIf sText1 = String.Empty AndAlso sText2 = String.Empty Then
             _strCancel = CStr(sText3)
-            lStyle = CInt(MsgBoxStyle.OkOnly) + CInt(lFlagType) + CInt(lDefaultButton)
+            lStyle = CInt(MsgBoxStyle.OkOnly) + lFlags + CInt(lDefaultButton)
         End If
 
         ' This is reset on every call and set only when Dir finds the file, so the hook never
@@ -161,6 +162,8 @@ Public Module MyMsg
         Dim VBForm As Integer
         Dim MyThread As Integer
 
+        ' user32/kernel32 exist only on Windows; elsewhere (Mono) WinForms shows the box.
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return WinFormsMsgBox(sPrompt, sTitle, lStyle, sText1, sText2, sText3)
         VBForm = GetWindowLong(hwndThreadOwner, GWL_HINSTANCE)
         MyThread = GetCurrentThreadId()
 
@@ -175,6 +178,28 @@ Public Module MyMsg
         XMsgBox = CType(MessageBox(hwndOwner, sPrompt, sTitle, lStyle), MsgBoxResult)
 
         Exit Function
+    End Function
+
+    ''' <summary>
+    ''' Stand-in for the hooked MessageBox where user32 is missing: the same button set, icon and
+    ''' default button through WinForms, with the custom captions named in the prompt.
+    ''' </summary>
+    Private Function WinFormsMsgBox(sPrompt As String, sTitle As String, lStyle As Integer,
+                                    sText1 As Object, sText2 As Object, sText3 As Object) As MsgBoxResult
+        Dim buttons = CType(lStyle And &HF, System.Windows.Forms.MessageBoxButtons)
+        If buttons > System.Windows.Forms.MessageBoxButtons.RetryCancel Then buttons = System.Windows.Forms.MessageBoxButtons.OK
+        Dim captions = {CStr(sText1), CStr(sText2), CStr(sText3)}.Where(Function(c) Not String.IsNullOrEmpty(c)).ToArray()
+        Dim standard = {"Yes", "No", "Cancel", "OK"}
+        Dim names As String() = If(buttons = System.Windows.Forms.MessageBoxButtons.OK, {"OK"},
+                                   If(buttons = System.Windows.Forms.MessageBoxButtons.YesNo, {"Yes", "No"}, {"Yes", "No", "Cancel"}))
+        If captions.Any(Function(c) Not standard.Contains(c)) Then
+            sPrompt &= vbCrLf & vbCrLf & String.Join(", ", names.Zip(captions, Function(n, c) n & " = " & c))
+        End If
+        Dim icon = CType(lStyle And &HF0, System.Windows.Forms.MessageBoxIcon)
+        Dim defaultIndex = (lStyle And &HF00) >> 8
+        If defaultIndex >= names.Length Then defaultIndex = 0
+        Dim defaultButton = CType(defaultIndex << 8, System.Windows.Forms.MessageBoxDefaultButton)
+        Return CType(System.Windows.Forms.MessageBox.Show(sPrompt, sTitle, buttons, icon, defaultButton), MsgBoxResult)
     End Function
 
     ' MsgBoxHookProc
@@ -260,12 +285,46 @@ Public Module MyMsg
         MbExclamation = &H30
         MbQuestion = &H20
         MbCritical = &H10
+        Question = MbQuestion
+        vbQuestion = MbQuestion
+        XMsgBoxIconQuestion = MbQuestion
+        Exclamation = MbExclamation
+        vbExclamation = MbExclamation
+        MsgICONEXCLAMATION = MbExclamation
+        MsgBoxErrorProceedCancel = MbCritical
+        YesNoCancel = &H3
+        vbYesNoXCancel = YesNoCancel
+        mbYesNoCancel = YesNoCancel
+        XMsgBoxYesNoCancel = YesNoCancel
+        mlOKCancelYesNo = YesNoCancel
+        MsgBoxIsYes = &H4
+        MsgBoxSetForeground = &H10000
     End Enum
 
     Public Enum DefaultButton
         MbDefaultButton1 = &H0
         MbDefaultButton2 = &H100
         MbDefaultButton3 = &H200
+        Button1 = MbDefaultButton1
+        First = MbDefaultButton1
+        vbFirst = MbDefaultButton1
+        XMsgBoxDefaultButton1 = MbDefaultButton1
+        MsgbdefaultButton1 = MbDefaultButton1
+        Button2 = MbDefaultButton2
+        DefaultButton2 = MbDefaultButton2
+        Second = MbDefaultButton2
+        vbSecond = MbDefaultButton2
+        vbButton2 = MbDefaultButton2
+        vbDefaultButton2 = MbDefaultButton2
+        XMsgBoxDefaultButton2 = MbDefaultButton2
+        MsgbdefaultButton2 = MbDefaultButton2
+        mlbtnNo = MbDefaultButton2
+        Button3 = MbDefaultButton3
+        DefaultButton3 = MbDefaultButton3
+        Third = MbDefaultButton3
+        vbButton3 = MbDefaultButton3
+        vbDefaultButton3 = MbDefaultButton3
+        mlbtnCancel = MbDefaultButton3
     End Enum
 
     ''' <summary>

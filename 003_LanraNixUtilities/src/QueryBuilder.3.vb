@@ -3,7 +3,7 @@ Partial Public Class QueryBuilder
     ''' Spliced between "Printf(" and the comma in each totals view as the format argument, so it
     ''' must be SQL text that yields the format string.
     ''' </summary>
-    Private Shared ReadOnly DecimalString As String
+    Private Shared ReadOnly DecimalString As String = "'%.2f'"
 
     ''' <summary>
     ''' NULL flags become '' first, so every row that survives has a non-null IsDelete. NULL rows

@@ -73,7 +73,16 @@ Partial Public Class QueryBuilder
     End Function
 
     Public Shared Function RemoveDelawareDirectStateFiling() As String
-
+        Return "BEGIN TRANSACTION;
+                UPDATE IrsFormDataW2 SET IsStateFiling1 = 0 WHERE StateCode1 = 'DE';
+                UPDATE IrsFormDataW2 SET IsStateFiling2 = 0 WHERE StateCode2 = 'DE';
+                UPDATE IrsFormData1099Int SET IsStateFiling1 = 0 WHERE State1 = 'DE';
+                UPDATE IrsFormData1099Int SET IsStateFiling2 = 0 WHERE State2 = 'DE';
+                UPDATE IrsFormData1099Misc SET IsStateFiling1 = 0 WHERE StateCode01 = 'DE';
+                UPDATE IrsFormData1099Misc SET IsStateFiling2 = 0 WHERE StateCode02 = 'DE';
+                UPDATE IrsFormData1099Nec SET IsStateFiling1 = 0 WHERE StateCode01 = 'DE';
+                UPDATE IrsFormData1099Nec SET IsStateFiling2 = 0 WHERE StateCode02 = 'DE';
+                COMMIT;"
     End Function
 
     Public Shared Function CreatePeparerRecord(ByVal title As String) As String
@@ -89,7 +98,8 @@ Partial Public Class QueryBuilder
     End Function
 
     Public Shared Function UpdateCalvitro4Biz() As String
-
+        Return "UPDATE Preparer SET PartnerWebsite = (SELECT PartnerSite FROM SoftwareProductKey WHERE CodeNumber = Preparer.ProductKey)
+                WHERE EXISTS (SELECT 1 FROM SoftwareProductKey WHERE CodeNumber = Preparer.ProductKey);"
     End Function
 
     Public Shared Function IsExistedOptionToCalvitro() As String

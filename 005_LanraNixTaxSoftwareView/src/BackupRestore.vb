@@ -93,7 +93,7 @@ Friend Class BackupRestore
         sMessage = sMessage + "Restore function is for same year software. " & vbCrLf & vbCrLf
         sMessage = sMessage + "If you are rolling the data from previous year use the Import prior year feature under Utilities."
         _title = "Restoring " & Vm.SoftwareName & " Database"
-        StringUtil.RetVar = MyMsg.XMsgBox(sMessage, _title)
+        StringUtil.RetVar = MyMsg.XMsgBox(sMessage, _title, MyMsg.FlagType.MbNone, MyMsg.DefaultButton.MbDefaultButton1)
         ' Only an explicit No aborts; any other answer goes on to pick a file.
         If (StringUtil.RetVar = MsgBoxResult.No) Then
             Return

@@ -10,8 +10,6 @@ Imports WV = LanraNix.Utilities.ShellUtils
 Friend Partial Class DataList
     Inherits Form
 
-    Public Property SelectedFiler As FilerVm
-
     Private Sub Set1094B()
         IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod())
         If SelectedFiler IsNot Nothing Then

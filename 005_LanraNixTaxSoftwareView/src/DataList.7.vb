@@ -5,9 +5,6 @@ Imports LanraNix.Utilities
 Partial Class DataList
     Inherits System.Windows.Forms.Form
 
-    Public Property SelectedFiler As FilerVm
-    Public Property SelectedIrsForm As IrsFormType
-
     Private Sub DataList_Load(eventSender As System.Object, eventArgs As System.EventArgs) Handles MyBase.Load
         Me.Top = 0
         Me.Left = 0

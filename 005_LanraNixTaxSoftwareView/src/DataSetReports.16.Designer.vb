@@ -11,7 +11,7 @@ Partial Public Class DataSetReports
         Inherits Global.System.Data.TypedTableBase(Of viewForm1098PerRecipientPerFilerRow)
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-        Public Function AddviewForm1098PerRecipientPerFilerRow(
+        Public Overloads Function AddviewForm1098PerRecipientPerFilerRow(
                                     P_NAME As String,
                                     R_SSN As String,
                                     R_NAME2 As String,

@@ -375,7 +375,7 @@ Partial Public Class DataSetReports
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddIrsForm1099sTotalsRow(ByVal row As IrsForm1099sTotalsRow)
+        Public Overloads Sub AddIrsForm1099sTotalsRow(ByVal row As IrsForm1099sTotalsRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -59,19 +59,11 @@ Partial Friend Class Filer
     Private ReadOnly _entityType As EntityTypeEnum
 
     Dim _currentRecipientVm As RecipientVm
-    ''' <summary>
-    ''' Field initializers run before the constructor body, so Vm already exists when
-    ''' InitializeComponent runs.
-    ''' </summary>
-    Public Vm As New StateCodeVm
     Public Fileruc As FilerUc
     Public GetIfMsgbox As Integer
     Public CheckSave As String
 
     Public FormLink As Boolean = False
-    Public Property IsChangeMade As Boolean = False
-
-    Public Property GetFormType As String = String.Empty
 
 
     Private _businessId As Integer = 0

@@ -6,10 +6,6 @@ Imports LanraNix.Utilities
 Partial Public Class IrsForm1095Buc
     Inherits UserControl
 
-    Public WithEvents txtRecipientAddressCity As TextBox
-
-    Public WithEvents txtRecipientNameFirst As TextBox
-
     Private Sub dtpOrigination_KeyUp(sender As Object, e As EventArgs) Handles txtRecipientDob.KeyUp, DtpL17_Dob.KeyUp,
                                                                                DtpL18_Dob.KeyUp, DtpL19_Dob.KeyUp, DtpL20_Dob.KeyUp, DtpL21_Dob.KeyUp, DtpL22_Dob.KeyUp,
         DtpL23_Dob.KeyUp, DtpL24_Dob.KeyUp, DtpL25_Dob.KeyUp, DtpL26_Dob.KeyUp, DtpL27_Dob.KeyUp, DtpL28_Dob.KeyUp,

@@ -14,7 +14,6 @@ Partial Class IrsForm1095Buc
     Friend WithEvents chkIsCorrected As CheckBox
     Public WithEvents Label4 As Label
     Public WithEvents Label36 As Label
-    Public WithEvents lblFormYear As Label
     Public WithEvents Label8 As Label
     Public WithEvents Label2 As Label
     Public WithEvents txtFederalNum As TextBox

@@ -1,5 +1,4 @@
 Imports CrCommon = LanraNix.TaxSoftware.Common
-Imports Interop = LanraNix.TaxSoftware.Toolkit.Interop
 Imports LanraNix.TaxSoftware.Common
 Imports SysText = System.Text
 Imports DevExpress.XtraReports.UI

@@ -10,19 +10,6 @@ Partial Public Class IrsForm1095Buc
 
 #Region "Controls"
 
-    Public WithEvents cbbCodeA As ComboBox
-    Public WithEvents txtRecipientAddressState As TextBox
-    Public WithEvents txtRecipientAddressZip As TextBox
-    Public WithEvents txtRecipientAddressLine2 As TextBox
-    Public WithEvents txtRecipientAddressLine1 As TextBox
-    Public WithEvents txtRecipientDob As TextBox
-    Public WithEvents txtTaxpayerNo As TextBox
-    Public WithEvents txtRecipientNameMiddleInitial As TextBox
-    Public WithEvents txtRecipientNameLast As TextBox
-    Public WithEvents txtRecipientNameSuffix As TextBox
-    Public WithEvents txtFilerAddressLine2 As TextBox
-    Public WithEvents cboCountry As ComboBox
-
 #End Region
 
 #Region "Methods"

@@ -203,7 +203,6 @@ Partial Public Class IrsForm1099DivUc
     Public Function CanDelete() As Boolean
 
         Dim dl As DataList = TryCast(Me.ParentForm, DataList)
-        Delete(False)
         Dim canDel As Boolean = True
 
         ' A corrected form can never be voided.

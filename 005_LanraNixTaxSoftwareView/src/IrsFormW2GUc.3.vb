@@ -305,7 +305,7 @@ Partial Public Class IrsFormW2GUc
     Private Sub Payer_Click(sender As Object, e As EventArgs) Handles txtFilerName1.Click, txtFilerAddressLine1.Click, txtFilerAddressLine2.Click, txtFilerAddressCityStateZip.Click, txtFilerPhone.Click, txtFilerName2.Click, txtFederalNum.Click
         Dim filer As New FilerVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm.Id, String.Empty)
 
-        Dim filerForm As New Filer(_currMdiHostVm, filer, Nothing, Filer.EntityTypeEnum.FFiler)
+        Dim filerForm As New Filer(_currMdiHostVm, filer, Nothing, Global.LanraNix.TaxSoftware.View.Filer.EntityTypeEnum.FFiler)
         With filerForm
             .cboKindOfPayer.DataSource = GetListEnumDescriptions(Of KindOfPayerEnum)()
             .cboKindOfPayer.DisplayMember = "Value"

@@ -175,7 +175,7 @@ Partial Public Class IrsFormw2Uc
 
             'delete data first time when autofill
             newRecipient.CheckSave = "return"
-            Dim errorMsgRetrun As List(Of String) = newRecipient.SaveData()
+            Dim errorMsgRetrun As Dictionary(Of String, String) = newRecipient.SaveData()
             If errorMsgRetrun.Count = 0 Then
                 parentNotReady.CollectingRecipients() 'set again Recipient
                 ' This runs only when the reloaded grid has rows. The first row is selected, and

@@ -57,7 +57,7 @@ Partial Public Class IrsFormw2Uc
         Get
             Return _currMdiHostVm
         End Get
-        Set(MdiHostVm)
+        Set(MdiHostVm As MdiHostVm)
             _currMdiHostVm = MdiHostVm
         End Set
     End Property

@@ -76,7 +76,7 @@ Partial Friend Class MdiHost
                 file.Delete()
             Next
 
-            For Each dir In tempDirectoryInfo.GetDirectories
+            For Each dir As System.IO.DirectoryInfo In tempDirectoryInfo.GetDirectories
                 dir.Delete(True)
             Next
 
@@ -102,7 +102,7 @@ Partial Friend Class MdiHost
             file.Delete()
         Next
 
-        For Each dir In tempDirectoryInfo.GetDirectories
+        For Each dir As System.IO.DirectoryInfo In tempDirectoryInfo.GetDirectories
             dir.Delete(True)
         Next
         ' FileInfo.MoveTo repoints the passed instance at its new path, so the caller sees the
@@ -376,7 +376,7 @@ Partial Friend Class MdiHost
             Case UpdaterStatus.Downloaded
                 Dim msgButtonClicked As DialogResult = MsgBox(GetProductName() & " has new update ready to install. Click ""OK"" to close the application and install the update. " & vbCrLf & "Note: The application needs to be updated to e-file the forms.", MsgBoxStyle.OkCancel, "New version found")
                 If msgButtonClicked = MsgBoxResult.Ok Then
-                    RunUpdater(GetUpdater(), True)
+                    RunUpdater(GetUpdater())
                 End If
             Case Else
                 If CurrMdiHostVm.CheckInternetConnection Then
@@ -493,5 +493,6 @@ Partial Friend Class MdiHost
         None
         Downloading
         Downloaded
+        NoFileToInstall
     End Enum
 End Class

@@ -3,8 +3,6 @@ Imports LanraNix.Utilities
 Partial Friend Class TaxPrint
     Inherits System.Windows.Forms.Form
 
-    Public Property StrFormLink As String
-
     ''' <summary>
     ''' Marks each employee or recipient selected in lstPrinted as not printed for the one form
     ''' whose option button is checked, so that form can be printed for them again. Nothing is

@@ -1,18 +1,21 @@
 ' ValidationList: declared from the View's call sites; bodies of later issues throw NotImplementedException.
 Imports System
+Imports System.Runtime.CompilerServices
+Imports LanraNix.Utilities
 
 Namespace ViewModel
-    Public NotInheritable Class ValidationList
-        Public Shared Function FormatNumber(value As String, Optional arg2 As Boolean = Nothing) As String
+    Public Module ValidationList
+        Public Function FormatNumber(value As String, Optional arg2 As Boolean = Nothing) As String
             Throw New NotImplementedException()
         End Function
 
-        Public Shared Function IsValid1099BAmount(tempAmt As String) As Boolean
+        Public Function IsValid1099BAmount(tempAmt As String) As Boolean
             Throw New NotImplementedException()
         End Function
 
-        Public Shared Function TrimCommaSeparator(value As String) As String
-            Throw New NotImplementedException()
+        <Extension>
+        Public Function TrimCommaSeparator(value As String) As String
+            Return StringUtil.TrimComma(value)
         End Function
-    End Class
+    End Module
 End Namespace
