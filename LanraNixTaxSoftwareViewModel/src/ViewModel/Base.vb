@@ -1,12 +1,8 @@
-' Base: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' Base: the connection string of the program's SQLite database.
 Imports System
 
 Namespace ViewModel
     Public NotInheritable Class Base
-        Public Shared ReadOnly Property DataConnString As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared Property DataConnString As String
     End Class
 End Namespace
