@@ -76,7 +76,7 @@ Namespace ViewModel
 
         Public Property CurrRecipientVm As RecipientVm
 
-        Public Sub Delete()
+        Public Overridable Sub Delete()
             Throw New NotImplementedException()
         End Sub
 
@@ -86,19 +86,19 @@ Namespace ViewModel
 
         Public Property RecipientId As Integer
 
-        Public Sub RetrievePayerData(filer As Integer)
+        Public Overridable Sub RetrievePayerData(filer As Integer)
             Throw New NotImplementedException()
         End Sub
 
-        Public Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
+        Public Overridable Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
             Throw New NotImplementedException()
         End Sub
 
-        Public Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+        Public Overridable Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             Throw New NotImplementedException()
         End Function
 
-        Public ReadOnly Property StrFolder As String
+        Public Overridable ReadOnly Property StrFolder As String
             Get
                 Throw New NotImplementedException()
             End Get
@@ -106,7 +106,7 @@ Namespace ViewModel
 
         Public Property TransId As String
 
-        Public Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+        Public Overridable Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
             Throw New NotImplementedException()
         End Function
 

@@ -6,7 +6,7 @@ Imports System.Windows.Forms
 Imports LanraNix.TaxSoftware.Enums
 
 Namespace ViewModel
-    Public Class MdiHostVm
+    Partial Public Class MdiHostVm
         Public ReadOnly Property AcaMenuDataText As String
             Get
                 Throw New NotImplementedException()
