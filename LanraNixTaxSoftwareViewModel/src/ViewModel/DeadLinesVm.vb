@@ -1,6 +1,8 @@
-' DeadLinesVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' DeadLinesVm: the FilingDeadlines rows of the running edition ("1" LaserLink: every form; "12" TaxRight; "13" ACA).
 Imports System
+Imports System.Data.SQLite
 Imports System.Windows.Forms
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class DeadLinesVm
@@ -11,12 +13,15 @@ Namespace ViewModel
         End Sub
 
         Public Sub DisplayDeadLines(softwareTitle As String, deadLines As DataGridView)
-            Throw New NotImplementedException()
+            deadLines.DataSource = DbUtils.ExecuteSqLiteDataset(Base.DataConnString,
+                "SELECT FormType AS [Form], RecipientCopy AS [Recipient Copy], PaperFiling AS [Paper Filing], ElectronicFiling AS [E-File]
+                 FROM FilingDeadlines WHERE @Version = '1' OR SoftwareVersion = @Version ORDER BY Id;",
+                {New SQLiteParameter("@Version", softwareTitle)}).Tables(0)
         End Sub
 
         Public ReadOnly Property SoftwareName As Object
             Get
-                Throw New NotImplementedException()
+                Return _currentMdiHostVm.TaxSoftware
             End Get
         End Property
     End Class

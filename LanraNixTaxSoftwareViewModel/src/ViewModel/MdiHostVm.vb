@@ -179,12 +179,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property BenefitPopup As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Property BExit As Boolean
 
         Public Property BInitial As Boolean
@@ -263,12 +257,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Sub
 
-        Public ReadOnly Property CorrectionOnCalvitro As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Sub CreateExportPayerTable()
             Throw New NotImplementedException()
         End Sub
@@ -292,12 +280,6 @@ Namespace ViewModel
         End Function
 
         Public ReadOnly Property ExcelImportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ExtensionRequest As Object
             Get
                 Throw New NotImplementedException()
             End Get
@@ -338,24 +320,6 @@ Namespace ViewModel
         Public Sub GoldeMasterMessage(arg1 As String)
             Throw New NotImplementedException()
         End Sub
-
-        Public ReadOnly Property Helpfile As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property HelpFileAca As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property HelpfileTR As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
 
         Public ReadOnly Property ImportAvailable As Object
             Get
@@ -493,12 +457,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property QuickHelp As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property RecipientHelpTopic As Object
             Get
                 Throw New NotImplementedException()
@@ -563,12 +521,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property SupportSite As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Property TaxSoftware As String
 
         Public Property TopColIndex As Integer
@@ -588,17 +540,5 @@ Namespace ViewModel
         Public Sub UpdateTitleVersion(currentVersion As String)
             Throw New NotImplementedException()
         End Sub
-
-        Public ReadOnly Property VideoFile As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property VideoFileAca As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
     End Class
 End Namespace

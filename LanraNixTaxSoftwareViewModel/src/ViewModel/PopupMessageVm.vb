@@ -1,22 +1,30 @@
-' PopupMessageVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PopupMessageVm: the Preparer flags that keep showing the test-print and correction notices.
 Imports System
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class PopupMessageVm
         Public Function CheckCorrection() As Boolean
-            Throw New NotImplementedException()
+            Return IsFlagOn("isCorrectMessage")
         End Function
 
         Public Function CheckTestPrint() As Boolean
-            Throw New NotImplementedException()
+            Return IsFlagOn("IsTestPrint")
         End Function
 
         Public Sub UpdateCorrectMsg(cFlag As String)
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET isCorrectMessage = @Flag;", {New SQLiteParameter("@Flag", CInt(cFlag))})
         End Sub
 
         Public Sub UpdateTestPrintMsg(isShowTestPrint As String)
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET IsTestPrint = @Flag;", {New SQLiteParameter("@Flag", CInt(isShowTestPrint))})
         End Sub
+
+        ''' <summary>A notice shows unless the first Preparer row has switched it off.</summary>
+        Private Shared Function IsFlagOn(column As String) As Boolean
+            Dim preparer = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT " & column & " FROM Preparer ORDER BY Id LIMIT 1;").Tables(0)
+            Return preparer.Rows.Count = 0 OrElse preparer.Rows(0)(0).ToString() <> "False"
+        End Function
     End Class
 End Namespace

@@ -15,8 +15,13 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Function
 
+        ''' <summary>Opens a web page or a local file with the desktop's default program; a missing local file gets a message.</summary>
         Public Shared Sub OpenSite(supportSite As String)
-            Throw New NotImplementedException()
+            If Not supportSite.Contains(":/") AndAlso Not supportSite.StartsWith("mailto:", StringComparison.OrdinalIgnoreCase) AndAlso Not IO.File.Exists(supportSite) Then
+                MsgBox("The file " & supportSite & " was not found.", MsgBoxStyle.Exclamation, "Open File")
+                Return
+            End If
+            Process.Start(New ProcessStartInfo(supportSite) With {.UseShellExecute = True})
         End Sub
 
         Public Shared Function RefreshToken(body As WebApiCall.TokenRequestBody, baseUrl As String, partnerSite As String) As String
