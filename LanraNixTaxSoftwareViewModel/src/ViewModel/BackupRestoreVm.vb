@@ -61,7 +61,7 @@ Namespace ViewModel
 
         Public Function RestoreDb(sDBFileFullSize As String) As String
             If Not IsCurrentYearBackup(sDBFileFullSize) Then
-                MsgBox("This file is not a backup of this year's " & SoftwareName & " database and cannot be restored." & vbCrLf &
+                MsgBox("This file is not a backup of this year's database and cannot be restored." & vbCrLf &
                        "Use Import Prior Year Data under Utilities to bring in prior-year data.", MsgBoxStyle.Exclamation, "Restore Database")
                 Return String.Empty
             End If

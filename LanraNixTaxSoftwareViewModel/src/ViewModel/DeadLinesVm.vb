@@ -14,8 +14,7 @@ Namespace ViewModel
 
         Public Sub DisplayDeadLines(softwareTitle As String, deadLines As DataGridView)
             deadLines.DataSource = DbUtils.ExecuteSqLiteDataset(Base.DataConnString,
-                "SELECT FormType AS [Form], RecipientCopy AS [Recipient Copy], PaperFiling AS [Paper Filing], ElectronicFiling AS [E-File]
-                 FROM FilingDeadlines WHERE @Version = '1' OR SoftwareVersion = @Version ORDER BY Id;",
+                "SELECT Id, FormType, RecipientCopy, PaperFiling, ElectronicFiling FROM FilingDeadlines WHERE @Version = '1' OR SoftwareVersion = @Version ORDER BY Id;",
                 {New SQLiteParameter("@Version", softwareTitle)}).Tables(0)
         End Sub
 
