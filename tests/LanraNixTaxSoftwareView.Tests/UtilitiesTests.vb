@@ -81,6 +81,7 @@ Public Class RolloverTests
             Assert.Equal(2, db.Query("SELECT * FROM Recipient WHERE FilerId = @Id", New SQLiteParameter("@Id", payers.Rows(0)("Id"))).Rows.Count)
             Assert.Equal("CA-1234", db.Query("SELECT StateID FROM StateCode").Rows(0)(0).ToString().Trim())
             Assert.True(vm.PayerExist(dtPayer.Rows(0)("CompanyId").ToString()))
+            Assert.Equal("prior-user", db.Query("SELECT UserId FROM Preparer").Rows(0)(0))
         End Using
     End Sub
 
