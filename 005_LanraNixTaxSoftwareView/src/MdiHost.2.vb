@@ -34,6 +34,7 @@ Partial Class MdiHost
 
     <STAThread()>
     Public Shared Sub Main()
+        Base.DataConnString = My.Settings.TaxSoftware_2023.Replace(".\", Application.StartupPath & "\")
         ' Run blocks until this form closes, so the application ends when the main window does.
         Application.Run(My.Forms.MdiHost)
     End Sub

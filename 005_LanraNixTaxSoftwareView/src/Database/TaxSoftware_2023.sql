@@ -1895,6 +1895,7 @@ CREATE TABLE FormAlignment (
     AlignmentMeasure                 NVARCHAR (100) COLLATE NOCASE);
 
 INSERT INTO Setting (Id) VALUES (1);
+UPDATE Setting SET SoftwareId = 1, SoftwareTitle = '2024 LaserLink Software by LanraNix' WHERE Id = 1;
 
 INSERT INTO lkupCountry (Code, Name, IsDelete) VALUES
     ('AD', 'ANDORRA', ''),

@@ -7,12 +7,6 @@ Imports LanraNix.TaxSoftware.Enums
 
 Namespace ViewModel
     Partial Public Class MdiHostVm
-        Public ReadOnly Property AcaMenuDataText As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property AcaReportCompanyList As String
             Get
                 Throw New NotImplementedException()
@@ -36,130 +30,6 @@ Namespace ViewModel
                 Throw New NotImplementedException()
             End Get
         End Property
-
-        Public ReadOnly Property Avail1098 As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1098E As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1098T As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099A As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099B As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099C As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099Div As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099G As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099Int As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099Misc As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099Nec As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099Patr As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099R As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail1099S As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail5498 As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail9594B As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Avail9594C As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property AvailW2 As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property AvailW2c As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property AvailW2g As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub BackupDatabasePriorUpdate()
-            Throw New NotImplementedException()
-        End Sub
 
         Public ReadOnly Property BaseUrl_QaDev As String
             Get
@@ -247,22 +117,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Function
 
-        Public Function CheckInternetConnection() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
-        Public Function CheckRegistration() As String
-            Throw New NotImplementedException()
-        End Function
-
-        Public Sub CleanUpTempFolder()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub CompactDb()
-            Throw New NotImplementedException()
-        End Sub
-
         Public ReadOnly Property CorrectionOnCalvitro As Object
             Get
                 Throw New NotImplementedException()
@@ -270,10 +124,6 @@ Namespace ViewModel
         End Property
 
         Public Sub CreateExportPayerTable()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub CreateTitleVersionInSetting()
             Throw New NotImplementedException()
         End Sub
 
@@ -309,16 +159,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property FormAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Function GetApplicationSettings() As String
-            Throw New NotImplementedException()
-        End Function
-
         Public Function GetCalviTro1Site(productKey As String) As String
             Throw New NotImplementedException()
         End Function
@@ -326,10 +166,6 @@ Namespace ViewModel
         Public Sub GetData()
             Throw New NotImplementedException()
         End Sub
-
-        Public Function GetDetails(qry As String) As DataTable
-            Throw New NotImplementedException()
-        End Function
 
         Public Function GetFilers() As Integer
             Throw New NotImplementedException()
@@ -357,61 +193,13 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property ImportAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property InternetConnection As Object
             Get
                 Throw New NotImplementedException()
             End Get
         End Property
 
-        Public ReadOnly Property IsAcaCalvitroAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property IsCalvitroAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Function IsCalvitroSeasonEnding() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
-        Public Function IsDifferentVersion(currentVersion As String) As Boolean
-            Throw New NotImplementedException()
-        End Function
-
-        Public ReadOnly Property IsExistedVersion As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property IsImportAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Function IsInternetConnected() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
-        Public ReadOnly Property IsPrintingAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Function IsQAUpdateSite() As Boolean
             Throw New NotImplementedException()
         End Function
 
@@ -433,61 +221,13 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property NoInternetButton As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property PayerHelpTopic As Object
             Get
                 Throw New NotImplementedException()
             End Get
         End Property
 
-        Public ReadOnly Property PrintAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property PrintHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ProductIdAca As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ProductIdLaserlink As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ProductIdQaAca As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ProductIdQaLaserlink As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ProductIdQaTR As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ProductIdTR As Object
             Get
                 Throw New NotImplementedException()
             End Get
@@ -500,12 +240,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property RecipientHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property RegisterSite As Object
             Get
                 Throw New NotImplementedException()
             End Get
@@ -553,16 +287,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Sub SaveDataPathLocation()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public ReadOnly Property SoftwareVersion As ApplicationPermissionEnum
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property SupportSite As Object
             Get
                 Throw New NotImplementedException()
@@ -582,10 +306,6 @@ Namespace ViewModel
         End Sub
 
         Public Sub UpdatePreparerEmail(email As String)
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub UpdateTitleVersion(currentVersion As String)
             Throw New NotImplementedException()
         End Sub
 

@@ -1,56 +1,26 @@
-' TutorialOnScreenVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' TutorialOnScreenVm: whether the on-screen tutorial shows (Preparer.hasTutorials), its header and its links.
 Imports System
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class TutorialOnScreenVm
+        Public ReadOnly Property TutorialHeader As String = " - On-Screen Instructions"
+        Public ReadOnly Property RegisterSite As Object = "https://www.vendor.example/register"
+        Public ReadOnly Property SupportSite As Object = "https://www.vendor.example/support"
+        Public ReadOnly Property HowToUseSoftware As String = "https://www.vendor.example/videos/how-to-use"
+        Public ReadOnly Property HowToUseAca As String = "https://www.vendor.example/videos/how-to-use-aca"
+        Public ReadOnly Property CreateRecipient As String = "https://www.vendor.example/videos/create-recipient"
+        Public ReadOnly Property CreateEmployee As String = "https://www.vendor.example/videos/create-employee"
+
         Public Function CheckTutorial() As Boolean
-            Throw New NotImplementedException()
+            Dim rows = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT hasTutorials FROM Preparer ORDER BY Id LIMIT 1;").Tables(0).Rows
+            Return rows.Count > 0 AndAlso Not IsDBNull(rows(0)(0)) AndAlso CBool(rows(0)(0))
         End Function
 
-        Public ReadOnly Property CreateEmployee As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CreateRecipient As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property HowToUseAca As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property HowToUseSoftware As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property RegisterSite As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property SupportSite As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property TutorialHeader As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
+        ''' <summary>"1" keeps the tutorial showing at start, "0" stops it.</summary>
         Public Sub UpdateDisplayTutorial(tmpVal As String)
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET hasTutorials = @show;", {New SQLiteParameter("@show", CInt(tmpVal))})
         End Sub
     End Class
 End Namespace
