@@ -3,9 +3,6 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports LanraNix.TaxSoftware.View
 
-' Base.DataConnString is one shared setting, so tests that point it at their own database run one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>Backup and restore of the program's database; only this year's backups come back.</summary>
 Public Class BackupRestoreTests
 
