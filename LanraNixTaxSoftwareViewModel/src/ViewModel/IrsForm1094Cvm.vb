@@ -1,7 +1,9 @@
-' IrsForm1094Cvm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1094Cvm: the filer's 1094-C transmittal (IrsFormData1094C): Parts I-IV, monthly ALE counts, ALE group members.
 Imports System
 Imports System.Collections.Generic
 Imports System.Data
+Imports System.Linq
+Imports Microsoft.VisualBasic
 
 Namespace ViewModel
     Public Class IrsForm1094Cvm
@@ -101,9 +103,61 @@ Namespace ViewModel
 
         Public Property Filing As Integer
 
+        ''' <summary>CountTotal: the filer's finished, non-void 1095-C forms; with none, the filer's 1094-C row is deleted.</summary>
         Public Function Get1095CTotalNumber(filerId As String) As DataTable
-            Throw New NotImplementedException()
+            Dim dt = AcaFormDb.Query("SELECT COUNT(*) AS CountTotal FROM IrsFormData1095C t JOIN Recipient r ON r.Id = t.RecipientId WHERE r.FilerId = @p0 AND t.IsFinished = 1 AND t.IsVoid = 0", CInt(filerId))
+            If CInt(dt.Rows(0)("CountTotal")) = 0 Then Delete1094C(CInt(filerId))
+            Return dt
         End Function
+
+        Private Shared Sub Delete1094C(filerId As Integer)
+            LanraNix.Utilities.DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, LanraNix.Utilities.QueryBuilder.Delete1094C(), {New System.Data.SQLite.SQLiteParameter("@FilerId", filerId)})
+        End Sub
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            CurrFilerId = filer
+            DtFiler = AcaFormDb.Payer(filer)
+        End Sub
+
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            DtTax = AcaFormDb.Query("SELECT * FROM IrsFormData1094C WHERE FilerId = @p0", CInt(filerId))
+            Return DtTax
+        End Function
+
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            Dim values As New Dictionary(Of String, Object) From {
+                {"FilerId", CurrFilerId}, {"FilerContactFirstName", FilerContactFirstName}, {"FilerContactMI", FilerContactMid},
+                {"FilerContactLastName", FilerContactLastName}, {"FilerContactSuffix", FilerContactSuffix}, {"ProviderName", ProviderName},
+                {"ProviderEin", ProviderEin}, {"ProviderStreet", ProviderStreet}, {"ProviderCity", ProviderCity}, {"ProviderState", ProviderState},
+                {"ProviderPostal", ProviderPostal}, {"ProviderContactFirstName", ProviderContactFirstName}, {"ProviderContactMI", ProviderContactMidname},
+                {"ProviderContactLastName", ProviderContactLastName}, {"ProviderContactSuffix", ProviderContactSuffix}, {"ProviderPhone", ProviderPhone},
+                {"TotalFormCount", If(AcaFormDb.Blank(TotalFormCount), 0)}, {"IsAuthoritative", IsAuthoritative}, {"TotalFormForALE", AcaFormDb.Blank(TotalFormForALE)},
+                {"IsMemberALEgroup", IsMemberALEgroup}, {"IsQualifyingOffer", IsQualifyingOffer}, {"IsSection4980h", IsSection4980H},
+                {"Is98percent", Is98Percent}, {"ContactTitle", ContactTitle}, {"IsCorrected", IsCorrected}, {"FILING", CStr(Filing)},
+                {"IsReserved", IsReserved}, {"ProviderReserved", ProviderReserved}}
+            For Each m In {"AllMonths"}.Concat(AcaFormDb.Months)
+                Dim p = "P3" & If(m = "Oct", "Otc", m)
+                values("P3" & m & "EssentialOffer") = CallByName(Me, p & "EssentitalOffer", CallType.Get)
+                values("P3" & m & "Section4980hCount") = AcaFormDb.Blank(CStr(CallByName(Me, p & "Section4980HCount", CallType.Get)))
+                values("P3" & m & "ALEmemberCount") = AcaFormDb.Blank(CStr(CallByName(Me, p & "ALEmemberCount", CallType.Get)))
+                values("P3" & m & "AggregatedGroup") = CallByName(Me, p & "AggregatedGroup", CallType.Get)
+            Next
+            For line = 36 To 65
+                values("P4L" & line & "Name") = CallByName(Me, "Name" & line, CallType.Get)
+                values("P4L" & line & "EIN") = CallByName(Me, "Ein" & line, CallType.Get)
+            Next
+            If Id = 0 Then
+                Dim row = AcaFormDb.Query("SELECT Id FROM IrsFormData1094C WHERE FilerId = @p0", CurrFilerId)
+                If row.Rows.Count > 0 Then Id = CInt(row.Rows(0)(0))
+            End If
+            Id = AcaFormDb.Save("IrsFormData1094C", Id, values)
+            Return New Dictionary(Of String, String)
+        End Function
+
+        Public Overrides Sub Delete()
+            Delete1094C(CurrFilerId)
+            Id = 0
+        End Sub
 
         Public Property Id As Integer
 

@@ -1,6 +1,9 @@
-' IrsForm1095BVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1095BVm: the 1095-B of one recipient (IrsFormData1095B), lines 17-34 its covered individuals.
 Imports System
 Imports System.Collections.Generic
+Imports System.Data
+Imports System.Linq
+Imports Microsoft.VisualBasic
 
 Namespace ViewModel
     Public Class IrsForm1095BVm
@@ -509,12 +512,65 @@ Namespace ViewModel
         Public Property is34Sep As Boolean
 
         Public Function IsEfiled1095B(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Function IsPrinted1095B(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
+
+        Private _formId As Integer
+
+        Private Function FormFlag(column As String) As String
+            Dim dt = AcaFormDb.Query("SELECT " & column & " FROM IrsFormData1095B WHERE Id = @p0", _formId)
+            Return If(dt.Rows.Count > 0, CBool(dt.Rows(0)(0)).ToString(), "False")
+        End Function
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            CurrFilerId = filer
+            DtFiler = AcaFormDb.Payer(filer)
+        End Sub
+
+        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
+            _formId = 0
+            RecipientId = currRecipientId
+            DtTax = AcaFormDb.Recipient(currRecipientId)
+        End Sub
+
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            RecipientId = CInt(filerId)
+            DtTax = AcaFormDb.Recipient(RecipientId, "IrsFormData1095B", CStr(trans))
+            _formId = If(DtTax.Rows.Count > 0, CInt(DtTax.Rows(0)("FormId")), 0)
+            Return DtTax
+        End Function
+
+        ''' <summary>Lines 17-34 are stored in the L23-L40 columns.</summary>
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            Dim values As New Dictionary(Of String, Object) From {
+                {"RecipientId", RecipientId}, {"IsVoid", IsVoid}, {"IsCorrected", IsCorrected}, {"ClientId", TransId}, {"IsFinished", True},
+                {"RecipientDob", AcaFormDb.Blank(RecipientDob)}, {"OriginCoverage", OriginCoverage}, {"EmployerName", EmployerName},
+                {"EmployerEin", EmployerEin}, {"EmployerStreet", EmployerStreet}, {"EmployerCity", EmployerCity},
+                {"EmployerState", EmployerState}, {"EmployerPostal", EmployerPostal}}
+            For line = 17 To 34
+                Dim col = "L" & (line + 6) & "_"
+                values(col & "FirstName") = CallByName(Me, "l" & line & "FirstName", CallType.Get)
+                values(col & "MI") = CallByName(Me, "l" & line & "Midname", CallType.Get)
+                values(col & "LastName") = CallByName(Me, "l" & line & "LastName", CallType.Get)
+                values(col & "Suffix") = CallByName(Me, "l" & line & "Suffix", CallType.Get)
+                values(col & "TIN") = CallByName(Me, "l" & line & "Tin", CallType.Get)
+                values(col & "Dob") = AcaFormDb.Dob(CStr(CallByName(Me, "l" & line & "Dob", CallType.Get)))
+                For Each m In {"AllMonths"}.Concat(AcaFormDb.Months)
+                    values("Is" & (line + 6) & m) = CallByName(Me, "is" & line & m, CallType.Get)
+                Next
+            Next
+            _formId = AcaFormDb.Save("IrsFormData1095B", _formId, values)
+            Return New Dictionary(Of String, String)
+        End Function
+
+        Public Overrides Sub Delete()
+            AcaFormDb.Execute("DELETE FROM IrsFormData1095B WHERE Id = @p0", _formId)
+            _formId = 0
+        End Sub
 
         Public Property l17Dob As String
 
