@@ -3,7 +3,8 @@ Imports LanraNix.TaxSoftware.ViewModel
 Partial Public Class IrsForm1094Cuc
     Inherits UserControl
 
-    Private Sub EIN63_KeyPress(sender As Object, e As KeyPressEventArgs) Handles EIN63.KeyPress
+    Private Sub EIN63_KeyPress(sender As Object, e As KeyPressEventArgs) Handles EIN63.KeyPress,
+        EIN36.KeyPress, EIN37.KeyPress, EIN38.KeyPress, EIN39.KeyPress, EIN40.KeyPress, EIN41.KeyPress, EIN42.KeyPress, EIN43.KeyPress, EIN44.KeyPress, EIN45.KeyPress, EIN46.KeyPress, EIN47.KeyPress, EIN48.KeyPress, EIN49.KeyPress, EIN50.KeyPress, EIN51.KeyPress, EIN52.KeyPress, EIN53.KeyPress, EIN54.KeyPress, EIN55.KeyPress, EIN56.KeyPress, EIN57.KeyPress, EIN58.KeyPress, EIN59.KeyPress, EIN60.KeyPress, EIN61.KeyPress, EIN62.KeyPress
         ' Filtering and auto-hyphenation are skipped entirely while _changeCode holds Keys.Back.
         If _changeCode <> Keys.Back Then
             ' Accepts digits, Backspace and a hand-typed hyphen. Every other key is swallowed.
@@ -88,14 +89,14 @@ Partial Public Class IrsForm1094Cuc
     End Sub
 
     Private Sub AllALEmemberCount_KeyPress_1(sender As Object, e As KeyPressEventArgs) _
-        Handles AllALEmemberCount.KeyPress
+        Handles AllALEmemberCount.KeyPress, JanALEmemberCount.KeyPress, FebALEmemberCount.KeyPress, MarALEmemberCount.KeyPress, AprALEmemberCount.KeyPress, MayALEmemberCount.KeyPress, JuneALEmemberCount.KeyPress, JulyALEmemberCount.KeyPress, AugALEmemberCount.KeyPress, SepALEmemberCount.KeyPress, OctALEmemberCount.KeyPress, NovALEmemberCount.KeyPress, DecALEmemberCount.KeyPress, TotalALE.KeyPress, PEIN.KeyPress, PPostal.KeyPress
         If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub AllSection4980hCount_KeyPress_1(sender As Object, e As KeyPressEventArgs) _
-        Handles AllSection4980hCount.KeyPress
+        Handles AllSection4980hCount.KeyPress, JanSection4980hCount.KeyPress, FebSection4980hCount.KeyPress, MarSection4980hCount.KeyPress, JuneSection4980hCount.KeyPress, JulySection4980hCount.KeyPress, AugSection4980hCount.KeyPress, SepSection4980hCount.KeyPress, OctSection4980hCount.KeyPress, NovSection4980hCount.KeyPress, DecSection4980hCount.KeyPress
         If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If

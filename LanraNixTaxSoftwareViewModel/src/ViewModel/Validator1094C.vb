@@ -9,7 +9,7 @@ Namespace ViewModel
     Public Class Validator1094C
         Public Function Valid(vm As IrsForm1094Cvm) As Dictionary(Of String, String)
             Dim errors As New Dictionary(Of String, String)
-            Dim isEin = Function(v As String) String.IsNullOrEmpty(v) OrElse Regex.IsMatch(v, "^\d{2}-\d{7}$")
+            Dim isEin = Function(v As String) String.IsNullOrEmpty(v) OrElse Regex.IsMatch(v, "^\d{2}-?\d{7}$")
             If Not isEin(vm.ProviderEin) Then errors("ProviderEin") = "Line 10: the EIN must be 9 digits (12-3456789)."
             For line = 36 To 65
                 Dim ein = CStr(CallByName(vm, "Ein" & line, CallType.Get))
