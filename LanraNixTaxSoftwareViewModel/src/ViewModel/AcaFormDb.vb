@@ -9,7 +9,7 @@ Namespace ViewModel
     Friend Module AcaFormDb
         Friend ReadOnly Months As String() = {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}
 
-        Private Const EntityColumns As String = "be.EntityName1, be.EntityName2, be.PersNameFirst, be.PersNameMiddle, be.PersNameLast, be.PersNameSuffix, be.TaxId, be.IsTaxIdSsn, be.AddressStreetLine1, be.AddressStreetLine2, be.AddressCity, be.AddressStateOrProvince, be.AddressPostalCode, be.AddressCountryCode, be.Phone, be.CompContactName"
+        Private Const EntityColumns As String = "be.EntityName1, be.EntityName2, be.PersNameFirst, be.PersNameMiddle, be.PersNameLast, be.PersNameSuffix, CAST(be.TaxId AS TEXT) AS TaxId, be.IsTaxIdSsn, be.AddressStreetLine1, be.AddressStreetLine2, be.AddressCity, be.AddressStateOrProvince, be.AddressPostalCode, be.AddressCountryCode, be.Phone, be.CompContactName"
 
         Friend Function Query(sql As String, ParamArray values() As Object) As DataTable
             Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, Params(values)).Tables(0)

@@ -91,7 +91,7 @@ Namespace ViewModel
                 Dim c = "L" & line & "_"
                 Dim person As New CoveredPerson With {.FirstName = row(c & "FirstName").ToString().Trim(), .MiddleName = row(c & "MI").ToString().Trim(),
                     .LastName = row(c & "LastName").ToString().Trim(), .Suffix = row(c & "Suffix").ToString().Trim(), .Tin = row(c & "TIN").ToString().Trim(),
-                    .Dob = row(c & "Dob").ToString().Trim()}
+                    .Dob = If(IsDBNull(row(c & "Dob")), "", CDate(row(c & "Dob")).ToString("MM/dd/yyyy"))}
                 For i = 0 To 12
                     person.Months(i) = CBool(row("Is" & line & Periods(i)))
                 Next
@@ -123,7 +123,7 @@ Namespace ViewModel
                 values(c & "LastName") = person.LastName
                 values(c & "Suffix") = person.Suffix
                 values(c & "TIN") = person.Tin
-                values(c & "Dob") = AcaFormDb.Dob(person.Dob)
+                values(c & "Dob") = If(AcaFormDb.Dob(person.Dob) Is Nothing, Nothing, CObj(CDate(person.Dob).ToString("yyyy-MM-dd")))
                 For i = 0 To 12
                     values("Is" & line & Periods(i)) = person.Months(i)
                 Next
