@@ -161,24 +161,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Sub
 
-        Public ReadOnly Property BaseUrl_QaDev As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property BaseUrlProd As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property BaseUrlQaProd As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property BenefitPopup As String
             Get
                 Throw New NotImplementedException()
@@ -193,64 +175,6 @@ Namespace ViewModel
 
         Public Shared Property BUpdate As Boolean
 
-        Public ReadOnly Property CalvitroAcaAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroAcaPrice As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroInfoPath As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroPrice As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub CalvitroSeasonDuration()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public ReadOnly Property CalvitroSeasonMessage As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub CheckCalvitroInfoExist()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Function CheckCalvitroPopUp() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
-        Public Function CheckInternetConnection() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
         Public Function CheckRegistration() As String
             Throw New NotImplementedException()
         End Function
@@ -263,16 +187,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Sub
 
-        Public ReadOnly Property CorrectionOnCalvitro As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub CreateExportPayerTable()
-            Throw New NotImplementedException()
-        End Sub
-
         Public Sub CreateTitleVersionInSetting()
             Throw New NotImplementedException()
         End Sub
@@ -280,12 +194,6 @@ Namespace ViewModel
         Public Property DataConnString As String
 
         Public Property DefaultPrinter As String
-
-        Public ReadOnly Property DevQaSite As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
 
         Public Function DropDownWidth(payer As ComboBox) As Integer
             Throw New NotImplementedException()
@@ -316,10 +224,6 @@ Namespace ViewModel
         End Property
 
         Public Function GetApplicationSettings() As String
-            Throw New NotImplementedException()
-        End Function
-
-        Public Function GetCalviTro1Site(productKey As String) As String
             Throw New NotImplementedException()
         End Function
 
@@ -363,28 +267,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property InternetConnection As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property IsAcaCalvitroAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property IsCalvitroAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Function IsCalvitroSeasonEnding() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
         Public Function IsDifferentVersion(currentVersion As String) As Boolean
             Throw New NotImplementedException()
         End Function
@@ -400,10 +282,6 @@ Namespace ViewModel
                 Throw New NotImplementedException()
             End Get
         End Property
-
-        Public Function IsInternetConnected() As Boolean
-            Throw New NotImplementedException()
-        End Function
 
         Public ReadOnly Property IsPrintingAvailable As Boolean
             Get
@@ -422,12 +300,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property ListOfStatesOrProvinces As IEnumerable(Of Object)
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property LoginToExport As String
             Get
                 Throw New NotImplementedException()
             End Get
@@ -547,12 +419,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property RetrieveCalvitroAccount As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Sub SaveDataPathLocation()
             Throw New NotImplementedException()
         End Sub
@@ -574,14 +440,6 @@ Namespace ViewModel
         Public Property TopColIndex As Integer
 
         Public Sub UpdateDetails(qy As String)
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub UpdatePartnerSite()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub UpdatePreparerEmail(email As String)
             Throw New NotImplementedException()
         End Sub
 

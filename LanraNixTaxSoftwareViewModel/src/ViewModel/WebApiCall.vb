@@ -1,40 +1,106 @@
-' WebApiCall: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' WebApiCall: the e-file partner's web API (sign-in, account, session, landing pages, filings) over JSON.
 Imports System
+Imports System.Collections
+Imports System.Collections.Generic
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports System.Web.Script.Serialization
 
 Namespace ViewModel
     Public NotInheritable Class WebApiCall
+        Private Shared ReadOnly Json As New JavaScriptSerializer()
+        Private Shared _baseUrl As String
+        Private Shared _accessToken As String
+        Private Shared _sessionToken As String
+
+        Friend Shared Property SessionExpired As Boolean
+
         Public Shared Function GetToken(arg1 As WebApiCall.AuthorizationRequest, arg2 As String, arg3 As String) As String
-            Throw New NotImplementedException()
+            Dim answer = Post(arg2, "connect/token", New With {arg1.ClientId, arg1.Secret, arg1.Scope}, Nothing)
+            If Not answer.ContainsKey("access_token") Then Return String.Empty
+            _accessToken = answer("access_token").ToString()
+            Return _accessToken
         End Function
 
         Public Shared Function LandingPage(sitePartner As String, token As String, arg3 As String, sessionToken As Object) As Object
-            Throw New NotImplementedException()
+            Return Post(_baseUrl, "api/landing", New With {.Site = sitePartner, .Path = arg3, .SessionToken = sessionToken}, token)("Url")
         End Function
 
         Public Shared Function Login(apisite As String, clientsite As String, usertoken As String, email As String, password As String, softwarekey As String) As String
-            Throw New NotImplementedException()
+            Dim answer = Post(apisite, "api/account/login", New With {.Email = email, .Password = password, .ProductKey = softwarekey, .Site = clientsite}, usertoken)
+            If answer.ContainsKey("SessionToken") Then
+                _baseUrl = apisite
+                _accessToken = usertoken
+                _sessionToken = answer("SessionToken").ToString()
+                SessionExpired = False
+            End If
+            Return answer("Message").ToString()
         End Function
 
         Public Shared Sub OpenSite(supportSite As String)
-            Throw New NotImplementedException()
+            Process.Start(supportSite)
         End Sub
 
         Public Shared Function RefreshToken(body As WebApiCall.TokenRequestBody, baseUrl As String, partnerSite As String) As String
-            Throw New NotImplementedException()
+            Dim answer = Post(baseUrl, "api/session/refresh", body, _accessToken)
+            If Not answer.ContainsKey("SessionToken") Then
+                SessionExpired = True
+                Return answer("Message").ToString()
+            End If
+            _sessionToken = answer("SessionToken").ToString()
+            Return String.Empty
         End Function
 
         Public Shared Function RegisterNewUser(arg1 As String, arg2 As String, arg3 As String, arg4 As String, arg5 As String, arg6 As String, arg7 As String, arg8 As String, arg9 As String) As Object
-            Throw New NotImplementedException()
+            Return Send(arg1, "api/account/register", New With {.Site = arg2, .Email = arg4, .ProductKey = arg5, .Password = arg6, .FirstName = arg7, .LastName = arg8, .Company = arg9}, arg3)
         End Function
 
         Public Shared ReadOnly Property SessionToken As Object
             Get
-                Throw New NotImplementedException()
+                Return _sessionToken
             End Get
         End Property
 
         Public Shared Function VerifyUserAccount(baseUrl As String, sitePartner As String, email As String, productKey As String) As String
-            Throw New NotImplementedException()
+            Return Post(baseUrl, "api/account/verify", New With {.Email = email, .ProductKey = productKey, .Site = sitePartner}, Nothing)("Result").ToString()
+        End Function
+
+        ''' <summary>Sends forms of one type for filing; returns the partner's filing ids in order.</summary>
+        Friend Shared Function SubmitForms(baseUrl As String, formType As String, forms As List(Of Dictionary(Of String, Object))) As List(Of Integer)
+            Dim answer = Post(baseUrl, "api/filings", New With {.SessionToken = _sessionToken, .FormType = formType, .Forms = forms}, _accessToken)
+            If Not answer.ContainsKey("Ids") Then Throw New InvalidOperationException(answer("Message").ToString())
+            Dim ids As New List(Of Integer)
+            For Each id In CType(answer("Ids"), ArrayList)
+                ids.Add(CInt(id))
+            Next
+            Return ids
+        End Function
+
+        Friend Shared Function FilingStatus(baseUrl As String, id As Integer) As String
+            Dim answer = Send(baseUrl, "api/filings/" & id, Nothing, _accessToken)
+            Return CType(answer, Dictionary(Of String, Object))("Status").ToString()
+        End Function
+
+        Private Shared Function Post(baseUrl As String, path As String, body As Object, token As String) As Dictionary(Of String, Object)
+            Return CType(Send(baseUrl, path, body, token), Dictionary(Of String, Object))
+        End Function
+
+        Private Shared Function Send(baseUrl As String, path As String, body As Object, token As String) As Object
+            Using client As New WebClient()
+                client.Encoding = Encoding.UTF8
+                client.Headers(HttpRequestHeader.ContentType) = "application/json"
+                If Not String.IsNullOrEmpty(token) Then client.Headers(HttpRequestHeader.Authorization) = "Bearer " & token
+                If _sessionToken IsNot Nothing Then client.Headers("Session") = _sessionToken
+                Dim url As String = baseUrl.TrimEnd("/"c) & "/" & path
+                Dim text As String
+                Try
+                    text = If(body Is Nothing, client.DownloadString(url), client.UploadString(url, Json.Serialize(body)))
+                Catch ex As WebException When ex.Response IsNot Nothing
+                    text = New StreamReader(ex.Response.GetResponseStream()).ReadToEnd()
+                End Try
+                Return Json.DeserializeObject(text)
+            End Using
         End Function
 
         Public Class AuthorizationRequest
@@ -46,6 +112,7 @@ Namespace ViewModel
         End Class
 
         Public Class TokenRequestBody
+            Public Property SessionToken As String = _sessionToken
         End Class
     End Class
 End Namespace
