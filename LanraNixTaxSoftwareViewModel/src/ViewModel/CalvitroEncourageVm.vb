@@ -1,10 +1,11 @@
-' CalvitroEncourageVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' CalvitroEncourageVm: "do not show again" of the e-file pop-up after printing.
 Imports System
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class CalvitroEncourageVm
         Public Sub UpdateCalvitroPopUp()
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET IsCalvitroPopUp = 1;", Nothing)
         End Sub
     End Class
 End Namespace

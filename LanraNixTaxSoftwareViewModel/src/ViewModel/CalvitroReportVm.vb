@@ -1,29 +1,40 @@
-' CalvitroReportVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' CalvitroReportVm: the lists of e-filed forms and of exported payers/recipients.
 Imports System
-Imports System.Collections.Generic
+Imports System.Data
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class CalvitroReportVm
         Public ReadOnly Property ExportTitle As String
             Get
-                Throw New NotImplementedException()
+                Return "Exported Payers/Recipients"
             End Get
         End Property
 
+        ''' <summary>The e-filed recipients of a payer for one form type, their TIN in clear.</summary>
         Public Function GetEmployeeCalvitroByFilter(form As String, payer As String) As Object
-            Throw New NotImplementedException()
+            Dim list = Query(QueryBuilder.GetEmployeeCalvitroByFilter(form, CInt(payer)))
+            list.Columns("TIN").ReadOnly = False
+            For Each row As DataRow In list.Rows
+                row("TIN") = DataEncryption.Decrypt(row("TIN"))
+            Next
+            Return list
         End Function
 
         Public Function GetExportedPayerList() As Object
-            Throw New NotImplementedException()
+            Return Query(QueryBuilder.GetExportedPayerList)
         End Function
 
         Public Function GetExportedRecipientList(payer As String) As Object
-            Throw New NotImplementedException()
+            Return Query(QueryBuilder.GetExportedRecipientList(CInt(payer)))
         End Function
 
         Public Function GetFilterByFormType(form As String) As Object
-            Throw New NotImplementedException()
+            Return Query(QueryBuilder.GetPayerByFormType(form, 1))
+        End Function
+
+        Private Shared Function Query(sql As String) As DataTable
+            Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, Nothing).Tables(0)
         End Function
     End Class
 End Namespace

@@ -1,10 +1,12 @@
-' OptionToCalvitroVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' OptionToCalvitroVm: records the answer to the offer to export payers and recipients to the e-file site.
 Imports System
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class OptionToCalvitroVm
         Public Sub UpdateOptionToCalvitro(arg1 As String)
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET OptionToCalvitro = @option;", {New SQLiteParameter("@option", arg1)})
         End Sub
     End Class
 End Namespace

@@ -67,7 +67,7 @@ Namespace ViewModel
         End Function
 
         ''' <summary>Sends forms of one type for filing; returns the partner's filing ids in order.</summary>
-        Friend Shared Function SubmitForms(baseUrl As String, formType As String, forms As List(Of Dictionary(Of String, Object))) As List(Of Integer)
+        Friend Shared Function SubmitForms(baseUrl As String, formType As String, forms As List(Of Object)) As List(Of Integer)
             Dim answer = Post(baseUrl, "api/filings", New With {.SessionToken = _sessionToken, .FormType = formType, .Forms = forms}, _accessToken)
             If Not answer.ContainsKey("Ids") Then Throw New InvalidOperationException(answer("Message").ToString())
             Dim ids As New List(Of Integer)
