@@ -93,7 +93,7 @@ namespace CalvitroApi
                     else if (path == "/api/filings" && request.HttpMethod == "POST")
                     {
                         var ids = new List<int>();
-                        foreach (var form in (System.Collections.ArrayList)body["Forms"])
+                        foreach (var form in (System.Collections.IEnumerable)body["Forms"])
                         {
                             Filings.Add(new Dictionary<string, object> { { "Id", Filings.Count + 1 }, { "FormType", Text(body, "FormType") }, { "Status", "Received" }, { "Form", form } });
                             ids.Add(Filings.Count);

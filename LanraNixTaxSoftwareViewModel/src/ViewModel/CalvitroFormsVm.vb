@@ -31,11 +31,11 @@ Namespace ViewModel
         Public Property CdSoftware As String
 
         Public Sub CollectRecipientsOfPayerToExport(arg1 As String)
-            TableList.Add(Query(QueryBuilder.CollectRecipientsOfPayerToExport(CInt(arg1))))
+            TableList.Add(Query(ExportColumns(QueryBuilder.CollectRecipientsOfPayerToExport(CInt(arg1)))))
         End Sub
 
         Public Sub CollectRecipientsToExport(arg1 As String)
-            TableList.Add(Query(QueryBuilder.CollectRecipientsToExport(CInt(arg1))))
+            TableList.Add(Query(ExportColumns(QueryBuilder.CollectRecipientsToExport(CInt(arg1)))))
         End Sub
 
         Public Sub Get1094CByFiler(arg1 As String, payer As String, arg3 As Integer)
@@ -45,7 +45,7 @@ Namespace ViewModel
 
         ''' <summary>The recipients of a payer with forms of this type, e-filed (1) or not (0): fid and "TIN-name".</summary>
         Public Function GetEmployeeByFormType(form As String, arg2 As Integer, payer As String, text As String) As Object
-            Dim recipients = Query($"SELECT r.Id AS fid, bus.TaxId, bus.PersNameFirst, bus.PersNameMiddle, bus.PersNameLast, bus.EntityName2
+            Dim recipients = Query($"SELECT r.Id AS fid, CAST(bus.TaxId AS TEXT) AS TaxId, bus.PersNameFirst, bus.PersNameMiddle, bus.PersNameLast, bus.EntityName2
                 FROM Recipient r INNER JOIN {FormTables(form)} frm ON frm.RecipientId = r.Id
                 INNER JOIN BusinessEntity bus ON bus.Id = r.RecipientEntityId
                 WHERE r.FilerId = @filer AND frm.IsVoid = 0 AND frm.IsCorrected = 0 AND frm.IsCalviTro = @efiled GROUP BY r.Id;",
@@ -231,9 +231,14 @@ Namespace ViewModel
             Return If(values.ContainsKey(key), values(key), Nothing)
         End Function
 
+        ''' <summary>The columns of a payer/recipient export row, TINs read as the stored (encrypted) text.</summary>
+        Private Shared Function ExportColumns(sql As String) As String
+            Return "SELECT Id, PId, FormType, CAST(PFIN AS TEXT) AS PFIN, PName, CAST(RFIN AS TEXT) AS RFIN, RName1, RName2 FROM (" & sql & ")"
+        End Function
+
         Private Shared Function TaxDataQuery(form As String) As String
-            Return $"SELECT frm.*, r.FilerId, pbus.EntityName1 AS PayerName, pbus.TaxId AS PayerTaxId,
-                rbus.PersNameFirst AS RecipientFirstName, rbus.PersNameLast AS RecipientLastName, rbus.EntityName2 AS RecipientCompany, rbus.TaxId AS RecipientTaxId
+            Return $"SELECT frm.*, r.FilerId, pbus.EntityName1 AS PayerName, CAST(pbus.TaxId AS TEXT) AS PayerTaxId,
+                rbus.PersNameFirst AS RecipientFirstName, rbus.PersNameLast AS RecipientLastName, rbus.EntityName2 AS RecipientCompany, CAST(rbus.TaxId AS TEXT) AS RecipientTaxId
                 FROM {FormTables(form)} frm INNER JOIN Recipient r ON r.Id = frm.RecipientId
                 INNER JOIN BusinessEntity rbus ON rbus.Id = r.RecipientEntityId
                 INNER JOIN Filer f ON f.Id = r.FilerId INNER JOIN BusinessEntity pbus ON pbus.Id = f.FilerEntityId

@@ -13,8 +13,8 @@ Namespace ViewModel
 
         ''' <summary>The e-filed recipients of a payer for one form type, their TIN in clear.</summary>
         Public Function GetEmployeeCalvitroByFilter(form As String, payer As String) As Object
-            Dim list = Query(QueryBuilder.GetEmployeeCalvitroByFilter(form, CInt(payer)))
-            list.Columns("TIN").ReadOnly = False
+            Dim list = Query("SELECT CAST(TIN AS TEXT) AS TIN, FirstName, LastName, CompanyName, EntityName1, EntityName2, FormType FROM (" &
+                             QueryBuilder.GetEmployeeCalvitroByFilter(form, CInt(payer)).TrimEnd(";"c) & ")")
             For Each row As DataRow In list.Rows
                 row("TIN") = DataEncryption.Decrypt(row("TIN"))
             Next

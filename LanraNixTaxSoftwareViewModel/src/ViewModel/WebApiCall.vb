@@ -49,6 +49,7 @@ Namespace ViewModel
                 Return answer("Message").ToString()
             End If
             _sessionToken = answer("SessionToken").ToString()
+            SessionExpired = False
             Return String.Empty
         End Function
 
@@ -71,7 +72,7 @@ Namespace ViewModel
             Dim answer = Post(baseUrl, "api/filings", New With {.SessionToken = _sessionToken, .FormType = formType, .Forms = forms}, _accessToken)
             If Not answer.ContainsKey("Ids") Then Throw New InvalidOperationException(answer("Message").ToString())
             Dim ids As New List(Of Integer)
-            For Each id In CType(answer("Ids"), ArrayList)
+            For Each id In CType(answer("Ids"), IEnumerable)
                 ids.Add(CInt(id))
             Next
             Return ids
