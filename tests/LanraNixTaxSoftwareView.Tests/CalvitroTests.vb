@@ -46,12 +46,14 @@ Public Module CalvitroData
         Return 1
     End Function
 
+    Public ClientToken As String
+
     ''' <summary>Behind the refused product-key check: an account on the stand-in, a client token and a log-in session.</summary>
     Public Function SignIn(password As String) As String
         Dim api = MdiHostVm.CalvitroApiUrl
-        Dim token = WebApiCall.GetToken(New WebApiCall.AuthorizationRequest With {.ClientId = "<client-id>", .Secret = "<client-secret>", .Scope = "connect_software"}, api, "https://qa.partner.example")
-        WebApiCall.RegisterNewUser(api, "https://qa.partner.example", token, "ann@example.com", "", "Secret#1", "Ann", "Lee", "Acme Tools")
-        Return WebApiCall.Login(api, "https://qa.partner.example", token, "ann@example.com", password, "")
+        ClientToken = WebApiCall.GetToken(New WebApiCall.AuthorizationRequest With {.ClientId = "<client-id>", .Secret = "<client-secret>", .Scope = "connect_software"}, api, "https://qa.partner.example")
+        WebApiCall.RegisterNewUser(api, "https://qa.partner.example", ClientToken, "ann@example.com", "", "Secret#1", "Ann", "Lee", "Acme Tools")
+        Return WebApiCall.Login(api, "https://qa.partner.example", ClientToken, "ann@example.com", password, "")
     End Function
 
 End Module
@@ -90,6 +92,7 @@ Public Class CalvitroTests
         Assert.Equal("InactivePartnerProductKey", WebApiCall.VerifyUserAccount(MdiHostVm.CalvitroApiUrl, "https://qa.partner.example", "ann@example.com", ""))
         Assert.DoesNotContain("Error:", SignIn("Secret#1"))
         Assert.False(String.IsNullOrEmpty(CStr(WebApiCall.SessionToken)))
+        Assert.StartsWith("https://qa.partner.example/filings/inprogress?code=", CStr(WebApiCall.LandingPage("https://qa.partner.example", ClientToken, "filings/inprogress", WebApiCall.SessionToken)))
         Assert.StartsWith("Error:", SignIn("wrong"))
     End Sub
 
@@ -114,6 +117,35 @@ Public Class CalvitroTests
             Assert.Equal("Acme Tools", Assert.Single(vm.GetFilerByFormType("1099-NEC", 1).Rows.Cast(Of DataRow))("EntityName1"))
             Dim efiled = CType(New CalvitroReportVm().GetEmployeeCalvitroByFilter("1099-NEC", payer), DataTable)
             Assert.Equal({"000000001", "000000002"}, efiled.Rows.Cast(Of DataRow).Select(Function(r) r("TIN").ToString()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EfiledList_ShowsEfiledRecipientsAndTheirReport()
+        Using db As New ProgramDatabase()
+            SeedTwoForms(db)
+            db.Execute("UPDATE IrsFormData1099Nec SET IsCalviTro = 1;")
+            Using report As New CalvitroReport("1099-NEC")
+                Assert.Equal(1, report.cboPayer.Items.Count)
+                report.cboPayer.SelectedIndex = 0
+                Dim grid = CType(GetType(CalvitroReport).GetProperty("dgvCalvitro", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(report), DataGridView)
+                Assert.Equal({"000000001", "000000002"}, CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("TIN").ToString()))
+
+                report.reportData = New DataSetReports()
+                Dim preview As String = String.Empty
+                Dim timer As New Timer With {.Interval = 200}
+                AddHandler timer.Tick, Sub()
+                                           For Each shown As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text.StartsWith("Print Preview")).ToList()
+                                               preview = String.Join(vbLf, shown.Controls.OfType(Of TextBox).Single().Lines)
+                                               shown.Close()
+                                           Next
+                                       End Sub
+                timer.Start()
+                GetType(CalvitroReport).GetMethod("ViewReport", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(report, Nothing)
+                timer.Stop()
+                Assert.Contains("000000002", preview)
+                Assert.Contains("Acme Tools", preview)
+            End Using
         End Using
     End Sub
 
