@@ -46,6 +46,15 @@ Public Module CalvitroData
         Return 1
     End Function
 
+    ''' <summary>A row with the given values; the other NOT NULL columns get 0.</summary>
+    Public Sub InsertRow(db As ProgramDatabase, table As String, values As Dictionary(Of String, Object))
+        For Each column As DataRow In db.Query($"PRAGMA table_info({table});").Rows
+            If CInt(column("notnull")) = 1 AndAlso CInt(column("pk")) = 0 AndAlso Not values.ContainsKey(column("name").ToString()) Then values(column("name").ToString()) = 0
+        Next
+        db.Execute($"INSERT INTO {table} ({String.Join(", ", values.Keys)}) VALUES ({String.Join(", ", values.Keys.Select(Function(k) "@" & k))});",
+                   values.Select(Function(v) New SQLiteParameter("@" & v.Key, v.Value)).ToArray())
+    End Sub
+
     Public ClientToken As String
 
     ''' <summary>Behind the refused product-key check: an account on the stand-in, a client token and a log-in session.</summary>
@@ -117,6 +126,33 @@ Public Class CalvitroTests
             Assert.Equal("Acme Tools", Assert.Single(vm.GetFilerByFormType("1099-NEC", 1).Rows.Cast(Of DataRow))("EntityName1"))
             Dim efiled = CType(New CalvitroReportVm().GetEmployeeCalvitroByFilter("1099-NEC", payer), DataTable)
             Assert.Equal({"000000001", "000000002"}, efiled.Rows.Cast(Of DataRow).Select(Function(r) r("TIN").ToString()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Efile1095C_SendsTheAutomatic1094C()
+        Using db As New ProgramDatabase()
+            Dim payer = SeedTwoForms(db).ToString()
+            For recipient As Integer = 1 To 2
+                InsertRow(db, "IrsFormData1095C", New Dictionary(Of String, Object) From {{"RecipientId", recipient}, {"TaxYear", 2024}})
+            Next
+            InsertRow(db, "IrsFormData1094C", New Dictionary(Of String, Object) From {{"FilerId", 1}, {"TotalFormCount", 2}, {"FILING", "O"}})
+            SignIn("Secret#1")
+            Dim vm As New CalvitroFormsVm With {.BaseUrl = MdiHostVm.CalvitroApiUrl, .SelectedItem = "1095-C", .Is1095C = True}
+            vm.ResetDataTable("1095-C")
+            CalvitroFormsVm.Result1095C = New List(Of Object)
+            CalvitroFormsVm.Result1094C = New List(Of Object)
+            vm.Get1094CByFiler("1094-C", payer, 0)
+            vm.GetTaxDataByFiler("1095-C", payer, 0)
+            vm.PrepareTaxData("1095-C")
+            vm.PrepareTaxData("1094-C")
+
+            Assert.Equal("Completed", vm.Update())
+
+            Assert.Equal(2, CalvitroFormsVm.Result1095C.Count)
+            Assert.Equal(2, CInt(CType(Assert.Single(CalvitroFormsVm.Result1094C), Dictionary(Of String, Object))("TotalFormCount")))
+            Assert.Equal("Received", vm.CalvitroStatus)
+            Assert.Equal(2, db.Query("SELECT Id FROM IrsFormData1095C WHERE IsCalviTro = 1;").Rows.Count)
         End Using
     End Sub
 
