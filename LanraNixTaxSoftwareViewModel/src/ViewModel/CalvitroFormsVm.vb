@@ -162,13 +162,13 @@ Namespace ViewModel
                     Dim rows As New List(Of Object)
                     For Each table As DataTable In TableList
                         For Each row As DataRow In table.Rows
-                            rows.Add(row)
+                            rows.Add(RowValues(row))
                         Next
                     Next
-                    Transmit(PayersRecipients, rows.ConvertAll(Function(r) CObj(RowValues(CType(r, DataRow)))), rows)
+                    Transmit(PayersRecipients, rows)
                 Else
-                    Transmit(SelectedItem, Payload(SelectedItem), Nothing)
-                    If Is1095C AndAlso Result1094C IsNot Nothing AndAlso Result1094C.Count > 0 Then Transmit("1094-C", Result1094C, Nothing)
+                    Transmit(SelectedItem, Payload(SelectedItem))
+                    If Is1095C AndAlso Result1094C IsNot Nothing AndAlso Result1094C.Count > 0 Then Transmit("1094-C", Result1094C)
                 End If
                 CalvitroResult = "Completed"
             Catch ex As Exception
@@ -186,14 +186,14 @@ Namespace ViewModel
             Threading.Thread.Sleep(arg1)
         End Sub
 
-        Private Sub Transmit(formType As String, forms As List(Of Object), exportRows As List(Of Object))
+        Private Sub Transmit(formType As String, forms As List(Of Object))
             If forms.Count = 0 Then Return
             Dim ids = WebApiCall.SubmitForms(BaseUrl, formType, forms)
             For index As Integer = 0 To ids.Count - 1
                 _status = WebApiCall.FilingStatus(BaseUrl, ids(index))
                 If _status <> Received Then Continue For
                 Dim form = CType(forms(index), Dictionary(Of String, Object))
-                If exportRows IsNot Nothing Then
+                If formType = PayersRecipients Then
                     Execute(QueryBuilder.UpdateBusinessEntityExport(CInt(form("Id")), 1))
                     Execute(QueryBuilder.UpdateBusinessEntityExport(CInt(form("PId")), 1))
                     Execute("INSERT INTO TempExportPayer (PId, Id, PFIN, PName, RFIN, RName1, RName2) VALUES (@pid, @id, @pfin, @pname, @rfin, @rname1, @rname2);",
