@@ -31,24 +31,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property BaseUrl_QaDev As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property BaseUrlProd As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property BaseUrlQaProd As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Property BExit As Boolean
 
         Public Property BInitial As Boolean
@@ -57,73 +39,9 @@ Namespace ViewModel
 
         Public Shared Property BUpdate As Boolean
 
-        Public ReadOnly Property CalvitroAcaAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroAcaPrice As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroAvailable As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroInfoPath As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property CalvitroPrice As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub CalvitroSeasonDuration()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public ReadOnly Property CalvitroSeasonMessage As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub CheckCalvitroInfoExist()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Function CheckCalvitroPopUp() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
-        Public Sub CreateExportPayerTable()
-            Throw New NotImplementedException()
-        End Sub
-
         Public Property DataConnString As String
 
         Public Property DefaultPrinter As String
-
-        Public ReadOnly Property DevQaSite As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
 
         Public Function DropDownWidth(payer As ComboBox) As Integer
             Throw New NotImplementedException()
@@ -141,10 +59,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function GetCalviTro1Site(productKey As String) As String
-            Throw New NotImplementedException()
-        End Function
-
         Public Sub GetData()
             Throw New NotImplementedException()
         End Sub
@@ -157,16 +71,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Sub
 
-        Public ReadOnly Property InternetConnection As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Function IsCalvitroSeasonEnding() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
         Public ReadOnly Property IsWebServiceExist As Boolean
             Get
                 Throw New NotImplementedException()
@@ -174,12 +78,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property ListOfStatesOrProvinces As IEnumerable(Of Object)
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property LoginToExport As String
             Get
                 Throw New NotImplementedException()
             End Get
@@ -239,25 +137,11 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property RetrieveCalvitroAccount As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Property TaxSoftware As String
 
         Public Property TopColIndex As Integer
 
         Public Sub UpdateDetails(qy As String)
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub UpdatePartnerSite()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Sub UpdatePreparerEmail(email As String)
             Throw New NotImplementedException()
         End Sub
     End Class
