@@ -56,19 +56,6 @@ Namespace ViewModel
             Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, QueryBuilder.GetPreparer).Tables(0).Rows(0)
         End Function
 
-        ''' <summary>E-file needs a registered product key that names a partner site.</summary>
-        Public ReadOnly Property IsCalvitroAvailable As Boolean
-            Get
-                Return Not String.IsNullOrEmpty(PreparerRow()("PartnerSite").ToString())
-            End Get
-        End Property
-
-        Public ReadOnly Property IsAcaCalvitroAvailable As Boolean
-            Get
-                Return IsCalvitroAvailable AndAlso PreparerRow()("ProductName").ToString() = "ACA"
-            End Get
-        End Property
-
         Public ReadOnly Property CalvitroAvailable As Object
             Get
                 Return "E-file is not available for this software. Please register your product key to e-file."
@@ -121,21 +108,6 @@ Namespace ViewModel
         Public Sub CalvitroSeasonDuration()
             MsgBox(CalvitroSeasonMessage, MsgBoxStyle.Information, "E-file")
         End Sub
-
-        Public Function CheckInternetConnection() As Boolean
-            Return True
-        End Function
-
-        ''' <summary>True when the partner API answers at all (any HTTP status).</summary>
-        Public Function IsInternetConnected() As Boolean
-            Try
-                WebRequest.Create(CalvitroApiUrl).GetResponse().Close()
-            Catch ex As WebException When ex.Response IsNot Nothing
-            Catch
-                Return False
-            End Try
-            Return True
-        End Function
 
         Public ReadOnly Property InternetConnection As Object
             Get

@@ -45,12 +45,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property CorrectionOnCalvitro As Object
-            Get
-                Return "https://support.helpdesk.example/hc/en-us/articles/e-file-corrections"
-            End Get
-        End Property
-
         Public ReadOnly Property ExtensionRequest As Object
             Get
                 Return "https://www.irs.gov/forms-pubs/about-form-8809"
