@@ -1,5 +1,7 @@
-' IrsForm1098Tvm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1098Tvm: the 1098-T form over IrsFormData1098T.
 Imports System
+Imports System.Collections.Generic
+Imports System.Data
 
 Namespace ViewModel
     Public Class IrsForm1098Tvm
@@ -28,7 +30,7 @@ Namespace ViewModel
         Public Property IsBegininJanuary As Boolean
 
         Public Function IsEfiled1098T(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
         End Function
 
         Public Property IsGraduate As Boolean
@@ -36,9 +38,36 @@ Namespace ViewModel
         Public Property IsHalfTime As Boolean
 
         Public Function IsPrinted1098T(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
         End Function
 
         Public Property IsSolicitedTin As Boolean
+
+        Private Const Table As String = "IrsFormData1098T"
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            RecipientFormData.FillPayer(filer)
+        End Sub
+
+        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
+            RecipientFormData.FillRecipient(currRecipientId)
+        End Sub
+
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
+        End Function
+
+        Public Overrides Sub Delete()
+            RecipientFormData.Delete(Table, TransId)
+        End Sub
+
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
+                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AccountNumber", AccountNumber,
+                "AmtTuition", AmtQualifiledReceived, "AmtAdjustments", AmtAdjustmentsYear, "AmtGrants", AmtScholarships,
+                "AmtRefund", AmtInsrefund, "AmtAdjustPriorYear", AmtAdjustCsholarships, "IsGraduate", IsGraduate,
+                "IsAcademicPeriod", IsBegininJanuary, "IsHalfTime", IsHalfTime, "IsSolicitedTIN", IsSolicitedTin)
+            Return New Dictionary(Of String, String)
+        End Function
     End Class
 End Namespace

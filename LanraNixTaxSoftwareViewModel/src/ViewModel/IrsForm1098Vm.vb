@@ -1,5 +1,7 @@
-' IrsForm1098Vm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1098Vm: the 1098 form over IrsFormData1098 (AcquisitionDate comes from the 1098 upgrade script).
 Imports System
+Imports System.Collections.Generic
+Imports System.Data
 
 Namespace ViewModel
     Public Class IrsForm1098Vm
@@ -20,11 +22,11 @@ Namespace ViewModel
         Public Property HasSameAddress As Boolean
 
         Public Function IsEfiled1098(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
         End Function
 
         Public Function IsPrinted1098(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
         End Function
 
         Public Property Mortage As String
@@ -52,5 +54,34 @@ Namespace ViewModel
         Public Property PropetyDescription4 As String
 
         Public Property RefundOverpaid As String
+
+        Private Const Table As String = "IrsFormData1098"
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            RecipientFormData.FillPayer(filer)
+        End Sub
+
+        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
+            RecipientFormData.FillRecipient(currRecipientId)
+        End Sub
+
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
+        End Function
+
+        Public Overrides Sub Delete()
+            RecipientFormData.Delete(Table, TransId)
+        End Sub
+
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
+                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AccountNumber", AccountNumber, "IsSameAddress", HasSameAddress,
+                "AmtMortgageInterest", Mortage, "AmtOutstanding", OutStandingMor, "OriginationDate", OriginationDate,
+                "AmtOverPaid", RefundOverpaid, "AmtInsurance", MortgageIns, "AmtPointPaid", PointPaid,
+                "PropertyDesc1", PropetyDescription1, "PropertyDesc2", PropetyDescription2, "PropertyDesc3", PropetyDescription3,
+                "PropertyDesc4", PropetyDescription4, "NumberOfMortgage", MortgagedNum, "Other1", Other1, "Other2", Other2,
+                "AcquisitionDate", AcquisitionDate)
+            Return New Dictionary(Of String, String)
+        End Function
     End Class
 End Namespace

@@ -1,5 +1,7 @@
-' IrsFormW2GVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsFormW2GVm: the W-2G form over IrsFormDataW2G.
 Imports System
+Imports System.Collections.Generic
+Imports System.Data
 
 Namespace ViewModel
     Public Class IrsFormW2GVm
@@ -28,7 +30,7 @@ Namespace ViewModel
         End Property
 
         Public Function IsPrintedW2G(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
         End Function
 
         Public Property LocalName As String
@@ -56,5 +58,34 @@ Namespace ViewModel
         Public Property WindowNumber As String
 
         Public Property WindowTaxId As String
+
+        Private Const Table As String = "IrsFormDataW2G"
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            RecipientFormData.FillPayer(filer)
+        End Sub
+
+        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
+            RecipientFormData.FillRecipient(currRecipientId)
+        End Sub
+
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
+        End Function
+
+        Public Overrides Sub Delete()
+            RecipientFormData.Delete(Table, TransId)
+        End Sub
+
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
+                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AmtReportWinnings", AmtReportWinnings, "DateWon", DateWon,
+                "WagerType", WagerType, "AmtFederalTax", AmtFederalTax, "TransactionName", TransactionName, "RaceName", RaceName,
+                "AmtWagerWinnings", AmtWagerWinnings, "CashierNumber", CashierNumber, "WindowNumber", WindowNumber,
+                "FirstId", FirstId, "SecondId", SecondId, "StateName", StateName, "StateId", StateId,
+                "StateWinnings", StateWinnings, "StateTaxWithheld", StateTaxWithheld, "LocalWinnings", LocalWinnings,
+                "LocalTaxWithheld", LocalTaxWithheld, "LocalName", LocalName)
+            Return New Dictionary(Of String, String)
+        End Function
     End Class
 End Namespace

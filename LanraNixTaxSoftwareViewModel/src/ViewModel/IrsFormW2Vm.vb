@@ -1,5 +1,7 @@
-' IrsFormW2Vm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsFormW2Vm: the W-2 form over IrsFormDataW2 (2023 social security wage base and rates).
 Imports System
+Imports System.Collections.Generic
+Imports System.Data
 
 Namespace ViewModel
     Public Class IrsFormW2Vm
@@ -40,11 +42,11 @@ Namespace ViewModel
         End Property
 
         Public Function IsEfiledW2(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
         End Function
 
         Public Function IsPrintedW2(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
         End Function
 
         Public Property IsRetirementPlan As Boolean
@@ -73,7 +75,7 @@ Namespace ViewModel
 
         Public ReadOnly Property MedicareTaxPercent As Decimal
             Get
-                Throw New NotImplementedException()
+                Return 0.0145D
             End Get
         End Property
 
@@ -95,31 +97,31 @@ Namespace ViewModel
 
         Public ReadOnly Property SocialTax As Object
             Get
-                Throw New NotImplementedException()
+                Return SocialTaxAmount.ToString("#,##0.00")
             End Get
         End Property
 
         Public ReadOnly Property SocialTaxAmount As Double
             Get
-                Throw New NotImplementedException()
+                Return 9932.4
             End Get
         End Property
 
         Public ReadOnly Property SocialTaxPercent As Decimal
             Get
-                Throw New NotImplementedException()
+                Return 0.062D
             End Get
         End Property
 
         Public ReadOnly Property SocialWages As Object
             Get
-                Throw New NotImplementedException()
+                Return SocialWagesAmount.ToString("#,##0.00")
             End Get
         End Property
 
         Public ReadOnly Property SocialWagesAmount As Double
             Get
-                Throw New NotImplementedException()
+                Return 160200
             End Get
         End Property
 
@@ -148,5 +150,41 @@ Namespace ViewModel
         Public Property VerificationCode As String
 
         Public Property Wages As String
+
+        Private Const Table As String = "IrsFormDataW2"
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            RecipientFormData.FillPayer(filer)
+        End Sub
+
+        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
+            RecipientFormData.FillRecipient(currRecipientId)
+        End Sub
+
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
+        End Function
+
+        Public Overrides Sub Delete()
+            RecipientFormData.Delete(Table, TransId)
+        End Sub
+
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            TransId = RecipientFormData.Save(Table, RecipientId, TransId, "IsVoid", IsVoid, "ControlNo", ControlNo,
+                "AmtWages", Wages, "AmtFedIncomeTWH", FedTax, "AmtSSWages", SsWages, "AmtSSTWH", SsTax,
+                "AmtMedicareWagesTips", MedicareWagesTips, "AmtMedicareTWH", MedicareTax, "AmtSSTips", SsTips,
+                "AmtAllocatedTips", AllocatedTips, "VerificationCode", VerificationCode,
+                "AmtDependentCareBenefits", DependentCareBenefits, "AmtNonqualifiedPlans", NonqualifiedPlans,
+                "CodeA", CodeA, "CodeB", CodeB, "CodeC", CodeC, "CodeD", CodeD, "AmtA", AmtA, "AmtB", AmtB, "AmtC", AmtC, "AmtD", AmtD,
+                "IsStatutoryEmployee", IsStatutoryEmployee, "IsRetirementPlan", IsRetirementPlan, "IsThirdPartySickPay", IsThirdPartySickPay,
+                "OtherLine1", OtherLine1, "OtherAmtLine1", OtherAmtLine1, "OtherLine2", OtherLine2, "OtherAmtLine2", OtherAmtLine2,
+                "OtherLine3", OtherLine3, "OtherAmtLine3", OtherAmtLine3,
+                "StateCode1", StateCode1, "StateCode2", StateCode2, "StateId1", StateId1, "StateId2", StateId2,
+                "IsStateFiling1", IsStateFiling1, "IsStateFiling2", IsStateFiling2,
+                "AmtStateWages1", StateWages1, "AmtStateWages2", StateWages2, "AmtStateIncome1", StateIncome1, "AmtStateIncome2", StateIncome2,
+                "AmtLocalWages1", LocalWages1, "AmtLocalWages2", LocalWages2, "AmtLocalIncome1", LocalIncome1, "AmtLocalIncome2", LocalIncome2,
+                "LocalityName1", LocalityName1, "LocalityName2", LocalityName2)
+            Return New Dictionary(Of String, String)
+        End Function
     End Class
 End Namespace

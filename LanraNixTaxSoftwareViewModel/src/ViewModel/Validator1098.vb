@@ -1,11 +1,12 @@
-' Validator1098: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' Validator1098: 1098 amounts.
 Imports System
 Imports System.Collections.Generic
 
 Namespace ViewModel
     Public Class Validator1098
         Public Function Valid(vm As IrsForm1098Vm) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            Return RecipientFormData.AmountErrors("Mortage", vm.Mortage, "OutStandingMor", vm.OutStandingMor, "RefundOverpaid", vm.RefundOverpaid,
+                "MortgageIns", vm.MortgageIns, "PointPaid", vm.PointPaid)
         End Function
     End Class
 End Namespace

@@ -1,11 +1,14 @@
-' Validator5498: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' Validator5498: 5498 amounts.
 Imports System
 Imports System.Collections.Generic
 
 Namespace ViewModel
     Public Class Validator5498
         Public Function Valid(vm As IrsForm5498Vm) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            Return RecipientFormData.AmountErrors("AmtIraContributions", vm.AmtIraContributions, "AmtRollover", vm.AmtRollover,
+                "AmtRothIraConversion", vm.AmtRothIraConversion, "AmtRecharacterized", vm.AmtRecharacterized, "AmtFairMarket", vm.AmtFairMarket,
+                "AmtLifeInsurance", vm.AmtLifeInsurance, "AmtSep", vm.AmtSep, "AmtSimple", vm.AmtSimple, "AmtRothIra", vm.AmtRothIra,
+                "AmtRmd", vm.AmtRmd, "AmtPostponed", vm.AmtPostponed, "AmtRepayments", vm.AmtRepayments, "AmtAssetFairMarket", vm.AmtAssetFairMarket)
         End Function
     End Class
 End Namespace
