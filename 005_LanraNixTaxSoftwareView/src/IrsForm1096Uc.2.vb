@@ -28,7 +28,7 @@ Partial Public Class IrsForm1096Uc
     ''' </summary>
     Private BChange As Boolean = False
     Private _formType As New List(Of CheckBox)
-    Private GetFormType As String = String.Empty
+    Public GetFormType As String = String.Empty
     Public Vm As New IrsForm1096Vm(_currentRecipientVm)
 
     Public Property CurrentMdiHostVm() As MdiHostVm

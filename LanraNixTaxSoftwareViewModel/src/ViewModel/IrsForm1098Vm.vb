@@ -76,11 +76,11 @@ Namespace ViewModel
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
             TransId = RecipientFormData.Save(Table, RecipientId, TransId,
                 "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AccountNumber", AccountNumber, "IsSameAddress", HasSameAddress,
-                "AmtMortgageInterest", Mortage, "AmtOutstanding", OutStandingMor, "OriginationDate", OriginationDate,
+                "AmtMortgageInterest", Mortage, "AmtOutstanding", OutStandingMor, "OriginationDate", RecipientFormData.DateText(OriginationDate),
                 "AmtOverPaid", RefundOverpaid, "AmtInsurance", MortgageIns, "AmtPointPaid", PointPaid,
                 "PropertyDesc1", PropetyDescription1, "PropertyDesc2", PropetyDescription2, "PropertyDesc3", PropetyDescription3,
                 "PropertyDesc4", PropetyDescription4, "NumberOfMortgage", MortgagedNum, "Other1", Other1, "Other2", Other2,
-                "AcquisitionDate", AcquisitionDate)
+                "AcquisitionDate", RecipientFormData.DateText(AcquisitionDate))
             Return New Dictionary(Of String, String)
         End Function
     End Class

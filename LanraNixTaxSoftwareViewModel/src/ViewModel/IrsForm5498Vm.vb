@@ -92,7 +92,7 @@ Namespace ViewModel
                 "AmtRothIraConversion", AmtRothIraConversion, "AmtRecharacterized", AmtRecharacterized,
                 "AmtFairMarket", AmtFairMarket, "AmtLifeInsurance", AmtLifeInsurance, "IsIRA", IsIra, "IsSEP", IsSep,
                 "IsSIMPLE", IsSimple, "IsRothIRA", IsRothIra, "AmtSEP", AmtSep, "AmtSIMPLE", AmtSimple, "AmtRothIRA", AmtRothIra,
-                "IsRMD", IsRmd, "DateRMD", DateRmd, "AmtRMD", AmtRmd, "AmtPostponed", AmtPostponed,
+                "IsRMD", IsRmd, "DateRMD", RecipientFormData.DateText(DateRmd), "AmtRMD", AmtRmd, "AmtPostponed", AmtPostponed,
                 "YearPostponed", YearPostponed, "CodePostponed", CodePostponed, "AmtRepayments", AmtRepayments,
                 "CodeRepayments", CodeRepayments, "AmtAssetFairMarket", AmtAssetFairMarket, "CodeAsset", CodeAsset)
             Return New Dictionary(Of String, String)

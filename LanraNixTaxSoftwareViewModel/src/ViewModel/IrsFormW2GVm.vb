@@ -79,7 +79,7 @@ Namespace ViewModel
 
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
             TransId = RecipientFormData.Save(Table, RecipientId, TransId,
-                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AmtReportWinnings", AmtReportWinnings, "DateWon", DateWon,
+                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AmtReportWinnings", AmtReportWinnings, "DateWon", RecipientFormData.DateText(DateWon),
                 "WagerType", WagerType, "AmtFederalTax", AmtFederalTax, "TransactionName", TransactionName, "RaceName", RaceName,
                 "AmtWagerWinnings", AmtWagerWinnings, "CashierNumber", CashierNumber, "WindowNumber", WindowNumber,
                 "FirstId", FirstId, "SecondId", SecondId, "StateName", StateName, "StateId", StateId,

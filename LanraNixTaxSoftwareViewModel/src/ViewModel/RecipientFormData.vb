@@ -49,6 +49,21 @@ Namespace ViewModel
             Return Query(sql, parameters.ToArray()).Rows(0)("ClientId").ToString()
         End Function
 
+        ''' <summary>A date box's text when it is a date; the empty mask ("  /  /") and blanks give Nothing.</summary>
+        Friend Function DateText(text As String) As String
+            Return If(Microsoft.VisualBasic.IsDate(text), text, Nothing)
+        End Function
+
+        ''' <summary>Errors for date boxes holding digits that make no date; pairs of field name and text.</summary>
+        Friend Function DateErrors(errors As Dictionary(Of String, String), ParamArray fields As String()) As Dictionary(Of String, String)
+            For i = 0 To fields.Length - 1 Step 2
+                If fields(i + 1) IsNot Nothing AndAlso fields(i + 1).Any(AddressOf Char.IsDigit) AndAlso Not Microsoft.VisualBasic.IsDate(fields(i + 1)) Then
+                    errors(fields(i)) = fields(i) & " is not a valid date (MM/DD/YYYY)."
+                End If
+            Next
+            Return errors
+        End Function
+
         Friend Sub Delete(table As String, trans As String)
             DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "DELETE FROM " & table & " WHERE ClientId = @trans", {New SQLiteParameter("@trans", trans)})
         End Sub

@@ -9,7 +9,7 @@ Namespace ViewModel
                 "AmtWagerWinnings", vm.AmtWagerWinnings, "StateWinnings", vm.StateWinnings, "StateTaxWithheld", vm.StateTaxWithheld,
                 "LocalWinnings", vm.LocalWinnings, "LocalTaxWithheld", vm.LocalTaxWithheld)
             If String.IsNullOrWhiteSpace(vm.AmtReportWinnings) Then errors("AmtReportWinnings") = "Box 1 (reportable winnings) is required."
-            Return errors
+            Return RecipientFormData.DateErrors(errors, "DateWon", vm.DateWon)
         End Function
     End Class
 End Namespace

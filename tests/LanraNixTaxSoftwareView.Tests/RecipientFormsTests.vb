@@ -1,0 +1,177 @@
+Imports System.Data.SQLite
+Imports System.Windows.Forms
+
+''' <summary>Payer, recipients and the W-2 views the recipient-form tests need in a ProgramDatabase.</summary>
+Public Module RecipientFormsDb
+
+    Public Function AddFiler(db As ProgramDatabase) As Integer
+        db.Execute("INSERT INTO BusinessEntity (EntityName1, TaxId, AddressCity, AddressStateOrProvince, AddressPostalCode, AddressCountryCode, CompKindOfPayer, CompKindOfEmployer) " &
+                   "VALUES ('Acme', @tin, 'Austin', 'TX', '73301', 'US', '941', 'None apply'); INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());",
+                   New SQLiteParameter("@tin", DataEncryption.Encrypt("12-3456789")))
+        Return CInt(db.Query("SELECT MAX(Id) FROM Filer").Rows(0)(0))
+    End Function
+
+    Public Function AddRecipient(db As ProgramDatabase, filerId As Integer, lastName As String) As Integer
+        db.Execute("INSERT INTO BusinessEntity (PersNameLast, TaxId, IsTaxIdSsn, AddressCity, AddressStateOrProvince, AddressPostalCode, AddressCountryCode) " &
+                   "VALUES (@last, @tin, 1, 'Austin', 'TX', '73301', 'US'); INSERT INTO Recipient (FilerId, RecipientEntityId) VALUES (@filer, last_insert_rowid());",
+                   New SQLiteParameter("@last", lastName), New SQLiteParameter("@tin", DataEncryption.Encrypt("123-45-6789")), New SQLiteParameter("@filer", filerId))
+        Return CInt(db.Query("SELECT MAX(Id) FROM Recipient").Rows(0)(0))
+    End Function
+
+    ''' <summary>The views and upgrade the first start makes (DbUpdate); their scripts drop the view first, so a stand-in view is made before.</summary>
+    Public Sub Upgrade(db As ProgramDatabase)
+        db.Execute("CREATE VIEW vwFilers AS SELECT 1; CREATE VIEW viewFormW2PerRecipientPerFiler AS SELECT 1;")
+        db.Execute(QueryBuilder.CreateViewFilers())
+        db.Execute(QueryBuilder.CreateViewW2())
+        db.Execute(QueryBuilder.CreateTable1098())
+    End Sub
+
+    Public Function OnForm(Of T As Control)(control As T) As T
+        Dim host As New Form()
+        host.Controls.Add(control)
+        Return control
+    End Function
+
+End Module
+
+Public Class RecipientFormsTests
+
+    ''' <summary>Each form: saved through its control for two recipients, reopened through its VM, corrected, and the first deleted.</summary>
+    <Theory>
+    <InlineData("W-2", "IrsFormDataW2", "AmtWages")>
+    <InlineData("W-2G", "IrsFormDataW2G", "AmtReportWinnings")>
+    <InlineData("1098", "IrsFormData1098", "AmtMortgageInterest")>
+    <InlineData("1098-E", "IrsFormData1098E", "AmtLoanInterest")>
+    <InlineData("1098-T", "IrsFormData1098T", "AmtTuition")>
+    <InlineData("5498", "IrsFormData5498", "AmtIraContributions")>
+    Public Sub Form_SavedForTwoRecipients_ReopensCorrectsAndDeletes(form As String, table As String, column As String)
+        Using db As New ProgramDatabase()
+            Upgrade(db)
+            Dim filer = AddFiler(db)
+            Dim saved As New List(Of Object)
+            For Each amount In {"1000.5", "2000"}
+                Dim recipient = AddRecipient(db, filer, "Doe" & amount)
+                Dim uc As Object = OnForm(CType(NewControl(form), Control))
+                uc.Vm.RecipientId = recipient
+                uc.txtRecipientNameLast.Text = "Doe"
+                AmountBox(uc, form).Text = amount
+                If form = "W-2" Then
+                    uc.cbbCodeA.SelectedValue = W2Box12CodesEnum.D
+                    uc.txtAmtA.Text = "50"
+                End If
+                Assert.Empty(uc.Save())
+                Dim reopened = NewControl(form).Vm.RetrieveTaxData(recipient, filer, uc.Vm.TransId)
+                Assert.Equal(CDec(amount), CDec(reopened.Rows(0)(column)))
+                Assert.Equal("Doe" & amount, reopened.Rows(0)("PersNameLast"))
+                saved.Add(uc)
+            Next
+            AmountBox(saved(1), form).Text = "2500"
+            Assert.Empty(saved(1).Save())
+            saved(0).Vm.Delete()
+            Dim rows = db.Query("SELECT " & column & " FROM " & table)
+            Assert.Equal(1, rows.Rows.Count)
+            Assert.Equal(2500D, CDec(rows.Rows(0)(0)))
+            If form = "W-2" Then Assert.Equal("D", db.Query("SELECT CodeA FROM IrsFormDataW2").Rows(0)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub W3_ShowsTheTotalsOfTwoSavedW2s_AndSavesIt()
+        Using db As New ProgramDatabase()
+            Upgrade(db)
+            Dim filer = AddFiler(db)
+            For Each w2 In {("1000.5", "D", "50", "CA"), ("2000", "E", "25", "NY")}
+                Dim vm As New IrsFormW2Vm(Nothing) With {.RecipientId = AddRecipient(db, filer, "Doe"), .Wages = w2.Item1, .SsWages = w2.Item1,
+                    .CodeA = w2.Item2, .AmtA = w2.Item3, .StateCode1 = w2.Item4, .StateWages1 = w2.Item1}
+                vm.UpdateTaxData()
+            Next
+            Dim uc = OnForm(New IrsFormw3Uc())
+            uc.Vm.RetrievePayerData(filer)
+            Dim totals = uc.Vm.RetrieveTaxData(filer, 0).Rows(0)
+            Assert.Equal(3000.5D, CDec(totals("SumWages")))
+            Assert.Equal(3000.5D, CDec(totals("SumSSWages")))
+            Assert.Equal(75D, CDec(totals("SumCodeAmt")))
+            Assert.Equal(2, CInt(totals("W2Num")))
+            uc.Vm.RetrieveTaxStates(filer, 0)
+            Assert.Equal({"", "CA", "NY"}, uc.Vm.DtTaxStates.Rows.Cast(Of DataRow)().Select(Function(r) r("StateCode").ToString()))
+            Assert.Equal(2000D, CDec(uc.Vm.RetrieveTaxData(filer, 0, "NY", "").Rows(0)("SumWages")))
+
+            uc.Vm.KindOfPayer = "941"
+            uc.Vm.KindOfEmployer = "None apply"
+            uc.txtControlNumber.Text = "77"
+            uc.txtWages.Text = "3,000.50"
+            Assert.Empty(uc.Save())
+            Dim w3 = db.Query("SELECT * FROM IrsFormDataW3").Rows(0)
+            Assert.Equal(3000.5D, CDec(w3("SumWages")))
+            Assert.True(CBool(w3("is941")) AndAlso CBool(w3("isNoneApply")))
+            Assert.Equal("77", New IrsFormW3Vm(Nothing).RetrieveTaxData(filer, 0).Rows(0)("ControlNo"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Form1096_TotalsPerFilingMethod_PaperSaved()
+        Using db As New ProgramDatabase()
+            Upgrade(db)
+            Dim filer = AddFiler(db)
+            For Each amount In {"1000", "2000"}
+                Dim vm As New IrsForm1098Vm(Nothing) With {.RecipientId = AddRecipient(db, filer, "Doe"), .Mortage = amount, .PointPaid = "10"}
+                vm.UpdateTaxData()
+            Next
+            db.Execute("UPDATE IrsFormData1098 SET IsCalviTro = 1 WHERE AmtMortgageInterest = 2000")
+            Dim uc = OnForm(New IrsForm1096Uc())
+            uc.Vm.RetrievePayerData(filer)
+            For Each expected In {(2, 2, 3020D), (1, 1, 2010D), (0, 1, 1010D)}
+                Dim totals = uc.Vm.RetrieveTaxData("IrsFormData1098", filer, expected.Item1).Rows(0)
+                Assert.Equal(expected.Item2, CInt(totals("totalForms")))
+                Assert.Equal(expected.Item3, CDec(totals("TotalAmount")))
+            Next
+            uc.GetFormType = "IrsFormData1098"
+            uc.txtPhone.Text = "(555) 123-4567"
+            Assert.Empty(uc.Save())
+            Dim saved = db.Query("SELECT * FROM IrsFormData1096").Rows(0)
+            Assert.Equal(Tuple.Create(1, 1010D, "P", True), Tuple.Create(CInt(saved("TotalFormCount")), CDec(saved("TotalReportedAmount")), saved("FILING").ToString(), CBool(saved("IrsFormData1098"))))
+            Assert.Equal(0, uc.Vm.RetrieveTaxData("IrsFormData1099Misc", filer, 2).Rows.Count)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("D", "50", "", "", "")>
+    <InlineData("D", "", "", "", "Box 12a")>
+    <InlineData("", "50", "", "", "Box 12a")>
+    <InlineData("D", "50", "D", "10", "Box 12b")>
+    Public Sub W2Box12_CodeAndAmountGoTogether_CodesOnce(codeA As String, amtA As String, codeB As String, amtB As String, errorKey As String)
+        Dim errors = New W2Validator().Valid(New IrsFormW2Vm(Nothing) With {.CodeA = codeA, .AmtA = amtA, .CodeB = codeB, .AmtB = amtB})
+        Assert.Equal(If(errorKey = "", {}, {errorKey}), errors.Keys.ToArray())
+    End Sub
+
+    <Theory>
+    <InlineData("(555) 123-4567", "a@b.com", 0)>
+    <InlineData("5551234567", "a@b.com", 1)>
+    <InlineData("", "not-mail", 1)>
+    Public Sub Form1096Contact_PhoneAndEmailFormats(phone As String, email As String, errorCount As Integer)
+        Assert.Equal(errorCount, New Validator1096().ValidForm(New IrsForm1096Vm(Nothing) With {.ContactNum = phone, .ContactEmail = email}).Count)
+    End Sub
+
+    Private Shared Function NewControl(form As String) As Object
+        Select Case form
+            Case "W-2" : Return New IrsFormw2Uc()
+            Case "W-2G" : Return New IrsFormW2GUc()
+            Case "1098" : Return New IrsForm1098Uc()
+            Case "1098-E" : Return New IrsForm1098Euc()
+            Case "1098-T" : Return New IrsForm1098Tuc()
+            Case Else : Return New IrsForm5498Uc()
+        End Select
+    End Function
+
+    Private Shared Function AmountBox(uc As Object, form As String) As Control
+        Select Case form
+            Case "W-2" : Return uc.txtWages
+            Case "W-2G" : Return uc.txtAmtReportWinnings
+            Case "1098" : Return uc.txtMortage
+            Case "1098-E" : Return uc.txtAmtLoanInterest
+            Case "1098-T" : Return uc.txtQualifiledReceived
+            Case Else : Return uc.txtAmtIraContributions
+        End Select
+    End Function
+
+End Class
