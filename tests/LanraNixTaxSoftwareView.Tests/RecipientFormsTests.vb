@@ -134,6 +134,42 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub W2C_SavedForTwoEmployees_ReopensInItsControl()
+        Using db As New ProgramDatabase()
+            Dim filer = AddFiler(db)
+            For Each correct In {"1100", "2200"}
+                Dim recipient = AddRecipient(db, filer, "Doe" & correct)
+                Dim uc = OnForm(New IrsFormW2CUc())
+                uc.SetNewViewModel(recipient, filer)
+                uc.txtYearCorrected.Text = "2022"
+                uc.Boxes("WagesReported").Text = "1,000"
+                uc.Boxes("WagesCorrect").Text = correct
+                uc.Boxes("StateCode1Reported").Text = "ca"
+                uc.Boxes("StateCode1Correct").Text = "ca"
+                Assert.Empty(uc.Save())
+                Dim reopened = OnForm(New IrsFormW2CUc())
+                reopened.SetViewModel(recipient, filer, uc.Vm.TransId)
+                Assert.Equal(Tuple.Create("2022", CDec(correct), 1000D, "CA"), Tuple.Create(reopened.txtYearCorrected.Text, CDec(reopened.Boxes("WagesCorrect").Text),
+                    CDec(reopened.Boxes("WagesReported").Text), reopened.Boxes("StateCode1Correct").Text))
+                Assert.Contains("Doe" & correct, reopened.lblEmployee.Text)
+                Assert.False(reopened.Changes())
+            Next
+            Assert.Equal(2, db.Query("SELECT * FROM IrsFormDataW2C WHERE IsFinished = 1").Rows.Count)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("2022", "100", "200", "")>
+    <InlineData("2022", "100", "100.00", "NoChange")>
+    <InlineData("22", "100", "200", "YearCorrected")>
+    Public Sub W2C_NeedsTheYearAndOneCorrectedBox(year As String, reported As String, correct As String, errorKey As String)
+        Dim vm As New IrsFormW2CVm(Nothing) With {.YearCorrected = year}
+        vm.Values("WagesReported") = reported
+        vm.Values("WagesCorrect") = correct
+        Assert.Equal(If(errorKey = "", {}, {errorKey}), New ValidatorW2C().Valid(vm).Keys.ToArray())
+    End Sub
+
     <Theory>
     <InlineData("D", "50", "", "", "")>
     <InlineData("D", "", "", "", "Box 12a")>

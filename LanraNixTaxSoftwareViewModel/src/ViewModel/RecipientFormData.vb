@@ -13,14 +13,15 @@ Namespace ViewModel
             Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, parameters).Tables(0)
         End Function
 
+        ' TaxId is read as text first: its column is declared INT, which the data adapter reads as 0.
         Friend Sub FillPayer(filerId As Integer)
-            BaseIrsFormVm.DtFiler = Query("SELECT f.Id AS Id, f.Id AS filerId, be.* FROM Filer f " &
+            BaseIrsFormVm.DtFiler = Query("SELECT f.Id AS Id, f.Id AS filerId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Filer f " &
                 "INNER JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @filer", New SQLiteParameter("@filer", filerId))
         End Sub
 
         ''' <summary>DtTax = the recipient's row, joined with the form row whose ClientId is trans when a table is given.</summary>
         Friend Function FillRecipient(recipientId As Integer, Optional table As String = Nothing, Optional trans As String = Nothing) As DataTable
-            Dim sql = "SELECT r.Id AS Id, r.Id AS RecipientId, be.*" & If(table Is Nothing, "", ", t.*") &
+            Dim sql = "SELECT r.Id AS Id, r.Id AS RecipientId, CAST(be.TaxId AS TEXT) AS TaxId, be.*" & If(table Is Nothing, "", ", t.*") &
                 " FROM Recipient r INNER JOIN BusinessEntity be ON be.Id = r.RecipientEntityId" &
                 If(table Is Nothing, "", " INNER JOIN " & table & " t ON t.RecipientId = r.Id AND t.ClientId = @trans") &
                 " WHERE r.Id = @recipient"
