@@ -159,6 +159,43 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub W3C_ShowsTheTotalsOfTwoSavedW2Cs_AndSavesIt()
+        Using db As New ProgramDatabase()
+            Dim filer = AddFiler(db)
+            For Each amount In {1000D, 2000D}
+                Dim w2c As New IrsFormW2CVm(Nothing) With {.RecipientId = AddRecipient(db, filer, "Doe"), .YearCorrected = "2022"}
+                w2c.Values("WagesReported") = amount.ToString()
+                w2c.Values("WagesCorrect") = (amount + 100).ToString()
+                w2c.Values("CorrectCodeA") = "D"
+                w2c.Values("CorrectAmtA") = "10"
+                w2c.Values("StateCode1Reported") = "CA"
+                w2c.Values("StateCode1Correct") = If(amount = 1000D, "CA", "NY")
+                w2c.Values("AmtStateWages1Correct") = amount.ToString()
+                w2c.UpdateTaxData()
+            Next
+            Dim vm As New IrsFormW3CVm(Nothing)
+            vm.UpdateNullStateValueW2C()
+            vm.RetrievePayerData(filer)
+            vm.RetrieveYearData(filer, 2)
+            Assert.Equal({"", "2022"}, vm.DtYearCorrected.Rows.Cast(Of DataRow)().Select(Function(r) r("YearCorrected").ToString()))
+            vm.RetrieveTaxStates(filer, 2, "2022")
+            Assert.Equal({"X", "CA", "NY"}, vm.DtTaxStates.Rows.Cast(Of DataRow)().Select(Function(r) r("StateCodeCorrect").ToString()))
+            Assert.Equal(3000D, CDec(vm.DtTaxStates.Rows(0)("StateWagesCorrected")))
+            Dim all = vm.RetrieveTaxData(filer, 2, "X", "", "", "", "2022").Rows(0)
+            Assert.Equal(Tuple.Create(2, 3000D, 3200D, 20D), Tuple.Create(CInt(all("TotalFormCount")), CDec(all("WagesReported")), CDec(all("WagesCorrect")), CDec(all("DeferredCompCorrect"))))
+            Assert.Equal(1100D, CDec(vm.RetrieveTaxData(filer, 2, "CA", "", "CA", "", "2022").Rows(0)("WagesCorrect")))
+            Assert.Equal(0, CInt(vm.RetrieveTaxData(filer, 1, "X", "", "", "", "2022").Rows(0)("TotalFormCount")))
+
+            vm.YearCorrected = "2022"
+            vm.Explanation1 = "Wages were understated"
+            Assert.Empty(New ValidatorW3C().Valid(vm))
+            vm.UpdateTaxData()
+            vm.Getw3COtherDataByYear(filer, "2022")
+            Assert.Equal("Wages were understated", vm.DtOtherData.Rows(0)("Explanation1"))
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("2022", "100", "200", "")>
     <InlineData("2022", "100", "100.00", "NoChange")>

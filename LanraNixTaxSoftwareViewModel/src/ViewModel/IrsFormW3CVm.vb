@@ -1,6 +1,10 @@
-' IrsFormW3CVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsFormW3CVm: the W-3C of a filer and correction year: totals of its finished W-2Cs, per state, and the IrsFormDataW3C row.
 Imports System
+Imports System.Collections.Generic
 Imports System.Data
+Imports System.Data.SQLite
+Imports System.Linq
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class IrsFormW3CVm
@@ -37,22 +41,10 @@ Namespace ViewModel
         Public Property DependentCareReported As String
 
         Public ReadOnly Property DtOtherData As DataTable
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
 
         Public ReadOnly Property DtTaxStates As DataTable
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
 
         Public ReadOnly Property DtYearCorrected As DataTable
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
 
         Public Property EinCorrect As String
 
@@ -81,7 +73,8 @@ Namespace ViewModel
         End Property
 
         Public Sub Getw3COtherDataByYear(filer As Integer, yearCorrect As String)
-            Throw New NotImplementedException()
+            _DtOtherData = RecipientFormData.Query("SELECT * FROM IrsFormDataW3C WHERE FilerId = @filer AND YearCorrected = @year",
+                New SQLiteParameter("@filer", filer), New SQLiteParameter("@year", yearCorrect))
         End Sub
 
         Public Property IsNo As Boolean
@@ -111,11 +104,16 @@ Namespace ViewModel
         Public Property PhoneNum As String
 
         Public Sub RetrieveTaxStates(compID As Integer, getFillingMethod As Integer, year As String)
-            Throw New NotImplementedException()
+            _DtTaxStates = RecipientFormData.Query("WITH s AS (" & StateSlot("1") & " UNION ALL " & StateSlot("2") & ") " &
+                "SELECT 0 AS Id, 'X' AS StateCodeCorrect, '' AS StateIdCorrect, 'X' AS StateCode, '' AS StateId, " & StateSums & " FROM s " &
+                "UNION ALL SELECT ROW_NUMBER() OVER (ORDER BY StateCodeCorrect, StateIdCorrect, StateCode, StateId), StateCodeCorrect, StateIdCorrect, StateCode, StateId, " & StateSums &
+                " FROM s GROUP BY StateCodeCorrect, StateIdCorrect, StateCode, StateId;", Filter(compID, getFillingMethod, year))
         End Sub
 
         Public Sub RetrieveYearData(compID As Integer, notCalvitroFiling As Integer)
-            Throw New NotImplementedException()
+            _DtYearCorrected = RecipientFormData.Query("SELECT 0 AS Id, '' AS YearCorrected UNION ALL " &
+                "SELECT ROW_NUMBER() OVER (ORDER BY YearCorrected), YearCorrected FROM (SELECT DISTINCT w.YearCorrected FROM IrsFormDataW2C w " &
+                "INNER JOIN Recipient r ON r.Id = w.RecipientId WHERE " & Where & ");", Filter(compID, notCalvitroFiling, Nothing))
         End Sub
 
         Public Property ReturnDate As String
@@ -147,7 +145,9 @@ Namespace ViewModel
         Public Property TotalFormCount As String
 
         Public Sub UpdateNullStateValueW2C()
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE IrsFormDataW2C SET " &
+                String.Join(", ", {"StateCode1Correct", "StateId1Correct", "StateCode1Reported", "StateId1Reported", "StateCode2Correct", "StateId2Correct", "StateCode2Reported", "StateId2Reported"}.
+                Select(Function(c) c & " = IfNull(" & c & ", '')")) & ";", Nothing)
         End Sub
 
         Public Property WagesCorrect As String
@@ -155,5 +155,68 @@ Namespace ViewModel
         Public Property WagesReported As String
 
         Public Property YearCorrected As String
+
+        Private Const Where As String = "r.FilerId = @filer AND w.IsFinished = 1 AND (@method = 2 OR IfNull(w.IsCalviTro, 0) = @method)"
+        Private Const DeferralCodes As String = "('D', 'E', 'F', 'G', 'H', 'S', 'Y', 'AA', 'BB', 'EE')"
+        Private Const StateSums As String = "SUM(T) AS StateTax, SUM(W) AS StateWages, SUM(LW) AS LocalWages, SUM(LT) AS LocalTax, " &
+            "SUM(TC) AS StateTaxCorrected, SUM(WC) AS StateWagesCorrected, SUM(LWC) AS LocalWagesCorrected, SUM(LTC) AS LocalTaxCorrected"
+
+        Private Shared Function Filter(filer As Integer, method As Integer, year As String) As SQLiteParameter()
+            Return {New SQLiteParameter("@filer", filer), New SQLiteParameter("@method", method), New SQLiteParameter("@year", year)}
+        End Function
+
+        Private Shared Function StateSlot(n As String) As String
+            Return ("SELECT IfNull(w.StateCode{0}Correct, '') AS StateCodeCorrect, IfNull(w.StateId{0}Correct, '') AS StateIdCorrect, IfNull(w.StateCode{0}Reported, '') AS StateCode, " &
+                "IfNull(w.StateId{0}Reported, '') AS StateId, w.AmtStateTax{0}Reported AS T, w.AmtStateWages{0}Reported AS W, w.AmtLocalWages{0}Reported AS LW, w.AmtLocalTax{0}Reported AS LT, " &
+                "w.AmtStateTax{0}Correct AS TC, w.AmtStateWages{0}Correct AS WC, w.AmtLocalWages{0}Correct AS LWC, w.AmtLocalTax{0}Correct AS LTC " &
+                "FROM IrsFormDataW2C w INNER JOIN Recipient r ON r.Id = w.RecipientId WHERE " & Where & " AND w.YearCorrected = @year " &
+                "AND (IfNull(w.StateCode{0}Correct, '') <> '' OR IfNull(w.StateCode{0}Reported, '') <> '')").Replace("{0}", n)
+        End Function
+
+        Private Shared Function Deferred(side As String) As String
+            Return "SUM(" & String.Join(" + ", {"A", "B", "C", "D"}.Select(Function(x) "CASE WHEN w." & side & "Code" & x & " IN " & DeferralCodes & " THEN IfNull(w." & side & "Amt" & x & ", 0) ELSE 0 END")) & ")"
+        End Function
+
+        Private _filerId As Integer
+
+        Public Overrides Sub RetrievePayerData(filer As Integer)
+            _filerId = filer
+            RecipientFormData.FillPayer(filer)
+        End Sub
+
+        ''' <summary>DtTax = count and reported/correct sums of the filer's W-2Cs of the year; of one state pair unless the correct state is "X" or empty.</summary>
+        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
+            Dim stateCorrect = If(CStr(trans), "")
+            Dim sums = String.Join(", ", {"Wages", "FederalTax", "SSWages", "SStax", "MedicareWages", "MedicareTax", "SSTips", "AllocatedTips", "DependentCare", "NonqualifiedPlans"}.
+                SelectMany(Function(c) {"SUM(w." & c & "Reported) AS " & c & "Reported", "SUM(w." & c & "Correct) AS " & c & "Correct"}))
+            Dim sql = "SELECT COUNT(*) AS TotalFormCount, " & sums & ", " & Deferred("Reported") & " AS DeferredCompReported, " & Deferred("Correct") & " AS DeferredCompCorrect " &
+                "FROM IrsFormDataW2C w INNER JOIN Recipient r ON r.Id = w.RecipientId WHERE " & Where & " AND w.YearCorrected = @year"
+            If stateCorrect <> "" AndAlso stateCorrect <> "X" Then
+                sql &= " AND ((IfNull(w.StateCode1Correct, '') = @stateCorrect AND IfNull(w.StateCode1Reported, '') = @stateReported) OR " &
+                    "(IfNull(w.StateCode2Correct, '') = @stateCorrect AND IfNull(w.StateCode2Reported, '') = @stateReported))"
+            End If
+            Dim parameters As New List(Of SQLiteParameter)(Filter(CInt(filerId), CInt(filer), yearCorrect))
+            parameters.Add(New SQLiteParameter("@stateCorrect", stateCorrect))
+            parameters.Add(New SQLiteParameter("@stateReported", If(stateReported, "")))
+            DtTax = RecipientFormData.Query(sql, parameters.ToArray())
+            Return DtTax
+        End Function
+
+        ''' <summary>Replaces the filer's IrsFormDataW3C row of the year and saves the contact to the filer.</summary>
+        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
+            Dim values = New Dictionary(Of String, Object) From {{"IsSickPay", If(IsSickPay, 1, 0)}, {"EinCorrect", EinCorrect}, {"EinReported", EinReported},
+                {"StateCodeReported", StateCodeReported}, {"EstablishmentReported", EstablishmentReported}, {"EstablishmentCorrect", EstablishmentCorrect},
+                {"StateIdReported", StateIdReported}, {"StateCodeCorrect", StateCodeCorrect}, {"StateIdCorrect", StateIdCorrect}, {"Explanation1", Explanation1},
+                {"Explanation2", Explanation2}, {"IsYes", If(IsYes, 1, 0)}, {"IsNo", If(IsNo, 1, 0)}, {"ReturnDate", RecipientFormData.DateText(ReturnDate)},
+                {"EmployerFaxNum", FaxNum}, {"ThirdPartyTaxReported", ThirdPartyTaxReported?.Replace(",", "")}, {"ThirdPartyTaxCorrect", ThirdPartyTaxCorrect?.Replace(",", "")},
+                {"YearCorrected", YearCorrected}}
+            Dim parameters = values.Select(Function(v) New SQLiteParameter("@" & v.Key, If(v.Value Is Nothing OrElse v.Value.ToString() = "", DBNull.Value, v.Value))).ToList()
+            parameters.AddRange({New SQLiteParameter("@filer", _filerId), New SQLiteParameter("@contact", ContactPerson), New SQLiteParameter("@phone", PhoneNum), New SQLiteParameter("@email", Email)})
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "DELETE FROM IrsFormDataW3C WHERE FilerId = @filer AND YearCorrected = @YearCorrected; " &
+                "INSERT INTO IrsFormDataW3C (FilerId, FILING, " & String.Join(", ", values.Keys) & ") VALUES (@filer, 'P', " & String.Join(", ", values.Keys.Select(Function(k) "@" & k)) & "); " &
+                "UPDATE BusinessEntity SET CompContactName = @contact, Phone = @phone, Fax = @EmployerFaxNum, CompContactEmail = @email WHERE Id = (SELECT FilerEntityId FROM Filer WHERE Id = @filer);",
+                parameters.ToArray())
+            Return New Dictionary(Of String, String)
+        End Function
     End Class
 End Namespace
