@@ -237,7 +237,7 @@ Partial Public Class IrsForm5498Uc
    ''' This also handles TextChanged, so appending "/" re-enters it. The new last character is then
    ''' "/", so no second slash is added.
    ''' </summary>
-   Private Sub dptDateRMD_KeyUp(sender As Object, e As KeyEventArgs) Handles dptDateRMD.KeyUp, dptDateRMD.TextChanged
+   Private Sub dptDateRMD_KeyUp(sender As Object, e As KeyEventArgs) Handles dptDateRMD.KeyUp
       ' Add '/' in date as date is typed
       If _changeCode = 8 Or String.IsNullOrEmpty(sender.text) Then Exit Sub
       sender.ForeColor = Color.Black

@@ -75,6 +75,28 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    ''' <summary>The whole entry path of the controls whose load and fill reach no member of another part yet (RecipientVm's Phone is set as its constructor would).</summary>
+    <Theory>
+    <InlineData("1098-E")>
+    <InlineData("5498")>
+    Public Sub Form_NewAndReopenedThroughItsControl(form As String)
+        Using db As New ProgramDatabase()
+            Dim filer = AddFiler(db)
+            Dim recipient = AddRecipient(db, filer, "Doe")
+            Dim uc As Object = OnForm(CType(NewControl(form), Control))
+            uc.Vm.CurrRecipientVm = New RecipientVm() With {.Phone = New PhoneNumberVm()}
+            uc.SetNewViewModel(recipient, filer)
+            Assert.Equal("Doe", uc.txtRecipientNameLast.Text)
+            AmountBox(uc, form).Text = "321.5"
+            Assert.Empty(uc.Save())
+            Dim reopened As Object = OnForm(CType(NewControl(form), Control))
+            reopened.Vm.CurrRecipientVm = New RecipientVm() With {.Phone = New PhoneNumberVm()}
+            reopened.SetViewModel(recipient, filer, uc.Vm.TransId)
+            Assert.Equal(321.5D, CDec(AmountBox(reopened, form).Text))
+            Assert.Equal(uc.Vm.TransId, reopened.Vm.TransId)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub W3_ShowsTheTotalsOfTwoSavedW2s_AndSavesIt()
         Using db As New ProgramDatabase()
