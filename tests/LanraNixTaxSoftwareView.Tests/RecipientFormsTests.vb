@@ -1,6 +1,9 @@
 Imports System.Data.SQLite
 Imports System.Windows.Forms
 
+' Base.DataConnString and BaseIrsFormVm's tables are shared, so test classes must not run at the same time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Payer, recipients and the W-2 views the recipient-form tests need in a ProgramDatabase.</summary>
 Public Module RecipientFormsDb
 
