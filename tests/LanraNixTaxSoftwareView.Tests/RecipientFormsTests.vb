@@ -61,11 +61,14 @@ Public Class RecipientFormsTests
                 If form = "W-2" Then
                     uc.cbbCodeA.SelectedValue = W2Box12CodesEnum.D
                     uc.txtAmtA.Text = "50"
+                ElseIf form = "1098" Then
+                    uc.txtPointPaid.Text = "12.25"
                 End If
                 Assert.Empty(uc.Save())
                 Dim reopened = NewControl(form).Vm.RetrieveTaxData(recipient, filer, uc.Vm.TransId)
                 Assert.Equal(CDec(amount), CDec(reopened.Rows(0)(column)))
                 Assert.Equal("Doe" & amount, reopened.Rows(0)("PersNameLast"))
+                If form = "1098" Then Assert.Equal(12.25, CDbl(reopened.Rows(0)("AmtPointPaid")))
                 saved.Add(uc)
             Next
             AmountBox(saved(1), form).Text = "2500"

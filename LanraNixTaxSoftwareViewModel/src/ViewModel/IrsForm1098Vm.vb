@@ -56,6 +56,8 @@ Namespace ViewModel
         Public Property RefundOverpaid As String
 
         Private Const Table As String = "IrsFormData1098"
+        ' Boxes 4 and 6 are declared INT, which the data adapter would read without their cents.
+        Private Const AmountsAsDeclaredInt As String = "CAST(t.AmtOverPaid AS REAL) AS AmtOverPaid, CAST(t.AmtPointPaid AS REAL) AS AmtPointPaid, "
 
         Public Overrides Sub RetrievePayerData(filer As Integer)
             RecipientFormData.FillPayer(filer)
@@ -66,7 +68,7 @@ Namespace ViewModel
         End Sub
 
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
+            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans), AmountsAsDeclaredInt)
         End Function
 
         Public Overrides Sub Delete()

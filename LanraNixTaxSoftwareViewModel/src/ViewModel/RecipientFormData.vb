@@ -19,9 +19,9 @@ Namespace ViewModel
                 "INNER JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @filer", New SQLiteParameter("@filer", filerId))
         End Sub
 
-        ''' <summary>DtTax = the recipient's row, joined with the form row whose ClientId is trans when a table is given.</summary>
-        Friend Function FillRecipient(recipientId As Integer, Optional table As String = Nothing, Optional trans As String = Nothing) As DataTable
-            Dim sql = "SELECT r.Id AS Id, r.Id AS RecipientId, CAST(be.TaxId AS TEXT) AS TaxId, be.*" & If(table Is Nothing, "", ", t.*") &
+        ''' <summary>DtTax = the recipient's row, joined with the form row whose ClientId is trans when a table is given; leadingColumns ("expr AS Name, ") come first and win over same-named columns.</summary>
+        Friend Function FillRecipient(recipientId As Integer, Optional table As String = Nothing, Optional trans As String = Nothing, Optional leadingColumns As String = "") As DataTable
+            Dim sql = "SELECT r.Id AS Id, r.Id AS RecipientId, CAST(be.TaxId AS TEXT) AS TaxId, " & leadingColumns & "be.*" & If(table Is Nothing, "", ", t.*") &
                 " FROM Recipient r INNER JOIN BusinessEntity be ON be.Id = r.RecipientEntityId" &
                 If(table Is Nothing, "", " INNER JOIN " & table & " t ON t.RecipientId = r.Id AND t.ClientId = @trans") &
                 " WHERE r.Id = @recipient"
