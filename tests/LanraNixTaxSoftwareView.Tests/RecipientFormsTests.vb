@@ -147,7 +147,8 @@ Public Class RecipientFormsTests
             Next
             db.Execute("UPDATE IrsFormData1098 SET IsCalviTro = 1 WHERE AmtMortgageInterest = 2000")
             Dim uc = OnForm(New IrsForm1096Uc())
-            uc.Vm.RetrievePayerData(filer)
+            uc.SetViewModel(filer)
+            Assert.Equal("12-3456789", uc.txtTaxpayerNo.Text)
             For Each expected In {(2, 2, 3020D), (1, 1, 2010D), (0, 1, 1010D)}
                 Dim totals = uc.Vm.RetrieveTaxData("IrsFormData1098", filer, expected.Item1).Rows(0)
                 Assert.Equal(expected.Item2, CInt(totals("totalForms")))
@@ -158,6 +159,7 @@ Public Class RecipientFormsTests
             Assert.Empty(uc.Save())
             Dim saved = db.Query("SELECT * FROM IrsFormData1096").Rows(0)
             Assert.Equal(Tuple.Create(1, 1010D, "P", True), Tuple.Create(CInt(saved("TotalFormCount")), CDec(saved("TotalReportedAmount")), saved("FILING").ToString(), CBool(saved("IrsFormData1098"))))
+            Assert.Equal("(555) 123-4567", db.Query("SELECT Phone FROM BusinessEntity WHERE Id = (SELECT FilerEntityId FROM Filer)").Rows(0)(0))
             Assert.Equal(0, uc.Vm.RetrieveTaxData("IrsFormData1099Misc", filer, 2).Rows.Count)
         End Using
     End Sub
