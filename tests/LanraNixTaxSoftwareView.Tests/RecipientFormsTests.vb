@@ -1,8 +1,6 @@
 Imports System.Data.SQLite
 Imports System.Windows.Forms
 
-' Base.DataConnString and BaseIrsFormVm's tables are shared, so test classes must not run at the same time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Payer, recipients and the W-2 views the recipient-form tests need in a ProgramDatabase.</summary>
 Public Module RecipientFormsDb
@@ -20,14 +18,6 @@ Public Module RecipientFormsDb
                    New SQLiteParameter("@last", lastName), New SQLiteParameter("@tin", DataEncryption.Encrypt("123-45-6789")), New SQLiteParameter("@filer", filerId))
         Return CInt(db.Query("SELECT MAX(Id) FROM Recipient").Rows(0)(0))
     End Function
-
-    ''' <summary>The views and upgrade the first start makes (DbUpdate); their scripts drop the view first, so a stand-in view is made before.</summary>
-    Public Sub Upgrade(db As ProgramDatabase)
-        db.Execute("CREATE VIEW vwFilers AS SELECT 1; CREATE VIEW viewFormW2PerRecipientPerFiler AS SELECT 1;")
-        db.Execute(QueryBuilder.CreateViewFilers())
-        db.Execute(QueryBuilder.CreateViewW2())
-        db.Execute(QueryBuilder.CreateTable1098())
-    End Sub
 
     Public Function OnForm(Of T As Control)(control As T) As T
         Dim host As New Form()
@@ -49,7 +39,6 @@ Public Class RecipientFormsTests
     <InlineData("5498", "IrsFormData5498", "AmtIraContributions")>
     Public Sub Form_SavedForTwoRecipients_ReopensCorrectsAndDeletes(form As String, table As String, column As String)
         Using db As New ProgramDatabase()
-            Upgrade(db)
             Dim filer = AddFiler(db)
             Dim saved As New List(Of Object)
             For Each amount In {"1000.5", "2000"}
@@ -106,7 +95,6 @@ Public Class RecipientFormsTests
     <Fact>
     Public Sub W3_ShowsTheTotalsOfTwoSavedW2s_AndSavesIt()
         Using db As New ProgramDatabase()
-            Upgrade(db)
             Dim filer = AddFiler(db)
             For Each w2 In {("1000.5", "D", "50", "CA"), ("2000", "E", "25", "NY")}
                 Dim vm As New IrsFormW2Vm(Nothing) With {.RecipientId = AddRecipient(db, filer, "Doe"), .Wages = w2.Item1, .SsWages = w2.Item1,
@@ -139,7 +127,6 @@ Public Class RecipientFormsTests
     <Fact>
     Public Sub Form1096_TotalsPerFilingMethod_PaperSaved()
         Using db As New ProgramDatabase()
-            Upgrade(db)
             Dim filer = AddFiler(db)
             For Each amount In {"1000", "2000"}
                 Dim vm As New IrsForm1098Vm(Nothing) With {.RecipientId = AddRecipient(db, filer, "Doe"), .Mortage = amount, .PointPaid = "10"}

@@ -16,7 +16,7 @@ CREATE TABLE BusinessEntity (
     PersNameMiddle                   NVARCHAR (100) COLLATE NOCASE,
     PersNameLast                     NVARCHAR (100) COLLATE NOCASE,
     PersNameSuffix                   NVARCHAR (100) COLLATE NOCASE,
-    TaxId                            INT,
+    TaxId                            TEXT,
     IsTaxIdSsn                       BOOLEAN DEFAULT 0,
     AddressStreetLine1               NVARCHAR (100) COLLATE NOCASE,
     AddressStreetLine2               NVARCHAR (100) COLLATE NOCASE,

@@ -122,7 +122,7 @@ Namespace ViewModel
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
             Dim values As New List(Of SQLiteParameter) From {New SQLiteParameter("@filer", _filerId)}
             Dim add = Sub(name As String, value As Object) values.Add(New SQLiteParameter(name, If(value Is Nothing OrElse TypeOf value Is String AndAlso String.IsNullOrWhiteSpace(CStr(value)), DBNull.Value, If(TypeOf value Is String, CStr(value).Replace(",", ""), value))))
-            For Each payer In {KindOfPayerEnum.Form941, KindOfPayerEnum.Military, KindOfPayerEnum.Form943, KindOfPayerEnum.Form944, KindOfPayerEnum.CT1, KindOfPayerEnum.Household, KindOfPayerEnum.Medicare}
+            For Each payer As KindOfPayerEnum In {KindOfPayerEnum.Form941, KindOfPayerEnum.Military, KindOfPayerEnum.Form943, KindOfPayerEnum.Form944, KindOfPayerEnum.CT1, KindOfPayerEnum.Household, KindOfPayerEnum.Medicare}
                 add("@payer" & CInt(payer), If(KindOfPayer = EnumUtil.GetEnumDescription(payer), 1, 0))
             Next
             For Each employer In {KindOfEmployerEnum.NoneApply, KindOfEmployerEnum.NonGovernmental501c, KindOfEmployerEnum.StateLocalGovtNon501c, KindOfEmployerEnum.StateLocalGovt501c, KindOfEmployerEnum.Federal}
