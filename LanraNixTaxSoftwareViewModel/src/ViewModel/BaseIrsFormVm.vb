@@ -17,6 +17,39 @@ Namespace ViewModel
             CurrRecipientVm = currentRecipientVm
         End Sub
 
+        Private ReadOnly _table As String
+        Private ReadOnly _columns As KeyValuePair(Of String, String)()
+
+        ''' <summary>columns: "Property" or "Property:Column", comma separated; the form's amounts, boxes and flags.</summary>
+        Protected Sub New(currentRecipientVm As RecipientVm, table As String, columns As String)
+            Me.New(currentRecipientVm)
+            _table = table
+            _columns = columns.Split(","c).Select(Function(c) c.Trim().Split(":"c)).Select(Function(c) New KeyValuePair(Of String, String)(c(0), c(c.Length - 1))).ToArray()
+        End Sub
+
+        Private Const RecipientSql As String = "SELECT r.Id AS Id, r.Id AS RecipientId, be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId"
+
+        Private Sub EnsureRecipient()
+            If CurrRecipientVm Is Nothing Then CurrRecipientVm = New RecipientVm()
+            If CurrRecipientVm.Phone Is Nothing Then CurrRecipientVm.Phone = New PhoneNumberVm()
+        End Sub
+
+        ''' <summary>"True" or "False": the stored flag (IsPrinted, IsCalviTro) of the form shown.</summary>
+        Protected Function FormFlag(column As String) As String
+            If String.IsNullOrEmpty(TransId) Then Return "False"
+            Dim dt = Query($"SELECT {column} FROM {_table} WHERE Id = @Id;", New SQLiteParameter("@Id", TransId))
+            Return CStr(dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)(0)) AndAlso CInt(dt.Rows(0)(0)) <> 0)
+        End Function
+
+        Private Shared Function DbValue(value As Object) As Object
+            If value Is Nothing OrElse TypeOf value Is String AndAlso CStr(value).Trim() = String.Empty Then Return DBNull.Value
+            If TypeOf value Is Boolean Then Return If(CBool(value), 1, 0)
+            Dim flag As Boolean
+            If TypeOf value Is String AndAlso Boolean.TryParse(CStr(value), flag) Then Return If(flag, 1, 0)
+            If TypeOf value Is String AndAlso Text.RegularExpressions.Regex.IsMatch(CStr(value), "^-?\d{1,3}(,\d{3})+(\.\d+)?$") Then Return CStr(value).Replace(",", "")
+            Return value
+        End Function
+
         Public Shared Property DtFiler As New DataTable
 
         Public Shared Property DtRecip As New DataTable
@@ -63,7 +96,7 @@ Namespace ViewModel
         Public Property CurrRecipientVm As RecipientVm
 
         Public Overridable Sub Delete()
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, $"DELETE FROM {_table} WHERE Id = @Id;", {New SQLiteParameter("@Id", TransId)})
         End Sub
 
         Public Property IsCorrected As Boolean
@@ -73,15 +106,23 @@ Namespace ViewModel
         Public Property RecipientId As Integer
 
         Public Overridable Sub RetrievePayerData(filer As Integer)
-            Throw New NotImplementedException()
+            DtFiler = Query("SELECT f.Id AS filerId, be.* FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @FilerId;", New SQLiteParameter("@FilerId", filer))
+            CurrFilerId = filer
         End Sub
 
         Public Overridable Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            Throw New NotImplementedException()
+            DtTax = Query(RecipientSql & " WHERE r.Id = @RecipientId;", New SQLiteParameter("@RecipientId", currRecipientId))
+            RecipientId = currRecipientId
+            EnsureRecipient()
         End Sub
 
+        ''' <summary>The 1099 forms call it as (recipient, filer, trans): DtTax gets the recipient and the form trans (its Id, shown as ClientId).</summary>
         Public Overridable Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Throw New NotImplementedException()
+            DtTax = Query($"SELECT r.Id AS Id, r.Id AS RecipientId, CAST(t.Id AS TEXT) AS ClientId, be.*, t.* FROM {_table} t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE t.Id = @Id AND t.RecipientId = @RecipientId;",
+                          New SQLiteParameter("@Id", trans), New SQLiteParameter("@RecipientId", filerId))
+            RecipientId = CInt(filerId)
+            EnsureRecipient()
+            Return DtTax
         End Function
 
         Public Overridable ReadOnly Property StrFolder As String
@@ -92,8 +133,21 @@ Namespace ViewModel
 
         Public Property TransId As String
 
+        ''' <summary>Saves the form shown (a new one when TransId is empty) as finished, so it is ready for filing.</summary>
         Public Overridable Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            Dim parameters = _columns.Select(Function(c) New SQLiteParameter("@" & c.Value, DbValue(CallByName(Me, c.Key, CallType.Get)))).ToList()
+            parameters.Add(New SQLiteParameter("@RecipientId", RecipientId))
+            If String.IsNullOrEmpty(TransId) Then
+                Dim names = String.Join(", ", _columns.Select(Function(c) c.Value))
+                Dim sql = $"INSERT INTO {_table} (RecipientId, TaxYear, IsFinished, {names}) VALUES (@RecipientId, @TaxYear, 1, {String.Join(", ", _columns.Select(Function(c) "@" & c.Value))}); " &
+                          $"UPDATE {_table} SET ClientId = Id WHERE Id = last_insert_rowid(); SELECT last_insert_rowid();"
+                parameters.Add(New SQLiteParameter("@TaxYear", BaseVm.SoftwareTaxYear))
+                TransId = Query(sql, parameters.ToArray()).Rows(0)(0).ToString()
+            Else
+                parameters.Add(New SQLiteParameter("@Id", TransId))
+                DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, $"UPDATE {_table} SET RecipientId = @RecipientId, IsFinished = 1, {String.Join(", ", _columns.Select(Function(c) c.Value & " = @" & c.Value))} WHERE Id = @Id;", parameters.ToArray())
+            End If
+            Return New Dictionary(Of String, String)
         End Function
 
         Public Property AccountNumber As String

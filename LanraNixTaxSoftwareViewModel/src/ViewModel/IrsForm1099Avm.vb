@@ -1,4 +1,4 @@
-' IrsForm1099Avm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099Avm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099A",
+                       "IsCorrected, IsVoid, AcquisitionDate, AmtBalance, AmtFairMarket, IsLiabilities, Desc1, Desc2, Desc3, AccountNumber")
         End Sub
 
         Public Property AcquisitionDate As String
@@ -30,7 +31,7 @@ Namespace ViewModel
         Public Property IsLiabilities As Boolean
 
         Public Function IsPrinted1099A(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
     End Class
 End Namespace

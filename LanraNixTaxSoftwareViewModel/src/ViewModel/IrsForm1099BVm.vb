@@ -1,4 +1,4 @@
-' IrsForm1099BVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099BVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099b",
+                       "IsCorrected, IsVoid, Form8949Code:FORM8949Code, PropertyDescription, Form8949CodeDescription:FORM8949CodeDescription, Cusip:CUSIP, DateAcquired, DateSold, AmtProceeds, AmtCost, AmtMarketDiscount, AmtWashSales, AmtFederalTax, AmtCurrentClosedContract, AmtPriorOpenContract, AmtCurrentOpenContract, AmtAggregateProfit, AmtBartering, State2, StateIdNo1, StateIdNo2, StateTaxWithheld1, StateTaxWithheld2, IsSecondTaxIdNoted, IsIrsReported, IsLongTerm, IsOrdinary, IsShortTerm, IsNoncovered, IsLossNotAllowed, IsGrossProceeds, IsNetProceeds, IsCollectibles, IsQof:IsQOF, IsFatca:IsFATCA, AccountNumber, State1")
         End Sub
 
         Public Property AmtAggregateProfit As String
@@ -31,31 +32,31 @@ Namespace ViewModel
 
         Public ReadOnly Property CodeA As String
             Get
-                Throw New NotImplementedException()
+                Return "Short-term transactions for which basis is reported to the IRS"
             End Get
         End Property
 
         Public ReadOnly Property CodeB As String
             Get
-                Throw New NotImplementedException()
+                Return "Short-term transactions for which basis is not reported to the IRS"
             End Get
         End Property
 
         Public ReadOnly Property CodeD As String
             Get
-                Throw New NotImplementedException()
+                Return "Long-term transactions for which basis is reported to the IRS"
             End Get
         End Property
 
         Public ReadOnly Property CodeE As String
             Get
-                Throw New NotImplementedException()
+                Return "Long-term transactions for which basis is not reported to the IRS"
             End Get
         End Property
 
         Public ReadOnly Property CodeX As String
             Get
-                Throw New NotImplementedException()
+                Return "Transactions for which you cannot determine whether the term is short or long, and basis is not reported to the IRS"
             End Get
         End Property
 
@@ -78,7 +79,7 @@ Namespace ViewModel
         Public Property IsCollectibles As Boolean
 
         Public Function IsEfiled1099B(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatca As Boolean
@@ -98,7 +99,7 @@ Namespace ViewModel
         Public Property IsOrdinary As Boolean
 
         Public Function IsPrinted1099B(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsQof As Boolean
@@ -111,7 +112,7 @@ Namespace ViewModel
 
         Public ReadOnly Property SecondStateDataMessage As Object
             Get
-                Throw New NotImplementedException()
+                Return "The second state line is for a payment reported to a second state. Enter it only if this payment is also reported to that state."
             End Get
         End Property
 

@@ -1,4 +1,4 @@
-' IrsForm1099CVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099CVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099C",
+                       "IsVoid, IsCorrected, EventDate, AmtDebt, AmtInterest, Description1, Description2, IsLiable, EventCode, AmtFairMarket, AccountNumber")
         End Sub
 
         Public Property AmtDebt As String
@@ -30,13 +31,13 @@ Namespace ViewModel
         End Property
 
         Public Function IsEfiled1099C(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsLiable As Boolean
 
         Public Function IsPrinted1099C(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
     End Class
 End Namespace

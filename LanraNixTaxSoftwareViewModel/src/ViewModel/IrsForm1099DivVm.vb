@@ -1,4 +1,4 @@
-' IrsForm1099DivVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099DivVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099Div",
+                       "IsVoid, IsCorrected, AccountNumber, TotalDividends:AmtTotalDividends, QualifiedDividends:AmtQualifiedDividends, TotalCapital:AmtTotalCapital, Sec1250Gain:AmtSec1250Gain, Sec1202Gain:AmtSec1202Gain, Collectibles:AmtCollectibles, Ordinary897:AmtSec897Ordinary, Capital897:AmtSec897Capital, ForeignTax:AmtForeignTax, NonDividend:AmtNonDividend, FederalTax:AmtFederalTax, Section199A:AmtSection199A, Expenses:AmtExpenses, CountryPossession, CashLiquidation:AmtCashLiquidation, NonCashLiquidation:AmtNonCashLiquidation, ExemptInterest:AmtExemptInterest, BondInterest:AmtBondInterest, State1, State2, StateIdNo1:StateIDNo1, StateIdNo2:StateIDNo2, StateTaxWithheld1, StateTaxWithheld2, IsFatcaFilingRequirement:IsFATCA, IsSecondTaxIdNotice:IsSecondTaxIdNoted")
         End Sub
 
         Public Property BondInterest As String
@@ -34,13 +35,13 @@ Namespace ViewModel
         Public Property ForeignTax As String
 
         Public Function IsEfiled1099Div(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatcaFilingRequirement As Boolean
 
         Public Function IsPrinted1099Div(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSecondTaxIdNotice As Boolean
@@ -58,7 +59,7 @@ Namespace ViewModel
         Public Property Sec1250Gain As String
 
         Public Function SecondStateDataMessage() As Object
-            Throw New NotImplementedException()
+            Return "The second state line is for a payment reported to a second state. Enter it only if this payment is also reported to that state."
         End Function
 
         Public Property Section199A As String

@@ -1,4 +1,4 @@
-' IrsForm1099GVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099GVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099G",
+                       "IsVoid, IsCorrected, AccountNumber, AmtUnemployment, AmtStateRefunds, Box2TaxYear, AmtFederalTax, AmtRtaa:AmtRTAA, AmtGrants, AmtAgriculture, AmtMarketGain, State1, State2, StateIdNo1:StateIDNo1, StateIdNo2:StateIDNo2, StateTaxWithheld1, StateTaxWithheld2, IsTradeIncome, IsSecondTaxIdNotice:IsSecondTaxIdNoted")
         End Sub
 
         Public Property AmtAgriculture As String
@@ -32,7 +33,7 @@ Namespace ViewModel
         End Property
 
         Public Function IsPrinted1099G(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSecondTaxIdNotice As Boolean

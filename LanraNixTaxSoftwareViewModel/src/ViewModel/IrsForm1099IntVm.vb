@@ -1,4 +1,4 @@
-' IrsForm1099IntVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099IntVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099Int",
+                       "IsVoid, IsCorrected, IsStateFiling1, IsStateFiling2, AccountNumber, PayerRtn:PayerRTN, InterestIncome, EarlyWithdrawal, UsSavingsAndTreas:USSavingsAndTreas, FederalIncome, Investment, ForeignTax, ForeignOrUSpossession, TaxExempt, SpecifiedPrivate, MarketDiscount, BondPremium, BondPremiumOnTreasury, BondPremiumOnTaxExempt, TaxExemptAndCusipNo:TaxExemptAndCUSIPNo, State1, State2, StateIdNo1:StateIDNo1, StateIdNo2:StateIDNo2, StateTaxWithheld1, StateTaxWithheld2, IsFatcaFilingRequirement:IsFATCA, IsSecondTaxIdNotice:IsSecondTaxIdNoted")
         End Sub
 
         Public Property BondPremium As String
@@ -34,13 +35,13 @@ Namespace ViewModel
         Public Property Investment As String
 
         Public Function IsEfiled1099Int(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatcaFilingRequirement As Boolean
 
         Public Function IsPrinted1099Int(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSecondTaxIdNotice As Boolean
@@ -55,7 +56,7 @@ Namespace ViewModel
 
         Public ReadOnly Property SecondStateDataMessage As Object
             Get
-                Throw New NotImplementedException()
+                Return "The second state line is for a payment reported to a second state. Enter it only if this payment is also reported to that state."
             End Get
         End Property
 

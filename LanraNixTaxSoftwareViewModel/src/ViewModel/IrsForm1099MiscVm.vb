@@ -1,4 +1,4 @@
-' IrsForm1099MiscVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099MiscVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099Misc",
+                       "HasPayerMadeDirectSalesGt5000:IsSoldResaleProducts5000Plus, IsCorrected, IsFatcaFilingRequirement:IsFATCA, IsSecondTaxIdNotice:IsSecondTaxIdNoted, IsStateFiling1, IsStateFiling2, Rents:AmtRent, Royalties:AmtRoyalties, OtherIncome:AmtOtherIncome, CropInsuranceProceeds:AmtCropInsuranceProceeds, FederalTaxWithheld:AmtFederalIncomeTaxWithheld, FishingBoatProceeds:AmtFishingBoatProceeds, PmtExcessGoldenParachute:AmtExcessGoldParachutePmt, PmtGrossProceedsToAttorney:AmtGrossProceedsPaidAttorney, FishPurchased:AmtFishPurchased, PmtMedicalAndHealthCare:AmtMedicalPayments, PmtSubstituteInLieuOfDivOrInt:AmtSubstitutePayInLieuDivOrInt, Section409ADeferrals:AmtSection409ADeferrals, Section409AIncome:AmtSection409AIncome, StateCode2:StateCode02, StateId1:PayerStateCode01, StateId2:PayerStateCode02, StateIncome1:AmtIncomeState01, StateIncome2:AmtIncomeState02, StateTaxWithheld1:AmtTaxWithheldState01, StateTaxWithheld2:AmtTaxWithheldState02, AccountNumber, StateCode1:StateCode01, IsVoid")
         End Sub
 
         Public Property CropInsuranceProceeds As String
@@ -26,13 +27,13 @@ Namespace ViewModel
         Public Property HasPayerMadeDirectSalesGt5000 As Boolean
 
         Public Function IsEfiled1099Misc(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatcaFilingRequirement As Boolean
 
         Public Function IsPrinted1099Misc(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSecondTaxIdNotice As Boolean

@@ -1,4 +1,4 @@
-' IrsForm1099NecVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099NecVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099Nec",
+                       "IsCorrected, HasPayerMadeDirectSalesGt5000:IsSoldResaleProducts5000Plus, IsSecondTaxIdNotice:IsSecondTaxIdNoted, IsStateFiling1, IsStateFiling2, AccountNumber, FederalTaxWithheld:AmtFederalIncomeTaxWithheld, NonEmployeeCompensation:AmtNonECompensation, StateCode1:StateCode01, StateCode2:StateCode02, StateId1:PayerStateCode01, StateId2:PayerStateCode02, StateIncome1:AmtIncomeState01, StateIncome2:AmtIncomeState02, StateTaxWithheld1:AmtTaxWithheldState01, StateTaxWithheld2:AmtTaxWithheldState02, IsVoid")
         End Sub
 
         Public ReadOnly Property F1099MiscInstruction As Object
@@ -20,11 +21,11 @@ Namespace ViewModel
         Public Property HasPayerMadeDirectSalesGt5000 As Boolean
 
         Public Function IsEfiled1099Nec(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Function IsPrinted1099Nec(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSecondTaxIdNotice As Boolean

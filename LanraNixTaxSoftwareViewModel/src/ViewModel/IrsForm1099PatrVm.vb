@@ -1,4 +1,4 @@
-' IrsForm1099PatrVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099PatrVm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099Patr",
+                       "IsVoid, IsCorrected, IsSecondTaxIdNotice:IsSecondTaxIdNoticed, AmtPatronage, AmtNonPatronage, AmtPerUnit, AmtFederalTax, AmtRedemption, AmtDomestic, AmtQualified:AmtQualifiedPayment, AmtInvestment, AmtWorkCredit, AmtAdjustment, AmtOtherCredits, OtherCredits, IsCoop, AccountNumber, AmtNonqualified")
         End Sub
 
         Public Property AmtAdjustment As String
@@ -42,7 +43,7 @@ Namespace ViewModel
         Public Property IsCoop As Boolean
 
         Public Function IsPrinted1099Patr(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSecondTaxIdNotice As Boolean

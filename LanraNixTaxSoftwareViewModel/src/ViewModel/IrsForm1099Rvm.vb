@@ -1,4 +1,4 @@
-' IrsForm1099Rvm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099Rvm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,12 +6,13 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099R",
+                       "IsCorrected, AmtGrossDistribution, AmtTaxable, AmtCapitalGain, AmtFederalTax, AmtInsurance, AmtSecurities, DistributionCode, AmtOther, PercentOther, YourPercentage, AmtToIrr:AmtToIRR, AmtTotalContribution, FirstYearOfRoth, StateTaxWithheld1, StateTaxWithheld2, StateIdNo1, StateIdNo2, StateDistribution1, StateDistribution2, LocalTaxWithheld1, LocalTaxWithheld2, LocalDistribution1, LocalDistribution2, Local1, Local2, State1, State2, AccountNumber, IsNotDetermined, IsTotalDistribution, IsIraSepSimple:IsIRASEPSIMPLE, IsFatca:IsFATCA, IsVoid, PaymentDate, IsStateFiling1, IsStateFiling2")
         End Sub
 
         Public Shared ReadOnly Property AmountMaxLength As Integer
             Get
-                Throw New NotImplementedException()
+                Return 16
             End Get
         End Property
 
@@ -44,7 +45,7 @@ Namespace ViewModel
         Public Property FirstYearOfRoth As String
 
         Public Function IsEfiled1099R(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatca As Boolean
@@ -54,7 +55,7 @@ Namespace ViewModel
         Public Property IsNotDetermined As Boolean
 
         Public Function IsPrinted1099R(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsStateFiling1 As Boolean

@@ -1,4 +1,4 @@
-' IrsForm1099Svm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' IrsForm1099Svm: the form's boxes, kept in its IrsFormData table by BaseIrsFormVm.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1099S",
+                       "IsVoid, ClosingDate, IsCorrected, AmtGrossProceeds, Description1, Description2, Description3, AmtRealEstateTax, IsServices, IsForeigner, AccountNumber")
         End Sub
 
         Public Property AmtGrossProceeds As String
@@ -29,18 +30,18 @@ Namespace ViewModel
 
         Public ReadOnly Property IrsForm As Object
             Get
-                Throw New NotImplementedException()
+                Return New With {.IsCorrected = FormFlag("IsCorrected")}
             End Get
         End Property
 
         Public Function IsEfiled1099S(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsForeigner As Boolean
 
         Public Function IsPrinted1099S(arg1 As String) As String
-            Throw New NotImplementedException()
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsServices As Boolean

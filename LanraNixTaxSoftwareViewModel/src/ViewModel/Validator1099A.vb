@@ -1,10 +1,14 @@
-' Validator1099A: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' Validator1099A: the rules a form must pass before it is saved.
 Imports System
 
 Namespace ViewModel
     Public Class Validator1099A
         Public Function Valid(vm As IrsForm1099Avm) As Object
-            Throw New NotImplementedException()
+            Dim r As New Validator1099Rules(vm)
+            r.Required("AcquisitionDate", "AmtBalance")
+            r.Dates("AcquisitionDate")
+            r.Amounts("AmtBalance", "AmtFairMarket")
+            Return r.Errors
         End Function
     End Class
 End Namespace

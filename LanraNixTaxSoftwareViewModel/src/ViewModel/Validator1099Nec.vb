@@ -1,11 +1,15 @@
-' Validator1099Nec: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' Validator1099Nec: the rules a form must pass before it is saved.
 Imports System
 Imports System.Collections.Generic
 
 Namespace ViewModel
     Public Class Validator1099Nec
         Public Function Valid(vm As IrsForm1099NecVm) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            Dim r As New Validator1099Rules(vm)
+            r.Amounts("NonEmployeeCompensation", "FederalTaxWithheld", "StateTaxWithheld1", "StateTaxWithheld2", "StateIncome1", "StateIncome2")
+            r.StateLine("StateCode1", "StateTaxWithheld1", "StateIncome1")
+            r.StateLine("StateCode2", "StateTaxWithheld2", "StateIncome2")
+            Return r.Errors
         End Function
     End Class
 End Namespace

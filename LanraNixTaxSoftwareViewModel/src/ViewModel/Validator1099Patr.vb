@@ -1,11 +1,13 @@
-' Validator1099Patr: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' Validator1099Patr: the rules a form must pass before it is saved.
 Imports System
 Imports System.Collections.Generic
 
 Namespace ViewModel
     Public Class Validator1099Patr
         Public Function Valid(vm As IrsForm1099PatrVm) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            Dim r As New Validator1099Rules(vm)
+            r.Amounts("AmtPatronage", "AmtNonPatronage", "AmtPerUnit", "AmtFederalTax", "AmtRedemption", "AmtDomestic", "AmtInvestment", "AmtWorkCredit", "AmtOtherCredits", "AmtAdjustment", "AmtQualified", "AmtNonqualified")
+            Return r.Errors
         End Function
     End Class
 End Namespace
