@@ -95,6 +95,41 @@ Partial Friend Class DataList
         End If
     End Sub
 
+    Private ReadOnly _transmittals As IrsFormType() = {IrsFormType.W3, IrsFormType.W3C, IrsFormType.F1096, IrsFormType.F1094B, IrsFormType.F1094C}
+
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        Dim uc As Object = tabIrsForm.Controls(0)
+        Dim errors As Dictionary(Of String, String) = uc.Save()
+        If errors Is Nothing Then Return
+        If errors.Count > 0 Then
+            Call New MessagePresenter(errors).ShowDialog()
+            Return
+        End If
+        CollectingRecipients()
+        If _transmittals.Contains(SelectedIrsForm) Then Return
+        _selectedtransId = CInt(uc.Vm.TransId)
+        For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
+            If CStr(row.Cells(5).Value) = CStr(_selectedtransId) Then dgvRecipFormsReadyForFiling.CurrentCell = row.Cells(1) : _selectedRecipientId = CInt(row.Cells(0).Value)
+        Next
+        cmdDelete.Enabled = True : cmdDelete.Visible = True : CmdCancel.Visible = False
+    End Sub
+
+    Private Sub dgvRecipFormsReadyForFiling_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvRecipFormsReadyForFiling.CellClick
+        If SelectedFiler Is Nothing OrElse SelectedFiler.Id = 0 OrElse dgvClientIdVM(sender) Is Nothing OrElse _transmittals.Contains(SelectedIrsForm) Then Return
+        If UnsavedPopup() = 6 Then
+            For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
+                If row.Cells(0).Value = _selectedRecipientId AndAlso row.Cells(5).Value = _selectedtransId Then dgvRecipFormsReadyForFiling.CurrentCell = row.Cells(1)
+            Next
+            Return
+        End If
+        dgvRecipFormsNotReadyForFiling.ClearSelection()
+        _selectedRecipientId = DgvGetRecipientVm(sender)
+        _selectedtransId = CInt(dgvClientIdVM(sender))
+        CurrentFilerId = SelectedFiler.Id
+        cmdCompPrint.Enabled = True : btnSave.Enabled = True : cmdDelete.Enabled = True : cmdDelete.Visible = True : CmdCancel.Visible = False
+        CObj(tabIrsForm.Controls(0)).SetViewModel(_selectedRecipientId, CurrentFilerId, CStr(_selectedtransId))
+    End Sub
+
     ''' <summary>
     ''' Refresh only repaints the grids; it does not reload their rows.
     ''' </summary>

@@ -1262,7 +1262,9 @@ CREATE TABLE IrsFormData1099R (
     IsPrinted                        BIT NOT NULL,
     ClientId                         NCHAR (2) NOT NULL COLLATE NOCASE,
     IsCalviTro                       BIT NOT NULL,
-    IsFinished                       BIT NOT NULL);
+    IsFinished                       BIT NOT NULL,
+    IsStateFiling1                   BOOLEAN DEFAULT 0,
+    IsStateFiling2                   BOOLEAN DEFAULT 0);
 
 CREATE TABLE IrsFormData1094C (
     Id                               INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,

@@ -139,7 +139,7 @@ Namespace ViewModel
             parameters.Add(New SQLiteParameter("@RecipientId", RecipientId))
             If String.IsNullOrEmpty(TransId) Then
                 Dim names = String.Join(", ", _columns.Select(Function(c) c.Value))
-                Dim sql = $"INSERT INTO {_table} (RecipientId, TaxYear, IsFinished, {names}) VALUES (@RecipientId, @TaxYear, 1, {String.Join(", ", _columns.Select(Function(c) "@" & c.Value))}); " &
+                Dim sql = $"INSERT INTO {_table} (RecipientId, TaxYear, IsPrinted, IsCalviTro, ClientId, IsFinished, {names}) VALUES (@RecipientId, @TaxYear, 0, 0, '', 1, {String.Join(", ", _columns.Select(Function(c) "@" & c.Value))}); " &
                           $"UPDATE {_table} SET ClientId = Id WHERE Id = last_insert_rowid(); SELECT last_insert_rowid();"
                 parameters.Add(New SQLiteParameter("@TaxYear", BaseVm.SoftwareTaxYear))
                 TransId = Query(sql, parameters.ToArray()).Rows(0)(0).ToString()

@@ -287,10 +287,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function DropDownWidth(payer As ComboBox) As Integer
-            Throw New NotImplementedException()
-        End Function
-
         Public ReadOnly Property ExcelImportHelpTopic As Object
             Get
                 Throw New NotImplementedException()
@@ -298,12 +294,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property ExtensionRequest As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Filers As List(Of Object)
             Get
                 Throw New NotImplementedException()
             End Get
@@ -328,10 +318,6 @@ Namespace ViewModel
         End Sub
 
         Public Function GetDetails(qry As String) As DataTable
-            Throw New NotImplementedException()
-        End Function
-
-        Public Function GetFilers() As Integer
             Throw New NotImplementedException()
         End Function
 
