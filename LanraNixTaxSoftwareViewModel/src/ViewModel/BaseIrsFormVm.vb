@@ -27,7 +27,7 @@ Namespace ViewModel
             _columns = columns.Split(","c).Select(Function(c) c.Trim().Split(":"c)).Select(Function(c) New KeyValuePair(Of String, String)(c(0), c(c.Length - 1))).ToArray()
         End Sub
 
-        Private Const RecipientSql As String = "SELECT r.Id AS Id, r.Id AS RecipientId, be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId"
+        Private Const RecipientSql As String = "SELECT r.Id AS Id, r.Id AS RecipientId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId"
 
         Private Sub EnsureRecipient()
             If CurrRecipientVm Is Nothing Then CurrRecipientVm = New RecipientVm()
@@ -106,7 +106,7 @@ Namespace ViewModel
         Public Property RecipientId As Integer
 
         Public Overridable Sub RetrievePayerData(filer As Integer)
-            DtFiler = Query("SELECT f.Id AS filerId, be.* FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @FilerId;", New SQLiteParameter("@FilerId", filer))
+            DtFiler = Query("SELECT f.Id AS filerId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @FilerId;", New SQLiteParameter("@FilerId", filer))
             CurrFilerId = filer
         End Sub
 
@@ -118,7 +118,7 @@ Namespace ViewModel
 
         ''' <summary>The 1099 forms call it as (recipient, filer, trans): DtTax gets the recipient and the form trans (its Id, shown as ClientId).</summary>
         Public Overridable Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            DtTax = Query($"SELECT r.Id AS Id, r.Id AS RecipientId, CAST(t.Id AS TEXT) AS ClientId, be.*, t.* FROM {_table} t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE t.Id = @Id AND t.RecipientId = @RecipientId;",
+            DtTax = Query($"SELECT r.Id AS Id, r.Id AS RecipientId, CAST(t.Id AS TEXT) AS ClientId, CAST(be.TaxId AS TEXT) AS TaxId, be.*, t.* FROM {_table} t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE t.Id = @Id AND t.RecipientId = @RecipientId;",
                           New SQLiteParameter("@Id", trans), New SQLiteParameter("@RecipientId", filerId))
             RecipientId = CInt(filerId)
             EnsureRecipient()

@@ -19,7 +19,7 @@ Namespace ViewModel
             _formType = formType
         End Sub
 
-        Private Const GridColumns As String = "SELECT r.Id AS Id, be.TaxId AS RecipientTIN, be.PersNameFirst AS RecipientFirstName, be.PersNameLast AS RecipientLastName, be.EntityName2 AS RecipientCompanyName"
+        Private Const GridColumns As String = "SELECT r.Id AS Id, CAST(be.TaxId AS TEXT) AS RecipientTIN, be.PersNameFirst AS RecipientFirstName, be.PersNameLast AS RecipientLastName, be.EntityName2 AS RecipientCompanyName"
         Private Const RecipientsOfFiler As String = " FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE r.FilerId = @FilerId AND (@Text = '' OR be.PersNameFirst LIKE @Like OR be.PersNameLast LIKE @Like OR be.EntityName1 LIKE @Like OR be.EntityName2 LIKE @Like)"
         Private Shared ReadOnly TopColumns As String() = {"Id", "RecipientTIN", "RecipientFirstName", "RecipientLastName", "RecipientCompanyName", "RecipId"}
         Private Shared ReadOnly BottomColumns As String() = {"Id", "RecipientTIN", "RecipientFirstName", "RecipientLastName", "RecipientCompanyName", "ClientId"}

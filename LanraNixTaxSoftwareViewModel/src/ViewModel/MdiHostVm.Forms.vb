@@ -18,7 +18,7 @@ Namespace ViewModel
         End Function
 
         Friend Shared Function LoadFilers() As List(Of FilerVm)
-            Dim dt = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT f.Id AS FilerId, be.* FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId ORDER BY be.EntityName1, f.Id;").Tables(0)
+            Dim dt = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT f.Id AS FilerId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId ORDER BY be.EntityName1, f.Id;").Tables(0)
             Return dt.Rows.Cast(Of DataRow)().Select(Function(r) New FilerVm() With {
                 .Id = CInt(r("FilerId")), .BusinessEntityId = CInt(r("Id")), .EntityName1 = r("EntityName1").ToString(), .EntityName2 = r("EntityName2").ToString(),
                 .TaxId = DataEncryption.Decrypt(r("TaxId").ToString()), .IsTaxIdSsn = Not IsDBNull(r("IsTaxIdSsn")) AndAlso CBool(r("IsTaxIdSsn")),
