@@ -105,9 +105,9 @@ Partial Friend Class DataList
             Call New MessagePresenter(errors).ShowDialog()
             Return
         End If
-        CollectingRecipients()
         If _transmittals.Contains(SelectedIrsForm) Then Return
-        _selectedtransId = CInt(uc.Vm.TransId)
+        CollectingRecipients()
+        _selectedtransId = CInt(Val(uc.Vm.TransId))
         For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
             If CStr(row.Cells(5).Value) = CStr(_selectedtransId) Then dgvRecipFormsReadyForFiling.CurrentCell = row.Cells(1) : _selectedRecipientId = CInt(row.Cells(0).Value)
         Next
