@@ -2,6 +2,9 @@ Imports System.Data.SQLite
 Imports System.Reflection
 Imports System.Windows.Forms
 
+' Every test points the shared Base.DataConnString at its own database, so test classes must not run at the same time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>The 1099 recipient forms in DataList: fill, save, reopen from the ready list, delete; and the rules they rest on.</summary>
 Public Class RecipientFormsTests
 
