@@ -6,7 +6,7 @@ Namespace ViewModel
     Public Class Validator1099B
         Public Function Valid(vm As IrsForm1099BVm) As Dictionary(Of String, String)
             Dim r As New Validator1099Rules(vm)
-            r.Dates("DateAcquired", "DateSold")
+            r.Dates("DateSold")
             r.Amounts("AmtProceeds", "AmtCost", "AmtMarketDiscount", "AmtWashSales", "AmtFederalTax", "AmtCurrentClosedContract", "AmtPriorOpenContract", "AmtCurrentOpenContract", "AmtAggregateProfit", "AmtBartering", "StateTaxWithheld1", "StateTaxWithheld2")
             r.StateLine("State1", "StateTaxWithheld1")
             r.StateLine("State2", "StateTaxWithheld2")
