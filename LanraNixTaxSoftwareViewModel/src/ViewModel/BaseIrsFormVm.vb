@@ -1,5 +1,5 @@
-' BaseIrsFormVm: the tables the form controls read (DtFiler, DtTax, DtRecip), their shared texts and lookups, and
-' the per-recipient form record kept in Table (its columns named by Columns) that the 1099 VMs share.
+' BaseIrsFormVm: the tables the form controls read (DtFiler, DtTax, DtRecip), their shared texts and lookups, and the
+' per-recipient form record (its IrsFormData table and property-to-column list given by the form VM) that the 1099 VMs share.
 Imports System
 Imports System.Collections.Generic
 Imports System.Data
