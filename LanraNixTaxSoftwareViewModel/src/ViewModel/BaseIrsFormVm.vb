@@ -1,7 +1,12 @@
-' BaseIrsFormVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' BaseIrsFormVm: the tables the form controls read (DtFiler, DtTax, DtRecip), their shared texts and lookups, and the
+' per-recipient form record (its IrsFormData table and property-to-column list given by the form VM) that the 1099 VMs share.
 Imports System
 Imports System.Collections.Generic
 Imports System.Data
+Imports System.Data.SQLite
+Imports System.Globalization
+Imports System.Linq
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class BaseIrsFormVm
@@ -12,72 +17,86 @@ Namespace ViewModel
             CurrRecipientVm = currentRecipientVm
         End Sub
 
-        Public Shared Property DtFiler As DataTable
+        Private ReadOnly _table As String
+        Private ReadOnly _columns As KeyValuePair(Of String, String)()
 
-        Public Shared Property DtRecip As DataTable
+        ''' <summary>columns: "Property" or "Property:Column", comma separated; the form's amounts, boxes and flags.</summary>
+        Protected Sub New(currentRecipientVm As RecipientVm, table As String, columns As String)
+            Me.New(currentRecipientVm)
+            _table = table
+            _columns = columns.Split(","c).Select(Function(c) c.Trim().Split(":"c)).Select(Function(c) New KeyValuePair(Of String, String)(c(0), c(c.Length - 1))).ToArray()
+        End Sub
 
-        Public Shared Property DtTax As DataTable
+        Private Const RecipientSql As String = "SELECT r.Id AS Id, r.Id AS RecipientId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId"
 
-        Public Shared Function GetCountryName(countryCode As String) As String
-            Throw New NotImplementedException()
+        Private Sub EnsureRecipient()
+            If CurrRecipientVm Is Nothing Then CurrRecipientVm = New RecipientVm()
+            If CurrRecipientVm.Phone Is Nothing Then CurrRecipientVm.Phone = New PhoneNumberVm()
+        End Sub
+
+        ''' <summary>"True" or "False": the stored flag (IsPrinted, IsCalviTro) of the form shown.</summary>
+        Protected Function FormFlag(column As String) As String
+            If String.IsNullOrEmpty(TransId) Then Return "False"
+            Dim dt = Query($"SELECT {column} FROM {_table} WHERE Id = @Id;", New SQLiteParameter("@Id", TransId))
+            Return CStr(dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)(0)) AndAlso CInt(dt.Rows(0)(0)) <> 0)
         End Function
 
+        Private Shared Function DbValue(value As Object) As Object
+            If value Is Nothing OrElse TypeOf value Is String AndAlso CStr(value).Trim() = String.Empty Then Return DBNull.Value
+            If TypeOf value Is Boolean Then Return If(CBool(value), 1, 0)
+            Dim flag As Boolean
+            If TypeOf value Is String AndAlso Boolean.TryParse(CStr(value), flag) Then Return If(flag, 1, 0)
+            If TypeOf value Is String AndAlso Text.RegularExpressions.Regex.IsMatch(CStr(value), "^-?\d{1,3}(,\d{3})+(\.\d+)?$") Then Return CStr(value).Replace(",", "")
+            Return value
+        End Function
+
+        Public Shared Property DtFiler As New DataTable
+
+        Public Shared Property DtRecip As New DataTable
+
+        Public Shared Property DtTax As New DataTable
+
+        Public Shared Function GetCountryName(countryCode As String) As String
+            Dim dt = Query(QueryBuilder.GetCountryName(), New SQLiteParameter("@CountryCode", countryCode))
+            Return If(dt.Rows.Count > 0, dt.Rows(0)("Name").ToString(), countryCode)
+        End Function
+
+        ''' <summary>An amount read from the database as the boxes show it ("1,234.50"); empty for none.</summary>
         Public Shared Function GetNumEmpty(arg1 As String) As String
-            Throw New NotImplementedException()
+            Dim amount As Decimal
+            If Not Decimal.TryParse(arg1, NumberStyles.Any, CultureInfo.InvariantCulture, amount) Then Return If(arg1, String.Empty).Trim()
+            Return amount.ToString("#,##0.00", CultureInfo.InvariantCulture)
         End Function
 
         Public Shared Function GetStateName(stateOrProvince As String) As String
-            Throw New NotImplementedException()
+            Dim dt = Query("SELECT Name FROM lkupStateOrProvince WHERE StateOrProvinceCode = @StateCode;", New SQLiteParameter("@StateCode", stateOrProvince))
+            Return If(dt.Rows.Count > 0, dt.Rows(0)("Name").ToString(), stateOrProvince)
         End Function
 
-        Public Shared ReadOnly Property NoticeActOne As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property NoticeActOne As String = "For Privacy Act and Paperwork Reduction Act Notice, see the current General Instructions for Certain Information Returns. This is important tax information and is being furnished to the IRS."
 
-        Public Shared ReadOnly Property NoticeGeneral As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property NoticeGeneral As String = "For Privacy Act and Paperwork Reduction Act Notice, see the current General Instructions for Certain Information Returns."
 
-        Public Shared ReadOnly Property VoidCorrectedForm As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property VoidCorrectedForm As Object = "This is a corrected form and cannot be deleted."
 
-        Public Shared ReadOnly Property VoidEfiledForm As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property VoidEfiledForm As Object = "This form has already been e-filed and cannot be deleted. To change it, file a corrected form."
 
-        Public Shared ReadOnly Property VoidPrintedForm As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property VoidPrintedForm As Object = "This form has already been printed." & vbCrLf & vbCrLf & "Correct Form: issue a corrected form." & vbCrLf & "Delete Form: delete it for good."
 
-        Public Shared ReadOnly Property VoidPrintedW2 As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property VoidPrintedW2 As Object = "This W-2 has already been printed." & vbCrLf & vbCrLf & "Correct Form: issue a W-2C." & vbCrLf & "Delete Form: delete it for good."
 
-        Public Shared ReadOnly Property VoidRegularForm As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        Public Shared ReadOnly Property VoidRegularForm As Object = "Are you sure you want to delete this form?"
+
+        Protected Shared Function Query(sql As String, ParamArray parameters As SQLiteParameter()) As DataTable
+            Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, parameters).Tables(0)
+        End Function
 
         Public Property CurrFilerId As Integer
 
         Public Property CurrRecipientVm As RecipientVm
 
         Public Overridable Sub Delete()
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, $"DELETE FROM {_table} WHERE Id = @Id;", {New SQLiteParameter("@Id", TransId)})
         End Sub
 
         Public Property IsCorrected As Boolean
@@ -87,15 +106,23 @@ Namespace ViewModel
         Public Property RecipientId As Integer
 
         Public Overridable Sub RetrievePayerData(filer As Integer)
-            Throw New NotImplementedException()
+            DtFiler = Query("SELECT f.Id AS filerId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @FilerId;", New SQLiteParameter("@FilerId", filer))
+            CurrFilerId = filer
         End Sub
 
         Public Overridable Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            Throw New NotImplementedException()
+            DtTax = Query(RecipientSql & " WHERE r.Id = @RecipientId;", New SQLiteParameter("@RecipientId", currRecipientId))
+            RecipientId = currRecipientId
+            EnsureRecipient()
         End Sub
 
+        ''' <summary>The 1099 forms call it as (recipient, filer, trans): DtTax gets the recipient and the form trans (its Id, shown as ClientId).</summary>
         Public Overridable Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Throw New NotImplementedException()
+            DtTax = Query($"SELECT r.Id AS Id, r.Id AS RecipientId, CAST(t.Id AS TEXT) AS ClientId, CAST(be.TaxId AS TEXT) AS TaxId, be.*, t.* FROM {_table} t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE t.Id = @Id AND t.RecipientId = @RecipientId;",
+                          New SQLiteParameter("@Id", trans), New SQLiteParameter("@RecipientId", filerId))
+            RecipientId = CInt(filerId)
+            EnsureRecipient()
+            Return DtTax
         End Function
 
         Public Overridable ReadOnly Property StrFolder As String
@@ -106,8 +133,21 @@ Namespace ViewModel
 
         Public Property TransId As String
 
+        ''' <summary>Saves the form shown (a new one when TransId is empty) as finished, so it is ready for filing.</summary>
         Public Overridable Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            Dim parameters = _columns.Select(Function(c) New SQLiteParameter("@" & c.Value, DbValue(CallByName(Me, c.Key, CallType.Get)))).ToList()
+            parameters.Add(New SQLiteParameter("@RecipientId", RecipientId))
+            If String.IsNullOrEmpty(TransId) Then
+                Dim names = String.Join(", ", _columns.Select(Function(c) c.Value))
+                Dim sql = $"INSERT INTO {_table} (RecipientId, TaxYear, IsPrinted, IsCalviTro, ClientId, IsFinished, {names}) VALUES (@RecipientId, @TaxYear, 0, 0, '', 1, {String.Join(", ", _columns.Select(Function(c) "@" & c.Value))}); " &
+                          $"UPDATE {_table} SET ClientId = Id WHERE Id = last_insert_rowid(); SELECT last_insert_rowid();"
+                parameters.Add(New SQLiteParameter("@TaxYear", BaseVm.SoftwareTaxYear))
+                TransId = Query(sql, parameters.ToArray()).Rows(0)(0).ToString()
+            Else
+                parameters.Add(New SQLiteParameter("@Id", TransId))
+                DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, $"UPDATE {_table} SET RecipientId = @RecipientId, IsFinished = 1, {String.Join(", ", _columns.Select(Function(c) c.Value & " = @" & c.Value))} WHERE Id = @Id;", parameters.ToArray())
+            End If
+            Return New Dictionary(Of String, String)
         End Function
 
         Public Property AccountNumber As String

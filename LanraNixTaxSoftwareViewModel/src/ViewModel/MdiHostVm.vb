@@ -43,17 +43,7 @@ Namespace ViewModel
 
         Public Property DefaultPrinter As String
 
-        Public Function DropDownWidth(payer As ComboBox) As Integer
-            Throw New NotImplementedException()
-        End Function
-
         Public ReadOnly Property ExcelImportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Filers As List(Of Object)
             Get
                 Throw New NotImplementedException()
             End Get
@@ -62,10 +52,6 @@ Namespace ViewModel
         Public Sub GetData()
             Throw New NotImplementedException()
         End Sub
-
-        Public Function GetFilers() As Integer
-            Throw New NotImplementedException()
-        End Function
 
         Public Sub GoldeMasterMessage(arg1 As String)
             Throw New NotImplementedException()
