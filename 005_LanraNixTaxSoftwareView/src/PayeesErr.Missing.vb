@@ -1,8 +1,16 @@
-' cmdPrint_Click, which the form wires to cmdPrint and the first commit lacks, is the reports issue's job.
+' cmdPrint_Click, which the form wires to cmdPrint and the first commit lacks: the chosen payer's error list for the
+' chosen form type (vwExcelErrors), previewed in rpt_ErrorList.
 Partial Class PayeesErr
 
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        With _Viewer
+            .StrReport = "Error"
+            .StrWhere = cboPayer.SelectedValue.ToString()
+            .StrTaxForm = cboList.SelectedValue.ToString()
+            If Not .LoadReport() Then Exit Sub
+        End With
+        Dim report As New rpt_ErrorList() With {.DataSource = _Viewer.ReportData, .DataMember = "Table1"}
+        report.ShowPreviewDialog()
     End Sub
 
 End Class

@@ -1890,6 +1890,21 @@ CREATE TABLE SoftwareProductKey (
     PartnerSite                      NVARCHAR (100) COLLATE NOCASE,
     SoftwareTitle                    NVARCHAR (100) COLLATE NOCASE);
 
+CREATE TABLE ExcelError (
+    Id                               INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
+    FilerId                          INT NOT NULL REFERENCES Filer (Id),
+    FileType                         NVARCHAR (100) COLLATE NOCASE,
+    TaxId                            NVARCHAR (100) COLLATE NOCASE,
+    FirstName                        NVARCHAR (100) COLLATE NOCASE,
+    LastName                         NVARCHAR (100) COLLATE NOCASE,
+    CompanyName                      NVARCHAR (100) COLLATE NOCASE,
+    Address1                         NVARCHAR (100) COLLATE NOCASE,
+    Address2                         NVARCHAR (100) COLLATE NOCASE,
+    City                             NVARCHAR (100) COLLATE NOCASE,
+    State                            NVARCHAR (100) COLLATE NOCASE,
+    Zip                              NVARCHAR (100) COLLATE NOCASE,
+    ValidationError                  NVARCHAR (1000) COLLATE NOCASE);
+
 CREATE TABLE FormAlignment (
     Id                               INTEGER PRIMARY KEY NOT NULL,
     AlignmentMeasure                 NVARCHAR (100) COLLATE NOCASE);

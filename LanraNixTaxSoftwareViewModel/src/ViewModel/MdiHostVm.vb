@@ -13,18 +13,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public ReadOnly Property AcaReportCompanyList As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property AcaReportTitle As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property AcaRollDataAllCompanies As String
             Get
                 Throw New NotImplementedException()
@@ -464,42 +452,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property RegisterSite As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportMaster As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportPayerList As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportRecipients As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportSummary As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportTotals As String
             Get
                 Throw New NotImplementedException()
             End Get

@@ -1,8 +1,11 @@
-' ReportsVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ReportsVm: the Reports dialog's texts and its payer and recipient lists.
 Imports System
 Imports System.Collections.Generic
+Imports System.Data
+Imports System.Data.SQLite
 Imports System.Windows.Forms
 Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class ReportsVm
@@ -20,25 +23,25 @@ Namespace ViewModel
 
         Public ReadOnly Property AllEmployers As String
             Get
-                Throw New NotImplementedException()
+                Return "All Companies"
             End Get
         End Property
 
         Public ReadOnly Property AllPayers As String
             Get
-                Throw New NotImplementedException()
+                Return "All Payers"
             End Get
         End Property
 
         Public ReadOnly Property AllRecipients As String
             Get
-                Throw New NotImplementedException()
+                Return "All Recipients"
             End Get
         End Property
 
         Public ReadOnly Property CompanyEmployeeReport As Object
             Get
-                Throw New NotImplementedException()
+                Return "Company/Employee Report"
             End Get
         End Property
 
@@ -48,69 +51,95 @@ Namespace ViewModel
 
         Public ReadOnly Property MasterReport As String
             Get
-                Throw New NotImplementedException()
+                Return "List of Payers Report"
             End Get
         End Property
 
         Public ReadOnly Property NoneRecipient As String
             Get
-                Throw New NotImplementedException()
+                Return "None"
             End Get
         End Property
 
+        ''' <summary>Every payer, or with a form those with finished forms of it, after an "All Payers" entry (Id "0").</summary>
         Public Sub PayerList(payer As ComboBox, Optional taxForms As String = Nothing)
-            Throw New NotImplementedException()
+            Dim list = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, If(String.IsNullOrEmpty(taxForms),
+                "SELECT CAST(Filer.Id AS TEXT) AS Id, BusinessEntity.EntityName1 AS Name FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id ORDER BY Name",
+                $"SELECT DISTINCT CAST(COMPFEDID AS TEXT) AS Id, P_NAME AS Name FROM {ReportContainerVm.SummaryView(taxForms)} ORDER BY Name")).Tables(0)
+            Bind(payer, list, If(IsAca, AllEmployers, AllPayers))
         End Sub
 
         Public ReadOnly Property PayerRecipientInfo As String
             Get
-                Throw New NotImplementedException()
+                Return "Payer/Recipient Report"
             End Get
         End Property
 
+        ''' <summary>The payer's recipients with finished forms of tf, after an "All Recipients" entry; none leaves the list empty and off.</summary>
         Public Sub RecipientList(payer As String, recipient As ComboBox, tf As String)
-            Throw New NotImplementedException()
+            Dim list = DbUtils.ExecuteSqLiteDataset(Base.DataConnString,
+                $"SELECT DISTINCT CAST(PERSID AS TEXT) AS Id, TRIM(IFNULL(R_FNAME, '') || ' ' || IFNULL(R_LNAME, '') || ' ' || IFNULL(R_NAME2, '')) AS Name FROM {ReportContainerVm.SummaryView(tf)} WHERE COMPFEDID = @Payer ORDER BY Name",
+                {New SQLiteParameter("@Payer", CLng(payer))}).Tables(0)
+            recipient.Enabled = list.Rows.Count > 0
+            If recipient.Enabled Then Bind(recipient, list, If(IsAca, "All Employees", AllRecipients))
         End Sub
+
+        Private Shared Sub Bind(box As ComboBox, list As DataTable, allText As String)
+            Dim all = list.NewRow()
+            all("Id") = "0"
+            all("Name") = allText
+            list.Rows.InsertAt(all, 0)
+            box.DataSource = Nothing
+            box.ValueMember = "Id"
+            box.DisplayMember = "Name"
+            box.DataSource = list
+        End Sub
+
+        Private ReadOnly Property IsAca As Boolean
+            Get
+                Return _currentMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.ACA
+            End Get
+        End Property
 
         Public ReadOnly Property RecipientsReport As String
             Get
-                Throw New NotImplementedException()
+                Return "List of Recipients Report"
             End Get
         End Property
 
         Public ReadOnly Property SelectPayer As String
             Get
-                Throw New NotImplementedException()
+                Return "Select Payer"
             End Get
         End Property
 
         Public ReadOnly Property SelectRecipient As String
             Get
-                Throw New NotImplementedException()
+                Return "Select Recipient(s)"
             End Get
         End Property
 
         Public ReadOnly Property SelectSortOption As String
             Get
-                Throw New NotImplementedException()
+                Return "Select Sort Option"
             End Get
         End Property
 
         Public ReadOnly Property SelectTaxForm As String
             Get
-                Throw New NotImplementedException()
+                Return "Select Tax Form"
             End Get
         End Property
 
         Public ReadOnly Property SummaryReport As String
             Get
-                Throw New NotImplementedException()
+                Return "Summary Report"
             End Get
         End Property
 
         Public ReadOnly Property TotalsReport As String
             Get
-                Throw New NotImplementedException()
+                Return "Totals Report"
             End Get
         End Property
     End Class
