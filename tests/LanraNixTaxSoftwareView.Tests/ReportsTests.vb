@@ -91,7 +91,7 @@ Friend Module ReportsData
         For Each script In {QueryBuilder.CreateViewFilers(), QueryBuilder.CreateViewRecipients(), QueryBuilder.CreateViewExcelErrors(),
                             QueryBuilder.CreateView1099Misc(), QueryBuilder.ModifyView1099MiscTotals(), QueryBuilder.CreateView1099Nec()}
             For Each dropped As Match In Regex.Matches(script, "DROP VIEW\s+(?!IF\b)(\w+)", RegexOptions.IgnoreCase)
-                db.Execute($"CREATE VIEW {dropped.Groups(1).Value} AS SELECT 1;")
+                db.Execute($"CREATE VIEW IF NOT EXISTS {dropped.Groups(1).Value} AS SELECT 1;")
             Next
             db.Execute(script)
         Next

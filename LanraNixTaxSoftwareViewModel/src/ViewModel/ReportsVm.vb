@@ -81,7 +81,7 @@ Namespace ViewModel
                 $"SELECT DISTINCT CAST(PERSID AS TEXT) AS Id, TRIM(IFNULL(R_FNAME, '') || ' ' || IFNULL(R_LNAME, '') || ' ' || IFNULL(R_NAME2, '')) AS Name FROM {ReportContainerVm.SummaryView(tf)} WHERE COMPFEDID = @Payer ORDER BY Name",
                 {New SQLiteParameter("@Payer", CLng(payer))}).Tables(0)
             recipient.Enabled = list.Rows.Count > 0
-            If recipient.Enabled Then Bind(recipient, list, If(IsAca, "All Employees", AllRecipients))
+            If list.Rows.Count > 0 Then Bind(recipient, list, If(IsAca, "All Employees", AllRecipients))
         End Sub
 
         Private Shared Sub Bind(box As ComboBox, list As DataTable, allText As String)
