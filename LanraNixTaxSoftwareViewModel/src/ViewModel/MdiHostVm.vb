@@ -7,18 +7,6 @@ Imports LanraNix.TaxSoftware.Enums
 
 Namespace ViewModel
     Partial Public Class MdiHostVm
-        Public ReadOnly Property AcaReportCompanyList As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property AcaReportTitle As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public ReadOnly Property AcaRollDataAllCompanies As String
             Get
                 Throw New NotImplementedException()
@@ -82,42 +70,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property RecipientHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportMaster As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportPayerList As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportRecipients As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportSummary As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ReportTotals As String
             Get
                 Throw New NotImplementedException()
             End Get
