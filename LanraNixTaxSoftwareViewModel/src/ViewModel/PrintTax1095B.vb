@@ -1,31 +1,50 @@
-' PrintTax1095B: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PrintTax1095B: prints Form 1095-B through PrintTaxFormBase from its print view, with its boxes as data.
 Imports System
+Imports System.Collections.Generic
+Imports System.Data
+Imports System.Linq
 Imports System.Windows.Forms
 
 Namespace ViewModel
     Public Class PrintTax1095B
-        Private ReadOnly _currentMdiHostVm As MdiHostVm
+        Inherits PrintTaxFormBase
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            _currentMdiHostVm = currentMdiHostVm
+            MyBase.New(currentMdiHostVm, "1095-B", "IrsFormData1095B", "viewForm1095BPerRecipientPerFiler", "3 Date of birth=RecipientDob|8 Origin of the health coverage=OriginCoverage|10 Employer name=EmployerName|11 Employer identification number=EmployerEin|12-15 Employer address=EmployerStreet,EmployerCity,EmployerState,EmployerPostal", 1)
         End Sub
 
         Public Shared Property BPrintError As Boolean
 
+        ''' <summary>Part IV: one line per covered individual, with "All 12 months" or the months covered.</summary>
+        Protected Overrides Function BoxesOf(row As DataRow) As List(Of KeyValuePair(Of String, String))
+            Dim boxes = MyBase.BoxesOf(row)
+            Dim months = {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}
+            For n = 23 To 40
+                Dim l = "L" & n & "_"
+                Dim name = Join(" ", Text(row, l & "FirstName"), Text(row, l & "MI"), Text(row, l & "LastName"), Text(row, l & "Suffix"))
+                If name = "" Then Continue For
+                Dim covered = If(Text(row, "Is" & n & "AllMonths") = "X", "All 12 months",
+                                 Join(" ", months.Where(Function(m) Text(row, "Is" & n & m) = "X").ToArray()))
+                boxes.Add(Pair(n & " Covered individual, TIN, date of birth, months of coverage",
+                               Join("  ", name, Text(row, l & "TIN"), Text(row, l & "Dob"), covered)))
+            Next
+            Return boxes
+        End Function
+
         Public Sub PopulateRecipientsForContinuation(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
-            Throw New NotImplementedException()
+            Populate(currFilerId, payees, printed, sort, search, filingMethod)
         End Sub
 
         Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
-            Throw New NotImplementedException()
+            Populate(currFilerId, payees, printed, sort, search, filingMethod)
         End Sub
 
         Public Sub Prepare1095B(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Prepare(compID, recipId, trans)
         End Sub
 
         Public Sub Print1095B(output As String, port As String, printType As String, backPrint As String, cont As String, twipUpDown As String, twipLeftRight As String)
-            Throw New NotImplementedException()
+            Print(output, If(backPrint = "", "A", backPrint), twipUpDown, twipLeftRight, printType, port = "Landscape")
         End Sub
 
         Public Sub Print1095BInstructions(arg1 As String)
@@ -33,15 +52,15 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintLast4Ssn()
-            Throw New NotImplementedException()
+            MaskLast4()
         End Sub
 
         Public Sub SetNotPrinted1095B(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, False)
         End Sub
 
         Public Sub SetPrinted1095B(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, True)
         End Sub
     End Class
 End Namespace

@@ -1,31 +1,31 @@
-' PrintTax1098E: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PrintTax1098E: prints Form 1098-E through PrintTaxFormBase from its print view, with its boxes as data.
 Imports System
 Imports System.Windows.Forms
 
 Namespace ViewModel
     Public Class PrintTax1098E
-        Private ReadOnly _currentMdiHostVm As MdiHostVm
+        Inherits PrintTaxFormBase
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            _currentMdiHostVm = currentMdiHostVm
+            MyBase.New(currentMdiHostVm, "1098-E", "IrsFormData1098E", Nothing, "", 3)
         End Sub
 
         Public Shared Property BPrintError As Boolean
 
         Public Sub Combined1098E(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Combine(compID, recipId, trans)
         End Sub
 
         Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
-            Throw New NotImplementedException()
+            Populate(currFilerId, payees, printed, sort, search, filingMethod)
         End Sub
 
         Public Sub Prepare1098E(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Prepare(compID, recipId, trans)
         End Sub
 
         Public Sub Print1098E(output As String, arg2 As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
-            Throw New NotImplementedException()
+            Print(output, arg2, twipUpDown, twipLeftRight, printType)
         End Sub
 
         Public Sub Print1098EInstructions(arg1 As String, arg2 As String)
@@ -33,23 +33,23 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintLast4Ssn()
-            Throw New NotImplementedException()
+            MaskLast4()
         End Sub
 
         Public Sub PrintOnBlankForm(addPrint As String)
-            Throw New NotImplementedException()
+            ExtraPrinting(addPrint)
         End Sub
 
         Public Sub PrintTotal(compID As String, trans As String)
-            Throw New NotImplementedException()
+            AddTotal()
         End Sub
 
         Public Sub SetNotPrinted1098E(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, False)
         End Sub
 
         Public Sub SetPrinted1098E(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, True)
         End Sub
     End Class
 End Namespace

@@ -1,31 +1,31 @@
-' PrintTax1098T: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PrintTax1098T: prints Form 1098-T through PrintTaxFormBase from its print view, with its boxes as data.
 Imports System
 Imports System.Windows.Forms
 
 Namespace ViewModel
     Public Class PrintTax1098T
-        Private ReadOnly _currentMdiHostVm As MdiHostVm
+        Inherits PrintTaxFormBase
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            _currentMdiHostVm = currentMdiHostVm
+            MyBase.New(currentMdiHostVm, "1098-T", "IrsFormData1098T", "viewForm1098tPerRecipientPerFiler", "1 Payments received for tuition=Tuition|4 Adjustments made for a prior year=AmtAdjustPriorYear|5 Scholarships or grants=Grants|6 Adjustments to scholarships=Adjusted|7 Includes amount for Jan-Mar=IsAcademicPeriod|8 At least half-time student=IsHalfTime|9 Graduate student=IsGraduate|10 Insurance contract reimbursement=AmtRefund", 3)
         End Sub
 
         Public Shared Property BPrintError As Boolean
 
         Public Sub Combined1098T(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Combine(compID, recipId, trans)
         End Sub
 
         Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
-            Throw New NotImplementedException()
+            Populate(currFilerId, payees, printed, sort, search, filingMethod)
         End Sub
 
         Public Sub Prepare1098T(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Prepare(compID, recipId, trans)
         End Sub
 
         Public Sub Print1098T(output As String, arg2 As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
-            Throw New NotImplementedException()
+            Print(output, arg2, twipUpDown, twipLeftRight, printType)
         End Sub
 
         Public Sub Print1098TInstructions(arg1 As String, arg2 As String)
@@ -33,23 +33,23 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintLast4Ssn()
-            Throw New NotImplementedException()
+            MaskLast4()
         End Sub
 
         Public Sub PrintOnBlankForm(addPrint As String)
-            Throw New NotImplementedException()
+            ExtraPrinting(addPrint)
         End Sub
 
         Public Sub PrintTotal(compID As String, trans As String)
-            Throw New NotImplementedException()
+            AddTotal()
         End Sub
 
         Public Sub SetNotPrinted1098T(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, False)
         End Sub
 
         Public Sub SetPrinted1098T(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, True)
         End Sub
     End Class
 End Namespace

@@ -1,27 +1,27 @@
-' PrintTax1099Int: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PrintTax1099Int: prints Form 1099-INT through PrintTaxFormBase from its print view, with its boxes as data.
 Imports System
 Imports System.Windows.Forms
 
 Namespace ViewModel
     Public Class PrintTax1099Int
-        Private ReadOnly _currentMdiHostVm As MdiHostVm
+        Inherits PrintTaxFormBase
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            _currentMdiHostVm = currentMdiHostVm
+            MyBase.New(currentMdiHostVm, "1099-INT", "IrsFormData1099Int", "viewForm1099intPerRecipientPerFiler", "", 2)
         End Sub
 
         Public Shared Property BPrintError As Boolean
 
         Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
-            Throw New NotImplementedException()
+            Populate(currFilerId, payees, printed, sort, search, filingMethod)
         End Sub
 
         Public Sub Prepare1099Int(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Prepare(compID, recipId, trans)
         End Sub
 
         Public Sub Print1099Int(output As String, formType As String, twipUpDown As String, twipLeftRight As String, printType As String)
-            Throw New NotImplementedException()
+            Print(output, formType, twipUpDown, twipLeftRight, printType)
         End Sub
 
         Public Sub Print1099IntInstructions(arg1 As String, arg2 As String)
@@ -29,19 +29,19 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintLast4Ssn()
-            Throw New NotImplementedException()
+            MaskLast4()
         End Sub
 
         Public Sub PrintOnSecondForm(addPrint As String)
-            Throw New NotImplementedException()
+            ExtraPrinting(addPrint)
         End Sub
 
         Public Sub SetNotPrinted99Int(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, False)
         End Sub
 
         Public Sub SetPrinted99Int(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, True)
         End Sub
     End Class
 End Namespace

@@ -1,43 +1,43 @@
-' PrintTaxW2G: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PrintTaxW2G: prints Form W-2G through PrintTaxFormBase from its print view, with its boxes as data.
 Imports System
 Imports System.Windows.Forms
 
 Namespace ViewModel
     Public Class PrintTaxW2G
-        Private ReadOnly _currentMdiHostVm As MdiHostVm
+        Inherits PrintTaxFormBase
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            _currentMdiHostVm = currentMdiHostVm
+            MyBase.New(currentMdiHostVm, "W-2G", "IrsFormDataW2G", Nothing, "", 2)
         End Sub
 
         Public Shared Property bPrintError As Boolean
 
         Public Sub CombinedW2G(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Combine(compID, recipId, trans)
         End Sub
 
         Public Sub PopulateRecipientsForPrinting(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)
-            Throw New NotImplementedException()
+            Populate(currFilerId, payees, printed, sort, search, filingMethod)
         End Sub
 
         Public Sub PrepareW2G(compID As String, recipId As String, trans As String)
-            Throw New NotImplementedException()
+            Prepare(compID, recipId, trans)
         End Sub
 
         Public Sub PrintLast4Ssn()
-            Throw New NotImplementedException()
+            MaskLast4()
         End Sub
 
         Public Sub PrintOnSecondForm(addPrint As String)
-            Throw New NotImplementedException()
+            ExtraPrinting(addPrint)
         End Sub
 
         Public Sub PrintTotal(compID As String, trans As String)
-            Throw New NotImplementedException()
+            AddTotal()
         End Sub
 
         Public Sub PrintW2G(output As String, areaTaxType As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Throw New NotImplementedException()
+            Print(output, areaTaxType, twipUpDown, twipLeftRight, printType)
         End Sub
 
         Public Sub PrintW2GInstructions(arg1 As String, arg2 As String)
@@ -45,11 +45,11 @@ Namespace ViewModel
         End Sub
 
         Public Sub SetNotPrintedW2G(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, False)
         End Sub
 
         Public Sub SetPrintedW2G(recipId As String, trans As String)
-            Throw New NotImplementedException()
+            SetPrinted(recipId, True)
         End Sub
     End Class
 End Namespace
