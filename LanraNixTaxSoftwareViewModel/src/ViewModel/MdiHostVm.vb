@@ -243,10 +243,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Sub
 
-        Public Function CheckCalvitroPopUp() As Boolean
-            Throw New NotImplementedException()
-        End Function
-
         Public Function CheckInternetConnection() As Boolean
             Throw New NotImplementedException()
         End Function
@@ -405,12 +401,6 @@ Namespace ViewModel
             Throw New NotImplementedException()
         End Function
 
-        Public ReadOnly Property IsPrintingAvailable As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Function IsQAUpdateSite() As Boolean
             Throw New NotImplementedException()
         End Function
@@ -440,12 +430,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property PayerHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property PrintAvailable As Object
             Get
                 Throw New NotImplementedException()
             End Get

@@ -37,7 +37,7 @@ Namespace ViewModel
         ''' <summary>Fills the not-printed and printed lists with the payer's finished forms: column 0 the
         ''' form's Id, column 1 the recipient's name and masked TIN ending in the transaction "00".</summary>
         Protected Sub Populate(filerId As Integer, payees As ListBox, printed As ListBox, sort As String, search As String, filingMethod As Integer)
-            Dim sql = "SELECT t.Id, re.PersNameFirst, re.PersNameLast, re.EntityName1, re.EntityName2, re.TaxId, IFNULL(t.IsPrinted, 0) AS IsPrinted
+            Dim sql = "SELECT t.Id, re.PersNameFirst, re.PersNameLast, re.EntityName1, re.EntityName2, CAST(re.TaxId AS TEXT) AS TaxId, IFNULL(t.IsPrinted, 0) AS IsPrinted
                 FROM " & _table & " t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity re ON re.Id = r.RecipientEntityId
                 WHERE r.FilerId = @FilerId AND t.IsFinished = 1 AND (@Method = 2 OR IFNULL(t.IsCalviTro, 0) = @Method)"
             Dim data = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql,
@@ -79,7 +79,7 @@ Namespace ViewModel
         End Sub
 
         Private Function Fetch(compId As String, recipId As String) As DataRow
-            Dim t = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT * FROM " & _source & " WHERE COMPFEDID = @CompId AND Id = @Id",
+            Dim t = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT *, CAST(FEDERALID AS TEXT) AS PayerTin, CAST(R_SSN AS TEXT) AS RecipientTin FROM " & _source & " WHERE COMPFEDID = @CompId AND Id = @Id",
                 {New SQLiteParameter("@CompId", compId), New SQLiteParameter("@Id", recipId)}).Tables(0)
             Return If(t.Rows.Count = 0, Nothing, t.Rows(0))
         End Function
@@ -92,7 +92,7 @@ Namespace ViewModel
             If _totals Is Nothing Then
                 _totals = row.Table.Clone().NewRow()
                 For Each c As DataColumn In row.Table.Columns
-                    If c.ColumnName.StartsWith("P_") OrElse c.ColumnName.StartsWith("Filer") OrElse c.ColumnName = "FEDERALID" OrElse c.ColumnName = "Phone" Then _totals(c.ColumnName) = row(c)
+                    If c.ColumnName.StartsWith("P_") OrElse c.ColumnName.StartsWith("Filer") OrElse c.ColumnName = "PayerTin" OrElse c.ColumnName = "Phone" Then _totals(c.ColumnName) = row(c)
                 Next
             End If
             For Each c As DataColumn In row.Table.Columns
@@ -145,14 +145,14 @@ Namespace ViewModel
                 Pair("PAYER'S name, street address, city or town, state or province, country, ZIP and telephone no.",
                      Join(vbLf, Text(row, "P_NAME"), Text(row, "P_NAME2"), Text(row, "P_ADDRLN1"),
                           Join(" ", Text(row, "FilerCity"), Text(row, "FilerState"), Text(row, "FilerZip")), Text(row, "Phone"))),
-                Pair("PAYER'S TIN", FormatTin(DataEncryption.Decrypt(row("FEDERALID")), False))}
-            If row.Table.Columns.Contains("R_SSN") AndAlso Not IsDBNull(row("R_SSN")) Then
-                Dim tin = DataEncryption.Decrypt(row("R_SSN"))
+                Pair("PAYER'S TIN", FormatTin(DataEncryption.Decrypt(row("PayerTin")), False))}
+            If Not IsDBNull(row("RecipientTin")) Then
+                Dim tin = DataEncryption.Decrypt(row("RecipientTin"))
                 blocks.Add(Pair("RECIPIENT'S TIN", If(_last4, MaskTin(tin), FormatTin(tin, True))))
                 blocks.Add(Pair("RECIPIENT'S name", Join(" ", Text(row, "R_FNAME"), Text(row, "R_MNAME"), Text(row, "R_LNAME"), Text(row, "R_SUFFIX"), Text(row, "R_NAME2"))))
                 blocks.Add(Pair("Street address", Join(" ", Text(row, "RecAddress1"), Text(row, "RecAddress2"))))
                 blocks.Add(Pair("City or town, state or province, country, and ZIP", Join(" ", Text(row, "RecCity"), Text(row, "RecState"), Text(row, "RecZip"))))
-            ElseIf row.Table.Columns.Contains("R_SSN") Then
+            Else
                 blocks.Add(Pair("RECIPIENT'S name", "TOTALS"))
             End If
             If row.Table.Columns.Contains("ACCT_NO") Then blocks.Add(Pair("Account number", Text(row, "ACCT_NO")))

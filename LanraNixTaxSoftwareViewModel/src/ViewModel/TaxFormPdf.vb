@@ -1,6 +1,6 @@
 ' TaxFormPdf: the one PDF writer every PrintTax* class draws its forms with. Laser (blank) paper gets
 ' the form name, copy, box lines and labels; pre-printed paper gets the values alone at the same places.
-' Offsets are in points (12 to a line), down and right positive. Text is written uncompressed.
+' Offsets are in points (12 to a line), down and right positive.
 Imports System
 Imports System.Collections.Generic
 Imports System.IO
@@ -21,7 +21,6 @@ Namespace ViewModel
         Public Sub New(path As String, perPage As Integer, laser As Boolean, offsetDown As Single, offsetRight As Single, landscape As Boolean)
             _doc = New Document(If(landscape, PageSize.Letter.Rotate(), PageSize.Letter))
             _writer = PdfWriter.GetInstance(_doc, New FileStream(path, FileMode.Create))
-            _writer.CompressionLevel = PdfStream.NO_COMPRESSION
             _perPage = Math.Max(1, perPage)
             _laser = laser
             _dx = offsetRight : _dy = offsetDown
