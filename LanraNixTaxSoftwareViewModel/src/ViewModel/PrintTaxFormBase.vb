@@ -84,6 +84,13 @@ Namespace ViewModel
             Return If(t.Rows.Count = 0, Nothing, t.Rows(0))
         End Function
 
+        ''' <summary>Adds the rows of a summary form's print SQL (columns P_NAME ..., FEDERALID) to the next Print.</summary>
+        Protected Function AddSummary(sql As String, ParamArray parameters As SQLiteParameter()) As DataTable
+            Dim t = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "SELECT *, CAST(FEDERALID AS TEXT) AS PayerTin FROM (" & sql.Trim().TrimEnd(";"c) & ")", parameters).Tables(0)
+            _rows.AddRange(t.Rows.Cast(Of DataRow)())
+            Return t
+        End Function
+
         ''' <summary>Sums the amounts of row recipId into the totals form.</summary>
         Protected Sub Combine(compId As String, recipId As String, trans As String)
             If recipId = "99999" Then Return
@@ -146,7 +153,8 @@ Namespace ViewModel
                      Join(vbLf, Text(row, "P_NAME"), Text(row, "P_NAME2"), Text(row, "P_ADDRLN1"),
                           Join(" ", Text(row, "FilerCity"), Text(row, "FilerState"), Text(row, "FilerZip")), Text(row, "Phone"))),
                 Pair("PAYER'S TIN", FormatTin(DataEncryption.Decrypt(row("PayerTin")), False))}
-            If Not IsDBNull(row("RecipientTin")) Then
+            If Not row.Table.Columns.Contains("RecipientTin") Then
+            ElseIf Not IsDBNull(row("RecipientTin")) Then
                 Dim tin = DataEncryption.Decrypt(row("RecipientTin"))
                 blocks.Add(Pair("RECIPIENT'S TIN", If(_last4, MaskTin(tin), FormatTin(tin, True))))
                 blocks.Add(Pair("RECIPIENT'S name", Join(" ", Text(row, "R_FNAME"), Text(row, "R_MNAME"), Text(row, "R_LNAME"), Text(row, "R_SUFFIX"), Text(row, "R_NAME2"))))
