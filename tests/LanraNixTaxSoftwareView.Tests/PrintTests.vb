@@ -65,6 +65,23 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub Preview1096_SumsThePayersFormsOfTheType()
+        Using db As New ProgramDatabase()
+            Dim filer = PrintData.Seed(db, "IrsFormData1099Misc", "AmtRent", QueryBuilder.CreateView1099Misc())
+            db.Execute("UPDATE IrsFormData1099Misc SET IsVoid = 0, IsCalviTro = 0, AmtFederalIncomeTaxWithheld = 100")
+            Dim vm As New PrintTax1096(New MdiHostVm())
+            vm.RetrieveTaxData("IrsFormData1099Misc", filer, False, 0)
+            Assert.Equal(1, CInt(PrintTax1096.DtTax.Rows(0)("TotalFormCount")))
+            vm.Prepare1096ByMethod(filer.ToString(), "IrsFormData1099Misc", 0, 0)
+            Dim text = PrintData.Preview(Sub() vm.Print1096("View", "0", "0"))
+            Assert.Contains("Acme Payroll Inc", text.Keys)
+            Assert.Contains("12-3456789", text.Keys)
+            Assert.Contains("100.00", text.Keys)
+            Assert.Contains("1,234.56", text.Keys)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PaperAndOffsets_PrePrintedLeavesLabelsOutAndOffsetsShiftTheValues()
         Using db As New ProgramDatabase()
             Dim filer = PrintData.Seed(db, "IrsFormData1099Misc", "AmtRent", QueryBuilder.CreateView1099Misc())

@@ -13,7 +13,7 @@ Namespace ViewModel
         Private ReadOnly _reverted As New List(Of Object)
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            MyBase.New(currentMdiHostVm, "1096", "", "", "3 Total number of forms=TotalFormCount|4 Federal income tax withheld=FederalTaxWithheld|5 Total amount reported with this Form 1096=TotalReportedAmount|6 Type of form=FormType|Name of person to contact=CompContactName|Telephone number=Phone|Email address=CompContactEmail", 1)
+            MyBase.New(currentMdiHostVm, "1096", "", "", "3 Total number of forms=TotalFormCount|4 Federal income tax withheld=FedTax|5 Total amount reported with this Form 1096=Reported|6 Type of form=FormType|Name of person to contact=CompContactName|Telephone number=Phone|Email address=CompContactEmail", 1)
         End Sub
 
         Public Shared Property BPrintError As Boolean
@@ -33,7 +33,7 @@ Namespace ViewModel
         Public Shared Property DtTax As DataTable
 
         Public Sub Prepare1096ByMethod(compID As String, taxFormTable As String, getFillingMethod As Integer, corrected As Integer)
-            AddSummary("SELECT *, EntityName1 AS P_NAME, EntityName2 AS P_NAME2, AddressLine1 AS P_ADDRLN1, AddressLine2 AS P_ADDRLN2,
+            AddSummary("SELECT *, CAST(FederalTaxWithheld AS REAL) AS FedTax, CAST(TotalReportedAmount AS REAL) AS Reported, EntityName1 AS P_NAME, EntityName2 AS P_NAME2, AddressLine1 AS P_ADDRLN1, AddressLine2 AS P_ADDRLN2,
                 AddressCity AS FilerCity, AddressStateOrProvince AS FilerState, AddressPostalCode AS FilerZip, TaxId AS FEDERALID FROM (" &
                 QueryBuilder.Get1096DataForPrint(CInt(compID), taxFormTable, corrected, getFillingMethod).Trim().TrimEnd(";"c) & ")")
         End Sub
