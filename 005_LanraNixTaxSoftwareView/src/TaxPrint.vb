@@ -98,7 +98,11 @@ Partial Friend Class TaxPrint
     ''' This changes the current Windows user's default printer, not a setting local to this
     ''' application. Every other program sees the new default after a successful call.
     ''' </summary>
-    Public Declare Auto Function SetDefaultPrinter Lib "winspool.drv" (ByVal pszPrinter As String) As Boolean
+    Private Declare Auto Function SetDefaultPrinterWin Lib "winspool.drv" Alias "SetDefaultPrinter" (ByVal pszPrinter As String) As Boolean
+    Public Shared Function SetDefaultPrinter(ByVal pszPrinter As String) As Boolean
+        If Environment.OSVersion.Platform <> PlatformID.Unix Then Return SetDefaultPrinterWin(pszPrinter)
+        Return Process.Start("lpoptions", "-d """ & pszPrinter & """").WaitForExit(10000)
+    End Function
 
 #End Region
 

@@ -4,6 +4,9 @@ Imports System.Text
 Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 
+' Base.DataConnString is one shared setting, so the test classes of this assembly must not run in parallel.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Print Forms: each form family previewed through its PrintTax* class as TaxPrint calls it,
 ''' the PDF's text read back, then the rules (paper kind, offsets, last-4 SSN, totals, printed flags, alignment).</summary>
 Public Class PrintTests

@@ -291,7 +291,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub UpdateNullValueW2C()
-            Throw New NotImplementedException()
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE IrsFormDataW2C SET IsPrinted = IFNULL(IsPrinted, 0), IsVoid = IFNULL(IsVoid, 0), IsCalviTro = IFNULL(IsCalviTro, 0)", Nothing)
         End Sub
 
         Public ReadOnly Property ValueOfTransIdForTotals As String
