@@ -313,10 +313,10 @@ Namespace ViewModel
             Return Path.Combine(TempFolder, name & "_" & DateTime.Now.Ticks & ".pdf")
         End Function
 
-        ''' <summary>"View" opens the PDF with the desktop's viewer; any other output prints it on the default printer.</summary>
+        ''' <summary>"View" opens the PDF with the desktop's viewer (xdg-open on Linux); any other output prints it on the default printer (lp).</summary>
         Friend Shared Sub Output(outputKind As String, pdfPath As String)
             If outputKind = "View" Then
-                Process.Start(pdfPath)
+                Process.Start(If(Environment.OSVersion.Platform = PlatformID.Unix, New ProcessStartInfo("xdg-open", ControlChars.Quote & pdfPath & ControlChars.Quote) With {.UseShellExecute = False}, New ProcessStartInfo(pdfPath)))
             ElseIf Environment.OSVersion.Platform = PlatformID.Unix Then
                 Dim lp = Process.Start(New ProcessStartInfo("lp", ControlChars.Quote & pdfPath & ControlChars.Quote) With {.UseShellExecute = False, .RedirectStandardError = True})
                 Dim err = lp.StandardError.ReadToEnd()
