@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1098(output As String, type As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, type, twipUpDown, twipLeftRight, printType)
+            Print(output, type, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub Print1098Instructions(arg1 As String, arg2 As String)

@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099A(output As String, arg2 As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, arg2, twipUpDown, twipLeftRight, printType)
+            Print(output, arg2, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub Print1099AInstructions(arg1 As String, arg2 As String)

@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099C(output As String, copy As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, copy, twipUpDown, twipLeftRight, printType)
+            Print(output, copy, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub Print1099CInstructions(arg1 As String, arg2 As String)

@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099G(output As String, formType As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, formType, twipUpDown, twipLeftRight, printType)
+            Print(output, formType, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub Print1099GInstructions(arg1 As String, arg2 As String)

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits PrintTaxFormBase
 
         Public Sub New(currentMdiHostVm As MdiHostVm)
-            MyBase.New(currentMdiHostVm, "1099-NEC", "IrsFormData1099Nec", "viewForm1099NecPerRecipientPerFiler", "1 Nonemployee compensation=Non_Emp|2 Direct sales of $5,000 or more=IsDirectSales|4 Federal income tax withheld=FEDTX_WH|5 State tax withheld=STATETX1,STATETX2|6 State/Payer's state no.=P_STATE1,P_STATEID1,P_STATE2,P_STATEID2|7 State income=STATEINC1,STATEINC2", 3)
+            MyBase.New(currentMdiHostVm, "1099-NEC", "IrsFormData1099Nec", "viewForm1099NecPerRecipientPerFiler", "1 Nonemployee compensation=Non_Emp|4 Federal income tax withheld=FEDTX_WH|5 State tax withheld=STATETX1,STATETX2|6 State/Payer's state no.=P_STATE1,P_STATEID1,P_STATE2,P_STATEID2|7 State income=STATEINC1,STATEINC2", 3)
         End Sub
 
         Public Shared Property BPrintError As Boolean

@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099Patr(output As String, boxNum As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, boxNum, twipUpDown, twipLeftRight, printType)
+            Print(output, boxNum, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub Print1099PatrInstructions(arg1 As String, arg2 As String)

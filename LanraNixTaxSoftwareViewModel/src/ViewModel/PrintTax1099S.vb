@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099S(output As String, areaTaxType As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, areaTaxType, twipUpDown, twipLeftRight, printType)
+            Print(output, areaTaxType, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub Print1099SInstructions(arg1 As String, arg2 As String)

@@ -123,8 +123,9 @@ Namespace ViewModel
         End Sub
 
         ''' <summary>Writes the prepared forms under the copy to a temporary PDF, then opens it ("View") or
-        ''' sends it to the default printer; the prepared forms, masking and extra printing are then cleared.</summary>
-        Protected Sub Print(output As String, copy As String, twipUpDown As String, twipLeftRight As String, printType As String, Optional landscape As Boolean = False)
+        ''' sends it to the default printer; the prepared forms, masking and extra printing are then cleared. Continuous
+        ''' forms (yearWidth 2 or 4) print the calendar year with that many digits.</summary>
+        Protected Sub Print(output As String, copy As String, twipUpDown As String, twipLeftRight As String, printType As String, Optional landscape As Boolean = False, Optional yearWidth As Integer = 0)
             Dim rows = New List(Of DataRow)(_rows)
             If _extra IsNot Nothing Then
                 For i = 1 To If(_extra.Contains("And"), 2, If(_extra.StartsWith("Void"), 1, 0)) : rows.Add(Nothing) : Next
@@ -137,7 +138,9 @@ Namespace ViewModel
                     If row Is Nothing Then
                         pdf.AddForm("Form " & _formName, "Copy " & copy, New List(Of KeyValuePair(Of String, String)) From {Pair("", "VOID")}, New List(Of KeyValuePair(Of String, String)))
                     Else
-                        pdf.AddForm("Form " & _formName, "Copy " & copy, LeftBlocks(row), BoxesOf(row))
+                        Dim boxes = BoxesOf(row)
+                        If yearWidth > 0 Then boxes.Insert(0, Pair("For calendar year", Right(BaseVm.SoftwareTaxYear, yearWidth)))
+                        pdf.AddForm("Form " & _formName, "Copy " & copy, LeftBlocks(row), boxes)
                     End If
                 Next
                 pdf.Close()

@@ -148,7 +148,10 @@ Namespace ViewModel
         End Property
 
         Public Shared Function IsSameCalendarYear() As Boolean
-            Throw New NotImplementedException()
+            Dim printedYear = CStr(Date.Today.Year - 1)
+            If BaseVm.SoftwareTaxYear = printedYear Then Return True
+            Return MessageBox.Show("The forms will print calendar year " & BaseVm.SoftwareTaxYear & ", not " & printedYear & ". Print them anyway?",
+                                   "Tax Form Printing", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes
         End Function
 
         Public Shared Function List1095BToView(items As Integer, arg2 As String) As String

@@ -37,7 +37,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintW2G(output As String, areaTaxType As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, areaTaxType, twipUpDown, twipLeftRight, printType)
+            Print(output, areaTaxType, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
         Public Sub PrintW2GInstructions(arg1 As String, arg2 As String)
