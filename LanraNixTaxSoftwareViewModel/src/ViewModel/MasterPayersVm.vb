@@ -1,6 +1,7 @@
-' MasterPayersVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' MasterPayersVm: the payer list of Manage Payers & Recipients.
 Imports System
 Imports System.Collections.Generic
+Imports System.ComponentModel
 
 Namespace ViewModel
     Public Class MasterPayersVm
@@ -10,14 +11,18 @@ Namespace ViewModel
             _currentMdiHostVm = currentMdiHostVm
         End Sub
 
-        Public ReadOnly Property Filers As List(Of Object)
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
+        ''' <summary>Refilled in place by GetData, so a grid bound to it shows the reloaded list.</summary>
+        Public ReadOnly Property Filers As New BindingList(Of FilerVm)
 
         Public Sub GetData()
-            Throw New NotImplementedException()
+            _currentMdiHostVm.GetFilers()
+            Filers.RaiseListChangedEvents = False
+            Filers.Clear()
+            For Each filer As FilerVm In _currentMdiHostVm.Filers
+                Filers.Add(filer)
+            Next
+            Filers.RaiseListChangedEvents = True
+            Filers.ResetBindings()
         End Sub
     End Class
 End Namespace

@@ -287,10 +287,6 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function DropDownWidth(payer As ComboBox) As Integer
-            Throw New NotImplementedException()
-        End Function
-
         Public ReadOnly Property ExcelImportHelpTopic As Object
             Get
                 Throw New NotImplementedException()
@@ -298,12 +294,6 @@ Namespace ViewModel
         End Property
 
         Public ReadOnly Property ExtensionRequest As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property Filers As List(Of Object)
             Get
                 Throw New NotImplementedException()
             End Get
@@ -320,18 +310,6 @@ Namespace ViewModel
         End Function
 
         Public Function GetCalviTro1Site(productKey As String) As String
-            Throw New NotImplementedException()
-        End Function
-
-        Public Sub GetData()
-            Throw New NotImplementedException()
-        End Sub
-
-        Public Function GetDetails(qry As String) As DataTable
-            Throw New NotImplementedException()
-        End Function
-
-        Public Function GetFilers() As Integer
             Throw New NotImplementedException()
         End Function
 
@@ -416,12 +394,6 @@ Namespace ViewModel
         End Function
 
         Public ReadOnly Property IsWebServiceExist As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ListOfStatesOrProvinces As IEnumerable(Of Object)
             Get
                 Throw New NotImplementedException()
             End Get
@@ -570,12 +542,6 @@ Namespace ViewModel
         End Property
 
         Public Property TaxSoftware As String
-
-        Public Property TopColIndex As Integer
-
-        Public Sub UpdateDetails(qy As String)
-            Throw New NotImplementedException()
-        End Sub
 
         Public Sub UpdatePartnerSite()
             Throw New NotImplementedException()

@@ -1,11 +1,13 @@
-' StateCodeVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' StateCodeVm: a payer's state ids (StateCode rows; FilerID 0 holds those of a payer not yet saved).
 Imports System
 Imports System.Data
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class StateCodeVm
         Public Sub Delete()
-            Throw New NotImplementedException()
+            Execute("DELETE FROM StateCode WHERE Id = @Id;", New SQLiteParameter("@Id", SId))
         End Sub
 
         Public Property FilerEin As String
@@ -13,19 +15,21 @@ Namespace ViewModel
         Public Property Filerld As Integer
 
         Public Function GetStateByStateCode(state As String, payerId As Object) As DataTable
-            Throw New NotImplementedException()
+            Return Query("SELECT Id, StateCode, StateID FROM StateCode WHERE StateCode = @StateCode AND FilerID = @FilerId;",
+                         New SQLiteParameter("@StateCode", state), New SQLiteParameter("@FilerId", CInt(payerId)))
         End Function
 
         Public Function GetStateCode() As DataTable
-            Throw New NotImplementedException()
+            Return GetStateTaxData()
         End Function
 
-        Public Function GetStateTaxData() As Object
-            Throw New NotImplementedException()
+        Public Function GetStateTaxData() As DataTable
+            Return Query("SELECT Id, StateCode, StateID FROM StateCode WHERE FilerID = @FilerId ORDER BY StateCode;", New SQLiteParameter("@FilerId", Filerld))
         End Function
 
         Public Sub SaveStateCode()
-            Throw New NotImplementedException()
+            Execute("INSERT INTO StateCode (StateCode, StateID, FilerID) VALUES (@StateCode, @StateId, @FilerId);",
+                    New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateId", StateId), New SQLiteParameter("@FilerId", Filerld))
         End Sub
 
         Public Property SId As Integer
@@ -34,24 +38,34 @@ Namespace ViewModel
 
         Public Property StateId As String
 
+        ''' <summary>The expected form of the state id of StateCode.</summary>
         Public ReadOnly Property StateIdErrorMsg As Object
             Get
-                Throw New NotImplementedException()
+                Return $"Invalid State ID. The State ID must be {FilerAndRecipientValidator.StateIdFormat(StateCode)}."
             End Get
         End Property
 
         Public ReadOnly Property StateIdErrorTitle As Object
             Get
-                Throw New NotImplementedException()
+                Return " State ID"
             End Get
         End Property
 
         Public Sub UpdateStateCode()
-            Throw New NotImplementedException()
+            Execute("UPDATE StateCode SET StateID = @StateId WHERE StateCode = @StateCode AND FilerID = @FilerId;",
+                    New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateId", StateId), New SQLiteParameter("@FilerId", Filerld))
         End Sub
 
         Public Sub UpdateStateIdTaxForms()
-            Throw New NotImplementedException()
+            Execute(QueryBuilder.UpdateTaxTableWithStateId())
+        End Sub
+
+        Private Shared Function Query(sql As String, ParamArray p As SQLiteParameter()) As DataTable
+            Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, p).Tables(0)
+        End Function
+
+        Private Shared Sub Execute(sql As String, ParamArray p As SQLiteParameter())
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, sql, p)
         End Sub
     End Class
 End Namespace
