@@ -93,7 +93,7 @@ Namespace ViewModel
             EntityName1 = Text(row, "EntityName1") : EntityName2 = Text(row, "EntityName2")
             PersonNameFirst = Text(row, "PersNameFirst") : PersonNameMiddle = Text(row, "PersNameMiddle")
             PersonNameLast = Text(row, "PersNameLast") : PersonNameSuffix = Text(row, "PersNameSuffix")
-            TaxId = DataEncryption.Decrypt(row("TaxId"))
+            TaxId = DataEncryption.Decrypt(row("TaxIdText"))
             IsTaxIdSsn = Not IsDBNull(row("IsTaxIdSsn")) AndAlso Convert.ToBoolean(row("IsTaxIdSsn"))
             AddressLine1 = Text(row, "AddressStreetLine1") : AddressLine2 = Text(row, "AddressStreetLine2")
             City = Text(row, "AddressCity") : StateOrProvince = Text(row, "AddressStateOrProvince")

@@ -12,7 +12,7 @@ Namespace ViewModel
     Public Class FilerVm
         Inherits BaseBusinessEntityVm
 
-        Friend Const SelectFilers As String = "SELECT Filer.Id, BusinessEntity.Id AS BeId, BusinessEntity.* FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id"
+        Friend Const SelectFilers As String = "SELECT Filer.Id, BusinessEntity.Id AS BeId, CAST(BusinessEntity.TaxId AS TEXT) AS TaxIdText, BusinessEntity.* FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id"
 
         Public Sub New()
         End Sub

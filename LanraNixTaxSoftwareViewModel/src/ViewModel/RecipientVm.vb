@@ -9,7 +9,7 @@ Namespace ViewModel
     Public Class RecipientVm
         Inherits BaseBusinessEntityVm
 
-        Friend Const SelectRecipients As String = "SELECT Recipient.Id, Recipient.FilerId, BusinessEntity.Id AS BeId, BusinessEntity.* FROM Recipient INNER JOIN BusinessEntity ON Recipient.RecipientEntityId = BusinessEntity.Id"
+        Friend Const SelectRecipients As String = "SELECT Recipient.Id, Recipient.FilerId, BusinessEntity.Id AS BeId, CAST(BusinessEntity.TaxId AS TEXT) AS TaxIdText, BusinessEntity.* FROM Recipient INNER JOIN BusinessEntity ON Recipient.RecipientEntityId = BusinessEntity.Id"
 
         Public Sub New()
         End Sub
