@@ -1,5 +1,8 @@
 Imports System.Data.SQLite
 
+' Base.DataConnString is shared: test classes each making a ProgramDatabase must not run at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class PayersTests
 
     Private Shared Function NewPayer(host As MdiHostVm, name As String) As FilerVm
