@@ -280,7 +280,7 @@ Partial Friend Class Filer
         ' after a cancel.
         Gvm.DeleteTempStateCode()
         _vm.Reload = 0
-        Dispose()
+        Close()
     End Sub
 
     ''' <summary>

@@ -86,7 +86,7 @@ Partial Friend Class Filer
         End If
 
         ' Runs whether the user answered Yes or No, so the dialog closes either way.
-        Me.Dispose()
+        Me.Close()
 
 	End Sub
 

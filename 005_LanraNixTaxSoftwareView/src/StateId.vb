@@ -68,8 +68,8 @@ Public Class StateId
         DisableSort()
     End Sub
     Private Sub btClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btClose.Click
-        ' Dispose closes the form and releases it, so this instance cannot be shown again.
-        Me.Dispose()
+        ' Close ends the dialog (under Mono, Dispose inside ShowDialog leaves the owner disabled).
+        Me.Close()
     End Sub
 
     Private Sub BtSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtSave.Click

@@ -136,6 +136,11 @@ Namespace ViewModel
             Return BusinessEntityId
         End Function
 
+        ''' <summary>A deleted entity no longer matches the database, so IsDirty stays True.</summary>
+        Protected Sub MarkDeleted()
+            _loaded = Nothing
+        End Sub
+
         Protected Shared Function Query(sql As String, ParamArray p As SQLiteParameter()) As DataTable
             Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, p).Tables(0)
         End Function

@@ -123,6 +123,7 @@ Namespace ViewModel
             Execute("DELETE FROM BusinessEntity WHERE Id IN (SELECT RecipientEntityId FROM Recipient WHERE FilerId = @FilerId);", p)
             Execute(QueryBuilder.DeleteRecipientsOfFiler, p)
             Execute("DELETE FROM StateCode WHERE FilerID = @FilerId; DELETE FROM Filer WHERE Id = @FilerId; DELETE FROM BusinessEntity WHERE Id = @EntityId;", p)
+            MarkDeleted()
         End Sub
     End Class
 End Namespace

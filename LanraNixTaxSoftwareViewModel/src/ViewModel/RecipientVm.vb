@@ -73,6 +73,7 @@ Namespace ViewModel
             Dim sql = String.Concat(formTables.Rows.Cast(Of DataRow)().Select(Function(r) $"DELETE FROM {r("name")} WHERE RecipientId = @Id;"))
             Execute(sql & "DELETE FROM Recipient WHERE Id = @Id; DELETE FROM BusinessEntity WHERE Id = @EntityId;",
                     New SQLiteParameter("@Id", Id), New SQLiteParameter("@EntityId", BusinessEntityId))
+            MarkDeleted()
         End Sub
     End Class
 End Namespace
