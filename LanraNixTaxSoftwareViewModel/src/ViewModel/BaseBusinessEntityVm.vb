@@ -6,7 +6,7 @@ Imports System.Data.SQLite
 Imports LanraNix.Utilities
 
 Namespace ViewModel
-    Public Class BaseBusinessEntityVm
+    Public MustInherit Class BaseBusinessEntityVm
         Private _loaded As String = String.Empty
 
         Public Property AddressLine1 As String = String.Empty
@@ -23,9 +23,7 @@ Namespace ViewModel
 
         Public Property CountryCode As String = String.Empty
 
-        Public Overridable Sub Delete()
-            Throw New NotImplementedException()
-        End Sub
+        Public MustOverride Sub Delete()
 
         Public Property Email As String = String.Empty
 
@@ -63,9 +61,7 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Overridable Function Update() As Object
-            Throw New NotImplementedException()
-        End Function
+        Public MustOverride Function Update() As Object
 
         Public Property BusinessEntityId As Integer
 
