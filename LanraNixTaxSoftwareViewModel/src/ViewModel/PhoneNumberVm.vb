@@ -1,4 +1,4 @@
-' PhoneNumberVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' PhoneNumberVm: the phone number of a payer or recipient.
 Imports System
 
 Namespace ViewModel
