@@ -16,7 +16,7 @@ Namespace ViewModel
 
         Public Function GetStateByStateCode(state As String, payerId As Object) As DataTable
             Return Query("SELECT Id, StateCode, StateID FROM StateCode WHERE StateCode = @StateCode AND FilerID = @FilerId;",
-                         New SQLiteParameter("@StateCode", state), New SQLiteParameter("@FilerId", CInt(payerId)))
+                         New SQLiteParameter("@StateCode", state), New SQLiteParameter("@FilerId", payerId))
         End Function
 
         Public Function GetStateCode() As DataTable
