@@ -55,7 +55,7 @@ Namespace ViewModel
 
         Public ReadOnly Property Filers As List(Of FilerVm)
             Get
-                Return MdiHostVm.LoadFilers()
+                Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, FilerVm.SelectFilers & " ORDER BY BusinessEntity.EntityName1, Filer.Id;").Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) New FilerVm(r)).ToList()
             End Get
         End Property
 

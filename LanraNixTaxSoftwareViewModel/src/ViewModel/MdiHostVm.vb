@@ -37,21 +37,11 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Sub GetData()
-            Throw New NotImplementedException()
-        End Sub
-
         Public Sub GoldeMasterMessage(arg1 As String)
             Throw New NotImplementedException()
         End Sub
 
         Public ReadOnly Property IsWebServiceExist As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property ListOfStatesOrProvinces As IEnumerable(Of Object)
             Get
                 Throw New NotImplementedException()
             End Get
@@ -76,11 +66,5 @@ Namespace ViewModel
         End Property
 
         Public Property TaxSoftware As String
-
-        Public Property TopColIndex As Integer
-
-        Public Sub UpdateDetails(qy As String)
-            Throw New NotImplementedException()
-        End Sub
     End Class
 End Namespace
