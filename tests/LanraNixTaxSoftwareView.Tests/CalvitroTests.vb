@@ -33,7 +33,7 @@ End Class
 Public Module CalvitroData
 
     Public Function SeedTwoForms(db As ProgramDatabase) As Integer
-        db.Execute("INSERT INTO Preparer (ProductKey, PreparerEmail, IsUsed) VALUES ('', 'ann@example.com', 0);")
+        db.Execute("UPDATE Preparer SET PreparerEmail = 'ann@example.com', IsUsed = 0;")
         db.Execute("INSERT INTO BusinessEntity (Id, EntityName1, TaxId) VALUES (1, 'Acme Tools', @tin);", New SQLiteParameter("@tin", DataEncryption.Encrypt("12-3456789")))
         db.Execute("INSERT INTO Filer (Id, FilerEntityId) VALUES (1, 1);")
         For recipient As Integer = 1 To 2

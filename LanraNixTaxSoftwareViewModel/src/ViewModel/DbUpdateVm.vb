@@ -66,7 +66,7 @@ Namespace ViewModel
                 Sub() Run(QueryBuilder.ModifyTable1099Int()),
                 Sub() RunIfFails(QueryBuilder.Check1099PatrTable(), QueryBuilder.ModifiedTable1099Patr()),
                 Sub() Run(QueryBuilder.DeleteDupTransaction1099Patr()),
-                Sub() Run(QueryBuilder.CreateTable1099R()),
+                Sub() RunIfFails("SELECT AmtToIRR, FirstYearOfRoth, IsFATCA, PaymentDate FROM IrsFormData1099R LIMIT 0;", QueryBuilder.CreateTable1099R()),
                 Sub() RunIfFails(QueryBuilder.Check1094Ctable(), QueryBuilder.CreateTable1094C()),
                 Sub() RunIfFails(QueryBuilder.Check1095Ctable(), QueryBuilder.CreateTable1095C()),
                 Sub() Run(QueryBuilder.CreateTableW3() & QueryBuilder.CreateTempW3() & QueryBuilder.CreateTempCalvitroList()),
