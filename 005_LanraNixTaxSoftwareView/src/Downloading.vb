@@ -9,6 +9,8 @@ Public Class Downloading
 #Region "Constructor"
     Public Sub New(version As String, productId As Integer)
         InitializeComponent()
+        ' The handle ties the form to the thread that makes it, so the download's events (raised on other threads) are invoked there.
+        CreateHandle()
         checker = New UpdateChecker(version, productId)
 
         AddHandler checker.DownloadFileStarted, AddressOf FileDownloadStarted

@@ -40,7 +40,8 @@ Partial Friend Class MdiHost
                         Return UpdaterStatus.Downloading
                     End If
                 End If
-
+            Else
+                Return UpdaterStatus.NoFileToInstall
             End If
 
         Catch ex As Exception
