@@ -127,7 +127,7 @@ Namespace ViewModel
 
         Public Overridable ReadOnly Property StrFolder As String
             Get
-                Throw New NotImplementedException()
+                Return "Instructions"
             End Get
         End Property
 

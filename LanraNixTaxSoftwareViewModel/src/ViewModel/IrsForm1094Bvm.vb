@@ -15,7 +15,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1095BInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i109495b.pdf"
             End Get
         End Property
 

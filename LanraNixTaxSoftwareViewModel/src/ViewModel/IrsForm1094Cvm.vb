@@ -89,7 +89,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1095CInstuction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i109495c.pdf"
             End Get
         End Property
 

@@ -35,7 +35,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1095bInstruction As String
             Get
-                Throw New NotImplementedException()
+                Return "i109495b.pdf"
             End Get
         End Property
 

@@ -23,7 +23,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1096Instruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099gi.pdf"
             End Get
         End Property
 

@@ -15,7 +15,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1098TInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1098e and 1098t.pdf"
             End Get
         End Property
 

@@ -15,7 +15,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1098Instruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1098.pdf"
             End Get
         End Property
 

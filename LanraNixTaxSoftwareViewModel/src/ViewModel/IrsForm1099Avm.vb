@@ -24,7 +24,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099AInstruction As String
             Get
-                Throw New NotImplementedException()
+                Return "i1099a and 1099c.pdf"
             End Get
         End Property
 

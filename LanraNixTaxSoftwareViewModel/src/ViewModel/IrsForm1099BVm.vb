@@ -68,7 +68,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099BInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099b.pdf"
             End Get
         End Property
 

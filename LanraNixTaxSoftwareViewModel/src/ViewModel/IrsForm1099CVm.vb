@@ -26,7 +26,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099CInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099a and 1099c.pdf"
             End Get
         End Property
 

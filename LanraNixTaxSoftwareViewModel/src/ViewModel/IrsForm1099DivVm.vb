@@ -26,7 +26,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099DivInstruction As String
             Get
-                Throw New NotImplementedException()
+                Return "i1099div.pdf"
             End Get
         End Property
 

@@ -28,7 +28,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099GInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099g.pdf"
             End Get
         End Property
 

@@ -20,7 +20,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099IntInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099int.pdf"
             End Get
         End Property
 

@@ -14,7 +14,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099MiscInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099msc.pdf"
             End Get
         End Property
 

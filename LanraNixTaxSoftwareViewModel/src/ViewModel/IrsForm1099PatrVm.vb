@@ -36,7 +36,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099PatrInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099patr.pdf"
             End Get
         End Property
 

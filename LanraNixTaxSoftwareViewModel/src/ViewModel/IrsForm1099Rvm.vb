@@ -38,7 +38,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099RInstruction As String
             Get
-                Throw New NotImplementedException()
+                Return "i1099r and 5498.pdf"
             End Get
         End Property
 

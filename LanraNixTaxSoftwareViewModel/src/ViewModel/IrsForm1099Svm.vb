@@ -24,7 +24,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099SInstruction As String
             Get
-                Throw New NotImplementedException()
+                Return "i1099s.pdf"
             End Get
         End Property
 

@@ -47,7 +47,7 @@ Namespace ViewModel
 
         Public ReadOnly Property F1099RInstruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "i1099r and 5498.pdf"
             End Get
         End Property
 

@@ -25,7 +25,7 @@ Namespace ViewModel
 
         Public ReadOnly Property Fw2GInstruction As String
             Get
-                Throw New NotImplementedException()
+                Return "iw2g.pdf"
             End Get
         End Property
 

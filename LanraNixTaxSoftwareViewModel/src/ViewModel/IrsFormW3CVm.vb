@@ -68,7 +68,7 @@ Namespace ViewModel
 
         Public ReadOnly Property Fw2Instruction As String
             Get
-                Throw New NotImplementedException()
+                Return "iw2-w3-w2c-w3c.pdf"
             End Get
         End Property
 

@@ -36,7 +36,7 @@ Namespace ViewModel
 
         Public ReadOnly Property Fw2Instruction As Object
             Get
-                Throw New NotImplementedException()
+                Return "iw2-w3-w2c-w3c.pdf"
             End Get
         End Property
 

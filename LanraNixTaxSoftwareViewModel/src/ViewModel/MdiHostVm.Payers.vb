@@ -56,5 +56,17 @@ Namespace ViewModel
             Public Property Name As String
             Public Property CountryCode As String
         End Class
+
+        Public ReadOnly Property PayerHelpTopic As Object
+            Get
+                Return "Payers.htm"
+            End Get
+        End Property
+
+        Public ReadOnly Property RecipientHelpTopic As Object
+            Get
+                Return "Recipients.htm"
+            End Get
+        End Property
     End Class
 End Namespace

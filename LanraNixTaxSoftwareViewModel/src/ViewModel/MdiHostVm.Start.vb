@@ -232,6 +232,18 @@ Namespace ViewModel
             Return ConfigurationManager.AppSettings("CheckInternetConnection") = "True"
         End Function
 
+        ''' <summary>The tax-form menu's message for a form the edition lacks (formName is the box's title).</summary>
+        Public Sub GoldeMasterMessage(formName As String)
+            MsgBox(FormAvailable, MsgBoxStyle.Information, formName)
+        End Sub
+
+        ''' <summary>Whether the web service (InternetCheckUrl) answers.</summary>
+        Public ReadOnly Property IsWebServiceExist As Boolean
+            Get
+                Return IsInternetConnected()
+            End Get
+        End Property
+
         ''' <summary>Asks the address in the InternetCheckUrl setting; no answer (or no setting) means offline.</summary>
         Public Function IsInternetConnected() As Boolean
             Try

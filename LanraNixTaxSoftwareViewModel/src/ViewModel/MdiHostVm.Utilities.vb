@@ -56,5 +56,23 @@ Namespace ViewModel
                 Return "Benefits of E-file"
             End Get
         End Property
+
+        Public ReadOnly Property AcaRollDataAllCompanies As String
+            Get
+                Return "All Companies"
+            End Get
+        End Property
+
+        Public ReadOnly Property AcaRollDataSingleCompany As String
+            Get
+                Return "Single Company"
+            End Get
+        End Property
+
+        Public ReadOnly Property PrintHelpTopic As Object
+            Get
+                Return 1
+            End Get
+        End Property
     End Class
 End Namespace

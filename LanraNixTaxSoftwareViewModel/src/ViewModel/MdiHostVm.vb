@@ -7,18 +7,6 @@ Imports LanraNix.TaxSoftware.Enums
 
 Namespace ViewModel
     Partial Public Class MdiHostVm
-        Public ReadOnly Property AcaRollDataAllCompanies As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property AcaRollDataSingleCompany As String
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Property BExit As Boolean
 
         Public Property BInitial As Boolean
@@ -32,34 +20,6 @@ Namespace ViewModel
         Public Property DefaultPrinter As String
 
         Public ReadOnly Property ExcelImportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public Sub GoldeMasterMessage(arg1 As String)
-            Throw New NotImplementedException()
-        End Sub
-
-        Public ReadOnly Property IsWebServiceExist As Boolean
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property PayerHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property PrintHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
-        Public ReadOnly Property RecipientHelpTopic As Object
             Get
                 Throw New NotImplementedException()
             End Get

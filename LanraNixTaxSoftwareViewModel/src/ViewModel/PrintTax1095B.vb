@@ -48,7 +48,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1095BInstructions(arg1 As String)
-            Throw New NotImplementedException()
+            PrintInstructions("View", "i109495b.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -29,7 +29,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1095CInstructions(arg1 As String, arg2 As String, arg3 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "i109495c.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -29,7 +29,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1098EInstructions(arg1 As String, arg2 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "i1098e and 1098t.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

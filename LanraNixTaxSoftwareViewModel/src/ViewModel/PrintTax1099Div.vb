@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099DivInstructions(arg1 As String, arg2 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "i1099div.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

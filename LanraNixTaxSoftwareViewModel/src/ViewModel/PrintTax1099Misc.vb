@@ -29,7 +29,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print1099MiscInstructions(arg1 As String, arg2 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "i1099msc.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -25,7 +25,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub Print5498Instructions(arg1 As String, arg2 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "i1099r and 5498.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -209,6 +209,12 @@ Namespace ViewModel
             Return If(ssn, tin.Substring(0, 3) & "-" & tin.Substring(3, 2) & "-" & tin.Substring(5), tin.Substring(0, 2) & "-" & tin.Substring(2))
         End Function
 
+        ''' <summary>Opens ("View") or prints the form's IRS instruction PDF from the program's Instructions folder; a missing file gets OpenSite's message.</summary>
+        Protected Shared Sub PrintInstructions(output As String, fileName As String)
+            Dim pdf = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Instructions", fileName)
+            If File.Exists(pdf) Then PrintTaxForms.Output(output, pdf) Else WebApiCall.OpenSite(pdf)
+        End Sub
+
         ''' <summary>Marks the form row recipId printed or not printed.</summary>
         Protected Sub SetPrinted(recipId As String, printed As Boolean)
             If recipId = "99999" Then Return

@@ -41,7 +41,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintW2Instructions(arg1 As String, arg2 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "iw2-w3-w2c-w3c.pdf")
         End Sub
 
         Public Sub SetNotPrintedW2(recipId As String, trans As String)

@@ -41,7 +41,7 @@ Namespace ViewModel
         End Sub
 
         Public Sub PrintW2GInstructions(arg1 As String, arg2 As String)
-            Throw New NotImplementedException()
+            PrintInstructions(arg1, "iw2g.pdf")
         End Sub
 
         Public Sub SetNotPrintedW2G(recipId As String, trans As String)
