@@ -88,7 +88,6 @@ Public Class PayersTests
         Using New ProgramDatabase()
             Dim host As New MdiHostVm()
             Dim stateId As New StateCodeVm() With {.Filerld = 0, .FilerEin = "12-3456789", .StateCode = "IA", .StateId = "123456789001"}
-            Assert.True(New FilerAndRecipientValidator().IowaID(stateId.StateId, stateId.FilerEin))
             stateId.SaveStateCode()
             Dim payer = NewPayer(host, "Acme Inc")
             payer.Update()

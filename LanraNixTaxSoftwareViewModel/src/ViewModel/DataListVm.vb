@@ -81,8 +81,10 @@ Namespace ViewModel
                  grid, filerId, hasText, If(Array.IndexOf(BottomColumns, colName) >= 0, colName, Nothing), New SQLiteParameter("@Method", getFillingMethod))
         End Sub
 
+        ''' <summary>The W-3's ready list for one state: the payer's finished W-2s with that state on either state line.</summary>
         Public Sub CollectFilledW2RecipientsChange(id As Integer, recipFormsReadyForFiling As DataGridView, statecode As String)
-            Throw New NotImplementedException()
+            Bind($"{GridColumns}, CAST(t.Id AS TEXT) AS ClientId{RecipientsOfFiler.Replace(" WHERE ", " JOIN IrsFormDataW2 t ON t.RecipientId = r.Id WHERE t.IsFinished = 1 AND @State IN (t.StateCode1, t.StateCode2) AND ")}",
+                 recipFormsReadyForFiling, id, String.Empty, Nothing, New SQLiteParameter("@State", statecode))
         End Sub
 
         Public Sub PopulateFilledRecipients(selectedFilerId As Integer, recipFormsReadyForFiling As DataGridView, getFillingMethod As Integer, colName As String)

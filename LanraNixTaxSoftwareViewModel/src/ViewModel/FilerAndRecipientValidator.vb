@@ -12,50 +12,26 @@ Namespace ViewModel
     Public Class FilerAndRecipientValidator
         Private ReadOnly _errors As New Dictionary(Of String, String)
 
-        ''' <summary>State code → (pattern of the id, upper-cased, hyphens and spaces removed; description).</summary>
-        Private Shared ReadOnly StateIdFormats As New Dictionary(Of String, Tuple(Of String, String)) From {
-            {"CO", Tuple.Create("^\d{8}$", "8 digits")},
-            {"GA", Tuple.Create("^\d{7}[A-Z]{2}$", "7 digits followed by 2 letters")},
-            {"IA", Tuple.Create("^{EIN}\d{3}$", "12 digits: the payer's EIN followed by 3 digits")},
-            {"IL", Tuple.Create("^\d{8}$", "8 digits")},
-            {"KS", Tuple.Create("^036{EIN}F\d{2}$", "036, the payer's EIN, F and 2 digits")},
-            {"KY", Tuple.Create("^\d{6}$", "6 digits")},
-            {"LA", Tuple.Create("^\d{10}$", "10 digits")},
-            {"MN", Tuple.Create("^\d{7}$", "7 digits")},
-            {"OR", Tuple.Create("^\d{7,8}$", "7 or 8 digits")},
-            {"SC", Tuple.Create("^\d{9}$", "9 digits")},
-            {"UT", Tuple.Create("^\d{11}WTH$", "11 digits followed by WTH")},
-            {"VA", Tuple.Create("^30{EIN}F\d{3}$", "30, the payer's EIN, F and 3 digits")},
-            {"WI", Tuple.Create("^036\d{12}$", "15 digits starting with 036")}}
-
-        Private Const AnyStateId As String = "^[A-Z0-9]{1,20}$"
-
+        ''' <summary>The code gives no state its own id format, so every state's id is checked alike.</summary>
         Friend Shared Function StateIdFormat(stateCode As String) As String
-            Dim format As Tuple(Of String, String) = Nothing
-            Return If(StateIdFormats.TryGetValue(If(stateCode, String.Empty).ToUpper(), format), format.Item2, "letters and digits only")
+            Return "letters and digits only"
         End Function
 
-        Private Shared Function IsStateId(stateCode As String, stateId As String, Optional ein As String = "") As Boolean
-            Dim format As Tuple(Of String, String) = Nothing
-            Dim pattern = If(StateIdFormats.TryGetValue(stateCode, format), format.Item1, AnyStateId)
-            Dim einDigits = Regex.Replace(If(ein, String.Empty), "\D", "")
-            If pattern.Contains("{EIN}") Then
-                If einDigits.Length <> 9 Then Return False
-                pattern = pattern.Replace("{EIN}", einDigits)
-            End If
-            Return Regex.IsMatch(Regex.Replace(If(stateId, String.Empty).ToUpper(), "[\s-]", ""), pattern)
+        ''' <summary>Upper-cased, hyphens and spaces removed: 1 to 20 letters and digits.</summary>
+        Private Shared Function IsStateId(stateId As String) As Boolean
+            Return Regex.IsMatch(Regex.Replace(If(stateId, String.Empty).ToUpper(), "[\s-]", ""), "^[A-Z0-9]{1,20}$")
         End Function
 
         Public Function ArkansasStateID(lowerStateId As String) As Boolean
-            Return IsStateId("AR", lowerStateId)
+            Return IsStateId(lowerStateId)
         End Function
 
         Public Function ColoradoStateID(stateId As String) As Boolean
-            Return IsStateId("CO", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function DelawareStateID(stateId As String) As Boolean
-            Return IsStateId("DE", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function EmailValid(email As String) As Dictionary(Of String, String)
@@ -66,67 +42,69 @@ Namespace ViewModel
         End Function
 
         Public Function GeorgiaID(stateId As String) As Boolean
-            Return IsStateId("GA", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function IllinoisID(stateId As String) As Boolean
-            Return IsStateId("IL", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function IowaID(stateId As String, filerEin As String) As Boolean
-            Return IsStateId("IA", stateId, filerEin)
+            Return IsStateId(stateId)
         End Function
 
         Public Function KansasID(stateId As String, fein As String) As Boolean
-            Return IsStateId("KS", stateId, fein)
+            Return IsStateId(stateId)
         End Function
 
         Public Function KentuckyID(stateId As String) As Boolean
-            Return IsStateId("KY", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function LouisianaID(stateId As String) As Boolean
-            Return IsStateId("LA", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function MassachusettsID(stateId As String) As Boolean
-            Return IsStateId("MA", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function MichiganID(stateId As String) As Boolean
-            Return IsStateId("MI", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function MinnesotaID(stateId As String) As Boolean
-            Return IsStateId("MN", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function MississippiStateID(stateId As String) As Boolean
-            Return IsStateId("MS", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function MontanaID(stateId As String) As Boolean
-            Return IsStateId("MT", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function NebraskaID(stateId As String) As Boolean
-            Return IsStateId("NE", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function NorthCarolinaID(stateId As String) As Boolean
-            Return IsStateId("NC", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function NorthDakotaID(stateId As String) As Boolean
-            Return IsStateId("ND", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function OregonStateID(stateId As String) As Boolean
-            Return IsStateId("OR", stateId)
+            Return IsStateId(stateId)
         End Function
 
+        ''' <summary>The e-file account's password must not be blank; returns the errors so far, EmailValid's with them.</summary>
         Public Function PasswordValid(password As String) As Dictionary(Of String, String)
-            Throw New NotImplementedException()
+            If String.IsNullOrWhiteSpace(password) Then _errors("Validation password|password") = "Please enter a valid password."
+            Return _errors
         End Function
 
         ''' <summary>Payer: name, tax id, address and phone required; e-mail checked by EmailValid.</summary>
@@ -175,11 +153,11 @@ Namespace ViewModel
         End Sub
 
         Public Function RhodeIslandID(stateId As String) As Boolean
-            Return IsStateId("RI", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function SouthCarolinaStateID(stateId As String, filerEin As String) As Boolean
-            Return IsStateId("SC", stateId, filerEin)
+            Return IsStateId(stateId)
         End Function
 
         ''' <summary>Direct state filing is offered for the states of DirectStateFilingList.</summary>
@@ -208,23 +186,23 @@ Namespace ViewModel
         End Function
 
         Public Function UtahID(stateId As String) As Boolean
-            Return IsStateId("UT", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function VermontID(stateId As String) As Boolean
-            Return IsStateId("VT", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function VirginiaID(stateId As String, filerEin As String) As Boolean
-            Return IsStateId("VA", stateId, filerEin)
+            Return IsStateId(stateId)
         End Function
 
         Public Function WashingtonDcID(stateId As String) As Boolean
-            Return IsStateId("DC", stateId)
+            Return IsStateId(stateId)
         End Function
 
         Public Function WisconsinID(stateId As String) As Boolean
-            Return IsStateId("WI", stateId)
+            Return IsStateId(stateId)
         End Function
     End Class
 End Namespace

@@ -45,8 +45,9 @@ Namespace ViewModel
             End Get
         End Property
 
+        ''' <summary>Reloads the host's payer and state lists, as the menu does before it opens the dialog.</summary>
         Public Sub GetData()
-            Throw New NotImplementedException()
+            _currentMdiHostVm.GetData()
         End Sub
 
         Public ReadOnly Property MasterReport As String
