@@ -49,7 +49,7 @@ Namespace ViewModel
                     Case IrsFormType.F1099S : Return "IrsFormData1099S"
                     Case IrsFormType.F5498 : Return "IrsFormData5498"
                 End Select
-                Throw New NotImplementedException($"No recipient list for {_formType}.")
+                Throw New InvalidOperationException($"No recipient list for {_formType}.")
             End Get
         End Property
 
