@@ -15,7 +15,7 @@ Public Class StartTests
             Using dialog As New DbUpdate()
                 dialog.ShowDialog()
             End Using
-            Assert.Equal(37, db.Query("SELECT name FROM sqlite_master WHERE type = 'view'").Rows.Count)
+            Assert.Equal(38, db.Query("SELECT name FROM sqlite_master WHERE type = 'view'").Rows.Count)
             Assert.Equal("", db.Query("SELECT ProductKey FROM Preparer").Rows.Cast(Of DataRow).Single()(0))
             Assert.Equal("2024 LaserLink Software by LanraNix", host.GetApplicationSettings())
             Assert.Equal(ApplicationPermissionEnum.LaserLink, host.SoftwareVersion)

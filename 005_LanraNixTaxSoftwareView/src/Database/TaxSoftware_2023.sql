@@ -1896,6 +1896,20 @@ CREATE TABLE Temp1096 (
     FederalIncomeTaxWithheld         DECIMAL (13, 2),
     TotalAmount                      DECIMAL (13, 2));
 
+CREATE TABLE ExcelErrors (
+    Id                               INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
+    FilerId                          INT REFERENCES Filer (Id),
+    FileType                         NVARCHAR (100) COLLATE NOCASE,
+    TaxId                            TEXT,
+    FirstName                        NVARCHAR (100) COLLATE NOCASE,
+    LastName                         NVARCHAR (100) COLLATE NOCASE,
+    CompanyName                      NVARCHAR (100) COLLATE NOCASE,
+    Address1                         NVARCHAR (100) COLLATE NOCASE,
+    Address2                         NVARCHAR (100) COLLATE NOCASE,
+    City                             NVARCHAR (100) COLLATE NOCASE,
+    State                            NVARCHAR (100) COLLATE NOCASE,
+    Zip                              NVARCHAR (100) COLLATE NOCASE,
+    ValidationError                  TEXT);
 CREATE TABLE lkupCountry (
     Code                             NCHAR (2) PRIMARY KEY NOT NULL COLLATE NOCASE,
     Name                             NVARCHAR (60) NOT NULL COLLATE NOCASE,

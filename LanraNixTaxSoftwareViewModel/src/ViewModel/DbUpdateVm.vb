@@ -85,7 +85,8 @@ Namespace ViewModel
                     QueryBuilder.ModifyView1099RTotals(), QueryBuilder.CreateView1099S(), QueryBuilder.ModifyView1099STotals(),
                     QueryBuilder.ModifyView5498Totals(), QueryBuilder.ModifyView5498EsaTotals(), QueryBuilder.CreateViewW2G(),
                     QueryBuilder.ModifyViewW2GTotals(), QueryBuilder.CreateViewW2(), QueryBuilder.CreateViewW2C(), QueryBuilder.CreateView1094B(),
-                    QueryBuilder.CreateView1095B(), QueryBuilder.CreateView1094C(), QueryBuilder.CreateView1095C()}
+                    QueryBuilder.CreateView1095B(), QueryBuilder.CreateView1094C(), QueryBuilder.CreateView1095C(),
+                    QueryBuilder.CreateViewExcelErrors()}
                 Dim sql = script
                 list.Add(Sub() RunView(sql))
             Next

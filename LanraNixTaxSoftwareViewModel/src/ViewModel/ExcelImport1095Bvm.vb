@@ -1,4 +1,4 @@
-' ExcelImport1095Bvm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1095Bvm: the 1095B import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1095B), GetType(IrsForm1095BVm), GetType(Validator1095B), "IrsFormData1095B")
         End Sub
     End Class
 End Namespace

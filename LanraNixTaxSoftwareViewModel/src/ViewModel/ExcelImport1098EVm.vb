@@ -1,4 +1,4 @@
-' ExcelImport1098EVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1098EVm: the 1098E import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1098E), GetType(IrsForm1098Evm), GetType(Validator1098E), "IrsFormData1098E")
         End Sub
     End Class
 End Namespace

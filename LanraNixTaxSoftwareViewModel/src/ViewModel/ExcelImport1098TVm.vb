@@ -1,4 +1,4 @@
-' ExcelImport1098TVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1098TVm: the 1098T import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1098T), GetType(IrsForm1098Tvm), GetType(Validator1098T), "IrsFormData1098T")
         End Sub
     End Class
 End Namespace

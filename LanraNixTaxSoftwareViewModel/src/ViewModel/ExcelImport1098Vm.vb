@@ -1,4 +1,4 @@
-' ExcelImport1098Vm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1098Vm: the 1098 import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1098), GetType(IrsForm1098Vm), GetType(Validator1098), "IrsFormData1098")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport1099Avm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099Avm: the 1099A import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099A), GetType(IrsForm1099Avm), GetType(Validator1099A), "IrsFormData1099A")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport1099BVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099BVm: the 1099B import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099B), GetType(IrsForm1099BVm), GetType(Validator1099B), "IrsFormData1099b")
         End Sub
     End Class
 End Namespace

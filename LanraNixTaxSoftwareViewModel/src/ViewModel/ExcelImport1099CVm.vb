@@ -1,4 +1,4 @@
-' ExcelImport1099CVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099CVm: the 1099C import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099C), GetType(IrsForm1099CVm), GetType(Validator1099C), "IrsFormData1099C")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport1099DivVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099DivVm: the 1099Div import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099Div), GetType(IrsForm1099DivVm), GetType(Validator1099Div), "IrsFormData1099Div")
         End Sub
     End Class
 End Namespace

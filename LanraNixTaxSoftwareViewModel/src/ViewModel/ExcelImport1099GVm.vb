@@ -1,4 +1,4 @@
-' ExcelImport1099GVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099GVm: the 1099G import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099G), GetType(IrsForm1099GVm), GetType(Validator1099G), "IrsFormData1099G")
         End Sub
     End Class
 End Namespace

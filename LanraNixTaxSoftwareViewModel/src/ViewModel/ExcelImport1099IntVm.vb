@@ -1,4 +1,4 @@
-' ExcelImport1099IntVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099IntVm: the 1099Int import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099Int), GetType(IrsForm1099IntVm), GetType(Validator1099Int), "IrsFormData1099Int")
         End Sub
     End Class
 End Namespace

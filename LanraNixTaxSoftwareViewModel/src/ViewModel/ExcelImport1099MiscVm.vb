@@ -1,4 +1,4 @@
-' ExcelImport1099MiscVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099MiscVm: the 1099Misc import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099Misc), GetType(IrsForm1099MiscVm), GetType(Validator1099Misc), "IrsFormData1099Misc")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport1099NecVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099NecVm: the 1099Nec import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099Nec), GetType(IrsForm1099NecVm), GetType(Validator1099Nec), "IrsFormData1099Nec")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport1099PatrVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099PatrVm: the 1099Patr import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099Patr), GetType(IrsForm1099PatrVm), GetType(Validator1099Patr), "IrsFormData1099Patr")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport1099Rvm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099Rvm: the 1099R import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099R), GetType(IrsForm1099Rvm), GetType(Validator1099R), "IrsFormData1099R")
         End Sub
     End Class
 End Namespace

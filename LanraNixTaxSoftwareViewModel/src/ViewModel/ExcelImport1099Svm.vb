@@ -1,4 +1,4 @@
-' ExcelImport1099Svm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport1099Svm: the 1099S import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow1099S), GetType(IrsForm1099Svm), GetType(Validator1099S), "IrsFormData1099S")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImport5498Vm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImport5498Vm: the 5498 import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRow5498), GetType(IrsForm5498Vm), GetType(Validator5498), "IrsFormData5498")
         End Sub
     End Class
 End Namespace

@@ -1,4 +1,4 @@
-' ExcelImportRecipient: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImportRecipient: the Recipients List import (recipients only; BaseExcelImport's default row).
 Imports System
 
 Namespace ViewModel

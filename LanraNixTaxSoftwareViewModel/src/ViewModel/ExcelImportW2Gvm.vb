@@ -1,4 +1,4 @@
-' ExcelImportW2Gvm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImportW2Gvm: the W2G import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRowW2G), GetType(IrsFormW2GVm), GetType(ValidatorW2G), "IrsFormDataW2G")
         End Sub
     End Class
 End Namespace

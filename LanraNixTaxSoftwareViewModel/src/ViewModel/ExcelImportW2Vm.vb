@@ -1,4 +1,4 @@
-' ExcelImportW2Vm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' ExcelImportW2Vm: the W2 import: its row interface, form VM, validator and table.
 Imports System
 
 Namespace ViewModel
@@ -6,7 +6,7 @@ Namespace ViewModel
         Inherits BaseExcelImport
 
         Public Sub New(currentFilerVm As FilerVm)
-            MyBase.New(currentFilerVm)
+            MyBase.New(currentFilerVm, GetType(IExcelRowW2), GetType(IrsFormW2Vm), GetType(W2Validator), "IrsFormDataW2")
         End Sub
     End Class
 End Namespace

@@ -43,12 +43,6 @@ Namespace ViewModel
 
         Public Property DefaultPrinter As String
 
-        Public ReadOnly Property ExcelImportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Sub GetData()
             Throw New NotImplementedException()
         End Sub
