@@ -7,10 +7,9 @@ Imports DocumentFormat.OpenXml.Spreadsheet
 Public Class ExcelImportTests
 
     ' form text, import VM, forms list (-1: the recipients list), the boxes of the good rows, of the bad row, and its message
+    ' (1099-NEC and W-2 go through ExcelImport's Import button in the next test)
     Public Shared ReadOnly Property Families As New TheoryData(Of String, Type, Integer, String, String, String) From {
         {"Recipients List", GetType(ExcelImportRecipient), -1, "", "LastName=", "The recipient's last name or company name is required."},
-        {"1099-NEC", GetType(ExcelImport1099NecVm), IrsFormType.F1099Nec, "NonEmployeeCompensation=2,500.00;StateCode1=TX", "NonEmployeeCompensation=12a", "Non Employee Compensation must be a number."},
-        {"W-2", GetType(ExcelImportW2Vm), IrsFormType.W2, "Wages=50000.00;FedTax=4000.00;SsWages=50000.00", "Wages=-5", "Wages must be an amount of zero or more."},
         {"W-2C", GetType(ExcelImportW2CVm), IrsFormType.W2C, "WagesReported=1000;WagesCorrect=1200", "WagesReported=1000;WagesCorrect=1000", "Nothing is corrected: every correct value equals the previously reported one."},
         {"1098-E", GetType(ExcelImport1098EVm), IrsFormType.F1098E, "AmtLoanInterest=600.00", "AmtLoanInterest=", "Box 1 (student loan interest) is required."},
         {"5498", GetType(ExcelImport5498Vm), IrsFormType.F5498, "AmtIraContributions=6000.00", "AmtIraContributions=x", "AmtIraContributions must be an amount of zero or more."},
@@ -40,6 +39,30 @@ Public Class ExcelImportTests
                 Assert.Equal(1, grid.Rows.Count)
                 Assert.Equal(message, grid.Rows(0).Cells("ValidationError").Value.ToString().Trim())
             End Using
+        End Using
+    End Sub
+
+    <Theory, InlineData("1099-NEC", IrsFormType.F1099Nec, "NonEmployeeCompensation=2,500.00", "NonEmployeeCompensation=12a"),
+        InlineData("W-2", IrsFormType.W2, "Wages=50000.00;FedTax=4000.00", "Wages=-5")>
+    Public Sub ImportButton_OverwritesWithTheGoodRows_AndSavesTheBadOneToTheErrorList(formText As String, form As IrsFormType, good As String, bad As String)
+        Using db = ExcelImportDb.Create(), dialogs As New ImportDialogs(ExcelImportDb.Workbook(formText, good, good, bad))
+            Dim host As New MdiHostVm()
+            host.GetFilers()
+            Using import As Form = Activator.CreateInstance(GetType(LanraNix.TaxSoftware.View.DbUpdate).Assembly.GetType("LanraNix.TaxSoftware.View.ExcelImport"), host, Nothing)
+                import.Show()
+                Application.DoEvents()
+                Dim forms As ComboBox = Ui.Member(import, "cboTaxForm")
+                forms.Items.Add(formText) ' as TaxFormList lists it once the software is registered
+                forms.SelectedIndex = 0
+                CType(Ui.Member(import, "txtExcelRecordCount"), TextBox).Text = "3"
+                Ui.Run(import, "CmdImport_Click", Nothing, EventArgs.Empty)
+                Assert.Equal(" " & formText & " file is imported.", CType(Ui.Member(import, "lbPanel"), Label).Text)
+            End Using
+            Dim ready As New DataGridView
+            Call New DataListVm(Nothing, form).PopulateFilledRecipients(1, ready, 2, Nothing)
+            Assert.Equal(2, CType(ready.DataSource, DataTable).Rows.Count)
+            Assert.Equal({"Tax Forms Import", "Import Data", "Errors Found"}, dialogs.Titles.Distinct())
+            Assert.Equal("Cy", db.Query("SELECT FirstName FROM vwExcelErrors").Rows.Cast(Of DataRow)().Single()(0))
         End Using
     End Sub
 
@@ -78,6 +101,39 @@ Public Class ExcelImportTests
         Assert.Equal({True, False}, {BaseExcelImport.IllegalStateW2("pr"), BaseExcelImport.IllegalStateW2("TX")})
         Assert.Equal({"", "123-45-6789"}, {ExcelUtil.BlankTinInput("   -  -"), ExcelUtil.BlankTinInput("123-45-6789")})
         Assert.Equal({"FD", "PL", "QR", "DD"}, {ExcelUtil.ArrangeCode13Of5498("df"), ExcelUtil.ArrangeCode13Of5498("PL"), ExcelUtil.ArrangeCode14Of5498("rq"), ExcelUtil.ArrangeCode14Of5498("dd")})
+    End Sub
+End Class
+
+''' <summary>While in use, answers ExcelImport's dialogs: the file dialog opens the workbook, the others take Overwrite, Close or OK.</summary>
+Friend NotInheritable Class ImportDialogs
+    Implements IDisposable
+    Private ReadOnly _timer As New Timer With {.Interval = 50}
+    Public ReadOnly Titles As New List(Of String)
+
+    Public Sub New(book As String)
+        AddHandler _timer.Tick,
+            Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                    Dim button = Function(text As String) Descendants(dialog).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = text)
+                    If button("Open") IsNot Nothing Then
+                        Descendants(dialog).OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = book
+                        button("Open").PerformClick()
+                    Else
+                        Titles.Add(dialog.Text)
+                        Dim answer = {"Overwrite", "Yes", "Close", "OK"}.Select(button).FirstOrDefault(Function(b) b IsNot Nothing)
+                        If answer IsNot Nothing Then answer.PerformClick() Else dialog.Close()
+                    End If
+                Next
+            End Sub
+        _timer.Start()
+    End Sub
+
+    Private Shared Function Descendants(c As Windows.Forms.Control) As IEnumerable(Of Windows.Forms.Control)
+        Return c.Controls.Cast(Of Windows.Forms.Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
     End Sub
 End Class
 
