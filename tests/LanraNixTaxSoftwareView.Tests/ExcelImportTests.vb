@@ -89,6 +89,14 @@ Public Class ExcelImportTests
     End Sub
 
     <Fact>
+    Public Sub DateCell_HoldingExcelsDateSerial_PassesTheFormsDateRule()
+        Using db = ExcelImportDb.Create()
+            Dim result = ExcelImportDb.Import(GetType(ExcelImport1099Avm), ExcelImportDb.Workbook("1099-A", "AcquisitionDate=45306;AmtBalance=900.00"), False)
+            Assert.Equal({1, 0}, {result.Imported, result.Errors})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FileOfAnotherForm_IsRefused_AndNothingIsDeleted()
         Using db = ExcelImportDb.Create()
             Dim result = ExcelImportDb.Import(GetType(ExcelImportW2Vm), ExcelImportDb.Workbook("1099-NEC", "NonEmployeeCompensation=1.00"), False)

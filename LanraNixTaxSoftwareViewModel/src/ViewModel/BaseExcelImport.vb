@@ -92,7 +92,7 @@ Namespace ViewModel
                 dtExcel.Columns.Add(column.Name, GetType(String))
             Next
             For Each item In items.Take(recordNum)
-                dtExcel.Rows.Add(columns.Select(Function(c) If(CStr(c.GetValue(item)), String.Empty).Trim()).ToArray())
+                dtExcel.Rows.Add(columns.Select(Function(c) CellText(c.Name, CStr(c.GetValue(item)))).ToArray())
             Next
             Return String.Empty
         End Function
@@ -229,6 +229,16 @@ Namespace ViewModel
                 New SQLiteParameter("@Address1", text("Address1")), New SQLiteParameter("@Address2", text("Address2")), New SQLiteParameter("@City", text("City")),
                 New SQLiteParameter("@State", text("State")), New SQLiteParameter("@Zip", text("Zip")), New SQLiteParameter("@Description", description),
                 New SQLiteParameter("@FilerId", CurrentFilerVm.Id)}).Tables(0).Rows(0)(0))
+        End Function
+
+        ''' <summary>A date column's cell holding Excel's date serial becomes the date as the forms take it (MM/DD/YYYY).</summary>
+        Private Shared Function CellText(column As String, value As String) As String
+            Dim serial As Double
+            value = If(value, String.Empty).Trim()
+            If (column.Contains("Date") OrElse column.EndsWith("Dob")) AndAlso Double.TryParse(value, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, serial) Then
+                Return Date.FromOADate(serial).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+            End If
+            Return value
         End Function
 
         Private Shared Function Digits(text As String) As String
