@@ -24,20 +24,6 @@ Partial Public Class QueryBuilder
                INNER JOIN BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id;"
     End Function
 
-    ''' <summary>The rows an import rejected (ExcelError), with their payer, for the import error list.</summary>
-    Public Shared Function CreateViewExcelErrors() As String
-        Return "DROP VIEW vwExcelErrors;
-        CREATE VIEW vwExcelErrors AS
-            SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, FilerEntity.EntityName2 AS P_NAME2,
-               FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, ExcelError.TaxId,
-               ExcelError.FirstName, ExcelError.LastName, ExcelError.CompanyName, ExcelError.Address1,
-               ExcelError.Address2, ExcelError.City, ExcelError.State, ExcelError.Zip, ExcelError.FileType,
-               ExcelError.ValidationError
-            FROM ExcelError
-               INNER JOIN Filer ON ExcelError.FilerId = Filer.Id
-               INNER JOIN BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id;"
-    End Function
-
     ''' <summary>The 1098-E report's view, over the typed dataset's query for it.</summary>
     Public Shared Function CreateView1098E() As String
         Return "DROP VIEW viewForm1098ePerRecipientPerFiler;

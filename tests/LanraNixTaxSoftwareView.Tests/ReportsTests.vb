@@ -27,7 +27,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub ErrorList_ShowsThePayersRejectedRowsOfTheForm()
         Using db = ReportsData.TwoPayers()
-            Dim insert = "INSERT INTO ExcelError (FilerId, FileType, FirstName, LastName, ValidationError) VALUES (@F, @T, @N, 'Doe', 'Error |TIN is missing.|')"
+            Dim insert = "INSERT INTO ExcelErrors (FilerId, FileType, FirstName, LastName, ValidationError) VALUES (@F, @T, @N, 'Doe', 'Error |TIN is missing.|')"
             For Each row In {(ReportsData.Acme, "1099-MISC", "Ann"), (ReportsData.Acme, "W-2", "Walt"), (ReportsData.Birch, "1099-MISC", "Bea")}
                 db.Execute(insert, New SQLiteParameter("@F", row.Item1), New SQLiteParameter("@T", row.Item2), New SQLiteParameter("@N", row.Item3))
             Next

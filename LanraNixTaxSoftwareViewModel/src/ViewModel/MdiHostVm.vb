@@ -19,12 +19,6 @@ Namespace ViewModel
 
         Public Property DefaultPrinter As String
 
-        Public ReadOnly Property ExcelImportHelpTopic As Object
-            Get
-                Throw New NotImplementedException()
-            End Get
-        End Property
-
         Public Property TaxSoftware As String
     End Class
 End Namespace
