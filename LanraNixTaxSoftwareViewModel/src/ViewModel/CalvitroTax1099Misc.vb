@@ -1,4 +1,4 @@
-' CalvitroTax1099Misc: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' CalvitroTax1099Misc: TaxPrint's e-file print flag.
 Imports System
 
 Namespace ViewModel

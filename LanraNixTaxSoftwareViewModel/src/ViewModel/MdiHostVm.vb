@@ -1,4 +1,4 @@
-' MdiHostVm: declared from the View's call sites; bodies of later issues throw NotImplementedException.
+' MdiHostVm: the main window's state; its other members stand in the MdiHostVm.<area>.vb files.
 Imports System
 Imports System.Collections.Generic
 Imports System.Data
@@ -7,7 +7,15 @@ Imports LanraNix.TaxSoftware.Enums
 
 Namespace ViewModel
     Partial Public Class MdiHostVm
+        ''' <summary>Set when the user backs up on exit; the BackupRestore window reads it as BackupRestoreVm.BExit.</summary>
         Public Property BExit As Boolean
+            Get
+                Return BackupRestoreVm.ExitRequested
+            End Get
+            Set(value As Boolean)
+                BackupRestoreVm.ExitRequested = value
+            End Set
+        End Property
 
         Public Property BInitial As Boolean
 
