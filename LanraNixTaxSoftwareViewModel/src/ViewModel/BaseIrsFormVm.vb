@@ -18,13 +18,16 @@ Namespace ViewModel
         End Sub
 
         Private ReadOnly _table As String
-        Private ReadOnly _columns As KeyValuePair(Of String, String)()
+        Private ReadOnly _columns As KeyValuePair(Of String, String)() = {}
+        Private ReadOnly _taxColumns As String
 
-        ''' <summary>columns: "Property" or "Property:Column", comma separated; the form's amounts, boxes and flags.</summary>
-        Protected Sub New(currentRecipientVm As RecipientVm, table As String, columns As String)
+        ''' <summary>columns: "Property" or "Property:Column", comma separated; the form's amounts, boxes and flags (Nothing where the form VM saves through SaveForm).
+        ''' taxColumns: "expr AS Name, " read ahead of the form row's own columns.</summary>
+        Protected Sub New(currentRecipientVm As RecipientVm, table As String, Optional columns As String = Nothing, Optional taxColumns As String = "")
             Me.New(currentRecipientVm)
             _table = table
-            _columns = columns.Split(","c).Select(Function(c) c.Trim().Split(":"c)).Select(Function(c) New KeyValuePair(Of String, String)(c(0), c(c.Length - 1))).ToArray()
+            _taxColumns = taxColumns
+            If columns IsNot Nothing Then _columns = columns.Split(","c).Select(Function(c) c.Trim().Split(":"c)).Select(Function(c) New KeyValuePair(Of String, String)(c(0), c(c.Length - 1))).ToArray()
         End Sub
 
         Private Const RecipientSql As String = "SELECT r.Id AS Id, r.Id AS RecipientId, CAST(be.TaxId AS TEXT) AS TaxId, be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId"
@@ -87,7 +90,7 @@ Namespace ViewModel
 
         Public Shared ReadOnly Property VoidRegularForm As Object = "Are you sure you want to delete this form?"
 
-        Protected Shared Function Query(sql As String, ParamArray parameters As SQLiteParameter()) As DataTable
+        Protected Friend Shared Function Query(sql As String, ParamArray parameters As SQLiteParameter()) As DataTable
             Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, parameters).Tables(0)
         End Function
 
@@ -118,7 +121,7 @@ Namespace ViewModel
 
         ''' <summary>The 1099 forms call it as (recipient, filer, trans): DtTax gets the recipient and the form trans (its Id, shown as ClientId).</summary>
         Public Overridable Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            DtTax = Query($"SELECT r.Id AS Id, r.Id AS RecipientId, CAST(t.Id AS TEXT) AS ClientId, CAST(be.TaxId AS TEXT) AS TaxId, be.*, t.* FROM {_table} t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE t.Id = @Id AND t.RecipientId = @RecipientId;",
+            DtTax = Query($"SELECT r.Id AS Id, r.Id AS RecipientId, CAST(t.Id AS TEXT) AS ClientId, CAST(be.TaxId AS TEXT) AS TaxId, {_taxColumns}be.*, t.* FROM {_table} t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE t.Id = @Id AND t.RecipientId = @RecipientId;",
                           New SQLiteParameter("@Id", trans), New SQLiteParameter("@RecipientId", filerId))
             RecipientId = CInt(filerId)
             EnsureRecipient()
@@ -133,22 +136,26 @@ Namespace ViewModel
 
         Public Property TransId As String
 
-        ''' <summary>Saves the form shown (a new one when TransId is empty) as finished, so it is ready for filing.</summary>
         Public Overridable Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            Dim parameters = _columns.Select(Function(c) New SQLiteParameter("@" & c.Value, DbValue(CallByName(Me, c.Key, CallType.Get)))).ToList()
+            SaveForm(_columns.SelectMany(Function(c) New Object() {c.Value, CallByName(Me, c.Key, CallType.Get)}).ToArray())
+            Return New Dictionary(Of String, String)
+        End Function
+
+        ''' <summary>Saves the form shown (a new one when TransId is empty) as finished, so it is ready for filing; columns: name, value pairs.</summary>
+        Protected Sub SaveForm(ParamArray columns As Object())
+            Dim names = Enumerable.Range(0, columns.Length \ 2).Select(Function(i) CStr(columns(2 * i))).ToList()
+            Dim parameters = names.Select(Function(n, i) New SQLiteParameter("@" & n, DbValue(columns(2 * i + 1)))).ToList()
             parameters.Add(New SQLiteParameter("@RecipientId", RecipientId))
             If String.IsNullOrEmpty(TransId) Then
-                Dim names = String.Join(", ", _columns.Select(Function(c) c.Value))
-                Dim sql = $"INSERT INTO {_table} (RecipientId, TaxYear, IsPrinted, IsCalviTro, ClientId, IsFinished, {names}) VALUES (@RecipientId, @TaxYear, 0, 0, '', 1, {String.Join(", ", _columns.Select(Function(c) "@" & c.Value))}); " &
+                Dim sql = $"INSERT INTO {_table} (RecipientId, TaxYear, IsPrinted, IsCalviTro, ClientId, IsFinished, {String.Join(", ", names)}) VALUES (@RecipientId, @TaxYear, 0, 0, '', 1, {String.Join(", ", names.Select(Function(n) "@" & n))}); " &
                           $"UPDATE {_table} SET ClientId = Id WHERE Id = last_insert_rowid(); SELECT last_insert_rowid();"
                 parameters.Add(New SQLiteParameter("@TaxYear", BaseVm.SoftwareTaxYear))
                 TransId = Query(sql, parameters.ToArray()).Rows(0)(0).ToString()
             Else
                 parameters.Add(New SQLiteParameter("@Id", TransId))
-                DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, $"UPDATE {_table} SET RecipientId = @RecipientId, IsFinished = 1, {String.Join(", ", _columns.Select(Function(c) c.Value & " = @" & c.Value))} WHERE Id = @Id;", parameters.ToArray())
+                DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, $"UPDATE {_table} SET RecipientId = @RecipientId, IsFinished = 1, {String.Join(", ", names.Select(Function(n) n & " = @" & n))} WHERE Id = @Id;", parameters.ToArray())
             End If
-            Return New Dictionary(Of String, String)
-        End Function
+        End Sub
 
         Public Property AccountNumber As String
 

@@ -31,25 +31,18 @@ Namespace ViewModel
 
         Public Property TotalAmout As String
 
-        Private _filerId As Integer
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            _filerId = filer
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
         ''' <summary>Totals of one IrsFormData table for the filer and filing method (0 Paper, 1 E-File, 2 All) into Temp1096 and DtTax; no row when there is no form.</summary>
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             Dim formType = CStr(filerId)
             Dim id = CInt(filer), corrected = 0, method = If(trans Is Nothing, 2, CInt(trans))
-            Dim totals = RecipientFormData.Query(QueryBuilder.Get1096Data(id, formType, corrected, method))
+            Dim totals = Query(QueryBuilder.Get1096Data(id, formType, corrected, method))
             DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "DELETE FROM Temp1096;", Nothing)
             If totals.Rows.Count > 0 AndAlso Convert.ToInt32(totals.Rows(0)("TotalFormCount")) > 0 Then
                 DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "INSERT INTO Temp1096 (FilerId, totalForms, FederalIncomeTaxWithheld, TotalAmount) VALUES (@filer, @count, @federal, @total);",
                     {New SQLiteParameter("@filer", id), New SQLiteParameter("@count", totals.Rows(0)("TotalFormCount")),
                      New SQLiteParameter("@federal", totals.Rows(0)("FederalTaxWithheld")), New SQLiteParameter("@total", totals.Rows(0)("TotalReportedAmount"))})
             End If
-            DtTax = RecipientFormData.Query("SELECT FilerId, totalForms, FederalIncomeTaxWithheld, TotalAmount FROM Temp1096;")
+            DtTax = Query("SELECT FilerId, totalForms, FederalIncomeTaxWithheld, TotalAmount FROM Temp1096;")
             Return DtTax
         End Function
 
@@ -63,8 +56,8 @@ Namespace ViewModel
             DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE BusinessEntity SET CompContactName = @name, Phone = @phone, CompContactEmail = @email, Fax = @fax " &
                 "WHERE Id = (SELECT FilerEntityId FROM Filer WHERE Id = @filer);",
                 {New SQLiteParameter("@name", ContactName), New SQLiteParameter("@phone", ContactNum), New SQLiteParameter("@email", ContactEmail),
-                 New SQLiteParameter("@fax", ContactFaxNum), New SQLiteParameter("@filer", _filerId)})
-            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, QueryBuilder.DeleteTax1096(_filerId, getFormType) & QueryBuilder.Create1096(getFormType), Nothing)
+                 New SQLiteParameter("@fax", ContactFaxNum), New SQLiteParameter("@filer", CurrFilerId)})
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, QueryBuilder.DeleteTax1096(CurrFilerId, getFormType) & QueryBuilder.Create1096(getFormType), Nothing)
             Return errors
         End Function
     End Class

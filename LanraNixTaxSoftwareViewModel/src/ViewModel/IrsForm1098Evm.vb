@@ -8,7 +8,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1098E",
+                "IsVoid, IsCorrected, AccountNumber, AmtLoanInterest, IsFeeIncluded")
         End Sub
 
         Public Property AmtLoanInterest As String
@@ -22,32 +23,7 @@ Namespace ViewModel
         Public Property IsFeeIncluded As Boolean
 
         Public Function IsPrinted1098E(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
-        End Function
-
-        Private Const Table As String = "IrsFormData1098E"
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
-        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            RecipientFormData.FillRecipient(currRecipientId)
-        End Sub
-
-        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
-        End Function
-
-        Public Overrides Sub Delete()
-            RecipientFormData.Delete(Table, TransId)
-        End Sub
-
-        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
-                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AccountNumber", AccountNumber, "AmtLoanInterest", AmtLoanInterest,
-                "IsFeeIncluded", IsFeeIncluded)
-            Return New Dictionary(Of String, String)
+            Return FormFlag("IsPrinted")
         End Function
     End Class
 End Namespace

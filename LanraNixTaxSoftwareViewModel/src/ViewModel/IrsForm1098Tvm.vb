@@ -8,7 +8,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1098T",
+                "IsVoid, IsCorrected, AccountNumber, AmtQualifiledReceived:AmtTuition, AmtAdjustmentsYear:AmtAdjustments, AmtScholarships:AmtGrants, AmtInsrefund:AmtRefund, AmtAdjustCsholarships:AmtAdjustPriorYear, IsGraduate, IsBegininJanuary:IsAcademicPeriod, IsHalfTime, IsSolicitedTin:IsSolicitedTIN")
         End Sub
 
         Public Property AmtAdjustCsholarships As String
@@ -30,7 +31,7 @@ Namespace ViewModel
         Public Property IsBegininJanuary As Boolean
 
         Public Function IsEfiled1098T(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsGraduate As Boolean
@@ -38,36 +39,9 @@ Namespace ViewModel
         Public Property IsHalfTime As Boolean
 
         Public Function IsPrinted1098T(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsSolicitedTin As Boolean
-
-        Private Const Table As String = "IrsFormData1098T"
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
-        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            RecipientFormData.FillRecipient(currRecipientId)
-        End Sub
-
-        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
-        End Function
-
-        Public Overrides Sub Delete()
-            RecipientFormData.Delete(Table, TransId)
-        End Sub
-
-        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
-                "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AccountNumber", AccountNumber,
-                "AmtTuition", AmtQualifiledReceived, "AmtAdjustments", AmtAdjustmentsYear, "AmtGrants", AmtScholarships,
-                "AmtRefund", AmtInsrefund, "AmtAdjustPriorYear", AmtAdjustCsholarships, "IsGraduate", IsGraduate,
-                "IsAcademicPeriod", IsBegininJanuary, "IsHalfTime", IsHalfTime, "IsSolicitedTIN", IsSolicitedTin)
-            Return New Dictionary(Of String, String)
-        End Function
     End Class
 End Namespace

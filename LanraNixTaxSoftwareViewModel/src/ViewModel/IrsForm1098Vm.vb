@@ -8,7 +8,7 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormData1098", Nothing, AmountsAsDeclaredInt)
         End Sub
 
         Public Property AcquisitionDate As String
@@ -22,11 +22,11 @@ Namespace ViewModel
         Public Property HasSameAddress As Boolean
 
         Public Function IsEfiled1098(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Function IsPrinted1098(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property Mortage As String
@@ -55,28 +55,11 @@ Namespace ViewModel
 
         Public Property RefundOverpaid As String
 
-        Private Const Table As String = "IrsFormData1098"
         ' Boxes 4 and 6 are declared INT, which the data adapter would read without their cents.
         Private Const AmountsAsDeclaredInt As String = "CAST(t.AmtOverPaid AS REAL) AS AmtOverPaid, CAST(t.AmtPointPaid AS REAL) AS AmtPointPaid, "
 
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
-        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            RecipientFormData.FillRecipient(currRecipientId)
-        End Sub
-
-        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans), AmountsAsDeclaredInt)
-        End Function
-
-        Public Overrides Sub Delete()
-            RecipientFormData.Delete(Table, TransId)
-        End Sub
-
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
+            SaveForm(
                 "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AccountNumber", AccountNumber, "IsSameAddress", HasSameAddress,
                 "AmtMortgageInterest", Mortage, "AmtOutstanding", OutStandingMor, "OriginationDate", RecipientFormData.DateText(OriginationDate),
                 "AmtOverPaid", RefundOverpaid, "AmtInsurance", MortgageIns, "AmtPointPaid", PointPaid,

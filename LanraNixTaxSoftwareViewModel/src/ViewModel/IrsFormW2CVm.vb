@@ -9,7 +9,7 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormDataW2C")
         End Sub
 
         ''' <summary>The box pairs as (caption, reported column, correct column).</summary>
@@ -34,31 +34,13 @@ Namespace ViewModel
 
         Public Property YearCorrected As String
 
-        Private Const Table As String = "IrsFormDataW2C"
-
         Public Function IsPrintedW2C() As String
-            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Function IsEfiledW2C() As String
-            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
+            Return FormFlag("IsCalviTro")
         End Function
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
-        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            RecipientFormData.FillRecipient(currRecipientId)
-        End Sub
-
-        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
-        End Function
-
-        Public Overrides Sub Delete()
-            RecipientFormData.Delete(Table, TransId)
-        End Sub
 
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
             Dim columns As New List(Of Object) From {"YearCorrected", YearCorrected, "IsCorrected", True}
@@ -70,7 +52,7 @@ Namespace ViewModel
                     columns.Add(If(IsAmount(column) AndAlso value IsNot Nothing, value.Replace(",", ""), value))
                 Next
             Next
-            TransId = RecipientFormData.Save(Table, RecipientId, TransId, columns.ToArray())
+            SaveForm(columns.ToArray())
             Return New Dictionary(Of String, String)
         End Function
     End Class

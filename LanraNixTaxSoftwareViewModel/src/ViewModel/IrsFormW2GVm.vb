@@ -8,7 +8,7 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormDataW2G")
         End Sub
 
         Public Property AmtFederalTax As String
@@ -30,7 +30,7 @@ Namespace ViewModel
         End Property
 
         Public Function IsPrintedW2G(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property LocalName As String
@@ -59,26 +59,8 @@ Namespace ViewModel
 
         Public Property WindowTaxId As String
 
-        Private Const Table As String = "IrsFormDataW2G"
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
-        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            RecipientFormData.FillRecipient(currRecipientId)
-        End Sub
-
-        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
-        End Function
-
-        Public Overrides Sub Delete()
-            RecipientFormData.Delete(Table, TransId)
-        End Sub
-
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            TransId = RecipientFormData.Save(Table, RecipientId, TransId,
+            SaveForm(
                 "IsVoid", IsVoid, "IsCorrected", IsCorrected, "AmtReportWinnings", AmtReportWinnings, "DateWon", RecipientFormData.DateText(DateWon),
                 "WagerType", WagerType, "AmtFederalTax", AmtFederalTax, "TransactionName", TransactionName, "RaceName", RaceName,
                 "AmtWagerWinnings", AmtWagerWinnings, "CashierNumber", CashierNumber, "WindowNumber", WindowNumber,

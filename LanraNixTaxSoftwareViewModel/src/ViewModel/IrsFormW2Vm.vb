@@ -8,7 +8,8 @@ Namespace ViewModel
         Inherits BaseIrsFormVm
 
         Public Sub New(currentRecipientVm As RecipientVm)
-            MyBase.New(currentRecipientVm)
+            MyBase.New(currentRecipientVm, "IrsFormDataW2",
+                "IsVoid, ControlNo, Wages:AmtWages, FedTax:AmtFedIncomeTWH, SsWages:AmtSSWages, SsTax:AmtSSTWH, MedicareWagesTips:AmtMedicareWagesTips, MedicareTax:AmtMedicareTWH, SsTips:AmtSSTips, AllocatedTips:AmtAllocatedTips, VerificationCode, DependentCareBenefits:AmtDependentCareBenefits, NonqualifiedPlans:AmtNonqualifiedPlans, CodeA, CodeB, CodeC, CodeD, AmtA, AmtB, AmtC, AmtD, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay, OtherLine1, OtherAmtLine1, OtherLine2, OtherAmtLine2, OtherLine3, OtherAmtLine3, StateCode1, StateCode2, StateId1, StateId2, IsStateFiling1, IsStateFiling2, StateWages1:AmtStateWages1, StateWages2:AmtStateWages2, StateIncome1:AmtStateIncome1, StateIncome2:AmtStateIncome2, LocalWages1:AmtLocalWages1, LocalWages2:AmtLocalWages2, LocalIncome1:AmtLocalIncome1, LocalIncome2:AmtLocalIncome2, LocalityName1, LocalityName2")
         End Sub
 
         Public Property AllocatedTips As String
@@ -42,11 +43,11 @@ Namespace ViewModel
         End Property
 
         Public Function IsEfiledW2(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsCalviTro", TransId)
+            Return FormFlag("IsCalviTro")
         End Function
 
         Public Function IsPrintedW2(arg1 As String) As String
-            Return RecipientFormData.Flag(Table, "IsPrinted", TransId)
+            Return FormFlag("IsPrinted")
         End Function
 
         Public Property IsRetirementPlan As Boolean
@@ -150,41 +151,5 @@ Namespace ViewModel
         Public Property VerificationCode As String
 
         Public Property Wages As String
-
-        Private Const Table As String = "IrsFormDataW2"
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
-        Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
-            RecipientFormData.FillRecipient(currRecipientId)
-        End Sub
-
-        Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
-            Return RecipientFormData.FillRecipient(CInt(filerId), Table, CStr(trans))
-        End Function
-
-        Public Overrides Sub Delete()
-            RecipientFormData.Delete(Table, TransId)
-        End Sub
-
-        Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            TransId = RecipientFormData.Save(Table, RecipientId, TransId, "IsVoid", IsVoid, "ControlNo", ControlNo,
-                "AmtWages", Wages, "AmtFedIncomeTWH", FedTax, "AmtSSWages", SsWages, "AmtSSTWH", SsTax,
-                "AmtMedicareWagesTips", MedicareWagesTips, "AmtMedicareTWH", MedicareTax, "AmtSSTips", SsTips,
-                "AmtAllocatedTips", AllocatedTips, "VerificationCode", VerificationCode,
-                "AmtDependentCareBenefits", DependentCareBenefits, "AmtNonqualifiedPlans", NonqualifiedPlans,
-                "CodeA", CodeA, "CodeB", CodeB, "CodeC", CodeC, "CodeD", CodeD, "AmtA", AmtA, "AmtB", AmtB, "AmtC", AmtC, "AmtD", AmtD,
-                "IsStatutoryEmployee", IsStatutoryEmployee, "IsRetirementPlan", IsRetirementPlan, "IsThirdPartySickPay", IsThirdPartySickPay,
-                "OtherLine1", OtherLine1, "OtherAmtLine1", OtherAmtLine1, "OtherLine2", OtherLine2, "OtherAmtLine2", OtherAmtLine2,
-                "OtherLine3", OtherLine3, "OtherAmtLine3", OtherAmtLine3,
-                "StateCode1", StateCode1, "StateCode2", StateCode2, "StateId1", StateId1, "StateId2", StateId2,
-                "IsStateFiling1", IsStateFiling1, "IsStateFiling2", IsStateFiling2,
-                "AmtStateWages1", StateWages1, "AmtStateWages2", StateWages2, "AmtStateIncome1", StateIncome1, "AmtStateIncome2", StateIncome2,
-                "AmtLocalWages1", LocalWages1, "AmtLocalWages2", LocalWages2, "AmtLocalIncome1", LocalIncome1, "AmtLocalIncome2", LocalIncome2,
-                "LocalityName1", LocalityName1, "LocalityName2", LocalityName2)
-            Return New Dictionary(Of String, String)
-        End Function
     End Class
 End Namespace

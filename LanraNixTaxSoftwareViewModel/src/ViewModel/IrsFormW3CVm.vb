@@ -73,7 +73,7 @@ Namespace ViewModel
         End Property
 
         Public Sub Getw3COtherDataByYear(filer As Integer, yearCorrect As String)
-            _DtOtherData = RecipientFormData.Query("SELECT * FROM IrsFormDataW3C WHERE FilerId = @filer AND YearCorrected = @year",
+            _DtOtherData = Query("SELECT * FROM IrsFormDataW3C WHERE FilerId = @filer AND YearCorrected = @year",
                 New SQLiteParameter("@filer", filer), New SQLiteParameter("@year", yearCorrect))
         End Sub
 
@@ -104,14 +104,14 @@ Namespace ViewModel
         Public Property PhoneNum As String
 
         Public Sub RetrieveTaxStates(compID As Integer, getFillingMethod As Integer, year As String)
-            _DtTaxStates = RecipientFormData.Query("WITH s AS (" & StateSlot("1") & " UNION ALL " & StateSlot("2") & ") " &
+            _DtTaxStates = Query("WITH s AS (" & StateSlot("1") & " UNION ALL " & StateSlot("2") & ") " &
                 "SELECT 0 AS Id, 'X' AS StateCodeCorrect, '' AS StateIdCorrect, 'X' AS StateCode, '' AS StateId, " & StateSums & " FROM s " &
                 "UNION ALL SELECT ROW_NUMBER() OVER (ORDER BY StateCodeCorrect, StateIdCorrect, StateCode, StateId), StateCodeCorrect, StateIdCorrect, StateCode, StateId, " & StateSums &
                 " FROM s GROUP BY StateCodeCorrect, StateIdCorrect, StateCode, StateId;", Filter(compID, getFillingMethod, year))
         End Sub
 
         Public Sub RetrieveYearData(compID As Integer, notCalvitroFiling As Integer)
-            _DtYearCorrected = RecipientFormData.Query("SELECT 0 AS Id, '' AS YearCorrected UNION ALL " &
+            _DtYearCorrected = Query("SELECT 0 AS Id, '' AS YearCorrected UNION ALL " &
                 "SELECT ROW_NUMBER() OVER (ORDER BY YearCorrected), YearCorrected FROM (SELECT DISTINCT w.YearCorrected FROM IrsFormDataW2C w " &
                 "INNER JOIN Recipient r ON r.Id = w.RecipientId WHERE " & Where & ");", Filter(compID, notCalvitroFiling, Nothing))
         End Sub
@@ -177,13 +177,6 @@ Namespace ViewModel
             Return "SUM(" & String.Join(" + ", {"A", "B", "C", "D"}.Select(Function(x) "CASE WHEN w." & side & "Code" & x & " IN " & DeferralCodes & " THEN IfNull(w." & side & "Amt" & x & ", 0) ELSE 0 END")) & ")"
         End Function
 
-        Private _filerId As Integer
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            _filerId = filer
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
         ''' <summary>DtTax = count and reported/correct sums of the filer's W-2Cs of the year; of one state pair unless the correct state is "X" or empty.</summary>
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             Dim stateCorrect = If(CStr(trans), "")
@@ -198,7 +191,7 @@ Namespace ViewModel
             Dim parameters As New List(Of SQLiteParameter)(Filter(CInt(filerId), CInt(filer), yearCorrect))
             parameters.Add(New SQLiteParameter("@stateCorrect", stateCorrect))
             parameters.Add(New SQLiteParameter("@stateReported", If(stateReported, "")))
-            DtTax = RecipientFormData.Query(sql, parameters.ToArray())
+            DtTax = Query(sql, parameters.ToArray())
             Return DtTax
         End Function
 
@@ -211,7 +204,7 @@ Namespace ViewModel
                 {"EmployerFaxNum", FaxNum}, {"ThirdPartyTaxReported", ThirdPartyTaxReported?.Replace(",", "")}, {"ThirdPartyTaxCorrect", ThirdPartyTaxCorrect?.Replace(",", "")},
                 {"YearCorrected", YearCorrected}}
             Dim parameters = values.Select(Function(v) New SQLiteParameter("@" & v.Key, If(v.Value Is Nothing OrElse v.Value.ToString() = "", DBNull.Value, v.Value))).ToList()
-            parameters.AddRange({New SQLiteParameter("@filer", _filerId), New SQLiteParameter("@contact", ContactPerson), New SQLiteParameter("@phone", PhoneNum), New SQLiteParameter("@email", Email)})
+            parameters.AddRange({New SQLiteParameter("@filer", CurrFilerId), New SQLiteParameter("@contact", ContactPerson), New SQLiteParameter("@phone", PhoneNum), New SQLiteParameter("@email", Email)})
             DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "DELETE FROM IrsFormDataW3C WHERE FilerId = @filer AND YearCorrected = @YearCorrected; " &
                 "INSERT INTO IrsFormDataW3C (FilerId, FILING, " & String.Join(", ", values.Keys) & ") VALUES (@filer, 'P', " & String.Join(", ", values.Keys.Select(Function(k) "@" & k)) & "); " &
                 "UPDATE BusinessEntity SET CompContactName = @contact, Phone = @phone, Fax = @EmployerFaxNum, CompContactEmail = @email WHERE Id = (SELECT FilerEntityId FROM Filer WHERE Id = @filer);",

@@ -68,7 +68,7 @@ Namespace ViewModel
 
         ''' <summary>Row Id 0 = all states, then one row per state code and id of the filer's W-2s, with their state and local totals.</summary>
         Public Sub RetrieveTaxStates(compID As Integer, notCalvitroFiling As Integer)
-            _DtTaxStates = RecipientFormData.Query("WITH s AS (" &
+            _DtTaxStates = Query("WITH s AS (" &
                 "SELECT w.StateCode1 AS StateCode, w.StateId1 AS StateId, w.AmtStateWages1 AS W, w.AmtStateIncome1 AS T, w.AmtLocalWages1 AS LW, w.AmtLocalIncome1 AS LT " &
                 "FROM viewFormW2PerRecipientPerFiler w INNER JOIN Recipient r ON r.Id = w.PERSID WHERE r.FilerId = @filer AND IfNull(w.StateCode1, '') <> '' UNION ALL " &
                 "SELECT w.StateCode2, w.StateId2, w.AmtStateWages2, w.AmtStateIncome2, w.AmtLocalWages2, w.AmtLocalIncome2 " &
@@ -94,13 +94,6 @@ Namespace ViewModel
 
         Public Property Wages As String
 
-        Private _filerId As Integer
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            _filerId = filer
-            RecipientFormData.FillPayer(filer)
-        End Sub
-
         ''' <summary>TempW3 takes the saved W-3 (or a blank one) with the current W-2 count; DtTax = the W-3 totals, of one state when a code is given.</summary>
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             Dim id = CInt(filerId)
@@ -114,13 +107,13 @@ Namespace ViewModel
                 " INSERT INTO TempW3 (FilerId, IsSickPay) SELECT @filer, 0 WHERE NOT EXISTS (SELECT 1 FROM TempW3);" &
                 " UPDATE TempW3 SET W2Num = (SELECT COUNT(*) FROM viewFormW2PerRecipientPerFiler w INNER JOIN Recipient r ON r.Id = w.PERSID WHERE r.FilerId = @filer);",
                 filerParameter)
-            DtTax = RecipientFormData.Query(QueryBuilder.GetW3DataForPrint(id, state, stateId))
+            DtTax = Query(QueryBuilder.GetW3DataForPrint(id, state, stateId))
             Return DtTax
         End Function
 
         ''' <summary>Replaces the filer's IrsFormDataW3 row with the screen's values and saves the contact to the filer.</summary>
         Public Overrides Function UpdateTaxData(Optional getFormType As String = Nothing) As Dictionary(Of String, String)
-            Dim values As New List(Of SQLiteParameter) From {New SQLiteParameter("@filer", _filerId)}
+            Dim values As New List(Of SQLiteParameter) From {New SQLiteParameter("@filer", CurrFilerId)}
             Dim add = Sub(name As String, value As Object) values.Add(New SQLiteParameter(name, If(value Is Nothing OrElse TypeOf value Is String AndAlso String.IsNullOrWhiteSpace(CStr(value)), DBNull.Value, If(TypeOf value Is String, CStr(value).Replace(",", ""), value))))
             For Each payer As KindOfPayerEnum In {KindOfPayerEnum.Form941, KindOfPayerEnum.Military, KindOfPayerEnum.Form943, KindOfPayerEnum.Form944, KindOfPayerEnum.CT1, KindOfPayerEnum.Household, KindOfPayerEnum.Medicare}
                 add("@payer" & CInt(payer), If(KindOfPayer = EnumUtil.GetEnumDescription(payer), 1, 0))
