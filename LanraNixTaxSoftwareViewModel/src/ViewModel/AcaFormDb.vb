@@ -1,4 +1,4 @@
-' AcaFormDb: the SQL the ACA form view models share: payer and recipient rows, one form row saved by Id.
+' AcaFormDb: the SQL the ACA form view models share: the recipient's form row, one form row saved by Id.
 Imports System.Collections.Generic
 Imports System.Data
 Imports System.Data.SQLite
@@ -12,7 +12,7 @@ Namespace ViewModel
         Private Const EntityColumns As String = "be.EntityName1, be.EntityName2, be.PersNameFirst, be.PersNameMiddle, be.PersNameLast, be.PersNameSuffix, CAST(be.TaxId AS TEXT) AS TaxId, be.IsTaxIdSsn, be.AddressStreetLine1, be.AddressStreetLine2, be.AddressCity, be.AddressStateOrProvince, be.AddressPostalCode, be.AddressCountryCode, be.Phone, be.CompContactName"
 
         Friend Function Query(sql As String, ParamArray values() As Object) As DataTable
-            Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, Params(values)).Tables(0)
+            Return BaseIrsFormVm.Query(sql, Params(values))
         End Function
 
         Friend Sub Execute(sql As String, ParamArray values() As Object)
@@ -23,15 +23,8 @@ Namespace ViewModel
             Return values.Select(Function(v, i) New SQLiteParameter("@p" & i, If(v, DBNull.Value))).ToArray()
         End Function
 
-        Friend Function Payer(filerId As Integer) As DataTable
-            Return Query("SELECT be.Id, " & EntityColumns & ", f.Id AS filerId FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @p0", filerId)
-        End Function
-
-        ''' <summary>The recipient's entity columns with Id and RecipientId = Recipient.Id, then the form table's columns when formTable is given (its Id as FormId).</summary>
-        Friend Function Recipient(recipientId As Integer, Optional formTable As String = Nothing, Optional clientId As String = Nothing) As DataTable
-            If formTable Is Nothing Then
-                Return Query("SELECT " & EntityColumns & ", r.Id AS Id, r.Id AS RecipientId, r.FilerId FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId WHERE r.Id = @p0", recipientId)
-            End If
+        ''' <summary>The form table's rows of the recipient (its Id as FormId, the one with ClientId clientId when given), with the recipient's entity columns and Id = Recipient.Id.</summary>
+        Friend Function Recipient(recipientId As Integer, formTable As String, Optional clientId As String = Nothing) As DataTable
             Return Query("SELECT t.Id AS FormId, " & EntityColumns & ", r.Id AS Id, r.FilerId, t.* FROM " & formTable & " t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId " &
                          "WHERE t.RecipientId = @p0 AND (@p1 IS NULL OR @p1 = '' OR t.ClientId = @p1) ORDER BY t.Id DESC", recipientId, clientId)
         End Function

@@ -31,11 +31,6 @@ Namespace ViewModel
 
         Public Property TotalFormCount As String
 
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            CurrFilerId = filer
-            DtFiler = AcaFormDb.Payer(filer)
-        End Sub
-
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             DtTax = AcaFormDb.Query("SELECT * FROM IrsFormData1094B WHERE FilerId = @p0", CInt(filerId))
             Return DtTax

@@ -114,11 +114,6 @@ Namespace ViewModel
             LanraNix.Utilities.DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, LanraNix.Utilities.QueryBuilder.Delete1094C(), {New System.Data.SQLite.SQLiteParameter("@FilerId", filerId)})
         End Sub
 
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            CurrFilerId = filer
-            DtFiler = AcaFormDb.Payer(filer)
-        End Sub
-
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             DtTax = AcaFormDb.Query("SELECT * FROM IrsFormData1094C WHERE FilerId = @p0", CInt(filerId))
             Return DtTax

@@ -526,15 +526,9 @@ Namespace ViewModel
             Return If(dt.Rows.Count > 0, CBool(dt.Rows(0)(0)).ToString(), "False")
         End Function
 
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            CurrFilerId = filer
-            DtFiler = AcaFormDb.Payer(filer)
-        End Sub
-
         Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
             _formId = 0
-            RecipientId = currRecipientId
-            DtTax = AcaFormDb.Recipient(currRecipientId)
+            MyBase.RetrieveRecipientData(currRecipientId, parentFilerId)
         End Sub
 
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable

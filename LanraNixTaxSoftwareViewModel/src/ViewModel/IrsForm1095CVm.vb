@@ -53,15 +53,9 @@ Namespace ViewModel
             Return dt.Rows.Count > 0 AndAlso CBool(dt.Rows(0)(0))
         End Function
 
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            CurrFilerId = filer
-            DtFiler = AcaFormDb.Payer(filer)
-        End Sub
-
         Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
             _formId = 0
-            RecipientId = currRecipientId
-            DtTax = AcaFormDb.Recipient(currRecipientId)
+            MyBase.RetrieveRecipientData(currRecipientId, parentFilerId)
         End Sub
 
         ''' <summary>Loads the recipient's 1095-C (the one with ClientId trans, when given) into DtTax and the properties.</summary>
