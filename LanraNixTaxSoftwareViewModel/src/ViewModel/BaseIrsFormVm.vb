@@ -37,10 +37,11 @@ Namespace ViewModel
             If CurrRecipientVm.Phone Is Nothing Then CurrRecipientVm.Phone = New PhoneNumberVm()
         End Sub
 
-        ''' <summary>"True" or "False": the stored flag (IsPrinted, IsCalviTro) of the form shown.</summary>
-        Protected Function FormFlag(column As String) As String
-            If String.IsNullOrEmpty(TransId) Then Return "False"
-            Dim dt = Query($"SELECT {column} FROM {_table} WHERE Id = @Id;", New SQLiteParameter("@Id", TransId))
+        ''' <summary>"True" or "False": the stored flag (IsPrinted, IsCalviTro) of the form shown; table and id for a form VM that keeps its own row id.</summary>
+        Protected Function FormFlag(column As String, Optional table As String = Nothing, Optional id As Object = Nothing) As String
+            id = If(id, TransId)
+            If String.IsNullOrEmpty(CStr(id)) Then Return "False"
+            Dim dt = Query($"SELECT {column} FROM {If(table, _table)} WHERE Id = @Id;", New SQLiteParameter("@Id", id))
             Return CStr(dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)(0)) AndAlso CInt(dt.Rows(0)(0)) <> 0)
         End Function
 

@@ -512,19 +512,14 @@ Namespace ViewModel
         Public Property is34Sep As Boolean
 
         Public Function IsEfiled1095B(arg1 As String) As String
-            Return FormFlag("IsCalviTro")
+            Return FormFlag("IsCalviTro", "IrsFormData1095B", _formId)
         End Function
 
         Public Function IsPrinted1095B(arg1 As String) As String
-            Return FormFlag("IsPrinted")
+            Return FormFlag("IsPrinted", "IrsFormData1095B", _formId)
         End Function
 
         Private _formId As Integer
-
-        Private Function FormFlag(column As String) As String
-            Dim dt = AcaFormDb.Query("SELECT " & column & " FROM IrsFormData1095B WHERE Id = @p0", _formId)
-            Return If(dt.Rows.Count > 0, CBool(dt.Rows(0)(0)).ToString(), "False")
-        End Function
 
         Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
             _formId = 0

@@ -41,16 +41,11 @@ Namespace ViewModel
         Private _formId As Integer
 
         Public Function IsPrinted1095C() As Boolean
-            Return FormFlag("IsPrinted")
+            Return CBool(FormFlag("IsPrinted", "IrsFormData1095C", _formId))
         End Function
 
         Public Function IsEfiled1095C() As Boolean
-            Return FormFlag("IsCalviTro")
-        End Function
-
-        Private Function FormFlag(column As String) As Boolean
-            Dim dt = AcaFormDb.Query("SELECT " & column & " FROM IrsFormData1095C WHERE Id = @p0", _formId)
-            Return dt.Rows.Count > 0 AndAlso CBool(dt.Rows(0)(0))
+            Return CBool(FormFlag("IsCalviTro", "IrsFormData1095C", _formId))
         End Function
 
         Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
