@@ -1,5 +1,5 @@
 ' BaseIrsFormVm: the tables the form controls read (DtFiler, DtTax, DtRecip), their shared texts and lookups, and the
-' per-recipient form record (its IrsFormData table and property-to-column list given by the form VM) that the 1099 VMs share.
+' per-recipient form record (its IrsFormData table and property-to-column list given by the form VM) that the 1099, W-2, W-2G, W-2C, 1098, 1098-E, 1098-T and 5498 VMs share.
 Imports System
 Imports System.Collections.Generic
 Imports System.Data

@@ -1,7 +1,5 @@
 ' IrsForm1098Evm: the 1098-E form over IrsFormData1098E.
 Imports System
-Imports System.Collections.Generic
-Imports System.Data
 
 Namespace ViewModel
     Public Class IrsForm1098Evm
@@ -9,7 +7,7 @@ Namespace ViewModel
 
         Public Sub New(currentRecipientVm As RecipientVm)
             MyBase.New(currentRecipientVm, "IrsFormData1098E",
-                "IsVoid, IsCorrected, AccountNumber, AmtLoanInterest, IsFeeIncluded")
+                       "IsVoid, IsCorrected, AccountNumber, AmtLoanInterest, IsFeeIncluded")
         End Sub
 
         Public Property AmtLoanInterest As String

@@ -1,7 +1,5 @@
 ' IrsForm1098Tvm: the 1098-T form over IrsFormData1098T.
 Imports System
-Imports System.Collections.Generic
-Imports System.Data
 
 Namespace ViewModel
     Public Class IrsForm1098Tvm
@@ -9,7 +7,7 @@ Namespace ViewModel
 
         Public Sub New(currentRecipientVm As RecipientVm)
             MyBase.New(currentRecipientVm, "IrsFormData1098T",
-                "IsVoid, IsCorrected, AccountNumber, AmtQualifiledReceived:AmtTuition, AmtAdjustmentsYear:AmtAdjustments, AmtScholarships:AmtGrants, AmtInsrefund:AmtRefund, AmtAdjustCsholarships:AmtAdjustPriorYear, IsGraduate, IsBegininJanuary:IsAcademicPeriod, IsHalfTime, IsSolicitedTin:IsSolicitedTIN")
+                       "IsVoid, IsCorrected, AccountNumber, AmtQualifiledReceived:AmtTuition, AmtAdjustmentsYear:AmtAdjustments, AmtScholarships:AmtGrants, AmtInsrefund:AmtRefund, AmtAdjustCsholarships:AmtAdjustPriorYear, IsGraduate, IsBegininJanuary:IsAcademicPeriod, IsHalfTime, IsSolicitedTin:IsSolicitedTIN")
         End Sub
 
         Public Property AmtAdjustCsholarships As String

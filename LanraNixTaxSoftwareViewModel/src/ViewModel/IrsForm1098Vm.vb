@@ -1,7 +1,6 @@
 ' IrsForm1098Vm: the 1098 form over IrsFormData1098 (AcquisitionDate comes from the 1098 upgrade script).
 Imports System
 Imports System.Collections.Generic
-Imports System.Data
 
 Namespace ViewModel
     Public Class IrsForm1098Vm

@@ -1,7 +1,6 @@
 ' IrsForm5498Vm: the 5498 form over IrsFormData5498.
 Imports System
 Imports System.Collections.Generic
-Imports System.Data
 
 Namespace ViewModel
     Public Class IrsForm5498Vm

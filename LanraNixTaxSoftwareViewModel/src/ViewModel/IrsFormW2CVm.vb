@@ -1,7 +1,6 @@
 ' IrsFormW2CVm: the W-2C form over IrsFormDataW2C: each box's previously reported and correct value, keyed by the column.
 Imports System
 Imports System.Collections.Generic
-Imports System.Data
 Imports System.Linq
 
 Namespace ViewModel

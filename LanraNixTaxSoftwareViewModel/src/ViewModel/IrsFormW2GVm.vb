@@ -1,7 +1,6 @@
 ' IrsFormW2GVm: the W-2G form over IrsFormDataW2G.
 Imports System
 Imports System.Collections.Generic
-Imports System.Data
 
 Namespace ViewModel
     Public Class IrsFormW2GVm

@@ -1,7 +1,5 @@
 ' IrsFormW2Vm: the W-2 form over IrsFormDataW2 (2023 social security wage base and rates).
 Imports System
-Imports System.Collections.Generic
-Imports System.Data
 
 Namespace ViewModel
     Public Class IrsFormW2Vm
@@ -9,7 +7,7 @@ Namespace ViewModel
 
         Public Sub New(currentRecipientVm As RecipientVm)
             MyBase.New(currentRecipientVm, "IrsFormDataW2",
-                "IsVoid, ControlNo, Wages:AmtWages, FedTax:AmtFedIncomeTWH, SsWages:AmtSSWages, SsTax:AmtSSTWH, MedicareWagesTips:AmtMedicareWagesTips, MedicareTax:AmtMedicareTWH, SsTips:AmtSSTips, AllocatedTips:AmtAllocatedTips, VerificationCode, DependentCareBenefits:AmtDependentCareBenefits, NonqualifiedPlans:AmtNonqualifiedPlans, CodeA, CodeB, CodeC, CodeD, AmtA, AmtB, AmtC, AmtD, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay, OtherLine1, OtherAmtLine1, OtherLine2, OtherAmtLine2, OtherLine3, OtherAmtLine3, StateCode1, StateCode2, StateId1, StateId2, IsStateFiling1, IsStateFiling2, StateWages1:AmtStateWages1, StateWages2:AmtStateWages2, StateIncome1:AmtStateIncome1, StateIncome2:AmtStateIncome2, LocalWages1:AmtLocalWages1, LocalWages2:AmtLocalWages2, LocalIncome1:AmtLocalIncome1, LocalIncome2:AmtLocalIncome2, LocalityName1, LocalityName2")
+                       "IsVoid, ControlNo, Wages:AmtWages, FedTax:AmtFedIncomeTWH, SsWages:AmtSSWages, SsTax:AmtSSTWH, MedicareWagesTips:AmtMedicareWagesTips, MedicareTax:AmtMedicareTWH, SsTips:AmtSSTips, AllocatedTips:AmtAllocatedTips, VerificationCode, DependentCareBenefits:AmtDependentCareBenefits, NonqualifiedPlans:AmtNonqualifiedPlans, CodeA, CodeB, CodeC, CodeD, AmtA, AmtB, AmtC, AmtD, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay, OtherLine1, OtherAmtLine1, OtherLine2, OtherAmtLine2, OtherLine3, OtherAmtLine3, StateCode1, StateCode2, StateId1, StateId2, IsStateFiling1, IsStateFiling2, StateWages1:AmtStateWages1, StateWages2:AmtStateWages2, StateIncome1:AmtStateIncome1, StateIncome2:AmtStateIncome2, LocalWages1:AmtLocalWages1, LocalWages2:AmtLocalWages2, LocalIncome1:AmtLocalIncome1, LocalIncome2:AmtLocalIncome2, LocalityName1, LocalityName2")
         End Sub
 
         Public Property AllocatedTips As String
