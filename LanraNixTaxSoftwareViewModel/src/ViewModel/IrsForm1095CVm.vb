@@ -41,27 +41,16 @@ Namespace ViewModel
         Private _formId As Integer
 
         Public Function IsPrinted1095C() As Boolean
-            Return FormFlag("IsPrinted")
+            Return CBool(FormFlag("IsPrinted", "IrsFormData1095C", _formId))
         End Function
 
         Public Function IsEfiled1095C() As Boolean
-            Return FormFlag("IsCalviTro")
+            Return CBool(FormFlag("IsCalviTro", "IrsFormData1095C", _formId))
         End Function
-
-        Private Function FormFlag(column As String) As Boolean
-            Dim dt = AcaFormDb.Query("SELECT " & column & " FROM IrsFormData1095C WHERE Id = @p0", _formId)
-            Return dt.Rows.Count > 0 AndAlso CBool(dt.Rows(0)(0))
-        End Function
-
-        Public Overrides Sub RetrievePayerData(filer As Integer)
-            CurrFilerId = filer
-            DtFiler = AcaFormDb.Payer(filer)
-        End Sub
 
         Public Overrides Sub RetrieveRecipientData(currRecipientId As Integer, parentFilerId As Integer)
             _formId = 0
-            RecipientId = currRecipientId
-            DtTax = AcaFormDb.Recipient(currRecipientId)
+            MyBase.RetrieveRecipientData(currRecipientId, parentFilerId)
         End Sub
 
         ''' <summary>Loads the recipient's 1095-C (the one with ClientId trans, when given) into DtTax and the properties.</summary>
