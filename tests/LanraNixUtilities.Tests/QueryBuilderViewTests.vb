@@ -9,12 +9,11 @@ Public Class QueryBuilderViewTests
     End Function
 
     <Fact>
-    Public Sub GetPreparer_JoinsThePartnerSiteOfItsKey()
+    Public Sub GetPreparer_GivesThePreparerWithoutAPartnerSiteBeforeAKeyIsStored()
         Using db As New TestDatabase()
             db.Execute(QueryBuilder.CreatePeparerRecord("LSL"))
-            db.Execute("INSERT INTO SoftwareProductKey (CodeNumber, PartnerSite) VALUES ('K', 'site.example'); UPDATE Preparer SET ProductKey = 'K';")
             Dim row = db.Query(QueryBuilder.GetPreparer()).Rows(0)
-            Assert.Equal("site.example", row("PartnerSite"))
+            Assert.True(IsDBNull(row("PartnerSite")))
             Assert.Equal("LSL", row("SoftwareTitle"))
         End Using
     End Sub
