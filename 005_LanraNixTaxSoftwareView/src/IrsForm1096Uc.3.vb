@@ -97,8 +97,8 @@ Partial Public Class IrsForm1096Uc
 
         ' This returns "1" when no rows match and an empty string otherwise. It also returns an
         ' empty string after an error, because msg is still empty when the catch shows the
-        ' message. findAll is the filing method (0 Paper, 1 E-File, 2 All) for the totals and the grid;
-        ' the grid lists the rows whose IsCalviTro equals it, or all rows for 2.
+        ' message. findAll is passed on as notCalvitroFiling, so rows whose IsCalviTro equals it are
+        ' left out.
         Const NO_DATA As String = "1"
         Dim msg As String = String.Empty
 
@@ -169,7 +169,7 @@ Partial Public Class IrsForm1096Uc
             "And irs.IsVoid = 0 " &
             "And irs.IsFinished = 1 " &
             "and recip.FilerId = " & id & " " &
-            "And (" & notCalvitroFiling & " = 2 Or irs.IsCalviTro = " & notCalvitroFiling & ")"
+            "And irs.IsCalviTro <> " & notCalvitroFiling
             Dim dt As DataTable = _currMdiHostVm.GetDetails(strDisplay)
             For i = 0 To dt.Rows.Count - 1
                 ' The TIN is decrypted in place before the table is bound at the end, so the grid
