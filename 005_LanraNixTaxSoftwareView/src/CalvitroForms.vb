@@ -262,9 +262,9 @@ Public Class CalvitroForms
             If cboForm.SelectedItem IsNot Nothing Then
                 Dim dtknown As DataTable
                 dtknown = Vm.GetFilerByFormType(cboForm.SelectedItem.ToString, 2)
+                cboPayer.ValueMember = "Id"
                 cboPayer.DataSource = dtknown
                 cboPayer.DisplayMember = "EntityName1"
-                cboPayer.ValueMember = "Id"
                 Dim currMdiHostVm As New MdiHostVm
                 cboPayer.DropDownWidth = currMdiHostVm.DropDownWidth(cboPayer)
 
@@ -287,7 +287,7 @@ Public Class CalvitroForms
             If cboForm.SelectedItem IsNot Nothing Then
                 If cboPayer.Items.Count > 0 Then
                     Dim i As Integer
-                    ' While cboPayer is being bound its ValueMember is not yet set, so
+                    ' While cboPayer is bound before its ValueMember is set (the export path),
                     ' SelectedValue is the whole row and not the Id; the parse then fails and the
                     ' lists load only once a real Id is selected.
                     If Integer.TryParse(cboPayer.SelectedValue.ToString, i) Then                 ' when filter kicks in the selected value goes to null and crashes. added the check.

@@ -77,7 +77,7 @@ Public Class CalvitroProgress
                 _parentForm.cboPayer.DataSource = _parentForm.Vm.GetFilerByFormType(_parentForm.cboForm.SelectedItem.ToString(), 2)
                 _parentForm.cboPayer.DisplayMember = "EntityName1"
                 _parentForm.cboPayer.ValueMember = "Id"
-                _parentForm.cboPayer.SelectedValue = _parentForm.Vm.Oldpayer
+                _parentForm.cboPayer.SelectedValue = CLng(_parentForm.Vm.Oldpayer)
 
             End If
         Else

@@ -130,6 +130,36 @@ Public Class CalvitroTests
     End Sub
 
     <Fact>
+    Public Sub EfileWindow_SinglePayer_ListsBothAndKeepsPayerAfterSend()
+        Using db As New ProgramDatabase(), host As New Form With {.IsMdiContainer = True}
+            SeedTwoForms(db)
+            SignIn("Secret#1")
+            CalvitroForms.BaseUrl = MdiHostVm.CalvitroApiUrl
+            CalvitroForms.PartnerSite = "https://qa.partner.example"
+            host.Show()
+            Dim efile As New CalvitroForms(New MdiHostVm(), host) With {.MdiParent = host}
+            efile.Show()
+            efile.SinglePayer.Checked = True
+            efile.cboForm.SelectedItem = "1099-NEC"
+            Assert.Equal({"000000001-Bo Lee", "000000002-Cy Lee"}, efile.RecipientsToCalvitro.Items.Cast(Of DataRowView).Select(Function(r) r("TaxIdAndEntityName").ToString()))
+
+            efile.btnSelectNoCalvitro.PerformClick()
+            efile.btnCalvitro.PerformClick()
+            Dim until = Date.Now.AddSeconds(30)
+            While Application.OpenForms.OfType(Of CalvitroProgress).Any() AndAlso Date.Now < until
+                Application.DoEvents()
+            End While
+
+            Assert.Equal("Completed", efile.Vm.CalvitroResult)
+            Assert.Equal("Received", efile.Vm.CalvitroStatus)
+            Assert.Equal("Acme Tools", efile.cboPayer.Text)
+            Assert.Equal(0, efile.RecipientsToCalvitro.Items.Count)
+            Assert.Equal({"000000001-Bo Lee", "000000002-Cy Lee"}, efile.RecipientsEfiled.Items.Cast(Of DataRowView).Select(Function(r) r("TaxIdAndEntityName").ToString()))
+            efile.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Efile1095C_SendsTheAutomatic1094C()
         Using db As New ProgramDatabase()
             Dim payer = SeedTwoForms(db).ToString()
