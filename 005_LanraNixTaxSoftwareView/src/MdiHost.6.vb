@@ -248,7 +248,10 @@ Partial Class MdiHost
                 Exit Sub
             End If
         End If
-        Dim newForm As New Downloading(version, GetProductId())
+        ' Off the main window's thread (StartUpdating's, which ends) the form is made on the main window's thread, where its
+        ' handle takes the download's events.
+        Dim ver = version
+        Dim newForm As Downloading = If(InvokeRequired, Invoke(New Func(Of Downloading)(Function() New Downloading(ver, GetProductId()))), New Downloading(version, GetProductId()))
         ' No prompt happens here. A finished download is offered for install when this form
         ' closes.
         AddHandler newForm.FormClosed, AddressOf DownLoadingForm_Closed

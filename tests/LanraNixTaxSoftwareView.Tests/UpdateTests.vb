@@ -29,6 +29,27 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub NewerVersion_TheStartCheckOnItsOwnThreadUninstallsTheOldEditions_DownloadsTheInstaller_ThenOffersIt()
+        Dim log = Path.GetTempFileName(), oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "msiexec") & Path.PathSeparator & oldPath)
+        Environment.SetEnvironmentVariable("MSIEXEC_LOG", log)
+        Try
+            Using db As New ProgramDatabase(), service As New UpdateServiceStandIn("2.0.0.0"), dialogs As New MessageBoxes(), host = UpdateHost.Create()
+                Dim handle = host.Handle
+                Call New Threading.Thread(Sub() UpdateHost.Run(host, "StartUpdating")).Start()
+                UpdateHost.WaitFor(Function() dialogs.Titles.Contains("New version found"), 30)
+
+                Assert.Equal("Downloaded", UpdateHost.Run(host, "CheckUpdater").ToString())
+                Assert.Equal(3, File.ReadAllLines(log).Count(Function(line) line Like "/x {*} /q"))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+            Environment.SetEnvironmentVariable("MSIEXEC_LOG", Nothing)
+            File.Delete(log)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SameVersion_NothingIsDownloaded_AndCheckForUpdatesSaysThisIsTheLatestVersion()
         Using db As New ProgramDatabase(), service As New UpdateServiceStandIn(ProgramVersion), dialogs As New MessageBoxes(), host = UpdateHost.Create()
             UpdateHost.Run(host, "Timer_Tick", Nothing, EventArgs.Empty)
