@@ -130,7 +130,7 @@ Partial Friend Class MdiHost
     Private Function GetNewFileVersion(ByRef fileName As String)
         Dim version = String.Empty
         Try
-            Dim tempFileName = fileName.Replace(".msi", "")
+            Dim tempFileName = IO.Path.GetFileName(fileName).Replace(".msi", "")
             If tempFileName.Split("_").Count > 1 Then
                 ' The second "_" segment is the version. "A_1.2_x.msi" gives "1.2"; a name with no
                 ' "_" gives an empty string.
