@@ -43,6 +43,20 @@ Public Class ReportsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub W2Summary_OfOnePayer_ShowsItsEmployeesWagesAndTax()
+        Using db = ReportsData.TwoPayers(), dialogs As New MessageBoxes()
+            db.Execute("INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, IsFinished) SELECT RecipientId, AmtRent * 30, AmtRent * 3, 1 FROM IrsFormData1099Misc")
+            Dim text As String
+            Using dialog = ReportsData.Preview("Summary Report", "W-2", "Last Name", ReportsData.Acme)
+                text = String.Join(vbLf, dialog.clientReport.PreviewLines)
+            End Using
+
+            Assert.All({"Acme Supply", "Bob  Adams", "21,000.00", "2,100.00", "Amy  Zimmer", "45,000.00"}, Sub(v) Assert.Contains(v, text))
+            Assert.DoesNotContain("Lane", text)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("Last Name", "Adams", "Zimmer")>
     <InlineData("TIN", "Zimmer", "Adams")>
@@ -118,11 +132,13 @@ Friend Module ReportsData
         Return id
     End Function
 
-    ''' <summary>Picks report, form and sort in the Reports dialog and presses Preview (the preview window is closed by MessageBoxes).</summary>
-    Function Preview(report As String, form As String, sort As String) As Reports
+    ''' <summary>Picks report, form, payer (if given, in the shown dialog) and sort in the Reports dialog and presses Preview (the preview window is closed by MessageBoxes).</summary>
+    Function Preview(report As String, form As String, sort As String, Optional payer As Long = 0) As Reports
         Dim dialog As New Reports(New MdiHostVm() With {.TaxSoftware = "2024 LaserLink Software by LanraNix"})
+        If payer <> 0 Then dialog.Show()
         dialog.cboReports.Text = report
         dialog.cboTaxForms.Text = form
+        If payer <> 0 Then dialog.cboPayer.SelectedValue = payer.ToString()
         dialog.cboSort.Text = sort
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog.cmdPreview, {EventArgs.Empty})
         Return dialog

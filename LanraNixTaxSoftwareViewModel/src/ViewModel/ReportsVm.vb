@@ -76,10 +76,13 @@ Namespace ViewModel
             End Get
         End Property
 
-        ''' <summary>The payer's recipients with finished forms of tf, after an "All Recipients" entry; none leaves the list empty and off.</summary>
+        ''' <summary>The payer's recipients with finished forms of tf, after an "All Recipients" entry; none leaves the list empty and off.
+        ''' The name joins those of R_FNAME, R_LNAME and R_NAME2 the form's view has (the W-2 view has no R_NAME2).</summary>
         Public Sub RecipientList(payer As String, recipient As ComboBox, tf As String)
+            Dim names = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "PRAGMA table_info(" & ReportContainerVm.SummaryView(tf) & ")").Tables(0).Rows.Cast(Of DataRow)().
+                Select(Function(c) CStr(c("name"))).Where(Function(c) {"R_FNAME", "R_LNAME", "R_NAME2"}.Contains(c)).Select(Function(c) $"IFNULL({c}, '')")
             Dim list = DbUtils.ExecuteSqLiteDataset(Base.DataConnString,
-                $"SELECT DISTINCT CAST(PERSID AS TEXT) AS Id, TRIM(IFNULL(R_FNAME, '') || ' ' || IFNULL(R_LNAME, '') || ' ' || IFNULL(R_NAME2, '')) AS Name FROM {ReportContainerVm.SummaryView(tf)} WHERE COMPFEDID = @Payer ORDER BY Name",
+                $"SELECT DISTINCT CAST(PERSID AS TEXT) AS Id, TRIM({String.Join(" || ' ' || ", names)}) AS Name FROM {ReportContainerVm.SummaryView(tf)} WHERE COMPFEDID = @Payer ORDER BY Name",
                 {New SQLiteParameter("@Payer", CLng(payer))}).Tables(0)
             recipient.Enabled = list.Rows.Count > 0
             If list.Rows.Count > 0 Then Bind(recipient, list, If(IsAca, "All Employees", AllRecipients))
