@@ -25,19 +25,26 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub ErrorList_ShowsThePayersRejectedRowsOfTheForm()
+    Public Sub ErrorListPrint_ShowsThePayersRejectedRowsOfTheForm_WithTheTinAsTyped()
         Using db = ReportsData.TwoPayers()
-            Dim insert = "INSERT INTO ExcelErrors (FilerId, FileType, FirstName, LastName, ValidationError) VALUES (@F, @T, @N, 'Doe', 'Error |TIN is missing.|')"
+            Dim insert = "INSERT INTO ExcelErrors (FilerId, FileType, TaxId, FirstName, LastName, ValidationError) VALUES (@F, @T, @S, @N, 'Doe', 'Error |TIN is missing.|')"
             For Each row In {(ReportsData.Acme, "1099-MISC", "Ann"), (ReportsData.Acme, "W-2", "Walt"), (ReportsData.Birch, "1099-MISC", "Bea")}
-                db.Execute(insert, New SQLiteParameter("@F", row.Item1), New SQLiteParameter("@T", row.Item2), New SQLiteParameter("@N", row.Item3))
+                db.Execute(insert, New SQLiteParameter("@F", row.Item1), New SQLiteParameter("@T", row.Item2), New SQLiteParameter("@S", DataEncryption.Encrypt("123-45-6789")), New SQLiteParameter("@N", row.Item3))
             Next
-            Dim vm As New ReportContainerVm() With {.StrReport = "Error", .StrWhere = ReportsData.Acme.ToString(), .StrTaxForm = "1099-MISC"}
+            Dim text = ""
+            Using errorList As New PayeesErr(New MdiHostVm()), timer As New Timer With {.Interval = 100}
+                AddHandler timer.Tick, Sub()
+                                           For Each shown In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text.StartsWith("Print Preview")).ToList()
+                                               text = String.Join(vbLf, shown.Controls.OfType(Of TextBox).Single().Lines)
+                                               shown.Close()
+                                           Next
+                                       End Sub
+                errorList.Show()
+                timer.Start()
+                errorList.cmdPrint.PerformClick()
+            End Using
 
-            Assert.True(vm.LoadReport())
-            Dim report As New rpt_ErrorList() With {.DataSource = vm.ReportData, .DataMember = "Table1"}
-            report.CreateDocument()
-            Dim text = String.Join(vbLf, report.PreviewLines)
-            Assert.All({"Acme Supply", "List of:  1099-MISC", "Ann Doe", "TIN is missing"}, Sub(v) Assert.Contains(v, text))
+            Assert.All({"Acme Supply", "List of:  1099-MISC", "Ann Doe", "TIN is missing", "123-45-6789"}, Sub(v) Assert.Contains(v, text))
             Assert.DoesNotContain("Walt", text)
             Assert.DoesNotContain("Bea", text)
         End Using
