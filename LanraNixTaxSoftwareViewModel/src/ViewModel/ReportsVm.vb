@@ -62,12 +62,14 @@ Namespace ViewModel
             End Get
         End Property
 
-        ''' <summary>Every payer, or with a form those with finished forms of it, after an "All Payers" entry (Id "0").</summary>
+        ''' <summary>Every payer, or with a form those with finished forms of it, after an "All Payers" entry (Id "0"); none is selected,
+        ''' so that any pick, All Payers too, raises the box's change.</summary>
         Public Sub PayerList(payer As ComboBox, Optional taxForms As String = Nothing)
             Dim list = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, If(String.IsNullOrEmpty(taxForms),
                 "SELECT CAST(Filer.Id AS TEXT) AS Id, BusinessEntity.EntityName1 AS Name FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id ORDER BY Name",
                 $"SELECT DISTINCT CAST(COMPFEDID AS TEXT) AS Id, P_NAME AS Name FROM {ReportContainerVm.SummaryView(taxForms)} ORDER BY Name")).Tables(0)
             Bind(payer, list, If(IsAca, AllEmployers, AllPayers))
+            payer.SelectedIndex = -1
         End Sub
 
         Public ReadOnly Property PayerRecipientInfo As String
