@@ -25,21 +25,42 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
-    Public Sub ErrorList_ShowsThePayersRejectedRowsOfTheForm()
+    Public Sub ErrorListPrint_ShowsThePayersRejectedRowsOfTheForm_WithTheTinAsTyped()
         Using db = ReportsData.TwoPayers()
-            Dim insert = "INSERT INTO ExcelErrors (FilerId, FileType, FirstName, LastName, ValidationError) VALUES (@F, @T, @N, 'Doe', 'Error |TIN is missing.|')"
+            Dim insert = "INSERT INTO ExcelErrors (FilerId, FileType, TaxId, FirstName, LastName, ValidationError) VALUES (@F, @T, @S, @N, 'Doe', 'Error |TIN is missing.|')"
             For Each row In {(ReportsData.Acme, "1099-MISC", "Ann"), (ReportsData.Acme, "W-2", "Walt"), (ReportsData.Birch, "1099-MISC", "Bea")}
-                db.Execute(insert, New SQLiteParameter("@F", row.Item1), New SQLiteParameter("@T", row.Item2), New SQLiteParameter("@N", row.Item3))
+                db.Execute(insert, New SQLiteParameter("@F", row.Item1), New SQLiteParameter("@T", row.Item2), New SQLiteParameter("@S", DataEncryption.Encrypt("123-45-6789")), New SQLiteParameter("@N", row.Item3))
             Next
-            Dim vm As New ReportContainerVm() With {.StrReport = "Error", .StrWhere = ReportsData.Acme.ToString(), .StrTaxForm = "1099-MISC"}
+            Dim text = ""
+            Using errorList As New PayeesErr(New MdiHostVm()), timer As New Timer With {.Interval = 100}
+                AddHandler timer.Tick, Sub()
+                                           For Each shown In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text.StartsWith("Print Preview")).ToList()
+                                               text = String.Join(vbLf, shown.Controls.OfType(Of TextBox).Single().Lines)
+                                               shown.Close()
+                                           Next
+                                       End Sub
+                errorList.Show()
+                timer.Start()
+                errorList.cmdPrint.PerformClick()
+            End Using
 
-            Assert.True(vm.LoadReport())
-            Dim report As New rpt_ErrorList() With {.DataSource = vm.ReportData, .DataMember = "Table1"}
-            report.CreateDocument()
-            Dim text = String.Join(vbLf, report.PreviewLines)
-            Assert.All({"Acme Supply", "List of:  1099-MISC", "Ann Doe", "TIN is missing"}, Sub(v) Assert.Contains(v, text))
+            Assert.All({"Acme Supply", "List of:  1099-MISC", "Ann Doe", "TIN is missing", "123-45-6789"}, Sub(v) Assert.Contains(v, text))
             Assert.DoesNotContain("Walt", text)
             Assert.DoesNotContain("Bea", text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub W2Summary_OfOnePayer_ShowsItsEmployeesWagesAndTax()
+        Using db = ReportsData.TwoPayers(), dialogs As New MessageBoxes()
+            db.Execute("INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, IsFinished) SELECT RecipientId, AmtRent * 30, AmtRent * 3, 1 FROM IrsFormData1099Misc")
+            Dim text As String
+            Using dialog = ReportsData.Preview("Summary Report", "W-2", "Last Name", ReportsData.Acme)
+                text = String.Join(vbLf, dialog.clientReport.PreviewLines)
+            End Using
+
+            Assert.All({"Acme Supply", "Bob  Adams", "21,000.00", "2,100.00", "Amy  Zimmer", "45,000.00"}, Sub(v) Assert.Contains(v, text))
+            Assert.DoesNotContain("Lane", text)
         End Using
     End Sub
 
@@ -118,11 +139,13 @@ Friend Module ReportsData
         Return id
     End Function
 
-    ''' <summary>Picks report, form and sort in the Reports dialog and presses Preview (the preview window is closed by MessageBoxes).</summary>
-    Function Preview(report As String, form As String, sort As String) As Reports
+    ''' <summary>Picks report, form, payer (if given, in the shown dialog) and sort in the Reports dialog and presses Preview (the preview window is closed by MessageBoxes).</summary>
+    Function Preview(report As String, form As String, sort As String, Optional payer As Long = 0) As Reports
         Dim dialog As New Reports(New MdiHostVm() With {.TaxSoftware = "2024 LaserLink Software by LanraNix"})
+        If payer <> 0 Then dialog.Show()
         dialog.cboReports.Text = report
         dialog.cboTaxForms.Text = form
+        If payer <> 0 Then dialog.cboPayer.SelectedValue = payer.ToString()
         dialog.cboSort.Text = sort
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog.cmdPreview, {EventArgs.Empty})
         Return dialog

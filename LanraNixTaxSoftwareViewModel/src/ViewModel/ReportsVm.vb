@@ -62,12 +62,14 @@ Namespace ViewModel
             End Get
         End Property
 
-        ''' <summary>Every payer, or with a form those with finished forms of it, after an "All Payers" entry (Id "0").</summary>
+        ''' <summary>Every payer, or with a form those with finished forms of it, after an "All Payers" entry (Id "0"); none is selected,
+        ''' so that any pick, All Payers too, raises the box's change.</summary>
         Public Sub PayerList(payer As ComboBox, Optional taxForms As String = Nothing)
             Dim list = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, If(String.IsNullOrEmpty(taxForms),
                 "SELECT CAST(Filer.Id AS TEXT) AS Id, BusinessEntity.EntityName1 AS Name FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id ORDER BY Name",
                 $"SELECT DISTINCT CAST(COMPFEDID AS TEXT) AS Id, P_NAME AS Name FROM {ReportContainerVm.SummaryView(taxForms)} ORDER BY Name")).Tables(0)
             Bind(payer, list, If(IsAca, AllEmployers, AllPayers))
+            payer.SelectedIndex = -1
         End Sub
 
         Public ReadOnly Property PayerRecipientInfo As String
@@ -76,10 +78,13 @@ Namespace ViewModel
             End Get
         End Property
 
-        ''' <summary>The payer's recipients with finished forms of tf, after an "All Recipients" entry; none leaves the list empty and off.</summary>
+        ''' <summary>The payer's recipients with finished forms of tf, after an "All Recipients" entry; none leaves the list empty and off.
+        ''' The name joins those of R_FNAME, R_LNAME and R_NAME2 the form's view has (the W-2 view has no R_NAME2).</summary>
         Public Sub RecipientList(payer As String, recipient As ComboBox, tf As String)
+            Dim names = DbUtils.ExecuteSqLiteDataset(Base.DataConnString, "PRAGMA table_info(" & ReportContainerVm.SummaryView(tf) & ")").Tables(0).Rows.Cast(Of DataRow)().
+                Select(Function(c) CStr(c("name"))).Where(Function(c) {"R_FNAME", "R_LNAME", "R_NAME2"}.Contains(c)).Select(Function(c) $"IFNULL({c}, '')")
             Dim list = DbUtils.ExecuteSqLiteDataset(Base.DataConnString,
-                $"SELECT DISTINCT CAST(PERSID AS TEXT) AS Id, TRIM(IFNULL(R_FNAME, '') || ' ' || IFNULL(R_LNAME, '') || ' ' || IFNULL(R_NAME2, '')) AS Name FROM {ReportContainerVm.SummaryView(tf)} WHERE COMPFEDID = @Payer ORDER BY Name",
+                $"SELECT DISTINCT CAST(PERSID AS TEXT) AS Id, TRIM({String.Join(" || ' ' || ", names)}) AS Name FROM {ReportContainerVm.SummaryView(tf)} WHERE COMPFEDID = @Payer ORDER BY Name",
                 {New SQLiteParameter("@Payer", CLng(payer))}).Tables(0)
             recipient.Enabled = list.Rows.Count > 0
             If list.Rows.Count > 0 Then Bind(recipient, list, If(IsAca, "All Employees", AllRecipients))
