@@ -15,7 +15,7 @@ Public Class Forms1099Tests
         {IrsFormType.F1099Misc, "IrsForm1099MiscUc1", "txtRents=1,200.00"},
         {IrsFormType.F1099Nec, "IrsForm1099NecUc1", "txtNonEmployeeCompensation=2,500.00;txtStateCode1=CA;txtStateTaxWithheld1=100.00"},
         {IrsFormType.F1099Patr, "IrsForm1099PatrUc1", "txtAmtPatronage=600.00"},
-        {IrsFormType.F1099R, "IrsForm1099Ruc1", "txtAmtGrossDistribution=10,000.00;txtDistributionCode=7"},
+        {IrsFormType.F1099R, "IrsForm1099Ruc1", "txtAmtGrossDistribution=10,000.00;txtDistributionCode=7;dtpPaymentDate=03/15/2024"},
         {IrsFormType.F1099S, "IrsForm1099Suc1", "dtpClosingDate=06/30/2024;txtAmtGrossProceeds=250,000.00"}}
 
     <Theory, MemberData(NameOf(Forms))>

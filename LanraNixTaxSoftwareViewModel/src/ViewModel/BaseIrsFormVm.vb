@@ -91,8 +91,9 @@ Namespace ViewModel
 
         Public Shared ReadOnly Property VoidRegularForm As Object = "Are you sure you want to delete this form?"
 
+        ' The date boxes are stored as typed (MM/DD/YYYY); DATE columns are read back in the current culture, as the boxes are checked.
         Protected Friend Shared Function Query(sql As String, ParamArray parameters As SQLiteParameter()) As DataTable
-            Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString, sql, parameters).Tables(0)
+            Return DbUtils.ExecuteSqLiteDataset(Base.DataConnString & ";DateTimeFormat=CurrentCulture", sql, parameters).Tables(0)
         End Function
 
         Public Property CurrFilerId As Integer
