@@ -235,6 +235,22 @@ Public Class RecipientFormsTests
     End Sub
 
     <Theory>
+    <InlineData("165,000.00", Nothing)>
+    <InlineData("170,000.00", "The sum of Box 3 and Box 7 must not be greater than 168,600.00.")>
+    Public Sub W2_SocialSecurityWagesAndTax_AreCheckedAgainstThe2024Limits(ssWages As String, message As String)
+        Using db As New ProgramDatabase()
+            Dim uc As Object = OnForm(New IrsFormw2Uc())
+            uc.Vm.RecipientId = AddRecipient(db, AddFiler(db), "Doe")
+            uc.txtRecipientNameLast.Text = "Doe"
+            uc.txtSSWages.Text = ssWages
+            uc.txtSSTWH.Text = "10,230.00"
+            Dim errors As Dictionary(Of String, String) = uc.Save()
+            Assert.Equal(message, errors.Values.FirstOrDefault())
+            Assert.Equal(If(message Is Nothing, 1, 0), db.Query("SELECT * FROM IrsFormDataW2").Rows.Count)
+        End Using
+    End Sub
+
+    <Theory>
     <InlineData("(555) 123-4567", "a@b.com", 0)>
     <InlineData("5551234567", "a@b.com", 1)>
     <InlineData("", "not-mail", 1)>

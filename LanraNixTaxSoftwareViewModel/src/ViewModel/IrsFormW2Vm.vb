@@ -1,4 +1,4 @@
-' IrsFormW2Vm: the W-2 form over IrsFormDataW2 (2023 social security wage base and rates).
+' IrsFormW2Vm: the W-2 form over IrsFormDataW2 (2024 social security wage base and rates).
 Imports System
 
 Namespace ViewModel
@@ -102,7 +102,7 @@ Namespace ViewModel
 
         Public ReadOnly Property SocialTaxAmount As Double
             Get
-                Return 9932.4
+                Return 10453.2
             End Get
         End Property
 
@@ -120,7 +120,7 @@ Namespace ViewModel
 
         Public ReadOnly Property SocialWagesAmount As Double
             Get
-                Return 160200
+                Return 168600
             End Get
         End Property
 
