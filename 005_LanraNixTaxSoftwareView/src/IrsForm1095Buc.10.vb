@@ -151,12 +151,12 @@ Partial Public Class IrsForm1095Buc
             Dim ssnBox1 As TextBox = New TextBox
             Dim dobBox As New Object
             Dim dobBox1 As TextBox = New TextBox
+            ssnBox1 = TryCast(Controls.Find("txtL" & strNumDelete & "_TIN", True).FirstOrDefault(), TextBox)
+            dobBox1 = TryCast(Controls.Find("DtpL" & strNumDelete & "_Dob", True).FirstOrDefault(), TextBox)
             ' Row 17 does not use the SSN and DOB typed in the dialog. It takes them from the
             ' recipient boxes only when the saved first and last names match txtRecipientNameFirst
             ' and txtRecipientNameLast, and it blanks them otherwise.
             If strNum = "17" Then
-                ssnBox1 = TryCast(Controls.Find("txtL" & strNumDelete & "_TIN", True).FirstOrDefault(), TextBox)
-                dobBox1 = TryCast(Controls.Find("DtpL" & strNumDelete & "_Dob", True).FirstOrDefault(), TextBox)
                 If lblName.Text.Trim() = txtRecipientNameFirst.Text.Trim() AndAlso lblLName.Text.Trim = txtRecipientNameLast.Text.Trim Then
                     ' The check reads the tax id held in Vm, but the value copied is
                     ' txtTaxpayerNo. A tax id containing "0000" anywhere leaves the row's TIN box

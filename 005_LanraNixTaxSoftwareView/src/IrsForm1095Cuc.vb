@@ -47,6 +47,7 @@ Public Class IrsForm1095Cuc
                     .Width = 64, .MaxLength = If(r = 1, 9, If(r = 3, 5, 2))}
                 Controls.Add(MonthBoxes(r, c))
                 AddHandler MonthBoxes(r, c).TextChanged, AddressOf TextBox_TextChanged
+                If r = 1 Then AddHandler MonthBoxes(r, c).KeyPress, AddressOf AmtBox_KeyPress
             Next
         Next
         For Each col In {"First name", "MI", "Last name", "Suffix", "SSN or TIN", "DOB"}
@@ -91,6 +92,12 @@ Public Class IrsForm1095Cuc
 
     Private Sub Digits_KeyPress(sender As Object, e As KeyPressEventArgs)
         If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then e.Handled = True
+    End Sub
+
+    ''' <summary>Line 15 amounts take digits, backspace and the period as the program's other amount boxes do, one period only, so Save converts a number or nothing.</summary>
+    Private Sub AmtBox_KeyPress(sender As Object, e As KeyPressEventArgs)
+        Dim box = CType(sender, TextBox)
+        If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) AndAlso (e.KeyChar <> "."c OrElse (box.Text.Contains(".") AndAlso Not box.SelectedText.Contains("."))) Then e.Handled = True
     End Sub
 
     ''' <summary>All 12 months and single months of a covered individual exclude each other, as on the 1095-B.</summary>

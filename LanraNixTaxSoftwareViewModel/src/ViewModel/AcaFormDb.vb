@@ -23,10 +23,10 @@ Namespace ViewModel
             Return values.Select(Function(v, i) New SQLiteParameter("@p" & i, If(v, DBNull.Value))).ToArray()
         End Function
 
-        ''' <summary>The form table's rows of the recipient (its Id as FormId, the one with ClientId clientId when given), with the recipient's entity columns and Id = Recipient.Id.</summary>
+        ''' <summary>The form table's rows of the recipient (its Id as FormId and as ClientId text, the one with Id clientId when given: the ready grid's ClientId), with the recipient's entity columns and Id = Recipient.Id.</summary>
         Friend Function Recipient(recipientId As Integer, formTable As String, Optional clientId As String = Nothing) As DataTable
-            Return Query("SELECT t.Id AS FormId, " & EntityColumns & ", r.Id AS Id, r.FilerId, t.* FROM " & formTable & " t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId " &
-                         "WHERE t.RecipientId = @p0 AND (@p1 IS NULL OR @p1 = '' OR t.ClientId = @p1) ORDER BY t.Id DESC", recipientId, clientId)
+            Return Query("SELECT t.Id AS FormId, CAST(t.Id AS TEXT) AS ClientId, " & EntityColumns & ", r.Id AS Id, r.FilerId, t.* FROM " & formTable & " t JOIN Recipient r ON r.Id = t.RecipientId JOIN BusinessEntity be ON be.Id = r.RecipientEntityId " &
+                         "WHERE t.RecipientId = @p0 AND (@p1 IS NULL OR @p1 = '' OR t.Id = @p1) ORDER BY t.Id DESC", recipientId, clientId)
         End Function
 
         ''' <summary>Updates row id of table, or inserts it when id is 0; returns the row's Id.</summary>

@@ -553,6 +553,7 @@ Namespace ViewModel
                 Next
             Next
             _formId = AcaFormDb.Save("IrsFormData1095B", _formId, values)
+            TransId = CStr(_formId)
             Return New Dictionary(Of String, String)
         End Function
 

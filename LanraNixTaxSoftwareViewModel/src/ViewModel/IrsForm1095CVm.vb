@@ -53,7 +53,7 @@ Namespace ViewModel
             MyBase.RetrieveRecipientData(currRecipientId, parentFilerId)
         End Sub
 
-        ''' <summary>Loads the recipient's 1095-C (the one with ClientId trans, when given) into DtTax and the properties.</summary>
+        ''' <summary>Loads the recipient's 1095-C (the one with Id trans, when given; its Id is TransId) into DtTax and the properties.</summary>
         Public Overrides Function RetrieveTaxData(filerId As Object, Optional filer As Object = Nothing, Optional trans As Object = Nothing, Optional getFillingMethod As String = Nothing, Optional stateReported As String = Nothing, Optional stateIdReported As String = Nothing, Optional yearCorrect As String = Nothing) As DataTable
             RecipientId = CInt(filerId)
             DtTax = AcaFormDb.Recipient(RecipientId, "IrsFormData1095C", CStr(trans))
@@ -122,6 +122,7 @@ Namespace ViewModel
                 values.Remove("IsCalviTro")
             End If
             _formId = AcaFormDb.Save("IrsFormData1095C", _formId, values)
+            TransId = CStr(_formId)
             Return New Dictionary(Of String, String)
         End Function
 
