@@ -59,6 +59,49 @@ Public Class AcaFormsTests
     End Sub
 
     <Fact>
+    Public Sub Form1095C_ReadyRowOpensAndSavesOverItself()
+        ' DataList's ready list hands the control the recipient, the filer and the row's ClientId.
+        Using db As New ProgramDatabase()
+            Dim ids = AcaData.FilerAndRecipient(db)
+            Dim uc As New IrsForm1095Cuc()
+            uc.SetNewViewModel(ids.Recipient, ids.Filer)
+            uc.MonthBoxes(0, 0).Text = "1E"
+            Assert.Empty(uc.Save())
+            Dim ready As New DataGridView
+            Call New DataListVm(Nothing, IrsFormType.IrsForm1095C).PopulateFilledRecipients(ids.Filer, ready, 2, "")
+
+            Dim reopened As New IrsForm1095Cuc()
+            reopened.SetViewModel(ids.Recipient, ids.Filer, CStr(CType(ready.DataSource, DataTable).Rows(0)("ClientId")))
+            Assert.Equal({"Ann Lee", "1E"}, {reopened.txtRecipientName.Text, reopened.MonthBoxes(0, 0).Text})
+            reopened.MonthBoxes(0, 0).Text = "1H"
+            Assert.Empty(reopened.Save())
+            Assert.Equal({"1H"}, db.Query("SELECT CoverageAllMonths FROM IrsFormData1095C").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString().Trim()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Form1095B_CoveredRow18_KeepsTheDialogsSsnAndDob()
+        Using db As New ProgramDatabase()
+            Dim ids = AcaData.FilerAndRecipient(db)
+            Dim uc As New IrsForm1095Buc()
+            uc.SetNewViewModel(ids.Recipient, ids.Filer)
+            Using timer As New Timer With {.Interval = 50}
+                AddHandler timer.Tick,
+                    Sub()
+                        For Each dialog In Application.OpenForms.OfType(Of CoveredIndividual)().ToList()
+                            dialog.txtFirstName.Text = "Bo" : dialog.txtLastName.Text = "Lee"
+                            dialog.txtSSN.Text = "123-45-6780" : dialog.txtDOB.Text = "02/03/2010"
+                            CType(Box(dialog, "Button3"), Button).PerformClick()
+                        Next
+                    End Sub
+                timer.Start()
+                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc.txtL18_Name, {EventArgs.Empty})
+            End Using
+            Assert.Equal({"Bo  Lee", "123-45-6780", "02/03/2010"}, {uc.txtL18_Name.Text, uc.txtL18_TIN.Text, uc.DtpL18_Dob.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Form1094C_SavedThroughControl_WithMonthlyCountsAndMembers()
         Using db As New ProgramDatabase()
             Dim ids = AcaData.FilerAndRecipient(db)
