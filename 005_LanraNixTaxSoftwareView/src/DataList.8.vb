@@ -6,6 +6,9 @@ Partial Friend Class DataList
     Private Sub dgvRecipFormsNotReadyForFiling_CellClick(sender As Object, e As DataGridViewCellEventArgs) _
          Handles dgvRecipFormsNotReadyForFiling.CellClick
 
+        ' Windows selects the clicked row before CellClick; Mono after it, so it is selected here for DgvGetRecipientVm.
+        If e.RowIndex >= 0 Then dgvRecipFormsNotReadyForFiling.Rows(e.RowIndex).Selected = True
+
         ' Clicks are ignored while no filer is selected or the filer Id is 0, so the buttons and
         ' editors keep their current state.
         If Not SelectedFiler Is Nothing AndAlso
@@ -115,6 +118,7 @@ Partial Friend Class DataList
     End Sub
 
     Private Sub dgvRecipFormsReadyForFiling_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvRecipFormsReadyForFiling.CellClick
+        If e.RowIndex >= 0 Then dgvRecipFormsReadyForFiling.Rows(e.RowIndex).Selected = True ' as above: the clicked row, for dgvClientIdVM
         If SelectedFiler Is Nothing OrElse SelectedFiler.Id = 0 OrElse dgvClientIdVM(sender) Is Nothing OrElse _transmittals.Contains(SelectedIrsForm) Then Return
         If UnsavedPopup() = 6 Then
             For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
