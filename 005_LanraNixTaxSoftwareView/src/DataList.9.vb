@@ -339,6 +339,7 @@ Partial Class DataList
             End Select
 
             ' Runs for every form type, after any PrintAvailable message.
+            TaxPrint.MdiParent = MdiHost
             TaxPrint.Show()
         End If
     End Sub

@@ -76,6 +76,7 @@ Partial Class MdiHost
                 MdiChildren.FirstOrDefault(Function(f) f Is TaxPrint.GetType()).Show()
             Else
                 Dim taxPrint As New TaxPrint(CurrMdiHostVm, Nothing, Nothing)
+                taxPrint.MdiParent = Me
                 taxPrint.Show()
             End If
 
@@ -185,6 +186,7 @@ Partial Class MdiHost
             pop.picCalvitroMsg.Left = 2
             pop.pnlCalvitroACAmsg.Left = 2
             pop.cmdOK.Visible = True
+            pop.MdiParent = Me
             pop.Show()
             ' Placed after Show and centred across the host width. With a width of 1200, Left is
             ' (1200 - 490) / 2 = 355.

@@ -73,7 +73,6 @@ Partial Friend Class RollOverMsg
     End Sub
     Private Sub frmRollOverMsg_Load(eventSender As Object, eventArgs As EventArgs) Handles Me.Load
         Dim _vmPopup As PopupMessageVm
-        Me.MdiParent = MdiHost
         Me.BringToFront()
         ' OrElse means the parent title is only read when the e-file panel is hidden. The ACA
         ' panel counts only when the parent title contains "ACA".

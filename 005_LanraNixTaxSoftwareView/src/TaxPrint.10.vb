@@ -297,9 +297,8 @@ Partial Friend Class TaxPrint
     End Sub
 
     Private Sub frmTaxPrint_Load(eventSender As Object, eventArgs As EventArgs) Handles MyBase.Load
-        ' The MDI parent must be set before positioning, so Top and Left are relative to the
+        ' The MDI parent is set by the caller before Show, so Top and Left are relative to the
         ' host's client area.
-        Me.MdiParent = MdiHost
         Me.BringToFront()
         Top = 0
         Left = 0

@@ -91,6 +91,7 @@ Partial Friend Class TaxPrint
                 rollovermsg.cmdOK.Visible = False
                 rollovermsg.Width = 450
                 rollovermsg.Height = 250
+                rollovermsg.MdiParent = MdiHost
                 rollovermsg.Show()
                 ' Left is assigned after Show because the default start position would otherwise
                 ' replace it. Width + 1 places the notice one pixel past this form's right edge.

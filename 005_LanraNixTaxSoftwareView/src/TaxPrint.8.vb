@@ -261,6 +261,7 @@ Partial Class TaxPrint
         objfrmRollOverMsg.cmdClose.Text = "Close"
         objfrmRollOverMsg.cmdOK.Visible = False
         objfrmRollOverMsg.Size = New Size(460, 260)
+        objfrmRollOverMsg.MdiParent = MdiHost
         objfrmRollOverMsg.Show()
         ' Left is set after Show so the start position applied when showing does not override it.
         ' The value is this form's width, not its right edge.
