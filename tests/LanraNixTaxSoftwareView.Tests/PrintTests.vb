@@ -29,6 +29,20 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub Populate_WithTheWindowsSearchPlaceholder_ListsThePayersRecipients()
+        Using db As New ProgramDatabase()
+            Dim filer = PrintData.Seed(db, "IrsFormData1099Nec", "AmtNonECompensation")
+            Dim placeholder As String
+            Using window As New TaxPrint(New MdiHostVm() With {.TaxSoftware = "2024 LaserLink Software by LanraNix"})
+                placeholder = window.txtSearch.Text
+            End Using
+            Dim payees = PrintData.List(), printed = PrintData.List()
+            Call New PrintTax1099Nec(New MdiHostVm()).PopulateRecipientsForPrinting(filer, payees, printed, "1099-NEC", "TIN", placeholder, False, 2, False)
+            Assert.Equal(1, payees.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PreviewW2_CopyA_HoldsWagesAndFullSsn()
         Using db As New ProgramDatabase()
             Dim filer = PrintData.Seed(db, "IrsFormDataW2", "AmtWages")

@@ -212,7 +212,7 @@ Namespace ViewModel
 
         Public ReadOnly Property SearchRecipient As String
             Get
-                Return "Search Recipient"
+                Return "Search for Recipient"
             End Get
         End Property
 
