@@ -80,6 +80,30 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub Preview1095C_HoldsAgeLines14To16AndCoveredIndividual()
+        Using db As New ProgramDatabase()
+            Dim ids = AcaData.FilerAndRecipient(db)
+            Dim uc As New IrsForm1095Cuc()
+            uc.SetNewViewModel(ids.Recipient, ids.Filer)
+            uc.txtAge.Text = "44"
+            uc.MonthBoxes(0, 0).Text = "1E" : uc.MonthBoxes(1, 0).Text = "95.50" : uc.MonthBoxes(2, 0).Text = "2C"
+            uc.dgvCovered.Rows(0).Cells(0).Value = "Ann" : uc.dgvCovered.Rows(0).Cells(2).Value = "Lee" : uc.dgvCovered.Rows(0).Cells(6).Value = True
+            Assert.Empty(uc.Save())
+            Dim vm As New PrintTax1095C(New MdiHostVm())
+            Dim payees = PrintData.List(), printed = PrintData.List()
+            vm.PopulateRecipientsForPrinting(ids.Filer, payees, printed, "1095-C", "TIN", "", False, False, 2, False)
+            For Each entry In PrintData.Entries(payees)
+                vm.Prepare1095C(ids.Filer.ToString(), entry.Item1, entry.Item2)
+            Next
+            Dim text = PrintData.Preview(Sub() vm.Print1095C("View", "Landscape", "Laser Generated", "B", "False", "0", "0"))
+            Assert.Contains("Acme", text.Keys)
+            Assert.Contains("44", text.Keys)
+            Assert.Contains("1E 95.50 2C", text.Keys)
+            Assert.Contains("Ann Lee  All 12 months", text.Keys)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Preview1096_SumsThePayersFormsOfTheType()
         Using db As New ProgramDatabase()
             Dim filer = PrintData.Seed(db, "IrsFormData1099Misc", "AmtRent")
