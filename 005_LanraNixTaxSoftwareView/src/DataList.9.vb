@@ -137,6 +137,7 @@ Partial Class DataList
             ' Both tab indices are set to 4 after Show, so the tutorial opens on those pages.
             If _vm.CheckTutorial Then
                 Dim ts = New TutorialOnScreen
+                ts.MdiParent = MdiHost
                 ts.Show()
                 ts.tabTutorial.SelectedIndex = 4
                 ts.TabACAguide.SelectedIndex = 4

@@ -115,7 +115,6 @@ Friend Class ManagePayersAndRecipients
         dgvFiler.AutoGenerateColumns = False
         dgvFiler.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 9, FontStyle.Bold)
         dgvFiler.DefaultCellStyle.Font = New Font("Arial", 9)
-        MdiParent = MdiHost
         ' Filers is reused across openings and reloaded only when empty or after a rollover. The
         ' flag is cleared here so later openings reuse the list.
         If _vm.Filers.Count = 0 OrElse ViewModel.BaseVm.BRollover Then
@@ -177,7 +176,7 @@ Friend Class ManagePayersAndRecipients
                 If e.RowIndex > -1 Then
                     ' Parsed with CInt, so a null or non-numeric cell value throws and is reported
                     ' by the Catch below.
-                    Dim selectedId As String = dgvFiler.SelectedCells(0).Value.ToString()
+                    Dim selectedId As String = dgvFiler.Rows(e.RowIndex).Cells(0).Value.ToString()
                     Me.Cursor = Cursors.WaitCursor
                     filerVm.GetPayerRecipientData(CInt(selectedId))
                     Me.Cursor = Cursors.Default

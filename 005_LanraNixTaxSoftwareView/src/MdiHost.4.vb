@@ -218,6 +218,7 @@ Partial Friend Class MdiHost
             If tutObjVm.CheckTutorial() Then
 
                 Dim tutObj = New TutorialOnScreen()
+                tutObj.MdiParent = Me
                 tutObj.Dock = DockStyle.Fill
                 tutObj.Show()
                 CurrMdiHostVm.BTutorial = False
@@ -325,7 +326,7 @@ Partial Friend Class MdiHost
         If tutObjVm.CheckTutorial() Then
 
             Dim tutObj = New TutorialOnScreen()
-
+            tutObj.MdiParent = Me
             tutObj.Show()
             tutObj.tabTutorial.SelectedIndex = 1
             tutObj.TabACAguide.SelectedIndex = 1
@@ -337,6 +338,7 @@ Partial Friend Class MdiHost
                     existedForm.Show()
                 Else
                     Dim manageFilersAndRecipients As New ManagePayersAndRecipients(CurrMdiHostVm)
+                    manageFilersAndRecipients.MdiParent = Me
                     manageFilersAndRecipients.Show()
                 End If
 

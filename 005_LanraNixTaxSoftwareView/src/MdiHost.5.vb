@@ -48,6 +48,7 @@ Partial Friend Class MdiHost
 
         If TutCheck = True Then
             Dim Ts = New TutorialOnScreen()
+            Ts.MdiParent = Me
             Ts.Show()
             Ts.tabTutorial.SelectedIndex = 3
             Ts.TabACAguide.SelectedIndex = 3
@@ -423,6 +424,7 @@ Partial Friend Class MdiHost
 
         If dlgTutorial Is Nothing Then
             dlgTutorial = New TutorialOnScreen
+            dlgTutorial.MdiParent = Me
             dlgTutorial.Show()
             'update the preprarer table to show the tutorial was viewed
             Dim Qy1 As String

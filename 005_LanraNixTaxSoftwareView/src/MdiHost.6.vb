@@ -62,6 +62,7 @@ Partial Class MdiHost
         Dim tutorialvm As New TutorialOnScreenVm()
         If tutorialvm.CheckTutorial() Then
             Dim tutorialOnScr As New TutorialOnScreen
+            tutorialOnScr.MdiParent = Me
             tutorialOnScr.Show()
             ' Opens the tutorial on the fifth tab of both tab controls.
             tutorialOnScr.tabTutorial.SelectedIndex = 4

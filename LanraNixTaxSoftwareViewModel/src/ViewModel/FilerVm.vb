@@ -112,6 +112,7 @@ Namespace ViewModel
                 Id = CInt(Query("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId); SELECT last_insert_rowid();",
                                 New SQLiteParameter("@EntityId", BusinessEntityId)).Rows(0)(0))
             End If
+            MasterPayersVm.Reload()
             Return New Dictionary(Of String, String)
         End Function
 
@@ -124,6 +125,7 @@ Namespace ViewModel
             Execute(QueryBuilder.DeleteRecipientsOfFiler, p)
             Execute("DELETE FROM StateCode WHERE FilerID = @FilerId; DELETE FROM Filer WHERE Id = @FilerId; DELETE FROM BusinessEntity WHERE Id = @EntityId;", p)
             MarkDeleted()
+            MasterPayersVm.Reload()
         End Sub
     End Class
 End Namespace

@@ -38,13 +38,18 @@ Namespace ViewModel
             Return answer("Message").ToString()
         End Function
 
-        ''' <summary>Opens a web page or a local file with the desktop's default program; a missing local file gets a message.</summary>
+        ''' <summary>Opens a web page or a local file with the desktop's default program; a missing local file, or no program
+        ''' to open it with, gets a message with the address.</summary>
         Public Shared Sub OpenSite(supportSite As String)
             If Not supportSite.Contains(":/") AndAlso Not supportSite.StartsWith("mailto:", StringComparison.OrdinalIgnoreCase) AndAlso Not IO.File.Exists(supportSite) Then
                 MsgBox("The file " & supportSite & " was not found.", MsgBoxStyle.Exclamation, "Open File")
                 Return
             End If
-            Process.Start(New ProcessStartInfo(supportSite) With {.UseShellExecute = True})
+            Try
+                Process.Start(New ProcessStartInfo(supportSite) With {.UseShellExecute = True})
+            Catch ex As ComponentModel.Win32Exception
+                MsgBox("Cannot open default browser. Please visit following link." & vbCrLf & supportSite, MsgBoxStyle.ApplicationModal)
+            End Try
         End Sub
 
         Public Shared Function RefreshToken(body As WebApiCall.TokenRequestBody, baseUrl As String, partnerSite As String) As String
