@@ -113,10 +113,11 @@ Friend Class BackupRestore
 
 
             ' The returned text itself is never shown; any non-empty result triggers the closing
-            ' notice and disposes MdiHost.
+            ' notice, disposes MdiHost and ends the program.
             If ReturnMessage <> String.Empty Then
                 MsgBox("Database of " & Vm.SoftwareName & " has been restored." & vbCrLf & vbCrLf & "The tax software will now close.", MsgBoxStyle.Information, "Restore Database")
                 MdiHost.Dispose()
+                End
             End If
         End If
     End Sub
