@@ -1,4 +1,6 @@
 Imports System.Data.SQLite
+Imports System.Windows.Forms
+Imports LanraNix.TaxSoftware.View
 
 
 Public Class PayersTests
@@ -40,6 +42,52 @@ Public Class PayersTests
             Dim stored = db.Query("SELECT CAST(TaxId AS TEXT) FROM BusinessEntity WHERE Id = @Id", New SQLiteParameter("@Id", recipient.BusinessEntityId)).Rows(0)(0)
             Assert.Equal(DataEncryption.Encrypt("234-56-7890"), stored)
             Assert.Equal("234-56-7890", shown.Recipients(0).TaxId)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PayerSavedEditedOrDeleted_ShowsAsItIsInTheListTheGridBinds()
+        Using New ProgramDatabase()
+            Dim host As New MdiHostVm()
+            Dim list As New MasterPayersVm(host)
+            list.GetData()
+            Dim payer = NewPayer(host, "Acme Inc")
+            payer.Update()
+            Assert.Equal("Acme Inc", Assert.Single(list.Filers).EntityName1)
+            payer.EntityName1 = "Acme Corp"
+            payer.Update()
+            Assert.Equal("Acme Corp", Assert.Single(list.Filers).EntityName1)
+            payer.Delete()
+            Assert.Empty(list.Filers)
+        End Using
+    End Sub
+
+    ''' <summary>A message box shown over the State ID dialog must not stay among its owned forms: under Mono the
+    ''' finalizer of either lays the dialog out again, after a collection may have finalized its fonts.</summary>
+    <Fact>
+    Public Sub StateIdDialog_ClosedAfterItsMessage_KeepsNoMessageBoxForTheCollector()
+        Using New ProgramDatabase()
+            Dim dialog As New StateId(0, "12-3456789")
+            Dim messages As New List(Of String)
+            Dim saved = False
+            Dim timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       Dim box = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Owner Is dialog)
+                                       If box IsNot Nothing Then
+                                           messages.Add(box.Text)
+                                           box.Close()
+                                       ElseIf Not saved Then
+                                           saved = True
+                                           dialog.BeginInvoke(Sub() dialog.BtSave.PerformClick())
+                                       ElseIf messages.Count > 0 Then
+                                           dialog.btClose.PerformClick()
+                                       End If
+                                   End Sub
+            timer.Start()
+            dialog.ShowDialog()
+            timer.Stop()
+            Assert.Equal({"State ID"}, messages)
+            Assert.Empty(dialog.OwnedForms)
         End Using
     End Sub
 

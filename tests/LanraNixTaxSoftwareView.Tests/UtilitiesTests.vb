@@ -184,8 +184,11 @@ Public Class HelpWindowTests
     End Sub
 
     <Fact>
-    Public Sub OpenSite_WebLinkWithoutABrowser_Throws()
-        Assert.ThrowsAny(Of Exception)(Sub() WebApiCall.OpenSite(New MdiHostVm().SupportSite))
+    Public Sub OpenSite_WebLinkWithoutABrowser_ShowsAMessage()
+        Using dialogs As New MessageBoxes()
+            WebApiCall.OpenSite(New MdiHostVm().SupportSite)
+            Assert.Equal({"LanraNixTaxSoftwareViewModel"}, dialogs.Titles)
+        End Using
     End Sub
 
 End Class
