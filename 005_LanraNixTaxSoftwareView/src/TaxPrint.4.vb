@@ -335,6 +335,7 @@ Partial Friend Class TaxPrint
             ' The tutorial form is created after CloseForms has already run, so that call does not
             ' close it.
             Dim frmTutorialOnScreen As New TutorialOnScreen()
+            frmTutorialOnScreen.MdiParent = MdiHost
             frmTutorialOnScreen.Show()
             ' Both tab controls are set back to their first page after Show, so the tutorial
             ' always opens at the start.

@@ -129,8 +129,7 @@ Partial Friend Class TutorialOnScreen
     End Sub
 
     Private Sub frmTutorial_Load(eventSender As Object, eventArgs As EventArgs) Handles MyBase.Load
-        ' The form opens as a child of the MDI host and fills its client area.
-        Me.MdiParent = My.Forms.MdiHost
+        ' The form opens as a child of the MDI host (its opener sets MdiParent before Show) and fills its client area.
         Me.Dock = DockStyle.Fill
 
         ' Every page of both tab sets is filled on each load, whichever set ends up in use.
