@@ -1,224 +1,1709 @@
-' The designer part the first commit lacks: it creates the declared controls; their layout was not kept.
+' The designer part the first commit lacks: it creates the declared controls and lays them out as the form's boxes.
 Partial Class IrsForm1098Uc
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.txtFilerAddressLine2 = New TextBox()
-        Me.txtFilerAddressCityStateZip = New TextBox()
-        Me.txtFilerPhone = New TextBox()
-        Me.txtRecipientNameSuffix = New TextBox()
-        Me.txtRecipientNameLast = New TextBox()
-        Me.txtRecipientNameFirst = New TextBox()
-        Me.txtRecipientNameMiddleInitial = New TextBox()
-        Me.txtRecipientAddressLine1 = New TextBox()
-        Me.txtRecipientAddressLine2 = New TextBox()
-        Me.Label56 = New Label()
-        Me.txtRecipientAddressCityStateZip = New TextBox()
-        Me.Label41 = New Label()
-        Me.lblClientId = New TextBox()
-        Me.txtCompanyName = New TextBox()
-        Me.lblCalvitroMsg = New Label()
-        Me.dtpOrigination = New TextBox()
-        Me.txtPropetyDescription4 = New TextBox()
-        Me.txtPropetyDescription3 = New TextBox()
-        Me.txtPropetyDescription2 = New TextBox()
-        Me.txtPropetyDescription1 = New TextBox()
-        Me.dtpAcquisition = New TextBox()
-        Me.Label5 = New Label()
-        Me.Label7 = New Label()
-        Me.Label39 = New Label()
-        Me.Label24_5 = New Label()
-        Me.txtOutStandingMor = New TextBox()
-        Me.Label14 = New Label()
-        Me.Label12 = New Label()
-        Me.Label37 = New Label()
-        Me.Label19 = New Label()
-        Me.Label15 = New Label()
-        Me.txtYear = New TextBox()
-        Me.Label40 = New Label()
-        Me.Label47 = New Label()
-        Me.chkIsCorrected = New CheckBox()
-        Me.chkIsVoid = New CheckBox()
-        Me.txtPointPaid = New TextBox()
-        Me.txtAccountNumber = New TextBox()
-        Me.txtMortgageIns = New TextBox()
-        Me.lblInstruction = New Label()
-        Me.Label57 = New Label()
-        Me.Label24_17 = New Label()
-        Me.lbNotice = New Label()
-        Me.Label36 = New Label()
-        Me.Label22 = New Label()
-        Me.Label1 = New Label()
-        Me.Label2 = New Label()
-        Me.Label3 = New Label()
-        Me.Label4 = New Label()
-        Me.Label8 = New Label()
-        Me.Label23 = New Label()
-        Me.Label20 = New Label()
-        Me.Label18 = New Label()
-        Me.Label17 = New Label()
-        Me.Label34 = New Label()
-        Me.Label11 = New Label()
-        Me.Label27 = New Label()
-        Me.Label6 = New Label()
-        Me.Label24_8 = New Label()
-        Me.Label48 = New Label()
-        Me.Label30 = New Label()
-        Me.Panel2 = New Panel()
-        Me.Panel7 = New Panel()
-        Me.Panel11 = New Panel()
-        Me.Panel12 = New Panel()
-        Me.Panel13 = New Panel()
-        Me.Panel14 = New Panel()
-        Me.Panel17 = New Panel()
-        Me.Panel18 = New Panel()
-        Me.Label43 = New Label()
-        Me.Panel5 = New Panel()
-        Me.Panel24 = New Panel()
-        Me.Panel6 = New Panel()
-        Me.Panel1 = New Panel()
-        Me.txtMortage = New TextBox()
-        Me.Label10 = New Label()
-        Me.Label9 = New Label()
-        Me.txtRefundOverpaid = New TextBox()
-        Me.Label16 = New Label()
-        Me.Label13 = New Label()
-        Me.Label24 = New Label()
-        Me.chkHasSameAddress = New CheckBox()
-        Me.Label21 = New Label()
-        Me.txtFederalNum = New TextBox()
-        Me.Label26 = New Label()
-        Me.Panel9 = New Panel()
-        Me.Panel10 = New Panel()
-        Me.txtTaxpayerNo = New TextBox()
-        Me.Label33 = New Label()
-        Me.Panel3 = New Panel()
-        Me.Label29 = New Label()
-        Me.Label31 = New Label()
-        Me.Panel15 = New Panel()
-        Me.txtOther2 = New TextBox()
-        Me.txtOther1 = New TextBox()
-        Me.Label32 = New Label()
-        Me.Label35 = New Label()
-        Me.txtMortgagedNum = New TextBox()
-        Me.Label38 = New Label()
-        Me.txtFilerName = New TextBox()
-        Me.txtFilerAddressLine1 = New TextBox()
-        Me.Panel16 = New Panel()
-        Me.Panel4 = New Panel()
-        Me.Panel8 = New Panel()
-        Me.Panel19 = New Panel()
-        Me.Panel25 = New Panel()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.chkIsVoid = New System.Windows.Forms.CheckBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Label24_5 = New System.Windows.Forms.Label()
+        Me.txtFilerName = New System.Windows.Forms.TextBox()
+        Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
+        Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
+        Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
+        Me.txtFilerPhone = New System.Windows.Forms.TextBox()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.txtFederalNum = New System.Windows.Forms.TextBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
+        Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
+        Me.txtRecipientNameLast = New System.Windows.Forms.TextBox()
+        Me.txtRecipientNameSuffix = New System.Windows.Forms.TextBox()
+        Me.txtCompanyName = New System.Windows.Forms.TextBox()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.txtRecipientAddressLine1 = New System.Windows.Forms.TextBox()
+        Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.txtAccountNumber = New System.Windows.Forms.TextBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.txtYear = New System.Windows.Forms.TextBox()
+        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Label24_17 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label24_8 = New System.Windows.Forms.Label()
+        Me.txtMortage = New System.Windows.Forms.TextBox()
+        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txtOutStandingMor = New System.Windows.Forms.TextBox()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.txtRefundOverpaid = New System.Windows.Forms.TextBox()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.txtPointPaid = New System.Windows.Forms.TextBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.txtMortgagedNum = New System.Windows.Forms.TextBox()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.dtpAcquisition = New System.Windows.Forms.TextBox()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.dtpOrigination = New System.Windows.Forms.TextBox()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.txtMortgageIns = New System.Windows.Forms.TextBox()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.chkHasSameAddress = New System.Windows.Forms.CheckBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.txtPropetyDescription1 = New System.Windows.Forms.TextBox()
+        Me.txtPropetyDescription2 = New System.Windows.Forms.TextBox()
+        Me.txtPropetyDescription3 = New System.Windows.Forms.TextBox()
+        Me.txtPropetyDescription4 = New System.Windows.Forms.TextBox()
+        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.txtOther1 = New System.Windows.Forms.TextBox()
+        Me.txtOther2 = New System.Windows.Forms.TextBox()
+        Me.lblClientId = New System.Windows.Forms.TextBox()
+        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.lbNotice = New System.Windows.Forms.Label()
+        Me.lblInstruction = New System.Windows.Forms.Label()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.lblCalvitroMsg = New System.Windows.Forms.Label()
+        Me.Panel18.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Panel24.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel15.SuspendLayout()
+        Me.Panel16.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.Panel14.SuspendLayout()
+        Me.Panel17.SuspendLayout()
+        Me.Panel19.SuspendLayout()
+        Me.Panel25.SuspendLayout()
         Me.SuspendLayout()
-        Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
-        Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
-        Me.txtFilerPhone.Name = "txtFilerPhone"
-        Me.txtRecipientNameSuffix.Name = "txtRecipientNameSuffix"
-        Me.txtRecipientNameLast.Name = "txtRecipientNameLast"
-        Me.txtRecipientNameFirst.Name = "txtRecipientNameFirst"
-        Me.txtRecipientNameMiddleInitial.Name = "txtRecipientNameMiddleInitial"
-        Me.txtRecipientAddressLine1.Name = "txtRecipientAddressLine1"
-        Me.txtRecipientAddressLine2.Name = "txtRecipientAddressLine2"
+        '
+        'Label56
+        '
+        Me.Label56.AutoSize = True
+        Me.Label56.BackColor = System.Drawing.Color.Transparent
+        Me.Label56.Font = New System.Drawing.Font("Arial", 12.0!)
+        Me.Label56.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label56.Location = New System.Drawing.Point(10, 10)
+        Me.Label56.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label56.Name = "Label56"
-        Me.txtRecipientAddressCityStateZip.Name = "txtRecipientAddressCityStateZip"
-        Me.Label41.Name = "Label41"
-        Me.lblClientId.Name = "lblClientId"
-        Me.txtCompanyName.Name = "txtCompanyName"
-        Me.lblCalvitroMsg.Name = "lblCalvitroMsg"
-        Me.dtpOrigination.Name = "dtpOrigination"
-        Me.txtPropetyDescription4.Name = "txtPropetyDescription4"
-        Me.txtPropetyDescription3.Name = "txtPropetyDescription3"
-        Me.txtPropetyDescription2.Name = "txtPropetyDescription2"
-        Me.txtPropetyDescription1.Name = "txtPropetyDescription1"
-        Me.dtpAcquisition.Name = "dtpAcquisition"
-        Me.Label5.Name = "Label5"
-        Me.Label7.Name = "Label7"
-        Me.Label39.Name = "Label39"
-        Me.Label24_5.Name = "Label24_5"
-        Me.txtOutStandingMor.Name = "txtOutStandingMor"
-        Me.Label14.Name = "Label14"
-        Me.Label12.Name = "Label12"
-        Me.Label37.Name = "Label37"
-        Me.Label19.Name = "Label19"
-        Me.Label15.Name = "Label15"
-        Me.txtYear.Name = "txtYear"
-        Me.Label40.Name = "Label40"
-        Me.Label47.Name = "Label47"
-        Me.chkIsCorrected.Name = "chkIsCorrected"
-        Me.chkIsVoid.Name = "chkIsVoid"
-        Me.txtPointPaid.Name = "txtPointPaid"
-        Me.txtAccountNumber.Name = "txtAccountNumber"
-        Me.txtMortgageIns.Name = "txtMortgageIns"
-        Me.lblInstruction.Name = "lblInstruction"
-        Me.Label57.Name = "Label57"
-        Me.Label24_17.Name = "Label24_17"
-        Me.lbNotice.Name = "lbNotice"
-        Me.Label36.Name = "Label36"
-        Me.Label22.Name = "Label22"
-        Me.Label1.Name = "Label1"
-        Me.Label2.Name = "Label2"
-        Me.Label3.Name = "Label3"
-        Me.Label4.Name = "Label4"
-        Me.Label8.Name = "Label8"
-        Me.Label23.Name = "Label23"
-        Me.Label20.Name = "Label20"
-        Me.Label18.Name = "Label18"
-        Me.Label17.Name = "Label17"
-        Me.Label34.Name = "Label34"
-        Me.Label11.Name = "Label11"
-        Me.Label27.Name = "Label27"
-        Me.Label6.Name = "Label6"
-        Me.Label24_8.Name = "Label24_8"
-        Me.Label48.Name = "Label48"
-        Me.Label30.Name = "Label30"
-        Me.Panel2.Name = "Panel2"
-        Me.Panel7.Name = "Panel7"
-        Me.Panel11.Name = "Panel11"
-        Me.Panel12.Name = "Panel12"
-        Me.Panel13.Name = "Panel13"
-        Me.Panel14.Name = "Panel14"
-        Me.Panel17.Name = "Panel17"
+        Me.Label56.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label56.Size = New System.Drawing.Size(45, 18)
+        Me.Label56.TabIndex = 0
+        Me.Label56.Text = "Form"
+        '
+        'Panel18
+        '
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Controls.Add(Me.Label41)
+        Me.Panel18.Location = New System.Drawing.Point(57, 5)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel18.Name = "Panel18"
-        Me.Label43.Name = "Label43"
+        Me.Panel18.Size = New System.Drawing.Size(131, 30)
+        Me.Panel18.TabIndex = 1
+        '
+        'Label41
+        '
+        Me.Label41.BackColor = System.Drawing.Color.Transparent
+        Me.Label41.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold)
+        Me.Label41.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label41.Location = New System.Drawing.Point(1, 1)
+        Me.Label41.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label41.Name = "Label41"
+        Me.Label41.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label41.Size = New System.Drawing.Size(127, 26)
+        Me.Label41.TabIndex = 0
+        Me.Label41.Text = "1098"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.BackColor = System.Drawing.Color.Transparent
+        Me.Label5.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label5.Location = New System.Drawing.Point(252, 11)
+        Me.Label5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label5.Name = "Label5"
+        Me.Label5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label5.Size = New System.Drawing.Size(38, 16)
+        Me.Label5.TabIndex = 2
+        Me.Label5.Text = "VOID"
+        '
+        'chkIsVoid
+        '
+        Me.chkIsVoid.AutoSize = True
+        Me.chkIsVoid.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkIsVoid.Enabled = False
+        Me.chkIsVoid.Font = New System.Drawing.Font("Courier New", 9.75!)
+        Me.chkIsVoid.Location = New System.Drawing.Point(232, 14)
+        Me.chkIsVoid.Margin = New System.Windows.Forms.Padding(4)
+        Me.chkIsVoid.Name = "chkIsVoid"
+        Me.chkIsVoid.Size = New System.Drawing.Size(15, 14)
+        Me.chkIsVoid.TabIndex = 3
+        Me.chkIsVoid.TabStop = False
+        Me.chkIsVoid.UseVisualStyleBackColor = True
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.BackColor = System.Drawing.Color.Transparent
+        Me.Label7.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label7.Location = New System.Drawing.Point(379, 11)
+        Me.Label7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label7.Name = "Label7"
+        Me.Label7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label7.Size = New System.Drawing.Size(87, 16)
+        Me.Label7.TabIndex = 4
+        Me.Label7.Text = "CORRECTED"
+        '
+        'chkIsCorrected
+        '
+        Me.chkIsCorrected.AutoSize = True
+        Me.chkIsCorrected.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkIsCorrected.Font = New System.Drawing.Font("Courier New", 9.75!)
+        Me.chkIsCorrected.Location = New System.Drawing.Point(360, 14)
+        Me.chkIsCorrected.Margin = New System.Windows.Forms.Padding(4)
+        Me.chkIsCorrected.Name = "chkIsCorrected"
+        Me.chkIsCorrected.Size = New System.Drawing.Size(15, 14)
+        Me.chkIsCorrected.TabIndex = 5
+        Me.chkIsCorrected.TabStop = False
+        Me.chkIsCorrected.UseVisualStyleBackColor = True
+        '
+        'Panel5
+        '
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label39)
+        Me.Panel5.Location = New System.Drawing.Point(478, 4)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(384, 28)
+        Me.Panel5.TabIndex = 6
+        '
+        'Label39
+        '
+        Me.Label39.BackColor = System.Drawing.Color.Transparent
+        Me.Label39.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.Label39.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label39.Location = New System.Drawing.Point(1, 1)
+        Me.Label39.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label39.Name = "Label39"
+        Me.Label39.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label39.Size = New System.Drawing.Size(380, 24)
+        Me.Label39.TabIndex = 0
+        Me.Label39.Text = "Mortgage Interest Statement"
+        Me.Label39.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Panel24
+        '
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label24_5)
+        Me.Panel24.Controls.Add(Me.txtFilerName)
+        Me.Panel24.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel24.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel24.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel24.Controls.Add(Me.txtFilerPhone)
+        Me.Panel24.Location = New System.Drawing.Point(4, 34)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel24.Name = "Panel24"
-        Me.Panel6.Name = "Panel6"
-        Me.Panel1.Name = "Panel1"
-        Me.txtMortage.Name = "txtMortage"
-        Me.Label10.Name = "Label10"
-        Me.Label9.Name = "Label9"
-        Me.txtRefundOverpaid.Name = "txtRefundOverpaid"
-        Me.Label16.Name = "Label16"
-        Me.Label13.Name = "Label13"
-        Me.Label24.Name = "Label24"
-        Me.chkHasSameAddress.Name = "chkHasSameAddress"
-        Me.Label21.Name = "Label21"
-        Me.txtFederalNum.Name = "txtFederalNum"
-        Me.Label26.Name = "Label26"
-        Me.Panel9.Name = "Panel9"
-        Me.Panel10.Name = "Panel10"
-        Me.txtTaxpayerNo.Name = "txtTaxpayerNo"
-        Me.Label33.Name = "Label33"
-        Me.Panel3.Name = "Panel3"
-        Me.Label29.Name = "Label29"
-        Me.Label31.Name = "Label31"
-        Me.Panel15.Name = "Panel15"
-        Me.txtOther2.Name = "txtOther2"
-        Me.txtOther1.Name = "txtOther1"
-        Me.Label32.Name = "Label32"
-        Me.Label35.Name = "Label35"
-        Me.txtMortgagedNum.Name = "txtMortgagedNum"
-        Me.Label38.Name = "Label38"
+        Me.Panel24.Size = New System.Drawing.Size(325, 121)
+        Me.Panel24.TabIndex = 7
+        '
+        'Label24_5
+        '
+        Me.Label24_5.BackColor = System.Drawing.Color.Transparent
+        Me.Label24_5.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label24_5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24_5.Location = New System.Drawing.Point(3, 2)
+        Me.Label24_5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label24_5.Name = "Label24_5"
+        Me.Label24_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label24_5.Size = New System.Drawing.Size(315, 28)
+        Me.Label24_5.TabIndex = 0
+        Me.Label24_5.Text = "RECIPIENT'S/LENDER'S name, street address, city or town, state or province, country, ZIP or foreign postal code, and telephone no."
+        '
+        'txtFilerName
+        '
+        Me.txtFilerName.AcceptsReturn = True
+        Me.txtFilerName.BackColor = System.Drawing.Color.White
+        Me.txtFilerName.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFilerName.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtFilerName.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtFilerName.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtFilerName.Location = New System.Drawing.Point(4, 32)
+        Me.txtFilerName.Margin = New System.Windows.Forms.Padding(4)
         Me.txtFilerName.Name = "txtFilerName"
+        Me.txtFilerName.ReadOnly = True
+        Me.txtFilerName.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtFilerName.Size = New System.Drawing.Size(309, 14)
+        Me.txtFilerName.TabIndex = 1
+        Me.txtFilerName.TabStop = False
+        '
+        'txtFilerAddressLine1
+        '
+        Me.txtFilerAddressLine1.AcceptsReturn = True
+        Me.txtFilerAddressLine1.BackColor = System.Drawing.Color.White
+        Me.txtFilerAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFilerAddressLine1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtFilerAddressLine1.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtFilerAddressLine1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtFilerAddressLine1.Location = New System.Drawing.Point(4, 49)
+        Me.txtFilerAddressLine1.Margin = New System.Windows.Forms.Padding(4)
         Me.txtFilerAddressLine1.Name = "txtFilerAddressLine1"
+        Me.txtFilerAddressLine1.ReadOnly = True
+        Me.txtFilerAddressLine1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtFilerAddressLine1.Size = New System.Drawing.Size(309, 14)
+        Me.txtFilerAddressLine1.TabIndex = 2
+        Me.txtFilerAddressLine1.TabStop = False
+        '
+        'txtFilerAddressLine2
+        '
+        Me.txtFilerAddressLine2.AcceptsReturn = True
+        Me.txtFilerAddressLine2.BackColor = System.Drawing.Color.White
+        Me.txtFilerAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFilerAddressLine2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtFilerAddressLine2.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtFilerAddressLine2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtFilerAddressLine2.Location = New System.Drawing.Point(4, 66)
+        Me.txtFilerAddressLine2.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtFilerAddressLine2.Name = "txtFilerAddressLine2"
+        Me.txtFilerAddressLine2.ReadOnly = True
+        Me.txtFilerAddressLine2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtFilerAddressLine2.Size = New System.Drawing.Size(309, 14)
+        Me.txtFilerAddressLine2.TabIndex = 3
+        Me.txtFilerAddressLine2.TabStop = False
+        '
+        'txtFilerAddressCityStateZip
+        '
+        Me.txtFilerAddressCityStateZip.AcceptsReturn = True
+        Me.txtFilerAddressCityStateZip.BackColor = System.Drawing.Color.White
+        Me.txtFilerAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFilerAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtFilerAddressCityStateZip.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtFilerAddressCityStateZip.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtFilerAddressCityStateZip.Location = New System.Drawing.Point(4, 83)
+        Me.txtFilerAddressCityStateZip.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtFilerAddressCityStateZip.Name = "txtFilerAddressCityStateZip"
+        Me.txtFilerAddressCityStateZip.ReadOnly = True
+        Me.txtFilerAddressCityStateZip.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtFilerAddressCityStateZip.Size = New System.Drawing.Size(309, 14)
+        Me.txtFilerAddressCityStateZip.TabIndex = 4
+        Me.txtFilerAddressCityStateZip.TabStop = False
+        '
+        'txtFilerPhone
+        '
+        Me.txtFilerPhone.AcceptsReturn = True
+        Me.txtFilerPhone.BackColor = System.Drawing.Color.White
+        Me.txtFilerPhone.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFilerPhone.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtFilerPhone.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtFilerPhone.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtFilerPhone.Location = New System.Drawing.Point(4, 100)
+        Me.txtFilerPhone.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtFilerPhone.Name = "txtFilerPhone"
+        Me.txtFilerPhone.ReadOnly = True
+        Me.txtFilerPhone.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtFilerPhone.Size = New System.Drawing.Size(309, 14)
+        Me.txtFilerPhone.TabIndex = 5
+        Me.txtFilerPhone.TabStop = False
+        '
+        'Panel6
+        '
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label14)
+        Me.Panel6.Controls.Add(Me.txtFederalNum)
+        Me.Panel6.Controls.Add(Me.Panel1)
+        Me.Panel6.Controls.Add(Me.Label12)
+        Me.Panel6.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel6.Location = New System.Drawing.Point(4, 154)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(325, 45)
+        Me.Panel6.TabIndex = 8
+        '
+        'Label14
+        '
+        Me.Label14.BackColor = System.Drawing.Color.Transparent
+        Me.Label14.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label14.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label14.Location = New System.Drawing.Point(3, 2)
+        Me.Label14.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label14.Name = "Label14"
+        Me.Label14.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label14.Size = New System.Drawing.Size(156, 14)
+        Me.Label14.TabIndex = 0
+        Me.Label14.Text = "RECIPIENT'S/LENDER'S TIN"
+        '
+        'txtFederalNum
+        '
+        Me.txtFederalNum.AcceptsReturn = True
+        Me.txtFederalNum.BackColor = System.Drawing.Color.White
+        Me.txtFederalNum.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtFederalNum.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtFederalNum.Font = New System.Drawing.Font("Courier New", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.txtFederalNum.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtFederalNum.Location = New System.Drawing.Point(14, 19)
+        Me.txtFederalNum.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtFederalNum.Name = "txtFederalNum"
+        Me.txtFederalNum.ReadOnly = True
+        Me.txtFederalNum.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtFederalNum.Size = New System.Drawing.Size(132, 14)
+        Me.txtFederalNum.TabIndex = 1
+        Me.txtFederalNum.TabStop = False
+        Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Location = New System.Drawing.Point(161, -1)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(1, 39)
+        Me.Panel1.TabIndex = 2
+        '
+        'Label12
+        '
+        Me.Label12.BackColor = System.Drawing.Color.Transparent
+        Me.Label12.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label12.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label12.Location = New System.Drawing.Point(165, 2)
+        Me.Label12.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label12.Name = "Label12"
+        Me.Label12.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label12.Size = New System.Drawing.Size(154, 14)
+        Me.Label12.TabIndex = 3
+        Me.Label12.Text = "PAYER'S/BORROWER'S TIN"
+        '
+        'txtTaxpayerNo
+        '
+        Me.txtTaxpayerNo.AcceptsReturn = True
+        Me.txtTaxpayerNo.BackColor = System.Drawing.Color.White
+        Me.txtTaxpayerNo.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtTaxpayerNo.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtTaxpayerNo.Font = New System.Drawing.Font("Courier New", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.txtTaxpayerNo.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtTaxpayerNo.Location = New System.Drawing.Point(176, 19)
+        Me.txtTaxpayerNo.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtTaxpayerNo.Name = "txtTaxpayerNo"
+        Me.txtTaxpayerNo.ReadOnly = True
+        Me.txtTaxpayerNo.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtTaxpayerNo.Size = New System.Drawing.Size(132, 14)
+        Me.txtTaxpayerNo.TabIndex = 4
+        Me.txtTaxpayerNo.TabStop = False
+        Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel9
+        '
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label37)
+        Me.Panel9.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel9.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel9.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel9.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel9.Controls.Add(Me.txtCompanyName)
+        Me.Panel9.Controls.Add(Me.Label19)
+        Me.Panel9.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel9.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel9.Controls.Add(Me.Label15)
+        Me.Panel9.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel9.Location = New System.Drawing.Point(4, 198)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(325, 154)
+        Me.Panel9.TabIndex = 9
+        '
+        'Label37
+        '
+        Me.Label37.BackColor = System.Drawing.Color.Transparent
+        Me.Label37.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label37.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label37.Location = New System.Drawing.Point(3, 3)
+        Me.Label37.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label37.Name = "Label37"
+        Me.Label37.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label37.Size = New System.Drawing.Size(315, 14)
+        Me.Label37.TabIndex = 0
+        Me.Label37.Text = "PAYER'S/BORROWER'S name"
+        '
+        'txtRecipientNameFirst
+        '
+        Me.txtRecipientNameFirst.AcceptsReturn = True
+        Me.txtRecipientNameFirst.BackColor = System.Drawing.Color.White
+        Me.txtRecipientNameFirst.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientNameFirst.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientNameFirst.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientNameFirst.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientNameFirst.Location = New System.Drawing.Point(4, 19)
+        Me.txtRecipientNameFirst.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientNameFirst.Name = "txtRecipientNameFirst"
+        Me.txtRecipientNameFirst.ReadOnly = True
+        Me.txtRecipientNameFirst.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientNameFirst.Size = New System.Drawing.Size(120, 14)
+        Me.txtRecipientNameFirst.TabIndex = 1
+        Me.txtRecipientNameFirst.TabStop = False
+        '
+        'txtRecipientNameMiddleInitial
+        '
+        Me.txtRecipientNameMiddleInitial.AcceptsReturn = True
+        Me.txtRecipientNameMiddleInitial.BackColor = System.Drawing.Color.White
+        Me.txtRecipientNameMiddleInitial.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientNameMiddleInitial.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientNameMiddleInitial.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientNameMiddleInitial.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientNameMiddleInitial.Location = New System.Drawing.Point(127, 19)
+        Me.txtRecipientNameMiddleInitial.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientNameMiddleInitial.Name = "txtRecipientNameMiddleInitial"
+        Me.txtRecipientNameMiddleInitial.ReadOnly = True
+        Me.txtRecipientNameMiddleInitial.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientNameMiddleInitial.Size = New System.Drawing.Size(20, 14)
+        Me.txtRecipientNameMiddleInitial.TabIndex = 2
+        Me.txtRecipientNameMiddleInitial.TabStop = False
+        Me.txtRecipientNameMiddleInitial.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'txtRecipientNameLast
+        '
+        Me.txtRecipientNameLast.AcceptsReturn = True
+        Me.txtRecipientNameLast.BackColor = System.Drawing.Color.White
+        Me.txtRecipientNameLast.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientNameLast.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientNameLast.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientNameLast.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientNameLast.Location = New System.Drawing.Point(150, 19)
+        Me.txtRecipientNameLast.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientNameLast.Name = "txtRecipientNameLast"
+        Me.txtRecipientNameLast.ReadOnly = True
+        Me.txtRecipientNameLast.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientNameLast.Size = New System.Drawing.Size(139, 14)
+        Me.txtRecipientNameLast.TabIndex = 3
+        Me.txtRecipientNameLast.TabStop = False
+        '
+        'txtRecipientNameSuffix
+        '
+        Me.txtRecipientNameSuffix.AcceptsReturn = True
+        Me.txtRecipientNameSuffix.BackColor = System.Drawing.Color.White
+        Me.txtRecipientNameSuffix.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientNameSuffix.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientNameSuffix.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientNameSuffix.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientNameSuffix.Location = New System.Drawing.Point(292, 19)
+        Me.txtRecipientNameSuffix.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientNameSuffix.Name = "txtRecipientNameSuffix"
+        Me.txtRecipientNameSuffix.ReadOnly = True
+        Me.txtRecipientNameSuffix.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientNameSuffix.Size = New System.Drawing.Size(24, 14)
+        Me.txtRecipientNameSuffix.TabIndex = 4
+        Me.txtRecipientNameSuffix.TabStop = False
+        Me.txtRecipientNameSuffix.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'txtCompanyName
+        '
+        Me.txtCompanyName.AcceptsReturn = True
+        Me.txtCompanyName.BackColor = System.Drawing.Color.White
+        Me.txtCompanyName.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtCompanyName.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtCompanyName.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtCompanyName.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtCompanyName.Location = New System.Drawing.Point(4, 36)
+        Me.txtCompanyName.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtCompanyName.Name = "txtCompanyName"
+        Me.txtCompanyName.ReadOnly = True
+        Me.txtCompanyName.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtCompanyName.Size = New System.Drawing.Size(309, 14)
+        Me.txtCompanyName.TabIndex = 5
+        Me.txtCompanyName.TabStop = False
+        '
+        'Label19
+        '
+        Me.Label19.BackColor = System.Drawing.Color.Transparent
+        Me.Label19.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label19.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label19.Location = New System.Drawing.Point(3, 54)
+        Me.Label19.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label19.Name = "Label19"
+        Me.Label19.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label19.Size = New System.Drawing.Size(315, 14)
+        Me.Label19.TabIndex = 6
+        Me.Label19.Text = "Street address (including apt. no.)"
+        '
+        'txtRecipientAddressLine1
+        '
+        Me.txtRecipientAddressLine1.AcceptsReturn = True
+        Me.txtRecipientAddressLine1.BackColor = System.Drawing.Color.White
+        Me.txtRecipientAddressLine1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientAddressLine1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientAddressLine1.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientAddressLine1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientAddressLine1.Location = New System.Drawing.Point(4, 69)
+        Me.txtRecipientAddressLine1.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientAddressLine1.Name = "txtRecipientAddressLine1"
+        Me.txtRecipientAddressLine1.ReadOnly = True
+        Me.txtRecipientAddressLine1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientAddressLine1.Size = New System.Drawing.Size(309, 14)
+        Me.txtRecipientAddressLine1.TabIndex = 7
+        Me.txtRecipientAddressLine1.TabStop = False
+        '
+        'txtRecipientAddressLine2
+        '
+        Me.txtRecipientAddressLine2.AcceptsReturn = True
+        Me.txtRecipientAddressLine2.BackColor = System.Drawing.Color.White
+        Me.txtRecipientAddressLine2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientAddressLine2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientAddressLine2.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientAddressLine2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientAddressLine2.Location = New System.Drawing.Point(4, 86)
+        Me.txtRecipientAddressLine2.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientAddressLine2.Name = "txtRecipientAddressLine2"
+        Me.txtRecipientAddressLine2.ReadOnly = True
+        Me.txtRecipientAddressLine2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientAddressLine2.Size = New System.Drawing.Size(309, 14)
+        Me.txtRecipientAddressLine2.TabIndex = 8
+        Me.txtRecipientAddressLine2.TabStop = False
+        '
+        'Label15
+        '
+        Me.Label15.BackColor = System.Drawing.Color.Transparent
+        Me.Label15.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label15.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label15.Location = New System.Drawing.Point(3, 104)
+        Me.Label15.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label15.Name = "Label15"
+        Me.Label15.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label15.Size = New System.Drawing.Size(315, 28)
+        Me.Label15.TabIndex = 9
+        Me.Label15.Text = "City or town, state or province, country, and ZIP or foreign postal code"
+        '
+        'txtRecipientAddressCityStateZip
+        '
+        Me.txtRecipientAddressCityStateZip.AcceptsReturn = True
+        Me.txtRecipientAddressCityStateZip.BackColor = System.Drawing.Color.White
+        Me.txtRecipientAddressCityStateZip.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRecipientAddressCityStateZip.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRecipientAddressCityStateZip.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRecipientAddressCityStateZip.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRecipientAddressCityStateZip.Location = New System.Drawing.Point(4, 133)
+        Me.txtRecipientAddressCityStateZip.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRecipientAddressCityStateZip.Name = "txtRecipientAddressCityStateZip"
+        Me.txtRecipientAddressCityStateZip.ReadOnly = True
+        Me.txtRecipientAddressCityStateZip.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRecipientAddressCityStateZip.Size = New System.Drawing.Size(309, 14)
+        Me.txtRecipientAddressCityStateZip.TabIndex = 10
+        Me.txtRecipientAddressCityStateZip.TabStop = False
+        '
+        'Panel10
+        '
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label40)
+        Me.Panel10.Controls.Add(Me.txtAccountNumber)
+        Me.Panel10.Location = New System.Drawing.Point(4, 351)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(325, 40)
+        Me.Panel10.TabIndex = 10
+        '
+        'Label40
+        '
+        Me.Label40.BackColor = System.Drawing.Color.Transparent
+        Me.Label40.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label40.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label40.Location = New System.Drawing.Point(1, 2)
+        Me.Label40.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label40.Name = "Label40"
+        Me.Label40.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label40.Size = New System.Drawing.Size(318, 15)
+        Me.Label40.TabIndex = 0
+        Me.Label40.Text = "Account number (see instructions)"
+        '
+        'txtAccountNumber
+        '
+        Me.txtAccountNumber.AcceptsReturn = True
+        Me.txtAccountNumber.BackColor = System.Drawing.Color.White
+        Me.txtAccountNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtAccountNumber.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtAccountNumber.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtAccountNumber.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtAccountNumber.Location = New System.Drawing.Point(4, 17)
+        Me.txtAccountNumber.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtAccountNumber.Name = "txtAccountNumber"
+        Me.txtAccountNumber.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
+        Me.txtAccountNumber.TabIndex = 1
+        '
+        'Panel3
+        '
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label47)
+        Me.Panel3.Controls.Add(Me.Label57)
+        Me.Panel3.Controls.Add(Me.txtYear)
+        Me.Panel3.Location = New System.Drawing.Point(328, 34)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(267, 57)
+        Me.Panel3.TabIndex = 11
+        '
+        'Label47
+        '
+        Me.Label47.BackColor = System.Drawing.Color.Transparent
+        Me.Label47.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label47.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label47.Location = New System.Drawing.Point(1, 2)
+        Me.Label47.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label47.Name = "Label47"
+        Me.Label47.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label47.Size = New System.Drawing.Size(263, 14)
+        Me.Label47.TabIndex = 0
+        Me.Label47.Text = "OMB No. 1545-1380"
+        Me.Label47.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Label57
+        '
+        Me.Label57.BackColor = System.Drawing.Color.Transparent
+        Me.Label57.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label57.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label57.Location = New System.Drawing.Point(1, 17)
+        Me.Label57.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label57.Name = "Label57"
+        Me.Label57.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label57.Size = New System.Drawing.Size(263, 14)
+        Me.Label57.TabIndex = 1
+        Me.Label57.Text = "For calendar year"
+        Me.Label57.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'txtYear
+        '
+        Me.txtYear.BackColor = System.Drawing.Color.White
+        Me.txtYear.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtYear.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtYear.Font = New System.Drawing.Font("Courier New", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.txtYear.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtYear.Location = New System.Drawing.Point(103, 33)
+        Me.txtYear.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtYear.Name = "txtYear"
+        Me.txtYear.ReadOnly = True
+        Me.txtYear.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtYear.Size = New System.Drawing.Size(61, 17)
+        Me.txtYear.TabIndex = 2
+        Me.txtYear.TabStop = False
+        Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Panel15
+        '
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Controls.Add(Me.Label24_17)
+        Me.Panel15.Controls.Add(Me.Label36)
+        Me.Panel15.Controls.Add(Me.Label24_8)
+        Me.Panel15.Controls.Add(Me.txtMortage)
+        Me.Panel15.Location = New System.Drawing.Point(328, 90)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(267, 53)
+        Me.Panel15.TabIndex = 12
+        '
+        'Label24_17
+        '
+        Me.Label24_17.BackColor = System.Drawing.Color.Transparent
+        Me.Label24_17.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label24_17.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24_17.Location = New System.Drawing.Point(1, 0)
+        Me.Label24_17.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label24_17.Name = "Label24_17"
+        Me.Label24_17.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label24_17.Size = New System.Drawing.Size(17, 16)
+        Me.Label24_17.TabIndex = 0
+        Me.Label24_17.Text = "1"
+        '
+        'Label36
+        '
+        Me.Label36.BackColor = System.Drawing.Color.Transparent
+        Me.Label36.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label36.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label36.Location = New System.Drawing.Point(17, 2)
+        Me.Label36.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label36.Name = "Label36"
+        Me.Label36.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label36.Size = New System.Drawing.Size(244, 28)
+        Me.Label36.TabIndex = 1
+        Me.Label36.Text = "Mortgage interest received from payer(s)/borrower(s)"
+        '
+        'Label24_8
+        '
+        Me.Label24_8.BackColor = System.Drawing.Color.Transparent
+        Me.Label24_8.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Label24_8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24_8.Location = New System.Drawing.Point(1, 31)
+        Me.Label24_8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label24_8.Name = "Label24_8"
+        Me.Label24_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label24_8.Size = New System.Drawing.Size(17, 16)
+        Me.Label24_8.TabIndex = 2
+        Me.Label24_8.Text = "$"
+        '
+        'txtMortage
+        '
+        Me.txtMortage.AcceptsReturn = True
+        Me.txtMortage.BackColor = System.Drawing.Color.White
+        Me.txtMortage.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtMortage.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtMortage.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtMortage.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtMortage.Location = New System.Drawing.Point(18, 30)
+        Me.txtMortage.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtMortage.Name = "txtMortage"
+        Me.txtMortage.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtMortage.Size = New System.Drawing.Size(150, 14)
+        Me.txtMortage.TabIndex = 3
+        Me.txtMortage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Panel16
+        '
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label22)
+        Me.Panel16.Controls.Add(Me.Label1)
+        Me.Panel16.Controls.Add(Me.Label2)
+        Me.Panel16.Controls.Add(Me.txtOutStandingMor)
+        Me.Panel16.Location = New System.Drawing.Point(328, 142)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(267, 41)
+        Me.Panel16.TabIndex = 13
+        '
+        'Label22
+        '
+        Me.Label22.BackColor = System.Drawing.Color.Transparent
+        Me.Label22.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label22.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label22.Location = New System.Drawing.Point(1, 0)
+        Me.Label22.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label22.Name = "Label22"
+        Me.Label22.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label22.Size = New System.Drawing.Size(17, 16)
+        Me.Label22.TabIndex = 0
+        Me.Label22.Text = "2"
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label1.Location = New System.Drawing.Point(17, 2)
+        Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label1.Size = New System.Drawing.Size(244, 15)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Outstanding mortgage principal"
+        '
+        'Label2
+        '
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label2.Location = New System.Drawing.Point(1, 19)
+        Me.Label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label2.Name = "Label2"
+        Me.Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label2.Size = New System.Drawing.Size(17, 16)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "$"
+        '
+        'txtOutStandingMor
+        '
+        Me.txtOutStandingMor.AcceptsReturn = True
+        Me.txtOutStandingMor.BackColor = System.Drawing.Color.White
+        Me.txtOutStandingMor.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtOutStandingMor.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtOutStandingMor.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtOutStandingMor.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtOutStandingMor.Location = New System.Drawing.Point(18, 18)
+        Me.txtOutStandingMor.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtOutStandingMor.Name = "txtOutStandingMor"
+        Me.txtOutStandingMor.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtOutStandingMor.Size = New System.Drawing.Size(150, 14)
+        Me.txtOutStandingMor.TabIndex = 3
+        Me.txtOutStandingMor.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Panel4
+        '
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label3)
+        Me.Panel4.Controls.Add(Me.Label4)
+        Me.Panel4.Controls.Add(Me.Label8)
+        Me.Panel4.Controls.Add(Me.txtRefundOverpaid)
+        Me.Panel4.Location = New System.Drawing.Point(328, 182)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(267, 41)
+        Me.Panel4.TabIndex = 14
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label3.Location = New System.Drawing.Point(1, 0)
+        Me.Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label3.Size = New System.Drawing.Size(17, 16)
+        Me.Label3.TabIndex = 0
+        Me.Label3.Text = "4"
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.Transparent
+        Me.Label4.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label4.Location = New System.Drawing.Point(17, 2)
+        Me.Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label4.Name = "Label4"
+        Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label4.Size = New System.Drawing.Size(244, 15)
+        Me.Label4.TabIndex = 1
+        Me.Label4.Text = "Refund of overpaid interest"
+        '
+        'Label8
+        '
+        Me.Label8.BackColor = System.Drawing.Color.Transparent
+        Me.Label8.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label8.Location = New System.Drawing.Point(1, 19)
+        Me.Label8.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label8.Name = "Label8"
+        Me.Label8.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label8.Size = New System.Drawing.Size(17, 16)
+        Me.Label8.TabIndex = 2
+        Me.Label8.Text = "$"
+        '
+        'txtRefundOverpaid
+        '
+        Me.txtRefundOverpaid.AcceptsReturn = True
+        Me.txtRefundOverpaid.BackColor = System.Drawing.Color.White
+        Me.txtRefundOverpaid.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtRefundOverpaid.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtRefundOverpaid.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtRefundOverpaid.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtRefundOverpaid.Location = New System.Drawing.Point(18, 18)
+        Me.txtRefundOverpaid.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtRefundOverpaid.Name = "txtRefundOverpaid"
+        Me.txtRefundOverpaid.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtRefundOverpaid.Size = New System.Drawing.Size(150, 14)
+        Me.txtRefundOverpaid.TabIndex = 3
+        Me.txtRefundOverpaid.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Panel8
+        '
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label23)
+        Me.Panel8.Controls.Add(Me.Label20)
+        Me.Panel8.Controls.Add(Me.Label18)
+        Me.Panel8.Controls.Add(Me.txtPointPaid)
+        Me.Panel8.Location = New System.Drawing.Point(328, 222)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(267, 41)
+        Me.Panel8.TabIndex = 15
+        '
+        'Label23
+        '
+        Me.Label23.BackColor = System.Drawing.Color.Transparent
+        Me.Label23.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label23.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label23.Location = New System.Drawing.Point(1, 0)
+        Me.Label23.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label23.Name = "Label23"
+        Me.Label23.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label23.Size = New System.Drawing.Size(17, 16)
+        Me.Label23.TabIndex = 0
+        Me.Label23.Text = "6"
+        '
+        'Label20
+        '
+        Me.Label20.BackColor = System.Drawing.Color.Transparent
+        Me.Label20.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label20.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label20.Location = New System.Drawing.Point(17, 2)
+        Me.Label20.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label20.Name = "Label20"
+        Me.Label20.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label20.Size = New System.Drawing.Size(244, 15)
+        Me.Label20.TabIndex = 1
+        Me.Label20.Text = "Points paid on purchase of principal residence"
+        '
+        'Label18
+        '
+        Me.Label18.BackColor = System.Drawing.Color.Transparent
+        Me.Label18.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Label18.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label18.Location = New System.Drawing.Point(1, 19)
+        Me.Label18.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label18.Name = "Label18"
+        Me.Label18.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label18.Size = New System.Drawing.Size(17, 16)
+        Me.Label18.TabIndex = 2
+        Me.Label18.Text = "$"
+        '
+        'txtPointPaid
+        '
+        Me.txtPointPaid.AcceptsReturn = True
+        Me.txtPointPaid.BackColor = System.Drawing.Color.White
+        Me.txtPointPaid.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtPointPaid.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtPointPaid.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtPointPaid.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtPointPaid.Location = New System.Drawing.Point(18, 18)
+        Me.txtPointPaid.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtPointPaid.Name = "txtPointPaid"
+        Me.txtPointPaid.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtPointPaid.Size = New System.Drawing.Size(150, 14)
+        Me.txtPointPaid.TabIndex = 3
+        Me.txtPointPaid.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Panel2
+        '
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label17)
+        Me.Panel2.Controls.Add(Me.Label34)
+        Me.Panel2.Controls.Add(Me.txtMortgagedNum)
+        Me.Panel2.Location = New System.Drawing.Point(328, 262)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(267, 41)
+        Me.Panel2.TabIndex = 16
+        '
+        'Label17
+        '
+        Me.Label17.BackColor = System.Drawing.Color.Transparent
+        Me.Label17.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label17.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label17.Location = New System.Drawing.Point(1, 0)
+        Me.Label17.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label17.Name = "Label17"
+        Me.Label17.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label17.Size = New System.Drawing.Size(17, 16)
+        Me.Label17.TabIndex = 0
+        Me.Label17.Text = "9"
+        '
+        'Label34
+        '
+        Me.Label34.BackColor = System.Drawing.Color.Transparent
+        Me.Label34.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label34.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label34.Location = New System.Drawing.Point(17, 2)
+        Me.Label34.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label34.Name = "Label34"
+        Me.Label34.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label34.Size = New System.Drawing.Size(244, 15)
+        Me.Label34.TabIndex = 1
+        Me.Label34.Text = "Number of properties securing the mortgage"
+        '
+        'txtMortgagedNum
+        '
+        Me.txtMortgagedNum.AcceptsReturn = True
+        Me.txtMortgagedNum.BackColor = System.Drawing.Color.White
+        Me.txtMortgagedNum.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtMortgagedNum.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtMortgagedNum.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtMortgagedNum.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtMortgagedNum.Location = New System.Drawing.Point(4, 18)
+        Me.txtMortgagedNum.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtMortgagedNum.Name = "txtMortgagedNum"
+        Me.txtMortgagedNum.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtMortgagedNum.Size = New System.Drawing.Size(80, 14)
+        Me.txtMortgagedNum.TabIndex = 2
+        '
+        'Panel7
+        '
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label11)
+        Me.Panel7.Controls.Add(Me.Label27)
+        Me.Panel7.Controls.Add(Me.dtpAcquisition)
+        Me.Panel7.Location = New System.Drawing.Point(328, 302)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(267, 41)
+        Me.Panel7.TabIndex = 17
+        '
+        'Label11
+        '
+        Me.Label11.BackColor = System.Drawing.Color.Transparent
+        Me.Label11.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label11.Location = New System.Drawing.Point(1, 0)
+        Me.Label11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label11.Name = "Label11"
+        Me.Label11.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label11.Size = New System.Drawing.Size(24, 16)
+        Me.Label11.TabIndex = 0
+        Me.Label11.Text = "11"
+        '
+        'Label27
+        '
+        Me.Label27.BackColor = System.Drawing.Color.Transparent
+        Me.Label27.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label27.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label27.Location = New System.Drawing.Point(24, 2)
+        Me.Label27.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label27.Name = "Label27"
+        Me.Label27.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label27.Size = New System.Drawing.Size(237, 15)
+        Me.Label27.TabIndex = 1
+        Me.Label27.Text = "Mortgage acquisition date (MM/DD/YYYY)"
+        '
+        'dtpAcquisition
+        '
+        Me.dtpAcquisition.AcceptsReturn = True
+        Me.dtpAcquisition.BackColor = System.Drawing.Color.White
+        Me.dtpAcquisition.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.dtpAcquisition.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.dtpAcquisition.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.dtpAcquisition.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.dtpAcquisition.Location = New System.Drawing.Point(4, 18)
+        Me.dtpAcquisition.Margin = New System.Windows.Forms.Padding(4)
+        Me.dtpAcquisition.Name = "dtpAcquisition"
+        Me.dtpAcquisition.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.dtpAcquisition.Size = New System.Drawing.Size(100, 14)
+        Me.dtpAcquisition.TabIndex = 2
+        '
+        'Panel11
+        '
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label6)
+        Me.Panel11.Controls.Add(Me.Label48)
+        Me.Panel11.Controls.Add(Me.dtpOrigination)
+        Me.Panel11.Location = New System.Drawing.Point(594, 34)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(267, 41)
+        Me.Panel11.TabIndex = 18
+        '
+        'Label6
+        '
+        Me.Label6.BackColor = System.Drawing.Color.Transparent
+        Me.Label6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label6.Location = New System.Drawing.Point(1, 0)
+        Me.Label6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label6.Name = "Label6"
+        Me.Label6.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label6.Size = New System.Drawing.Size(17, 16)
+        Me.Label6.TabIndex = 0
+        Me.Label6.Text = "3"
+        '
+        'Label48
+        '
+        Me.Label48.BackColor = System.Drawing.Color.Transparent
+        Me.Label48.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label48.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label48.Location = New System.Drawing.Point(17, 2)
+        Me.Label48.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label48.Name = "Label48"
+        Me.Label48.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label48.Size = New System.Drawing.Size(244, 15)
+        Me.Label48.TabIndex = 1
+        Me.Label48.Text = "Mortgage origination date (MM/DD/YYYY)"
+        '
+        'dtpOrigination
+        '
+        Me.dtpOrigination.AcceptsReturn = True
+        Me.dtpOrigination.BackColor = System.Drawing.Color.White
+        Me.dtpOrigination.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.dtpOrigination.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.dtpOrigination.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.dtpOrigination.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.dtpOrigination.Location = New System.Drawing.Point(4, 18)
+        Me.dtpOrigination.Margin = New System.Windows.Forms.Padding(4)
+        Me.dtpOrigination.Name = "dtpOrigination"
+        Me.dtpOrigination.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.dtpOrigination.Size = New System.Drawing.Size(100, 14)
+        Me.dtpOrigination.TabIndex = 2
+        '
+        'Panel12
+        '
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label30)
+        Me.Panel12.Controls.Add(Me.Label43)
+        Me.Panel12.Controls.Add(Me.Label10)
+        Me.Panel12.Controls.Add(Me.txtMortgageIns)
+        Me.Panel12.Location = New System.Drawing.Point(594, 74)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(267, 41)
+        Me.Panel12.TabIndex = 19
+        '
+        'Label30
+        '
+        Me.Label30.BackColor = System.Drawing.Color.Transparent
+        Me.Label30.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label30.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label30.Location = New System.Drawing.Point(1, 0)
+        Me.Label30.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label30.Name = "Label30"
+        Me.Label30.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label30.Size = New System.Drawing.Size(17, 16)
+        Me.Label30.TabIndex = 0
+        Me.Label30.Text = "5"
+        '
+        'Label43
+        '
+        Me.Label43.BackColor = System.Drawing.Color.Transparent
+        Me.Label43.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label43.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label43.Location = New System.Drawing.Point(17, 2)
+        Me.Label43.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label43.Name = "Label43"
+        Me.Label43.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label43.Size = New System.Drawing.Size(244, 15)
+        Me.Label43.TabIndex = 1
+        Me.Label43.Text = "Mortgage insurance premiums"
+        '
+        'Label10
+        '
+        Me.Label10.BackColor = System.Drawing.Color.Transparent
+        Me.Label10.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label10.Location = New System.Drawing.Point(1, 19)
+        Me.Label10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label10.Name = "Label10"
+        Me.Label10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label10.Size = New System.Drawing.Size(17, 16)
+        Me.Label10.TabIndex = 2
+        Me.Label10.Text = "$"
+        '
+        'txtMortgageIns
+        '
+        Me.txtMortgageIns.AcceptsReturn = True
+        Me.txtMortgageIns.BackColor = System.Drawing.Color.White
+        Me.txtMortgageIns.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtMortgageIns.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtMortgageIns.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtMortgageIns.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtMortgageIns.Location = New System.Drawing.Point(18, 18)
+        Me.txtMortgageIns.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtMortgageIns.Name = "txtMortgageIns"
+        Me.txtMortgageIns.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtMortgageIns.Size = New System.Drawing.Size(150, 14)
+        Me.txtMortgageIns.TabIndex = 3
+        Me.txtMortgageIns.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Panel13
+        '
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label9)
+        Me.Panel13.Controls.Add(Me.chkHasSameAddress)
+        Me.Panel13.Controls.Add(Me.Label16)
+        Me.Panel13.Location = New System.Drawing.Point(594, 114)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(267, 79)
+        Me.Panel13.TabIndex = 20
+        '
+        'Label9
+        '
+        Me.Label9.BackColor = System.Drawing.Color.Transparent
+        Me.Label9.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label9.Location = New System.Drawing.Point(1, 0)
+        Me.Label9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label9.Name = "Label9"
+        Me.Label9.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label9.Size = New System.Drawing.Size(17, 16)
+        Me.Label9.TabIndex = 0
+        Me.Label9.Text = "7"
+        '
+        'chkHasSameAddress
+        '
+        Me.chkHasSameAddress.AutoSize = True
+        Me.chkHasSameAddress.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkHasSameAddress.Font = New System.Drawing.Font("Courier New", 9.75!)
+        Me.chkHasSameAddress.Location = New System.Drawing.Point(4, 19)
+        Me.chkHasSameAddress.Margin = New System.Windows.Forms.Padding(4)
+        Me.chkHasSameAddress.Name = "chkHasSameAddress"
+        Me.chkHasSameAddress.Size = New System.Drawing.Size(15, 14)
+        Me.chkHasSameAddress.TabIndex = 1
+        Me.chkHasSameAddress.UseVisualStyleBackColor = True
+        '
+        'Label16
+        '
+        Me.Label16.BackColor = System.Drawing.Color.Transparent
+        Me.Label16.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label16.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label16.Location = New System.Drawing.Point(22, 19)
+        Me.Label16.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label16.Name = "Label16"
+        Me.Label16.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label16.Size = New System.Drawing.Size(237, 54)
+        Me.Label16.TabIndex = 2
+        Me.Label16.Text = "If address of property securing mortgage is the same as PAYER'S/BORROWER'S address, check the box, or enter the address or description in box 8."
+        '
+        'Panel14
+        '
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label13)
+        Me.Panel14.Controls.Add(Me.Label24)
+        Me.Panel14.Controls.Add(Me.txtPropetyDescription1)
+        Me.Panel14.Controls.Add(Me.txtPropetyDescription2)
+        Me.Panel14.Controls.Add(Me.txtPropetyDescription3)
+        Me.Panel14.Controls.Add(Me.txtPropetyDescription4)
+        Me.Panel14.Location = New System.Drawing.Point(594, 192)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(267, 107)
+        Me.Panel14.TabIndex = 21
+        '
+        'Label13
+        '
+        Me.Label13.BackColor = System.Drawing.Color.Transparent
+        Me.Label13.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label13.Location = New System.Drawing.Point(1, 0)
+        Me.Label13.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label13.Name = "Label13"
+        Me.Label13.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label13.Size = New System.Drawing.Size(17, 16)
+        Me.Label13.TabIndex = 0
+        Me.Label13.Text = "8"
+        '
+        'Label24
+        '
+        Me.Label24.BackColor = System.Drawing.Color.Transparent
+        Me.Label24.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label24.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label24.Location = New System.Drawing.Point(17, 2)
+        Me.Label24.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label24.Name = "Label24"
+        Me.Label24.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label24.Size = New System.Drawing.Size(244, 28)
+        Me.Label24.TabIndex = 1
+        Me.Label24.Text = "Address or description of property securing mortgage"
+        '
+        'txtPropetyDescription1
+        '
+        Me.txtPropetyDescription1.AcceptsReturn = True
+        Me.txtPropetyDescription1.BackColor = System.Drawing.Color.White
+        Me.txtPropetyDescription1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtPropetyDescription1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtPropetyDescription1.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtPropetyDescription1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtPropetyDescription1.Location = New System.Drawing.Point(4, 30)
+        Me.txtPropetyDescription1.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtPropetyDescription1.Name = "txtPropetyDescription1"
+        Me.txtPropetyDescription1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtPropetyDescription1.Size = New System.Drawing.Size(255, 14)
+        Me.txtPropetyDescription1.TabIndex = 2
+        '
+        'txtPropetyDescription2
+        '
+        Me.txtPropetyDescription2.AcceptsReturn = True
+        Me.txtPropetyDescription2.BackColor = System.Drawing.Color.White
+        Me.txtPropetyDescription2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtPropetyDescription2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtPropetyDescription2.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtPropetyDescription2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtPropetyDescription2.Location = New System.Drawing.Point(4, 48)
+        Me.txtPropetyDescription2.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtPropetyDescription2.Name = "txtPropetyDescription2"
+        Me.txtPropetyDescription2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtPropetyDescription2.Size = New System.Drawing.Size(255, 14)
+        Me.txtPropetyDescription2.TabIndex = 3
+        '
+        'txtPropetyDescription3
+        '
+        Me.txtPropetyDescription3.AcceptsReturn = True
+        Me.txtPropetyDescription3.BackColor = System.Drawing.Color.White
+        Me.txtPropetyDescription3.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtPropetyDescription3.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtPropetyDescription3.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtPropetyDescription3.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtPropetyDescription3.Location = New System.Drawing.Point(4, 66)
+        Me.txtPropetyDescription3.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtPropetyDescription3.Name = "txtPropetyDescription3"
+        Me.txtPropetyDescription3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtPropetyDescription3.Size = New System.Drawing.Size(255, 14)
+        Me.txtPropetyDescription3.TabIndex = 4
+        '
+        'txtPropetyDescription4
+        '
+        Me.txtPropetyDescription4.AcceptsReturn = True
+        Me.txtPropetyDescription4.BackColor = System.Drawing.Color.White
+        Me.txtPropetyDescription4.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtPropetyDescription4.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtPropetyDescription4.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtPropetyDescription4.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtPropetyDescription4.Location = New System.Drawing.Point(4, 84)
+        Me.txtPropetyDescription4.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtPropetyDescription4.Name = "txtPropetyDescription4"
+        Me.txtPropetyDescription4.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtPropetyDescription4.Size = New System.Drawing.Size(255, 14)
+        Me.txtPropetyDescription4.TabIndex = 5
+        '
+        'Panel17
+        '
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label21)
+        Me.Panel17.Controls.Add(Me.Label26)
+        Me.Panel17.Controls.Add(Me.txtOther1)
+        Me.Panel17.Controls.Add(Me.txtOther2)
+        Me.Panel17.Location = New System.Drawing.Point(594, 298)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(267, 59)
+        Me.Panel17.TabIndex = 22
+        '
+        'Label21
+        '
+        Me.Label21.BackColor = System.Drawing.Color.Transparent
+        Me.Label21.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label21.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label21.Location = New System.Drawing.Point(1, 0)
+        Me.Label21.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label21.Name = "Label21"
+        Me.Label21.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label21.Size = New System.Drawing.Size(24, 16)
+        Me.Label21.TabIndex = 0
+        Me.Label21.Text = "10"
+        '
+        'Label26
+        '
+        Me.Label26.BackColor = System.Drawing.Color.Transparent
+        Me.Label26.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label26.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label26.Location = New System.Drawing.Point(24, 2)
+        Me.Label26.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label26.Name = "Label26"
+        Me.Label26.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label26.Size = New System.Drawing.Size(237, 15)
+        Me.Label26.TabIndex = 1
+        Me.Label26.Text = "Other"
+        '
+        'txtOther1
+        '
+        Me.txtOther1.AcceptsReturn = True
+        Me.txtOther1.BackColor = System.Drawing.Color.White
+        Me.txtOther1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtOther1.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtOther1.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtOther1.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtOther1.Location = New System.Drawing.Point(4, 18)
+        Me.txtOther1.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtOther1.Name = "txtOther1"
+        Me.txtOther1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtOther1.Size = New System.Drawing.Size(255, 14)
+        Me.txtOther1.TabIndex = 2
+        '
+        'txtOther2
+        '
+        Me.txtOther2.AcceptsReturn = True
+        Me.txtOther2.BackColor = System.Drawing.Color.White
+        Me.txtOther2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtOther2.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.txtOther2.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.txtOther2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtOther2.Location = New System.Drawing.Point(4, 36)
+        Me.txtOther2.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtOther2.Name = "txtOther2"
+        Me.txtOther2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.txtOther2.Size = New System.Drawing.Size(255, 14)
+        Me.txtOther2.TabIndex = 3
+        '
+        'lblClientId
+        '
+        Me.lblClientId.AcceptsReturn = True
+        Me.lblClientId.BackColor = System.Drawing.Color.White
+        Me.lblClientId.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblClientId.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.lblClientId.Font = New System.Drawing.Font("Courier New", 9.0!)
+        Me.lblClientId.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.lblClientId.Location = New System.Drawing.Point(759, 150)
+        Me.lblClientId.Margin = New System.Windows.Forms.Padding(4)
+        Me.lblClientId.Name = "lblClientId"
+        Me.lblClientId.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblClientId.Size = New System.Drawing.Size(29, 28)
+        Me.lblClientId.TabIndex = 23
+        Me.lblClientId.Visible = False
+        '
+        'Panel19
+        '
+        Me.Panel19.BackColor = System.Drawing.Color.Transparent
+        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel19.Controls.Add(Me.Label33)
+        Me.Panel19.Location = New System.Drawing.Point(2, 392)
+        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel19.Name = "Panel19"
+        Me.Panel19.Size = New System.Drawing.Size(251, 18)
+        Me.Panel19.TabIndex = 24
+        '
+        'Label33
+        '
+        Me.Label33.BackColor = System.Drawing.Color.Transparent
+        Me.Label33.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label33.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label33.Location = New System.Drawing.Point(1, 1)
+        Me.Label33.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label33.Name = "Label33"
+        Me.Label33.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label33.Size = New System.Drawing.Size(247, 14)
+        Me.Label33.TabIndex = 0
+        Me.Label33.Text = "Copy A For Internal Revenue Service Center"
+        '
+        'Label29
+        '
+        Me.Label29.BackColor = System.Drawing.Color.Transparent
+        Me.Label29.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label29.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label29.Location = New System.Drawing.Point(259, 394)
+        Me.Label29.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label29.Name = "Label29"
+        Me.Label29.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label29.Size = New System.Drawing.Size(124, 14)
+        Me.Label29.TabIndex = 25
+        Me.Label29.Text = "File with Form 1096."
+        '
+        'Label31
+        '
+        Me.Label31.BackColor = System.Drawing.Color.Transparent
+        Me.Label31.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label31.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label31.Location = New System.Drawing.Point(391, 394)
+        Me.Label31.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label31.Name = "Label31"
+        Me.Label31.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label31.Size = New System.Drawing.Size(124, 14)
+        Me.Label31.TabIndex = 26
+        Me.Label31.Text = "www.irs.gov/Form1098"
+        '
+        'Label32
+        '
+        Me.Label32.BackColor = System.Drawing.Color.Transparent
+        Me.Label32.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label32.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label32.Location = New System.Drawing.Point(4, 411)
+        Me.Label32.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label32.Name = "Label32"
+        Me.Label32.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label32.Size = New System.Drawing.Size(611, 14)
+        Me.Label32.TabIndex = 27
+        Me.Label32.Text = "The information in boxes 1 through 9 and 11 is important tax information and is being furnished to the IRS."
+        '
+        'Label35
+        '
+        Me.Label35.BackColor = System.Drawing.Color.Transparent
+        Me.Label35.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label35.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label35.Location = New System.Drawing.Point(4, 428)
+        Me.Label35.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label35.Name = "Label35"
+        Me.Label35.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label35.Size = New System.Drawing.Size(241, 14)
+        Me.Label35.TabIndex = 28
+        Me.Label35.Text = "Do Not Cut or Separate Forms on This Page"
+        '
+        'Panel25
+        '
+        Me.Panel25.BackColor = System.Drawing.Color.Transparent
+        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel25.Controls.Add(Me.lbNotice)
+        Me.Panel25.Location = New System.Drawing.Point(2, 447)
+        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
         Me.Panel25.Name = "Panel25"
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.txtFilerAddressLine2, Me.txtFilerAddressCityStateZip, Me.txtFilerPhone, Me.txtRecipientNameSuffix, Me.txtRecipientNameLast, Me.txtRecipientNameFirst, Me.txtRecipientNameMiddleInitial, Me.txtRecipientAddressLine1, Me.txtRecipientAddressLine2, Me.Label56, Me.txtRecipientAddressCityStateZip, Me.Label41, Me.lblClientId, Me.txtCompanyName, Me.lblCalvitroMsg, Me.dtpOrigination, Me.txtPropetyDescription4, Me.txtPropetyDescription3, Me.txtPropetyDescription2, Me.txtPropetyDescription1, Me.dtpAcquisition, Me.Label5, Me.Label7, Me.Label39, Me.Label24_5, Me.txtOutStandingMor, Me.Label14, Me.Label12, Me.Label37, Me.Label19, Me.Label15, Me.txtYear, Me.Label40, Me.Label47, Me.chkIsCorrected, Me.chkIsVoid, Me.txtPointPaid, Me.txtAccountNumber, Me.txtMortgageIns, Me.lblInstruction, Me.Label57, Me.Label24_17, Me.lbNotice, Me.Label36, Me.Label22, Me.Label1, Me.Label2, Me.Label3, Me.Label4, Me.Label8, Me.Label23, Me.Label20, Me.Label18, Me.Label17, Me.Label34, Me.Label11, Me.Label27, Me.Label6, Me.Label24_8, Me.Label48, Me.Label30, Me.Panel2, Me.Panel7, Me.Panel11, Me.Panel12, Me.Panel13, Me.Panel14, Me.Panel17, Me.Panel18, Me.Label43, Me.Panel5, Me.Panel24, Me.Panel6, Me.Panel1, Me.txtMortage, Me.Label10, Me.Label9, Me.txtRefundOverpaid, Me.Label16, Me.Label13, Me.Label24, Me.chkHasSameAddress, Me.Label21, Me.txtFederalNum, Me.Label26, Me.Panel9, Me.Panel10, Me.txtTaxpayerNo, Me.Label33, Me.Panel3, Me.Label29, Me.Label31, Me.Panel15, Me.txtOther2, Me.txtOther1, Me.Label32, Me.Label35, Me.txtMortgagedNum, Me.Label38, Me.txtFilerName, Me.txtFilerAddressLine1, Me.Panel16, Me.Panel4, Me.Panel8, Me.Panel19, Me.Panel25})
+        Me.Panel25.Size = New System.Drawing.Size(861, 34)
+        Me.Panel25.TabIndex = 29
+        '
+        'lbNotice
+        '
+        Me.lbNotice.BackColor = System.Drawing.Color.Transparent
+        Me.lbNotice.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.lbNotice.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lbNotice.Location = New System.Drawing.Point(1, 1)
+        Me.lbNotice.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lbNotice.Name = "lbNotice"
+        Me.lbNotice.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lbNotice.Size = New System.Drawing.Size(857, 30)
+        Me.lbNotice.TabIndex = 0
+        '
+        'lblInstruction
+        '
+        Me.lblInstruction.AutoSize = True
+        Me.lblInstruction.BackColor = System.Drawing.Color.Transparent
+        Me.lblInstruction.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblInstruction.Font = New System.Drawing.Font("Arial", 10.8!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        Me.lblInstruction.ForeColor = System.Drawing.Color.Blue
+        Me.lblInstruction.Location = New System.Drawing.Point(4, 483)
+        Me.lblInstruction.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lblInstruction.Name = "lblInstruction"
+        Me.lblInstruction.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblInstruction.Size = New System.Drawing.Size(260, 18)
+        Me.lblInstruction.TabIndex = 30
+        Me.lblInstruction.Text = "Official 1098  IRS Instructions"
+        '
+        'Label38
+        '
+        Me.Label38.BackColor = System.Drawing.Color.Transparent
+        Me.Label38.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label38.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label38.Location = New System.Drawing.Point(525, 485)
+        Me.Label38.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label38.Name = "Label38"
+        Me.Label38.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label38.Size = New System.Drawing.Size(334, 16)
+        Me.Label38.TabIndex = 31
+        Me.Label38.Text = "Department of the Treasury - Internal Revenue Service"
+        Me.Label38.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCalvitroMsg
+        '
+        Me.lblCalvitroMsg.BackColor = System.Drawing.Color.Transparent
+        Me.lblCalvitroMsg.Font = New System.Drawing.Font("Arial", 13.8!, System.Drawing.FontStyle.Bold)
+        Me.lblCalvitroMsg.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblCalvitroMsg.Location = New System.Drawing.Point(4, 507)
+        Me.lblCalvitroMsg.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.lblCalvitroMsg.Name = "lblCalvitroMsg"
+        Me.lblCalvitroMsg.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblCalvitroMsg.Size = New System.Drawing.Size(853, 30)
+        Me.lblCalvitroMsg.TabIndex = 32
+        Me.lblCalvitroMsg.Text = " This form can be e-filed through the software by selecting E-File in the menu bar  "
+        Me.lblCalvitroMsg.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'IrsForm1098Uc
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Controls.Add(Me.Label56)
+        Me.Controls.Add(Me.Panel18)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.chkIsVoid)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel5)
+        Me.Controls.Add(Me.Panel24)
+        Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel9)
+        Me.Controls.Add(Me.Panel10)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel15)
+        Me.Controls.Add(Me.Panel16)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.Panel8)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel7)
+        Me.Controls.Add(Me.Panel11)
+        Me.Controls.Add(Me.Panel12)
+        Me.Controls.Add(Me.Panel13)
+        Me.Controls.Add(Me.Panel14)
+        Me.Controls.Add(Me.Panel17)
+        Me.Controls.Add(Me.lblClientId)
+        Me.Controls.Add(Me.Panel19)
+        Me.Controls.Add(Me.Label29)
+        Me.Controls.Add(Me.Label31)
+        Me.Controls.Add(Me.Label32)
+        Me.Controls.Add(Me.Label35)
+        Me.Controls.Add(Me.Panel25)
+        Me.Controls.Add(Me.lblInstruction)
+        Me.Controls.Add(Me.Label38)
+        Me.Controls.Add(Me.lblCalvitroMsg)
+        Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1098Uc"
+        Me.Size = New System.Drawing.Size(865, 537)
+        Me.Panel18.ResumeLayout(False)
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel24.ResumeLayout(False)
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel15.ResumeLayout(False)
+        Me.Panel16.ResumeLayout(False)
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel11.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel13.PerformLayout()
+        Me.Panel14.ResumeLayout(False)
+        Me.Panel17.ResumeLayout(False)
+        Me.Panel19.ResumeLayout(False)
+        Me.Panel25.ResumeLayout(False)
         Me.ResumeLayout(False)
+        Me.PerformLayout()
+
     End Sub
 
 End Class
