@@ -268,15 +268,13 @@ Partial Public Class IrsForm1098Uc
     Private Sub FillTaxData()
         If BaseIrsFormVm.DtTax.Rows.Count > 0 Then
             chkIsVoid.Enabled = True
-            ' The column value is assigned straight to CheckState, so the stored value must
-            ' convert to a valid CheckState.
-            chkIsCorrected.CheckState = BaseIrsFormVm.DtTax.Rows(0)("IsCorrected")
+            chkIsCorrected.CheckState = If(BaseIrsFormVm.DtTax.Rows(0)("IsCorrected"), CheckState.Checked, CheckState.Unchecked)
             ' RecipientId is converted to Integer, so a non-numeric or empty value throws
             ' here.
             Vm.RecipientId = CType(BaseIrsFormVm.DtTax.Rows(0)("RecipientId").ToString(), Integer)
             Vm.TransId = BaseIrsFormVm.DtTax.Rows(0)("ClientId").ToString()
-            chkIsVoid.CheckState = BaseIrsFormVm.DtTax.Rows(0)("IsVoid")
-            chkHasSameAddress.CheckState = BaseIrsFormVm.DtTax.Rows(0)("IsSameAddress")
+            chkIsVoid.CheckState = If(BaseIrsFormVm.DtTax.Rows(0)("IsVoid"), CheckState.Checked, CheckState.Unchecked)
+            chkHasSameAddress.CheckState = If(BaseIrsFormVm.DtTax.Rows(0)("IsSameAddress"), CheckState.Checked, CheckState.Unchecked)
             txtMortage.Text = BaseIrsFormVm.GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0)("AmtMortgageInterest").ToString())
             txtOutStandingMor.Text = BaseIrsFormVm.GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0)("AmtOutstanding").ToString())
             ' A date is set only when the column is non-empty. Otherwise the picker keeps
