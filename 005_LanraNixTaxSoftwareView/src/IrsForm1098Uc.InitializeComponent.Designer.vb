@@ -7,28 +7,28 @@ Partial Class IrsForm1098Uc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label56 = New System.Windows.Forms.Label()
-        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
         Me.Label39 = New System.Windows.Forms.Label()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label24_5 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -40,62 +40,62 @@ Partial Class IrsForm1098Uc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.txtYear = New System.Windows.Forms.TextBox()
-        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label24_17 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Label24_8 = New System.Windows.Forms.Label()
         Me.txtMortage = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtOutStandingMor = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txtRefundOverpaid = New System.Windows.Forms.TextBox()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.txtPointPaid = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.txtMortgagedNum = New System.Windows.Forms.TextBox()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.dtpAcquisition = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.dtpOrigination = New System.Windows.Forms.TextBox()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtMortgageIns = New System.Windows.Forms.TextBox()
-        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.chkHasSameAddress = New System.Windows.Forms.CheckBox()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.txtPropetyDescription1 = New System.Windows.Forms.TextBox()
         Me.txtPropetyDescription2 = New System.Windows.Forms.TextBox()
         Me.txtPropetyDescription3 = New System.Windows.Forms.TextBox()
         Me.txtPropetyDescription4 = New System.Windows.Forms.TextBox()
-        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.txtOther1 = New System.Windows.Forms.TextBox()
@@ -112,10 +112,14 @@ Partial Class IrsForm1098Uc
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.lblCalvitroMsg = New System.Windows.Forms.Label()
-        Me.Panel18.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.Panel14.SuspendLayout()
+        Me.Panel17.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel24.SuspendLayout()
         Me.Panel6.SuspendLayout()
+        Me.Panel1.SuspendLayout()
         Me.Panel9.SuspendLayout()
         Me.Panel10.SuspendLayout()
         Me.Panel3.SuspendLayout()
@@ -126,10 +130,6 @@ Partial Class IrsForm1098Uc
         Me.Panel2.SuspendLayout()
         Me.Panel7.SuspendLayout()
         Me.Panel11.SuspendLayout()
-        Me.Panel12.SuspendLayout()
-        Me.Panel13.SuspendLayout()
-        Me.Panel14.SuspendLayout()
-        Me.Panel17.SuspendLayout()
         Me.Panel19.SuspendLayout()
         Me.Panel25.SuspendLayout()
         Me.SuspendLayout()
@@ -148,16 +148,16 @@ Partial Class IrsForm1098Uc
         Me.Label56.TabIndex = 0
         Me.Label56.Text = "Form"
         '
-        'Panel18
+        'Panel12
         '
-        Me.Panel18.BackColor = System.Drawing.Color.Transparent
-        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Controls.Add(Me.Label41)
-        Me.Panel18.Location = New System.Drawing.Point(57, 5)
-        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(131, 30)
-        Me.Panel18.TabIndex = 1
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label41)
+        Me.Panel12.Location = New System.Drawing.Point(57, 5)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(131, 30)
+        Me.Panel12.TabIndex = 1
         '
         'Label41
         '
@@ -227,16 +227,16 @@ Partial Class IrsForm1098Uc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel5
+        'Panel13
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label39)
-        Me.Panel5.Location = New System.Drawing.Point(478, 4)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(384, 28)
-        Me.Panel5.TabIndex = 6
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label39)
+        Me.Panel13.Location = New System.Drawing.Point(478, 4)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(384, 28)
+        Me.Panel13.TabIndex = 6
         '
         'Label39
         '
@@ -252,21 +252,21 @@ Partial Class IrsForm1098Uc
         Me.Label39.Text = "Mortgage Interest Statement"
         Me.Label39.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel24
+        'Panel14
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label24_5)
-        Me.Panel24.Controls.Add(Me.txtFilerName)
-        Me.Panel24.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel24.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel24.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel24.Controls.Add(Me.txtFilerPhone)
-        Me.Panel24.Location = New System.Drawing.Point(4, 34)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(325, 121)
-        Me.Panel24.TabIndex = 7
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label24_5)
+        Me.Panel14.Controls.Add(Me.txtFilerName)
+        Me.Panel14.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel14.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel14.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel14.Controls.Add(Me.txtFilerPhone)
+        Me.Panel14.Location = New System.Drawing.Point(4, 34)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(325, 121)
+        Me.Panel14.TabIndex = 7
         '
         'Label24_5
         '
@@ -366,20 +366,20 @@ Partial Class IrsForm1098Uc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel6
+        'Panel17
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label14)
-        Me.Panel6.Controls.Add(Me.txtFederalNum)
-        Me.Panel6.Controls.Add(Me.Panel1)
-        Me.Panel6.Controls.Add(Me.Label12)
-        Me.Panel6.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel6.Location = New System.Drawing.Point(4, 154)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(325, 45)
-        Me.Panel6.TabIndex = 8
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label14)
+        Me.Panel17.Controls.Add(Me.txtFederalNum)
+        Me.Panel17.Controls.Add(Me.Panel18)
+        Me.Panel17.Controls.Add(Me.Label12)
+        Me.Panel17.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel17.Location = New System.Drawing.Point(4, 154)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(325, 45)
+        Me.Panel17.TabIndex = 8
         '
         'Label14
         '
@@ -412,15 +412,15 @@ Partial Class IrsForm1098Uc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel1
+        'Panel18
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Location = New System.Drawing.Point(161, -1)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(1, 39)
-        Me.Panel1.TabIndex = 2
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Location = New System.Drawing.Point(161, -1)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel18.Name = "Panel18"
+        Me.Panel18.Size = New System.Drawing.Size(1, 39)
+        Me.Panel18.TabIndex = 2
         '
         'Label12
         '
@@ -453,26 +453,26 @@ Partial Class IrsForm1098Uc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel9
+        'Panel5
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label37)
-        Me.Panel9.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel9.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel9.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel9.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel9.Controls.Add(Me.txtCompanyName)
-        Me.Panel9.Controls.Add(Me.Label19)
-        Me.Panel9.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel9.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel9.Controls.Add(Me.Label15)
-        Me.Panel9.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel9.Location = New System.Drawing.Point(4, 198)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(325, 154)
-        Me.Panel9.TabIndex = 9
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label37)
+        Me.Panel5.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel5.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel5.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel5.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel5.Controls.Add(Me.txtCompanyName)
+        Me.Panel5.Controls.Add(Me.Label19)
+        Me.Panel5.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel5.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel5.Controls.Add(Me.Label15)
+        Me.Panel5.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel5.Location = New System.Drawing.Point(4, 198)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(325, 154)
+        Me.Panel5.TabIndex = 9
         '
         'Label37
         '
@@ -579,7 +579,7 @@ Partial Class IrsForm1098Uc
         Me.Label19.BackColor = System.Drawing.Color.Transparent
         Me.Label19.Font = New System.Drawing.Font("Arial", 7.8!)
         Me.Label19.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label19.Location = New System.Drawing.Point(3, 54)
+        Me.Label19.Location = New System.Drawing.Point(3, 55)
         Me.Label19.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label19.Name = "Label19"
         Me.Label19.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -651,17 +651,17 @@ Partial Class IrsForm1098Uc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel10
+        'Panel24
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label40)
-        Me.Panel10.Controls.Add(Me.txtAccountNumber)
-        Me.Panel10.Location = New System.Drawing.Point(4, 351)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(325, 40)
-        Me.Panel10.TabIndex = 10
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label40)
+        Me.Panel24.Controls.Add(Me.txtAccountNumber)
+        Me.Panel24.Location = New System.Drawing.Point(4, 351)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(325, 40)
+        Me.Panel24.TabIndex = 10
         '
         'Label40
         '
@@ -691,18 +691,18 @@ Partial Class IrsForm1098Uc
         Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel3
+        'Panel6
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label47)
-        Me.Panel3.Controls.Add(Me.Label57)
-        Me.Panel3.Controls.Add(Me.txtYear)
-        Me.Panel3.Location = New System.Drawing.Point(328, 34)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(267, 57)
-        Me.Panel3.TabIndex = 11
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label47)
+        Me.Panel6.Controls.Add(Me.Label57)
+        Me.Panel6.Controls.Add(Me.txtYear)
+        Me.Panel6.Location = New System.Drawing.Point(328, 34)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(267, 59)
+        Me.Panel6.TabIndex = 11
         '
         'Label47
         '
@@ -744,24 +744,24 @@ Partial Class IrsForm1098Uc
         Me.txtYear.Name = "txtYear"
         Me.txtYear.ReadOnly = True
         Me.txtYear.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.txtYear.Size = New System.Drawing.Size(61, 17)
+        Me.txtYear.Size = New System.Drawing.Size(61, 19)
         Me.txtYear.TabIndex = 2
         Me.txtYear.TabStop = False
         Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel15
+        'Panel1
         '
-        Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Controls.Add(Me.Label24_17)
-        Me.Panel15.Controls.Add(Me.Label36)
-        Me.Panel15.Controls.Add(Me.Label24_8)
-        Me.Panel15.Controls.Add(Me.txtMortage)
-        Me.Panel15.Location = New System.Drawing.Point(328, 90)
-        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(267, 53)
-        Me.Panel15.TabIndex = 12
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label24_17)
+        Me.Panel1.Controls.Add(Me.Label36)
+        Me.Panel1.Controls.Add(Me.Label24_8)
+        Me.Panel1.Controls.Add(Me.txtMortage)
+        Me.Panel1.Location = New System.Drawing.Point(328, 92)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(267, 53)
+        Me.Panel1.TabIndex = 12
         '
         'Label24_17
         '
@@ -818,19 +818,19 @@ Partial Class IrsForm1098Uc
         Me.txtMortage.TabIndex = 3
         Me.txtMortage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel16
+        'Panel9
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label22)
-        Me.Panel16.Controls.Add(Me.Label1)
-        Me.Panel16.Controls.Add(Me.Label2)
-        Me.Panel16.Controls.Add(Me.txtOutStandingMor)
-        Me.Panel16.Location = New System.Drawing.Point(328, 142)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(267, 41)
-        Me.Panel16.TabIndex = 13
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label22)
+        Me.Panel9.Controls.Add(Me.Label1)
+        Me.Panel9.Controls.Add(Me.Label2)
+        Me.Panel9.Controls.Add(Me.txtOutStandingMor)
+        Me.Panel9.Location = New System.Drawing.Point(328, 144)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(267, 41)
+        Me.Panel9.TabIndex = 13
         '
         'Label22
         '
@@ -887,19 +887,19 @@ Partial Class IrsForm1098Uc
         Me.txtOutStandingMor.TabIndex = 3
         Me.txtOutStandingMor.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel4
+        'Panel10
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label3)
-        Me.Panel4.Controls.Add(Me.Label4)
-        Me.Panel4.Controls.Add(Me.Label8)
-        Me.Panel4.Controls.Add(Me.txtRefundOverpaid)
-        Me.Panel4.Location = New System.Drawing.Point(328, 182)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(267, 41)
-        Me.Panel4.TabIndex = 14
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label3)
+        Me.Panel10.Controls.Add(Me.Label4)
+        Me.Panel10.Controls.Add(Me.Label8)
+        Me.Panel10.Controls.Add(Me.txtRefundOverpaid)
+        Me.Panel10.Location = New System.Drawing.Point(328, 184)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(267, 41)
+        Me.Panel10.TabIndex = 14
         '
         'Label3
         '
@@ -956,19 +956,19 @@ Partial Class IrsForm1098Uc
         Me.txtRefundOverpaid.TabIndex = 3
         Me.txtRefundOverpaid.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel8
+        'Panel3
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label23)
-        Me.Panel8.Controls.Add(Me.Label20)
-        Me.Panel8.Controls.Add(Me.Label18)
-        Me.Panel8.Controls.Add(Me.txtPointPaid)
-        Me.Panel8.Location = New System.Drawing.Point(328, 222)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(267, 41)
-        Me.Panel8.TabIndex = 15
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label23)
+        Me.Panel3.Controls.Add(Me.Label20)
+        Me.Panel3.Controls.Add(Me.Label18)
+        Me.Panel3.Controls.Add(Me.txtPointPaid)
+        Me.Panel3.Location = New System.Drawing.Point(328, 224)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(267, 41)
+        Me.Panel3.TabIndex = 15
         '
         'Label23
         '
@@ -1025,18 +1025,18 @@ Partial Class IrsForm1098Uc
         Me.txtPointPaid.TabIndex = 3
         Me.txtPointPaid.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel2
+        'Panel15
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label17)
-        Me.Panel2.Controls.Add(Me.Label34)
-        Me.Panel2.Controls.Add(Me.txtMortgagedNum)
-        Me.Panel2.Location = New System.Drawing.Point(328, 262)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(267, 41)
-        Me.Panel2.TabIndex = 16
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Controls.Add(Me.Label17)
+        Me.Panel15.Controls.Add(Me.Label34)
+        Me.Panel15.Controls.Add(Me.txtMortgagedNum)
+        Me.Panel15.Location = New System.Drawing.Point(328, 264)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(267, 41)
+        Me.Panel15.TabIndex = 16
         '
         'Label17
         '
@@ -1079,18 +1079,18 @@ Partial Class IrsForm1098Uc
         Me.txtMortgagedNum.Size = New System.Drawing.Size(80, 14)
         Me.txtMortgagedNum.TabIndex = 2
         '
-        'Panel7
+        'Panel16
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label11)
-        Me.Panel7.Controls.Add(Me.Label27)
-        Me.Panel7.Controls.Add(Me.dtpAcquisition)
-        Me.Panel7.Location = New System.Drawing.Point(328, 302)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(267, 41)
-        Me.Panel7.TabIndex = 17
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label11)
+        Me.Panel16.Controls.Add(Me.Label27)
+        Me.Panel16.Controls.Add(Me.dtpAcquisition)
+        Me.Panel16.Location = New System.Drawing.Point(328, 304)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(267, 41)
+        Me.Panel16.TabIndex = 17
         '
         'Label11
         '
@@ -1133,18 +1133,18 @@ Partial Class IrsForm1098Uc
         Me.dtpAcquisition.Size = New System.Drawing.Size(100, 14)
         Me.dtpAcquisition.TabIndex = 2
         '
-        'Panel11
+        'Panel4
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label6)
-        Me.Panel11.Controls.Add(Me.Label48)
-        Me.Panel11.Controls.Add(Me.dtpOrigination)
-        Me.Panel11.Location = New System.Drawing.Point(594, 34)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(267, 41)
-        Me.Panel11.TabIndex = 18
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label6)
+        Me.Panel4.Controls.Add(Me.Label48)
+        Me.Panel4.Controls.Add(Me.dtpOrigination)
+        Me.Panel4.Location = New System.Drawing.Point(594, 34)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(267, 41)
+        Me.Panel4.TabIndex = 18
         '
         'Label6
         '
@@ -1187,19 +1187,19 @@ Partial Class IrsForm1098Uc
         Me.dtpOrigination.Size = New System.Drawing.Size(100, 14)
         Me.dtpOrigination.TabIndex = 2
         '
-        'Panel12
+        'Panel8
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Controls.Add(Me.Label30)
-        Me.Panel12.Controls.Add(Me.Label43)
-        Me.Panel12.Controls.Add(Me.Label10)
-        Me.Panel12.Controls.Add(Me.txtMortgageIns)
-        Me.Panel12.Location = New System.Drawing.Point(594, 74)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(267, 41)
-        Me.Panel12.TabIndex = 19
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label30)
+        Me.Panel8.Controls.Add(Me.Label43)
+        Me.Panel8.Controls.Add(Me.Label10)
+        Me.Panel8.Controls.Add(Me.txtMortgageIns)
+        Me.Panel8.Location = New System.Drawing.Point(594, 74)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(267, 41)
+        Me.Panel8.TabIndex = 19
         '
         'Label30
         '
@@ -1256,18 +1256,18 @@ Partial Class IrsForm1098Uc
         Me.txtMortgageIns.TabIndex = 3
         Me.txtMortgageIns.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel13
+        'Panel2
         '
-        Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Controls.Add(Me.Label9)
-        Me.Panel13.Controls.Add(Me.chkHasSameAddress)
-        Me.Panel13.Controls.Add(Me.Label16)
-        Me.Panel13.Location = New System.Drawing.Point(594, 114)
-        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(267, 79)
-        Me.Panel13.TabIndex = 20
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label9)
+        Me.Panel2.Controls.Add(Me.chkHasSameAddress)
+        Me.Panel2.Controls.Add(Me.Label16)
+        Me.Panel2.Location = New System.Drawing.Point(594, 114)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(267, 79)
+        Me.Panel2.TabIndex = 20
         '
         'Label9
         '
@@ -1307,21 +1307,21 @@ Partial Class IrsForm1098Uc
         Me.Label16.TabIndex = 2
         Me.Label16.Text = "If address of property securing mortgage is the same as PAYER'S/BORROWER'S address, check the box, or enter the address or description in box 8."
         '
-        'Panel14
+        'Panel7
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label13)
-        Me.Panel14.Controls.Add(Me.Label24)
-        Me.Panel14.Controls.Add(Me.txtPropetyDescription1)
-        Me.Panel14.Controls.Add(Me.txtPropetyDescription2)
-        Me.Panel14.Controls.Add(Me.txtPropetyDescription3)
-        Me.Panel14.Controls.Add(Me.txtPropetyDescription4)
-        Me.Panel14.Location = New System.Drawing.Point(594, 192)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(267, 107)
-        Me.Panel14.TabIndex = 21
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label13)
+        Me.Panel7.Controls.Add(Me.Label24)
+        Me.Panel7.Controls.Add(Me.txtPropetyDescription1)
+        Me.Panel7.Controls.Add(Me.txtPropetyDescription2)
+        Me.Panel7.Controls.Add(Me.txtPropetyDescription3)
+        Me.Panel7.Controls.Add(Me.txtPropetyDescription4)
+        Me.Panel7.Location = New System.Drawing.Point(594, 192)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(267, 107)
+        Me.Panel7.TabIndex = 21
         '
         'Label13
         '
@@ -1409,19 +1409,19 @@ Partial Class IrsForm1098Uc
         Me.txtPropetyDescription4.Size = New System.Drawing.Size(255, 14)
         Me.txtPropetyDescription4.TabIndex = 5
         '
-        'Panel17
+        'Panel11
         '
-        Me.Panel17.BackColor = System.Drawing.Color.Transparent
-        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Controls.Add(Me.Label21)
-        Me.Panel17.Controls.Add(Me.Label26)
-        Me.Panel17.Controls.Add(Me.txtOther1)
-        Me.Panel17.Controls.Add(Me.txtOther2)
-        Me.Panel17.Location = New System.Drawing.Point(594, 298)
-        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(267, 59)
-        Me.Panel17.TabIndex = 22
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label21)
+        Me.Panel11.Controls.Add(Me.Label26)
+        Me.Panel11.Controls.Add(Me.txtOther1)
+        Me.Panel11.Controls.Add(Me.txtOther2)
+        Me.Panel11.Location = New System.Drawing.Point(594, 298)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(267, 59)
+        Me.Panel11.TabIndex = 22
         '
         'Label21
         '
@@ -1645,14 +1645,18 @@ Partial Class IrsForm1098Uc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label56)
-        Me.Controls.Add(Me.Panel18)
+        Me.Controls.Add(Me.Panel12)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel13)
+        Me.Controls.Add(Me.Panel14)
+        Me.Controls.Add(Me.Panel17)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Panel24)
         Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel9)
         Me.Controls.Add(Me.Panel10)
         Me.Controls.Add(Me.Panel3)
@@ -1663,10 +1667,6 @@ Partial Class IrsForm1098Uc
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.Panel11)
-        Me.Controls.Add(Me.Panel12)
-        Me.Controls.Add(Me.Panel13)
-        Me.Controls.Add(Me.Panel14)
-        Me.Controls.Add(Me.Panel17)
         Me.Controls.Add(Me.lblClientId)
         Me.Controls.Add(Me.Panel19)
         Me.Controls.Add(Me.Label29)
@@ -1680,10 +1680,14 @@ Partial Class IrsForm1098Uc
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1098Uc"
         Me.Size = New System.Drawing.Size(865, 537)
-        Me.Panel18.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel14.ResumeLayout(False)
+        Me.Panel17.ResumeLayout(False)
         Me.Panel5.ResumeLayout(False)
         Me.Panel24.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
         Me.Panel9.ResumeLayout(False)
         Me.Panel10.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
@@ -1692,13 +1696,9 @@ Partial Class IrsForm1098Uc
         Me.Panel4.ResumeLayout(False)
         Me.Panel8.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
         Me.Panel7.ResumeLayout(False)
         Me.Panel11.ResumeLayout(False)
-        Me.Panel12.ResumeLayout(False)
-        Me.Panel13.ResumeLayout(False)
-        Me.Panel13.PerformLayout()
-        Me.Panel14.ResumeLayout(False)
-        Me.Panel17.ResumeLayout(False)
         Me.Panel19.ResumeLayout(False)
         Me.Panel25.ResumeLayout(False)
         Me.ResumeLayout(False)
