@@ -7,28 +7,28 @@ Partial Class IrsForm1098Uc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label56 = New System.Windows.Forms.Label()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.Label39 = New System.Windows.Forms.Label()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label24_5 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -40,82 +40,87 @@ Partial Class IrsForm1098Uc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.txtYear = New System.Windows.Forms.TextBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
         Me.Label24_17 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Label24_8 = New System.Windows.Forms.Label()
         Me.txtMortage = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtOutStandingMor = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txtRefundOverpaid = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.txtPointPaid = New System.Windows.Forms.TextBox()
-        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.txtMortgagedNum = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.dtpAcquisition = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.dtpOrigination = New System.Windows.Forms.TextBox()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtMortgageIns = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.chkHasSameAddress = New System.Windows.Forms.CheckBox()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.txtPropetyDescription1 = New System.Windows.Forms.TextBox()
         Me.txtPropetyDescription2 = New System.Windows.Forms.TextBox()
         Me.txtPropetyDescription3 = New System.Windows.Forms.TextBox()
         Me.txtPropetyDescription4 = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.txtOther1 = New System.Windows.Forms.TextBox()
         Me.txtOther2 = New System.Windows.Forms.TextBox()
         Me.lblClientId = New System.Windows.Forms.TextBox()
-        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Panel25 = New System.Windows.Forms.Panel()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
-        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.Panel19 = New System.Windows.Forms.Panel()
         Me.lbNotice = New System.Windows.Forms.Label()
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.lblCalvitroMsg = New System.Windows.Forms.Label()
+        Me.Panel4.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel7.SuspendLayout()
         Me.Panel12.SuspendLayout()
         Me.Panel13.SuspendLayout()
         Me.Panel14.SuspendLayout()
         Me.Panel17.SuspendLayout()
+        Me.Panel18.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel24.SuspendLayout()
         Me.Panel6.SuspendLayout()
@@ -125,13 +130,8 @@ Partial Class IrsForm1098Uc
         Me.Panel3.SuspendLayout()
         Me.Panel15.SuspendLayout()
         Me.Panel16.SuspendLayout()
-        Me.Panel4.SuspendLayout()
-        Me.Panel8.SuspendLayout()
-        Me.Panel2.SuspendLayout()
-        Me.Panel7.SuspendLayout()
-        Me.Panel11.SuspendLayout()
-        Me.Panel19.SuspendLayout()
         Me.Panel25.SuspendLayout()
+        Me.Panel19.SuspendLayout()
         Me.SuspendLayout()
         '
         'Label56
@@ -148,16 +148,16 @@ Partial Class IrsForm1098Uc
         Me.Label56.TabIndex = 0
         Me.Label56.Text = "Form"
         '
-        'Panel12
+        'Panel4
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Controls.Add(Me.Label41)
-        Me.Panel12.Location = New System.Drawing.Point(57, 5)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(131, 30)
-        Me.Panel12.TabIndex = 1
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label41)
+        Me.Panel4.Location = New System.Drawing.Point(57, 5)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(131, 30)
+        Me.Panel4.TabIndex = 1
         '
         'Label41
         '
@@ -227,16 +227,16 @@ Partial Class IrsForm1098Uc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel13
+        'Panel8
         '
-        Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Controls.Add(Me.Label39)
-        Me.Panel13.Location = New System.Drawing.Point(478, 4)
-        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(384, 28)
-        Me.Panel13.TabIndex = 6
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label39)
+        Me.Panel8.Location = New System.Drawing.Point(478, 4)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(384, 28)
+        Me.Panel8.TabIndex = 6
         '
         'Label39
         '
@@ -252,21 +252,21 @@ Partial Class IrsForm1098Uc
         Me.Label39.Text = "Mortgage Interest Statement"
         Me.Label39.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel14
+        'Panel2
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label24_5)
-        Me.Panel14.Controls.Add(Me.txtFilerName)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel14.Controls.Add(Me.txtFilerPhone)
-        Me.Panel14.Location = New System.Drawing.Point(4, 34)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(325, 121)
-        Me.Panel14.TabIndex = 7
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label24_5)
+        Me.Panel2.Controls.Add(Me.txtFilerName)
+        Me.Panel2.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel2.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel2.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel2.Controls.Add(Me.txtFilerPhone)
+        Me.Panel2.Location = New System.Drawing.Point(4, 34)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(325, 121)
+        Me.Panel2.TabIndex = 7
         '
         'Label24_5
         '
@@ -366,20 +366,20 @@ Partial Class IrsForm1098Uc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel17
+        'Panel7
         '
-        Me.Panel17.BackColor = System.Drawing.Color.Transparent
-        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Controls.Add(Me.Label14)
-        Me.Panel17.Controls.Add(Me.txtFederalNum)
-        Me.Panel17.Controls.Add(Me.Panel18)
-        Me.Panel17.Controls.Add(Me.Label12)
-        Me.Panel17.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel17.Location = New System.Drawing.Point(4, 154)
-        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(325, 45)
-        Me.Panel17.TabIndex = 8
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label14)
+        Me.Panel7.Controls.Add(Me.txtFederalNum)
+        Me.Panel7.Controls.Add(Me.Panel11)
+        Me.Panel7.Controls.Add(Me.Label12)
+        Me.Panel7.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel7.Location = New System.Drawing.Point(4, 154)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(325, 45)
+        Me.Panel7.TabIndex = 8
         '
         'Label14
         '
@@ -412,15 +412,15 @@ Partial Class IrsForm1098Uc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel18
+        'Panel11
         '
-        Me.Panel18.BackColor = System.Drawing.Color.Transparent
-        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(161, -1)
-        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(1, 39)
-        Me.Panel18.TabIndex = 2
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Location = New System.Drawing.Point(161, -1)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(1, 39)
+        Me.Panel11.TabIndex = 2
         '
         'Label12
         '
@@ -453,26 +453,26 @@ Partial Class IrsForm1098Uc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel5
+        'Panel12
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label37)
-        Me.Panel5.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel5.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel5.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel5.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel5.Controls.Add(Me.txtCompanyName)
-        Me.Panel5.Controls.Add(Me.Label19)
-        Me.Panel5.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel5.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel5.Controls.Add(Me.Label15)
-        Me.Panel5.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel5.Location = New System.Drawing.Point(4, 198)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(325, 154)
-        Me.Panel5.TabIndex = 9
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label37)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel12.Controls.Add(Me.txtCompanyName)
+        Me.Panel12.Controls.Add(Me.Label19)
+        Me.Panel12.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel12.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel12.Controls.Add(Me.Label15)
+        Me.Panel12.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel12.Location = New System.Drawing.Point(4, 198)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(325, 154)
+        Me.Panel12.TabIndex = 9
         '
         'Label37
         '
@@ -651,17 +651,17 @@ Partial Class IrsForm1098Uc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel24
+        'Panel13
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label40)
-        Me.Panel24.Controls.Add(Me.txtAccountNumber)
-        Me.Panel24.Location = New System.Drawing.Point(4, 351)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(325, 40)
-        Me.Panel24.TabIndex = 10
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label40)
+        Me.Panel13.Controls.Add(Me.txtAccountNumber)
+        Me.Panel13.Location = New System.Drawing.Point(4, 351)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(325, 40)
+        Me.Panel13.TabIndex = 10
         '
         'Label40
         '
@@ -691,18 +691,18 @@ Partial Class IrsForm1098Uc
         Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel6
+        'Panel14
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label47)
-        Me.Panel6.Controls.Add(Me.Label57)
-        Me.Panel6.Controls.Add(Me.txtYear)
-        Me.Panel6.Location = New System.Drawing.Point(328, 34)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(267, 59)
-        Me.Panel6.TabIndex = 11
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label47)
+        Me.Panel14.Controls.Add(Me.Label57)
+        Me.Panel14.Controls.Add(Me.txtYear)
+        Me.Panel14.Location = New System.Drawing.Point(328, 34)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(267, 59)
+        Me.Panel14.TabIndex = 11
         '
         'Label47
         '
@@ -749,19 +749,19 @@ Partial Class IrsForm1098Uc
         Me.txtYear.TabStop = False
         Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel1
+        'Panel17
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label24_17)
-        Me.Panel1.Controls.Add(Me.Label36)
-        Me.Panel1.Controls.Add(Me.Label24_8)
-        Me.Panel1.Controls.Add(Me.txtMortage)
-        Me.Panel1.Location = New System.Drawing.Point(328, 92)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(267, 53)
-        Me.Panel1.TabIndex = 12
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label24_17)
+        Me.Panel17.Controls.Add(Me.Label36)
+        Me.Panel17.Controls.Add(Me.Label24_8)
+        Me.Panel17.Controls.Add(Me.txtMortage)
+        Me.Panel17.Location = New System.Drawing.Point(328, 92)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(267, 53)
+        Me.Panel17.TabIndex = 12
         '
         'Label24_17
         '
@@ -818,19 +818,19 @@ Partial Class IrsForm1098Uc
         Me.txtMortage.TabIndex = 3
         Me.txtMortage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel9
+        'Panel18
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label22)
-        Me.Panel9.Controls.Add(Me.Label1)
-        Me.Panel9.Controls.Add(Me.Label2)
-        Me.Panel9.Controls.Add(Me.txtOutStandingMor)
-        Me.Panel9.Location = New System.Drawing.Point(328, 144)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(267, 41)
-        Me.Panel9.TabIndex = 13
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Controls.Add(Me.Label22)
+        Me.Panel18.Controls.Add(Me.Label1)
+        Me.Panel18.Controls.Add(Me.Label2)
+        Me.Panel18.Controls.Add(Me.txtOutStandingMor)
+        Me.Panel18.Location = New System.Drawing.Point(328, 144)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel18.Name = "Panel18"
+        Me.Panel18.Size = New System.Drawing.Size(267, 41)
+        Me.Panel18.TabIndex = 13
         '
         'Label22
         '
@@ -887,19 +887,19 @@ Partial Class IrsForm1098Uc
         Me.txtOutStandingMor.TabIndex = 3
         Me.txtOutStandingMor.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel10
+        'Panel5
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label3)
-        Me.Panel10.Controls.Add(Me.Label4)
-        Me.Panel10.Controls.Add(Me.Label8)
-        Me.Panel10.Controls.Add(Me.txtRefundOverpaid)
-        Me.Panel10.Location = New System.Drawing.Point(328, 184)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(267, 41)
-        Me.Panel10.TabIndex = 14
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label3)
+        Me.Panel5.Controls.Add(Me.Label4)
+        Me.Panel5.Controls.Add(Me.Label8)
+        Me.Panel5.Controls.Add(Me.txtRefundOverpaid)
+        Me.Panel5.Location = New System.Drawing.Point(328, 184)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(267, 41)
+        Me.Panel5.TabIndex = 14
         '
         'Label3
         '
@@ -956,19 +956,19 @@ Partial Class IrsForm1098Uc
         Me.txtRefundOverpaid.TabIndex = 3
         Me.txtRefundOverpaid.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel3
+        'Panel24
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label23)
-        Me.Panel3.Controls.Add(Me.Label20)
-        Me.Panel3.Controls.Add(Me.Label18)
-        Me.Panel3.Controls.Add(Me.txtPointPaid)
-        Me.Panel3.Location = New System.Drawing.Point(328, 224)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(267, 41)
-        Me.Panel3.TabIndex = 15
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label23)
+        Me.Panel24.Controls.Add(Me.Label20)
+        Me.Panel24.Controls.Add(Me.Label18)
+        Me.Panel24.Controls.Add(Me.txtPointPaid)
+        Me.Panel24.Location = New System.Drawing.Point(328, 224)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(267, 41)
+        Me.Panel24.TabIndex = 15
         '
         'Label23
         '
@@ -1025,18 +1025,18 @@ Partial Class IrsForm1098Uc
         Me.txtPointPaid.TabIndex = 3
         Me.txtPointPaid.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel15
+        'Panel6
         '
-        Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Controls.Add(Me.Label17)
-        Me.Panel15.Controls.Add(Me.Label34)
-        Me.Panel15.Controls.Add(Me.txtMortgagedNum)
-        Me.Panel15.Location = New System.Drawing.Point(328, 264)
-        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(267, 41)
-        Me.Panel15.TabIndex = 16
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label17)
+        Me.Panel6.Controls.Add(Me.Label34)
+        Me.Panel6.Controls.Add(Me.txtMortgagedNum)
+        Me.Panel6.Location = New System.Drawing.Point(328, 264)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(267, 41)
+        Me.Panel6.TabIndex = 16
         '
         'Label17
         '
@@ -1079,18 +1079,18 @@ Partial Class IrsForm1098Uc
         Me.txtMortgagedNum.Size = New System.Drawing.Size(80, 14)
         Me.txtMortgagedNum.TabIndex = 2
         '
-        'Panel16
+        'Panel1
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label11)
-        Me.Panel16.Controls.Add(Me.Label27)
-        Me.Panel16.Controls.Add(Me.dtpAcquisition)
-        Me.Panel16.Location = New System.Drawing.Point(328, 304)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(267, 41)
-        Me.Panel16.TabIndex = 17
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label11)
+        Me.Panel1.Controls.Add(Me.Label27)
+        Me.Panel1.Controls.Add(Me.dtpAcquisition)
+        Me.Panel1.Location = New System.Drawing.Point(328, 304)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(267, 41)
+        Me.Panel1.TabIndex = 17
         '
         'Label11
         '
@@ -1133,18 +1133,18 @@ Partial Class IrsForm1098Uc
         Me.dtpAcquisition.Size = New System.Drawing.Size(100, 14)
         Me.dtpAcquisition.TabIndex = 2
         '
-        'Panel4
+        'Panel9
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label6)
-        Me.Panel4.Controls.Add(Me.Label48)
-        Me.Panel4.Controls.Add(Me.dtpOrigination)
-        Me.Panel4.Location = New System.Drawing.Point(594, 34)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(267, 41)
-        Me.Panel4.TabIndex = 18
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label6)
+        Me.Panel9.Controls.Add(Me.Label48)
+        Me.Panel9.Controls.Add(Me.dtpOrigination)
+        Me.Panel9.Location = New System.Drawing.Point(594, 34)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(267, 41)
+        Me.Panel9.TabIndex = 18
         '
         'Label6
         '
@@ -1187,19 +1187,19 @@ Partial Class IrsForm1098Uc
         Me.dtpOrigination.Size = New System.Drawing.Size(100, 14)
         Me.dtpOrigination.TabIndex = 2
         '
-        'Panel8
+        'Panel10
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label30)
-        Me.Panel8.Controls.Add(Me.Label43)
-        Me.Panel8.Controls.Add(Me.Label10)
-        Me.Panel8.Controls.Add(Me.txtMortgageIns)
-        Me.Panel8.Location = New System.Drawing.Point(594, 74)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(267, 41)
-        Me.Panel8.TabIndex = 19
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label30)
+        Me.Panel10.Controls.Add(Me.Label43)
+        Me.Panel10.Controls.Add(Me.Label10)
+        Me.Panel10.Controls.Add(Me.txtMortgageIns)
+        Me.Panel10.Location = New System.Drawing.Point(594, 74)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(267, 41)
+        Me.Panel10.TabIndex = 19
         '
         'Label30
         '
@@ -1256,18 +1256,18 @@ Partial Class IrsForm1098Uc
         Me.txtMortgageIns.TabIndex = 3
         Me.txtMortgageIns.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel2
+        'Panel3
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label9)
-        Me.Panel2.Controls.Add(Me.chkHasSameAddress)
-        Me.Panel2.Controls.Add(Me.Label16)
-        Me.Panel2.Location = New System.Drawing.Point(594, 114)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(267, 79)
-        Me.Panel2.TabIndex = 20
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label9)
+        Me.Panel3.Controls.Add(Me.chkHasSameAddress)
+        Me.Panel3.Controls.Add(Me.Label16)
+        Me.Panel3.Location = New System.Drawing.Point(594, 114)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(267, 79)
+        Me.Panel3.TabIndex = 20
         '
         'Label9
         '
@@ -1307,21 +1307,21 @@ Partial Class IrsForm1098Uc
         Me.Label16.TabIndex = 2
         Me.Label16.Text = "If address of property securing mortgage is the same as PAYER'S/BORROWER'S address, check the box, or enter the address or description in box 8."
         '
-        'Panel7
+        'Panel15
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label13)
-        Me.Panel7.Controls.Add(Me.Label24)
-        Me.Panel7.Controls.Add(Me.txtPropetyDescription1)
-        Me.Panel7.Controls.Add(Me.txtPropetyDescription2)
-        Me.Panel7.Controls.Add(Me.txtPropetyDescription3)
-        Me.Panel7.Controls.Add(Me.txtPropetyDescription4)
-        Me.Panel7.Location = New System.Drawing.Point(594, 192)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(267, 107)
-        Me.Panel7.TabIndex = 21
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Controls.Add(Me.Label13)
+        Me.Panel15.Controls.Add(Me.Label24)
+        Me.Panel15.Controls.Add(Me.txtPropetyDescription1)
+        Me.Panel15.Controls.Add(Me.txtPropetyDescription2)
+        Me.Panel15.Controls.Add(Me.txtPropetyDescription3)
+        Me.Panel15.Controls.Add(Me.txtPropetyDescription4)
+        Me.Panel15.Location = New System.Drawing.Point(594, 192)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(267, 107)
+        Me.Panel15.TabIndex = 21
         '
         'Label13
         '
@@ -1409,19 +1409,19 @@ Partial Class IrsForm1098Uc
         Me.txtPropetyDescription4.Size = New System.Drawing.Size(255, 14)
         Me.txtPropetyDescription4.TabIndex = 5
         '
-        'Panel11
+        'Panel16
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label21)
-        Me.Panel11.Controls.Add(Me.Label26)
-        Me.Panel11.Controls.Add(Me.txtOther1)
-        Me.Panel11.Controls.Add(Me.txtOther2)
-        Me.Panel11.Location = New System.Drawing.Point(594, 298)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(267, 59)
-        Me.Panel11.TabIndex = 22
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label21)
+        Me.Panel16.Controls.Add(Me.Label26)
+        Me.Panel16.Controls.Add(Me.txtOther1)
+        Me.Panel16.Controls.Add(Me.txtOther2)
+        Me.Panel16.Location = New System.Drawing.Point(594, 298)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(267, 59)
+        Me.Panel16.TabIndex = 22
         '
         'Label21
         '
@@ -1495,16 +1495,16 @@ Partial Class IrsForm1098Uc
         Me.lblClientId.TabIndex = 23
         Me.lblClientId.Visible = False
         '
-        'Panel19
+        'Panel25
         '
-        Me.Panel19.BackColor = System.Drawing.Color.Transparent
-        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Controls.Add(Me.Label33)
-        Me.Panel19.Location = New System.Drawing.Point(2, 392)
-        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(251, 18)
-        Me.Panel19.TabIndex = 24
+        Me.Panel25.BackColor = System.Drawing.Color.Transparent
+        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel25.Controls.Add(Me.Label33)
+        Me.Panel25.Location = New System.Drawing.Point(2, 392)
+        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel25.Name = "Panel25"
+        Me.Panel25.Size = New System.Drawing.Size(251, 18)
+        Me.Panel25.TabIndex = 24
         '
         'Label33
         '
@@ -1571,16 +1571,16 @@ Partial Class IrsForm1098Uc
         Me.Label35.TabIndex = 28
         Me.Label35.Text = "Do Not Cut or Separate Forms on This Page"
         '
-        'Panel25
+        'Panel19
         '
-        Me.Panel25.BackColor = System.Drawing.Color.Transparent
-        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Controls.Add(Me.lbNotice)
-        Me.Panel25.Location = New System.Drawing.Point(2, 447)
-        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(861, 34)
-        Me.Panel25.TabIndex = 29
+        Me.Panel19.BackColor = System.Drawing.Color.Transparent
+        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel19.Controls.Add(Me.lbNotice)
+        Me.Panel19.Location = New System.Drawing.Point(2, 447)
+        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel19.Name = "Panel19"
+        Me.Panel19.Size = New System.Drawing.Size(861, 34)
+        Me.Panel19.TabIndex = 29
         '
         'lbNotice
         '
@@ -1645,14 +1645,19 @@ Partial Class IrsForm1098Uc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label56)
-        Me.Controls.Add(Me.Panel12)
+        Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel8)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel7)
+        Me.Controls.Add(Me.Panel12)
         Me.Controls.Add(Me.Panel13)
         Me.Controls.Add(Me.Panel14)
         Me.Controls.Add(Me.Panel17)
+        Me.Controls.Add(Me.Panel18)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Panel24)
         Me.Controls.Add(Me.Panel6)
@@ -1662,28 +1667,28 @@ Partial Class IrsForm1098Uc
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel15)
         Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.Panel4)
-        Me.Controls.Add(Me.Panel8)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel7)
-        Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.lblClientId)
-        Me.Controls.Add(Me.Panel19)
+        Me.Controls.Add(Me.Panel25)
         Me.Controls.Add(Me.Label29)
         Me.Controls.Add(Me.Label31)
         Me.Controls.Add(Me.Label32)
         Me.Controls.Add(Me.Label35)
-        Me.Controls.Add(Me.Panel25)
+        Me.Controls.Add(Me.Panel19)
         Me.Controls.Add(Me.lblInstruction)
         Me.Controls.Add(Me.Label38)
         Me.Controls.Add(Me.lblCalvitroMsg)
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1098Uc"
         Me.Size = New System.Drawing.Size(865, 537)
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel7.ResumeLayout(False)
         Me.Panel12.ResumeLayout(False)
         Me.Panel13.ResumeLayout(False)
         Me.Panel14.ResumeLayout(False)
         Me.Panel17.ResumeLayout(False)
+        Me.Panel18.ResumeLayout(False)
         Me.Panel5.ResumeLayout(False)
         Me.Panel24.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
@@ -1691,16 +1696,11 @@ Partial Class IrsForm1098Uc
         Me.Panel9.ResumeLayout(False)
         Me.Panel10.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
         Me.Panel15.ResumeLayout(False)
         Me.Panel16.ResumeLayout(False)
-        Me.Panel4.ResumeLayout(False)
-        Me.Panel8.ResumeLayout(False)
-        Me.Panel2.ResumeLayout(False)
-        Me.Panel2.PerformLayout()
-        Me.Panel7.ResumeLayout(False)
-        Me.Panel11.ResumeLayout(False)
-        Me.Panel19.ResumeLayout(False)
         Me.Panel25.ResumeLayout(False)
+        Me.Panel19.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

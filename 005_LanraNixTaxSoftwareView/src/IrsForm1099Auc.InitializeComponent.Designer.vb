@@ -7,28 +7,28 @@ Partial Class IrsForm1099Auc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -40,54 +40,55 @@ Partial Class IrsForm1099Auc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel21 = New System.Windows.Forms.Panel()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.txtYear = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.txtAcquisitionDate = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.Label51 = New System.Windows.Forms.Label()
         Me.Label52 = New System.Windows.Forms.Label()
         Me.txtAmtBalance = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.txtAmtFairMarket = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.chkIsLiabilities = New System.Windows.Forms.CheckBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.txtDesc1 = New System.Windows.Forms.TextBox()
         Me.txtDesc2 = New System.Windows.Forms.TextBox()
         Me.txtDesc3 = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label38 = New System.Windows.Forms.Label()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label36 = New System.Windows.Forms.Label()
-        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel25 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.lbNotice = New System.Windows.Forms.Label()
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
+        Me.Panel1.SuspendLayout()
         Me.Panel7.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel14.SuspendLayout()
-        Me.Panel16.SuspendLayout()
+        Me.Panel20.SuspendLayout()
         Me.Panel10.SuspendLayout()
         Me.Panel21.SuspendLayout()
         Me.Panel24.SuspendLayout()
@@ -95,12 +96,11 @@ Partial Class IrsForm1099Auc
         Me.Panel3.SuspendLayout()
         Me.Panel9.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        Me.Panel1.SuspendLayout()
+        Me.Panel11.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.Panel12.SuspendLayout()
         Me.Panel25.SuspendLayout()
         Me.Panel8.SuspendLayout()
-        Me.Panel11.SuspendLayout()
         Me.SuspendLayout()
         '
         'Label7
@@ -117,16 +117,16 @@ Partial Class IrsForm1099Auc
         Me.Label7.TabIndex = 0
         Me.Label7.Text = "Form"
         '
-        'Panel7
+        'Panel1
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label13)
-        Me.Panel7.Location = New System.Drawing.Point(57, 5)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(131, 30)
-        Me.Panel7.TabIndex = 1
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label13)
+        Me.Panel1.Location = New System.Drawing.Point(57, 5)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(131, 30)
+        Me.Panel1.TabIndex = 1
         '
         'Label13
         '
@@ -196,16 +196,16 @@ Partial Class IrsForm1099Auc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel5
+        'Panel7
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label17)
-        Me.Panel5.Location = New System.Drawing.Point(478, 4)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(384, 28)
-        Me.Panel5.TabIndex = 6
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label17)
+        Me.Panel7.Location = New System.Drawing.Point(478, 4)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(384, 28)
+        Me.Panel7.TabIndex = 6
         '
         'Label17
         '
@@ -221,21 +221,21 @@ Partial Class IrsForm1099Auc
         Me.Label17.Text = "Acquisition or Abandonment of Secured Property"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel14
+        'Panel5
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label20)
-        Me.Panel14.Controls.Add(Me.txtFilerName)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel14.Controls.Add(Me.txtFilerPhone)
-        Me.Panel14.Location = New System.Drawing.Point(4, 34)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(325, 121)
-        Me.Panel14.TabIndex = 7
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label20)
+        Me.Panel5.Controls.Add(Me.txtFilerName)
+        Me.Panel5.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel5.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel5.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel5.Controls.Add(Me.txtFilerPhone)
+        Me.Panel5.Location = New System.Drawing.Point(4, 34)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(325, 121)
+        Me.Panel5.TabIndex = 7
         '
         'Label20
         '
@@ -335,20 +335,20 @@ Partial Class IrsForm1099Auc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel16
+        'Panel14
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label24)
-        Me.Panel16.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel16.Controls.Add(Me.Panel20)
-        Me.Panel16.Controls.Add(Me.Label25)
-        Me.Panel16.Controls.Add(Me.txtFederalNum)
-        Me.Panel16.Location = New System.Drawing.Point(4, 154)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(325, 45)
-        Me.Panel16.TabIndex = 8
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label24)
+        Me.Panel14.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel14.Controls.Add(Me.Panel16)
+        Me.Panel14.Controls.Add(Me.Label25)
+        Me.Panel14.Controls.Add(Me.txtFederalNum)
+        Me.Panel14.Location = New System.Drawing.Point(4, 154)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(325, 45)
+        Me.Panel14.TabIndex = 8
         '
         'Label24
         '
@@ -381,15 +381,15 @@ Partial Class IrsForm1099Auc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel20
+        'Panel16
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Location = New System.Drawing.Point(161, -1)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(1, 39)
-        Me.Panel20.TabIndex = 2
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Location = New System.Drawing.Point(161, -1)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(1, 39)
+        Me.Panel16.TabIndex = 2
         '
         'Label25
         '
@@ -422,26 +422,26 @@ Partial Class IrsForm1099Auc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel10
+        'Panel20
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label27)
-        Me.Panel10.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel10.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel10.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel10.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel10.Controls.Add(Me.txtCompanyName)
-        Me.Panel10.Controls.Add(Me.Label37)
-        Me.Panel10.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel10.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel10.Controls.Add(Me.Label15)
-        Me.Panel10.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel10.Location = New System.Drawing.Point(4, 198)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(325, 154)
-        Me.Panel10.TabIndex = 9
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Controls.Add(Me.Label27)
+        Me.Panel20.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel20.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel20.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel20.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel20.Controls.Add(Me.txtCompanyName)
+        Me.Panel20.Controls.Add(Me.Label37)
+        Me.Panel20.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel20.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel20.Controls.Add(Me.Label15)
+        Me.Panel20.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel20.Location = New System.Drawing.Point(4, 198)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(325, 154)
+        Me.Panel20.TabIndex = 9
         '
         'Label27
         '
@@ -620,17 +620,17 @@ Partial Class IrsForm1099Auc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel21
+        'Panel10
         '
-        Me.Panel21.BackColor = System.Drawing.Color.Transparent
-        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Controls.Add(Me.Label40)
-        Me.Panel21.Controls.Add(Me.txtAccountNumber)
-        Me.Panel21.Location = New System.Drawing.Point(4, 351)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(325, 40)
-        Me.Panel21.TabIndex = 10
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label40)
+        Me.Panel10.Controls.Add(Me.txtAccountNumber)
+        Me.Panel10.Location = New System.Drawing.Point(4, 351)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(325, 40)
+        Me.Panel10.TabIndex = 10
         '
         'Label40
         '
@@ -660,18 +660,18 @@ Partial Class IrsForm1099Auc
         Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel24
+        'Panel21
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label47)
-        Me.Panel24.Controls.Add(Me.Label41)
-        Me.Panel24.Controls.Add(Me.txtYear)
-        Me.Panel24.Location = New System.Drawing.Point(328, 34)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(267, 59)
-        Me.Panel24.TabIndex = 11
+        Me.Panel21.BackColor = System.Drawing.Color.Transparent
+        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel21.Controls.Add(Me.Label47)
+        Me.Panel21.Controls.Add(Me.Label41)
+        Me.Panel21.Controls.Add(Me.txtYear)
+        Me.Panel21.Location = New System.Drawing.Point(328, 34)
+        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel21.Name = "Panel21"
+        Me.Panel21.Size = New System.Drawing.Size(267, 59)
+        Me.Panel21.TabIndex = 11
         '
         'Label47
         '
@@ -718,18 +718,18 @@ Partial Class IrsForm1099Auc
         Me.txtYear.TabStop = False
         Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel6
+        'Panel24
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label26)
-        Me.Panel6.Controls.Add(Me.Label58)
-        Me.Panel6.Controls.Add(Me.txtAcquisitionDate)
-        Me.Panel6.Location = New System.Drawing.Point(328, 92)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(267, 53)
-        Me.Panel6.TabIndex = 12
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label26)
+        Me.Panel24.Controls.Add(Me.Label58)
+        Me.Panel24.Controls.Add(Me.txtAcquisitionDate)
+        Me.Panel24.Location = New System.Drawing.Point(328, 92)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(267, 53)
+        Me.Panel24.TabIndex = 12
         '
         'Label26
         '
@@ -772,19 +772,19 @@ Partial Class IrsForm1099Auc
         Me.txtAcquisitionDate.Size = New System.Drawing.Size(100, 14)
         Me.txtAcquisitionDate.TabIndex = 2
         '
-        'Panel3
+        'Panel6
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label59)
-        Me.Panel3.Controls.Add(Me.Label51)
-        Me.Panel3.Controls.Add(Me.Label52)
-        Me.Panel3.Controls.Add(Me.txtAmtBalance)
-        Me.Panel3.Location = New System.Drawing.Point(328, 144)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(267, 41)
-        Me.Panel3.TabIndex = 13
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label59)
+        Me.Panel6.Controls.Add(Me.Label51)
+        Me.Panel6.Controls.Add(Me.Label52)
+        Me.Panel6.Controls.Add(Me.txtAmtBalance)
+        Me.Panel6.Location = New System.Drawing.Point(328, 144)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(267, 41)
+        Me.Panel6.TabIndex = 13
         '
         'Label59
         '
@@ -841,19 +841,19 @@ Partial Class IrsForm1099Auc
         Me.txtAmtBalance.TabIndex = 3
         Me.txtAmtBalance.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel9
+        'Panel3
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label56)
-        Me.Panel9.Controls.Add(Me.Label33)
-        Me.Panel9.Controls.Add(Me.Label43)
-        Me.Panel9.Controls.Add(Me.txtAmtFairMarket)
-        Me.Panel9.Location = New System.Drawing.Point(328, 184)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(267, 41)
-        Me.Panel9.TabIndex = 14
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label56)
+        Me.Panel3.Controls.Add(Me.Label33)
+        Me.Panel3.Controls.Add(Me.Label43)
+        Me.Panel3.Controls.Add(Me.txtAmtFairMarket)
+        Me.Panel3.Location = New System.Drawing.Point(328, 184)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(267, 41)
+        Me.Panel3.TabIndex = 14
         '
         'Label56
         '
@@ -910,18 +910,18 @@ Partial Class IrsForm1099Auc
         Me.txtAmtFairMarket.TabIndex = 3
         Me.txtAmtFairMarket.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel2
+        'Panel9
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label6)
-        Me.Panel2.Controls.Add(Me.chkIsLiabilities)
-        Me.Panel2.Controls.Add(Me.Label1)
-        Me.Panel2.Location = New System.Drawing.Point(594, 34)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(267, 53)
-        Me.Panel2.TabIndex = 15
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label6)
+        Me.Panel9.Controls.Add(Me.chkIsLiabilities)
+        Me.Panel9.Controls.Add(Me.Label1)
+        Me.Panel9.Location = New System.Drawing.Point(594, 34)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(267, 53)
+        Me.Panel9.TabIndex = 15
         '
         'Label6
         '
@@ -961,20 +961,20 @@ Partial Class IrsForm1099Auc
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "If checked, the borrower was personally liable for repayment of the debt"
         '
-        'Panel1
+        'Panel2
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label22)
-        Me.Panel1.Controls.Add(Me.Label19)
-        Me.Panel1.Controls.Add(Me.txtDesc1)
-        Me.Panel1.Controls.Add(Me.txtDesc2)
-        Me.Panel1.Controls.Add(Me.txtDesc3)
-        Me.Panel1.Location = New System.Drawing.Point(594, 86)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(267, 77)
-        Me.Panel1.TabIndex = 16
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label22)
+        Me.Panel2.Controls.Add(Me.Label19)
+        Me.Panel2.Controls.Add(Me.txtDesc1)
+        Me.Panel2.Controls.Add(Me.txtDesc2)
+        Me.Panel2.Controls.Add(Me.txtDesc3)
+        Me.Panel2.Location = New System.Drawing.Point(594, 86)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(267, 77)
+        Me.Panel2.TabIndex = 16
         '
         'Label22
         '
@@ -1047,16 +1047,16 @@ Partial Class IrsForm1099Auc
         Me.txtDesc3.Size = New System.Drawing.Size(255, 14)
         Me.txtDesc3.TabIndex = 4
         '
-        'Panel4
+        'Panel11
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label38)
-        Me.Panel4.Location = New System.Drawing.Point(2, 392)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(251, 18)
-        Me.Panel4.TabIndex = 17
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label38)
+        Me.Panel11.Location = New System.Drawing.Point(2, 392)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(251, 18)
+        Me.Panel11.TabIndex = 17
         '
         'Label38
         '
@@ -1071,16 +1071,16 @@ Partial Class IrsForm1099Auc
         Me.Label38.TabIndex = 0
         Me.Label38.Text = "Copy A For Internal Revenue Service Center"
         '
-        'Panel12
+        'Panel4
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Controls.Add(Me.Label36)
-        Me.Panel12.Location = New System.Drawing.Point(257, 392)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(128, 18)
-        Me.Panel12.TabIndex = 18
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label36)
+        Me.Panel4.Location = New System.Drawing.Point(257, 392)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(128, 18)
+        Me.Panel4.TabIndex = 18
         '
         'Label36
         '
@@ -1095,16 +1095,16 @@ Partial Class IrsForm1099Auc
         Me.Label36.TabIndex = 0
         Me.Label36.Text = "File with Form 1096."
         '
-        'Panel25
+        'Panel12
         '
-        Me.Panel25.BackColor = System.Drawing.Color.Transparent
-        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Controls.Add(Me.Label2)
-        Me.Panel25.Location = New System.Drawing.Point(389, 392)
-        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(245, 18)
-        Me.Panel25.TabIndex = 19
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label2)
+        Me.Panel12.Location = New System.Drawing.Point(389, 392)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(245, 18)
+        Me.Panel12.TabIndex = 19
         '
         'Label2
         '
@@ -1119,16 +1119,16 @@ Partial Class IrsForm1099Auc
         Me.Label2.TabIndex = 0
         Me.Label2.Text = "Do Not Cut or Separate Forms on This Page"
         '
-        'Panel8
+        'Panel25
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label3)
-        Me.Panel8.Location = New System.Drawing.Point(638, 392)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(133, 18)
-        Me.Panel8.TabIndex = 20
+        Me.Panel25.BackColor = System.Drawing.Color.Transparent
+        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel25.Controls.Add(Me.Label3)
+        Me.Panel25.Location = New System.Drawing.Point(638, 392)
+        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel25.Name = "Panel25"
+        Me.Panel25.Size = New System.Drawing.Size(133, 18)
+        Me.Panel25.TabIndex = 20
         '
         'Label3
         '
@@ -1156,16 +1156,16 @@ Partial Class IrsForm1099Auc
         Me.Label4.TabIndex = 21
         Me.Label4.Text = "Form 1099-A"
         '
-        'Panel11
+        'Panel8
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.lbNotice)
-        Me.Panel11.Location = New System.Drawing.Point(2, 413)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(861, 34)
-        Me.Panel11.TabIndex = 22
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.lbNotice)
+        Me.Panel8.Location = New System.Drawing.Point(2, 413)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(861, 34)
+        Me.Panel8.TabIndex = 22
         '
         'lbNotice
         '
@@ -1216,14 +1216,15 @@ Partial Class IrsForm1099Auc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Panel7)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Panel14)
-        Me.Controls.Add(Me.Panel16)
+        Me.Controls.Add(Me.Panel20)
         Me.Controls.Add(Me.Panel10)
         Me.Controls.Add(Me.Panel21)
         Me.Controls.Add(Me.Panel24)
@@ -1231,36 +1232,35 @@ Partial Class IrsForm1099Auc
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel9)
         Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Panel12)
         Me.Controls.Add(Me.Panel25)
-        Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Panel11)
+        Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.lblInstruction)
         Me.Controls.Add(Me.Label8)
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1099Auc"
         Me.Size = New System.Drawing.Size(865, 473)
+        Me.Panel1.ResumeLayout(False)
         Me.Panel7.ResumeLayout(False)
         Me.Panel5.ResumeLayout(False)
         Me.Panel14.ResumeLayout(False)
-        Me.Panel16.ResumeLayout(False)
+        Me.Panel20.ResumeLayout(False)
         Me.Panel10.ResumeLayout(False)
         Me.Panel21.ResumeLayout(False)
         Me.Panel24.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
         Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
         Me.Panel2.ResumeLayout(False)
-        Me.Panel2.PerformLayout()
-        Me.Panel1.ResumeLayout(False)
+        Me.Panel11.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.Panel12.ResumeLayout(False)
         Me.Panel25.ResumeLayout(False)
         Me.Panel8.ResumeLayout(False)
-        Me.Panel11.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -7,27 +7,27 @@ Partial Class IrsForm1099Buc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel27 = New System.Windows.Forms.Panel()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
         Me.Label29 = New System.Windows.Forms.Label()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label39 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label42 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -39,55 +39,55 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label49 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel30 = New System.Windows.Forms.Panel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.chkIsSecondTaxIdNoted = New System.Windows.Forms.CheckBox()
-        Me.Panel31 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.txtCUSIP = New System.Windows.Forms.TextBox()
         Me.pnlFatca = New System.Windows.Forms.Panel()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.chkIsFATCA = New System.Windows.Forms.CheckBox()
-        Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.Panel19 = New System.Windows.Forms.Panel()
         Me.Label46 = New System.Windows.Forms.Label()
         Me.Label50 = New System.Windows.Forms.Label()
         Me.lblFormYear = New System.Windows.Forms.Label()
-        Me.Panel33 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label51 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.txtPropertyDescription = New System.Windows.Forms.TextBox()
-        Me.Panel27 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.txtDateAcquired = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label44 = New System.Windows.Forms.Label()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.txtDateSold = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel21 = New System.Windows.Forms.Panel()
         Me.Label52 = New System.Windows.Forms.Label()
         Me.Label53 = New System.Windows.Forms.Label()
         Me.Label24_8 = New System.Windows.Forms.Label()
         Me.txtAmtProceeds = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel22 = New System.Windows.Forms.Panel()
         Me.Label54 = New System.Windows.Forms.Label()
         Me.Label55 = New System.Windows.Forms.Label()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.txtAmtCost = New System.Windows.Forms.TextBox()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel23 = New System.Windows.Forms.Panel()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.Label60 = New System.Windows.Forms.Label()
         Me.txtAmtMarketDiscount = New System.Windows.Forms.TextBox()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel25 = New System.Windows.Forms.Panel()
         Me.Label61 = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
         Me.Label63 = New System.Windows.Forms.Label()
         Me.txtAmtWashSales = New System.Windows.Forms.TextBox()
-        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Panel26 = New System.Windows.Forms.Panel()
         Me.Label64 = New System.Windows.Forms.Label()
         Me.Label65 = New System.Windows.Forms.Label()
         Me.chkIsShortTerm = New System.Windows.Forms.CheckBox()
@@ -96,77 +96,77 @@ Partial Class IrsForm1099Buc
         Me.Label68 = New System.Windows.Forms.Label()
         Me.chkIsOrdinary = New System.Windows.Forms.CheckBox()
         Me.Label69 = New System.Windows.Forms.Label()
-        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Panel28 = New System.Windows.Forms.Panel()
         Me.Label70 = New System.Windows.Forms.Label()
         Me.Label73 = New System.Windows.Forms.Label()
         Me.chkIsCollectibles = New System.Windows.Forms.CheckBox()
         Me.Label75 = New System.Windows.Forms.Label()
         Me.chkIsQOF = New System.Windows.Forms.CheckBox()
         Me.Label76 = New System.Windows.Forms.Label()
-        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label74 = New System.Windows.Forms.Label()
         Me.Label77 = New System.Windows.Forms.Label()
         Me.Label78 = New System.Windows.Forms.Label()
         Me.txtAmtFederalTax = New System.Windows.Forms.TextBox()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label79 = New System.Windows.Forms.Label()
         Me.chkIsNoncovered = New System.Windows.Forms.CheckBox()
         Me.Label81 = New System.Windows.Forms.Label()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Label80 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.chkIsGrossProceeds = New System.Windows.Forms.CheckBox()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.chkIsNetProceeds = New System.Windows.Forms.CheckBox()
         Me.Label71 = New System.Windows.Forms.Label()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
         Me.Label66 = New System.Windows.Forms.Label()
         Me.chkIsLossNotAllowed = New System.Windows.Forms.CheckBox()
         Me.Label40 = New System.Windows.Forms.Label()
-        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label82 = New System.Windows.Forms.Label()
         Me.chkIsIrsReported = New System.Windows.Forms.CheckBox()
         Me.Label83 = New System.Windows.Forms.Label()
-        Me.Panel22 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label72 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.txtAmtCurrentClosedContract = New System.Windows.Forms.TextBox()
-        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtAmtPriorOpenContract = New System.Windows.Forms.TextBox()
-        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.txtAmtCurrentOpenContract = New System.Windows.Forms.TextBox()
-        Me.Panel26 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.txtAmtAggregateProfit = New System.Windows.Forms.TextBox()
-        Me.Panel28 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.txtAmtBartering = New System.Windows.Forms.TextBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel30 = New System.Windows.Forms.Panel()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.cbb8949 = New System.Windows.Forms.ComboBox()
         Me.txtFORM8949CodeDescription = New System.Windows.Forms.TextBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel31 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtState1 = New System.Windows.Forms.TextBox()
         Me.txtState2 = New System.Windows.Forms.TextBox()
-        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Panel32 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.txtStateIdNo1 = New System.Windows.Forms.TextBox()
         Me.txtStateIdNo2 = New System.Windows.Forms.TextBox()
-        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Panel33 = New System.Windows.Forms.Panel()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
@@ -180,23 +180,13 @@ Partial Class IrsForm1099Buc
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.lblCalvitroMsg = New System.Windows.Forms.Label()
-        Me.Panel6.SuspendLayout()
-        Me.Panel16.SuspendLayout()
-        Me.Panel10.SuspendLayout()
-        Me.Panel1.SuspendLayout()
-        Me.Panel11.SuspendLayout()
-        Me.Panel31.SuspendLayout()
-        Me.pnlFatca.SuspendLayout()
-        Me.Panel32.SuspendLayout()
-        Me.Panel33.SuspendLayout()
         Me.Panel27.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.Panel3.SuspendLayout()
-        Me.Panel4.SuspendLayout()
         Me.Panel12.SuspendLayout()
         Me.Panel14.SuspendLayout()
-        Me.Panel15.SuspendLayout()
         Me.Panel13.SuspendLayout()
+        Me.pnlFatca.SuspendLayout()
         Me.Panel19.SuspendLayout()
         Me.Panel7.SuspendLayout()
         Me.Panel8.SuspendLayout()
@@ -211,6 +201,16 @@ Partial Class IrsForm1099Buc
         Me.Panel5.SuspendLayout()
         Me.Panel18.SuspendLayout()
         Me.Panel17.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel16.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel30.SuspendLayout()
+        Me.Panel31.SuspendLayout()
+        Me.Panel32.SuspendLayout()
+        Me.Panel33.SuspendLayout()
         Me.SuspendLayout()
         '
         'Label6
@@ -227,16 +227,16 @@ Partial Class IrsForm1099Buc
         Me.Label6.TabIndex = 0
         Me.Label6.Text = "Form"
         '
-        'Panel6
+        'Panel27
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label31)
-        Me.Panel6.Location = New System.Drawing.Point(57, 5)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(131, 30)
-        Me.Panel6.TabIndex = 1
+        Me.Panel27.BackColor = System.Drawing.Color.Transparent
+        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel27.Controls.Add(Me.Label31)
+        Me.Panel27.Location = New System.Drawing.Point(57, 5)
+        Me.Panel27.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel27.Name = "Panel27"
+        Me.Panel27.Size = New System.Drawing.Size(131, 30)
+        Me.Panel27.TabIndex = 1
         '
         'Label31
         '
@@ -320,21 +320,21 @@ Partial Class IrsForm1099Buc
         Me.Label29.Text = "Proceeds From Broker and Barter Exchange Transactions"
         Me.Label29.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel16
+        'Panel2
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label32)
-        Me.Panel16.Controls.Add(Me.txtFilerName)
-        Me.Panel16.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel16.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel16.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel16.Controls.Add(Me.txtFilerPhone)
-        Me.Panel16.Location = New System.Drawing.Point(4, 34)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(325, 121)
-        Me.Panel16.TabIndex = 7
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label32)
+        Me.Panel2.Controls.Add(Me.txtFilerName)
+        Me.Panel2.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel2.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel2.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel2.Controls.Add(Me.txtFilerPhone)
+        Me.Panel2.Location = New System.Drawing.Point(4, 34)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(325, 121)
+        Me.Panel2.TabIndex = 7
         '
         'Label32
         '
@@ -434,20 +434,20 @@ Partial Class IrsForm1099Buc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel10
+        'Panel3
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label35)
-        Me.Panel10.Controls.Add(Me.txtFederalNum)
-        Me.Panel10.Controls.Add(Me.Panel9)
-        Me.Panel10.Controls.Add(Me.Label39)
-        Me.Panel10.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel10.Location = New System.Drawing.Point(4, 154)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(325, 45)
-        Me.Panel10.TabIndex = 8
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label35)
+        Me.Panel3.Controls.Add(Me.txtFederalNum)
+        Me.Panel3.Controls.Add(Me.Panel4)
+        Me.Panel3.Controls.Add(Me.Label39)
+        Me.Panel3.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel3.Location = New System.Drawing.Point(4, 154)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(325, 45)
+        Me.Panel3.TabIndex = 8
         '
         'Label35
         '
@@ -480,15 +480,15 @@ Partial Class IrsForm1099Buc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel9
+        'Panel4
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Location = New System.Drawing.Point(161, -1)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(1, 39)
-        Me.Panel9.TabIndex = 2
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Location = New System.Drawing.Point(161, -1)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(1, 39)
+        Me.Panel4.TabIndex = 2
         '
         'Label39
         '
@@ -521,26 +521,26 @@ Partial Class IrsForm1099Buc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel1
+        'Panel12
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label42)
-        Me.Panel1.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel1.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel1.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel1.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel1.Controls.Add(Me.txtCompanyName)
-        Me.Panel1.Controls.Add(Me.Label47)
-        Me.Panel1.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel1.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel1.Controls.Add(Me.Label49)
-        Me.Panel1.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel1.Location = New System.Drawing.Point(4, 198)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(325, 154)
-        Me.Panel1.TabIndex = 9
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label42)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel12.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel12.Controls.Add(Me.txtCompanyName)
+        Me.Panel12.Controls.Add(Me.Label47)
+        Me.Panel12.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel12.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel12.Controls.Add(Me.Label49)
+        Me.Panel12.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel12.Location = New System.Drawing.Point(4, 198)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(325, 154)
+        Me.Panel12.TabIndex = 9
         '
         'Label42
         '
@@ -719,20 +719,20 @@ Partial Class IrsForm1099Buc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel11
+        'Panel14
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label5)
-        Me.Panel11.Controls.Add(Me.txtAccountNumber)
-        Me.Panel11.Controls.Add(Me.Panel30)
-        Me.Panel11.Controls.Add(Me.Label7)
-        Me.Panel11.Controls.Add(Me.chkIsSecondTaxIdNoted)
-        Me.Panel11.Location = New System.Drawing.Point(4, 351)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(325, 45)
-        Me.Panel11.TabIndex = 10
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label5)
+        Me.Panel14.Controls.Add(Me.txtAccountNumber)
+        Me.Panel14.Controls.Add(Me.Panel15)
+        Me.Panel14.Controls.Add(Me.Label7)
+        Me.Panel14.Controls.Add(Me.chkIsSecondTaxIdNoted)
+        Me.Panel14.Location = New System.Drawing.Point(4, 351)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(325, 45)
+        Me.Panel14.TabIndex = 10
         '
         'Label5
         '
@@ -762,15 +762,15 @@ Partial Class IrsForm1099Buc
         Me.txtAccountNumber.Size = New System.Drawing.Size(245, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel30
+        'Panel15
         '
-        Me.Panel30.BackColor = System.Drawing.Color.Transparent
-        Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel30.Location = New System.Drawing.Point(253, -1)
-        Me.Panel30.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel30.Name = "Panel30"
-        Me.Panel30.Size = New System.Drawing.Size(1, 39)
-        Me.Panel30.TabIndex = 2
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Location = New System.Drawing.Point(253, -1)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(1, 39)
+        Me.Panel15.TabIndex = 2
         '
         'Label7
         '
@@ -798,17 +798,17 @@ Partial Class IrsForm1099Buc
         Me.chkIsSecondTaxIdNoted.TabIndex = 4
         Me.chkIsSecondTaxIdNoted.UseVisualStyleBackColor = True
         '
-        'Panel31
+        'Panel13
         '
-        Me.Panel31.BackColor = System.Drawing.Color.Transparent
-        Me.Panel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel31.Controls.Add(Me.Label23)
-        Me.Panel31.Controls.Add(Me.txtCUSIP)
-        Me.Panel31.Location = New System.Drawing.Point(4, 395)
-        Me.Panel31.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel31.Name = "Panel31"
-        Me.Panel31.Size = New System.Drawing.Size(163, 40)
-        Me.Panel31.TabIndex = 11
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label23)
+        Me.Panel13.Controls.Add(Me.txtCUSIP)
+        Me.Panel13.Location = New System.Drawing.Point(4, 395)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(163, 40)
+        Me.Panel13.TabIndex = 11
         '
         'Label23
         '
@@ -875,18 +875,18 @@ Partial Class IrsForm1099Buc
         Me.chkIsFATCA.TabIndex = 1
         Me.chkIsFATCA.UseVisualStyleBackColor = True
         '
-        'Panel32
+        'Panel19
         '
-        Me.Panel32.BackColor = System.Drawing.Color.Transparent
-        Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel32.Controls.Add(Me.Label46)
-        Me.Panel32.Controls.Add(Me.Label50)
-        Me.Panel32.Controls.Add(Me.lblFormYear)
-        Me.Panel32.Location = New System.Drawing.Point(328, 34)
-        Me.Panel32.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel32.Name = "Panel32"
-        Me.Panel32.Size = New System.Drawing.Size(178, 59)
-        Me.Panel32.TabIndex = 13
+        Me.Panel19.BackColor = System.Drawing.Color.Transparent
+        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel19.Controls.Add(Me.Label46)
+        Me.Panel19.Controls.Add(Me.Label50)
+        Me.Panel19.Controls.Add(Me.lblFormYear)
+        Me.Panel19.Location = New System.Drawing.Point(328, 34)
+        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel19.Name = "Panel19"
+        Me.Panel19.Size = New System.Drawing.Size(178, 59)
+        Me.Panel19.TabIndex = 13
         '
         'Label46
         '
@@ -929,18 +929,18 @@ Partial Class IrsForm1099Buc
         Me.lblFormYear.TabIndex = 2
         Me.lblFormYear.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'Panel33
+        'Panel7
         '
-        Me.Panel33.BackColor = System.Drawing.Color.Transparent
-        Me.Panel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel33.Controls.Add(Me.Label51)
-        Me.Panel33.Controls.Add(Me.Label21)
-        Me.Panel33.Controls.Add(Me.txtPropertyDescription)
-        Me.Panel33.Location = New System.Drawing.Point(328, 92)
-        Me.Panel33.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel33.Name = "Panel33"
-        Me.Panel33.Size = New System.Drawing.Size(178, 41)
-        Me.Panel33.TabIndex = 14
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label51)
+        Me.Panel7.Controls.Add(Me.Label21)
+        Me.Panel7.Controls.Add(Me.txtPropertyDescription)
+        Me.Panel7.Location = New System.Drawing.Point(328, 92)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(178, 41)
+        Me.Panel7.TabIndex = 14
         '
         'Label51
         '
@@ -983,18 +983,18 @@ Partial Class IrsForm1099Buc
         Me.txtPropertyDescription.Size = New System.Drawing.Size(166, 14)
         Me.txtPropertyDescription.TabIndex = 2
         '
-        'Panel27
+        'Panel8
         '
-        Me.Panel27.BackColor = System.Drawing.Color.Transparent
-        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Controls.Add(Me.Label25)
-        Me.Panel27.Controls.Add(Me.Label28)
-        Me.Panel27.Controls.Add(Me.txtDateAcquired)
-        Me.Panel27.Location = New System.Drawing.Point(328, 132)
-        Me.Panel27.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel27.Name = "Panel27"
-        Me.Panel27.Size = New System.Drawing.Size(178, 41)
-        Me.Panel27.TabIndex = 15
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label25)
+        Me.Panel8.Controls.Add(Me.Label28)
+        Me.Panel8.Controls.Add(Me.txtDateAcquired)
+        Me.Panel8.Location = New System.Drawing.Point(328, 132)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(178, 41)
+        Me.Panel8.TabIndex = 15
         '
         'Label25
         '
@@ -1037,18 +1037,18 @@ Partial Class IrsForm1099Buc
         Me.txtDateAcquired.Size = New System.Drawing.Size(100, 14)
         Me.txtDateAcquired.TabIndex = 2
         '
-        'Panel2
+        'Panel20
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label44)
-        Me.Panel2.Controls.Add(Me.Label48)
-        Me.Panel2.Controls.Add(Me.txtDateSold)
-        Me.Panel2.Location = New System.Drawing.Point(328, 172)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(178, 41)
-        Me.Panel2.TabIndex = 16
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Controls.Add(Me.Label44)
+        Me.Panel20.Controls.Add(Me.Label48)
+        Me.Panel20.Controls.Add(Me.txtDateSold)
+        Me.Panel20.Location = New System.Drawing.Point(328, 172)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(178, 41)
+        Me.Panel20.TabIndex = 16
         '
         'Label44
         '
@@ -1091,19 +1091,19 @@ Partial Class IrsForm1099Buc
         Me.txtDateSold.Size = New System.Drawing.Size(100, 14)
         Me.txtDateSold.TabIndex = 2
         '
-        'Panel3
+        'Panel21
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label52)
-        Me.Panel3.Controls.Add(Me.Label53)
-        Me.Panel3.Controls.Add(Me.Label24_8)
-        Me.Panel3.Controls.Add(Me.txtAmtProceeds)
-        Me.Panel3.Location = New System.Drawing.Point(328, 212)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(178, 41)
-        Me.Panel3.TabIndex = 17
+        Me.Panel21.BackColor = System.Drawing.Color.Transparent
+        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel21.Controls.Add(Me.Label52)
+        Me.Panel21.Controls.Add(Me.Label53)
+        Me.Panel21.Controls.Add(Me.Label24_8)
+        Me.Panel21.Controls.Add(Me.txtAmtProceeds)
+        Me.Panel21.Location = New System.Drawing.Point(328, 212)
+        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel21.Name = "Panel21"
+        Me.Panel21.Size = New System.Drawing.Size(178, 41)
+        Me.Panel21.TabIndex = 17
         '
         'Label52
         '
@@ -1160,19 +1160,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtProceeds.TabIndex = 3
         Me.txtAmtProceeds.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel4
+        'Panel22
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label54)
-        Me.Panel4.Controls.Add(Me.Label55)
-        Me.Panel4.Controls.Add(Me.Label57)
-        Me.Panel4.Controls.Add(Me.txtAmtCost)
-        Me.Panel4.Location = New System.Drawing.Point(328, 252)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(178, 41)
-        Me.Panel4.TabIndex = 18
+        Me.Panel22.BackColor = System.Drawing.Color.Transparent
+        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel22.Controls.Add(Me.Label54)
+        Me.Panel22.Controls.Add(Me.Label55)
+        Me.Panel22.Controls.Add(Me.Label57)
+        Me.Panel22.Controls.Add(Me.txtAmtCost)
+        Me.Panel22.Location = New System.Drawing.Point(328, 252)
+        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel22.Name = "Panel22"
+        Me.Panel22.Size = New System.Drawing.Size(178, 41)
+        Me.Panel22.TabIndex = 18
         '
         'Label54
         '
@@ -1229,19 +1229,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtCost.TabIndex = 3
         Me.txtAmtCost.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel12
+        'Panel23
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Controls.Add(Me.Label58)
-        Me.Panel12.Controls.Add(Me.Label59)
-        Me.Panel12.Controls.Add(Me.Label60)
-        Me.Panel12.Controls.Add(Me.txtAmtMarketDiscount)
-        Me.Panel12.Location = New System.Drawing.Point(328, 292)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(178, 41)
-        Me.Panel12.TabIndex = 19
+        Me.Panel23.BackColor = System.Drawing.Color.Transparent
+        Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel23.Controls.Add(Me.Label58)
+        Me.Panel23.Controls.Add(Me.Label59)
+        Me.Panel23.Controls.Add(Me.Label60)
+        Me.Panel23.Controls.Add(Me.txtAmtMarketDiscount)
+        Me.Panel23.Location = New System.Drawing.Point(328, 292)
+        Me.Panel23.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel23.Name = "Panel23"
+        Me.Panel23.Size = New System.Drawing.Size(178, 41)
+        Me.Panel23.TabIndex = 19
         '
         'Label58
         '
@@ -1298,19 +1298,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtMarketDiscount.TabIndex = 3
         Me.txtAmtMarketDiscount.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel14
+        'Panel25
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label61)
-        Me.Panel14.Controls.Add(Me.Label62)
-        Me.Panel14.Controls.Add(Me.Label63)
-        Me.Panel14.Controls.Add(Me.txtAmtWashSales)
-        Me.Panel14.Location = New System.Drawing.Point(328, 332)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(178, 41)
-        Me.Panel14.TabIndex = 20
+        Me.Panel25.BackColor = System.Drawing.Color.Transparent
+        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel25.Controls.Add(Me.Label61)
+        Me.Panel25.Controls.Add(Me.Label62)
+        Me.Panel25.Controls.Add(Me.Label63)
+        Me.Panel25.Controls.Add(Me.txtAmtWashSales)
+        Me.Panel25.Location = New System.Drawing.Point(328, 332)
+        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel25.Name = "Panel25"
+        Me.Panel25.Size = New System.Drawing.Size(178, 41)
+        Me.Panel25.TabIndex = 20
         '
         'Label61
         '
@@ -1367,23 +1367,23 @@ Partial Class IrsForm1099Buc
         Me.txtAmtWashSales.TabIndex = 3
         Me.txtAmtWashSales.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel15
+        'Panel26
         '
-        Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Controls.Add(Me.Label64)
-        Me.Panel15.Controls.Add(Me.Label65)
-        Me.Panel15.Controls.Add(Me.chkIsShortTerm)
-        Me.Panel15.Controls.Add(Me.Label67)
-        Me.Panel15.Controls.Add(Me.chkIsLongTerm)
-        Me.Panel15.Controls.Add(Me.Label68)
-        Me.Panel15.Controls.Add(Me.chkIsOrdinary)
-        Me.Panel15.Controls.Add(Me.Label69)
-        Me.Panel15.Location = New System.Drawing.Point(505, 34)
-        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(178, 77)
-        Me.Panel15.TabIndex = 21
+        Me.Panel26.BackColor = System.Drawing.Color.Transparent
+        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel26.Controls.Add(Me.Label64)
+        Me.Panel26.Controls.Add(Me.Label65)
+        Me.Panel26.Controls.Add(Me.chkIsShortTerm)
+        Me.Panel26.Controls.Add(Me.Label67)
+        Me.Panel26.Controls.Add(Me.chkIsLongTerm)
+        Me.Panel26.Controls.Add(Me.Label68)
+        Me.Panel26.Controls.Add(Me.chkIsOrdinary)
+        Me.Panel26.Controls.Add(Me.Label69)
+        Me.Panel26.Location = New System.Drawing.Point(505, 34)
+        Me.Panel26.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel26.Name = "Panel26"
+        Me.Panel26.Size = New System.Drawing.Size(178, 77)
+        Me.Panel26.TabIndex = 21
         '
         'Label64
         '
@@ -1486,21 +1486,21 @@ Partial Class IrsForm1099Buc
         Me.Label69.TabIndex = 7
         Me.Label69.Text = "Ordinary"
         '
-        'Panel13
+        'Panel28
         '
-        Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Controls.Add(Me.Label70)
-        Me.Panel13.Controls.Add(Me.Label73)
-        Me.Panel13.Controls.Add(Me.chkIsCollectibles)
-        Me.Panel13.Controls.Add(Me.Label75)
-        Me.Panel13.Controls.Add(Me.chkIsQOF)
-        Me.Panel13.Controls.Add(Me.Label76)
-        Me.Panel13.Location = New System.Drawing.Point(505, 110)
-        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(178, 41)
-        Me.Panel13.TabIndex = 22
+        Me.Panel28.BackColor = System.Drawing.Color.Transparent
+        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel28.Controls.Add(Me.Label70)
+        Me.Panel28.Controls.Add(Me.Label73)
+        Me.Panel28.Controls.Add(Me.chkIsCollectibles)
+        Me.Panel28.Controls.Add(Me.Label75)
+        Me.Panel28.Controls.Add(Me.chkIsQOF)
+        Me.Panel28.Controls.Add(Me.Label76)
+        Me.Panel28.Location = New System.Drawing.Point(505, 110)
+        Me.Panel28.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel28.Name = "Panel28"
+        Me.Panel28.Size = New System.Drawing.Size(178, 41)
+        Me.Panel28.TabIndex = 22
         '
         'Label70
         '
@@ -1578,19 +1578,19 @@ Partial Class IrsForm1099Buc
         Me.Label76.TabIndex = 5
         Me.Label76.Text = "QOF"
         '
-        'Panel19
+        'Panel24
         '
-        Me.Panel19.BackColor = System.Drawing.Color.Transparent
-        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Controls.Add(Me.Label74)
-        Me.Panel19.Controls.Add(Me.Label77)
-        Me.Panel19.Controls.Add(Me.Label78)
-        Me.Panel19.Controls.Add(Me.txtAmtFederalTax)
-        Me.Panel19.Location = New System.Drawing.Point(505, 150)
-        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(178, 41)
-        Me.Panel19.TabIndex = 23
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label74)
+        Me.Panel24.Controls.Add(Me.Label77)
+        Me.Panel24.Controls.Add(Me.Label78)
+        Me.Panel24.Controls.Add(Me.txtAmtFederalTax)
+        Me.Panel24.Location = New System.Drawing.Point(505, 150)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(178, 41)
+        Me.Panel24.TabIndex = 23
         '
         'Label74
         '
@@ -1647,18 +1647,18 @@ Partial Class IrsForm1099Buc
         Me.txtAmtFederalTax.TabIndex = 3
         Me.txtAmtFederalTax.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel7
+        'Panel5
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label79)
-        Me.Panel7.Controls.Add(Me.chkIsNoncovered)
-        Me.Panel7.Controls.Add(Me.Label81)
-        Me.Panel7.Location = New System.Drawing.Point(505, 190)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(178, 53)
-        Me.Panel7.TabIndex = 24
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label79)
+        Me.Panel5.Controls.Add(Me.chkIsNoncovered)
+        Me.Panel5.Controls.Add(Me.Label81)
+        Me.Panel5.Location = New System.Drawing.Point(505, 190)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(178, 53)
+        Me.Panel5.TabIndex = 24
         '
         'Label79
         '
@@ -1698,21 +1698,21 @@ Partial Class IrsForm1099Buc
         Me.Label81.TabIndex = 2
         Me.Label81.Text = "If checked, noncovered security"
         '
-        'Panel8
+        'Panel18
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label80)
-        Me.Panel8.Controls.Add(Me.Label12)
-        Me.Panel8.Controls.Add(Me.chkIsGrossProceeds)
-        Me.Panel8.Controls.Add(Me.Label14)
-        Me.Panel8.Controls.Add(Me.chkIsNetProceeds)
-        Me.Panel8.Controls.Add(Me.Label71)
-        Me.Panel8.Location = New System.Drawing.Point(505, 242)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(178, 59)
-        Me.Panel8.TabIndex = 25
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Controls.Add(Me.Label80)
+        Me.Panel18.Controls.Add(Me.Label12)
+        Me.Panel18.Controls.Add(Me.chkIsGrossProceeds)
+        Me.Panel18.Controls.Add(Me.Label14)
+        Me.Panel18.Controls.Add(Me.chkIsNetProceeds)
+        Me.Panel18.Controls.Add(Me.Label71)
+        Me.Panel18.Location = New System.Drawing.Point(505, 242)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel18.Name = "Panel18"
+        Me.Panel18.Size = New System.Drawing.Size(178, 59)
+        Me.Panel18.TabIndex = 25
         '
         'Label80
         '
@@ -1790,18 +1790,18 @@ Partial Class IrsForm1099Buc
         Me.Label71.TabIndex = 5
         Me.Label71.Text = "Net proceeds"
         '
-        'Panel20
+        'Panel17
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Controls.Add(Me.Label66)
-        Me.Panel20.Controls.Add(Me.chkIsLossNotAllowed)
-        Me.Panel20.Controls.Add(Me.Label40)
-        Me.Panel20.Location = New System.Drawing.Point(505, 300)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(178, 66)
-        Me.Panel20.TabIndex = 26
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label66)
+        Me.Panel17.Controls.Add(Me.chkIsLossNotAllowed)
+        Me.Panel17.Controls.Add(Me.Label40)
+        Me.Panel17.Location = New System.Drawing.Point(505, 300)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(178, 66)
+        Me.Panel17.TabIndex = 26
         '
         'Label66
         '
@@ -1841,18 +1841,18 @@ Partial Class IrsForm1099Buc
         Me.Label40.TabIndex = 2
         Me.Label40.Text = "If checked, loss is not allowed based on amount in 1d"
         '
-        'Panel21
+        'Panel6
         '
-        Me.Panel21.BackColor = System.Drawing.Color.Transparent
-        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Controls.Add(Me.Label82)
-        Me.Panel21.Controls.Add(Me.chkIsIrsReported)
-        Me.Panel21.Controls.Add(Me.Label83)
-        Me.Panel21.Location = New System.Drawing.Point(505, 365)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(178, 53)
-        Me.Panel21.TabIndex = 27
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label82)
+        Me.Panel6.Controls.Add(Me.chkIsIrsReported)
+        Me.Panel6.Controls.Add(Me.Label83)
+        Me.Panel6.Location = New System.Drawing.Point(505, 365)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(178, 53)
+        Me.Panel6.TabIndex = 27
         '
         'Label82
         '
@@ -1892,19 +1892,19 @@ Partial Class IrsForm1099Buc
         Me.Label83.TabIndex = 2
         Me.Label83.Text = "If checked, basis reported to IRS"
         '
-        'Panel22
+        'Panel16
         '
-        Me.Panel22.BackColor = System.Drawing.Color.Transparent
-        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Controls.Add(Me.Label37)
-        Me.Panel22.Controls.Add(Me.Label72)
-        Me.Panel22.Controls.Add(Me.Label43)
-        Me.Panel22.Controls.Add(Me.txtAmtCurrentClosedContract)
-        Me.Panel22.Location = New System.Drawing.Point(682, 34)
-        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel22.Name = "Panel22"
-        Me.Panel22.Size = New System.Drawing.Size(179, 53)
-        Me.Panel22.TabIndex = 28
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label37)
+        Me.Panel16.Controls.Add(Me.Label72)
+        Me.Panel16.Controls.Add(Me.Label43)
+        Me.Panel16.Controls.Add(Me.txtAmtCurrentClosedContract)
+        Me.Panel16.Location = New System.Drawing.Point(682, 34)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(179, 53)
+        Me.Panel16.TabIndex = 28
         '
         'Label37
         '
@@ -1961,19 +1961,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtCurrentClosedContract.TabIndex = 3
         Me.txtAmtCurrentClosedContract.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel23
+        'Panel10
         '
-        Me.Panel23.BackColor = System.Drawing.Color.Transparent
-        Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel23.Controls.Add(Me.Label38)
-        Me.Panel23.Controls.Add(Me.Label22)
-        Me.Panel23.Controls.Add(Me.Label1)
-        Me.Panel23.Controls.Add(Me.txtAmtPriorOpenContract)
-        Me.Panel23.Location = New System.Drawing.Point(682, 86)
-        Me.Panel23.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel23.Name = "Panel23"
-        Me.Panel23.Size = New System.Drawing.Size(179, 66)
-        Me.Panel23.TabIndex = 29
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label38)
+        Me.Panel10.Controls.Add(Me.Label22)
+        Me.Panel10.Controls.Add(Me.Label1)
+        Me.Panel10.Controls.Add(Me.txtAmtPriorOpenContract)
+        Me.Panel10.Location = New System.Drawing.Point(682, 86)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(179, 66)
+        Me.Panel10.TabIndex = 29
         '
         'Label38
         '
@@ -2030,19 +2030,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtPriorOpenContract.TabIndex = 3
         Me.txtAmtPriorOpenContract.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel25
+        'Panel9
         '
-        Me.Panel25.BackColor = System.Drawing.Color.Transparent
-        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Controls.Add(Me.Label24)
-        Me.Panel25.Controls.Add(Me.Label18)
-        Me.Panel25.Controls.Add(Me.Label27)
-        Me.Panel25.Controls.Add(Me.txtAmtCurrentOpenContract)
-        Me.Panel25.Location = New System.Drawing.Point(682, 151)
-        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(179, 66)
-        Me.Panel25.TabIndex = 30
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label24)
+        Me.Panel9.Controls.Add(Me.Label18)
+        Me.Panel9.Controls.Add(Me.Label27)
+        Me.Panel9.Controls.Add(Me.txtAmtCurrentOpenContract)
+        Me.Panel9.Location = New System.Drawing.Point(682, 151)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(179, 66)
+        Me.Panel9.TabIndex = 30
         '
         'Label24
         '
@@ -2099,19 +2099,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtCurrentOpenContract.TabIndex = 3
         Me.txtAmtCurrentOpenContract.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel26
+        'Panel1
         '
-        Me.Panel26.BackColor = System.Drawing.Color.Transparent
-        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Controls.Add(Me.Label11)
-        Me.Panel26.Controls.Add(Me.Label41)
-        Me.Panel26.Controls.Add(Me.Label56)
-        Me.Panel26.Controls.Add(Me.txtAmtAggregateProfit)
-        Me.Panel26.Location = New System.Drawing.Point(682, 216)
-        Me.Panel26.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel26.Name = "Panel26"
-        Me.Panel26.Size = New System.Drawing.Size(179, 53)
-        Me.Panel26.TabIndex = 31
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label11)
+        Me.Panel1.Controls.Add(Me.Label41)
+        Me.Panel1.Controls.Add(Me.Label56)
+        Me.Panel1.Controls.Add(Me.txtAmtAggregateProfit)
+        Me.Panel1.Location = New System.Drawing.Point(682, 216)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(179, 53)
+        Me.Panel1.TabIndex = 31
         '
         'Label11
         '
@@ -2168,19 +2168,19 @@ Partial Class IrsForm1099Buc
         Me.txtAmtAggregateProfit.TabIndex = 3
         Me.txtAmtAggregateProfit.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel28
+        'Panel11
         '
-        Me.Panel28.BackColor = System.Drawing.Color.Transparent
-        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Controls.Add(Me.Label33)
-        Me.Panel28.Controls.Add(Me.Label26)
-        Me.Panel28.Controls.Add(Me.Label9)
-        Me.Panel28.Controls.Add(Me.txtAmtBartering)
-        Me.Panel28.Location = New System.Drawing.Point(682, 268)
-        Me.Panel28.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(179, 41)
-        Me.Panel28.TabIndex = 32
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label33)
+        Me.Panel11.Controls.Add(Me.Label26)
+        Me.Panel11.Controls.Add(Me.Label9)
+        Me.Panel11.Controls.Add(Me.txtAmtBartering)
+        Me.Panel11.Location = New System.Drawing.Point(682, 268)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(179, 41)
+        Me.Panel11.TabIndex = 32
         '
         'Label33
         '
@@ -2237,18 +2237,18 @@ Partial Class IrsForm1099Buc
         Me.txtAmtBartering.TabIndex = 3
         Me.txtAmtBartering.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel24
+        'Panel30
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label30)
-        Me.Panel24.Controls.Add(Me.cbb8949)
-        Me.Panel24.Controls.Add(Me.txtFORM8949CodeDescription)
-        Me.Panel24.Location = New System.Drawing.Point(682, 308)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(179, 69)
-        Me.Panel24.TabIndex = 33
+        Me.Panel30.BackColor = System.Drawing.Color.Transparent
+        Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel30.Controls.Add(Me.Label30)
+        Me.Panel30.Controls.Add(Me.cbb8949)
+        Me.Panel30.Controls.Add(Me.txtFORM8949CodeDescription)
+        Me.Panel30.Location = New System.Drawing.Point(682, 308)
+        Me.Panel30.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel30.Name = "Panel30"
+        Me.Panel30.Size = New System.Drawing.Size(179, 69)
+        Me.Panel30.TabIndex = 33
         '
         'Label30
         '
@@ -2290,19 +2290,19 @@ Partial Class IrsForm1099Buc
         Me.txtFORM8949CodeDescription.TabIndex = 2
         Me.txtFORM8949CodeDescription.Visible = False
         '
-        'Panel5
+        'Panel31
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label17)
-        Me.Panel5.Controls.Add(Me.Label2)
-        Me.Panel5.Controls.Add(Me.txtState1)
-        Me.Panel5.Controls.Add(Me.txtState2)
-        Me.Panel5.Location = New System.Drawing.Point(328, 417)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(178, 59)
-        Me.Panel5.TabIndex = 34
+        Me.Panel31.BackColor = System.Drawing.Color.Transparent
+        Me.Panel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel31.Controls.Add(Me.Label17)
+        Me.Panel31.Controls.Add(Me.Label2)
+        Me.Panel31.Controls.Add(Me.txtState1)
+        Me.Panel31.Controls.Add(Me.txtState2)
+        Me.Panel31.Location = New System.Drawing.Point(328, 417)
+        Me.Panel31.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel31.Name = "Panel31"
+        Me.Panel31.Size = New System.Drawing.Size(178, 59)
+        Me.Panel31.TabIndex = 34
         '
         'Label17
         '
@@ -2360,19 +2360,19 @@ Partial Class IrsForm1099Buc
         Me.txtState2.Size = New System.Drawing.Size(40, 14)
         Me.txtState2.TabIndex = 3
         '
-        'Panel18
+        'Panel32
         '
-        Me.Panel18.BackColor = System.Drawing.Color.Transparent
-        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Controls.Add(Me.Label3)
-        Me.Panel18.Controls.Add(Me.Label4)
-        Me.Panel18.Controls.Add(Me.txtStateIdNo1)
-        Me.Panel18.Controls.Add(Me.txtStateIdNo2)
-        Me.Panel18.Location = New System.Drawing.Point(505, 417)
-        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(178, 59)
-        Me.Panel18.TabIndex = 35
+        Me.Panel32.BackColor = System.Drawing.Color.Transparent
+        Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel32.Controls.Add(Me.Label3)
+        Me.Panel32.Controls.Add(Me.Label4)
+        Me.Panel32.Controls.Add(Me.txtStateIdNo1)
+        Me.Panel32.Controls.Add(Me.txtStateIdNo2)
+        Me.Panel32.Location = New System.Drawing.Point(505, 417)
+        Me.Panel32.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel32.Name = "Panel32"
+        Me.Panel32.Size = New System.Drawing.Size(178, 59)
+        Me.Panel32.TabIndex = 35
         '
         'Label3
         '
@@ -2430,21 +2430,21 @@ Partial Class IrsForm1099Buc
         Me.txtStateIdNo2.Size = New System.Drawing.Size(166, 14)
         Me.txtStateIdNo2.TabIndex = 3
         '
-        'Panel17
+        'Panel33
         '
-        Me.Panel17.BackColor = System.Drawing.Color.Transparent
-        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Controls.Add(Me.Label8)
-        Me.Panel17.Controls.Add(Me.Label36)
-        Me.Panel17.Controls.Add(Me.Label19)
-        Me.Panel17.Controls.Add(Me.txtStateTaxWithheld1)
-        Me.Panel17.Controls.Add(Me.Label16)
-        Me.Panel17.Controls.Add(Me.txtStateTaxWithheld2)
-        Me.Panel17.Location = New System.Drawing.Point(682, 417)
-        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(179, 59)
-        Me.Panel17.TabIndex = 36
+        Me.Panel33.BackColor = System.Drawing.Color.Transparent
+        Me.Panel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel33.Controls.Add(Me.Label8)
+        Me.Panel33.Controls.Add(Me.Label36)
+        Me.Panel33.Controls.Add(Me.Label19)
+        Me.Panel33.Controls.Add(Me.txtStateTaxWithheld1)
+        Me.Panel33.Controls.Add(Me.Label16)
+        Me.Panel33.Controls.Add(Me.txtStateTaxWithheld2)
+        Me.Panel33.Location = New System.Drawing.Point(682, 417)
+        Me.Panel33.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel33.Name = "Panel33"
+        Me.Panel33.Size = New System.Drawing.Size(179, 59)
+        Me.Panel33.TabIndex = 36
         '
         'Label8
         '
@@ -2634,28 +2634,18 @@ Partial Class IrsForm1099Buc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel27)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.chkIsCorrected)
         Me.Controls.Add(Me.Label29)
-        Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.Panel10)
-        Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.Panel11)
-        Me.Controls.Add(Me.Panel31)
-        Me.Controls.Add(Me.pnlFatca)
-        Me.Controls.Add(Me.Panel32)
-        Me.Controls.Add(Me.Panel33)
-        Me.Controls.Add(Me.Panel27)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Panel12)
         Me.Controls.Add(Me.Panel14)
-        Me.Controls.Add(Me.Panel15)
         Me.Controls.Add(Me.Panel13)
+        Me.Controls.Add(Me.pnlFatca)
         Me.Controls.Add(Me.Panel19)
         Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.Panel8)
@@ -2670,6 +2660,16 @@ Partial Class IrsForm1099Buc
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Panel18)
         Me.Controls.Add(Me.Panel17)
+        Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel16)
+        Me.Controls.Add(Me.Panel10)
+        Me.Controls.Add(Me.Panel9)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel11)
+        Me.Controls.Add(Me.Panel30)
+        Me.Controls.Add(Me.Panel31)
+        Me.Controls.Add(Me.Panel32)
+        Me.Controls.Add(Me.Panel33)
         Me.Controls.Add(Me.lblClientId)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.DateTimePicker1)
@@ -2680,45 +2680,45 @@ Partial Class IrsForm1099Buc
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1099Buc"
         Me.Size = New System.Drawing.Size(865, 571)
-        Me.Panel6.ResumeLayout(False)
-        Me.Panel16.ResumeLayout(False)
-        Me.Panel10.ResumeLayout(False)
-        Me.Panel1.ResumeLayout(False)
-        Me.Panel11.ResumeLayout(False)
-        Me.Panel11.PerformLayout()
-        Me.Panel31.ResumeLayout(False)
-        Me.pnlFatca.ResumeLayout(False)
-        Me.pnlFatca.PerformLayout()
-        Me.Panel32.ResumeLayout(False)
-        Me.Panel33.ResumeLayout(False)
         Me.Panel27.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
-        Me.Panel4.ResumeLayout(False)
         Me.Panel12.ResumeLayout(False)
         Me.Panel14.ResumeLayout(False)
-        Me.Panel15.ResumeLayout(False)
-        Me.Panel15.PerformLayout()
+        Me.Panel14.PerformLayout()
         Me.Panel13.ResumeLayout(False)
-        Me.Panel13.PerformLayout()
+        Me.pnlFatca.ResumeLayout(False)
+        Me.pnlFatca.PerformLayout()
         Me.Panel19.ResumeLayout(False)
         Me.Panel7.ResumeLayout(False)
-        Me.Panel7.PerformLayout()
         Me.Panel8.ResumeLayout(False)
-        Me.Panel8.PerformLayout()
         Me.Panel20.ResumeLayout(False)
-        Me.Panel20.PerformLayout()
         Me.Panel21.ResumeLayout(False)
-        Me.Panel21.PerformLayout()
         Me.Panel22.ResumeLayout(False)
         Me.Panel23.ResumeLayout(False)
         Me.Panel25.ResumeLayout(False)
         Me.Panel26.ResumeLayout(False)
+        Me.Panel26.PerformLayout()
         Me.Panel28.ResumeLayout(False)
+        Me.Panel28.PerformLayout()
         Me.Panel24.ResumeLayout(False)
         Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
         Me.Panel18.ResumeLayout(False)
+        Me.Panel18.PerformLayout()
         Me.Panel17.ResumeLayout(False)
+        Me.Panel17.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel6.PerformLayout()
+        Me.Panel16.ResumeLayout(False)
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel11.ResumeLayout(False)
+        Me.Panel30.ResumeLayout(False)
+        Me.Panel31.ResumeLayout(False)
+        Me.Panel32.ResumeLayout(False)
+        Me.Panel33.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

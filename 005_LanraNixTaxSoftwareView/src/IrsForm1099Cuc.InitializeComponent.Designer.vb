@@ -7,28 +7,28 @@ Partial Class IrsForm1099Cuc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label23 = New System.Windows.Forms.Label()
-        Me.Panel22 = New System.Windows.Forms.Panel()
+        Me.Panel21 = New System.Windows.Forms.Panel()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel22 = New System.Windows.Forms.Panel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -40,41 +40,41 @@ Partial Class IrsForm1099Cuc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label51 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label52 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.txtYear = New System.Windows.Forms.TextBox()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.dtpEventDate = New System.Windows.Forms.TextBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtAmtDebt = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label60 = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.txtAmtInterest = New System.Windows.Forms.TextBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label61 = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
         Me.txtDescription1 = New System.Windows.Forms.TextBox()
         Me.txtDescription2 = New System.Windows.Forms.TextBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.chkIsLiable = New System.Windows.Forms.CheckBox()
         Me.Label33 = New System.Windows.Forms.Label()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.cbbEventCode = New System.Windows.Forms.ComboBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
@@ -89,10 +89,11 @@ Partial Class IrsForm1099Cuc
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.lblCalvitroMsg = New System.Windows.Forms.Label()
+        Me.Panel11.SuspendLayout()
         Me.Panel3.SuspendLayout()
         Me.Panel21.SuspendLayout()
         Me.Panel22.SuspendLayout()
-        Me.Panel20.SuspendLayout()
+        Me.Panel10.SuspendLayout()
         Me.Panel16.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.Panel9.SuspendLayout()
@@ -102,7 +103,6 @@ Partial Class IrsForm1099Cuc
         Me.Panel1.SuspendLayout()
         Me.Panel24.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        Me.Panel11.SuspendLayout()
         Me.Panel25.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -120,16 +120,16 @@ Partial Class IrsForm1099Cuc
         Me.Label3.TabIndex = 0
         Me.Label3.Text = "Form"
         '
-        'Panel3
+        'Panel11
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label4)
-        Me.Panel3.Location = New System.Drawing.Point(57, 5)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(131, 30)
-        Me.Panel3.TabIndex = 1
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label4)
+        Me.Panel11.Location = New System.Drawing.Point(57, 5)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(131, 30)
+        Me.Panel11.TabIndex = 1
         '
         'Label4
         '
@@ -199,16 +199,16 @@ Partial Class IrsForm1099Cuc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel21
+        'Panel3
         '
-        Me.Panel21.BackColor = System.Drawing.Color.Transparent
-        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Controls.Add(Me.Label23)
-        Me.Panel21.Location = New System.Drawing.Point(478, 4)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(384, 28)
-        Me.Panel21.TabIndex = 6
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label23)
+        Me.Panel3.Location = New System.Drawing.Point(478, 4)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(384, 28)
+        Me.Panel3.TabIndex = 6
         '
         'Label23
         '
@@ -224,21 +224,21 @@ Partial Class IrsForm1099Cuc
         Me.Label23.Text = "Cancellation of Debt"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel22
+        'Panel21
         '
-        Me.Panel22.BackColor = System.Drawing.Color.Transparent
-        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Controls.Add(Me.Label41)
-        Me.Panel22.Controls.Add(Me.txtFilerName)
-        Me.Panel22.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel22.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel22.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel22.Controls.Add(Me.txtFilerPhone)
-        Me.Panel22.Location = New System.Drawing.Point(4, 34)
-        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel22.Name = "Panel22"
-        Me.Panel22.Size = New System.Drawing.Size(325, 121)
-        Me.Panel22.TabIndex = 7
+        Me.Panel21.BackColor = System.Drawing.Color.Transparent
+        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel21.Controls.Add(Me.Label41)
+        Me.Panel21.Controls.Add(Me.txtFilerName)
+        Me.Panel21.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel21.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel21.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel21.Controls.Add(Me.txtFilerPhone)
+        Me.Panel21.Location = New System.Drawing.Point(4, 34)
+        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel21.Name = "Panel21"
+        Me.Panel21.Size = New System.Drawing.Size(325, 121)
+        Me.Panel21.TabIndex = 7
         '
         'Label41
         '
@@ -338,20 +338,20 @@ Partial Class IrsForm1099Cuc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel20
+        'Panel22
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Controls.Add(Me.Label5)
-        Me.Panel20.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel20.Controls.Add(Me.Panel10)
-        Me.Panel20.Controls.Add(Me.Label37)
-        Me.Panel20.Controls.Add(Me.txtFederalNum)
-        Me.Panel20.Location = New System.Drawing.Point(4, 154)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(325, 45)
-        Me.Panel20.TabIndex = 8
+        Me.Panel22.BackColor = System.Drawing.Color.Transparent
+        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel22.Controls.Add(Me.Label5)
+        Me.Panel22.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel22.Controls.Add(Me.Panel20)
+        Me.Panel22.Controls.Add(Me.Label37)
+        Me.Panel22.Controls.Add(Me.txtFederalNum)
+        Me.Panel22.Location = New System.Drawing.Point(4, 154)
+        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel22.Name = "Panel22"
+        Me.Panel22.Size = New System.Drawing.Size(325, 45)
+        Me.Panel22.TabIndex = 8
         '
         'Label5
         '
@@ -384,15 +384,15 @@ Partial Class IrsForm1099Cuc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel10
+        'Panel20
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Location = New System.Drawing.Point(161, -1)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(1, 39)
-        Me.Panel10.TabIndex = 2
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Location = New System.Drawing.Point(161, -1)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(1, 39)
+        Me.Panel20.TabIndex = 2
         '
         'Label37
         '
@@ -425,26 +425,26 @@ Partial Class IrsForm1099Cuc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel16
+        'Panel10
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label7)
-        Me.Panel16.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel16.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel16.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel16.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel16.Controls.Add(Me.txtCompanyName)
-        Me.Panel16.Controls.Add(Me.Label47)
-        Me.Panel16.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel16.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel16.Controls.Add(Me.Label15)
-        Me.Panel16.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel16.Location = New System.Drawing.Point(4, 198)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(325, 154)
-        Me.Panel16.TabIndex = 9
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label7)
+        Me.Panel10.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel10.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel10.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel10.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel10.Controls.Add(Me.txtCompanyName)
+        Me.Panel10.Controls.Add(Me.Label47)
+        Me.Panel10.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel10.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel10.Controls.Add(Me.Label15)
+        Me.Panel10.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel10.Location = New System.Drawing.Point(4, 198)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(325, 154)
+        Me.Panel10.TabIndex = 9
         '
         'Label7
         '
@@ -623,17 +623,17 @@ Partial Class IrsForm1099Cuc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel4
+        'Panel16
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label51)
-        Me.Panel4.Controls.Add(Me.txtAccountNumber)
-        Me.Panel4.Location = New System.Drawing.Point(4, 351)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(325, 40)
-        Me.Panel4.TabIndex = 10
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label51)
+        Me.Panel16.Controls.Add(Me.txtAccountNumber)
+        Me.Panel16.Location = New System.Drawing.Point(4, 351)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(325, 40)
+        Me.Panel16.TabIndex = 10
         '
         'Label51
         '
@@ -663,18 +663,18 @@ Partial Class IrsForm1099Cuc
         Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel9
+        'Panel4
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label52)
-        Me.Panel9.Controls.Add(Me.Label12)
-        Me.Panel9.Controls.Add(Me.txtYear)
-        Me.Panel9.Location = New System.Drawing.Point(328, 34)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(267, 59)
-        Me.Panel9.TabIndex = 11
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label52)
+        Me.Panel4.Controls.Add(Me.Label12)
+        Me.Panel4.Controls.Add(Me.txtYear)
+        Me.Panel4.Location = New System.Drawing.Point(328, 34)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(267, 59)
+        Me.Panel4.TabIndex = 11
         '
         'Label52
         '
@@ -721,18 +721,18 @@ Partial Class IrsForm1099Cuc
         Me.txtYear.TabStop = False
         Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel14
+        'Panel9
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label30)
-        Me.Panel14.Controls.Add(Me.Label14)
-        Me.Panel14.Controls.Add(Me.dtpEventDate)
-        Me.Panel14.Location = New System.Drawing.Point(328, 92)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(267, 41)
-        Me.Panel14.TabIndex = 12
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label30)
+        Me.Panel9.Controls.Add(Me.Label14)
+        Me.Panel9.Controls.Add(Me.dtpEventDate)
+        Me.Panel9.Location = New System.Drawing.Point(328, 92)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(267, 41)
+        Me.Panel9.TabIndex = 12
         '
         'Label30
         '
@@ -775,19 +775,19 @@ Partial Class IrsForm1099Cuc
         Me.dtpEventDate.Size = New System.Drawing.Size(100, 14)
         Me.dtpEventDate.TabIndex = 2
         '
-        'Panel5
+        'Panel14
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label27)
-        Me.Panel5.Controls.Add(Me.Label11)
-        Me.Panel5.Controls.Add(Me.Label10)
-        Me.Panel5.Controls.Add(Me.txtAmtDebt)
-        Me.Panel5.Location = New System.Drawing.Point(328, 132)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(267, 41)
-        Me.Panel5.TabIndex = 13
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label27)
+        Me.Panel14.Controls.Add(Me.Label11)
+        Me.Panel14.Controls.Add(Me.Label10)
+        Me.Panel14.Controls.Add(Me.txtAmtDebt)
+        Me.Panel14.Location = New System.Drawing.Point(328, 132)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(267, 41)
+        Me.Panel14.TabIndex = 13
         '
         'Label27
         '
@@ -844,19 +844,19 @@ Partial Class IrsForm1099Cuc
         Me.txtAmtDebt.TabIndex = 3
         Me.txtAmtDebt.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel6
+        'Panel5
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label60)
-        Me.Panel6.Controls.Add(Me.Label58)
-        Me.Panel6.Controls.Add(Me.Label59)
-        Me.Panel6.Controls.Add(Me.txtAmtInterest)
-        Me.Panel6.Location = New System.Drawing.Point(328, 172)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(267, 41)
-        Me.Panel6.TabIndex = 14
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label60)
+        Me.Panel5.Controls.Add(Me.Label58)
+        Me.Panel5.Controls.Add(Me.Label59)
+        Me.Panel5.Controls.Add(Me.txtAmtInterest)
+        Me.Panel5.Location = New System.Drawing.Point(328, 172)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(267, 41)
+        Me.Panel5.TabIndex = 14
         '
         'Label60
         '
@@ -913,19 +913,19 @@ Partial Class IrsForm1099Cuc
         Me.txtAmtInterest.TabIndex = 3
         Me.txtAmtInterest.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel1
+        'Panel6
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label61)
-        Me.Panel1.Controls.Add(Me.Label62)
-        Me.Panel1.Controls.Add(Me.txtDescription1)
-        Me.Panel1.Controls.Add(Me.txtDescription2)
-        Me.Panel1.Location = New System.Drawing.Point(594, 34)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(267, 59)
-        Me.Panel1.TabIndex = 15
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label61)
+        Me.Panel6.Controls.Add(Me.Label62)
+        Me.Panel6.Controls.Add(Me.txtDescription1)
+        Me.Panel6.Controls.Add(Me.txtDescription2)
+        Me.Panel6.Location = New System.Drawing.Point(594, 34)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(267, 59)
+        Me.Panel6.TabIndex = 15
         '
         'Label61
         '
@@ -983,18 +983,18 @@ Partial Class IrsForm1099Cuc
         Me.txtDescription2.Size = New System.Drawing.Size(255, 14)
         Me.txtDescription2.TabIndex = 3
         '
-        'Panel24
+        'Panel1
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label43)
-        Me.Panel24.Controls.Add(Me.chkIsLiable)
-        Me.Panel24.Controls.Add(Me.Label33)
-        Me.Panel24.Location = New System.Drawing.Point(594, 92)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(267, 53)
-        Me.Panel24.TabIndex = 16
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label43)
+        Me.Panel1.Controls.Add(Me.chkIsLiable)
+        Me.Panel1.Controls.Add(Me.Label33)
+        Me.Panel1.Location = New System.Drawing.Point(594, 92)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(267, 53)
+        Me.Panel1.TabIndex = 16
         '
         'Label43
         '
@@ -1034,18 +1034,18 @@ Partial Class IrsForm1099Cuc
         Me.Label33.TabIndex = 2
         Me.Label33.Text = "If checked, the debtor was personally liable for repayment of the debt"
         '
-        'Panel2
+        'Panel24
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label9)
-        Me.Panel2.Controls.Add(Me.Label56)
-        Me.Panel2.Controls.Add(Me.cbbEventCode)
-        Me.Panel2.Location = New System.Drawing.Point(594, 144)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(267, 51)
-        Me.Panel2.TabIndex = 17
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label9)
+        Me.Panel24.Controls.Add(Me.Label56)
+        Me.Panel24.Controls.Add(Me.cbbEventCode)
+        Me.Panel24.Location = New System.Drawing.Point(594, 144)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(267, 51)
+        Me.Panel24.TabIndex = 17
         '
         'Label9
         '
@@ -1084,19 +1084,19 @@ Partial Class IrsForm1099Cuc
         Me.cbbEventCode.Size = New System.Drawing.Size(255, 21)
         Me.cbbEventCode.TabIndex = 2
         '
-        'Panel11
+        'Panel2
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label26)
-        Me.Panel11.Controls.Add(Me.Label38)
-        Me.Panel11.Controls.Add(Me.Label13)
-        Me.Panel11.Controls.Add(Me.txtAmtFairMarket)
-        Me.Panel11.Location = New System.Drawing.Point(594, 194)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(267, 41)
-        Me.Panel11.TabIndex = 18
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label26)
+        Me.Panel2.Controls.Add(Me.Label38)
+        Me.Panel2.Controls.Add(Me.Label13)
+        Me.Panel2.Controls.Add(Me.txtAmtFairMarket)
+        Me.Panel2.Location = New System.Drawing.Point(594, 194)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(267, 41)
+        Me.Panel2.TabIndex = 18
         '
         'Label26
         '
@@ -1292,14 +1292,15 @@ Partial Class IrsForm1099Cuc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel21)
         Me.Controls.Add(Me.Panel22)
-        Me.Controls.Add(Me.Panel20)
+        Me.Controls.Add(Me.Panel10)
         Me.Controls.Add(Me.Panel16)
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Panel9)
@@ -1309,7 +1310,6 @@ Partial Class IrsForm1099Cuc
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel24)
         Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Label19)
@@ -1322,10 +1322,11 @@ Partial Class IrsForm1099Cuc
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1099Cuc"
         Me.Size = New System.Drawing.Size(865, 503)
+        Me.Panel11.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
         Me.Panel21.ResumeLayout(False)
         Me.Panel22.ResumeLayout(False)
-        Me.Panel20.ResumeLayout(False)
+        Me.Panel10.ResumeLayout(False)
         Me.Panel16.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.Panel9.ResumeLayout(False)
@@ -1333,10 +1334,9 @@ Partial Class IrsForm1099Cuc
         Me.Panel5.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
         Me.Panel24.ResumeLayout(False)
-        Me.Panel24.PerformLayout()
         Me.Panel2.ResumeLayout(False)
-        Me.Panel11.ResumeLayout(False)
         Me.Panel25.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -7,28 +7,28 @@ Partial Class IrsForm1099PatrUc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel28 = New System.Windows.Forms.Panel()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label28 = New System.Windows.Forms.Label()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label24_8 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -40,78 +40,78 @@ Partial Class IrsForm1099PatrUc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.chkIsSecondTaxIdNotice = New System.Windows.Forms.CheckBox()
-        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.txtYear = New System.Windows.Forms.TextBox()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label24_5 = New System.Windows.Forms.Label()
         Me.txtAmtPatronage = New System.Windows.Forms.TextBox()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.txtAmtNonPatronage = New System.Windows.Forms.TextBox()
-        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label44 = New System.Windows.Forms.Label()
         Me.Label42 = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.txtAmtPerUnit = New System.Windows.Forms.TextBox()
-        Me.Panel28 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.Label46 = New System.Windows.Forms.Label()
         Me.txtAmtFederalTax = New System.Windows.Forms.TextBox()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label49 = New System.Windows.Forms.Label()
         Me.Label50 = New System.Windows.Forms.Label()
         Me.Label51 = New System.Windows.Forms.Label()
         Me.txtAmtNonqualified = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label52 = New System.Windows.Forms.Label()
         Me.Label53 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txtAmtRedemption = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
         Me.Label54 = New System.Windows.Forms.Label()
         Me.Label55 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.txtAmtDomestic = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.txtQualifiedPayments = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtAmtAdjustment = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel19 = New System.Windows.Forms.Panel()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.txtAmtInvestment = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtAmtWorkCredit = New System.Windows.Forms.TextBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtAmtOtherCredits = New System.Windows.Forms.TextBox()
         Me.txtOtherCredits = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.chkIsCoop = New System.Windows.Forms.CheckBox()
         Me.Label14 = New System.Windows.Forms.Label()
@@ -123,26 +123,26 @@ Partial Class IrsForm1099PatrUc
         Me.lbNotice = New System.Windows.Forms.Label()
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
-        Me.Panel1.SuspendLayout()
-        Me.Panel24.SuspendLayout()
-        Me.Panel14.SuspendLayout()
-        Me.Panel11.SuspendLayout()
-        Me.Panel13.SuspendLayout()
-        Me.Panel15.SuspendLayout()
-        Me.Panel19.SuspendLayout()
-        Me.Panel7.SuspendLayout()
-        Me.Panel8.SuspendLayout()
-        Me.Panel17.SuspendLayout()
         Me.Panel28.SuspendLayout()
         Me.Panel20.SuspendLayout()
         Me.Panel16.SuspendLayout()
         Me.Panel10.SuspendLayout()
-        Me.Panel3.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        Me.Panel9.SuspendLayout()
         Me.Panel5.SuspendLayout()
         Me.Panel6.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel24.SuspendLayout()
+        Me.Panel14.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.Panel15.SuspendLayout()
+        Me.Panel18.SuspendLayout()
+        Me.Panel19.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel17.SuspendLayout()
         Me.Panel25.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -160,16 +160,16 @@ Partial Class IrsForm1099PatrUc
         Me.Label7.TabIndex = 0
         Me.Label7.Text = "Form"
         '
-        'Panel1
+        'Panel28
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label20)
-        Me.Panel1.Location = New System.Drawing.Point(57, 5)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(131, 30)
-        Me.Panel1.TabIndex = 1
+        Me.Panel28.BackColor = System.Drawing.Color.Transparent
+        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel28.Controls.Add(Me.Label20)
+        Me.Panel28.Location = New System.Drawing.Point(57, 5)
+        Me.Panel28.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel28.Name = "Panel28"
+        Me.Panel28.Size = New System.Drawing.Size(131, 30)
+        Me.Panel28.TabIndex = 1
         '
         'Label20
         '
@@ -239,16 +239,16 @@ Partial Class IrsForm1099PatrUc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel24
+        'Panel20
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label28)
-        Me.Panel24.Location = New System.Drawing.Point(478, 4)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(384, 28)
-        Me.Panel24.TabIndex = 6
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Controls.Add(Me.Label28)
+        Me.Panel20.Location = New System.Drawing.Point(478, 4)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(384, 28)
+        Me.Panel20.TabIndex = 6
         '
         'Label28
         '
@@ -264,21 +264,21 @@ Partial Class IrsForm1099PatrUc
         Me.Label28.Text = "Taxable Distributions Received From Cooperatives"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel14
+        'Panel16
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label31)
-        Me.Panel14.Controls.Add(Me.txtFilerName)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel14.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel14.Controls.Add(Me.txtFilerPhone)
-        Me.Panel14.Location = New System.Drawing.Point(4, 34)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(325, 121)
-        Me.Panel14.TabIndex = 7
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label31)
+        Me.Panel16.Controls.Add(Me.txtFilerName)
+        Me.Panel16.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel16.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel16.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel16.Controls.Add(Me.txtFilerPhone)
+        Me.Panel16.Location = New System.Drawing.Point(4, 34)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(325, 121)
+        Me.Panel16.TabIndex = 7
         '
         'Label31
         '
@@ -378,20 +378,20 @@ Partial Class IrsForm1099PatrUc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel11
+        'Panel10
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label34)
-        Me.Panel11.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel11.Controls.Add(Me.Panel12)
-        Me.Panel11.Controls.Add(Me.Label24_8)
-        Me.Panel11.Controls.Add(Me.txtFederalNum)
-        Me.Panel11.Location = New System.Drawing.Point(4, 154)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(325, 45)
-        Me.Panel11.TabIndex = 8
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label34)
+        Me.Panel10.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel10.Controls.Add(Me.Panel3)
+        Me.Panel10.Controls.Add(Me.Label24_8)
+        Me.Panel10.Controls.Add(Me.txtFederalNum)
+        Me.Panel10.Location = New System.Drawing.Point(4, 154)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(325, 45)
+        Me.Panel10.TabIndex = 8
         '
         'Label34
         '
@@ -424,15 +424,15 @@ Partial Class IrsForm1099PatrUc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel12
+        'Panel3
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Location = New System.Drawing.Point(161, -1)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(1, 39)
-        Me.Panel12.TabIndex = 2
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Location = New System.Drawing.Point(161, -1)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(1, 39)
+        Me.Panel3.TabIndex = 2
         '
         'Label24_8
         '
@@ -465,26 +465,26 @@ Partial Class IrsForm1099PatrUc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel13
+        'Panel4
         '
-        Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Controls.Add(Me.Label35)
-        Me.Panel13.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel13.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel13.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel13.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel13.Controls.Add(Me.txtCompanyName)
-        Me.Panel13.Controls.Add(Me.Label39)
-        Me.Panel13.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel13.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel13.Controls.Add(Me.Label21)
-        Me.Panel13.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel13.Location = New System.Drawing.Point(4, 198)
-        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(325, 154)
-        Me.Panel13.TabIndex = 9
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label35)
+        Me.Panel4.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel4.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel4.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel4.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel4.Controls.Add(Me.txtCompanyName)
+        Me.Panel4.Controls.Add(Me.Label39)
+        Me.Panel4.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel4.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel4.Controls.Add(Me.Label21)
+        Me.Panel4.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel4.Location = New System.Drawing.Point(4, 198)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(325, 154)
+        Me.Panel4.TabIndex = 9
         '
         'Label35
         '
@@ -663,20 +663,20 @@ Partial Class IrsForm1099PatrUc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel15
+        'Panel2
         '
-        Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Controls.Add(Me.Label18)
-        Me.Panel15.Controls.Add(Me.txtAccountNumber)
-        Me.Panel15.Controls.Add(Me.Panel18)
-        Me.Panel15.Controls.Add(Me.Label17)
-        Me.Panel15.Controls.Add(Me.chkIsSecondTaxIdNotice)
-        Me.Panel15.Location = New System.Drawing.Point(4, 351)
-        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(325, 45)
-        Me.Panel15.TabIndex = 10
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label18)
+        Me.Panel2.Controls.Add(Me.txtAccountNumber)
+        Me.Panel2.Controls.Add(Me.Panel9)
+        Me.Panel2.Controls.Add(Me.Label17)
+        Me.Panel2.Controls.Add(Me.chkIsSecondTaxIdNotice)
+        Me.Panel2.Location = New System.Drawing.Point(4, 351)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(325, 45)
+        Me.Panel2.TabIndex = 10
         '
         'Label18
         '
@@ -706,15 +706,15 @@ Partial Class IrsForm1099PatrUc
         Me.txtAccountNumber.Size = New System.Drawing.Size(245, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel18
+        'Panel9
         '
-        Me.Panel18.BackColor = System.Drawing.Color.Transparent
-        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Location = New System.Drawing.Point(253, -1)
-        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(1, 39)
-        Me.Panel18.TabIndex = 2
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Location = New System.Drawing.Point(253, -1)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(1, 39)
+        Me.Panel9.TabIndex = 2
         '
         'Label17
         '
@@ -742,18 +742,18 @@ Partial Class IrsForm1099PatrUc
         Me.chkIsSecondTaxIdNotice.TabIndex = 4
         Me.chkIsSecondTaxIdNotice.UseVisualStyleBackColor = True
         '
-        'Panel19
+        'Panel5
         '
-        Me.Panel19.BackColor = System.Drawing.Color.Transparent
-        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Controls.Add(Me.Label5)
-        Me.Panel19.Controls.Add(Me.Label13)
-        Me.Panel19.Controls.Add(Me.txtYear)
-        Me.Panel19.Location = New System.Drawing.Point(328, 34)
-        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(178, 59)
-        Me.Panel19.TabIndex = 11
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label5)
+        Me.Panel5.Controls.Add(Me.Label13)
+        Me.Panel5.Controls.Add(Me.txtYear)
+        Me.Panel5.Location = New System.Drawing.Point(328, 34)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(178, 59)
+        Me.Panel5.TabIndex = 11
         '
         'Label5
         '
@@ -800,19 +800,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtYear.TabStop = False
         Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel7
+        'Panel6
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label16)
-        Me.Panel7.Controls.Add(Me.Label24)
-        Me.Panel7.Controls.Add(Me.Label24_5)
-        Me.Panel7.Controls.Add(Me.txtAmtPatronage)
-        Me.Panel7.Location = New System.Drawing.Point(328, 92)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(178, 41)
-        Me.Panel7.TabIndex = 12
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label16)
+        Me.Panel6.Controls.Add(Me.Label24)
+        Me.Panel6.Controls.Add(Me.Label24_5)
+        Me.Panel6.Controls.Add(Me.txtAmtPatronage)
+        Me.Panel6.Location = New System.Drawing.Point(328, 92)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(178, 41)
+        Me.Panel6.TabIndex = 12
         '
         'Label16
         '
@@ -869,19 +869,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtPatronage.TabIndex = 3
         Me.txtAmtPatronage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel8
+        'Panel1
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label29)
-        Me.Panel8.Controls.Add(Me.Label40)
-        Me.Panel8.Controls.Add(Me.Label45)
-        Me.Panel8.Controls.Add(Me.txtAmtNonPatronage)
-        Me.Panel8.Location = New System.Drawing.Point(328, 132)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(178, 41)
-        Me.Panel8.TabIndex = 13
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label29)
+        Me.Panel1.Controls.Add(Me.Label40)
+        Me.Panel1.Controls.Add(Me.Label45)
+        Me.Panel1.Controls.Add(Me.txtAmtNonPatronage)
+        Me.Panel1.Location = New System.Drawing.Point(328, 132)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(178, 41)
+        Me.Panel1.TabIndex = 13
         '
         'Label29
         '
@@ -938,19 +938,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtNonPatronage.TabIndex = 3
         Me.txtAmtNonPatronage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel17
+        'Panel24
         '
-        Me.Panel17.BackColor = System.Drawing.Color.Transparent
-        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Controls.Add(Me.Label44)
-        Me.Panel17.Controls.Add(Me.Label42)
-        Me.Panel17.Controls.Add(Me.Label37)
-        Me.Panel17.Controls.Add(Me.txtAmtPerUnit)
-        Me.Panel17.Location = New System.Drawing.Point(328, 172)
-        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(178, 41)
-        Me.Panel17.TabIndex = 14
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label44)
+        Me.Panel24.Controls.Add(Me.Label42)
+        Me.Panel24.Controls.Add(Me.Label37)
+        Me.Panel24.Controls.Add(Me.txtAmtPerUnit)
+        Me.Panel24.Location = New System.Drawing.Point(328, 172)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(178, 41)
+        Me.Panel24.TabIndex = 14
         '
         'Label44
         '
@@ -1007,19 +1007,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtPerUnit.TabIndex = 3
         Me.txtAmtPerUnit.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel28
+        'Panel14
         '
-        Me.Panel28.BackColor = System.Drawing.Color.Transparent
-        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Controls.Add(Me.Label47)
-        Me.Panel28.Controls.Add(Me.Label48)
-        Me.Panel28.Controls.Add(Me.Label46)
-        Me.Panel28.Controls.Add(Me.txtAmtFederalTax)
-        Me.Panel28.Location = New System.Drawing.Point(328, 212)
-        Me.Panel28.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(178, 41)
-        Me.Panel28.TabIndex = 15
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label47)
+        Me.Panel14.Controls.Add(Me.Label48)
+        Me.Panel14.Controls.Add(Me.Label46)
+        Me.Panel14.Controls.Add(Me.txtAmtFederalTax)
+        Me.Panel14.Location = New System.Drawing.Point(328, 212)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(178, 41)
+        Me.Panel14.TabIndex = 15
         '
         'Label47
         '
@@ -1076,19 +1076,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtFederalTax.TabIndex = 3
         Me.txtAmtFederalTax.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel20
+        'Panel11
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Controls.Add(Me.Label49)
-        Me.Panel20.Controls.Add(Me.Label50)
-        Me.Panel20.Controls.Add(Me.Label51)
-        Me.Panel20.Controls.Add(Me.txtAmtNonqualified)
-        Me.Panel20.Location = New System.Drawing.Point(505, 34)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(178, 41)
-        Me.Panel20.TabIndex = 16
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label49)
+        Me.Panel11.Controls.Add(Me.Label50)
+        Me.Panel11.Controls.Add(Me.Label51)
+        Me.Panel11.Controls.Add(Me.txtAmtNonqualified)
+        Me.Panel11.Location = New System.Drawing.Point(505, 34)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(178, 41)
+        Me.Panel11.TabIndex = 16
         '
         'Label49
         '
@@ -1145,19 +1145,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtNonqualified.TabIndex = 3
         Me.txtAmtNonqualified.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel16
+        'Panel12
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label52)
-        Me.Panel16.Controls.Add(Me.Label53)
-        Me.Panel16.Controls.Add(Me.Label15)
-        Me.Panel16.Controls.Add(Me.txtAmtRedemption)
-        Me.Panel16.Location = New System.Drawing.Point(505, 74)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(178, 41)
-        Me.Panel16.TabIndex = 17
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label52)
+        Me.Panel12.Controls.Add(Me.Label53)
+        Me.Panel12.Controls.Add(Me.Label15)
+        Me.Panel12.Controls.Add(Me.txtAmtRedemption)
+        Me.Panel12.Location = New System.Drawing.Point(505, 74)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(178, 41)
+        Me.Panel12.TabIndex = 17
         '
         'Label52
         '
@@ -1214,19 +1214,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtRedemption.TabIndex = 3
         Me.txtAmtRedemption.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel10
+        'Panel13
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label54)
-        Me.Panel10.Controls.Add(Me.Label55)
-        Me.Panel10.Controls.Add(Me.Label9)
-        Me.Panel10.Controls.Add(Me.txtAmtDomestic)
-        Me.Panel10.Location = New System.Drawing.Point(505, 114)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(178, 53)
-        Me.Panel10.TabIndex = 18
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label54)
+        Me.Panel13.Controls.Add(Me.Label55)
+        Me.Panel13.Controls.Add(Me.Label9)
+        Me.Panel13.Controls.Add(Me.txtAmtDomestic)
+        Me.Panel13.Location = New System.Drawing.Point(505, 114)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(178, 53)
+        Me.Panel13.TabIndex = 18
         '
         'Label54
         '
@@ -1283,19 +1283,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtDomestic.TabIndex = 3
         Me.txtAmtDomestic.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel3
+        'Panel15
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label56)
-        Me.Panel3.Controls.Add(Me.Label33)
-        Me.Panel3.Controls.Add(Me.Label26)
-        Me.Panel3.Controls.Add(Me.txtQualifiedPayments)
-        Me.Panel3.Location = New System.Drawing.Point(505, 166)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(178, 41)
-        Me.Panel3.TabIndex = 19
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Controls.Add(Me.Label56)
+        Me.Panel15.Controls.Add(Me.Label33)
+        Me.Panel15.Controls.Add(Me.Label26)
+        Me.Panel15.Controls.Add(Me.txtQualifiedPayments)
+        Me.Panel15.Location = New System.Drawing.Point(505, 166)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(178, 41)
+        Me.Panel15.TabIndex = 19
         '
         'Label56
         '
@@ -1352,19 +1352,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtQualifiedPayments.TabIndex = 3
         Me.txtQualifiedPayments.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel4
+        'Panel18
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label38)
-        Me.Panel4.Controls.Add(Me.Label23)
-        Me.Panel4.Controls.Add(Me.Label1)
-        Me.Panel4.Controls.Add(Me.txtAmtAdjustment)
-        Me.Panel4.Location = New System.Drawing.Point(505, 206)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(178, 41)
-        Me.Panel4.TabIndex = 20
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Controls.Add(Me.Label38)
+        Me.Panel18.Controls.Add(Me.Label23)
+        Me.Panel18.Controls.Add(Me.Label1)
+        Me.Panel18.Controls.Add(Me.txtAmtAdjustment)
+        Me.Panel18.Location = New System.Drawing.Point(505, 206)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel18.Name = "Panel18"
+        Me.Panel18.Size = New System.Drawing.Size(178, 41)
+        Me.Panel18.TabIndex = 20
         '
         'Label38
         '
@@ -1421,19 +1421,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtAdjustment.TabIndex = 3
         Me.txtAmtAdjustment.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel2
+        'Panel19
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label22)
-        Me.Panel2.Controls.Add(Me.Label19)
-        Me.Panel2.Controls.Add(Me.Label41)
-        Me.Panel2.Controls.Add(Me.txtAmtInvestment)
-        Me.Panel2.Location = New System.Drawing.Point(682, 34)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(179, 41)
-        Me.Panel2.TabIndex = 21
+        Me.Panel19.BackColor = System.Drawing.Color.Transparent
+        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel19.Controls.Add(Me.Label22)
+        Me.Panel19.Controls.Add(Me.Label19)
+        Me.Panel19.Controls.Add(Me.Label41)
+        Me.Panel19.Controls.Add(Me.txtAmtInvestment)
+        Me.Panel19.Location = New System.Drawing.Point(682, 34)
+        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel19.Name = "Panel19"
+        Me.Panel19.Size = New System.Drawing.Size(179, 41)
+        Me.Panel19.TabIndex = 21
         '
         'Label22
         '
@@ -1490,19 +1490,19 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtInvestment.TabIndex = 3
         Me.txtAmtInvestment.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel9
+        'Panel7
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label12)
-        Me.Panel9.Controls.Add(Me.Label11)
-        Me.Panel9.Controls.Add(Me.Label10)
-        Me.Panel9.Controls.Add(Me.txtAmtWorkCredit)
-        Me.Panel9.Location = New System.Drawing.Point(682, 74)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(179, 41)
-        Me.Panel9.TabIndex = 22
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label12)
+        Me.Panel7.Controls.Add(Me.Label11)
+        Me.Panel7.Controls.Add(Me.Label10)
+        Me.Panel7.Controls.Add(Me.txtAmtWorkCredit)
+        Me.Panel7.Location = New System.Drawing.Point(682, 74)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(179, 41)
+        Me.Panel7.TabIndex = 22
         '
         'Label12
         '
@@ -1559,20 +1559,20 @@ Partial Class IrsForm1099PatrUc
         Me.txtAmtWorkCredit.TabIndex = 3
         Me.txtAmtWorkCredit.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel5
+        'Panel8
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label30)
-        Me.Panel5.Controls.Add(Me.Label36)
-        Me.Panel5.Controls.Add(Me.Label2)
-        Me.Panel5.Controls.Add(Me.txtAmtOtherCredits)
-        Me.Panel5.Controls.Add(Me.txtOtherCredits)
-        Me.Panel5.Location = New System.Drawing.Point(682, 114)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(179, 71)
-        Me.Panel5.TabIndex = 23
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label30)
+        Me.Panel8.Controls.Add(Me.Label36)
+        Me.Panel8.Controls.Add(Me.Label2)
+        Me.Panel8.Controls.Add(Me.txtAmtOtherCredits)
+        Me.Panel8.Controls.Add(Me.txtOtherCredits)
+        Me.Panel8.Location = New System.Drawing.Point(682, 114)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(179, 71)
+        Me.Panel8.TabIndex = 23
         '
         'Label30
         '
@@ -1644,18 +1644,18 @@ Partial Class IrsForm1099PatrUc
         Me.txtOtherCredits.Size = New System.Drawing.Size(167, 14)
         Me.txtOtherCredits.TabIndex = 4
         '
-        'Panel6
+        'Panel17
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label3)
-        Me.Panel6.Controls.Add(Me.chkIsCoop)
-        Me.Panel6.Controls.Add(Me.Label14)
-        Me.Panel6.Location = New System.Drawing.Point(682, 184)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(179, 41)
-        Me.Panel6.TabIndex = 24
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label3)
+        Me.Panel17.Controls.Add(Me.chkIsCoop)
+        Me.Panel17.Controls.Add(Me.Label14)
+        Me.Panel17.Location = New System.Drawing.Point(682, 184)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(179, 41)
+        Me.Panel17.TabIndex = 24
         '
         'Label3
         '
@@ -1807,30 +1807,30 @@ Partial Class IrsForm1099PatrUc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel28)
         Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label32)
         Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel20)
+        Me.Controls.Add(Me.Panel16)
+        Me.Controls.Add(Me.Panel10)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel5)
+        Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel24)
         Me.Controls.Add(Me.Panel14)
         Me.Controls.Add(Me.Panel11)
+        Me.Controls.Add(Me.Panel12)
         Me.Controls.Add(Me.Panel13)
         Me.Controls.Add(Me.Panel15)
+        Me.Controls.Add(Me.Panel18)
         Me.Controls.Add(Me.Panel19)
         Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.Panel17)
-        Me.Controls.Add(Me.Panel28)
-        Me.Controls.Add(Me.Panel20)
-        Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.Panel10)
-        Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.Panel4)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel9)
-        Me.Controls.Add(Me.Panel5)
-        Me.Controls.Add(Me.Panel6)
         Me.Controls.Add(Me.Label27)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label6)
@@ -1841,28 +1841,28 @@ Partial Class IrsForm1099PatrUc
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1099PatrUc"
         Me.Size = New System.Drawing.Size(865, 478)
-        Me.Panel1.ResumeLayout(False)
-        Me.Panel24.ResumeLayout(False)
-        Me.Panel14.ResumeLayout(False)
-        Me.Panel11.ResumeLayout(False)
-        Me.Panel13.ResumeLayout(False)
-        Me.Panel15.ResumeLayout(False)
-        Me.Panel15.PerformLayout()
-        Me.Panel19.ResumeLayout(False)
-        Me.Panel7.ResumeLayout(False)
-        Me.Panel8.ResumeLayout(False)
-        Me.Panel17.ResumeLayout(False)
         Me.Panel28.ResumeLayout(False)
         Me.Panel20.ResumeLayout(False)
         Me.Panel16.ResumeLayout(False)
         Me.Panel10.ResumeLayout(False)
-        Me.Panel3.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
-        Me.Panel9.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
         Me.Panel5.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
-        Me.Panel6.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel24.ResumeLayout(False)
+        Me.Panel14.ResumeLayout(False)
+        Me.Panel11.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel15.ResumeLayout(False)
+        Me.Panel18.ResumeLayout(False)
+        Me.Panel19.ResumeLayout(False)
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel17.ResumeLayout(False)
+        Me.Panel17.PerformLayout()
         Me.Panel25.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

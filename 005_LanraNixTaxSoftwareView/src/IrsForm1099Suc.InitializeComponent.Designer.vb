@@ -7,28 +7,28 @@ Partial Class IrsForm1099Suc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label56 = New System.Windows.Forms.Label()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -40,38 +40,38 @@ Partial Class IrsForm1099Suc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.txtYear = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.dtpClosingDate = New System.Windows.Forms.TextBox()
-        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.txtAmtGrossProceeds = New System.Windows.Forms.TextBox()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.txtAmtRealEstateTax = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel21 = New System.Windows.Forms.Panel()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
         Me.txtDescription1 = New System.Windows.Forms.TextBox()
         Me.txtDescription2 = New System.Windows.Forms.TextBox()
         Me.txtDescription3 = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.chkIsServices = New System.Windows.Forms.CheckBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.chkIsForeigner = New System.Windows.Forms.CheckBox()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -84,10 +84,12 @@ Partial Class IrsForm1099Suc
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label51 = New System.Windows.Forms.Label()
         Me.lblCalvitroMsg = New System.Windows.Forms.Label()
+        Me.Panel10.SuspendLayout()
+        Me.Panel1.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.Panel14.SuspendLayout()
-        Me.Panel5.SuspendLayout()
         Me.Panel6.SuspendLayout()
+        Me.Panel24.SuspendLayout()
         Me.Panel3.SuspendLayout()
         Me.Panel9.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -95,8 +97,6 @@ Partial Class IrsForm1099Suc
         Me.Panel21.SuspendLayout()
         Me.Panel20.SuspendLayout()
         Me.Panel16.SuspendLayout()
-        Me.Panel10.SuspendLayout()
-        Me.Panel1.SuspendLayout()
         Me.Panel25.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -114,16 +114,16 @@ Partial Class IrsForm1099Suc
         Me.Label56.TabIndex = 0
         Me.Label56.Text = "Form"
         '
-        'Panel4
+        'Panel10
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label33)
-        Me.Panel4.Location = New System.Drawing.Point(57, 5)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(131, 30)
-        Me.Panel4.TabIndex = 1
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label33)
+        Me.Panel10.Location = New System.Drawing.Point(57, 5)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(131, 30)
+        Me.Panel10.TabIndex = 1
         '
         'Label33
         '
@@ -193,16 +193,16 @@ Partial Class IrsForm1099Suc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel14
+        'Panel1
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label7)
-        Me.Panel14.Location = New System.Drawing.Point(478, 4)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(384, 28)
-        Me.Panel14.TabIndex = 6
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label7)
+        Me.Panel1.Location = New System.Drawing.Point(478, 4)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(384, 28)
+        Me.Panel1.TabIndex = 6
         '
         'Label7
         '
@@ -218,21 +218,21 @@ Partial Class IrsForm1099Suc
         Me.Label7.Text = "Proceeds From Real Estate Transactions"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel5
+        'Panel4
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label37)
-        Me.Panel5.Controls.Add(Me.txtFilerName)
-        Me.Panel5.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel5.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel5.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel5.Controls.Add(Me.txtFilerPhone)
-        Me.Panel5.Location = New System.Drawing.Point(4, 34)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(325, 121)
-        Me.Panel5.TabIndex = 7
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label37)
+        Me.Panel4.Controls.Add(Me.txtFilerName)
+        Me.Panel4.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel4.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel4.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel4.Controls.Add(Me.txtFilerPhone)
+        Me.Panel4.Location = New System.Drawing.Point(4, 34)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(325, 121)
+        Me.Panel4.TabIndex = 7
         '
         'Label37
         '
@@ -332,20 +332,20 @@ Partial Class IrsForm1099Suc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel6
+        'Panel14
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label14)
-        Me.Panel6.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel6.Controls.Add(Me.Panel24)
-        Me.Panel6.Controls.Add(Me.Label15)
-        Me.Panel6.Controls.Add(Me.txtFederalNum)
-        Me.Panel6.Location = New System.Drawing.Point(4, 154)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(325, 45)
-        Me.Panel6.TabIndex = 8
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label14)
+        Me.Panel14.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel14.Controls.Add(Me.Panel5)
+        Me.Panel14.Controls.Add(Me.Label15)
+        Me.Panel14.Controls.Add(Me.txtFederalNum)
+        Me.Panel14.Location = New System.Drawing.Point(4, 154)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(325, 45)
+        Me.Panel14.TabIndex = 8
         '
         'Label14
         '
@@ -378,15 +378,15 @@ Partial Class IrsForm1099Suc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel24
+        'Panel5
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Location = New System.Drawing.Point(161, -1)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(1, 39)
-        Me.Panel24.TabIndex = 2
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Location = New System.Drawing.Point(161, -1)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(1, 39)
+        Me.Panel5.TabIndex = 2
         '
         'Label15
         '
@@ -419,26 +419,26 @@ Partial Class IrsForm1099Suc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel3
+        'Panel6
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label47)
-        Me.Panel3.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel3.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel3.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel3.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel3.Controls.Add(Me.txtCompanyName)
-        Me.Panel3.Controls.Add(Me.Label12)
-        Me.Panel3.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel3.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel3.Controls.Add(Me.Label11)
-        Me.Panel3.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel3.Location = New System.Drawing.Point(4, 198)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(325, 154)
-        Me.Panel3.TabIndex = 9
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label47)
+        Me.Panel6.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel6.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel6.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel6.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel6.Controls.Add(Me.txtCompanyName)
+        Me.Panel6.Controls.Add(Me.Label12)
+        Me.Panel6.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel6.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel6.Controls.Add(Me.Label11)
+        Me.Panel6.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel6.Location = New System.Drawing.Point(4, 198)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(325, 154)
+        Me.Panel6.TabIndex = 9
         '
         'Label47
         '
@@ -617,17 +617,17 @@ Partial Class IrsForm1099Suc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel9
+        'Panel24
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label10)
-        Me.Panel9.Controls.Add(Me.txtAccountNumber)
-        Me.Panel9.Location = New System.Drawing.Point(4, 351)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(325, 40)
-        Me.Panel9.TabIndex = 10
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label10)
+        Me.Panel24.Controls.Add(Me.txtAccountNumber)
+        Me.Panel24.Location = New System.Drawing.Point(4, 351)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(325, 40)
+        Me.Panel24.TabIndex = 10
         '
         'Label10
         '
@@ -657,18 +657,18 @@ Partial Class IrsForm1099Suc
         Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel2
+        'Panel3
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label17)
-        Me.Panel2.Controls.Add(Me.Label23)
-        Me.Panel2.Controls.Add(Me.txtYear)
-        Me.Panel2.Location = New System.Drawing.Point(328, 34)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(267, 59)
-        Me.Panel2.TabIndex = 11
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label17)
+        Me.Panel3.Controls.Add(Me.Label23)
+        Me.Panel3.Controls.Add(Me.txtYear)
+        Me.Panel3.Location = New System.Drawing.Point(328, 34)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(267, 59)
+        Me.Panel3.TabIndex = 11
         '
         'Label17
         '
@@ -715,18 +715,18 @@ Partial Class IrsForm1099Suc
         Me.txtYear.TabStop = False
         Me.txtYear.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel11
+        'Panel9
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label9)
-        Me.Panel11.Controls.Add(Me.Label43)
-        Me.Panel11.Controls.Add(Me.dtpClosingDate)
-        Me.Panel11.Location = New System.Drawing.Point(328, 92)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(267, 41)
-        Me.Panel11.TabIndex = 12
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label9)
+        Me.Panel9.Controls.Add(Me.Label43)
+        Me.Panel9.Controls.Add(Me.dtpClosingDate)
+        Me.Panel9.Location = New System.Drawing.Point(328, 92)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(267, 41)
+        Me.Panel9.TabIndex = 12
         '
         'Label9
         '
@@ -769,19 +769,19 @@ Partial Class IrsForm1099Suc
         Me.dtpClosingDate.Size = New System.Drawing.Size(100, 14)
         Me.dtpClosingDate.TabIndex = 2
         '
-        'Panel21
+        'Panel2
         '
-        Me.Panel21.BackColor = System.Drawing.Color.Transparent
-        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Controls.Add(Me.Label38)
-        Me.Panel21.Controls.Add(Me.Label19)
-        Me.Panel21.Controls.Add(Me.Label22)
-        Me.Panel21.Controls.Add(Me.txtAmtGrossProceeds)
-        Me.Panel21.Location = New System.Drawing.Point(328, 132)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(267, 41)
-        Me.Panel21.TabIndex = 13
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label38)
+        Me.Panel2.Controls.Add(Me.Label19)
+        Me.Panel2.Controls.Add(Me.Label22)
+        Me.Panel2.Controls.Add(Me.txtAmtGrossProceeds)
+        Me.Panel2.Location = New System.Drawing.Point(328, 132)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(267, 41)
+        Me.Panel2.TabIndex = 13
         '
         'Label38
         '
@@ -838,19 +838,19 @@ Partial Class IrsForm1099Suc
         Me.txtAmtGrossProceeds.TabIndex = 3
         Me.txtAmtGrossProceeds.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel20
+        'Panel11
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Controls.Add(Me.Label1)
-        Me.Panel20.Controls.Add(Me.Label13)
-        Me.Panel20.Controls.Add(Me.Label41)
-        Me.Panel20.Controls.Add(Me.txtAmtRealEstateTax)
-        Me.Panel20.Location = New System.Drawing.Point(328, 172)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(267, 41)
-        Me.Panel20.TabIndex = 14
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label1)
+        Me.Panel11.Controls.Add(Me.Label13)
+        Me.Panel11.Controls.Add(Me.Label41)
+        Me.Panel11.Controls.Add(Me.txtAmtRealEstateTax)
+        Me.Panel11.Location = New System.Drawing.Point(328, 172)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(267, 41)
+        Me.Panel11.TabIndex = 14
         '
         'Label1
         '
@@ -907,20 +907,20 @@ Partial Class IrsForm1099Suc
         Me.txtAmtRealEstateTax.TabIndex = 3
         Me.txtAmtRealEstateTax.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel16
+        'Panel21
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label26)
-        Me.Panel16.Controls.Add(Me.Label36)
-        Me.Panel16.Controls.Add(Me.txtDescription1)
-        Me.Panel16.Controls.Add(Me.txtDescription2)
-        Me.Panel16.Controls.Add(Me.txtDescription3)
-        Me.Panel16.Location = New System.Drawing.Point(594, 34)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(267, 89)
-        Me.Panel16.TabIndex = 15
+        Me.Panel21.BackColor = System.Drawing.Color.Transparent
+        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel21.Controls.Add(Me.Label26)
+        Me.Panel21.Controls.Add(Me.Label36)
+        Me.Panel21.Controls.Add(Me.txtDescription1)
+        Me.Panel21.Controls.Add(Me.txtDescription2)
+        Me.Panel21.Controls.Add(Me.txtDescription3)
+        Me.Panel21.Location = New System.Drawing.Point(594, 34)
+        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel21.Name = "Panel21"
+        Me.Panel21.Size = New System.Drawing.Size(267, 89)
+        Me.Panel21.TabIndex = 15
         '
         'Label26
         '
@@ -993,18 +993,18 @@ Partial Class IrsForm1099Suc
         Me.txtDescription3.Size = New System.Drawing.Size(255, 14)
         Me.txtDescription3.TabIndex = 4
         '
-        'Panel10
+        'Panel20
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label2)
-        Me.Panel10.Controls.Add(Me.chkIsServices)
-        Me.Panel10.Controls.Add(Me.Label3)
-        Me.Panel10.Location = New System.Drawing.Point(594, 122)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(267, 66)
-        Me.Panel10.TabIndex = 16
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Controls.Add(Me.Label2)
+        Me.Panel20.Controls.Add(Me.chkIsServices)
+        Me.Panel20.Controls.Add(Me.Label3)
+        Me.Panel20.Location = New System.Drawing.Point(594, 122)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(267, 66)
+        Me.Panel20.TabIndex = 16
         '
         'Label2
         '
@@ -1044,18 +1044,18 @@ Partial Class IrsForm1099Suc
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "Check here if the transferor received or will receive property or services as part of the consideration"
         '
-        'Panel1
+        'Panel16
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label4)
-        Me.Panel1.Controls.Add(Me.chkIsForeigner)
-        Me.Panel1.Controls.Add(Me.Label8)
-        Me.Panel1.Location = New System.Drawing.Point(594, 187)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(267, 79)
-        Me.Panel1.TabIndex = 17
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label4)
+        Me.Panel16.Controls.Add(Me.chkIsForeigner)
+        Me.Panel16.Controls.Add(Me.Label8)
+        Me.Panel16.Location = New System.Drawing.Point(594, 187)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(267, 79)
+        Me.Panel16.TabIndex = 17
         '
         'Label4
         '
@@ -1221,14 +1221,16 @@ Partial Class IrsForm1099Suc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label56)
-        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.Panel10)
         Me.Controls.Add(Me.Label59)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.chkIsCorrected)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Panel14)
-        Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel24)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel9)
         Me.Controls.Add(Me.Panel2)
@@ -1236,8 +1238,6 @@ Partial Class IrsForm1099Suc
         Me.Controls.Add(Me.Panel21)
         Me.Controls.Add(Me.Panel20)
         Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.Panel10)
-        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label60)
         Me.Controls.Add(Me.Label58)
@@ -1249,21 +1249,21 @@ Partial Class IrsForm1099Suc
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm1099Suc"
         Me.Size = New System.Drawing.Size(865, 503)
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.Panel14.ResumeLayout(False)
-        Me.Panel5.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
+        Me.Panel24.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
         Me.Panel9.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel11.ResumeLayout(False)
         Me.Panel21.ResumeLayout(False)
         Me.Panel20.ResumeLayout(False)
+        Me.Panel20.PerformLayout()
         Me.Panel16.ResumeLayout(False)
-        Me.Panel10.ResumeLayout(False)
-        Me.Panel10.PerformLayout()
-        Me.Panel1.ResumeLayout(False)
-        Me.Panel1.PerformLayout()
+        Me.Panel16.PerformLayout()
         Me.Panel25.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

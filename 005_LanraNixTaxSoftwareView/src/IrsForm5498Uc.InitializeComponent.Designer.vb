@@ -10,28 +10,28 @@ Partial Class IrsForm5498Uc
         Me.insRepayments = New System.Windows.Forms.Label()
         Me.insPostponed = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
-        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.chkIsVoid = New System.Windows.Forms.CheckBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.chkIsCorrected = New System.Windows.Forms.CheckBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel29 = New System.Windows.Forms.Panel()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label24_17 = New System.Windows.Forms.Label()
         Me.txtTaxpayerNo = New System.Windows.Forms.TextBox()
-        Me.Panel27 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.txtFederalNum = New System.Windows.Forms.TextBox()
-        Me.Panel26 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.txtRecipientNameFirst = New System.Windows.Forms.TextBox()
         Me.txtRecipientNameMiddleInitial = New System.Windows.Forms.TextBox()
@@ -43,109 +43,109 @@ Partial Class IrsForm5498Uc
         Me.txtRecipientAddressLine2 = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txtRecipientAddressCityStateZip = New System.Windows.Forms.TextBox()
-        Me.Panel25 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtAccountNumber = New System.Windows.Forms.TextBox()
-        Me.Panel24 = New System.Windows.Forms.Panel()
+        Me.Panel21 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.lblFormYear = New System.Windows.Forms.Label()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel22 = New System.Windows.Forms.Panel()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label60 = New System.Windows.Forms.Label()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.txtAmtIraContributions = New System.Windows.Forms.TextBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.txtAmtRollover = New System.Windows.Forms.TextBox()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.txtAmtRothIraConversion = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label39 = New System.Windows.Forms.Label()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.txtAmtRecharacterized = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel23 = New System.Windows.Forms.Panel()
         Me.Label55 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.txtAmtFairMarket = New System.Windows.Forms.TextBox()
-        Me.Panel29 = New System.Windows.Forms.Panel()
+        Me.Panel28 = New System.Windows.Forms.Panel()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.txtAmtLifeInsurance = New System.Windows.Forms.TextBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.Label62 = New System.Windows.Forms.Label()
-        Me.chkIsIRA = New System.Windows.Forms.CheckBox()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label63 = New System.Windows.Forms.Label()
-        Me.chkIsSEP = New System.Windows.Forms.CheckBox()
+        Me.chkIsIRA = New System.Windows.Forms.CheckBox()
         Me.Label54 = New System.Windows.Forms.Label()
-        Me.chkIsSIMPLE = New System.Windows.Forms.CheckBox()
+        Me.chkIsSEP = New System.Windows.Forms.CheckBox()
         Me.Label51 = New System.Windows.Forms.Label()
-        Me.chkIsRothIRA = New System.Windows.Forms.CheckBox()
+        Me.chkIsSIMPLE = New System.Windows.Forms.CheckBox()
         Me.Label61 = New System.Windows.Forms.Label()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.chkIsRothIRA = New System.Windows.Forms.CheckBox()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.Panel19 = New System.Windows.Forms.Panel()
         Me.Label64 = New System.Windows.Forms.Label()
         Me.Label65 = New System.Windows.Forms.Label()
         Me.Label74 = New System.Windows.Forms.Label()
         Me.txtAmtSEP = New System.Windows.Forms.TextBox()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
         Me.Label73 = New System.Windows.Forms.Label()
         Me.Label72 = New System.Windows.Forms.Label()
         Me.Label71 = New System.Windows.Forms.Label()
         Me.txtAmtSIMPLE = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label70 = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.txtAmtRothIRA = New System.Windows.Forms.TextBox()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.chkIsRMD = New System.Windows.Forms.CheckBox()
         Me.Label52 = New System.Windows.Forms.Label()
-        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Label50 = New System.Windows.Forms.Label()
         Me.Label49 = New System.Windows.Forms.Label()
         Me.dptDateRMD = New System.Windows.Forms.TextBox()
-        Me.Panel22 = New System.Windows.Forms.Panel()
+        Me.Panel27 = New System.Windows.Forms.Panel()
         Me.Label42 = New System.Windows.Forms.Label()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.txtAmtRMD = New System.Windows.Forms.TextBox()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel26 = New System.Windows.Forms.Panel()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtAmtPostponed = New System.Windows.Forms.TextBox()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel25 = New System.Windows.Forms.Panel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.txtYearPostponed = New System.Windows.Forms.TextBox()
-        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Panel24 = New System.Windows.Forms.Panel()
         Me.Label46 = New System.Windows.Forms.Label()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.txtCodePostponed = New System.Windows.Forms.TextBox()
-        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label44 = New System.Windows.Forms.Label()
         Me.Label66 = New System.Windows.Forms.Label()
         Me.Label69 = New System.Windows.Forms.Label()
         Me.txtAmtRepayments = New System.Windows.Forms.TextBox()
-        Me.Panel28 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label67 = New System.Windows.Forms.Label()
         Me.Label68 = New System.Windows.Forms.Label()
         Me.txtCodeRepayments = New System.Windows.Forms.TextBox()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.txtAmtAssetFairMarket = New System.Windows.Forms.TextBox()
-        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.txtCodeAsset = New System.Windows.Forms.TextBox()
@@ -159,22 +159,10 @@ Partial Class IrsForm5498Uc
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Panel32 = New System.Windows.Forms.Panel()
         Me.Label33 = New System.Windows.Forms.Label()
-        Me.Panel17.SuspendLayout()
-        Me.Panel4.SuspendLayout()
-        Me.Panel13.SuspendLayout()
-        Me.Panel18.SuspendLayout()
-        Me.Panel26.SuspendLayout()
-        Me.Panel25.SuspendLayout()
-        Me.Panel24.SuspendLayout()
-        Me.Panel6.SuspendLayout()
-        Me.Panel5.SuspendLayout()
-        Me.Panel16.SuspendLayout()
-        Me.Panel9.SuspendLayout()
         Me.Panel10.SuspendLayout()
         Me.Panel29.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        Me.Panel12.SuspendLayout()
         Me.Panel11.SuspendLayout()
         Me.Panel14.SuspendLayout()
         Me.Panel21.SuspendLayout()
@@ -186,6 +174,18 @@ Partial Class IrsForm5498Uc
         Me.Panel28.SuspendLayout()
         Me.Panel20.SuspendLayout()
         Me.Panel19.SuspendLayout()
+        Me.Panel17.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.Panel18.SuspendLayout()
+        Me.Panel27.SuspendLayout()
+        Me.Panel26.SuspendLayout()
+        Me.Panel25.SuspendLayout()
+        Me.Panel24.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.Panel16.SuspendLayout()
+        Me.Panel9.SuspendLayout()
         Me.Panel31.SuspendLayout()
         Me.Panel30.SuspendLayout()
         Me.Panel3.SuspendLayout()
@@ -219,7 +219,7 @@ Partial Class IrsForm5498Uc
         Me.insRepayments.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.insRepayments.Size = New System.Drawing.Size(260, 42)
         Me.insRepayments.TabIndex = 1
-        Me.insRepayments.Text = "Box 14b code: QR (qualified reservist), BA (birth or adoption) or QD (qualified disaster) (see the 5498 instructions)."
+        Me.insRepayments.Text = "Box 14b code: QR (qualified reservist), BA (birth or adoption) or DD (disaster) (see the 5498 instructions)."
         Me.insRepayments.Visible = False
         '
         'insPostponed
@@ -234,7 +234,7 @@ Partial Class IrsForm5498Uc
         Me.insPostponed.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.insPostponed.Size = New System.Drawing.Size(260, 42)
         Me.insPostponed.TabIndex = 2
-        Me.insPostponed.Text = "Box 13c code: PO, FD, SC, or EO or PL followed by the order or law number (see the 5498 instructions)."
+        Me.insPostponed.Text = "Box 13c code: FD, PL, EO or SC (see the 5498 instructions)."
         Me.insPostponed.Visible = False
         '
         'Label30
@@ -251,16 +251,16 @@ Partial Class IrsForm5498Uc
         Me.Label30.TabIndex = 3
         Me.Label30.Text = "Form"
         '
-        'Panel17
+        'Panel10
         '
-        Me.Panel17.BackColor = System.Drawing.Color.Transparent
-        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Controls.Add(Me.Label14)
-        Me.Panel17.Location = New System.Drawing.Point(57, 5)
-        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(131, 30)
-        Me.Panel17.TabIndex = 4
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label14)
+        Me.Panel10.Location = New System.Drawing.Point(57, 5)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(131, 30)
+        Me.Panel10.TabIndex = 4
         '
         'Label14
         '
@@ -330,16 +330,16 @@ Partial Class IrsForm5498Uc
         Me.chkIsCorrected.TabStop = False
         Me.chkIsCorrected.UseVisualStyleBackColor = True
         '
-        'Panel4
+        'Panel29
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label16)
-        Me.Panel4.Location = New System.Drawing.Point(478, 4)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(384, 28)
-        Me.Panel4.TabIndex = 9
+        Me.Panel29.BackColor = System.Drawing.Color.Transparent
+        Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel29.Controls.Add(Me.Label16)
+        Me.Panel29.Location = New System.Drawing.Point(478, 4)
+        Me.Panel29.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel29.Name = "Panel29"
+        Me.Panel29.Size = New System.Drawing.Size(384, 28)
+        Me.Panel29.TabIndex = 9
         '
         'Label16
         '
@@ -355,21 +355,21 @@ Partial Class IrsForm5498Uc
         Me.Label16.Text = "IRA Contribution Information"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel13
+        'Panel1
         '
-        Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Controls.Add(Me.Label13)
-        Me.Panel13.Controls.Add(Me.txtFilerName)
-        Me.Panel13.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel13.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel13.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel13.Controls.Add(Me.txtFilerPhone)
-        Me.Panel13.Location = New System.Drawing.Point(4, 34)
-        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(325, 121)
-        Me.Panel13.TabIndex = 10
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label13)
+        Me.Panel1.Controls.Add(Me.txtFilerName)
+        Me.Panel1.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel1.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel1.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel1.Controls.Add(Me.txtFilerPhone)
+        Me.Panel1.Location = New System.Drawing.Point(4, 34)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(325, 121)
+        Me.Panel1.TabIndex = 10
         '
         'Label13
         '
@@ -469,20 +469,20 @@ Partial Class IrsForm5498Uc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel18
+        'Panel2
         '
-        Me.Panel18.BackColor = System.Drawing.Color.Transparent
-        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Controls.Add(Me.Label24_17)
-        Me.Panel18.Controls.Add(Me.txtTaxpayerNo)
-        Me.Panel18.Controls.Add(Me.Panel27)
-        Me.Panel18.Controls.Add(Me.Label20)
-        Me.Panel18.Controls.Add(Me.txtFederalNum)
-        Me.Panel18.Location = New System.Drawing.Point(4, 154)
-        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(325, 45)
-        Me.Panel18.TabIndex = 11
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label24_17)
+        Me.Panel2.Controls.Add(Me.txtTaxpayerNo)
+        Me.Panel2.Controls.Add(Me.Panel12)
+        Me.Panel2.Controls.Add(Me.Label20)
+        Me.Panel2.Controls.Add(Me.txtFederalNum)
+        Me.Panel2.Location = New System.Drawing.Point(4, 154)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(325, 45)
+        Me.Panel2.TabIndex = 11
         '
         'Label24_17
         '
@@ -515,15 +515,15 @@ Partial Class IrsForm5498Uc
         Me.txtTaxpayerNo.TabStop = False
         Me.txtTaxpayerNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel27
+        'Panel12
         '
-        Me.Panel27.BackColor = System.Drawing.Color.Transparent
-        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Location = New System.Drawing.Point(161, -1)
-        Me.Panel27.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel27.Name = "Panel27"
-        Me.Panel27.Size = New System.Drawing.Size(1, 39)
-        Me.Panel27.TabIndex = 2
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Location = New System.Drawing.Point(161, -1)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(1, 39)
+        Me.Panel12.TabIndex = 2
         '
         'Label20
         '
@@ -556,26 +556,26 @@ Partial Class IrsForm5498Uc
         Me.txtFederalNum.TabStop = False
         Me.txtFederalNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Panel26
+        'Panel11
         '
-        Me.Panel26.BackColor = System.Drawing.Color.Transparent
-        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Controls.Add(Me.Label57)
-        Me.Panel26.Controls.Add(Me.txtRecipientNameFirst)
-        Me.Panel26.Controls.Add(Me.txtRecipientNameMiddleInitial)
-        Me.Panel26.Controls.Add(Me.txtRecipientNameLast)
-        Me.Panel26.Controls.Add(Me.txtRecipientNameSuffix)
-        Me.Panel26.Controls.Add(Me.txtCompanyName)
-        Me.Panel26.Controls.Add(Me.Label36)
-        Me.Panel26.Controls.Add(Me.txtRecipientAddressLine1)
-        Me.Panel26.Controls.Add(Me.txtRecipientAddressLine2)
-        Me.Panel26.Controls.Add(Me.Label2)
-        Me.Panel26.Controls.Add(Me.txtRecipientAddressCityStateZip)
-        Me.Panel26.Location = New System.Drawing.Point(4, 198)
-        Me.Panel26.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel26.Name = "Panel26"
-        Me.Panel26.Size = New System.Drawing.Size(325, 154)
-        Me.Panel26.TabIndex = 12
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label57)
+        Me.Panel11.Controls.Add(Me.txtRecipientNameFirst)
+        Me.Panel11.Controls.Add(Me.txtRecipientNameMiddleInitial)
+        Me.Panel11.Controls.Add(Me.txtRecipientNameLast)
+        Me.Panel11.Controls.Add(Me.txtRecipientNameSuffix)
+        Me.Panel11.Controls.Add(Me.txtCompanyName)
+        Me.Panel11.Controls.Add(Me.Label36)
+        Me.Panel11.Controls.Add(Me.txtRecipientAddressLine1)
+        Me.Panel11.Controls.Add(Me.txtRecipientAddressLine2)
+        Me.Panel11.Controls.Add(Me.Label2)
+        Me.Panel11.Controls.Add(Me.txtRecipientAddressCityStateZip)
+        Me.Panel11.Location = New System.Drawing.Point(4, 198)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(325, 154)
+        Me.Panel11.TabIndex = 12
         '
         'Label57
         '
@@ -754,17 +754,17 @@ Partial Class IrsForm5498Uc
         Me.txtRecipientAddressCityStateZip.TabIndex = 10
         Me.txtRecipientAddressCityStateZip.TabStop = False
         '
-        'Panel25
+        'Panel14
         '
-        Me.Panel25.BackColor = System.Drawing.Color.Transparent
-        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel25.Controls.Add(Me.Label3)
-        Me.Panel25.Controls.Add(Me.txtAccountNumber)
-        Me.Panel25.Location = New System.Drawing.Point(4, 351)
-        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel25.Name = "Panel25"
-        Me.Panel25.Size = New System.Drawing.Size(325, 40)
-        Me.Panel25.TabIndex = 13
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label3)
+        Me.Panel14.Controls.Add(Me.txtAccountNumber)
+        Me.Panel14.Location = New System.Drawing.Point(4, 351)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(325, 40)
+        Me.Panel14.TabIndex = 13
         '
         'Label3
         '
@@ -794,18 +794,18 @@ Partial Class IrsForm5498Uc
         Me.txtAccountNumber.Size = New System.Drawing.Size(313, 14)
         Me.txtAccountNumber.TabIndex = 1
         '
-        'Panel24
+        'Panel21
         '
-        Me.Panel24.BackColor = System.Drawing.Color.Transparent
-        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel24.Controls.Add(Me.Label4)
-        Me.Panel24.Controls.Add(Me.Label8)
-        Me.Panel24.Controls.Add(Me.lblFormYear)
-        Me.Panel24.Location = New System.Drawing.Point(328, 34)
-        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel24.Name = "Panel24"
-        Me.Panel24.Size = New System.Drawing.Size(178, 59)
-        Me.Panel24.TabIndex = 14
+        Me.Panel21.BackColor = System.Drawing.Color.Transparent
+        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel21.Controls.Add(Me.Label4)
+        Me.Panel21.Controls.Add(Me.Label8)
+        Me.Panel21.Controls.Add(Me.lblFormYear)
+        Me.Panel21.Location = New System.Drawing.Point(328, 34)
+        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel21.Name = "Panel21"
+        Me.Panel21.Size = New System.Drawing.Size(178, 59)
+        Me.Panel21.TabIndex = 14
         '
         'Label4
         '
@@ -848,19 +848,19 @@ Partial Class IrsForm5498Uc
         Me.lblFormYear.TabIndex = 2
         Me.lblFormYear.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'Panel6
+        'Panel22
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label17)
-        Me.Panel6.Controls.Add(Me.Label60)
-        Me.Panel6.Controls.Add(Me.Label47)
-        Me.Panel6.Controls.Add(Me.txtAmtIraContributions)
-        Me.Panel6.Location = New System.Drawing.Point(328, 92)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(178, 66)
-        Me.Panel6.TabIndex = 15
+        Me.Panel22.BackColor = System.Drawing.Color.Transparent
+        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel22.Controls.Add(Me.Label17)
+        Me.Panel22.Controls.Add(Me.Label60)
+        Me.Panel22.Controls.Add(Me.Label47)
+        Me.Panel22.Controls.Add(Me.txtAmtIraContributions)
+        Me.Panel22.Location = New System.Drawing.Point(328, 92)
+        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel22.Name = "Panel22"
+        Me.Panel22.Size = New System.Drawing.Size(178, 66)
+        Me.Panel22.TabIndex = 15
         '
         'Label17
         '
@@ -917,19 +917,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtIraContributions.TabIndex = 3
         Me.txtAmtIraContributions.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel5
+        'Panel7
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label31)
-        Me.Panel5.Controls.Add(Me.Label9)
-        Me.Panel5.Controls.Add(Me.Label23)
-        Me.Panel5.Controls.Add(Me.txtAmtRollover)
-        Me.Panel5.Location = New System.Drawing.Point(328, 157)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(178, 41)
-        Me.Panel5.TabIndex = 16
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label31)
+        Me.Panel7.Controls.Add(Me.Label9)
+        Me.Panel7.Controls.Add(Me.Label23)
+        Me.Panel7.Controls.Add(Me.txtAmtRollover)
+        Me.Panel7.Location = New System.Drawing.Point(328, 157)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(178, 41)
+        Me.Panel7.TabIndex = 16
         '
         'Label31
         '
@@ -986,19 +986,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtRollover.TabIndex = 3
         Me.txtAmtRollover.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel16
+        'Panel8
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label29)
-        Me.Panel16.Controls.Add(Me.Label32)
-        Me.Panel16.Controls.Add(Me.Label35)
-        Me.Panel16.Controls.Add(Me.txtAmtRothIraConversion)
-        Me.Panel16.Location = New System.Drawing.Point(328, 197)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(178, 41)
-        Me.Panel16.TabIndex = 17
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label29)
+        Me.Panel8.Controls.Add(Me.Label32)
+        Me.Panel8.Controls.Add(Me.Label35)
+        Me.Panel8.Controls.Add(Me.txtAmtRothIraConversion)
+        Me.Panel8.Location = New System.Drawing.Point(328, 197)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(178, 41)
+        Me.Panel8.TabIndex = 17
         '
         'Label29
         '
@@ -1055,19 +1055,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtRothIraConversion.TabIndex = 3
         Me.txtAmtRothIraConversion.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel9
+        'Panel15
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label39)
-        Me.Panel9.Controls.Add(Me.Label40)
-        Me.Panel9.Controls.Add(Me.Label58)
-        Me.Panel9.Controls.Add(Me.txtAmtRecharacterized)
-        Me.Panel9.Location = New System.Drawing.Point(328, 237)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(178, 41)
-        Me.Panel9.TabIndex = 18
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Controls.Add(Me.Label39)
+        Me.Panel15.Controls.Add(Me.Label40)
+        Me.Panel15.Controls.Add(Me.Label58)
+        Me.Panel15.Controls.Add(Me.txtAmtRecharacterized)
+        Me.Panel15.Location = New System.Drawing.Point(328, 237)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(178, 41)
+        Me.Panel15.TabIndex = 18
         '
         'Label39
         '
@@ -1124,19 +1124,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtRecharacterized.TabIndex = 3
         Me.txtAmtRecharacterized.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel10
+        'Panel23
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label55)
-        Me.Panel10.Controls.Add(Me.Label59)
-        Me.Panel10.Controls.Add(Me.Label21)
-        Me.Panel10.Controls.Add(Me.txtAmtFairMarket)
-        Me.Panel10.Location = New System.Drawing.Point(328, 277)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(178, 41)
-        Me.Panel10.TabIndex = 19
+        Me.Panel23.BackColor = System.Drawing.Color.Transparent
+        Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel23.Controls.Add(Me.Label55)
+        Me.Panel23.Controls.Add(Me.Label59)
+        Me.Panel23.Controls.Add(Me.Label21)
+        Me.Panel23.Controls.Add(Me.txtAmtFairMarket)
+        Me.Panel23.Location = New System.Drawing.Point(328, 277)
+        Me.Panel23.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel23.Name = "Panel23"
+        Me.Panel23.Size = New System.Drawing.Size(178, 41)
+        Me.Panel23.TabIndex = 19
         '
         'Label55
         '
@@ -1193,19 +1193,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtFairMarket.TabIndex = 3
         Me.txtAmtFairMarket.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel29
+        'Panel28
         '
-        Me.Panel29.BackColor = System.Drawing.Color.Transparent
-        Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel29.Controls.Add(Me.Label25)
-        Me.Panel29.Controls.Add(Me.Label28)
-        Me.Panel29.Controls.Add(Me.Label48)
-        Me.Panel29.Controls.Add(Me.txtAmtLifeInsurance)
-        Me.Panel29.Location = New System.Drawing.Point(328, 317)
-        Me.Panel29.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel29.Name = "Panel29"
-        Me.Panel29.Size = New System.Drawing.Size(178, 53)
-        Me.Panel29.TabIndex = 20
+        Me.Panel28.BackColor = System.Drawing.Color.Transparent
+        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel28.Controls.Add(Me.Label25)
+        Me.Panel28.Controls.Add(Me.Label28)
+        Me.Panel28.Controls.Add(Me.Label48)
+        Me.Panel28.Controls.Add(Me.txtAmtLifeInsurance)
+        Me.Panel28.Location = New System.Drawing.Point(328, 317)
+        Me.Panel28.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel28.Name = "Panel28"
+        Me.Panel28.Size = New System.Drawing.Size(178, 53)
+        Me.Panel28.TabIndex = 20
         '
         'Label25
         '
@@ -1262,37 +1262,37 @@ Partial Class IrsForm5498Uc
         Me.txtAmtLifeInsurance.TabIndex = 3
         Me.txtAmtLifeInsurance.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel1
+        'Panel20
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label62)
-        Me.Panel1.Controls.Add(Me.chkIsIRA)
-        Me.Panel1.Controls.Add(Me.Label63)
-        Me.Panel1.Controls.Add(Me.chkIsSEP)
-        Me.Panel1.Controls.Add(Me.Label54)
-        Me.Panel1.Controls.Add(Me.chkIsSIMPLE)
-        Me.Panel1.Controls.Add(Me.Label51)
-        Me.Panel1.Controls.Add(Me.chkIsRothIRA)
-        Me.Panel1.Controls.Add(Me.Label61)
-        Me.Panel1.Location = New System.Drawing.Point(505, 34)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(178, 42)
-        Me.Panel1.TabIndex = 21
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Controls.Add(Me.Label63)
+        Me.Panel20.Controls.Add(Me.chkIsIRA)
+        Me.Panel20.Controls.Add(Me.Label54)
+        Me.Panel20.Controls.Add(Me.chkIsSEP)
+        Me.Panel20.Controls.Add(Me.Label51)
+        Me.Panel20.Controls.Add(Me.chkIsSIMPLE)
+        Me.Panel20.Controls.Add(Me.Label61)
+        Me.Panel20.Controls.Add(Me.chkIsRothIRA)
+        Me.Panel20.Controls.Add(Me.Label62)
+        Me.Panel20.Location = New System.Drawing.Point(505, 34)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(178, 42)
+        Me.Panel20.TabIndex = 21
         '
-        'Label62
+        'Label63
         '
-        Me.Label62.BackColor = System.Drawing.Color.Transparent
-        Me.Label62.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label62.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label62.Location = New System.Drawing.Point(1, 0)
-        Me.Label62.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label62.Name = "Label62"
-        Me.Label62.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label62.Size = New System.Drawing.Size(17, 16)
-        Me.Label62.TabIndex = 0
-        Me.Label62.Text = "7"
+        Me.Label63.BackColor = System.Drawing.Color.Transparent
+        Me.Label63.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label63.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label63.Location = New System.Drawing.Point(1, 0)
+        Me.Label63.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label63.Name = "Label63"
+        Me.Label63.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label63.Size = New System.Drawing.Size(17, 16)
+        Me.Label63.TabIndex = 0
+        Me.Label63.Text = "7"
         '
         'chkIsIRA
         '
@@ -1306,18 +1306,18 @@ Partial Class IrsForm5498Uc
         Me.chkIsIRA.TabIndex = 1
         Me.chkIsIRA.UseVisualStyleBackColor = True
         '
-        'Label63
+        'Label54
         '
-        Me.Label63.BackColor = System.Drawing.Color.Transparent
-        Me.Label63.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label63.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label63.Location = New System.Drawing.Point(39, 3)
-        Me.Label63.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label63.Name = "Label63"
-        Me.Label63.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label63.Size = New System.Drawing.Size(58, 14)
-        Me.Label63.TabIndex = 2
-        Me.Label63.Text = "IRA"
+        Me.Label54.BackColor = System.Drawing.Color.Transparent
+        Me.Label54.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label54.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label54.Location = New System.Drawing.Point(39, 3)
+        Me.Label54.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label54.Name = "Label54"
+        Me.Label54.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label54.Size = New System.Drawing.Size(58, 14)
+        Me.Label54.TabIndex = 2
+        Me.Label54.Text = "IRA"
         '
         'chkIsSEP
         '
@@ -1331,18 +1331,18 @@ Partial Class IrsForm5498Uc
         Me.chkIsSEP.TabIndex = 3
         Me.chkIsSEP.UseVisualStyleBackColor = True
         '
-        'Label54
+        'Label51
         '
-        Me.Label54.BackColor = System.Drawing.Color.Transparent
-        Me.Label54.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label54.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label54.Location = New System.Drawing.Point(117, 3)
-        Me.Label54.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label54.Name = "Label54"
-        Me.Label54.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label54.Size = New System.Drawing.Size(58, 14)
-        Me.Label54.TabIndex = 4
-        Me.Label54.Text = "SEP"
+        Me.Label51.BackColor = System.Drawing.Color.Transparent
+        Me.Label51.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label51.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label51.Location = New System.Drawing.Point(117, 3)
+        Me.Label51.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label51.Name = "Label51"
+        Me.Label51.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label51.Size = New System.Drawing.Size(58, 14)
+        Me.Label51.TabIndex = 4
+        Me.Label51.Text = "SEP"
         '
         'chkIsSIMPLE
         '
@@ -1356,18 +1356,18 @@ Partial Class IrsForm5498Uc
         Me.chkIsSIMPLE.TabIndex = 5
         Me.chkIsSIMPLE.UseVisualStyleBackColor = True
         '
-        'Label51
+        'Label61
         '
-        Me.Label51.BackColor = System.Drawing.Color.Transparent
-        Me.Label51.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label51.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label51.Location = New System.Drawing.Point(39, 21)
-        Me.Label51.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label51.Name = "Label51"
-        Me.Label51.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label51.Size = New System.Drawing.Size(58, 14)
-        Me.Label51.TabIndex = 6
-        Me.Label51.Text = "SIMPLE"
+        Me.Label61.BackColor = System.Drawing.Color.Transparent
+        Me.Label61.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label61.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label61.Location = New System.Drawing.Point(39, 21)
+        Me.Label61.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label61.Name = "Label61"
+        Me.Label61.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label61.Size = New System.Drawing.Size(58, 14)
+        Me.Label61.TabIndex = 6
+        Me.Label61.Text = "SIMPLE"
         '
         'chkIsRothIRA
         '
@@ -1381,32 +1381,32 @@ Partial Class IrsForm5498Uc
         Me.chkIsRothIRA.TabIndex = 7
         Me.chkIsRothIRA.UseVisualStyleBackColor = True
         '
-        'Label61
+        'Label62
         '
-        Me.Label61.BackColor = System.Drawing.Color.Transparent
-        Me.Label61.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label61.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label61.Location = New System.Drawing.Point(117, 21)
-        Me.Label61.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label61.Name = "Label61"
-        Me.Label61.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label61.Size = New System.Drawing.Size(58, 14)
-        Me.Label61.TabIndex = 8
-        Me.Label61.Text = "Roth IRA"
+        Me.Label62.BackColor = System.Drawing.Color.Transparent
+        Me.Label62.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label62.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label62.Location = New System.Drawing.Point(117, 21)
+        Me.Label62.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label62.Name = "Label62"
+        Me.Label62.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label62.Size = New System.Drawing.Size(58, 14)
+        Me.Label62.TabIndex = 8
+        Me.Label62.Text = "Roth IRA"
         '
-        'Panel2
+        'Panel19
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label64)
-        Me.Panel2.Controls.Add(Me.Label65)
-        Me.Panel2.Controls.Add(Me.Label74)
-        Me.Panel2.Controls.Add(Me.txtAmtSEP)
-        Me.Panel2.Location = New System.Drawing.Point(505, 75)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(178, 41)
-        Me.Panel2.TabIndex = 22
+        Me.Panel19.BackColor = System.Drawing.Color.Transparent
+        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel19.Controls.Add(Me.Label64)
+        Me.Panel19.Controls.Add(Me.Label65)
+        Me.Panel19.Controls.Add(Me.Label74)
+        Me.Panel19.Controls.Add(Me.txtAmtSEP)
+        Me.Panel19.Location = New System.Drawing.Point(505, 75)
+        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel19.Name = "Panel19"
+        Me.Panel19.Size = New System.Drawing.Size(178, 41)
+        Me.Panel19.TabIndex = 22
         '
         'Label64
         '
@@ -1463,19 +1463,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtSEP.TabIndex = 3
         Me.txtAmtSEP.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel12
+        'Panel17
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Controls.Add(Me.Label73)
-        Me.Panel12.Controls.Add(Me.Label72)
-        Me.Panel12.Controls.Add(Me.Label71)
-        Me.Panel12.Controls.Add(Me.txtAmtSIMPLE)
-        Me.Panel12.Location = New System.Drawing.Point(505, 115)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(178, 41)
-        Me.Panel12.TabIndex = 23
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label73)
+        Me.Panel17.Controls.Add(Me.Label72)
+        Me.Panel17.Controls.Add(Me.Label71)
+        Me.Panel17.Controls.Add(Me.txtAmtSIMPLE)
+        Me.Panel17.Location = New System.Drawing.Point(505, 115)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(178, 41)
+        Me.Panel17.TabIndex = 23
         '
         'Label73
         '
@@ -1532,19 +1532,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtSIMPLE.TabIndex = 3
         Me.txtAmtSIMPLE.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel11
+        'Panel4
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label70)
-        Me.Panel11.Controls.Add(Me.Label37)
-        Me.Panel11.Controls.Add(Me.Label45)
-        Me.Panel11.Controls.Add(Me.txtAmtRothIRA)
-        Me.Panel11.Location = New System.Drawing.Point(505, 155)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(178, 41)
-        Me.Panel11.TabIndex = 24
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label70)
+        Me.Panel4.Controls.Add(Me.Label37)
+        Me.Panel4.Controls.Add(Me.Label45)
+        Me.Panel4.Controls.Add(Me.txtAmtRothIRA)
+        Me.Panel4.Location = New System.Drawing.Point(505, 155)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(178, 41)
+        Me.Panel4.TabIndex = 24
         '
         'Label70
         '
@@ -1601,18 +1601,18 @@ Partial Class IrsForm5498Uc
         Me.txtAmtRothIRA.TabIndex = 3
         Me.txtAmtRothIRA.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel14
+        'Panel13
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label56)
-        Me.Panel14.Controls.Add(Me.chkIsRMD)
-        Me.Panel14.Controls.Add(Me.Label52)
-        Me.Panel14.Location = New System.Drawing.Point(505, 195)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(178, 66)
-        Me.Panel14.TabIndex = 25
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label56)
+        Me.Panel13.Controls.Add(Me.chkIsRMD)
+        Me.Panel13.Controls.Add(Me.Label52)
+        Me.Panel13.Location = New System.Drawing.Point(505, 195)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(178, 66)
+        Me.Panel13.TabIndex = 25
         '
         'Label56
         '
@@ -1652,18 +1652,18 @@ Partial Class IrsForm5498Uc
         Me.Label52.TabIndex = 2
         Me.Label52.Text = "If checked, required minimum distribution for next year"
         '
-        'Panel21
+        'Panel18
         '
-        Me.Panel21.BackColor = System.Drawing.Color.Transparent
-        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Controls.Add(Me.Label50)
-        Me.Panel21.Controls.Add(Me.Label49)
-        Me.Panel21.Controls.Add(Me.dptDateRMD)
-        Me.Panel21.Location = New System.Drawing.Point(505, 260)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(178, 41)
-        Me.Panel21.TabIndex = 26
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Controls.Add(Me.Label50)
+        Me.Panel18.Controls.Add(Me.Label49)
+        Me.Panel18.Controls.Add(Me.dptDateRMD)
+        Me.Panel18.Location = New System.Drawing.Point(505, 260)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel18.Name = "Panel18"
+        Me.Panel18.Size = New System.Drawing.Size(178, 41)
+        Me.Panel18.TabIndex = 26
         '
         'Label50
         '
@@ -1706,19 +1706,19 @@ Partial Class IrsForm5498Uc
         Me.dptDateRMD.Size = New System.Drawing.Size(100, 14)
         Me.dptDateRMD.TabIndex = 2
         '
-        'Panel22
+        'Panel27
         '
-        Me.Panel22.BackColor = System.Drawing.Color.Transparent
-        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Controls.Add(Me.Label42)
-        Me.Panel22.Controls.Add(Me.Label18)
-        Me.Panel22.Controls.Add(Me.Label24)
-        Me.Panel22.Controls.Add(Me.txtAmtRMD)
-        Me.Panel22.Location = New System.Drawing.Point(505, 300)
-        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel22.Name = "Panel22"
-        Me.Panel22.Size = New System.Drawing.Size(178, 41)
-        Me.Panel22.TabIndex = 27
+        Me.Panel27.BackColor = System.Drawing.Color.Transparent
+        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel27.Controls.Add(Me.Label42)
+        Me.Panel27.Controls.Add(Me.Label18)
+        Me.Panel27.Controls.Add(Me.Label24)
+        Me.Panel27.Controls.Add(Me.txtAmtRMD)
+        Me.Panel27.Location = New System.Drawing.Point(505, 300)
+        Me.Panel27.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel27.Name = "Panel27"
+        Me.Panel27.Size = New System.Drawing.Size(178, 41)
+        Me.Panel27.TabIndex = 27
         '
         'Label42
         '
@@ -1775,19 +1775,19 @@ Partial Class IrsForm5498Uc
         Me.txtAmtRMD.TabIndex = 3
         Me.txtAmtRMD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel7
+        'Panel26
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label12)
-        Me.Panel7.Controls.Add(Me.Label11)
-        Me.Panel7.Controls.Add(Me.Label10)
-        Me.Panel7.Controls.Add(Me.txtAmtPostponed)
-        Me.Panel7.Location = New System.Drawing.Point(682, 34)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(179, 41)
-        Me.Panel7.TabIndex = 28
+        Me.Panel26.BackColor = System.Drawing.Color.Transparent
+        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel26.Controls.Add(Me.Label12)
+        Me.Panel26.Controls.Add(Me.Label11)
+        Me.Panel26.Controls.Add(Me.Label10)
+        Me.Panel26.Controls.Add(Me.txtAmtPostponed)
+        Me.Panel26.Location = New System.Drawing.Point(682, 34)
+        Me.Panel26.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel26.Name = "Panel26"
+        Me.Panel26.Size = New System.Drawing.Size(179, 41)
+        Me.Panel26.TabIndex = 28
         '
         'Label12
         '
@@ -1844,18 +1844,18 @@ Partial Class IrsForm5498Uc
         Me.txtAmtPostponed.TabIndex = 3
         Me.txtAmtPostponed.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel8
+        'Panel25
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label5)
-        Me.Panel8.Controls.Add(Me.Label7)
-        Me.Panel8.Controls.Add(Me.txtYearPostponed)
-        Me.Panel8.Location = New System.Drawing.Point(682, 74)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(179, 41)
-        Me.Panel8.TabIndex = 29
+        Me.Panel25.BackColor = System.Drawing.Color.Transparent
+        Me.Panel25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel25.Controls.Add(Me.Label5)
+        Me.Panel25.Controls.Add(Me.Label7)
+        Me.Panel25.Controls.Add(Me.txtYearPostponed)
+        Me.Panel25.Location = New System.Drawing.Point(682, 74)
+        Me.Panel25.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel25.Name = "Panel25"
+        Me.Panel25.Size = New System.Drawing.Size(179, 41)
+        Me.Panel25.TabIndex = 29
         '
         'Label5
         '
@@ -1898,18 +1898,18 @@ Partial Class IrsForm5498Uc
         Me.txtYearPostponed.Size = New System.Drawing.Size(50, 14)
         Me.txtYearPostponed.TabIndex = 2
         '
-        'Panel15
+        'Panel24
         '
-        Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Controls.Add(Me.Label46)
-        Me.Panel15.Controls.Add(Me.Label34)
-        Me.Panel15.Controls.Add(Me.txtCodePostponed)
-        Me.Panel15.Location = New System.Drawing.Point(682, 114)
-        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(179, 41)
-        Me.Panel15.TabIndex = 30
+        Me.Panel24.BackColor = System.Drawing.Color.Transparent
+        Me.Panel24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel24.Controls.Add(Me.Label46)
+        Me.Panel24.Controls.Add(Me.Label34)
+        Me.Panel24.Controls.Add(Me.txtCodePostponed)
+        Me.Panel24.Location = New System.Drawing.Point(682, 114)
+        Me.Panel24.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel24.Name = "Panel24"
+        Me.Panel24.Size = New System.Drawing.Size(179, 41)
+        Me.Panel24.TabIndex = 30
         '
         'Label46
         '
@@ -1952,19 +1952,19 @@ Partial Class IrsForm5498Uc
         Me.txtCodePostponed.Size = New System.Drawing.Size(80, 14)
         Me.txtCodePostponed.TabIndex = 2
         '
-        'Panel23
+        'Panel6
         '
-        Me.Panel23.BackColor = System.Drawing.Color.Transparent
-        Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel23.Controls.Add(Me.Label44)
-        Me.Panel23.Controls.Add(Me.Label66)
-        Me.Panel23.Controls.Add(Me.Label69)
-        Me.Panel23.Controls.Add(Me.txtAmtRepayments)
-        Me.Panel23.Location = New System.Drawing.Point(682, 154)
-        Me.Panel23.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel23.Name = "Panel23"
-        Me.Panel23.Size = New System.Drawing.Size(179, 41)
-        Me.Panel23.TabIndex = 31
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label44)
+        Me.Panel6.Controls.Add(Me.Label66)
+        Me.Panel6.Controls.Add(Me.Label69)
+        Me.Panel6.Controls.Add(Me.txtAmtRepayments)
+        Me.Panel6.Location = New System.Drawing.Point(682, 154)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(179, 41)
+        Me.Panel6.TabIndex = 31
         '
         'Label44
         '
@@ -2021,18 +2021,18 @@ Partial Class IrsForm5498Uc
         Me.txtAmtRepayments.TabIndex = 3
         Me.txtAmtRepayments.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel28
+        'Panel5
         '
-        Me.Panel28.BackColor = System.Drawing.Color.Transparent
-        Me.Panel28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel28.Controls.Add(Me.Label67)
-        Me.Panel28.Controls.Add(Me.Label68)
-        Me.Panel28.Controls.Add(Me.txtCodeRepayments)
-        Me.Panel28.Location = New System.Drawing.Point(682, 194)
-        Me.Panel28.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel28.Name = "Panel28"
-        Me.Panel28.Size = New System.Drawing.Size(179, 41)
-        Me.Panel28.TabIndex = 32
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label67)
+        Me.Panel5.Controls.Add(Me.Label68)
+        Me.Panel5.Controls.Add(Me.txtCodeRepayments)
+        Me.Panel5.Location = New System.Drawing.Point(682, 194)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(179, 41)
+        Me.Panel5.TabIndex = 32
         '
         'Label67
         '
@@ -2075,19 +2075,19 @@ Partial Class IrsForm5498Uc
         Me.txtCodeRepayments.Size = New System.Drawing.Size(50, 14)
         Me.txtCodeRepayments.TabIndex = 2
         '
-        'Panel20
+        'Panel16
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Controls.Add(Me.Label1)
-        Me.Panel20.Controls.Add(Me.Label22)
-        Me.Panel20.Controls.Add(Me.Label19)
-        Me.Panel20.Controls.Add(Me.txtAmtAssetFairMarket)
-        Me.Panel20.Location = New System.Drawing.Point(682, 234)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(179, 53)
-        Me.Panel20.TabIndex = 33
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label1)
+        Me.Panel16.Controls.Add(Me.Label22)
+        Me.Panel16.Controls.Add(Me.Label19)
+        Me.Panel16.Controls.Add(Me.txtAmtAssetFairMarket)
+        Me.Panel16.Location = New System.Drawing.Point(682, 234)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(179, 53)
+        Me.Panel16.TabIndex = 33
         '
         'Label1
         '
@@ -2144,18 +2144,18 @@ Partial Class IrsForm5498Uc
         Me.txtAmtAssetFairMarket.TabIndex = 3
         Me.txtAmtAssetFairMarket.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel19
+        'Panel9
         '
-        Me.Panel19.BackColor = System.Drawing.Color.Transparent
-        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Controls.Add(Me.Label38)
-        Me.Panel19.Controls.Add(Me.Label43)
-        Me.Panel19.Controls.Add(Me.txtCodeAsset)
-        Me.Panel19.Location = New System.Drawing.Point(682, 286)
-        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(179, 41)
-        Me.Panel19.TabIndex = 34
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label38)
+        Me.Panel9.Controls.Add(Me.Label43)
+        Me.Panel9.Controls.Add(Me.txtCodeAsset)
+        Me.Panel9.Location = New System.Drawing.Point(682, 286)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(179, 41)
+        Me.Panel9.TabIndex = 34
         '
         'Label38
         '
@@ -2336,26 +2336,14 @@ Partial Class IrsForm5498Uc
         Me.Controls.Add(Me.insRepayments)
         Me.Controls.Add(Me.insPostponed)
         Me.Controls.Add(Me.Label30)
-        Me.Controls.Add(Me.Panel17)
+        Me.Controls.Add(Me.Panel10)
         Me.Controls.Add(Me.Label27)
         Me.Controls.Add(Me.chkIsVoid)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.chkIsCorrected)
-        Me.Controls.Add(Me.Panel4)
-        Me.Controls.Add(Me.Panel13)
-        Me.Controls.Add(Me.Panel18)
-        Me.Controls.Add(Me.Panel26)
-        Me.Controls.Add(Me.Panel25)
-        Me.Controls.Add(Me.Panel24)
-        Me.Controls.Add(Me.Panel6)
-        Me.Controls.Add(Me.Panel5)
-        Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.Panel9)
-        Me.Controls.Add(Me.Panel10)
         Me.Controls.Add(Me.Panel29)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel12)
         Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.Panel14)
         Me.Controls.Add(Me.Panel21)
@@ -2367,6 +2355,18 @@ Partial Class IrsForm5498Uc
         Me.Controls.Add(Me.Panel28)
         Me.Controls.Add(Me.Panel20)
         Me.Controls.Add(Me.Panel19)
+        Me.Controls.Add(Me.Panel17)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.Panel13)
+        Me.Controls.Add(Me.Panel18)
+        Me.Controls.Add(Me.Panel27)
+        Me.Controls.Add(Me.Panel26)
+        Me.Controls.Add(Me.Panel25)
+        Me.Controls.Add(Me.Panel24)
+        Me.Controls.Add(Me.Panel6)
+        Me.Controls.Add(Me.Panel5)
+        Me.Controls.Add(Me.Panel16)
+        Me.Controls.Add(Me.Panel9)
         Me.Controls.Add(Me.lblTaxCount)
         Me.Controls.Add(Me.Panel31)
         Me.Controls.Add(Me.Panel30)
@@ -2376,26 +2376,12 @@ Partial Class IrsForm5498Uc
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsForm5498Uc"
         Me.Size = New System.Drawing.Size(865, 473)
-        Me.Panel17.ResumeLayout(False)
-        Me.Panel4.ResumeLayout(False)
-        Me.Panel13.ResumeLayout(False)
-        Me.Panel18.ResumeLayout(False)
-        Me.Panel26.ResumeLayout(False)
-        Me.Panel25.ResumeLayout(False)
-        Me.Panel24.ResumeLayout(False)
-        Me.Panel6.ResumeLayout(False)
-        Me.Panel5.ResumeLayout(False)
-        Me.Panel16.ResumeLayout(False)
-        Me.Panel9.ResumeLayout(False)
         Me.Panel10.ResumeLayout(False)
         Me.Panel29.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
-        Me.Panel1.PerformLayout()
         Me.Panel2.ResumeLayout(False)
-        Me.Panel12.ResumeLayout(False)
         Me.Panel11.ResumeLayout(False)
         Me.Panel14.ResumeLayout(False)
-        Me.Panel14.PerformLayout()
         Me.Panel21.ResumeLayout(False)
         Me.Panel22.ResumeLayout(False)
         Me.Panel7.ResumeLayout(False)
@@ -2404,7 +2390,21 @@ Partial Class IrsForm5498Uc
         Me.Panel23.ResumeLayout(False)
         Me.Panel28.ResumeLayout(False)
         Me.Panel20.ResumeLayout(False)
+        Me.Panel20.PerformLayout()
         Me.Panel19.ResumeLayout(False)
+        Me.Panel17.ResumeLayout(False)
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel13.PerformLayout()
+        Me.Panel18.ResumeLayout(False)
+        Me.Panel27.ResumeLayout(False)
+        Me.Panel26.ResumeLayout(False)
+        Me.Panel25.ResumeLayout(False)
+        Me.Panel24.ResumeLayout(False)
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel16.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
         Me.Panel31.ResumeLayout(False)
         Me.Panel30.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)

@@ -7,200 +7,188 @@ Partial Class IrsFormw3Uc
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Label86 = New System.Windows.Forms.Label()
-        Me.Panel17 = New System.Windows.Forms.Panel()
+        Me.Panel23 = New System.Windows.Forms.Panel()
         Me.Label87 = New System.Windows.Forms.Label()
-        Me.Panel16 = New System.Windows.Forms.Panel()
+        Me.Panel38 = New System.Windows.Forms.Panel()
         Me.Label89 = New System.Windows.Forms.Label()
         Me.Label90 = New System.Windows.Forms.Label()
         Me.txtControlNumber = New System.Windows.Forms.TextBox()
-        Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.Label92 = New System.Windows.Forms.Label()
-        Me.Label94 = New System.Windows.Forms.Label()
-        Me.cbIs941 = New System.Windows.Forms.CheckBox()
-        Me.Label95 = New System.Windows.Forms.Label()
-        Me.cbIsMilitary = New System.Windows.Forms.CheckBox()
-        Me.Label97 = New System.Windows.Forms.Label()
-        Me.cbIs943 = New System.Windows.Forms.CheckBox()
-        Me.Label99 = New System.Windows.Forms.Label()
-        Me.cbIs944 = New System.Windows.Forms.CheckBox()
-        Me.Label101 = New System.Windows.Forms.Label()
-        Me.cbIsCT1 = New System.Windows.Forms.CheckBox()
-        Me.Label98 = New System.Windows.Forms.Label()
-        Me.cbIsHshld = New System.Windows.Forms.CheckBox()
-        Me.Label103 = New System.Windows.Forms.Label()
-        Me.cbIsMedicare = New System.Windows.Forms.CheckBox()
-        Me.Label104 = New System.Windows.Forms.Label()
-        Me.pnDivider1 = New System.Windows.Forms.Panel()
-        Me.Label61 = New System.Windows.Forms.Label()
-        Me.cbIsNoneApply = New System.Windows.Forms.CheckBox()
-        Me.Label105 = New System.Windows.Forms.Label()
-        Me.cbIs501c = New System.Windows.Forms.CheckBox()
-        Me.Label108 = New System.Windows.Forms.Label()
-        Me.cbIsFederal = New System.Windows.Forms.CheckBox()
+        Me.Panel39 = New System.Windows.Forms.Panel()
         Me.Label106 = New System.Windows.Forms.Label()
-        Me.cbIsStateLocalNon501c = New System.Windows.Forms.CheckBox()
         Me.Label110 = New System.Windows.Forms.Label()
-        Me.cbIsStateLocal501c = New System.Windows.Forms.CheckBox()
+        Me.cbIs941 = New System.Windows.Forms.CheckBox()
         Me.Label91 = New System.Windows.Forms.Label()
+        Me.cbIsMilitary = New System.Windows.Forms.CheckBox()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.cbIs943 = New System.Windows.Forms.CheckBox()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.cbIs944 = New System.Windows.Forms.CheckBox()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.cbIsCT1 = New System.Windows.Forms.CheckBox()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.cbIsHshld = New System.Windows.Forms.CheckBox()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.cbIsMedicare = New System.Windows.Forms.CheckBox()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.pnDivider1 = New System.Windows.Forms.Panel()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.cbIsNoneApply = New System.Windows.Forms.CheckBox()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.cbIs501c = New System.Windows.Forms.CheckBox()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.cbIsFederal = New System.Windows.Forms.CheckBox()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.cbIsStateLocalNon501c = New System.Windows.Forms.CheckBox()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.cbIsStateLocal501c = New System.Windows.Forms.CheckBox()
+        Me.Label105 = New System.Windows.Forms.Label()
         Me.pnDivider2 = New System.Windows.Forms.Panel()
         Me.cbIsThirdPartySickPay = New System.Windows.Forms.CheckBox()
-        Me.Label93 = New System.Windows.Forms.Label()
-        Me.Panel19 = New System.Windows.Forms.Panel()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.Panel20 = New System.Windows.Forms.Panel()
         Me.Label39 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.txtTotalNumber = New System.Windows.Forms.TextBox()
-        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.Panel27 = New System.Windows.Forms.Panel()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.Label44 = New System.Windows.Forms.Label()
         Me.txtEstablishmentNumber = New System.Windows.Forms.TextBox()
-        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.Panel29 = New System.Windows.Forms.Panel()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.Label52 = New System.Windows.Forms.Label()
         Me.txtFilerEIN = New System.Windows.Forms.TextBox()
-        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Panel30 = New System.Windows.Forms.Panel()
         Me.Label49 = New System.Windows.Forms.Label()
         Me.Label53 = New System.Windows.Forms.Label()
         Me.txtFilerName = New System.Windows.Forms.TextBox()
-        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel31 = New System.Windows.Forms.Panel()
         Me.Label51 = New System.Windows.Forms.Label()
         Me.Label50 = New System.Windows.Forms.Label()
         Me.txtFilerAddressLine1 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressLine2 = New System.Windows.Forms.TextBox()
         Me.txtFilerAddressCityStateZip = New System.Windows.Forms.TextBox()
         Me.txtFilerPhone = New System.Windows.Forms.TextBox()
-        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.Panel32 = New System.Windows.Forms.Panel()
         Me.Label54 = New System.Windows.Forms.Label()
         Me.Label56 = New System.Windows.Forms.Label()
         Me.txtOtherEIN = New System.Windows.Forms.TextBox()
-        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.Panel33 = New System.Windows.Forms.Panel()
         Me.lbCMBNo = New System.Windows.Forms.Label()
         Me.lblFormYear = New System.Windows.Forms.Label()
-        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Panel34 = New System.Windows.Forms.Panel()
         Me.Label55 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.txtWages = New System.Windows.Forms.TextBox()
-        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel35 = New System.Windows.Forms.Panel()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.txtSSWages = New System.Windows.Forms.TextBox()
-        Me.Panel23 = New System.Windows.Forms.Panel()
+        Me.Panel36 = New System.Windows.Forms.Panel()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.txtMedicareWagesTips = New System.Windows.Forms.TextBox()
-        Me.Panel38 = New System.Windows.Forms.Panel()
+        Me.Panel37 = New System.Windows.Forms.Panel()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label46 = New System.Windows.Forms.Label()
         Me.txtSSTips = New System.Windows.Forms.TextBox()
-        Me.Panel39 = New System.Windows.Forms.Panel()
+        Me.Panel7 = New System.Windows.Forms.Panel()
         Me.Label62 = New System.Windows.Forms.Label()
-        Me.Panel20 = New System.Windows.Forms.Panel()
+        Me.Panel22 = New System.Windows.Forms.Panel()
         Me.Label63 = New System.Windows.Forms.Label()
         Me.Label64 = New System.Windows.Forms.Label()
         Me.Label84 = New System.Windows.Forms.Label()
         Me.txtNonqualifiedPlans = New System.Windows.Forms.TextBox()
-        Me.Panel27 = New System.Windows.Forms.Panel()
+        Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Label83 = New System.Windows.Forms.Label()
         Me.Label81 = New System.Windows.Forms.Label()
         Me.Label82 = New System.Windows.Forms.Label()
         Me.txtFedIncomeTWH = New System.Windows.Forms.TextBox()
-        Me.Panel29 = New System.Windows.Forms.Panel()
+        Me.Panel14 = New System.Windows.Forms.Panel()
         Me.Label65 = New System.Windows.Forms.Label()
         Me.Label78 = New System.Windows.Forms.Label()
         Me.Label79 = New System.Windows.Forms.Label()
         Me.txtSSTWH = New System.Windows.Forms.TextBox()
-        Me.Panel30 = New System.Windows.Forms.Panel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
         Me.Label66 = New System.Windows.Forms.Label()
         Me.Label77 = New System.Windows.Forms.Label()
         Me.Label80 = New System.Windows.Forms.Label()
         Me.txtMedicareTWH = New System.Windows.Forms.TextBox()
-        Me.Panel31 = New System.Windows.Forms.Panel()
+        Me.Panel21 = New System.Windows.Forms.Panel()
         Me.Label74 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.txtAllocatedTips = New System.Windows.Forms.TextBox()
-        Me.Panel32 = New System.Windows.Forms.Panel()
+        Me.Panel26 = New System.Windows.Forms.Panel()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.txtDependentCareBenefits = New System.Windows.Forms.TextBox()
-        Me.Panel33 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label42 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.txtDeferredCompensation = New System.Windows.Forms.TextBox()
-        Me.Panel34 = New System.Windows.Forms.Panel()
+        Me.Panel15 = New System.Windows.Forms.Panel()
         Me.Label60 = New System.Windows.Forms.Label()
-        Me.Panel35 = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.txtThirdPartySickPay = New System.Windows.Forms.TextBox()
-        Me.Panel36 = New System.Windows.Forms.Panel()
+        Me.Panel17 = New System.Windows.Forms.Panel()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label45 = New System.Windows.Forms.Label()
         Me.txtIncomeBySickPay = New System.Windows.Forms.TextBox()
-        Me.Panel37 = New System.Windows.Forms.Panel()
+        Me.Panel16 = New System.Windows.Forms.Panel()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.cbbState = New System.Windows.Forms.ComboBox()
         Me.txtStateId = New System.Windows.Forms.TextBox()
-        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.txtStateWages = New System.Windows.Forms.TextBox()
-        Me.Panel22 = New System.Windows.Forms.Panel()
+        Me.Panel19 = New System.Windows.Forms.Panel()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.txtStateIncome = New System.Windows.Forms.TextBox()
-        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.txtLocalWages = New System.Windows.Forms.TextBox()
-        Me.Panel14 = New System.Windows.Forms.Panel()
+        Me.Panel10 = New System.Windows.Forms.Panel()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.txtLocalIncome = New System.Windows.Forms.TextBox()
-        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.txtContactPerson = New System.Windows.Forms.TextBox()
-        Me.Panel21 = New System.Windows.Forms.Panel()
+        Me.Panel11 = New System.Windows.Forms.Panel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtPhoneNum = New System.Windows.Forms.TextBox()
-        Me.Panel26 = New System.Windows.Forms.Panel()
+        Me.Panel12 = New System.Windows.Forms.Panel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.txtEmail = New System.Windows.Forms.TextBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel13 = New System.Windows.Forms.Panel()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.txtFaxNum = New System.Windows.Forms.TextBox()
-        Me.Panel15 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.txtOfficeOnly = New System.Windows.Forms.TextBox()
         Me.Panel25 = New System.Windows.Forms.Panel()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.lblInstruction = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
-        Me.Panel18.SuspendLayout()
-        Me.Panel17.SuspendLayout()
-        Me.Panel16.SuspendLayout()
-        Me.Panel2.SuspendLayout()
-        Me.Panel19.SuspendLayout()
-        Me.Panel9.SuspendLayout()
-        Me.Panel10.SuspendLayout()
-        Me.Panel3.SuspendLayout()
-        Me.Panel11.SuspendLayout()
-        Me.Panel12.SuspendLayout()
-        Me.Panel13.SuspendLayout()
-        Me.Panel8.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.Panel23.SuspendLayout()
         Me.Panel38.SuspendLayout()
@@ -225,6 +213,18 @@ Partial Class IrsFormw3Uc
         Me.Panel26.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.Panel15.SuspendLayout()
+        Me.Panel18.SuspendLayout()
+        Me.Panel17.SuspendLayout()
+        Me.Panel16.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel19.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.Panel8.SuspendLayout()
         Me.Panel25.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -242,16 +242,16 @@ Partial Class IrsFormw3Uc
         Me.Label9.TabIndex = 0
         Me.Label9.Text = "Form"
         '
-        'Panel18
+        'Panel4
         '
-        Me.Panel18.BackColor = System.Drawing.Color.Transparent
-        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel18.Controls.Add(Me.Label86)
-        Me.Panel18.Location = New System.Drawing.Point(57, 5)
-        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel18.Name = "Panel18"
-        Me.Panel18.Size = New System.Drawing.Size(131, 30)
-        Me.Panel18.TabIndex = 1
+        Me.Panel4.BackColor = System.Drawing.Color.Transparent
+        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel4.Controls.Add(Me.Label86)
+        Me.Panel4.Location = New System.Drawing.Point(57, 5)
+        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(131, 30)
+        Me.Panel4.TabIndex = 1
         '
         'Label86
         '
@@ -266,16 +266,16 @@ Partial Class IrsFormw3Uc
         Me.Label86.TabIndex = 0
         Me.Label86.Text = "W-3"
         '
-        'Panel17
+        'Panel23
         '
-        Me.Panel17.BackColor = System.Drawing.Color.Transparent
-        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel17.Controls.Add(Me.Label87)
-        Me.Panel17.Location = New System.Drawing.Point(478, 4)
-        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel17.Name = "Panel17"
-        Me.Panel17.Size = New System.Drawing.Size(384, 28)
-        Me.Panel17.TabIndex = 2
+        Me.Panel23.BackColor = System.Drawing.Color.Transparent
+        Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel23.Controls.Add(Me.Label87)
+        Me.Panel23.Location = New System.Drawing.Point(478, 4)
+        Me.Panel23.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel23.Name = "Panel23"
+        Me.Panel23.Size = New System.Drawing.Size(384, 28)
+        Me.Panel23.TabIndex = 2
         '
         'Label87
         '
@@ -291,18 +291,18 @@ Partial Class IrsFormw3Uc
         Me.Label87.Text = "Transmittal of Wage and Tax Statements"
         Me.Label87.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Panel16
+        'Panel38
         '
-        Me.Panel16.BackColor = System.Drawing.Color.Transparent
-        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel16.Controls.Add(Me.Label89)
-        Me.Panel16.Controls.Add(Me.Label90)
-        Me.Panel16.Controls.Add(Me.txtControlNumber)
-        Me.Panel16.Location = New System.Drawing.Point(4, 34)
-        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel16.Name = "Panel16"
-        Me.Panel16.Size = New System.Drawing.Size(325, 41)
-        Me.Panel16.TabIndex = 3
+        Me.Panel38.BackColor = System.Drawing.Color.Transparent
+        Me.Panel38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel38.Controls.Add(Me.Label89)
+        Me.Panel38.Controls.Add(Me.Label90)
+        Me.Panel38.Controls.Add(Me.txtControlNumber)
+        Me.Panel38.Location = New System.Drawing.Point(4, 34)
+        Me.Panel38.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel38.Name = "Panel38"
+        Me.Panel38.Size = New System.Drawing.Size(325, 41)
+        Me.Panel38.TabIndex = 3
         '
         'Label89
         '
@@ -345,72 +345,72 @@ Partial Class IrsFormw3Uc
         Me.txtControlNumber.Size = New System.Drawing.Size(150, 14)
         Me.txtControlNumber.TabIndex = 2
         '
-        'Panel2
+        'Panel39
         '
-        Me.Panel2.BackColor = System.Drawing.Color.Transparent
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel2.Controls.Add(Me.Label92)
-        Me.Panel2.Controls.Add(Me.Label94)
-        Me.Panel2.Controls.Add(Me.cbIs941)
-        Me.Panel2.Controls.Add(Me.Label95)
-        Me.Panel2.Controls.Add(Me.cbIsMilitary)
-        Me.Panel2.Controls.Add(Me.Label97)
-        Me.Panel2.Controls.Add(Me.cbIs943)
-        Me.Panel2.Controls.Add(Me.Label99)
-        Me.Panel2.Controls.Add(Me.cbIs944)
-        Me.Panel2.Controls.Add(Me.Label101)
-        Me.Panel2.Controls.Add(Me.cbIsCT1)
-        Me.Panel2.Controls.Add(Me.Label98)
-        Me.Panel2.Controls.Add(Me.cbIsHshld)
-        Me.Panel2.Controls.Add(Me.Label103)
-        Me.Panel2.Controls.Add(Me.cbIsMedicare)
-        Me.Panel2.Controls.Add(Me.Label104)
-        Me.Panel2.Controls.Add(Me.pnDivider1)
-        Me.Panel2.Controls.Add(Me.Label61)
-        Me.Panel2.Controls.Add(Me.cbIsNoneApply)
-        Me.Panel2.Controls.Add(Me.Label105)
-        Me.Panel2.Controls.Add(Me.cbIs501c)
-        Me.Panel2.Controls.Add(Me.Label108)
-        Me.Panel2.Controls.Add(Me.cbIsFederal)
-        Me.Panel2.Controls.Add(Me.Label106)
-        Me.Panel2.Controls.Add(Me.cbIsStateLocalNon501c)
-        Me.Panel2.Controls.Add(Me.Label110)
-        Me.Panel2.Controls.Add(Me.cbIsStateLocal501c)
-        Me.Panel2.Controls.Add(Me.Label91)
-        Me.Panel2.Controls.Add(Me.pnDivider2)
-        Me.Panel2.Controls.Add(Me.cbIsThirdPartySickPay)
-        Me.Panel2.Controls.Add(Me.Label93)
-        Me.Panel2.Location = New System.Drawing.Point(4, 74)
-        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(325, 138)
-        Me.Panel2.TabIndex = 4
+        Me.Panel39.BackColor = System.Drawing.Color.Transparent
+        Me.Panel39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel39.Controls.Add(Me.Label106)
+        Me.Panel39.Controls.Add(Me.Label110)
+        Me.Panel39.Controls.Add(Me.cbIs941)
+        Me.Panel39.Controls.Add(Me.Label91)
+        Me.Panel39.Controls.Add(Me.cbIsMilitary)
+        Me.Panel39.Controls.Add(Me.Label93)
+        Me.Panel39.Controls.Add(Me.cbIs943)
+        Me.Panel39.Controls.Add(Me.Label92)
+        Me.Panel39.Controls.Add(Me.cbIs944)
+        Me.Panel39.Controls.Add(Me.Label94)
+        Me.Panel39.Controls.Add(Me.cbIsCT1)
+        Me.Panel39.Controls.Add(Me.Label95)
+        Me.Panel39.Controls.Add(Me.cbIsHshld)
+        Me.Panel39.Controls.Add(Me.Label97)
+        Me.Panel39.Controls.Add(Me.cbIsMedicare)
+        Me.Panel39.Controls.Add(Me.Label99)
+        Me.Panel39.Controls.Add(Me.pnDivider1)
+        Me.Panel39.Controls.Add(Me.Label101)
+        Me.Panel39.Controls.Add(Me.cbIsNoneApply)
+        Me.Panel39.Controls.Add(Me.Label98)
+        Me.Panel39.Controls.Add(Me.cbIs501c)
+        Me.Panel39.Controls.Add(Me.Label103)
+        Me.Panel39.Controls.Add(Me.cbIsFederal)
+        Me.Panel39.Controls.Add(Me.Label104)
+        Me.Panel39.Controls.Add(Me.cbIsStateLocalNon501c)
+        Me.Panel39.Controls.Add(Me.Label61)
+        Me.Panel39.Controls.Add(Me.cbIsStateLocal501c)
+        Me.Panel39.Controls.Add(Me.Label105)
+        Me.Panel39.Controls.Add(Me.pnDivider2)
+        Me.Panel39.Controls.Add(Me.cbIsThirdPartySickPay)
+        Me.Panel39.Controls.Add(Me.Label108)
+        Me.Panel39.Location = New System.Drawing.Point(4, 74)
+        Me.Panel39.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel39.Name = "Panel39"
+        Me.Panel39.Size = New System.Drawing.Size(325, 138)
+        Me.Panel39.TabIndex = 4
         '
-        'Label92
+        'Label106
         '
-        Me.Label92.BackColor = System.Drawing.Color.Transparent
-        Me.Label92.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label92.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label92.Location = New System.Drawing.Point(1, 0)
-        Me.Label92.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label92.Name = "Label92"
-        Me.Label92.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label92.Size = New System.Drawing.Size(17, 16)
-        Me.Label92.TabIndex = 0
-        Me.Label92.Text = "b"
+        Me.Label106.BackColor = System.Drawing.Color.Transparent
+        Me.Label106.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.Label106.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label106.Location = New System.Drawing.Point(1, 0)
+        Me.Label106.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label106.Name = "Label106"
+        Me.Label106.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label106.Size = New System.Drawing.Size(17, 16)
+        Me.Label106.TabIndex = 0
+        Me.Label106.Text = "b"
         '
-        'Label94
+        'Label110
         '
-        Me.Label94.BackColor = System.Drawing.Color.Transparent
-        Me.Label94.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label94.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label94.Location = New System.Drawing.Point(17, 2)
-        Me.Label94.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label94.Name = "Label94"
-        Me.Label94.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label94.Size = New System.Drawing.Size(295, 15)
-        Me.Label94.TabIndex = 1
-        Me.Label94.Text = "Kind of Payer (Check one)"
+        Me.Label110.BackColor = System.Drawing.Color.Transparent
+        Me.Label110.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label110.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label110.Location = New System.Drawing.Point(17, 2)
+        Me.Label110.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label110.Name = "Label110"
+        Me.Label110.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label110.Size = New System.Drawing.Size(295, 15)
+        Me.Label110.TabIndex = 1
+        Me.Label110.Text = "Kind of Payer (Check one)"
         '
         'cbIs941
         '
@@ -424,18 +424,18 @@ Partial Class IrsFormw3Uc
         Me.cbIs941.TabIndex = 2
         Me.cbIs941.UseVisualStyleBackColor = True
         '
-        'Label95
+        'Label91
         '
-        Me.Label95.BackColor = System.Drawing.Color.Transparent
-        Me.Label95.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label95.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label95.Location = New System.Drawing.Point(21, 19)
-        Me.Label95.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label95.Name = "Label95"
-        Me.Label95.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label95.Size = New System.Drawing.Size(59, 14)
-        Me.Label95.TabIndex = 3
-        Me.Label95.Text = "941"
+        Me.Label91.BackColor = System.Drawing.Color.Transparent
+        Me.Label91.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label91.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label91.Location = New System.Drawing.Point(21, 19)
+        Me.Label91.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label91.Name = "Label91"
+        Me.Label91.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label91.Size = New System.Drawing.Size(59, 14)
+        Me.Label91.TabIndex = 3
+        Me.Label91.Text = "941"
         '
         'cbIsMilitary
         '
@@ -449,18 +449,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsMilitary.TabIndex = 4
         Me.cbIsMilitary.UseVisualStyleBackColor = True
         '
-        'Label97
+        'Label93
         '
-        Me.Label97.BackColor = System.Drawing.Color.Transparent
-        Me.Label97.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label97.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label97.Location = New System.Drawing.Point(99, 19)
-        Me.Label97.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label97.Name = "Label97"
-        Me.Label97.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label97.Size = New System.Drawing.Size(59, 14)
-        Me.Label97.TabIndex = 5
-        Me.Label97.Text = "Military"
+        Me.Label93.BackColor = System.Drawing.Color.Transparent
+        Me.Label93.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label93.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label93.Location = New System.Drawing.Point(99, 19)
+        Me.Label93.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label93.Name = "Label93"
+        Me.Label93.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label93.Size = New System.Drawing.Size(59, 14)
+        Me.Label93.TabIndex = 5
+        Me.Label93.Text = "Military"
         '
         'cbIs943
         '
@@ -474,18 +474,18 @@ Partial Class IrsFormw3Uc
         Me.cbIs943.TabIndex = 6
         Me.cbIs943.UseVisualStyleBackColor = True
         '
-        'Label99
+        'Label92
         '
-        Me.Label99.BackColor = System.Drawing.Color.Transparent
-        Me.Label99.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label99.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label99.Location = New System.Drawing.Point(177, 19)
-        Me.Label99.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label99.Name = "Label99"
-        Me.Label99.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label99.Size = New System.Drawing.Size(59, 14)
-        Me.Label99.TabIndex = 7
-        Me.Label99.Text = "943"
+        Me.Label92.BackColor = System.Drawing.Color.Transparent
+        Me.Label92.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label92.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label92.Location = New System.Drawing.Point(177, 19)
+        Me.Label92.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label92.Name = "Label92"
+        Me.Label92.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label92.Size = New System.Drawing.Size(59, 14)
+        Me.Label92.TabIndex = 7
+        Me.Label92.Text = "943"
         '
         'cbIs944
         '
@@ -499,18 +499,18 @@ Partial Class IrsFormw3Uc
         Me.cbIs944.TabIndex = 8
         Me.cbIs944.UseVisualStyleBackColor = True
         '
-        'Label101
+        'Label94
         '
-        Me.Label101.BackColor = System.Drawing.Color.Transparent
-        Me.Label101.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label101.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label101.Location = New System.Drawing.Point(255, 19)
-        Me.Label101.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label101.Name = "Label101"
-        Me.Label101.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label101.Size = New System.Drawing.Size(59, 14)
-        Me.Label101.TabIndex = 9
-        Me.Label101.Text = "944"
+        Me.Label94.BackColor = System.Drawing.Color.Transparent
+        Me.Label94.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label94.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label94.Location = New System.Drawing.Point(255, 19)
+        Me.Label94.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label94.Name = "Label94"
+        Me.Label94.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label94.Size = New System.Drawing.Size(59, 14)
+        Me.Label94.TabIndex = 9
+        Me.Label94.Text = "944"
         '
         'cbIsCT1
         '
@@ -524,18 +524,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsCT1.TabIndex = 10
         Me.cbIsCT1.UseVisualStyleBackColor = True
         '
-        'Label98
+        'Label95
         '
-        Me.Label98.BackColor = System.Drawing.Color.Transparent
-        Me.Label98.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label98.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label98.Location = New System.Drawing.Point(21, 37)
-        Me.Label98.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label98.Name = "Label98"
-        Me.Label98.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label98.Size = New System.Drawing.Size(59, 14)
-        Me.Label98.TabIndex = 11
-        Me.Label98.Text = "CT-1"
+        Me.Label95.BackColor = System.Drawing.Color.Transparent
+        Me.Label95.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label95.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label95.Location = New System.Drawing.Point(21, 37)
+        Me.Label95.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label95.Name = "Label95"
+        Me.Label95.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label95.Size = New System.Drawing.Size(59, 14)
+        Me.Label95.TabIndex = 11
+        Me.Label95.Text = "CT-1"
         '
         'cbIsHshld
         '
@@ -549,18 +549,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsHshld.TabIndex = 12
         Me.cbIsHshld.UseVisualStyleBackColor = True
         '
-        'Label103
+        'Label97
         '
-        Me.Label103.BackColor = System.Drawing.Color.Transparent
-        Me.Label103.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label103.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label103.Location = New System.Drawing.Point(99, 37)
-        Me.Label103.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label103.Name = "Label103"
-        Me.Label103.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label103.Size = New System.Drawing.Size(59, 14)
-        Me.Label103.TabIndex = 13
-        Me.Label103.Text = "Hshld. emp."
+        Me.Label97.BackColor = System.Drawing.Color.Transparent
+        Me.Label97.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label97.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label97.Location = New System.Drawing.Point(99, 37)
+        Me.Label97.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label97.Name = "Label97"
+        Me.Label97.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label97.Size = New System.Drawing.Size(59, 14)
+        Me.Label97.TabIndex = 13
+        Me.Label97.Text = "Hshld. emp."
         '
         'cbIsMedicare
         '
@@ -574,18 +574,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsMedicare.TabIndex = 14
         Me.cbIsMedicare.UseVisualStyleBackColor = True
         '
-        'Label104
+        'Label99
         '
-        Me.Label104.BackColor = System.Drawing.Color.Transparent
-        Me.Label104.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label104.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label104.Location = New System.Drawing.Point(177, 37)
-        Me.Label104.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label104.Name = "Label104"
-        Me.Label104.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label104.Size = New System.Drawing.Size(131, 14)
-        Me.Label104.TabIndex = 15
-        Me.Label104.Text = "Medicare govt. emp."
+        Me.Label99.BackColor = System.Drawing.Color.Transparent
+        Me.Label99.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label99.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label99.Location = New System.Drawing.Point(177, 37)
+        Me.Label99.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label99.Name = "Label99"
+        Me.Label99.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label99.Size = New System.Drawing.Size(131, 14)
+        Me.Label99.TabIndex = 15
+        Me.Label99.Text = "Medicare govt. emp."
         '
         'pnDivider1
         '
@@ -597,18 +597,18 @@ Partial Class IrsFormw3Uc
         Me.pnDivider1.Size = New System.Drawing.Size(325, 1)
         Me.pnDivider1.TabIndex = 16
         '
-        'Label61
+        'Label101
         '
-        Me.Label61.BackColor = System.Drawing.Color.Transparent
-        Me.Label61.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label61.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label61.Location = New System.Drawing.Point(17, 59)
-        Me.Label61.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label61.Name = "Label61"
-        Me.Label61.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label61.Size = New System.Drawing.Size(295, 14)
-        Me.Label61.TabIndex = 17
-        Me.Label61.Text = "Kind of Employer (Check one)"
+        Me.Label101.BackColor = System.Drawing.Color.Transparent
+        Me.Label101.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label101.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label101.Location = New System.Drawing.Point(17, 59)
+        Me.Label101.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label101.Name = "Label101"
+        Me.Label101.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label101.Size = New System.Drawing.Size(295, 14)
+        Me.Label101.TabIndex = 17
+        Me.Label101.Text = "Kind of Employer (Check one)"
         '
         'cbIsNoneApply
         '
@@ -622,18 +622,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsNoneApply.TabIndex = 18
         Me.cbIsNoneApply.UseVisualStyleBackColor = True
         '
-        'Label105
+        'Label98
         '
-        Me.Label105.BackColor = System.Drawing.Color.Transparent
-        Me.Label105.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label105.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label105.Location = New System.Drawing.Point(21, 76)
-        Me.Label105.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label105.Name = "Label105"
-        Me.Label105.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label105.Size = New System.Drawing.Size(81, 14)
-        Me.Label105.TabIndex = 19
-        Me.Label105.Text = "None apply"
+        Me.Label98.BackColor = System.Drawing.Color.Transparent
+        Me.Label98.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label98.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label98.Location = New System.Drawing.Point(21, 76)
+        Me.Label98.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label98.Name = "Label98"
+        Me.Label98.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label98.Size = New System.Drawing.Size(81, 14)
+        Me.Label98.TabIndex = 19
+        Me.Label98.Text = "None apply"
         '
         'cbIs501c
         '
@@ -647,18 +647,18 @@ Partial Class IrsFormw3Uc
         Me.cbIs501c.TabIndex = 20
         Me.cbIs501c.UseVisualStyleBackColor = True
         '
-        'Label108
+        'Label103
         '
-        Me.Label108.BackColor = System.Drawing.Color.Transparent
-        Me.Label108.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label108.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label108.Location = New System.Drawing.Point(121, 76)
-        Me.Label108.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label108.Name = "Label108"
-        Me.Label108.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label108.Size = New System.Drawing.Size(91, 14)
-        Me.Label108.TabIndex = 21
-        Me.Label108.Text = "501c non-govt."
+        Me.Label103.BackColor = System.Drawing.Color.Transparent
+        Me.Label103.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label103.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label103.Location = New System.Drawing.Point(121, 76)
+        Me.Label103.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label103.Name = "Label103"
+        Me.Label103.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label103.Size = New System.Drawing.Size(91, 14)
+        Me.Label103.TabIndex = 21
+        Me.Label103.Text = "501c non-govt."
         '
         'cbIsFederal
         '
@@ -672,18 +672,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsFederal.TabIndex = 22
         Me.cbIsFederal.UseVisualStyleBackColor = True
         '
-        'Label106
+        'Label104
         '
-        Me.Label106.BackColor = System.Drawing.Color.Transparent
-        Me.Label106.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label106.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label106.Location = New System.Drawing.Point(231, 76)
-        Me.Label106.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label106.Name = "Label106"
-        Me.Label106.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label106.Size = New System.Drawing.Size(81, 14)
-        Me.Label106.TabIndex = 23
-        Me.Label106.Text = "Federal govt."
+        Me.Label104.BackColor = System.Drawing.Color.Transparent
+        Me.Label104.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label104.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label104.Location = New System.Drawing.Point(231, 76)
+        Me.Label104.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label104.Name = "Label104"
+        Me.Label104.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label104.Size = New System.Drawing.Size(81, 14)
+        Me.Label104.TabIndex = 23
+        Me.Label104.Text = "Federal govt."
         '
         'cbIsStateLocalNon501c
         '
@@ -697,18 +697,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsStateLocalNon501c.TabIndex = 24
         Me.cbIsStateLocalNon501c.UseVisualStyleBackColor = True
         '
-        'Label110
+        'Label61
         '
-        Me.Label110.BackColor = System.Drawing.Color.Transparent
-        Me.Label110.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label110.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label110.Location = New System.Drawing.Point(21, 94)
-        Me.Label110.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label110.Name = "Label110"
-        Me.Label110.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label110.Size = New System.Drawing.Size(131, 14)
-        Me.Label110.TabIndex = 25
-        Me.Label110.Text = "State/local non-501c"
+        Me.Label61.BackColor = System.Drawing.Color.Transparent
+        Me.Label61.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label61.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label61.Location = New System.Drawing.Point(21, 94)
+        Me.Label61.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label61.Name = "Label61"
+        Me.Label61.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label61.Size = New System.Drawing.Size(131, 14)
+        Me.Label61.TabIndex = 25
+        Me.Label61.Text = "State/local non-501c"
         '
         'cbIsStateLocal501c
         '
@@ -722,18 +722,18 @@ Partial Class IrsFormw3Uc
         Me.cbIsStateLocal501c.TabIndex = 26
         Me.cbIsStateLocal501c.UseVisualStyleBackColor = True
         '
-        'Label91
+        'Label105
         '
-        Me.Label91.BackColor = System.Drawing.Color.Transparent
-        Me.Label91.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label91.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label91.Location = New System.Drawing.Point(171, 94)
-        Me.Label91.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label91.Name = "Label91"
-        Me.Label91.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label91.Size = New System.Drawing.Size(131, 14)
-        Me.Label91.TabIndex = 27
-        Me.Label91.Text = "State/local 501c"
+        Me.Label105.BackColor = System.Drawing.Color.Transparent
+        Me.Label105.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label105.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label105.Location = New System.Drawing.Point(171, 94)
+        Me.Label105.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label105.Name = "Label105"
+        Me.Label105.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label105.Size = New System.Drawing.Size(131, 14)
+        Me.Label105.TabIndex = 27
+        Me.Label105.Text = "State/local 501c"
         '
         'pnDivider2
         '
@@ -757,31 +757,31 @@ Partial Class IrsFormw3Uc
         Me.cbIsThirdPartySickPay.TabIndex = 29
         Me.cbIsThirdPartySickPay.UseVisualStyleBackColor = True
         '
-        'Label93
+        'Label108
         '
-        Me.Label93.BackColor = System.Drawing.Color.Transparent
-        Me.Label93.Font = New System.Drawing.Font("Arial", 7.8!)
-        Me.Label93.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Label93.Location = New System.Drawing.Point(21, 117)
-        Me.Label93.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label93.Name = "Label93"
-        Me.Label93.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label93.Size = New System.Drawing.Size(281, 14)
-        Me.Label93.TabIndex = 30
-        Me.Label93.Text = "Third-party sick pay (Check if applicable)"
+        Me.Label108.BackColor = System.Drawing.Color.Transparent
+        Me.Label108.Font = New System.Drawing.Font("Arial", 7.8!)
+        Me.Label108.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Label108.Location = New System.Drawing.Point(21, 117)
+        Me.Label108.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label108.Name = "Label108"
+        Me.Label108.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label108.Size = New System.Drawing.Size(281, 14)
+        Me.Label108.TabIndex = 30
+        Me.Label108.Text = "Third-party sick pay (Check if applicable)"
         '
-        'Panel19
+        'Panel20
         '
-        Me.Panel19.BackColor = System.Drawing.Color.Transparent
-        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel19.Controls.Add(Me.Label39)
-        Me.Panel19.Controls.Add(Me.Label10)
-        Me.Panel19.Controls.Add(Me.txtTotalNumber)
-        Me.Panel19.Location = New System.Drawing.Point(4, 211)
-        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel19.Name = "Panel19"
-        Me.Panel19.Size = New System.Drawing.Size(163, 41)
-        Me.Panel19.TabIndex = 5
+        Me.Panel20.BackColor = System.Drawing.Color.Transparent
+        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel20.Controls.Add(Me.Label39)
+        Me.Panel20.Controls.Add(Me.Label10)
+        Me.Panel20.Controls.Add(Me.txtTotalNumber)
+        Me.Panel20.Location = New System.Drawing.Point(4, 211)
+        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel20.Name = "Panel20"
+        Me.Panel20.Size = New System.Drawing.Size(163, 41)
+        Me.Panel20.TabIndex = 5
         '
         'Label39
         '
@@ -824,18 +824,18 @@ Partial Class IrsFormw3Uc
         Me.txtTotalNumber.Size = New System.Drawing.Size(80, 14)
         Me.txtTotalNumber.TabIndex = 2
         '
-        'Panel9
+        'Panel27
         '
-        Me.Panel9.BackColor = System.Drawing.Color.Transparent
-        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel9.Controls.Add(Me.Label40)
-        Me.Panel9.Controls.Add(Me.Label44)
-        Me.Panel9.Controls.Add(Me.txtEstablishmentNumber)
-        Me.Panel9.Location = New System.Drawing.Point(166, 211)
-        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(163, 41)
-        Me.Panel9.TabIndex = 6
+        Me.Panel27.BackColor = System.Drawing.Color.Transparent
+        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel27.Controls.Add(Me.Label40)
+        Me.Panel27.Controls.Add(Me.Label44)
+        Me.Panel27.Controls.Add(Me.txtEstablishmentNumber)
+        Me.Panel27.Location = New System.Drawing.Point(166, 211)
+        Me.Panel27.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel27.Name = "Panel27"
+        Me.Panel27.Size = New System.Drawing.Size(163, 41)
+        Me.Panel27.TabIndex = 6
         '
         'Label40
         '
@@ -878,18 +878,18 @@ Partial Class IrsFormw3Uc
         Me.txtEstablishmentNumber.Size = New System.Drawing.Size(120, 14)
         Me.txtEstablishmentNumber.TabIndex = 2
         '
-        'Panel10
+        'Panel29
         '
-        Me.Panel10.BackColor = System.Drawing.Color.Transparent
-        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel10.Controls.Add(Me.Label48)
-        Me.Panel10.Controls.Add(Me.Label52)
-        Me.Panel10.Controls.Add(Me.txtFilerEIN)
-        Me.Panel10.Location = New System.Drawing.Point(4, 251)
-        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel10.Name = "Panel10"
-        Me.Panel10.Size = New System.Drawing.Size(325, 41)
-        Me.Panel10.TabIndex = 7
+        Me.Panel29.BackColor = System.Drawing.Color.Transparent
+        Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel29.Controls.Add(Me.Label48)
+        Me.Panel29.Controls.Add(Me.Label52)
+        Me.Panel29.Controls.Add(Me.txtFilerEIN)
+        Me.Panel29.Location = New System.Drawing.Point(4, 251)
+        Me.Panel29.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel29.Name = "Panel29"
+        Me.Panel29.Size = New System.Drawing.Size(325, 41)
+        Me.Panel29.TabIndex = 7
         '
         'Label48
         '
@@ -934,18 +934,18 @@ Partial Class IrsFormw3Uc
         Me.txtFilerEIN.TabIndex = 2
         Me.txtFilerEIN.TabStop = False
         '
-        'Panel3
+        'Panel30
         '
-        Me.Panel3.BackColor = System.Drawing.Color.Transparent
-        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel3.Controls.Add(Me.Label49)
-        Me.Panel3.Controls.Add(Me.Label53)
-        Me.Panel3.Controls.Add(Me.txtFilerName)
-        Me.Panel3.Location = New System.Drawing.Point(4, 291)
-        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(325, 41)
-        Me.Panel3.TabIndex = 8
+        Me.Panel30.BackColor = System.Drawing.Color.Transparent
+        Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel30.Controls.Add(Me.Label49)
+        Me.Panel30.Controls.Add(Me.Label53)
+        Me.Panel30.Controls.Add(Me.txtFilerName)
+        Me.Panel30.Location = New System.Drawing.Point(4, 291)
+        Me.Panel30.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel30.Name = "Panel30"
+        Me.Panel30.Size = New System.Drawing.Size(325, 41)
+        Me.Panel30.TabIndex = 8
         '
         'Label49
         '
@@ -990,21 +990,21 @@ Partial Class IrsFormw3Uc
         Me.txtFilerName.TabIndex = 2
         Me.txtFilerName.TabStop = False
         '
-        'Panel11
+        'Panel31
         '
-        Me.Panel11.BackColor = System.Drawing.Color.Transparent
-        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel11.Controls.Add(Me.Label51)
-        Me.Panel11.Controls.Add(Me.Label50)
-        Me.Panel11.Controls.Add(Me.txtFilerAddressLine1)
-        Me.Panel11.Controls.Add(Me.txtFilerAddressLine2)
-        Me.Panel11.Controls.Add(Me.txtFilerAddressCityStateZip)
-        Me.Panel11.Controls.Add(Me.txtFilerPhone)
-        Me.Panel11.Location = New System.Drawing.Point(4, 331)
-        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel11.Name = "Panel11"
-        Me.Panel11.Size = New System.Drawing.Size(325, 95)
-        Me.Panel11.TabIndex = 9
+        Me.Panel31.BackColor = System.Drawing.Color.Transparent
+        Me.Panel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel31.Controls.Add(Me.Label51)
+        Me.Panel31.Controls.Add(Me.Label50)
+        Me.Panel31.Controls.Add(Me.txtFilerAddressLine1)
+        Me.Panel31.Controls.Add(Me.txtFilerAddressLine2)
+        Me.Panel31.Controls.Add(Me.txtFilerAddressCityStateZip)
+        Me.Panel31.Controls.Add(Me.txtFilerPhone)
+        Me.Panel31.Location = New System.Drawing.Point(4, 331)
+        Me.Panel31.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel31.Name = "Panel31"
+        Me.Panel31.Size = New System.Drawing.Size(325, 95)
+        Me.Panel31.TabIndex = 9
         '
         'Label51
         '
@@ -1100,18 +1100,18 @@ Partial Class IrsFormw3Uc
         Me.txtFilerPhone.TabIndex = 5
         Me.txtFilerPhone.TabStop = False
         '
-        'Panel12
+        'Panel32
         '
-        Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel12.Controls.Add(Me.Label54)
-        Me.Panel12.Controls.Add(Me.Label56)
-        Me.Panel12.Controls.Add(Me.txtOtherEIN)
-        Me.Panel12.Location = New System.Drawing.Point(4, 425)
-        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel12.Name = "Panel12"
-        Me.Panel12.Size = New System.Drawing.Size(325, 41)
-        Me.Panel12.TabIndex = 10
+        Me.Panel32.BackColor = System.Drawing.Color.Transparent
+        Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel32.Controls.Add(Me.Label54)
+        Me.Panel32.Controls.Add(Me.Label56)
+        Me.Panel32.Controls.Add(Me.txtOtherEIN)
+        Me.Panel32.Location = New System.Drawing.Point(4, 425)
+        Me.Panel32.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel32.Name = "Panel32"
+        Me.Panel32.Size = New System.Drawing.Size(325, 41)
+        Me.Panel32.TabIndex = 10
         '
         'Label54
         '
@@ -1154,17 +1154,17 @@ Partial Class IrsFormw3Uc
         Me.txtOtherEIN.Size = New System.Drawing.Size(150, 14)
         Me.txtOtherEIN.TabIndex = 2
         '
-        'Panel13
+        'Panel33
         '
-        Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel13.Controls.Add(Me.lbCMBNo)
-        Me.Panel13.Controls.Add(Me.lblFormYear)
-        Me.Panel13.Location = New System.Drawing.Point(328, 34)
-        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel13.Name = "Panel13"
-        Me.Panel13.Size = New System.Drawing.Size(178, 45)
-        Me.Panel13.TabIndex = 11
+        Me.Panel33.BackColor = System.Drawing.Color.Transparent
+        Me.Panel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel33.Controls.Add(Me.lbCMBNo)
+        Me.Panel33.Controls.Add(Me.lblFormYear)
+        Me.Panel33.Location = New System.Drawing.Point(328, 34)
+        Me.Panel33.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel33.Name = "Panel33"
+        Me.Panel33.Size = New System.Drawing.Size(178, 45)
+        Me.Panel33.TabIndex = 11
         '
         'lbCMBNo
         '
@@ -1193,19 +1193,19 @@ Partial Class IrsFormw3Uc
         Me.lblFormYear.TabIndex = 1
         Me.lblFormYear.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'Panel8
+        'Panel34
         '
-        Me.Panel8.BackColor = System.Drawing.Color.Transparent
-        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.Label55)
-        Me.Panel8.Controls.Add(Me.Label59)
-        Me.Panel8.Controls.Add(Me.Label24)
-        Me.Panel8.Controls.Add(Me.txtWages)
-        Me.Panel8.Location = New System.Drawing.Point(328, 78)
-        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(178, 53)
-        Me.Panel8.TabIndex = 12
+        Me.Panel34.BackColor = System.Drawing.Color.Transparent
+        Me.Panel34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel34.Controls.Add(Me.Label55)
+        Me.Panel34.Controls.Add(Me.Label59)
+        Me.Panel34.Controls.Add(Me.Label24)
+        Me.Panel34.Controls.Add(Me.txtWages)
+        Me.Panel34.Location = New System.Drawing.Point(328, 78)
+        Me.Panel34.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel34.Name = "Panel34"
+        Me.Panel34.Size = New System.Drawing.Size(178, 53)
+        Me.Panel34.TabIndex = 12
         '
         'Label55
         '
@@ -1262,19 +1262,19 @@ Partial Class IrsFormw3Uc
         Me.txtWages.TabIndex = 3
         Me.txtWages.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel4
+        'Panel35
         '
-        Me.Panel4.BackColor = System.Drawing.Color.Transparent
-        Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel4.Controls.Add(Me.Label15)
-        Me.Panel4.Controls.Add(Me.Label41)
-        Me.Panel4.Controls.Add(Me.Label16)
-        Me.Panel4.Controls.Add(Me.txtSSWages)
-        Me.Panel4.Location = New System.Drawing.Point(328, 130)
-        Me.Panel4.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(178, 41)
-        Me.Panel4.TabIndex = 13
+        Me.Panel35.BackColor = System.Drawing.Color.Transparent
+        Me.Panel35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel35.Controls.Add(Me.Label15)
+        Me.Panel35.Controls.Add(Me.Label41)
+        Me.Panel35.Controls.Add(Me.Label16)
+        Me.Panel35.Controls.Add(Me.txtSSWages)
+        Me.Panel35.Location = New System.Drawing.Point(328, 130)
+        Me.Panel35.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel35.Name = "Panel35"
+        Me.Panel35.Size = New System.Drawing.Size(178, 41)
+        Me.Panel35.TabIndex = 13
         '
         'Label15
         '
@@ -1331,19 +1331,19 @@ Partial Class IrsFormw3Uc
         Me.txtSSWages.TabIndex = 3
         Me.txtSSWages.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel23
+        'Panel36
         '
-        Me.Panel23.BackColor = System.Drawing.Color.Transparent
-        Me.Panel23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel23.Controls.Add(Me.Label11)
-        Me.Panel23.Controls.Add(Me.Label13)
-        Me.Panel23.Controls.Add(Me.Label12)
-        Me.Panel23.Controls.Add(Me.txtMedicareWagesTips)
-        Me.Panel23.Location = New System.Drawing.Point(328, 170)
-        Me.Panel23.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel23.Name = "Panel23"
-        Me.Panel23.Size = New System.Drawing.Size(178, 41)
-        Me.Panel23.TabIndex = 14
+        Me.Panel36.BackColor = System.Drawing.Color.Transparent
+        Me.Panel36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel36.Controls.Add(Me.Label11)
+        Me.Panel36.Controls.Add(Me.Label13)
+        Me.Panel36.Controls.Add(Me.Label12)
+        Me.Panel36.Controls.Add(Me.txtMedicareWagesTips)
+        Me.Panel36.Location = New System.Drawing.Point(328, 170)
+        Me.Panel36.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel36.Name = "Panel36"
+        Me.Panel36.Size = New System.Drawing.Size(178, 41)
+        Me.Panel36.TabIndex = 14
         '
         'Label11
         '
@@ -1400,19 +1400,19 @@ Partial Class IrsFormw3Uc
         Me.txtMedicareWagesTips.TabIndex = 3
         Me.txtMedicareWagesTips.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel38
+        'Panel37
         '
-        Me.Panel38.BackColor = System.Drawing.Color.Transparent
-        Me.Panel38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel38.Controls.Add(Me.Label57)
-        Me.Panel38.Controls.Add(Me.Label20)
-        Me.Panel38.Controls.Add(Me.Label46)
-        Me.Panel38.Controls.Add(Me.txtSSTips)
-        Me.Panel38.Location = New System.Drawing.Point(328, 210)
-        Me.Panel38.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel38.Name = "Panel38"
-        Me.Panel38.Size = New System.Drawing.Size(178, 41)
-        Me.Panel38.TabIndex = 15
+        Me.Panel37.BackColor = System.Drawing.Color.Transparent
+        Me.Panel37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel37.Controls.Add(Me.Label57)
+        Me.Panel37.Controls.Add(Me.Label20)
+        Me.Panel37.Controls.Add(Me.Label46)
+        Me.Panel37.Controls.Add(Me.txtSSTips)
+        Me.Panel37.Location = New System.Drawing.Point(328, 210)
+        Me.Panel37.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel37.Name = "Panel37"
+        Me.Panel37.Size = New System.Drawing.Size(178, 41)
+        Me.Panel37.TabIndex = 15
         '
         'Label57
         '
@@ -1469,16 +1469,16 @@ Partial Class IrsFormw3Uc
         Me.txtSSTips.TabIndex = 3
         Me.txtSSTips.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel39
+        'Panel7
         '
-        Me.Panel39.BackColor = System.Drawing.Color.Transparent
-        Me.Panel39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel39.Controls.Add(Me.Label62)
-        Me.Panel39.Location = New System.Drawing.Point(328, 250)
-        Me.Panel39.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel39.Name = "Panel39"
-        Me.Panel39.Size = New System.Drawing.Size(178, 23)
-        Me.Panel39.TabIndex = 16
+        Me.Panel7.BackColor = System.Drawing.Color.Transparent
+        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel7.Controls.Add(Me.Label62)
+        Me.Panel7.Location = New System.Drawing.Point(328, 250)
+        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(178, 23)
+        Me.Panel7.TabIndex = 16
         '
         'Label62
         '
@@ -1493,19 +1493,19 @@ Partial Class IrsFormw3Uc
         Me.Label62.TabIndex = 0
         Me.Label62.Text = "9"
         '
-        'Panel20
+        'Panel22
         '
-        Me.Panel20.BackColor = System.Drawing.Color.Transparent
-        Me.Panel20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel20.Controls.Add(Me.Label63)
-        Me.Panel20.Controls.Add(Me.Label64)
-        Me.Panel20.Controls.Add(Me.Label84)
-        Me.Panel20.Controls.Add(Me.txtNonqualifiedPlans)
-        Me.Panel20.Location = New System.Drawing.Point(328, 272)
-        Me.Panel20.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel20.Name = "Panel20"
-        Me.Panel20.Size = New System.Drawing.Size(178, 41)
-        Me.Panel20.TabIndex = 17
+        Me.Panel22.BackColor = System.Drawing.Color.Transparent
+        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel22.Controls.Add(Me.Label63)
+        Me.Panel22.Controls.Add(Me.Label64)
+        Me.Panel22.Controls.Add(Me.Label84)
+        Me.Panel22.Controls.Add(Me.txtNonqualifiedPlans)
+        Me.Panel22.Location = New System.Drawing.Point(328, 272)
+        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel22.Name = "Panel22"
+        Me.Panel22.Size = New System.Drawing.Size(178, 41)
+        Me.Panel22.TabIndex = 17
         '
         'Label63
         '
@@ -1562,19 +1562,19 @@ Partial Class IrsFormw3Uc
         Me.txtNonqualifiedPlans.TabIndex = 3
         Me.txtNonqualifiedPlans.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel27
+        'Panel6
         '
-        Me.Panel27.BackColor = System.Drawing.Color.Transparent
-        Me.Panel27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel27.Controls.Add(Me.Label83)
-        Me.Panel27.Controls.Add(Me.Label81)
-        Me.Panel27.Controls.Add(Me.Label82)
-        Me.Panel27.Controls.Add(Me.txtFedIncomeTWH)
-        Me.Panel27.Location = New System.Drawing.Point(505, 34)
-        Me.Panel27.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel27.Name = "Panel27"
-        Me.Panel27.Size = New System.Drawing.Size(178, 41)
-        Me.Panel27.TabIndex = 18
+        Me.Panel6.BackColor = System.Drawing.Color.Transparent
+        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Controls.Add(Me.Label83)
+        Me.Panel6.Controls.Add(Me.Label81)
+        Me.Panel6.Controls.Add(Me.Label82)
+        Me.Panel6.Controls.Add(Me.txtFedIncomeTWH)
+        Me.Panel6.Location = New System.Drawing.Point(505, 34)
+        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(178, 41)
+        Me.Panel6.TabIndex = 18
         '
         'Label83
         '
@@ -1631,19 +1631,19 @@ Partial Class IrsFormw3Uc
         Me.txtFedIncomeTWH.TabIndex = 3
         Me.txtFedIncomeTWH.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel29
+        'Panel14
         '
-        Me.Panel29.BackColor = System.Drawing.Color.Transparent
-        Me.Panel29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel29.Controls.Add(Me.Label65)
-        Me.Panel29.Controls.Add(Me.Label78)
-        Me.Panel29.Controls.Add(Me.Label79)
-        Me.Panel29.Controls.Add(Me.txtSSTWH)
-        Me.Panel29.Location = New System.Drawing.Point(505, 74)
-        Me.Panel29.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel29.Name = "Panel29"
-        Me.Panel29.Size = New System.Drawing.Size(178, 41)
-        Me.Panel29.TabIndex = 19
+        Me.Panel14.BackColor = System.Drawing.Color.Transparent
+        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel14.Controls.Add(Me.Label65)
+        Me.Panel14.Controls.Add(Me.Label78)
+        Me.Panel14.Controls.Add(Me.Label79)
+        Me.Panel14.Controls.Add(Me.txtSSTWH)
+        Me.Panel14.Location = New System.Drawing.Point(505, 74)
+        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel14.Name = "Panel14"
+        Me.Panel14.Size = New System.Drawing.Size(178, 41)
+        Me.Panel14.TabIndex = 19
         '
         'Label65
         '
@@ -1700,19 +1700,19 @@ Partial Class IrsFormw3Uc
         Me.txtSSTWH.TabIndex = 3
         Me.txtSSTWH.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel30
+        'Panel5
         '
-        Me.Panel30.BackColor = System.Drawing.Color.Transparent
-        Me.Panel30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel30.Controls.Add(Me.Label66)
-        Me.Panel30.Controls.Add(Me.Label77)
-        Me.Panel30.Controls.Add(Me.Label80)
-        Me.Panel30.Controls.Add(Me.txtMedicareTWH)
-        Me.Panel30.Location = New System.Drawing.Point(505, 114)
-        Me.Panel30.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel30.Name = "Panel30"
-        Me.Panel30.Size = New System.Drawing.Size(178, 41)
-        Me.Panel30.TabIndex = 20
+        Me.Panel5.BackColor = System.Drawing.Color.Transparent
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Controls.Add(Me.Label66)
+        Me.Panel5.Controls.Add(Me.Label77)
+        Me.Panel5.Controls.Add(Me.Label80)
+        Me.Panel5.Controls.Add(Me.txtMedicareTWH)
+        Me.Panel5.Location = New System.Drawing.Point(505, 114)
+        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(178, 41)
+        Me.Panel5.TabIndex = 20
         '
         'Label66
         '
@@ -1769,19 +1769,19 @@ Partial Class IrsFormw3Uc
         Me.txtMedicareTWH.TabIndex = 3
         Me.txtMedicareTWH.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel31
+        'Panel21
         '
-        Me.Panel31.BackColor = System.Drawing.Color.Transparent
-        Me.Panel31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel31.Controls.Add(Me.Label74)
-        Me.Panel31.Controls.Add(Me.Label14)
-        Me.Panel31.Controls.Add(Me.Label26)
-        Me.Panel31.Controls.Add(Me.txtAllocatedTips)
-        Me.Panel31.Location = New System.Drawing.Point(505, 154)
-        Me.Panel31.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel31.Name = "Panel31"
-        Me.Panel31.Size = New System.Drawing.Size(178, 41)
-        Me.Panel31.TabIndex = 21
+        Me.Panel21.BackColor = System.Drawing.Color.Transparent
+        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel21.Controls.Add(Me.Label74)
+        Me.Panel21.Controls.Add(Me.Label14)
+        Me.Panel21.Controls.Add(Me.Label26)
+        Me.Panel21.Controls.Add(Me.txtAllocatedTips)
+        Me.Panel21.Location = New System.Drawing.Point(505, 154)
+        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel21.Name = "Panel21"
+        Me.Panel21.Size = New System.Drawing.Size(178, 41)
+        Me.Panel21.TabIndex = 21
         '
         'Label74
         '
@@ -1838,19 +1838,19 @@ Partial Class IrsFormw3Uc
         Me.txtAllocatedTips.TabIndex = 3
         Me.txtAllocatedTips.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel32
+        'Panel26
         '
-        Me.Panel32.BackColor = System.Drawing.Color.Transparent
-        Me.Panel32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel32.Controls.Add(Me.Label22)
-        Me.Panel32.Controls.Add(Me.Label19)
-        Me.Panel32.Controls.Add(Me.Label43)
-        Me.Panel32.Controls.Add(Me.txtDependentCareBenefits)
-        Me.Panel32.Location = New System.Drawing.Point(505, 194)
-        Me.Panel32.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel32.Name = "Panel32"
-        Me.Panel32.Size = New System.Drawing.Size(178, 41)
-        Me.Panel32.TabIndex = 22
+        Me.Panel26.BackColor = System.Drawing.Color.Transparent
+        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel26.Controls.Add(Me.Label22)
+        Me.Panel26.Controls.Add(Me.Label19)
+        Me.Panel26.Controls.Add(Me.Label43)
+        Me.Panel26.Controls.Add(Me.txtDependentCareBenefits)
+        Me.Panel26.Location = New System.Drawing.Point(505, 194)
+        Me.Panel26.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel26.Name = "Panel26"
+        Me.Panel26.Size = New System.Drawing.Size(178, 41)
+        Me.Panel26.TabIndex = 22
         '
         'Label22
         '
@@ -1907,19 +1907,19 @@ Partial Class IrsFormw3Uc
         Me.txtDependentCareBenefits.TabIndex = 3
         Me.txtDependentCareBenefits.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel33
+        'Panel1
         '
-        Me.Panel33.BackColor = System.Drawing.Color.Transparent
-        Me.Panel33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel33.Controls.Add(Me.Label42)
-        Me.Panel33.Controls.Add(Me.Label2)
-        Me.Panel33.Controls.Add(Me.Label58)
-        Me.Panel33.Controls.Add(Me.txtDeferredCompensation)
-        Me.Panel33.Location = New System.Drawing.Point(505, 234)
-        Me.Panel33.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel33.Name = "Panel33"
-        Me.Panel33.Size = New System.Drawing.Size(178, 41)
-        Me.Panel33.TabIndex = 23
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Controls.Add(Me.Label42)
+        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.Label58)
+        Me.Panel1.Controls.Add(Me.txtDeferredCompensation)
+        Me.Panel1.Location = New System.Drawing.Point(505, 234)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(178, 41)
+        Me.Panel1.TabIndex = 23
         '
         'Label42
         '
@@ -1976,16 +1976,16 @@ Partial Class IrsFormw3Uc
         Me.txtDeferredCompensation.TabIndex = 3
         Me.txtDeferredCompensation.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel34
+        'Panel15
         '
-        Me.Panel34.BackColor = System.Drawing.Color.Transparent
-        Me.Panel34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel34.Controls.Add(Me.Label60)
-        Me.Panel34.Location = New System.Drawing.Point(505, 274)
-        Me.Panel34.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel34.Name = "Panel34"
-        Me.Panel34.Size = New System.Drawing.Size(178, 23)
-        Me.Panel34.TabIndex = 24
+        Me.Panel15.BackColor = System.Drawing.Color.Transparent
+        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel15.Controls.Add(Me.Label60)
+        Me.Panel15.Location = New System.Drawing.Point(505, 274)
+        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel15.Name = "Panel15"
+        Me.Panel15.Size = New System.Drawing.Size(178, 23)
+        Me.Panel15.TabIndex = 24
         '
         'Label60
         '
@@ -2000,18 +2000,18 @@ Partial Class IrsFormw3Uc
         Me.Label60.TabIndex = 0
         Me.Label60.Text = "12b"
         '
-        'Panel35
+        'Panel18
         '
-        Me.Panel35.BackColor = System.Drawing.Color.Transparent
-        Me.Panel35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel35.Controls.Add(Me.Label31)
-        Me.Panel35.Controls.Add(Me.Label29)
-        Me.Panel35.Controls.Add(Me.txtThirdPartySickPay)
-        Me.Panel35.Location = New System.Drawing.Point(682, 34)
-        Me.Panel35.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel35.Name = "Panel35"
-        Me.Panel35.Size = New System.Drawing.Size(179, 53)
-        Me.Panel35.TabIndex = 25
+        Me.Panel18.BackColor = System.Drawing.Color.Transparent
+        Me.Panel18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel18.Controls.Add(Me.Label31)
+        Me.Panel18.Controls.Add(Me.Label29)
+        Me.Panel18.Controls.Add(Me.txtThirdPartySickPay)
+        Me.Panel18.Location = New System.Drawing.Point(682, 34)
+        Me.Panel18.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel18.Name = "Panel18"
+        Me.Panel18.Size = New System.Drawing.Size(179, 53)
+        Me.Panel18.TabIndex = 25
         '
         'Label31
         '
@@ -2054,19 +2054,19 @@ Partial Class IrsFormw3Uc
         Me.txtThirdPartySickPay.Size = New System.Drawing.Size(167, 14)
         Me.txtThirdPartySickPay.TabIndex = 2
         '
-        'Panel36
+        'Panel17
         '
-        Me.Panel36.BackColor = System.Drawing.Color.Transparent
-        Me.Panel36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel36.Controls.Add(Me.Label27)
-        Me.Panel36.Controls.Add(Me.Label8)
-        Me.Panel36.Controls.Add(Me.Label45)
-        Me.Panel36.Controls.Add(Me.txtIncomeBySickPay)
-        Me.Panel36.Location = New System.Drawing.Point(682, 86)
-        Me.Panel36.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel36.Name = "Panel36"
-        Me.Panel36.Size = New System.Drawing.Size(179, 66)
-        Me.Panel36.TabIndex = 26
+        Me.Panel17.BackColor = System.Drawing.Color.Transparent
+        Me.Panel17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel17.Controls.Add(Me.Label27)
+        Me.Panel17.Controls.Add(Me.Label8)
+        Me.Panel17.Controls.Add(Me.Label45)
+        Me.Panel17.Controls.Add(Me.txtIncomeBySickPay)
+        Me.Panel17.Location = New System.Drawing.Point(682, 86)
+        Me.Panel17.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel17.Name = "Panel17"
+        Me.Panel17.Size = New System.Drawing.Size(179, 66)
+        Me.Panel17.TabIndex = 26
         '
         'Label27
         '
@@ -2123,19 +2123,19 @@ Partial Class IrsFormw3Uc
         Me.txtIncomeBySickPay.TabIndex = 3
         Me.txtIncomeBySickPay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel37
+        'Panel16
         '
-        Me.Panel37.BackColor = System.Drawing.Color.Transparent
-        Me.Panel37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel37.Controls.Add(Me.Label30)
-        Me.Panel37.Controls.Add(Me.Label37)
-        Me.Panel37.Controls.Add(Me.cbbState)
-        Me.Panel37.Controls.Add(Me.txtStateId)
-        Me.Panel37.Location = New System.Drawing.Point(682, 151)
-        Me.Panel37.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel37.Name = "Panel37"
-        Me.Panel37.Size = New System.Drawing.Size(179, 81)
-        Me.Panel37.TabIndex = 27
+        Me.Panel16.BackColor = System.Drawing.Color.Transparent
+        Me.Panel16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel16.Controls.Add(Me.Label30)
+        Me.Panel16.Controls.Add(Me.Label37)
+        Me.Panel16.Controls.Add(Me.cbbState)
+        Me.Panel16.Controls.Add(Me.txtStateId)
+        Me.Panel16.Location = New System.Drawing.Point(682, 151)
+        Me.Panel16.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel16.Name = "Panel16"
+        Me.Panel16.Size = New System.Drawing.Size(179, 81)
+        Me.Panel16.TabIndex = 27
         '
         'Label30
         '
@@ -2189,19 +2189,19 @@ Partial Class IrsFormw3Uc
         Me.txtStateId.Size = New System.Drawing.Size(167, 14)
         Me.txtStateId.TabIndex = 3
         '
-        'Panel7
+        'Panel2
         '
-        Me.Panel7.BackColor = System.Drawing.Color.Transparent
-        Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel7.Controls.Add(Me.Label7)
-        Me.Panel7.Controls.Add(Me.Label47)
-        Me.Panel7.Controls.Add(Me.Label17)
-        Me.Panel7.Controls.Add(Me.txtStateWages)
-        Me.Panel7.Location = New System.Drawing.Point(682, 231)
-        Me.Panel7.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(179, 41)
-        Me.Panel7.TabIndex = 28
+        Me.Panel2.BackColor = System.Drawing.Color.Transparent
+        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel2.Controls.Add(Me.Label7)
+        Me.Panel2.Controls.Add(Me.Label47)
+        Me.Panel2.Controls.Add(Me.Label17)
+        Me.Panel2.Controls.Add(Me.txtStateWages)
+        Me.Panel2.Location = New System.Drawing.Point(682, 231)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(179, 41)
+        Me.Panel2.TabIndex = 28
         '
         'Label7
         '
@@ -2258,19 +2258,19 @@ Partial Class IrsFormw3Uc
         Me.txtStateWages.TabIndex = 3
         Me.txtStateWages.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel22
+        'Panel19
         '
-        Me.Panel22.BackColor = System.Drawing.Color.Transparent
-        Me.Panel22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel22.Controls.Add(Me.Label18)
-        Me.Panel22.Controls.Add(Me.Label33)
-        Me.Panel22.Controls.Add(Me.Label38)
-        Me.Panel22.Controls.Add(Me.txtStateIncome)
-        Me.Panel22.Location = New System.Drawing.Point(682, 271)
-        Me.Panel22.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel22.Name = "Panel22"
-        Me.Panel22.Size = New System.Drawing.Size(179, 41)
-        Me.Panel22.TabIndex = 29
+        Me.Panel19.BackColor = System.Drawing.Color.Transparent
+        Me.Panel19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel19.Controls.Add(Me.Label18)
+        Me.Panel19.Controls.Add(Me.Label33)
+        Me.Panel19.Controls.Add(Me.Label38)
+        Me.Panel19.Controls.Add(Me.txtStateIncome)
+        Me.Panel19.Location = New System.Drawing.Point(682, 271)
+        Me.Panel19.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel19.Name = "Panel19"
+        Me.Panel19.Size = New System.Drawing.Size(179, 41)
+        Me.Panel19.TabIndex = 29
         '
         'Label18
         '
@@ -2327,19 +2327,19 @@ Partial Class IrsFormw3Uc
         Me.txtStateIncome.TabIndex = 3
         Me.txtStateIncome.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel6
+        'Panel9
         '
-        Me.Panel6.BackColor = System.Drawing.Color.Transparent
-        Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel6.Controls.Add(Me.Label28)
-        Me.Panel6.Controls.Add(Me.Label21)
-        Me.Panel6.Controls.Add(Me.Label23)
-        Me.Panel6.Controls.Add(Me.txtLocalWages)
-        Me.Panel6.Location = New System.Drawing.Point(682, 311)
-        Me.Panel6.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(179, 41)
-        Me.Panel6.TabIndex = 30
+        Me.Panel9.BackColor = System.Drawing.Color.Transparent
+        Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel9.Controls.Add(Me.Label28)
+        Me.Panel9.Controls.Add(Me.Label21)
+        Me.Panel9.Controls.Add(Me.Label23)
+        Me.Panel9.Controls.Add(Me.txtLocalWages)
+        Me.Panel9.Location = New System.Drawing.Point(682, 311)
+        Me.Panel9.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(179, 41)
+        Me.Panel9.TabIndex = 30
         '
         'Label28
         '
@@ -2396,19 +2396,19 @@ Partial Class IrsFormw3Uc
         Me.txtLocalWages.TabIndex = 3
         Me.txtLocalWages.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel14
+        'Panel10
         '
-        Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel14.Controls.Add(Me.Label3)
-        Me.Panel14.Controls.Add(Me.Label6)
-        Me.Panel14.Controls.Add(Me.Label34)
-        Me.Panel14.Controls.Add(Me.txtLocalIncome)
-        Me.Panel14.Location = New System.Drawing.Point(682, 351)
-        Me.Panel14.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel14.Name = "Panel14"
-        Me.Panel14.Size = New System.Drawing.Size(179, 41)
-        Me.Panel14.TabIndex = 31
+        Me.Panel10.BackColor = System.Drawing.Color.Transparent
+        Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel10.Controls.Add(Me.Label3)
+        Me.Panel10.Controls.Add(Me.Label6)
+        Me.Panel10.Controls.Add(Me.Label34)
+        Me.Panel10.Controls.Add(Me.txtLocalIncome)
+        Me.Panel10.Location = New System.Drawing.Point(682, 351)
+        Me.Panel10.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(179, 41)
+        Me.Panel10.TabIndex = 31
         '
         'Label3
         '
@@ -2465,17 +2465,17 @@ Partial Class IrsFormw3Uc
         Me.txtLocalIncome.TabIndex = 3
         Me.txtLocalIncome.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Panel5
+        'Panel3
         '
-        Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel5.Controls.Add(Me.Label4)
-        Me.Panel5.Controls.Add(Me.txtContactPerson)
-        Me.Panel5.Location = New System.Drawing.Point(4, 465)
-        Me.Panel5.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(171, 40)
-        Me.Panel5.TabIndex = 32
+        Me.Panel3.BackColor = System.Drawing.Color.Transparent
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Controls.Add(Me.Label4)
+        Me.Panel3.Controls.Add(Me.txtContactPerson)
+        Me.Panel3.Location = New System.Drawing.Point(4, 465)
+        Me.Panel3.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(171, 40)
+        Me.Panel3.TabIndex = 32
         '
         'Label4
         '
@@ -2505,17 +2505,17 @@ Partial Class IrsFormw3Uc
         Me.txtContactPerson.Size = New System.Drawing.Size(159, 14)
         Me.txtContactPerson.TabIndex = 1
         '
-        'Panel21
+        'Panel11
         '
-        Me.Panel21.BackColor = System.Drawing.Color.Transparent
-        Me.Panel21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel21.Controls.Add(Me.Label1)
-        Me.Panel21.Controls.Add(Me.txtPhoneNum)
-        Me.Panel21.Location = New System.Drawing.Point(174, 465)
-        Me.Panel21.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel21.Name = "Panel21"
-        Me.Panel21.Size = New System.Drawing.Size(171, 40)
-        Me.Panel21.TabIndex = 33
+        Me.Panel11.BackColor = System.Drawing.Color.Transparent
+        Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel11.Controls.Add(Me.Label1)
+        Me.Panel11.Controls.Add(Me.txtPhoneNum)
+        Me.Panel11.Location = New System.Drawing.Point(174, 465)
+        Me.Panel11.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(171, 40)
+        Me.Panel11.TabIndex = 33
         '
         'Label1
         '
@@ -2545,17 +2545,17 @@ Partial Class IrsFormw3Uc
         Me.txtPhoneNum.Size = New System.Drawing.Size(159, 14)
         Me.txtPhoneNum.TabIndex = 1
         '
-        'Panel26
+        'Panel12
         '
-        Me.Panel26.BackColor = System.Drawing.Color.Transparent
-        Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel26.Controls.Add(Me.Label5)
-        Me.Panel26.Controls.Add(Me.txtEmail)
-        Me.Panel26.Location = New System.Drawing.Point(344, 465)
-        Me.Panel26.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel26.Name = "Panel26"
-        Me.Panel26.Size = New System.Drawing.Size(172, 40)
-        Me.Panel26.TabIndex = 34
+        Me.Panel12.BackColor = System.Drawing.Color.Transparent
+        Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel12.Controls.Add(Me.Label5)
+        Me.Panel12.Controls.Add(Me.txtEmail)
+        Me.Panel12.Location = New System.Drawing.Point(344, 465)
+        Me.Panel12.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(172, 40)
+        Me.Panel12.TabIndex = 34
         '
         'Label5
         '
@@ -2585,17 +2585,17 @@ Partial Class IrsFormw3Uc
         Me.txtEmail.Size = New System.Drawing.Size(160, 14)
         Me.txtEmail.TabIndex = 1
         '
-        'Panel1
+        'Panel13
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Transparent
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Label25)
-        Me.Panel1.Controls.Add(Me.txtFaxNum)
-        Me.Panel1.Location = New System.Drawing.Point(515, 465)
-        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(171, 40)
-        Me.Panel1.TabIndex = 35
+        Me.Panel13.BackColor = System.Drawing.Color.Transparent
+        Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel13.Controls.Add(Me.Label25)
+        Me.Panel13.Controls.Add(Me.txtFaxNum)
+        Me.Panel13.Location = New System.Drawing.Point(515, 465)
+        Me.Panel13.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(171, 40)
+        Me.Panel13.TabIndex = 35
         '
         'Label25
         '
@@ -2625,17 +2625,17 @@ Partial Class IrsFormw3Uc
         Me.txtFaxNum.Size = New System.Drawing.Size(159, 14)
         Me.txtFaxNum.TabIndex = 1
         '
-        'Panel15
+        'Panel8
         '
-        Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel15.Controls.Add(Me.Label32)
-        Me.Panel15.Controls.Add(Me.txtOfficeOnly)
-        Me.Panel15.Location = New System.Drawing.Point(685, 465)
-        Me.Panel15.Margin = New System.Windows.Forms.Padding(4)
-        Me.Panel15.Name = "Panel15"
-        Me.Panel15.Size = New System.Drawing.Size(172, 40)
-        Me.Panel15.TabIndex = 36
+        Me.Panel8.BackColor = System.Drawing.Color.Transparent
+        Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel8.Controls.Add(Me.Label32)
+        Me.Panel8.Controls.Add(Me.txtOfficeOnly)
+        Me.Panel8.Location = New System.Drawing.Point(685, 465)
+        Me.Panel8.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(172, 40)
+        Me.Panel8.TabIndex = 36
         '
         'Label32
         '
@@ -2726,18 +2726,6 @@ Partial Class IrsFormw3Uc
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.Panel18)
-        Me.Controls.Add(Me.Panel17)
-        Me.Controls.Add(Me.Panel16)
-        Me.Controls.Add(Me.Panel2)
-        Me.Controls.Add(Me.Panel19)
-        Me.Controls.Add(Me.Panel9)
-        Me.Controls.Add(Me.Panel10)
-        Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.Panel11)
-        Me.Controls.Add(Me.Panel12)
-        Me.Controls.Add(Me.Panel13)
-        Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Panel23)
         Me.Controls.Add(Me.Panel38)
@@ -2762,29 +2750,29 @@ Partial Class IrsFormw3Uc
         Me.Controls.Add(Me.Panel26)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel15)
+        Me.Controls.Add(Me.Panel18)
+        Me.Controls.Add(Me.Panel17)
+        Me.Controls.Add(Me.Panel16)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel19)
+        Me.Controls.Add(Me.Panel9)
+        Me.Controls.Add(Me.Panel10)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel11)
+        Me.Controls.Add(Me.Panel12)
+        Me.Controls.Add(Me.Panel13)
+        Me.Controls.Add(Me.Panel8)
         Me.Controls.Add(Me.Panel25)
         Me.Controls.Add(Me.lblInstruction)
         Me.Controls.Add(Me.Label36)
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "IrsFormw3Uc"
         Me.Size = New System.Drawing.Size(865, 554)
-        Me.Panel18.ResumeLayout(False)
-        Me.Panel17.ResumeLayout(False)
-        Me.Panel16.ResumeLayout(False)
-        Me.Panel2.ResumeLayout(False)
-        Me.Panel2.PerformLayout()
-        Me.Panel19.ResumeLayout(False)
-        Me.Panel9.ResumeLayout(False)
-        Me.Panel10.ResumeLayout(False)
-        Me.Panel3.ResumeLayout(False)
-        Me.Panel11.ResumeLayout(False)
-        Me.Panel12.ResumeLayout(False)
-        Me.Panel13.ResumeLayout(False)
-        Me.Panel8.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.Panel23.ResumeLayout(False)
         Me.Panel38.ResumeLayout(False)
         Me.Panel39.ResumeLayout(False)
+        Me.Panel39.PerformLayout()
         Me.Panel20.ResumeLayout(False)
         Me.Panel27.ResumeLayout(False)
         Me.Panel29.ResumeLayout(False)
@@ -2805,6 +2793,18 @@ Partial Class IrsFormw3Uc
         Me.Panel26.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.Panel15.ResumeLayout(False)
+        Me.Panel18.ResumeLayout(False)
+        Me.Panel17.ResumeLayout(False)
+        Me.Panel16.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel19.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel11.ResumeLayout(False)
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel8.ResumeLayout(False)
         Me.Panel25.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
