@@ -44,6 +44,19 @@ Public Class Forms1099Tests
     End Sub
 
     <Fact>
+    Public Sub Form1098_ReopenedFromTheReadyList_ShowsBox7Checked()
+        Using db = Forms1099Db.Create(), dl = Forms1099Db.OpenDataList(IrsFormType.F1098)
+            Dim uc As Control = Ui.Member(dl, "IrsForm1098Uc1")
+            Ui.ClickRow(dl, Ui.Member(dl, "dgvRecipFormsNotReadyForFiling"), 0)
+            Ui.Fill(uc, "txtMortage=1,234.56;chkHasSameAddress=True")
+            Ui.Run(dl, "btnSave_Click", Nothing, EventArgs.Empty)
+            CObj(uc).ResetWithoutRecipient()
+            Ui.ClickRow(dl, Ui.Member(dl, "dgvRecipFormsReadyForFiling"), 0)
+            Assert.Equal(CheckState.Checked, CType(uc.Controls.Find("chkHasSameAddress", True)(0), CheckBox).CheckState)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EmptyRequiredBox_IsRefusedWithItsMessage_AndNothingIsSaved()
         Using db = Forms1099Db.Create(), dl = Forms1099Db.OpenDataList(IrsFormType.F1099S), answer As New DialogAnswer("OK")
             Ui.ClickRow(dl, Ui.Member(dl, "dgvRecipFormsNotReadyForFiling"), 0)
