@@ -149,7 +149,7 @@ Partial Public Class IrsForm1099Auc
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = Vm.DtFiler.Rows(0).Item("EntityName1").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = Vm.DtFiler.Rows(0).Item("EntityName2").ToString
 
-            txtFederalNum.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
+            txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
             ' The two names are joined with a space, so an empty EntityName2 leaves a trailing
             ' space.
             txtFilerName.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityName1 + " " + Vm.CurrRecipientVm.ParentFilerVm.EntityName2
