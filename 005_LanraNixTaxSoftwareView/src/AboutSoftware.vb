@@ -49,14 +49,6 @@ Friend Class AboutSoftware
         Me.Dispose()
     End Sub
 
-    Private Sub AboutSoftware_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' Under Mono a message box shown over this dialog (a link with no browser) stays in its OwnedForms; when the two
-        ' are finalized, either one lays the dialog out again with fonts already finalized. They are let go here.
-        For Each box As Form In OwnedForms
-            RemoveOwnedForm(box)
-        Next
-    End Sub
-
     Private Sub PicLogo_MouseUp(sender As Object, e As MouseEventArgs) Handles PicLogo.MouseUp
         If CurrMdiHostVm.IsWebServiceExist AndAlso e.Button = MouseButtons.Right Then
             Dim fXlKey As New UpgradeVersion(CurrMdiHostVm, Me) With {

@@ -466,11 +466,6 @@ Partial Friend Class Filer
         Dim Gvm = New ViewModel.FilerVm
         ' Temporary state codes are deleted on every close, whatever the close reason.
         Gvm.DeleteTempStateCode()
-        ' Under Mono a message box shown over this dialog stays in its OwnedForms; when the two are finalized, either
-        ' one lays the dialog out again with fonts already finalized. The boxes are let go here, while it is alive.
-        For Each box As Form In OwnedForms
-            RemoveOwnedForm(box)
-        Next
 
         If CloseReason = CloseReason.UserClosing Then
 

@@ -20,6 +20,23 @@ Partial Class MdiHost
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()
         InitializeComponent()
+        ' Under Mono a message box shown over a dialog stays among the dialog's OwnedForms after both close; a later
+        ' collection that finalizes the two lays the dialog out again with fonts already finalized and ends the program.
+        ' So every window shown with an owner (found while it is open) lets go of its owner when it closes.
+        AddHandler Application.Idle, AddressOf LetOwnerGoOnClose
+    End Sub
+
+    Private Shared Sub LetOwnerGoOnClose(sender As Object, e As EventArgs)
+        For Each owned As Form In Application.OpenForms
+            If owned.Owner IsNot Nothing Then
+                RemoveHandler owned.FormClosed, AddressOf LetOwnerGo
+                AddHandler owned.FormClosed, AddressOf LetOwnerGo
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub LetOwnerGo(sender As Object, e As FormClosedEventArgs)
+        CType(sender, Form).Owner = Nothing
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

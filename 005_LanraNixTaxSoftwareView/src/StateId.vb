@@ -67,13 +67,6 @@ Public Class StateId
         ' every load.
         DisableSort()
     End Sub
-    Private Sub StateId_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' Under Mono a message box shown over this dialog stays in its OwnedForms; when the two are finalized, either
-        ' one lays the dialog out again with fonts already finalized. The boxes are let go here, while it is alive.
-        For Each box As Form In OwnedForms
-            RemoveOwnedForm(box)
-        Next
-    End Sub
     Private Sub btClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btClose.Click
         ' Close ends the dialog (under Mono, Dispose inside ShowDialog leaves the owner disabled).
         Me.Close()

@@ -63,10 +63,11 @@ Public Class PayersTests
     End Sub
 
     ''' <summary>A message box shown over the State ID dialog must not stay among its owned forms: under Mono the
-    ''' finalizer of either lays the dialog out again, after a collection may have finalized its fonts.</summary>
+    ''' finalizer of either lays the dialog out again, after a collection may have finalized its fonts. The main
+    ''' window, made as the program makes it, sees to that for every dialog.</summary>
     <Fact>
     Public Sub StateIdDialog_ClosedAfterItsMessage_KeepsNoMessageBoxForTheCollector()
-        Using New ProgramDatabase()
+        Using db As New ProgramDatabase(), host As New MdiHost()
             Dim dialog As New StateId(0, "12-3456789")
             Dim messages As New List(Of String)
             Dim saved = False
