@@ -17,18 +17,7 @@ Namespace ViewModel
 
         ''' <summary>Part III: one line per covered individual, with "All 12 months" or the months covered.</summary>
         Protected Overrides Function BoxesOf(row As DataRow) As List(Of KeyValuePair(Of String, String))
-            Dim boxes = MyBase.BoxesOf(row)
-            Dim months = {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}
-            For n = 18 To 30
-                Dim l = "L" & n & "_"
-                Dim name = Join(" ", Text(row, l & "FirstName"), Text(row, l & "MI"), Text(row, l & "LastName"), Text(row, l & "Suffix"))
-                If name = "" Then Continue For
-                Dim covered = If(Text(row, "Is" & n & "AllMonths") = "X", "All 12 months",
-                                 Join(" ", months.Where(Function(m) Text(row, "Is" & n & m) = "X").ToArray()))
-                boxes.Add(Pair(n & " Covered individual, TIN, date of birth, months of coverage",
-                               Join("  ", name, Text(row, l & "TIN"), Text(row, l & "Dob"), covered)))
-            Next
-            Return boxes
+            Return WithCoveredIndividuals(MyBase.BoxesOf(row), row, 18, 30)
         End Function
 
         Public Sub PopulateRecipientsForContinuation(currFilerId As Integer, payees As ListBox, printed As ListBox, taxForm As String, sort As String, search As String, portrait As Boolean, isCorrectedChecked As Boolean, filingMethod As Integer, blnOptLeftFrameTopIsChecked As Boolean)

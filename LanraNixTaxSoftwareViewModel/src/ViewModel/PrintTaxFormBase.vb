@@ -184,6 +184,22 @@ Namespace ViewModel
 
         Private Shared ReadOnly NotBoxes As String() = {"IsVoid", "IsCorrected", "IsPrinted", "IsFinished", "IsCalviTro", "IsStateFiling1", "IsStateFiling2"}
 
+        ''' <summary>The 1095 forms' covered individuals, lines first to last (columns L&lt;n&gt;_…, Is&lt;n&gt;&lt;month&gt;): one box per
+        ''' named person, with "All 12 months" or the months covered.</summary>
+        Protected Shared Function WithCoveredIndividuals(boxes As List(Of KeyValuePair(Of String, String)), row As DataRow, first As Integer, last As Integer) As List(Of KeyValuePair(Of String, String))
+            Dim months = {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}
+            For n = first To last
+                Dim l = "L" & n & "_"
+                Dim name = Join(" ", Text(row, l & "FirstName"), Text(row, l & "MI"), Text(row, l & "LastName"), Text(row, l & "Suffix"))
+                If name = "" Then Continue For
+                Dim covered = If(Text(row, "Is" & n & "AllMonths") = "X", "All 12 months",
+                                 Join(" ", months.Where(Function(m) Text(row, "Is" & n & m) = "X").ToArray()))
+                boxes.Add(Pair(n & " Covered individual, TIN, date of birth, months of coverage",
+                               Join("  ", name, Text(row, l & "TIN"), Text(row, l & "Dob"), covered)))
+            Next
+            Return boxes
+        End Function
+
         Protected Shared Function Pair(label As String, value As String) As KeyValuePair(Of String, String)
             Return New KeyValuePair(Of String, String)(label, value)
         End Function
