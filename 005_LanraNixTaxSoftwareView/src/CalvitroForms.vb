@@ -159,9 +159,9 @@ Public Class CalvitroForms
             ' Across this class, 0 fills the pending list, 1 fills the filed list, and 2 is used
             ' for the payer combo.
             dtPayers = Vm.GetPayersToExport(2)
+            cboPayer.ValueMember = "Id"
             cboPayer.DataSource = dtPayers
             cboPayer.DisplayMember = "EntityName1"
-            cboPayer.ValueMember = "Id"
             ' With no payers, SelectedValueChanged has nothing to rebind, so both lists are
             ' emptied here.
             If dtPayers.Rows.Count = 0 Then
@@ -287,9 +287,8 @@ Public Class CalvitroForms
             If cboForm.SelectedItem IsNot Nothing Then
                 If cboPayer.Items.Count > 0 Then
                     Dim i As Integer
-                    ' While cboPayer is bound before its ValueMember is set (the export path),
-                    ' SelectedValue is the whole row and not the Id; the parse then fails and the
-                    ' lists load only once a real Id is selected.
+                    ' cboPayer gets its ValueMember before its DataSource, so SelectedValue is the Id
+                    ' as soon as the box is bound (under Mono no later change event would load the lists).
                     If Integer.TryParse(cboPayer.SelectedValue.ToString, i) Then                 ' when filter kicks in the selected value goes to null and crashes. added the check.
 
                         RemoveHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged

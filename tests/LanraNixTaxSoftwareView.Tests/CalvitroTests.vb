@@ -160,6 +160,22 @@ Public Class CalvitroTests
     End Sub
 
     <Fact>
+    Public Sub ExportWindow_SinglePayer_ListsTheRecipientsWithTheirTins()
+        Using db As New ProgramDatabase(), host As New Form With {.IsMdiContainer = True}
+            SeedTwoForms(db)
+            Dim vm As New MdiHostVm()
+            vm.CreateExportPayerTable()
+            host.Show()
+            Dim export As New CalvitroForms(vm, host) With {.MdiParent = host, .Text = "Export Payers & Recipients to E-file Site"}
+            export.Show()
+            export.SinglePayer.Checked = True
+            Assert.Equal("Acme Tools", export.cboPayer.Text)
+            Assert.Equal({"000000001-Bo  Lee", "000000002-Cy  Lee"}, export.RecipientsToCalvitro.Items.Cast(Of DataRowView).Select(Function(r) r("TaxIdAndEntityName").ToString()))
+            export.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Efile1095C_SendsTheAutomatic1094C()
         Using db As New ProgramDatabase()
             Dim payer = SeedTwoForms(db).ToString()

@@ -62,8 +62,14 @@ Namespace ViewModel
             Return recipients.DefaultView.ToTable()
         End Function
 
+        ''' <summary>The payer's recipients to export (0) or exported (1); the stored TIN that starts each line is shown decrypted.</summary>
         Public Function GetEmployeeToExport(arg1 As Integer, payer As String, arg3 As String) As Object
-            Return Query(QueryBuilder.GetEmployeeToExport(CInt(payer), arg1, arg3))
+            Dim employees = Query(QueryBuilder.GetEmployeeToExport(CInt(payer), arg1, arg3))
+            For Each row As DataRow In employees.Rows
+                Dim parts = row("TaxIdAndEntityName").ToString().Split({"-"c}, 2)
+                row("TaxIdAndEntityName") = DataEncryption.Decrypt(parts(0)) & "-" & parts.Last()
+            Next
+            Return employees
         End Function
 
         Public Function GetFilerByFormType(form As String, arg2 As Integer) As DataTable
