@@ -600,7 +600,6 @@ Partial Class DataList
         AutoScaleDimensions = New SizeF(7F, 15F)
         AutoScaleMode = AutoScaleMode.Font
         AutoScroll = True
-        AutoSize = True
         BackColor = SystemColors.ControlLight
         ClientSize = New Size(1194, 661)
         Controls.Add(Panel1)

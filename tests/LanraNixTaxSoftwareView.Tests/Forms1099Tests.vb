@@ -56,6 +56,21 @@ Public Class Forms1099Tests
         End Using
     End Sub
 
+    ''' <summary>Opened from the menu as MdiHost sizes it (the 1095s wider), Save lies below the form tab and inside the window.</summary>
+    <Theory, InlineData("1095-C"), InlineData("1095-B"), InlineData("1099-NEC")>
+    Public Sub DataListFromTheMenu_KeepsSaveBelowTheFormTab(menu As String)
+        Using db = Forms1099Db.Create(), host As New MdiHost()
+            host.CurrMdiHostVm.TaxSoftware = "1099"
+            Ui.Run(host, "mnuIrsForm_Click", New ToolStripMenuItem(menu), EventArgs.Empty)
+            Application.DoEvents()
+            Dim dl = host.MdiChildren.OfType(Of DataList)().Single()
+            Assert.False(dl.btnSave.Bounds.IntersectsWith(dl.TabControl1.Bounds), $"{dl.btnSave.Bounds} under {dl.TabControl1.Bounds}")
+            Dim save = dl.btnSave.Bounds
+            save.Offset(dl.splitcontainerMain.Panel2.Location) ' Panel1 and the split container fill the window from 0,0
+            Assert.True(dl.ClientRectangle.Contains(save), $"{save} outside {dl.ClientRectangle}")
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EmptyRequiredBox_IsRefusedWithItsMessage_AndNothingIsSaved()
         Using db = Forms1099Db.Create(), dl = Forms1099Db.OpenDataList(IrsFormType.F1099S), answer As New DialogAnswer("OK")
