@@ -80,6 +80,20 @@ Public Class AcaFormsTests
     End Sub
 
     <Fact>
+    Public Sub Form1095C_Line15BoxHoldingOnlyAPeriod_SavesAsAnEmptyBox()
+        ' The line-15 key filter lets one period through.
+        Using db As New ProgramDatabase()
+            Dim ids = AcaData.FilerAndRecipient(db)
+            Dim uc As New IrsForm1095Cuc()
+            uc.SetNewViewModel(ids.Recipient, ids.Filer)
+            uc.MonthBoxes(1, 0).Text = "."
+            Assert.Empty(uc.Save())
+            Dim row = db.Query("SELECT ContributionAllMonths, ContributionJan FROM IrsFormData1095C").Rows(0)
+            Assert.Equal({DBNull.Value, DBNull.Value}, row.ItemArray)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Form1095B_CoveredRow18_KeepsTheDialogsSsnAndDob()
         Using db As New ProgramDatabase()
             Dim ids = AcaData.FilerAndRecipient(db)

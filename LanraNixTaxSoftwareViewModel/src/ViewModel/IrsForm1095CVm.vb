@@ -100,7 +100,7 @@ Namespace ViewModel
                 {"ClientId", If(TransId, "")}, {"IsCalviTro", False}, {"IsFinished", True}, {"IsCOVERAGE", IsCoverage}}
             For i = 0 To 12
                 values("Coverage" & Periods(i)) = AcaFormDb.Blank(Coverage(i))
-                values("Contribution" & Periods(i)) = If(String.IsNullOrWhiteSpace(Contribution(i)), Nothing, CObj(CDec(Contribution(i).Replace(",", ""))))
+                values("Contribution" & Periods(i)) = If(String.IsNullOrWhiteSpace(Contribution(i)) OrElse Contribution(i).Trim() = ".", Nothing, CObj(CDec(Contribution(i).Replace(",", ""))))
                 values("Section4980h" & Periods(i)) = AcaFormDb.Blank(Section4980h(i))
                 values(ZipColumn(i)) = AcaFormDb.Blank(ZipCode(i))
             Next
