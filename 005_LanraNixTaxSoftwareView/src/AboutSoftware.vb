@@ -46,7 +46,7 @@ Friend Class AboutSoftware
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub PicLogo_MouseUp(sender As Object, e As MouseEventArgs) Handles PicLogo.MouseUp
@@ -60,7 +60,7 @@ Friend Class AboutSoftware
             fXlKey.lbXLkey.Text = Vm.KeyTestEntry
             fXlKey.ShowDialog()
             ' This window closes once the modal dialog returns, whatever its result.
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

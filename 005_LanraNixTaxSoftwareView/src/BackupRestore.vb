@@ -64,12 +64,12 @@ Friend Class BackupRestore
             End If
         End If
         ' ReturnMessage stays empty on cancel, existing file or apostrophe, so the form stays
-        ' open; any returned message is shown, then the form is disposed and BExit decides whether
+        ' open; any returned message is shown, then the form is closed and BExit decides whether
         ' the application ends.
         Try
             If ReturnMessage <> String.Empty Then
                 MsgBox(ReturnMessage,vbInformation, "Backup Database")
-                Me.Dispose()
+                Me.Close()
                 If Vm.BExit Then
                     Application.Exit()
                 End If
@@ -81,7 +81,7 @@ Friend Class BackupRestore
     End Sub
 
     Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdRestore_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRestore.Click

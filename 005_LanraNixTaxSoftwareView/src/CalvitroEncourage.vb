@@ -49,7 +49,7 @@ Public Class CalvitroEncourage
 
     ' The opt-out is saved on both the E-File and Not Now paths, and only when the box is checked.
     CheckPopUp()
-    Me.Dispose()
+    Me.Close()
   End Sub
 
   Private Sub CheckPopUp()
@@ -60,7 +60,7 @@ Public Class CalvitroEncourage
 
   Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
     CheckPopUp()
-    Me.Dispose()
+    Me.Close()
   End Sub
 
   Private Sub CalvitroEncourage_Load(sender As Object, e As EventArgs) Handles MyBase.Load

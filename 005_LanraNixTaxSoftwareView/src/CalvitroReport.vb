@@ -85,7 +85,7 @@ Partial Public Class CalvitroReport
     End Sub
 
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Dispose()
+        Close()
     End Sub
 
     Private Sub CalvitroReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -11,7 +11,7 @@ Public Class DeadLines
     End Sub
 
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub DeadLines_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -707,10 +707,10 @@ Partial Friend Class ExcelImport
     End Sub
 
     ''' <summary>
-    ''' The form is disposed first, then the host reloads its data so it reflects the import.
+    ''' The form is closed first, then the host reloads its data so it reflects the import.
     ''' </summary>
     Private Sub CmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
-        Dispose()
+        Close()
         _currMdiHostVm.GetData()
     End Sub
 

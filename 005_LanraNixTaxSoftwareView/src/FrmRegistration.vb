@@ -115,7 +115,7 @@ Partial Class FrmRegistration
             Dim IsLastYearData As String
             IsLastYearData = rolloverDataVm.CheckLastYearDataImport
             ' The form is hidden first so it stays out of view behind the modal rollover
-            ' dialog, and it is disposed after.
+            ' dialog, and it is closed after.
             Hide()
             ' "NoAction" means there is nothing to import. Any other value is passed to
             ' RollOverData as the path.
@@ -124,7 +124,7 @@ Partial Class FrmRegistration
                 dataRollover.txtPath.Text = IsLastYearData
                 dataRollover.ShowDialog()
             End If
-            Dispose()
+            Close()
         End If
     End Sub
 
@@ -138,10 +138,12 @@ Partial Class FrmRegistration
     Private Sub cmdYES_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdYES.Click
         Try
             ' Connectivity is tested only when CheckInternetConnection is true. With no
-            ' connection, this form is disposed before NoConnection is shown.
+            ' connection, this form is closed before NoConnection is shown. It is hidden before each
+            ' close, so the closing handler finds no panel showing and runs no close logic.
             If _currMdiHostVm.CheckInternetConnection Then
                 If Not _currMdiHostVm.IsInternetConnected Then
-                    Me.Dispose()
+                    Me.Hide()
+                    Me.Close()
                     NoConnection.lbCheckInternet.Visible = False
                     NoConnection.ShowDialog()
                     Exit Sub
@@ -152,7 +154,8 @@ Partial Class FrmRegistration
             Threading.Thread.Sleep(500)
             Dim rolloverDataVm = New RolloverDataVm
             rolloverDataVm.CheckLastYearDataImport()
-            Me.Dispose()
+            Me.Hide()
+            Me.Close()
         Catch e As Exception
             ' Any exception in the block, not only a browser failure, ends up showing this
             ' link message.

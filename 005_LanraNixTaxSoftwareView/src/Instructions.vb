@@ -14,7 +14,7 @@ Friend Class Instructions
 
 #Region "Event Methods"
 	Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
-		Me.Dispose()
+		Me.Close()
 	End Sub
 
 	Private Sub cmdDisplay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDisplay.Click

@@ -156,12 +156,12 @@ Public Class LoginIn
                     frm.ShowDialog()
                 ElseIf confrimuser = "ValidUserNoPass" Then
                     MsgBox("We've sent you an email confirmation.  Click the provided link in the email to continue setting up your account.  If you did not receive this email, please try creating your account again.  If you still experience issues, please contact us.", MsgBoxStyle.Information, "E-file Account Setup")
-                    Me.Dispose()
+                    Me.Close()
 
 
                 ElseIf confrimuser = "InactivePartnerProductKey" Then
                     MsgBox("E-file Access is denied.  Your product key is inactive.  Please contact support for assistance.", MsgBoxStyle.Critical, "E-file")
-                    Me.Dispose()
+                    Me.Close()
 
                 ElseIf confrimuser = "ValidUser" Then
                     ' A token is requested before the login and reused for the landing-page calls

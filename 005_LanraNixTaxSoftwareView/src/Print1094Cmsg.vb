@@ -70,9 +70,9 @@ Friend Class Print1094Cmsg
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
-        ' MsgResult stays readable after Dispose, so the caller can check it.
+        ' MsgResult stays readable after Close, so the caller can check it.
         MsgResult = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 

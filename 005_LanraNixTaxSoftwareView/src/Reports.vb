@@ -312,7 +312,6 @@ Partial Friend Class Reports
     End Sub
 
     Private Sub Reports_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Me.Dispose()
         e.Cancel = False
     End Sub
 

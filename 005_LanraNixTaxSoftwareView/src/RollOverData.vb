@@ -54,7 +54,7 @@ ErrHandler:
         ' "Yes".
         vmRollOver.UpdatePriorYearImportWhenExit(Me.txtPath.Text, "No")
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdDone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDone.Click
@@ -68,7 +68,7 @@ ErrHandler:
             Dim frm As New FrmRegistration()
             frm.ShowDialog()
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOpen.Click
@@ -423,7 +423,6 @@ ErrHandler:
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Roll Over Data")
         End Try
-        Me.Dispose()
     End Sub
 
     Private Sub lstCompany_Click(sender As System.Object, e As System.EventArgs) Handles lstCompany.Click

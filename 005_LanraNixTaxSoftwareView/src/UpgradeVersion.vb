@@ -162,13 +162,13 @@ Public Class UpgradeVersion
             Catch ex As Exception
                 ' Nothing to do if the e-file info cannot be deleted
             End Try
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        Me.Dispose()
+        Me.Close()
 
         ResetCalvitroMenu()
         Dim registrationFrm As New FrmRegistration
