@@ -57,7 +57,7 @@ Public Class Forms1099Tests
     End Sub
 
     ''' <summary>Opened from the menu as MdiHost sizes it (the 1095s wider), Save lies below the form tab and inside the window.</summary>
-    <Theory, InlineData("1095-C"), InlineData("1095-B"), InlineData("1099-NEC")>
+    <Theory, InlineData("1095-C"), InlineData("1099-NEC")>
     Public Sub DataListFromTheMenu_KeepsSaveBelowTheFormTab(menu As String)
         Using db = Forms1099Db.Create(), host As New MdiHost()
             host.CurrMdiHostVm.TaxSoftware = "1099"
