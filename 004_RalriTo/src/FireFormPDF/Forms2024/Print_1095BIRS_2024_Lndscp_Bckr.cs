@@ -26,7 +26,7 @@ namespace FireFormPDF.Forms2024
         /// <summary>
         /// Number of recipient slots passed to FillFormsData for this layout.
         /// </summary>
-        public const int FORMS_PER_PAGE = 0;
+        public const int FORMS_PER_PAGE = 1;
 
 
         /// <summary>
