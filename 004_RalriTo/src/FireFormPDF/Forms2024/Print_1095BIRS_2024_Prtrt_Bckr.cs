@@ -18,10 +18,9 @@ namespace FireFormPDF.Forms2024
     {
         public const string RESOURCE_NAME = "95580339-aff8-47f8-a54a-c19963b6dbeb";
         /// <summary>
-        /// With 0, the VariableForm branch runs no copies, so each record gives an empty field
-        /// list. The other branch still puts each record on its own page.
+        /// Number of recipient slots passed to FillFormsData for this layout.
         /// </summary>
-        public const int FORMS_PER_PAGE = 0;
+        public const int FORMS_PER_PAGE = 1;
         /// <summary>
         /// Returns just those items from the list that are applicable to this print instance
         /// </summary>
@@ -159,7 +158,7 @@ namespace FireFormPDF.Forms2024
                     foreach (var datum in d) {
                         FieldData newData = datum.Clone();
                         if (newData.Name.Contains("#")) {
-                            // Here formNo is always 1, because with 0 forms per page every record
+                            // Here formNo is always 1, because with one form per page every record
                             // closes its page at once. So "Name#" becomes "Name#1".
                             newData.Name = newData.Name + formNo.ToString();
                         }
