@@ -22,10 +22,11 @@ public class PrintTests
         var printers = typeof(Form1095B).Assembly.GetTypes().Where(t => t.GetCustomAttribute<PrintAttribute>() != null).ToList();
         Assert.Equal(7, printers.Count);
         foreach (var printer in printers)
+        foreach (var kind in new[] { PrintParameters.FormKindEnum.Standard, PrintParameters.FormKindEnum.SameRecipientPerFile })
         {
             var form = Forms.Good();
             form.EmployeeCoveredJanuary = true;
-            var pdf = ((IPrint)Activator.CreateInstance(printer)).PrintToPDF(new List<object> { form, "not a form" }, new PrintParameters());
+            var pdf = ((IPrint)Activator.CreateInstance(printer)).PrintToPDF(new List<object> { form, "not a form" }, new PrintParameters { FormKind = kind });
             var fields = new PdfReader(((MemoryStream)pdf).ToArray()).AcroFields;
             Assert.Equal("Jane", fields.GetField("First_name_#1"));
             Assert.Equal("IL", fields.GetField("Issuer_State_province_#1"));
