@@ -60,25 +60,25 @@ namespace FireFormPDF.Forms2024
             List<List<FieldData>> totalForms = FillFormsData(allForms, FORMS_PER_PAGE, (parameters.FormKind == PrintParameters.FormKindEnum.VariableForm), parameters.DefaultData);
 
             // This logic creates a pdf based on the completed forms
-            System.Reflection.Assembly a = System.Reflection.Assembly.GetExecutingAssembly();
+            System.Reflection.Assembly assembly = System.Reflection.Assembly.GetExecutingAssembly();
             // The template is loaded by this resource name, so the name must match the embedded
             // PDF in the assembly.
-            Stream ms = a.GetManifestResourceStream(RESOURCE_NAME);
+            Stream stream = assembly.GetManifestResourceStream(RESOURCE_NAME);
 
-            Generate g = new Generate(ms, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.MonochromeBWDraft);
-            foreach (var x in totalForms) {
-                g.ApplyDataToPage(x);
+            Generate generate = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.MonochromeBWDraft);
+            foreach (var pageData in totalForms) {
+                generate.ApplyDataToPage(pageData);
             }
 
             // Generate writes only to a path, so the PDF goes through a temp file. The file is
             // read fully into memory and deleted before the stream is returned.
-            string temp1 = System.IO.Path.GetTempFileName();
-            g.Save(temp1);
-            MemoryStream mem = new MemoryStream(System.IO.File.ReadAllBytes(temp1));
+            string tempFileName = System.IO.Path.GetTempFileName();
+            generate.Save(tempFileName);
+            MemoryStream memoryStream = new MemoryStream(System.IO.File.ReadAllBytes(tempFileName));
             // Rewinds the stream so the caller reads from the first byte.
-            mem.Position = 0;
-            System.IO.File.Delete(temp1);
-            return mem;
+            memoryStream.Position = 0;
+            System.IO.File.Delete(tempFileName);
+            return memoryStream;
         }
 
 
@@ -104,20 +104,20 @@ namespace FireFormPDF.Forms2024
             List<List<FieldData>> totalForms = FillFormsData(allForms, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.VariableForm, parameters.DefaultData);
 
             // This logic creates a pdf based on the completed forms
-            System.Reflection.Assembly a = System.Reflection.Assembly.GetExecutingAssembly();
-            Stream ms = a.GetManifestResourceStream(RESOURCE_NAME);
+            System.Reflection.Assembly assembly = System.Reflection.Assembly.GetExecutingAssembly();
+            Stream stream = assembly.GetManifestResourceStream(RESOURCE_NAME);
 
-            Generate g = new Generate(ms, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.MonochromeBWDraft);
-            foreach (var x in totalForms) {
-                g.ApplyDataToPage(x);
+            Generate generate = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.MonochromeBWDraft);
+            foreach (var pageData in totalForms) {
+                generate.ApplyDataToPage(pageData);
             }
 
             // Render the PDF
-            var filenames = g.SaveToFiles();
+            var filenames = generate.SaveToFiles();
             // The pre-printed offsets shift the output to line up with paper that already carries
             // the form.
-            var r = new Render(filenames, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
-            r.PrintPdf();
+            var renderer = new Render(filenames, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            renderer.PrintPdf();
         }
 
         /// <summary>
@@ -128,10 +128,10 @@ namespace FireFormPDF.Forms2024
         {
             List<List<FieldData>> allForms = new();
             if (sameRecipientPerPage) {
-                foreach (var d in data) {
+                foreach (var fieldDataList in data) {
                     List<FieldData> oneItem = new();
                     for (var i = 1; i <= numberOfFormsPerPage; i++) {
-                        foreach (var datum in d) {
+                        foreach (var datum in fieldDataList) {
                             FieldData newData = datum.Clone();
                             // The "#" marks a field that repeats on each copy of the form.
                             // Appending the slot number makes it unique, so with 1 form per page
@@ -155,8 +155,8 @@ namespace FireFormPDF.Forms2024
             else {
                 var formNo = 1;
                 List<FieldData> oneForm = new();
-                foreach (var d in data) {
-                    foreach (var datum in d) {
+                foreach (var fieldDataList in data) {
+                    foreach (var datum in fieldDataList) {
                         FieldData newData = datum.Clone();
                         if (newData.Name.Contains("#")) {
                             newData.Name = newData.Name + formNo.ToString();
