@@ -19,18 +19,18 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
         System.Data.DataTable dt = new();
 
         // Get the table parameters
-        List<string> tablParams = GetTableParameterColumnNames("Forms2024", "1095-B_tbl");
+        List<string> columnNames = GetTableParameterColumnNames("Forms2024", "1095-B_tbl");
 
         // Allow checking for contains only
-        HashSet<string> stringParams = new();
+        HashSet<string> columnNameSet = new();
 
         // Setup columns for table
-        foreach (string str in tablParams)
+        foreach (string columnName in columnNames)
         {
             // Columns have no DefaultValue, so any column no block below writes stays DBNull in
             // every row.
-            dt.Columns.Add(str);
-            stringParams.Add(str);
+            dt.Columns.Add(columnName);
+            columnNameSet.Add(columnName);
         }
 
         // Loop through records
@@ -45,7 +45,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
              // Nullable fields map null to DBNull.Value, so the saved column holds a database NULL
              // rather than an empty string. Every "is not null" block below follows this same
              // rule.
-             if (stringParams.Contains("Void_"))
+             if (columnNameSet.Contains("Void_"))
             {
                 if(item.Void_ is not null)
                 {
@@ -59,12 +59,12 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
 
             // Plain text fields are copied as-is with no null mapping, only when the table has the
             // column.
-            if (stringParams.Contains("Responsible_State_province_"))
+            if (columnNameSet.Contains("Responsible_State_province_"))
             {
                dr["Responsible_State_province_"] = item.Responsible_State_province_; 
             }
 
-            if (stringParams.Contains("Employer_Name_"))
+            if (columnNameSet.Contains("Employer_Name_"))
             {
                dr["Employer_Name_"] = item.Employer_Name_; 
             }
@@ -72,7 +72,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
             // Only the plain column is checked here, but both branches also write the "__enc"
             // companion column. The parameter list must contain both names, or the indexer throws
             // ArgumentException.
-            if (stringParams.Contains("Employer_ID_EIN_"))
+            if (columnNameSet.Contains("Employer_ID_EIN_"))
             {
                {
                 // When an encryptor is set, the plain column is blanked and only the encrypted
@@ -94,24 +94,24 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Employer_City_town_"))
+            if (columnNameSet.Contains("Employer_City_town_"))
             {
                dr["Employer_City_town_"] = item.Employer_City_town_; 
             }
 
-            if (stringParams.Contains("Employer_State_province_"))
+            if (columnNameSet.Contains("Employer_State_province_"))
             {
                dr["Employer_State_province_"] = item.Employer_State_province_; 
             }
 
-            if (stringParams.Contains("Issuer_Name_"))
+            if (columnNameSet.Contains("Issuer_Name_"))
             {
                dr["Issuer_Name_"] = item.Issuer_Name_; 
             }
 
             // Same plain/encrypted pairing as the employer ID. It needs "Issuer_EIN__enc" in the
             // parameter list whenever "Issuer_EIN_" is present.
-            if (stringParams.Contains("Issuer_EIN_"))
+            if (columnNameSet.Contains("Issuer_EIN_"))
             {
                {
                 if (_encrypt is not null)
@@ -127,22 +127,22 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Issuer_Telephone_"))
+            if (columnNameSet.Contains("Issuer_Telephone_"))
             {
                dr["Issuer_Telephone_"] = item.Issuer_Telephone_; 
             }
 
-            if (stringParams.Contains("Issuer_Address_"))
+            if (columnNameSet.Contains("Issuer_Address_"))
             {
                dr["Issuer_Address_"] = item.Issuer_Address_; 
             }
 
-            if (stringParams.Contains("Issuer_City_town_"))
+            if (columnNameSet.Contains("Issuer_City_town_"))
             {
                dr["Issuer_City_town_"] = item.Issuer_City_town_; 
             }
 
-            if (stringParams.Contains("Issuer_State_province_"))
+            if (columnNameSet.Contains("Issuer_State_province_"))
             {
                dr["Issuer_State_province_"] = item.Issuer_State_province_; 
             }
@@ -151,7 +151,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
             // Covered_DOB3_, Jan3_ and Covered_all_12_months3_ all belong to the third one. Blocks
             // appear in no fixed order, and each writes its own column, so reordering them does
             // not change the result.
-            if (stringParams.Contains("Covered_all_12_months1_"))
+            if (columnNameSet.Contains("Covered_all_12_months1_"))
             {
                 if(item.Covered_all_12_months1_ is not null)
                 {
@@ -163,7 +163,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB1_"))
+            if (columnNameSet.Contains("Covered_DOB1_"))
             {
                 if(item.Covered_DOB1_ is not null)
                 {
@@ -177,7 +177,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
 
                 // Month fields are nullable, and null becomes DBNull rather than false or an empty
                 // string, so an unset month stays distinguishable from a set one.
-                if (stringParams.Contains("Feb1_"))
+                if (columnNameSet.Contains("Feb1_"))
             {
                 if(item.Feb1_ is not null)
                 {
@@ -189,7 +189,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov1_"))
+                if (columnNameSet.Contains("Nov1_"))
             {
                 if(item.Nov1_ is not null)
                 {
@@ -201,7 +201,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr2_"))
+                if (columnNameSet.Contains("Apr2_"))
             {
                 if(item.Apr2_ is not null)
                 {
@@ -215,7 +215,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
 
             // Every covered-person tax ID uses the encrypted pairing and needs its "__enc"
             // companion column. This holds for suffixes 1 through 18.
-            if (stringParams.Contains("Covered_SSN_TIN3_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN3_"))
             {
                {
                 if (_encrypt is not null)
@@ -231,7 +231,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN5_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN5_"))
             {
                {
                 if (_encrypt is not null)
@@ -247,7 +247,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-             if (stringParams.Contains("Corrected_"))
+             if (columnNameSet.Contains("Corrected_"))
             {
                 if(item.Corrected_ is not null)
                 {
@@ -259,12 +259,12 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial1_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial1_"))
             {
                dr["Covered_MiddleInitial1_"] = item.Covered_MiddleInitial1_; 
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN1_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN1_"))
             {
                {
                 if (_encrypt is not null)
@@ -280,17 +280,17 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_FirstName1_"))
+            if (columnNameSet.Contains("Covered_FirstName1_"))
             {
                dr["Covered_FirstName1_"] = item.Covered_FirstName1_; 
             }
 
-            if (stringParams.Contains("Covered_LastName1_"))
+            if (columnNameSet.Contains("Covered_LastName1_"))
             {
                dr["Covered_LastName1_"] = item.Covered_LastName1_; 
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN2_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN2_"))
             {
                {
                 if (_encrypt is not null)
@@ -306,7 +306,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN4_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN4_"))
             {
                {
                 if (_encrypt is not null)
@@ -322,7 +322,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN6_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN6_"))
             {
                {
                 if (_encrypt is not null)
@@ -338,7 +338,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB2_"))
+            if (columnNameSet.Contains("Covered_DOB2_"))
             {
                 if(item.Covered_DOB2_ is not null)
                 {
@@ -350,7 +350,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB4_"))
+            if (columnNameSet.Contains("Covered_DOB4_"))
             {
                 if(item.Covered_DOB4_ is not null)
                 {
@@ -362,7 +362,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB6_"))
+            if (columnNameSet.Contains("Covered_DOB6_"))
             {
                 if(item.Covered_DOB6_ is not null)
                 {
@@ -374,7 +374,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_all_12_months2_"))
+            if (columnNameSet.Contains("Covered_all_12_months2_"))
             {
                 if(item.Covered_all_12_months2_ is not null)
                 {
@@ -386,7 +386,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_all_12_months3_"))
+            if (columnNameSet.Contains("Covered_all_12_months3_"))
             {
                 if(item.Covered_all_12_months3_ is not null)
                 {
@@ -398,7 +398,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_all_12_months4_"))
+            if (columnNameSet.Contains("Covered_all_12_months4_"))
             {
                 if(item.Covered_all_12_months4_ is not null)
                 {
@@ -410,7 +410,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_all_12_months5_"))
+            if (columnNameSet.Contains("Covered_all_12_months5_"))
             {
                 if(item.Covered_all_12_months5_ is not null)
                 {
@@ -422,7 +422,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_all_12_months6_"))
+            if (columnNameSet.Contains("Covered_all_12_months6_"))
             {
                 if(item.Covered_all_12_months6_ is not null)
                 {
@@ -434,7 +434,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan1_"))
+                if (columnNameSet.Contains("Jan1_"))
             {
                 if(item.Jan1_ is not null)
                 {
@@ -446,7 +446,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar1_"))
+                if (columnNameSet.Contains("Mar1_"))
             {
                 if(item.Mar1_ is not null)
                 {
@@ -458,7 +458,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr1_"))
+                if (columnNameSet.Contains("Apr1_"))
             {
                 if(item.Apr1_ is not null)
                 {
@@ -470,7 +470,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May1_"))
+                if (columnNameSet.Contains("May1_"))
             {
                 if(item.May1_ is not null)
                 {
@@ -482,7 +482,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun1_"))
+                if (columnNameSet.Contains("Jun1_"))
             {
                 if(item.Jun1_ is not null)
                 {
@@ -494,7 +494,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul1_"))
+                if (columnNameSet.Contains("Jul1_"))
             {
                 if(item.Jul1_ is not null)
                 {
@@ -506,7 +506,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug1_"))
+                if (columnNameSet.Contains("Aug1_"))
             {
                 if(item.Aug1_ is not null)
                 {
@@ -518,7 +518,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep1_"))
+                if (columnNameSet.Contains("Sep1_"))
             {
                 if(item.Sep1_ is not null)
                 {
@@ -530,7 +530,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct1_"))
+                if (columnNameSet.Contains("Oct1_"))
             {
                 if(item.Oct1_ is not null)
                 {
@@ -542,7 +542,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec1_"))
+                if (columnNameSet.Contains("Dec1_"))
             {
                 if(item.Dec1_ is not null)
                 {
@@ -554,7 +554,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb2_"))
+                if (columnNameSet.Contains("Feb2_"))
             {
                 if(item.Feb2_ is not null)
                 {
@@ -566,7 +566,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov2_"))
+                if (columnNameSet.Contains("Nov2_"))
             {
                 if(item.Nov2_ is not null)
                 {
@@ -578,7 +578,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan2_"))
+                if (columnNameSet.Contains("Jan2_"))
             {
                 if(item.Jan2_ is not null)
                 {
@@ -590,7 +590,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar2_"))
+                if (columnNameSet.Contains("Mar2_"))
             {
                 if(item.Mar2_ is not null)
                 {
@@ -602,7 +602,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May2_"))
+                if (columnNameSet.Contains("May2_"))
             {
                 if(item.May2_ is not null)
                 {
@@ -614,7 +614,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun2_"))
+                if (columnNameSet.Contains("Jun2_"))
             {
                 if(item.Jun2_ is not null)
                 {
@@ -626,7 +626,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul2_"))
+                if (columnNameSet.Contains("Jul2_"))
             {
                 if(item.Jul2_ is not null)
                 {
@@ -638,7 +638,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug2_"))
+                if (columnNameSet.Contains("Aug2_"))
             {
                 if(item.Aug2_ is not null)
                 {
@@ -650,7 +650,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep2_"))
+                if (columnNameSet.Contains("Sep2_"))
             {
                 if(item.Sep2_ is not null)
                 {
@@ -662,7 +662,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct2_"))
+                if (columnNameSet.Contains("Oct2_"))
             {
                 if(item.Oct2_ is not null)
                 {
@@ -674,7 +674,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec2_"))
+                if (columnNameSet.Contains("Dec2_"))
             {
                 if(item.Dec2_ is not null)
                 {
@@ -686,17 +686,17 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial2_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial2_"))
             {
                dr["Covered_MiddleInitial2_"] = item.Covered_MiddleInitial2_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial3_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial3_"))
             {
                dr["Covered_MiddleInitial3_"] = item.Covered_MiddleInitial3_; 
             }
 
-            if (stringParams.Contains("Covered_DOB3_"))
+            if (columnNameSet.Contains("Covered_DOB3_"))
             {
                 if(item.Covered_DOB3_ is not null)
                 {
@@ -708,7 +708,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar3_"))
+                if (columnNameSet.Contains("Mar3_"))
             {
                 if(item.Mar3_ is not null)
                 {
@@ -720,7 +720,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr3_"))
+                if (columnNameSet.Contains("Apr3_"))
             {
                 if(item.Apr3_ is not null)
                 {
@@ -732,7 +732,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb3_"))
+                if (columnNameSet.Contains("Feb3_"))
             {
                 if(item.Feb3_ is not null)
                 {
@@ -744,7 +744,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov3_"))
+                if (columnNameSet.Contains("Nov3_"))
             {
                 if(item.Nov3_ is not null)
                 {
@@ -756,7 +756,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan3_"))
+                if (columnNameSet.Contains("Jan3_"))
             {
                 if(item.Jan3_ is not null)
                 {
@@ -768,7 +768,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May3_"))
+                if (columnNameSet.Contains("May3_"))
             {
                 if(item.May3_ is not null)
                 {
@@ -780,7 +780,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun3_"))
+                if (columnNameSet.Contains("Jun3_"))
             {
                 if(item.Jun3_ is not null)
                 {
@@ -792,7 +792,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul3_"))
+                if (columnNameSet.Contains("Jul3_"))
             {
                 if(item.Jul3_ is not null)
                 {
@@ -804,7 +804,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug3_"))
+                if (columnNameSet.Contains("Aug3_"))
             {
                 if(item.Aug3_ is not null)
                 {
@@ -816,7 +816,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep3_"))
+                if (columnNameSet.Contains("Sep3_"))
             {
                 if(item.Sep3_ is not null)
                 {
@@ -828,7 +828,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct3_"))
+                if (columnNameSet.Contains("Oct3_"))
             {
                 if(item.Oct3_ is not null)
                 {
@@ -840,7 +840,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec3_"))
+                if (columnNameSet.Contains("Dec3_"))
             {
                 if(item.Dec3_ is not null)
                 {
@@ -852,12 +852,12 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial4_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial4_"))
             {
                dr["Covered_MiddleInitial4_"] = item.Covered_MiddleInitial4_; 
             }
 
-                if (stringParams.Contains("Mar4_"))
+                if (columnNameSet.Contains("Mar4_"))
             {
                 if(item.Mar4_ is not null)
                 {
@@ -869,7 +869,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr4_"))
+                if (columnNameSet.Contains("Apr4_"))
             {
                 if(item.Apr4_ is not null)
                 {
@@ -881,7 +881,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb4_"))
+                if (columnNameSet.Contains("Feb4_"))
             {
                 if(item.Feb4_ is not null)
                 {
@@ -893,7 +893,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov4_"))
+                if (columnNameSet.Contains("Nov4_"))
             {
                 if(item.Nov4_ is not null)
                 {
@@ -905,7 +905,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan4_"))
+                if (columnNameSet.Contains("Jan4_"))
             {
                 if(item.Jan4_ is not null)
                 {
@@ -917,7 +917,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May4_"))
+                if (columnNameSet.Contains("May4_"))
             {
                 if(item.May4_ is not null)
                 {
@@ -929,7 +929,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun4_"))
+                if (columnNameSet.Contains("Jun4_"))
             {
                 if(item.Jun4_ is not null)
                 {
@@ -941,7 +941,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul4_"))
+                if (columnNameSet.Contains("Jul4_"))
             {
                 if(item.Jul4_ is not null)
                 {
@@ -953,7 +953,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug4_"))
+                if (columnNameSet.Contains("Aug4_"))
             {
                 if(item.Aug4_ is not null)
                 {
@@ -965,7 +965,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep4_"))
+                if (columnNameSet.Contains("Sep4_"))
             {
                 if(item.Sep4_ is not null)
                 {
@@ -977,7 +977,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct4_"))
+                if (columnNameSet.Contains("Oct4_"))
             {
                 if(item.Oct4_ is not null)
                 {
@@ -989,7 +989,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec4_"))
+                if (columnNameSet.Contains("Dec4_"))
             {
                 if(item.Dec4_ is not null)
                 {
@@ -1001,12 +1001,12 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial5_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial5_"))
             {
                dr["Covered_MiddleInitial5_"] = item.Covered_MiddleInitial5_; 
             }
 
-            if (stringParams.Contains("Covered_DOB5_"))
+            if (columnNameSet.Contains("Covered_DOB5_"))
             {
                 if(item.Covered_DOB5_ is not null)
                 {
@@ -1018,7 +1018,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar5_"))
+                if (columnNameSet.Contains("Mar5_"))
             {
                 if(item.Mar5_ is not null)
                 {
@@ -1030,7 +1030,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr5_"))
+                if (columnNameSet.Contains("Apr5_"))
             {
                 if(item.Apr5_ is not null)
                 {
@@ -1042,7 +1042,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb5_"))
+                if (columnNameSet.Contains("Feb5_"))
             {
                 if(item.Feb5_ is not null)
                 {
@@ -1054,7 +1054,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov5_"))
+                if (columnNameSet.Contains("Nov5_"))
             {
                 if(item.Nov5_ is not null)
                 {
@@ -1066,7 +1066,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan5_"))
+                if (columnNameSet.Contains("Jan5_"))
             {
                 if(item.Jan5_ is not null)
                 {
@@ -1078,7 +1078,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May5_"))
+                if (columnNameSet.Contains("May5_"))
             {
                 if(item.May5_ is not null)
                 {
@@ -1090,7 +1090,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun5_"))
+                if (columnNameSet.Contains("Jun5_"))
             {
                 if(item.Jun5_ is not null)
                 {
@@ -1102,7 +1102,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul5_"))
+                if (columnNameSet.Contains("Jul5_"))
             {
                 if(item.Jul5_ is not null)
                 {
@@ -1114,7 +1114,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug5_"))
+                if (columnNameSet.Contains("Aug5_"))
             {
                 if(item.Aug5_ is not null)
                 {
@@ -1126,7 +1126,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep5_"))
+                if (columnNameSet.Contains("Sep5_"))
             {
                 if(item.Sep5_ is not null)
                 {
@@ -1138,7 +1138,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct5_"))
+                if (columnNameSet.Contains("Oct5_"))
             {
                 if(item.Oct5_ is not null)
                 {
@@ -1150,7 +1150,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec5_"))
+                if (columnNameSet.Contains("Dec5_"))
             {
                 if(item.Dec5_ is not null)
                 {
@@ -1162,7 +1162,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar6_"))
+                if (columnNameSet.Contains("Mar6_"))
             {
                 if(item.Mar6_ is not null)
                 {
@@ -1174,7 +1174,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr6_"))
+                if (columnNameSet.Contains("Apr6_"))
             {
                 if(item.Apr6_ is not null)
                 {
@@ -1186,7 +1186,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb6_"))
+                if (columnNameSet.Contains("Feb6_"))
             {
                 if(item.Feb6_ is not null)
                 {
@@ -1198,7 +1198,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov6_"))
+                if (columnNameSet.Contains("Nov6_"))
             {
                 if(item.Nov6_ is not null)
                 {
@@ -1210,7 +1210,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan6_"))
+                if (columnNameSet.Contains("Jan6_"))
             {
                 if(item.Jan6_ is not null)
                 {
@@ -1222,7 +1222,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May6_"))
+                if (columnNameSet.Contains("May6_"))
             {
                 if(item.May6_ is not null)
                 {
@@ -1234,7 +1234,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun6_"))
+                if (columnNameSet.Contains("Jun6_"))
             {
                 if(item.Jun6_ is not null)
                 {
@@ -1246,7 +1246,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul6_"))
+                if (columnNameSet.Contains("Jul6_"))
             {
                 if(item.Jul6_ is not null)
                 {
@@ -1258,7 +1258,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug6_"))
+                if (columnNameSet.Contains("Aug6_"))
             {
                 if(item.Aug6_ is not null)
                 {
@@ -1270,7 +1270,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep6_"))
+                if (columnNameSet.Contains("Sep6_"))
             {
                 if(item.Sep6_ is not null)
                 {
@@ -1282,7 +1282,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct6_"))
+                if (columnNameSet.Contains("Oct6_"))
             {
                 if(item.Oct6_ is not null)
                 {
@@ -1294,7 +1294,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec6_"))
+                if (columnNameSet.Contains("Dec6_"))
             {
                 if(item.Dec6_ is not null)
                 {
@@ -1306,79 +1306,79 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_FirstName2_"))
+            if (columnNameSet.Contains("Covered_FirstName2_"))
             {
                dr["Covered_FirstName2_"] = item.Covered_FirstName2_; 
             }
 
-            if (stringParams.Contains("Covered_LastName2_"))
+            if (columnNameSet.Contains("Covered_LastName2_"))
             {
                dr["Covered_LastName2_"] = item.Covered_LastName2_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName3_"))
+            if (columnNameSet.Contains("Covered_FirstName3_"))
             {
                dr["Covered_FirstName3_"] = item.Covered_FirstName3_; 
             }
 
-            if (stringParams.Contains("Covered_LastName3_"))
+            if (columnNameSet.Contains("Covered_LastName3_"))
             {
                dr["Covered_LastName3_"] = item.Covered_LastName3_; 
             }
 
-            if (stringParams.Contains("Covered_LastName4_"))
+            if (columnNameSet.Contains("Covered_LastName4_"))
             {
                dr["Covered_LastName4_"] = item.Covered_LastName4_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName4_"))
+            if (columnNameSet.Contains("Covered_FirstName4_"))
             {
                dr["Covered_FirstName4_"] = item.Covered_FirstName4_; 
             }
 
-            if (stringParams.Contains("Covered_LastName5_"))
+            if (columnNameSet.Contains("Covered_LastName5_"))
             {
                dr["Covered_LastName5_"] = item.Covered_LastName5_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName5_"))
+            if (columnNameSet.Contains("Covered_FirstName5_"))
             {
                dr["Covered_FirstName5_"] = item.Covered_FirstName5_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName6_"))
+            if (columnNameSet.Contains("Covered_FirstName6_"))
             {
                dr["Covered_FirstName6_"] = item.Covered_FirstName6_; 
             }
 
-            if (stringParams.Contains("Covered_LastName6_"))
+            if (columnNameSet.Contains("Covered_LastName6_"))
             {
                dr["Covered_LastName6_"] = item.Covered_LastName6_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial6_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial6_"))
             {
                dr["Covered_MiddleInitial6_"] = item.Covered_MiddleInitial6_; 
             }
 
-            if (stringParams.Contains("First_name_"))
+            if (columnNameSet.Contains("First_name_"))
             {
                dr["First_name_"] = item.First_name_; 
             }
 
-            if (stringParams.Contains("Middle_name_"))
+            if (columnNameSet.Contains("Middle_name_"))
             {
                dr["Middle_name_"] = item.Middle_name_; 
             }
 
-            if (stringParams.Contains("Last_name_"))
+            if (columnNameSet.Contains("Last_name_"))
             {
                dr["Last_name_"] = item.Last_name_; 
             }
 
             // The responsible person's own tax ID follows the same pairing and needs
             // "SSN_TIN__enc" whenever "SSN_TIN_" is a parameter.
-            if (stringParams.Contains("SSN_TIN_"))
+            if (columnNameSet.Contains("SSN_TIN_"))
             {
                {
                 if (_encrypt is not null)
@@ -1395,7 +1395,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
             }
 
                 // A null date of birth is stored as DBNull, not as a default date.
-                if (stringParams.Contains("Date_of_birth_"))
+                if (columnNameSet.Contains("Date_of_birth_"))
             {
                 if(item.Date_of_birth_ is not null)
                 {
@@ -1407,7 +1407,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months7_"))
+                if (columnNameSet.Contains("Covered_all_12_months7_"))
             {
                 if(item.Covered_all_12_months7_ is not null)
                 {
@@ -1419,7 +1419,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan7_"))
+                if (columnNameSet.Contains("Jan7_"))
             {
                 if(item.Jan7_ is not null)
                 {
@@ -1431,7 +1431,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb7_"))
+                if (columnNameSet.Contains("Feb7_"))
             {
                 if(item.Feb7_ is not null)
                 {
@@ -1443,7 +1443,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar7_"))
+                if (columnNameSet.Contains("Mar7_"))
             {
                 if(item.Mar7_ is not null)
                 {
@@ -1455,7 +1455,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr7_"))
+                if (columnNameSet.Contains("Apr7_"))
             {
                 if(item.Apr7_ is not null)
                 {
@@ -1467,7 +1467,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May7_"))
+                if (columnNameSet.Contains("May7_"))
             {
                 if(item.May7_ is not null)
                 {
@@ -1479,7 +1479,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun7_"))
+                if (columnNameSet.Contains("Jun7_"))
             {
                 if(item.Jun7_ is not null)
                 {
@@ -1491,7 +1491,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul7_"))
+                if (columnNameSet.Contains("Jul7_"))
             {
                 if(item.Jul7_ is not null)
                 {
@@ -1503,7 +1503,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug7_"))
+                if (columnNameSet.Contains("Aug7_"))
             {
                 if(item.Aug7_ is not null)
                 {
@@ -1515,7 +1515,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep7_"))
+                if (columnNameSet.Contains("Sep7_"))
             {
                 if(item.Sep7_ is not null)
                 {
@@ -1527,7 +1527,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct7_"))
+                if (columnNameSet.Contains("Oct7_"))
             {
                 if(item.Oct7_ is not null)
                 {
@@ -1539,7 +1539,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov7_"))
+                if (columnNameSet.Contains("Nov7_"))
             {
                 if(item.Nov7_ is not null)
                 {
@@ -1551,7 +1551,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec7_"))
+                if (columnNameSet.Contains("Dec7_"))
             {
                 if(item.Dec7_ is not null)
                 {
@@ -1563,7 +1563,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan8_"))
+                if (columnNameSet.Contains("Jan8_"))
             {
                 if(item.Jan8_ is not null)
                 {
@@ -1575,7 +1575,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months8_"))
+                if (columnNameSet.Contains("Covered_all_12_months8_"))
             {
                 if(item.Covered_all_12_months8_ is not null)
                 {
@@ -1587,7 +1587,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb8_"))
+                if (columnNameSet.Contains("Feb8_"))
             {
                 if(item.Feb8_ is not null)
                 {
@@ -1599,7 +1599,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar8_"))
+                if (columnNameSet.Contains("Mar8_"))
             {
                 if(item.Mar8_ is not null)
                 {
@@ -1611,7 +1611,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr8_"))
+                if (columnNameSet.Contains("Apr8_"))
             {
                 if(item.Apr8_ is not null)
                 {
@@ -1623,7 +1623,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May8_"))
+                if (columnNameSet.Contains("May8_"))
             {
                 if(item.May8_ is not null)
                 {
@@ -1635,7 +1635,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun8_"))
+                if (columnNameSet.Contains("Jun8_"))
             {
                 if(item.Jun8_ is not null)
                 {
@@ -1647,7 +1647,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul8_"))
+                if (columnNameSet.Contains("Jul8_"))
             {
                 if(item.Jul8_ is not null)
                 {
@@ -1659,7 +1659,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug8_"))
+                if (columnNameSet.Contains("Aug8_"))
             {
                 if(item.Aug8_ is not null)
                 {
@@ -1671,7 +1671,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep8_"))
+                if (columnNameSet.Contains("Sep8_"))
             {
                 if(item.Sep8_ is not null)
                 {
@@ -1683,7 +1683,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct8_"))
+                if (columnNameSet.Contains("Oct8_"))
             {
                 if(item.Oct8_ is not null)
                 {
@@ -1695,7 +1695,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov8_"))
+                if (columnNameSet.Contains("Nov8_"))
             {
                 if(item.Nov8_ is not null)
                 {
@@ -1707,7 +1707,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec8_"))
+                if (columnNameSet.Contains("Dec8_"))
             {
                 if(item.Dec8_ is not null)
                 {
@@ -1719,7 +1719,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan9_"))
+                if (columnNameSet.Contains("Jan9_"))
             {
                 if(item.Jan9_ is not null)
                 {
@@ -1731,7 +1731,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months9_"))
+                if (columnNameSet.Contains("Covered_all_12_months9_"))
             {
                 if(item.Covered_all_12_months9_ is not null)
                 {
@@ -1743,7 +1743,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb9_"))
+                if (columnNameSet.Contains("Feb9_"))
             {
                 if(item.Feb9_ is not null)
                 {
@@ -1755,7 +1755,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar9_"))
+                if (columnNameSet.Contains("Mar9_"))
             {
                 if(item.Mar9_ is not null)
                 {
@@ -1767,7 +1767,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr9_"))
+                if (columnNameSet.Contains("Apr9_"))
             {
                 if(item.Apr9_ is not null)
                 {
@@ -1779,7 +1779,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May9_"))
+                if (columnNameSet.Contains("May9_"))
             {
                 if(item.May9_ is not null)
                 {
@@ -1791,7 +1791,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun9_"))
+                if (columnNameSet.Contains("Jun9_"))
             {
                 if(item.Jun9_ is not null)
                 {
@@ -1803,7 +1803,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul9_"))
+                if (columnNameSet.Contains("Jul9_"))
             {
                 if(item.Jul9_ is not null)
                 {
@@ -1815,7 +1815,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug9_"))
+                if (columnNameSet.Contains("Aug9_"))
             {
                 if(item.Aug9_ is not null)
                 {
@@ -1827,7 +1827,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep9_"))
+                if (columnNameSet.Contains("Sep9_"))
             {
                 if(item.Sep9_ is not null)
                 {
@@ -1839,7 +1839,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct9_"))
+                if (columnNameSet.Contains("Oct9_"))
             {
                 if(item.Oct9_ is not null)
                 {
@@ -1851,7 +1851,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov9_"))
+                if (columnNameSet.Contains("Nov9_"))
             {
                 if(item.Nov9_ is not null)
                 {
@@ -1863,7 +1863,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec9_"))
+                if (columnNameSet.Contains("Dec9_"))
             {
                 if(item.Dec9_ is not null)
                 {
@@ -1875,7 +1875,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan10_"))
+                if (columnNameSet.Contains("Jan10_"))
             {
                 if(item.Jan10_ is not null)
                 {
@@ -1887,7 +1887,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months10_"))
+                if (columnNameSet.Contains("Covered_all_12_months10_"))
             {
                 if(item.Covered_all_12_months10_ is not null)
                 {
@@ -1899,7 +1899,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb10_"))
+                if (columnNameSet.Contains("Feb10_"))
             {
                 if(item.Feb10_ is not null)
                 {
@@ -1911,7 +1911,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar10_"))
+                if (columnNameSet.Contains("Mar10_"))
             {
                 if(item.Mar10_ is not null)
                 {
@@ -1923,7 +1923,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr10_"))
+                if (columnNameSet.Contains("Apr10_"))
             {
                 if(item.Apr10_ is not null)
                 {
@@ -1935,7 +1935,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun10_"))
+                if (columnNameSet.Contains("Jun10_"))
             {
                 if(item.Jun10_ is not null)
                 {
@@ -1947,7 +1947,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul10_"))
+                if (columnNameSet.Contains("Jul10_"))
             {
                 if(item.Jul10_ is not null)
                 {
@@ -1959,7 +1959,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug10_"))
+                if (columnNameSet.Contains("Aug10_"))
             {
                 if(item.Aug10_ is not null)
                 {
@@ -1971,7 +1971,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep10_"))
+                if (columnNameSet.Contains("Sep10_"))
             {
                 if(item.Sep10_ is not null)
                 {
@@ -1983,7 +1983,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct10_"))
+                if (columnNameSet.Contains("Oct10_"))
             {
                 if(item.Oct10_ is not null)
                 {
@@ -1995,7 +1995,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov10_"))
+                if (columnNameSet.Contains("Nov10_"))
             {
                 if(item.Nov10_ is not null)
                 {
@@ -2007,7 +2007,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec10_"))
+                if (columnNameSet.Contains("Dec10_"))
             {
                 if(item.Dec10_ is not null)
                 {
@@ -2019,7 +2019,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan11_"))
+                if (columnNameSet.Contains("Jan11_"))
             {
                 if(item.Jan11_ is not null)
                 {
@@ -2031,7 +2031,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months11_"))
+                if (columnNameSet.Contains("Covered_all_12_months11_"))
             {
                 if(item.Covered_all_12_months11_ is not null)
                 {
@@ -2043,7 +2043,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb11_"))
+                if (columnNameSet.Contains("Feb11_"))
             {
                 if(item.Feb11_ is not null)
                 {
@@ -2055,7 +2055,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar11_"))
+                if (columnNameSet.Contains("Mar11_"))
             {
                 if(item.Mar11_ is not null)
                 {
@@ -2067,7 +2067,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr11_"))
+                if (columnNameSet.Contains("Apr11_"))
             {
                 if(item.Apr11_ is not null)
                 {
@@ -2081,7 +2081,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
 
                 // Month blocks are not grouped strictly by suffix. For example, May10_ sits among
                 // the suffix-11 fields, so look a field up by its name, not by its position.
-                if (stringParams.Contains("May10_"))
+                if (columnNameSet.Contains("May10_"))
             {
                 if(item.May10_ is not null)
                 {
@@ -2093,7 +2093,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun11_"))
+                if (columnNameSet.Contains("Jun11_"))
             {
                 if(item.Jun11_ is not null)
                 {
@@ -2105,7 +2105,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul11_"))
+                if (columnNameSet.Contains("Jul11_"))
             {
                 if(item.Jul11_ is not null)
                 {
@@ -2117,7 +2117,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug11_"))
+                if (columnNameSet.Contains("Aug11_"))
             {
                 if(item.Aug11_ is not null)
                 {
@@ -2129,7 +2129,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep11_"))
+                if (columnNameSet.Contains("Sep11_"))
             {
                 if(item.Sep11_ is not null)
                 {
@@ -2141,7 +2141,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct11_"))
+                if (columnNameSet.Contains("Oct11_"))
             {
                 if(item.Oct11_ is not null)
                 {
@@ -2153,7 +2153,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov11_"))
+                if (columnNameSet.Contains("Nov11_"))
             {
                 if(item.Nov11_ is not null)
                 {
@@ -2165,7 +2165,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec11_"))
+                if (columnNameSet.Contains("Dec11_"))
             {
                 if(item.Dec11_ is not null)
                 {
@@ -2177,7 +2177,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May11_"))
+                if (columnNameSet.Contains("May11_"))
             {
                 if(item.May11_ is not null)
                 {
@@ -2189,7 +2189,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan12_"))
+                if (columnNameSet.Contains("Jan12_"))
             {
                 if(item.Jan12_ is not null)
                 {
@@ -2201,7 +2201,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months12_"))
+                if (columnNameSet.Contains("Covered_all_12_months12_"))
             {
                 if(item.Covered_all_12_months12_ is not null)
                 {
@@ -2213,7 +2213,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb12_"))
+                if (columnNameSet.Contains("Feb12_"))
             {
                 if(item.Feb12_ is not null)
                 {
@@ -2225,7 +2225,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar12_"))
+                if (columnNameSet.Contains("Mar12_"))
             {
                 if(item.Mar12_ is not null)
                 {
@@ -2237,7 +2237,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr12_"))
+                if (columnNameSet.Contains("Apr12_"))
             {
                 if(item.Apr12_ is not null)
                 {
@@ -2249,7 +2249,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul12_"))
+                if (columnNameSet.Contains("Jul12_"))
             {
                 if(item.Jul12_ is not null)
                 {
@@ -2261,7 +2261,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug12_"))
+                if (columnNameSet.Contains("Aug12_"))
             {
                 if(item.Aug12_ is not null)
                 {
@@ -2273,7 +2273,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep12_"))
+                if (columnNameSet.Contains("Sep12_"))
             {
                 if(item.Sep12_ is not null)
                 {
@@ -2285,7 +2285,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct12_"))
+                if (columnNameSet.Contains("Oct12_"))
             {
                 if(item.Oct12_ is not null)
                 {
@@ -2297,7 +2297,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov12_"))
+                if (columnNameSet.Contains("Nov12_"))
             {
                 if(item.Nov12_ is not null)
                 {
@@ -2309,7 +2309,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec12_"))
+                if (columnNameSet.Contains("Dec12_"))
             {
                 if(item.Dec12_ is not null)
                 {
@@ -2321,7 +2321,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May12_"))
+                if (columnNameSet.Contains("May12_"))
             {
                 if(item.May12_ is not null)
                 {
@@ -2333,7 +2333,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan13_"))
+                if (columnNameSet.Contains("Jan13_"))
             {
                 if(item.Jan13_ is not null)
                 {
@@ -2345,7 +2345,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months13_"))
+                if (columnNameSet.Contains("Covered_all_12_months13_"))
             {
                 if(item.Covered_all_12_months13_ is not null)
                 {
@@ -2357,7 +2357,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb13_"))
+                if (columnNameSet.Contains("Feb13_"))
             {
                 if(item.Feb13_ is not null)
                 {
@@ -2369,7 +2369,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr13_"))
+                if (columnNameSet.Contains("Apr13_"))
             {
                 if(item.Apr13_ is not null)
                 {
@@ -2381,7 +2381,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun12_"))
+                if (columnNameSet.Contains("Jun12_"))
             {
                 if(item.Jun12_ is not null)
                 {
@@ -2393,7 +2393,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul13_"))
+                if (columnNameSet.Contains("Jul13_"))
             {
                 if(item.Jul13_ is not null)
                 {
@@ -2405,7 +2405,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug13_"))
+                if (columnNameSet.Contains("Aug13_"))
             {
                 if(item.Aug13_ is not null)
                 {
@@ -2417,7 +2417,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep13_"))
+                if (columnNameSet.Contains("Sep13_"))
             {
                 if(item.Sep13_ is not null)
                 {
@@ -2429,7 +2429,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct13_"))
+                if (columnNameSet.Contains("Oct13_"))
             {
                 if(item.Oct13_ is not null)
                 {
@@ -2441,7 +2441,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov13_"))
+                if (columnNameSet.Contains("Nov13_"))
             {
                 if(item.Nov13_ is not null)
                 {
@@ -2453,7 +2453,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec13_"))
+                if (columnNameSet.Contains("Dec13_"))
             {
                 if(item.Dec13_ is not null)
                 {
@@ -2465,7 +2465,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May13_"))
+                if (columnNameSet.Contains("May13_"))
             {
                 if(item.May13_ is not null)
                 {
@@ -2477,7 +2477,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun13_"))
+                if (columnNameSet.Contains("Jun13_"))
             {
                 if(item.Jun13_ is not null)
                 {
@@ -2489,7 +2489,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan14_"))
+                if (columnNameSet.Contains("Jan14_"))
             {
                 if(item.Jan14_ is not null)
                 {
@@ -2501,7 +2501,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months14_"))
+                if (columnNameSet.Contains("Covered_all_12_months14_"))
             {
                 if(item.Covered_all_12_months14_ is not null)
                 {
@@ -2513,7 +2513,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb14_"))
+                if (columnNameSet.Contains("Feb14_"))
             {
                 if(item.Feb14_ is not null)
                 {
@@ -2525,7 +2525,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar13_"))
+                if (columnNameSet.Contains("Mar13_"))
             {
                 if(item.Mar13_ is not null)
                 {
@@ -2537,7 +2537,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr14_"))
+                if (columnNameSet.Contains("Apr14_"))
             {
                 if(item.Apr14_ is not null)
                 {
@@ -2549,7 +2549,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul14_"))
+                if (columnNameSet.Contains("Jul14_"))
             {
                 if(item.Jul14_ is not null)
                 {
@@ -2561,7 +2561,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug14_"))
+                if (columnNameSet.Contains("Aug14_"))
             {
                 if(item.Aug14_ is not null)
                 {
@@ -2573,7 +2573,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep14_"))
+                if (columnNameSet.Contains("Sep14_"))
             {
                 if(item.Sep14_ is not null)
                 {
@@ -2585,7 +2585,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct14_"))
+                if (columnNameSet.Contains("Oct14_"))
             {
                 if(item.Oct14_ is not null)
                 {
@@ -2597,7 +2597,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov14_"))
+                if (columnNameSet.Contains("Nov14_"))
             {
                 if(item.Nov14_ is not null)
                 {
@@ -2609,7 +2609,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec14_"))
+                if (columnNameSet.Contains("Dec14_"))
             {
                 if(item.Dec14_ is not null)
                 {
@@ -2621,7 +2621,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May14_"))
+                if (columnNameSet.Contains("May14_"))
             {
                 if(item.May14_ is not null)
                 {
@@ -2633,7 +2633,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun14_"))
+                if (columnNameSet.Contains("Jun14_"))
             {
                 if(item.Jun14_ is not null)
                 {
@@ -2645,7 +2645,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar14_"))
+                if (columnNameSet.Contains("Mar14_"))
             {
                 if(item.Mar14_ is not null)
                 {
@@ -2657,7 +2657,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan15_"))
+                if (columnNameSet.Contains("Jan15_"))
             {
                 if(item.Jan15_ is not null)
                 {
@@ -2669,7 +2669,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months15_"))
+                if (columnNameSet.Contains("Covered_all_12_months15_"))
             {
                 if(item.Covered_all_12_months15_ is not null)
                 {
@@ -2681,7 +2681,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb15_"))
+                if (columnNameSet.Contains("Feb15_"))
             {
                 if(item.Feb15_ is not null)
                 {
@@ -2693,7 +2693,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr15_"))
+                if (columnNameSet.Contains("Apr15_"))
             {
                 if(item.Apr15_ is not null)
                 {
@@ -2705,7 +2705,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul15_"))
+                if (columnNameSet.Contains("Jul15_"))
             {
                 if(item.Jul15_ is not null)
                 {
@@ -2717,7 +2717,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug15_"))
+                if (columnNameSet.Contains("Aug15_"))
             {
                 if(item.Aug15_ is not null)
                 {
@@ -2729,7 +2729,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep15_"))
+                if (columnNameSet.Contains("Sep15_"))
             {
                 if(item.Sep15_ is not null)
                 {
@@ -2741,7 +2741,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct15_"))
+                if (columnNameSet.Contains("Oct15_"))
             {
                 if(item.Oct15_ is not null)
                 {
@@ -2753,7 +2753,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov15_"))
+                if (columnNameSet.Contains("Nov15_"))
             {
                 if(item.Nov15_ is not null)
                 {
@@ -2765,7 +2765,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec15_"))
+                if (columnNameSet.Contains("Dec15_"))
             {
                 if(item.Dec15_ is not null)
                 {
@@ -2777,7 +2777,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May15_"))
+                if (columnNameSet.Contains("May15_"))
             {
                 if(item.May15_ is not null)
                 {
@@ -2789,7 +2789,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun15_"))
+                if (columnNameSet.Contains("Jun15_"))
             {
                 if(item.Jun15_ is not null)
                 {
@@ -2801,7 +2801,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar15_"))
+                if (columnNameSet.Contains("Mar15_"))
             {
                 if(item.Mar15_ is not null)
                 {
@@ -2813,7 +2813,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan16_"))
+                if (columnNameSet.Contains("Jan16_"))
             {
                 if(item.Jan16_ is not null)
                 {
@@ -2825,7 +2825,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months16_"))
+                if (columnNameSet.Contains("Covered_all_12_months16_"))
             {
                 if(item.Covered_all_12_months16_ is not null)
                 {
@@ -2837,7 +2837,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb16_"))
+                if (columnNameSet.Contains("Feb16_"))
             {
                 if(item.Feb16_ is not null)
                 {
@@ -2849,7 +2849,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr16_"))
+                if (columnNameSet.Contains("Apr16_"))
             {
                 if(item.Apr16_ is not null)
                 {
@@ -2861,7 +2861,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul16_"))
+                if (columnNameSet.Contains("Jul16_"))
             {
                 if(item.Jul16_ is not null)
                 {
@@ -2873,7 +2873,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug16_"))
+                if (columnNameSet.Contains("Aug16_"))
             {
                 if(item.Aug16_ is not null)
                 {
@@ -2885,7 +2885,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep16_"))
+                if (columnNameSet.Contains("Sep16_"))
             {
                 if(item.Sep16_ is not null)
                 {
@@ -2897,7 +2897,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct16_"))
+                if (columnNameSet.Contains("Oct16_"))
             {
                 if(item.Oct16_ is not null)
                 {
@@ -2909,7 +2909,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov16_"))
+                if (columnNameSet.Contains("Nov16_"))
             {
                 if(item.Nov16_ is not null)
                 {
@@ -2921,7 +2921,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec16_"))
+                if (columnNameSet.Contains("Dec16_"))
             {
                 if(item.Dec16_ is not null)
                 {
@@ -2933,7 +2933,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May16_"))
+                if (columnNameSet.Contains("May16_"))
             {
                 if(item.May16_ is not null)
                 {
@@ -2945,7 +2945,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun16_"))
+                if (columnNameSet.Contains("Jun16_"))
             {
                 if(item.Jun16_ is not null)
                 {
@@ -2957,7 +2957,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar16_"))
+                if (columnNameSet.Contains("Mar16_"))
             {
                 if(item.Mar16_ is not null)
                 {
@@ -2969,7 +2969,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan17_"))
+                if (columnNameSet.Contains("Jan17_"))
             {
                 if(item.Jan17_ is not null)
                 {
@@ -2981,7 +2981,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months17_"))
+                if (columnNameSet.Contains("Covered_all_12_months17_"))
             {
                 if(item.Covered_all_12_months17_ is not null)
                 {
@@ -2993,7 +2993,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb17_"))
+                if (columnNameSet.Contains("Feb17_"))
             {
                 if(item.Feb17_ is not null)
                 {
@@ -3005,7 +3005,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr17_"))
+                if (columnNameSet.Contains("Apr17_"))
             {
                 if(item.Apr17_ is not null)
                 {
@@ -3017,7 +3017,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul17_"))
+                if (columnNameSet.Contains("Jul17_"))
             {
                 if(item.Jul17_ is not null)
                 {
@@ -3029,7 +3029,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug17_"))
+                if (columnNameSet.Contains("Aug17_"))
             {
                 if(item.Aug17_ is not null)
                 {
@@ -3041,7 +3041,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep17_"))
+                if (columnNameSet.Contains("Sep17_"))
             {
                 if(item.Sep17_ is not null)
                 {
@@ -3053,7 +3053,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct17_"))
+                if (columnNameSet.Contains("Oct17_"))
             {
                 if(item.Oct17_ is not null)
                 {
@@ -3065,7 +3065,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov17_"))
+                if (columnNameSet.Contains("Nov17_"))
             {
                 if(item.Nov17_ is not null)
                 {
@@ -3077,7 +3077,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec17_"))
+                if (columnNameSet.Contains("Dec17_"))
             {
                 if(item.Dec17_ is not null)
                 {
@@ -3089,7 +3089,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May17_"))
+                if (columnNameSet.Contains("May17_"))
             {
                 if(item.May17_ is not null)
                 {
@@ -3101,7 +3101,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun17_"))
+                if (columnNameSet.Contains("Jun17_"))
             {
                 if(item.Jun17_ is not null)
                 {
@@ -3113,7 +3113,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar17_"))
+                if (columnNameSet.Contains("Mar17_"))
             {
                 if(item.Mar17_ is not null)
                 {
@@ -3125,7 +3125,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jan18_"))
+                if (columnNameSet.Contains("Jan18_"))
             {
                 if(item.Jan18_ is not null)
                 {
@@ -3137,7 +3137,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Covered_all_12_months18_"))
+                if (columnNameSet.Contains("Covered_all_12_months18_"))
             {
                 if(item.Covered_all_12_months18_ is not null)
                 {
@@ -3149,7 +3149,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Feb18_"))
+                if (columnNameSet.Contains("Feb18_"))
             {
                 if(item.Feb18_ is not null)
                 {
@@ -3161,7 +3161,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Apr18_"))
+                if (columnNameSet.Contains("Apr18_"))
             {
                 if(item.Apr18_ is not null)
                 {
@@ -3173,7 +3173,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jul18_"))
+                if (columnNameSet.Contains("Jul18_"))
             {
                 if(item.Jul18_ is not null)
                 {
@@ -3185,7 +3185,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Aug18_"))
+                if (columnNameSet.Contains("Aug18_"))
             {
                 if(item.Aug18_ is not null)
                 {
@@ -3197,7 +3197,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Sep18_"))
+                if (columnNameSet.Contains("Sep18_"))
             {
                 if(item.Sep18_ is not null)
                 {
@@ -3209,7 +3209,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Oct18_"))
+                if (columnNameSet.Contains("Oct18_"))
             {
                 if(item.Oct18_ is not null)
                 {
@@ -3221,7 +3221,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Nov18_"))
+                if (columnNameSet.Contains("Nov18_"))
             {
                 if(item.Nov18_ is not null)
                 {
@@ -3233,7 +3233,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Dec18_"))
+                if (columnNameSet.Contains("Dec18_"))
             {
                 if(item.Dec18_ is not null)
                 {
@@ -3245,7 +3245,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("May18_"))
+                if (columnNameSet.Contains("May18_"))
             {
                 if(item.May18_ is not null)
                 {
@@ -3257,7 +3257,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Jun18_"))
+                if (columnNameSet.Contains("Jun18_"))
             {
                 if(item.Jun18_ is not null)
                 {
@@ -3269,7 +3269,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-                if (stringParams.Contains("Mar18_"))
+                if (columnNameSet.Contains("Mar18_"))
             {
                 if(item.Mar18_ is not null)
                 {
@@ -3283,7 +3283,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
 
             // Tax IDs for covered people 7 through 18 use the same pairing, and each needs its own
             // "__enc" column.
-            if (stringParams.Contains("Covered_SSN_TIN7_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN7_"))
             {
                {
                 if (_encrypt is not null)
@@ -3299,7 +3299,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB7_"))
+            if (columnNameSet.Contains("Covered_DOB7_"))
             {
                 if(item.Covered_DOB7_ is not null)
                 {
@@ -3311,7 +3311,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB8_"))
+            if (columnNameSet.Contains("Covered_DOB8_"))
             {
                 if(item.Covered_DOB8_ is not null)
                 {
@@ -3323,7 +3323,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN8_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN8_"))
             {
                {
                 if (_encrypt is not null)
@@ -3339,7 +3339,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB9_"))
+            if (columnNameSet.Contains("Covered_DOB9_"))
             {
                 if(item.Covered_DOB9_ is not null)
                 {
@@ -3351,7 +3351,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN9_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN9_"))
             {
                {
                 if (_encrypt is not null)
@@ -3367,7 +3367,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN10_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN10_"))
             {
                {
                 if (_encrypt is not null)
@@ -3383,7 +3383,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB10_"))
+            if (columnNameSet.Contains("Covered_DOB10_"))
             {
                 if(item.Covered_DOB10_ is not null)
                 {
@@ -3395,7 +3395,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB11_"))
+            if (columnNameSet.Contains("Covered_DOB11_"))
             {
                 if(item.Covered_DOB11_ is not null)
                 {
@@ -3407,7 +3407,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN11_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN11_"))
             {
                {
                 if (_encrypt is not null)
@@ -3423,7 +3423,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB12_"))
+            if (columnNameSet.Contains("Covered_DOB12_"))
             {
                 if(item.Covered_DOB12_ is not null)
                 {
@@ -3435,7 +3435,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN12_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN12_"))
             {
                {
                 if (_encrypt is not null)
@@ -3451,7 +3451,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN13_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN13_"))
             {
                {
                 if (_encrypt is not null)
@@ -3467,7 +3467,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB13_"))
+            if (columnNameSet.Contains("Covered_DOB13_"))
             {
                 if(item.Covered_DOB13_ is not null)
                 {
@@ -3479,7 +3479,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN14_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN14_"))
             {
                {
                 if (_encrypt is not null)
@@ -3495,7 +3495,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB14_"))
+            if (columnNameSet.Contains("Covered_DOB14_"))
             {
                 if(item.Covered_DOB14_ is not null)
                 {
@@ -3507,7 +3507,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN15_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN15_"))
             {
                {
                 if (_encrypt is not null)
@@ -3523,7 +3523,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB15_"))
+            if (columnNameSet.Contains("Covered_DOB15_"))
             {
                 if(item.Covered_DOB15_ is not null)
                 {
@@ -3535,7 +3535,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB16_"))
+            if (columnNameSet.Contains("Covered_DOB16_"))
             {
                 if(item.Covered_DOB16_ is not null)
                 {
@@ -3547,7 +3547,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN16_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN16_"))
             {
                {
                 if (_encrypt is not null)
@@ -3563,7 +3563,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB17_"))
+            if (columnNameSet.Contains("Covered_DOB17_"))
             {
                 if(item.Covered_DOB17_ is not null)
                 {
@@ -3575,7 +3575,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN17_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN17_"))
             {
                {
                 if (_encrypt is not null)
@@ -3591,7 +3591,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_SSN_TIN18_"))
+            if (columnNameSet.Contains("Covered_SSN_TIN18_"))
             {
                {
                 if (_encrypt is not null)
@@ -3607,7 +3607,7 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_DOB18_"))
+            if (columnNameSet.Contains("Covered_DOB18_"))
             {
                 if(item.Covered_DOB18_ is not null)
                 {
@@ -3619,269 +3619,269 @@ public partial class _1095_B_DatabaseOperations: IDatabaseOperations
                 }
             }
 
-            if (stringParams.Contains("Covered_FirstName7_"))
+            if (columnNameSet.Contains("Covered_FirstName7_"))
             {
                dr["Covered_FirstName7_"] = item.Covered_FirstName7_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial7_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial7_"))
             {
                dr["Covered_MiddleInitial7_"] = item.Covered_MiddleInitial7_; 
             }
 
-            if (stringParams.Contains("Covered_LastName7_"))
+            if (columnNameSet.Contains("Covered_LastName7_"))
             {
                dr["Covered_LastName7_"] = item.Covered_LastName7_; 
             }
 
-            if (stringParams.Contains("Covered_LastName8_"))
+            if (columnNameSet.Contains("Covered_LastName8_"))
             {
                dr["Covered_LastName8_"] = item.Covered_LastName8_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial8_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial8_"))
             {
                dr["Covered_MiddleInitial8_"] = item.Covered_MiddleInitial8_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName8_"))
+            if (columnNameSet.Contains("Covered_FirstName8_"))
             {
                dr["Covered_FirstName8_"] = item.Covered_FirstName8_; 
             }
 
-            if (stringParams.Contains("Covered_LastName9_"))
+            if (columnNameSet.Contains("Covered_LastName9_"))
             {
                dr["Covered_LastName9_"] = item.Covered_LastName9_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial9_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial9_"))
             {
                dr["Covered_MiddleInitial9_"] = item.Covered_MiddleInitial9_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName9_"))
+            if (columnNameSet.Contains("Covered_FirstName9_"))
             {
                dr["Covered_FirstName9_"] = item.Covered_FirstName9_; 
             }
 
-            if (stringParams.Contains("Covered_LastName10_"))
+            if (columnNameSet.Contains("Covered_LastName10_"))
             {
                dr["Covered_LastName10_"] = item.Covered_LastName10_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial10_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial10_"))
             {
                dr["Covered_MiddleInitial10_"] = item.Covered_MiddleInitial10_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName10_"))
+            if (columnNameSet.Contains("Covered_FirstName10_"))
             {
                dr["Covered_FirstName10_"] = item.Covered_FirstName10_; 
             }
 
-            if (stringParams.Contains("Covered_LastName11_"))
+            if (columnNameSet.Contains("Covered_LastName11_"))
             {
                dr["Covered_LastName11_"] = item.Covered_LastName11_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial11_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial11_"))
             {
                dr["Covered_MiddleInitial11_"] = item.Covered_MiddleInitial11_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName11_"))
+            if (columnNameSet.Contains("Covered_FirstName11_"))
             {
                dr["Covered_FirstName11_"] = item.Covered_FirstName11_; 
             }
 
-            if (stringParams.Contains("Covered_LastName12_"))
+            if (columnNameSet.Contains("Covered_LastName12_"))
             {
                dr["Covered_LastName12_"] = item.Covered_LastName12_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial12_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial12_"))
             {
                dr["Covered_MiddleInitial12_"] = item.Covered_MiddleInitial12_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName12_"))
+            if (columnNameSet.Contains("Covered_FirstName12_"))
             {
                dr["Covered_FirstName12_"] = item.Covered_FirstName12_; 
             }
 
-            if (stringParams.Contains("Covered_LastName13_"))
+            if (columnNameSet.Contains("Covered_LastName13_"))
             {
                dr["Covered_LastName13_"] = item.Covered_LastName13_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial13_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial13_"))
             {
                dr["Covered_MiddleInitial13_"] = item.Covered_MiddleInitial13_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName13_"))
+            if (columnNameSet.Contains("Covered_FirstName13_"))
             {
                dr["Covered_FirstName13_"] = item.Covered_FirstName13_; 
             }
 
-            if (stringParams.Contains("Covered_LastName14_"))
+            if (columnNameSet.Contains("Covered_LastName14_"))
             {
                dr["Covered_LastName14_"] = item.Covered_LastName14_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial14_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial14_"))
             {
                dr["Covered_MiddleInitial14_"] = item.Covered_MiddleInitial14_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName14_"))
+            if (columnNameSet.Contains("Covered_FirstName14_"))
             {
                dr["Covered_FirstName14_"] = item.Covered_FirstName14_; 
             }
 
-            if (stringParams.Contains("Covered_LastName15_"))
+            if (columnNameSet.Contains("Covered_LastName15_"))
             {
                dr["Covered_LastName15_"] = item.Covered_LastName15_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial15_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial15_"))
             {
                dr["Covered_MiddleInitial15_"] = item.Covered_MiddleInitial15_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName15_"))
+            if (columnNameSet.Contains("Covered_FirstName15_"))
             {
                dr["Covered_FirstName15_"] = item.Covered_FirstName15_; 
             }
 
-            if (stringParams.Contains("Covered_LastName16_"))
+            if (columnNameSet.Contains("Covered_LastName16_"))
             {
                dr["Covered_LastName16_"] = item.Covered_LastName16_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial16_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial16_"))
             {
                dr["Covered_MiddleInitial16_"] = item.Covered_MiddleInitial16_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName16_"))
+            if (columnNameSet.Contains("Covered_FirstName16_"))
             {
                dr["Covered_FirstName16_"] = item.Covered_FirstName16_; 
             }
 
-            if (stringParams.Contains("Covered_LastName17_"))
+            if (columnNameSet.Contains("Covered_LastName17_"))
             {
                dr["Covered_LastName17_"] = item.Covered_LastName17_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial17_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial17_"))
             {
                dr["Covered_MiddleInitial17_"] = item.Covered_MiddleInitial17_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName17_"))
+            if (columnNameSet.Contains("Covered_FirstName17_"))
             {
                dr["Covered_FirstName17_"] = item.Covered_FirstName17_; 
             }
 
-            if (stringParams.Contains("Covered_LastName18_"))
+            if (columnNameSet.Contains("Covered_LastName18_"))
             {
                dr["Covered_LastName18_"] = item.Covered_LastName18_; 
             }
 
-            if (stringParams.Contains("Covered_MiddleInitial18_"))
+            if (columnNameSet.Contains("Covered_MiddleInitial18_"))
             {
                dr["Covered_MiddleInitial18_"] = item.Covered_MiddleInitial18_; 
             }
 
-            if (stringParams.Contains("Covered_FirstName18_"))
+            if (columnNameSet.Contains("Covered_FirstName18_"))
             {
                dr["Covered_FirstName18_"] = item.Covered_FirstName18_; 
             }
 
             // The address and contact fields from here on are plain text with no encryption and no
             // null mapping.
-            if (stringParams.Contains("Responsible_Address_"))
+            if (columnNameSet.Contains("Responsible_Address_"))
             {
                dr["Responsible_Address_"] = item.Responsible_Address_; 
             }
 
-            if (stringParams.Contains("Employer_Address_"))
+            if (columnNameSet.Contains("Employer_Address_"))
             {
                dr["Employer_Address_"] = item.Employer_Address_; 
             }
 
-            if (stringParams.Contains("Responsible_Address_2_"))
+            if (columnNameSet.Contains("Responsible_Address_2_"))
             {
                dr["Responsible_Address_2_"] = item.Responsible_Address_2_; 
             }
 
-            if (stringParams.Contains("Responsible_Phone_"))
+            if (columnNameSet.Contains("Responsible_Phone_"))
             {
                dr["Responsible_Phone_"] = item.Responsible_Phone_; 
             }
 
-            if (stringParams.Contains("Responsible_Email_"))
+            if (columnNameSet.Contains("Responsible_Email_"))
             {
                dr["Responsible_Email_"] = item.Responsible_Email_; 
             }
 
-            if (stringParams.Contains("Employer_Address_2_"))
+            if (columnNameSet.Contains("Employer_Address_2_"))
             {
                dr["Employer_Address_2_"] = item.Employer_Address_2_; 
             }
 
-            if (stringParams.Contains("Employer_ZIP_code_"))
+            if (columnNameSet.Contains("Employer_ZIP_code_"))
             {
                dr["Employer_ZIP_code_"] = item.Employer_ZIP_code_; 
             }
 
-            if (stringParams.Contains("Employer_Country_code_"))
+            if (columnNameSet.Contains("Employer_Country_code_"))
             {
                dr["Employer_Country_code_"] = item.Employer_Country_code_; 
             }
 
-            if (stringParams.Contains("Responsible_Zipcode_"))
+            if (columnNameSet.Contains("Responsible_Zipcode_"))
             {
                dr["Responsible_Zipcode_"] = item.Responsible_Zipcode_; 
             }
 
-            if (stringParams.Contains("Responsible_Country_code_"))
+            if (columnNameSet.Contains("Responsible_Country_code_"))
             {
                dr["Responsible_Country_code_"] = item.Responsible_Country_code_; 
             }
 
-            if (stringParams.Contains("Issuer_Zipcode_"))
+            if (columnNameSet.Contains("Issuer_Zipcode_"))
             {
                dr["Issuer_Zipcode_"] = item.Issuer_Zipcode_; 
             }
 
-            if (stringParams.Contains("Issuer_Country_code_"))
+            if (columnNameSet.Contains("Issuer_Country_code_"))
             {
                dr["Issuer_Country_code_"] = item.Issuer_Country_code_; 
             }
 
-            if (stringParams.Contains("Responsible_City_town_"))
+            if (columnNameSet.Contains("Responsible_City_town_"))
             {
                dr["Responsible_City_town_"] = item.Responsible_City_town_; 
             }
 
-            if (stringParams.Contains("Origin_health_cover_"))
+            if (columnNameSet.Contains("Origin_health_cover_"))
             {
                dr["Origin_health_cover_"] = item.Origin_health_cover_; 
             }
 
-            if (stringParams.Contains("Issuer_Address2_"))
+            if (columnNameSet.Contains("Issuer_Address2_"))
             {
                dr["Issuer_Address2_"] = item.Issuer_Address2_; 
             }
 
-            if (stringParams.Contains("Issuer_Email_"))
+            if (columnNameSet.Contains("Issuer_Email_"))
             {
                dr["Issuer_Email_"] = item.Issuer_Email_; 
             }
 
-            if (stringParams.Contains("Suffix_"))
+            if (columnNameSet.Contains("Suffix_"))
             {
                dr["Suffix_"] = item.Suffix_; 
             }
