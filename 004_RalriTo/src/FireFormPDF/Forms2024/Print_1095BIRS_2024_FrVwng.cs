@@ -37,9 +37,8 @@ namespace FireFormPDF.Forms2024
         public List<IForm1095B> ExtractOperableItems(List<object> objects)
         {
             var type = typeof(IForm1095B);
-            var result = objects.Where(q => type.IsAssignableFrom(q.GetType()))
+            return objects.Where(q => type.IsAssignableFrom(q.GetType()))
                 .Select(q => (IForm1095B)q).ToList();
-            return result;
         }
 
         public Stream PrintToPDF(List<Object> forms, PrintParameters parameters)
@@ -56,8 +55,7 @@ namespace FireFormPDF.Forms2024
 
             foreach (var form in printableForms)
             {
-                var data = (form as Form1095B)!.ToFieldData();
-                allFormsData.Add(data);
+                allFormsData.Add((form as Form1095B)!.ToFieldData());
             }
 
             // SameRecipientPerFile repeats each form on its own page; any other kind packs
@@ -110,8 +108,7 @@ namespace FireFormPDF.Forms2024
 
             foreach (var form in printableForms)
             {
-                var data = (form as Form1095B)!.ToFieldData();
-                allFormsData.Add(data);
+                allFormsData.Add((form as Form1095B)!.ToFieldData());
             }
 
             var filledData = FillFormsData(allFormsData, FORMS_PER_PAGE,

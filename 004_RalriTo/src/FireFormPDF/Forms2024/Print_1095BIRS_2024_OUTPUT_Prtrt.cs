@@ -27,10 +27,9 @@ namespace FireFormPDF.Forms2024
         {
             Type type = typeof(IForm1095B);
             // Keeps the input order and drops objects that do not implement IForm1095B.
-            var result = objects.Where(q => type.IsAssignableFrom(q.GetType()))
+            return objects.Where(q => type.IsAssignableFrom(q.GetType()))
                 .Select(q => (IForm1095B)q)
                 .ToList();
-            return result;
         }
         /// <summary>
         /// Takes in a list of forms, outputs a memory stream
@@ -50,9 +49,7 @@ namespace FireFormPDF.Forms2024
             List<List<FieldData>> allForms = new();
 
             foreach (IForm1095B form in operableForms) {
-                Form1095B F = form as Form1095B;
-                List<FieldData> oneForm = F.ToFieldData();
-                allForms.Add(oneForm);
+                allForms.Add((form as Form1095B).ToFieldData());
             }
 
             // VariableForm selects the branch that repeats each recipient across every slot of its
@@ -96,9 +93,7 @@ namespace FireFormPDF.Forms2024
             List<List<FieldData>> allForms = new();
 
             foreach (IForm1095B form in operableForms) {
-                Form1095B F = form as Form1095B;
-                List<FieldData> oneForm = F.ToFieldData();
-                allForms.Add(oneForm);
+                allForms.Add((form as Form1095B).ToFieldData());
             }
 
             List<List<FieldData>> totalForms = FillFormsData(allForms, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.VariableForm, parameters.DefaultData);

@@ -423,9 +423,7 @@ namespace RalriTo.Forms2024
             // [Forms2024].[1095-B] ([Id], [Void_]) SELECT [Id], [Void_] FROM @rows". @rows is not
             // declared in this text, so the caller must bind a parameter by that name when
             // executing the command.
-            string insert = sql + selects + " FROM @rows";
-
-            return insert;
+            return sql + selects + " FROM @rows";
         }
     }
 }

@@ -2227,8 +2227,7 @@ namespace RalriTo.Forms2024
 
             // The parts join with single spaces: the select list, then " FROM ... b ", then the ON
             // clause.
-            string selectSql = _select + _from + _on;
-            return selectSql;
+            return _select + _from + _on;
         }
     }
 }

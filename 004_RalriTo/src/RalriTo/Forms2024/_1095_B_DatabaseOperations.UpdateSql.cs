@@ -1207,8 +1207,7 @@ namespace RalriTo.Forms2024
             // b.[Suffix_], ". The trim drops the final ", ", and the result becomes "UPDATE a SET
             // a.[Void_] = b.[Void_], a.[Suffix_] = b.[Suffix_] FROM [Forms2024].[1095-B] a INNER
             // JOIN @rows b ON a.[Id] = b.Id".
-            string returnSql = mySql + extension + join;
-            return returnSql;
+            return mySql + extension + join;
         }
     }
 }

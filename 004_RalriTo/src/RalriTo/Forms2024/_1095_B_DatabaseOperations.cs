@@ -41,8 +41,7 @@ namespace RalriTo.Forms2024
             // The id map must be built before the query runs, because returned rows are matched
             // back to these objects by Id.
             FillDictionary(ChangeListType(dataItems));
-            var result = ExecuteData(ChangeListType(dataItems), sql);
-            return result;
+            return ExecuteData(ChangeListType(dataItems), sql);
         }
 
         public DatabaseOperationResult Insert(List<object> dataItems)
@@ -53,17 +52,14 @@ namespace RalriTo.Forms2024
             // 2300 items become five commands (500, 500, 500, 500, 300).
             if (dataItems.Count < 1000)
             { return ExecuteSql(ChangeListType(dataItems), sql, _connection, _transaction); }
-            var connectionString = _connection.ConnectionString;
             var resultBag = new ConcurrentBag<DatabaseOperationResult>();
             var chunks = dataItems.ChunkBy(500);
             foreach (var chunk in chunks)
             {
-                DatabaseOperationResult result;
                 // Every chunk runs on the same connection and transaction, one after another, so a
                 // failed chunk leaves earlier chunks inside that transaction for the caller to
                 // commit or roll back.
-                result = this.ExecuteSql(ChangeListType(chunk), sql, _connection, _transaction);
-                resultBag.Add(result);
+                resultBag.Add(this.ExecuteSql(ChangeListType(chunk), sql, _connection, _transaction));
             }
             // The first failed chunk result found is returned; if every chunk succeeded, any one
             // success result stands for the whole insert.
@@ -97,16 +93,14 @@ namespace RalriTo.Forms2024
         {
             var type = typeof(IForm1095B);
             // Items that do not implement IForm1095B are dropped silently rather than rejected.
-            var returnList = objects.Where(q=>type.IsAssignableFrom(q.GetType())).Select(q=>(IForm1095B)q).ToList();
-            return returnList;
+            return objects.Where(q=>type.IsAssignableFrom(q.GetType())).Select(q=>(IForm1095B)q).ToList();
         }
 
         
         public List<object> ExtractOperableItems(List<object> objects)
         {
             var type = typeof(IForm1095B);
-            var returnList = objects.Where(q=>type.IsAssignableFrom(q.GetType())).ToList();
-            return returnList;
+            return objects.Where(q=>type.IsAssignableFrom(q.GetType())).ToList();
         }
         
         private void CheckConnection()
