@@ -284,10 +284,7 @@ Partial Public Class IrsForm1099Ruc
         ' Nothing and txt.Text throws.
         Dim txt As TextBox = TryCast(sender, TextBox)
         Dim strTemp As String = txt.Text
-        'Changed for Form Summary Report Issue : 0029460
-        'Start
         txt.MaxLength = 16
-        'End
         strTemp = Replace(strTemp, ",", String.Empty)
         ' On a corrected return every amount box is formatted with True. Otherwise only the
         ' taxable amount and the two state tax withheld boxes are.

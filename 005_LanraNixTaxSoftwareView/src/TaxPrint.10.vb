@@ -45,7 +45,6 @@ Partial Friend Class TaxPrint
             StrFormLink = "W2G"
             cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.IRS_FormW2G)
         End If
-        'TIPS-41713 Tax Print - Card Issue
         If opt99A.Checked = True Then
             StrFormLink = "1099A"
             cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.IRS_Form1099A)
