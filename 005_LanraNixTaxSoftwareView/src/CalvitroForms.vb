@@ -389,7 +389,7 @@ Public Class CalvitroForms
                     Vm.CollectRecipientsToExport(CType(RecipientsToCalvitro.SelectedItems(idx), DataRowView).Row("fid").ToString)
                 Next
                 Vm.SelectedItem = "Payers_Recipients"
-                Vm.SelectedValue = CStr(cboPayer.SelectedValue.ToString)
+                Vm.SelectedValue = cboPayer.SelectedValue.ToString
                 If frm Is Nothing Then
                     frm = New CalvitroProgress(Vm, Me)
                 Else
@@ -463,7 +463,7 @@ Public Class CalvitroForms
                 End If
 
                 Vm.SelectedItem = cboForm.SelectedItem.ToString
-                Vm.SelectedValue = CStr(cboPayer.SelectedValue.ToString)
+                Vm.SelectedValue = cboPayer.SelectedValue.ToString
 
             End If
             ' Multiple Payers
@@ -498,7 +498,7 @@ Public Class CalvitroForms
 
                 Vm.SelectedItem = cboForm.SelectedItem.ToString
                 If Not cboPayer.SelectedValue Is Nothing Then
-                    Vm.SelectedValue = CStr(cboPayer.SelectedValue.ToString)
+                    Vm.SelectedValue = cboPayer.SelectedValue.ToString
                 Else
                     Vm.SelectedValue = String.Empty
                 End If

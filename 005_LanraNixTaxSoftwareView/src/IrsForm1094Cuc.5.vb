@@ -27,7 +27,7 @@ Partial Public Class IrsForm1094Cuc
             Vm.CurrRecipientVm.ParentFilerVm.Id = CInt(filerId)
             ' The stored TaxId is decrypted before it is kept on the view model and shown. So both
             ' FEIN and ParentFilerVm.TaxId hold the plain value.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
 
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
@@ -98,10 +98,9 @@ Partial Public Class IrsForm1094Cuc
             Else
                 IsCorrected.Checked = False
             End If
-            ' Vm must be an IrsForm1094Cvm at runtime or this cast throws InvalidCastException.
             ' The Id is read from BaseIrsFormVm.DtTax, not from the table checked above, so DtTax
             ' must already hold at least one row at this point.
-            CType(Vm, IrsForm1094Cvm).Id = Convert.ToInt32(BaseIrsFormVm.DtTax.Rows(0)("Id").ToString())
+            Vm.Id = Convert.ToInt32(BaseIrsFormVm.DtTax.Rows(0)("Id").ToString())
 
             FContactFirstName.Text = Vm.RetrieveTaxData(filerId).Rows(0)("FilerContactFirstName").ToString().Trim()
             FContactMI.Text = Vm.RetrieveTaxData(filerId).Rows(0)("FilerContactMI").ToString().Trim()

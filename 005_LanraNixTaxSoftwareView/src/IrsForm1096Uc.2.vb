@@ -122,7 +122,7 @@ Partial Public Class IrsForm1096Uc
 
             ' The tax number is stored encrypted and is decrypted before it reaches the view model
             ' and the screen.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CType(DataEncryption.Decrypt(DtFiler.Rows(0).Item("TaxId").ToString), String)
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(DtFiler.Rows(0).Item("TaxId").ToString)
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = DtFiler.Rows(0).Item("EntityName1").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = DtFiler.Rows(0).Item("EntityName2").ToString
             Me.txtFilerEntityName1.Text = DtFiler.Rows(0).Item("EntityName1").ToString

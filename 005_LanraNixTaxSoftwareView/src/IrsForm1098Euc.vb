@@ -148,7 +148,7 @@ Public Class IrsForm1098Euc
         If BaseIrsFormVm.dtFiler.Rows.Count > 0 Then
             If Vm.CurrRecipientVm.ParentFilerVm Is Nothing Then Vm.CurrRecipientVm.ParentFilerVm = New FilerVm()
             ' Stored tax IDs are encrypted and are decrypted before they are shown.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.dtFiler.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.dtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.dtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.dtFiler.Rows(0)("EntityName2").ToString()
             Me.txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
@@ -187,7 +187,7 @@ Public Class IrsForm1098Euc
         If BaseIrsFormVm.dtTax.Rows.Count > 0 Then
             Vm.CurrRecipientVm.ParentCompany = BaseIrsFormVm.dtTax.Rows(0)("EntityName2").ToString()
             Vm.CurrRecipientVm.EntityName2 = BaseIrsFormVm.dtTax.Rows(0)("EntityName2").ToString()
-            Vm.CurrRecipientVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.dtTax.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.dtTax.Rows(0)("TaxId").ToString())
             Me.txtFederalNum.Text = Vm.CurrRecipientVm.TaxId
 
             Vm.CurrRecipientVm.PersonNameFirst = BaseIrsFormVm.dtTax.Rows(0)("PersNameFirst").ToString()
@@ -504,7 +504,7 @@ Public Class IrsForm1098Euc
 
         If BaseIrsFormVm.dtFiler.Rows.Count > 0 Then
             If Vm.CurrRecipientVm.ParentFilerVm Is Nothing Then Vm.CurrRecipientVm.ParentFilerVm = New FilerVm()
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.dtFiler.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.dtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.dtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.dtFiler.Rows(0)("EntityName2").ToString()
             Me.txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId

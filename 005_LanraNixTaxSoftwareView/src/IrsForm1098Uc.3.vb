@@ -23,7 +23,7 @@ Partial Public Class IrsForm1098Uc
             End If
 
             ' TaxId is stored encrypted and is decrypted here before it is kept and shown.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString)
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString
             txtFederalNum.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
@@ -68,7 +68,7 @@ Partial Public Class IrsForm1098Uc
             Vm.CurrRecipientVm.EntityName2 = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString   'WFA68011
             txtCompanyName.Text = Vm.CurrRecipientVm.ParentCompany.ToString
 
-            Vm.CurrRecipientVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString)
             txtTaxpayerNo.Text = Vm.CurrRecipientVm.TaxId
 
             Vm.CurrRecipientVm.PersonNameFirst = BaseIrsFormVm.DtTax.Rows(0)("PersNameFirst").ToString    'WFA68011

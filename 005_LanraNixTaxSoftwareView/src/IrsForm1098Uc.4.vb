@@ -227,7 +227,7 @@ Partial Public Class IrsForm1098Uc
                 Vm.CurrRecipientVm.ParentFilerVm = New FilerVm
             End If
             ' The stored TaxId is decrypted before it is shown.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CType(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString()), String)
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString
             txtFederalNum.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId

@@ -145,7 +145,7 @@ Partial Public Class IrsForm1099Auc
             If Vm.CurrRecipientVm.ParentFilerVm Is Nothing Then Vm.CurrRecipientVm.ParentFilerVm = New FilerVm
 
             ' The tax id is stored encrypted and decrypted for display.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(Vm.DtFiler.Rows(0).Item("TaxId").ToString()))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(Vm.DtFiler.Rows(0).Item("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = Vm.DtFiler.Rows(0).Item("EntityName1").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = Vm.DtFiler.Rows(0).Item("EntityName2").ToString
 

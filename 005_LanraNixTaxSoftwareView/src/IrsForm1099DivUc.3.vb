@@ -22,7 +22,7 @@ Partial Public Class IrsForm1099DivUc
             End If
 
             ': v22v 426
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
             ' The box shows the tax ID decrypted from the stored TaxId column, not the stored
@@ -70,7 +70,7 @@ Partial Public Class IrsForm1099DivUc
             txtCompanyName.Text = Vm.CurrRecipientVm.ParentCompany
 
             ': v22a 435
-            Vm.CurrRecipientVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString())
             txtFederalNum.Text = Vm.CurrRecipientVm.TaxId
             '^: ^22a^ 435
 

@@ -20,7 +20,7 @@ Partial Public Class IrsForm1099DivUc
                 Vm.CurrRecipientVm.ParentFilerVm = New FilerVm
             End If
             ' TaxId is stored encrypted and shown decrypted.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0).Item("TaxId").ToString))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0).Item("TaxId").ToString)
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName1").ToString
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName2").ToString
             txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId

@@ -17,7 +17,7 @@ Partial Public Class IrsForm1099IntUc
                 Vm.CurrRecipientVm.ParentFilerVm = New FilerVm
             End If
             ' The tax ID is stored encrypted and is decrypted before it is shown.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString)
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = CStr(BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString)
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = CStr(BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString)
             txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
@@ -62,7 +62,7 @@ Partial Public Class IrsForm1099IntUc
             Vm.CurrRecipientVm.EntityName2 = CStr(BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString)
             txtCompanyName.Text = CStr(Vm.CurrRecipientVm.ParentCompany)
             ' The tax ID is stored encrypted and is decrypted before it is shown.
-            Vm.CurrRecipientVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString)
             txtFederalNum.Text = Vm.CurrRecipientVm.TaxId
             Vm.CurrRecipientVm.PersonNameFirst = CStr(BaseIrsFormVm.DtTax.Rows(0)("PersNameFirst").ToString)
             txtRecipientNameFirst.Text = Vm.CurrRecipientVm.PersonNameFirst.ToString

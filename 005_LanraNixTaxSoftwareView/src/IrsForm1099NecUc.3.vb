@@ -23,7 +23,7 @@ Partial Public Class IrsForm1099NecUc
             End If
 
             ' The decrypted tax id is kept in the view model and also shown in the box.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString)
 
             txtFilerFederalTaxId.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString
@@ -68,7 +68,7 @@ Partial Public Class IrsForm1099NecUc
 
             ' The recipient's tax id is stored encrypted like the filer's and is decrypted before
             ' it is shown.
-            Vm.CurrRecipientVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString)
             txtRecipientTaxId.Text = Vm.CurrRecipientVm.TaxId
 
             Vm.CurrRecipientVm.IsTaxIdSsn = BaseIrsFormVm.DtTax.Rows(0)("isTaxIdSSN")
@@ -188,7 +188,7 @@ Partial Public Class IrsForm1099NecUc
                 Vm.CurrRecipientVm.ParentFilerVm = New FilerVm()
             End If
 
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString)
 
             txtFilerFederalTaxId.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString

@@ -17,7 +17,7 @@ Partial Public Class IrsForm1099Ruc
             End If
             With Me.Vm.CurrRecipientVm.ParentFilerVm
                 ' TaxId is stored encrypted and is decrypted before it is kept and displayed.
-                .TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString()))
+                .TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
                 .EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
                 .EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
                 Me.txtFederalNum.Text = .TaxId
@@ -63,7 +63,7 @@ Partial Public Class IrsForm1099Ruc
                 .ParentCompany = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString()
                 .EntityName2 = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString()
                 Me.txtCompanyName.Text = .ParentCompany
-                .TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString()))
+                .TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString())
                 Me.txtTaxpayerNo.Text = .TaxId
 
                 '------------------Recipient Information---------------------------------------------------------

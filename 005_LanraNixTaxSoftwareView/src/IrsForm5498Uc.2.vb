@@ -157,7 +157,7 @@ Partial Public Class IrsForm5498Uc
     Private Sub IrsFor5498UC_Load(eventSender As System.Object, eventArgs As System.EventArgs) Handles MyBase.Load
 
         Style.ChangeFormColors(Me)
-        Style.ChangeControlColors(DirectCast(Me, UserControl))
+        Style.ChangeControlColors(Me)
         BChange = False
 
         ' Handlers are attached after BChange is reset.

@@ -21,7 +21,7 @@ Partial Public Class IrsForm5498Uc
 
             ' Tax numbers are stored encrypted; the decrypted value goes to the view model and is
             ' shown in the box.
-            Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
             txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
@@ -66,7 +66,7 @@ Partial Public Class IrsForm5498Uc
             Vm.CurrRecipientVm.ParentCompany = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString()
             Vm.CurrRecipientVm.EntityName2 = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString()
             txtCompanyName.Text = Vm.CurrRecipientVm.ParentCompany
-            Vm.CurrRecipientVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString()))
+            Vm.CurrRecipientVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtTax.Rows(0)("TaxId").ToString())
             txtFederalNum.Text = Vm.CurrRecipientVm.TaxId
             Vm.CurrRecipientVm.PersonNameFirst = BaseIrsFormVm.DtTax.Rows(0)("PersNameFirst").ToString()
             txtRecipientNameFirst.Text = Vm.CurrRecipientVm.PersonNameFirst.ToString()

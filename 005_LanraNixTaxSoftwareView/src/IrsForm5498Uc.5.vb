@@ -26,7 +26,7 @@ Partial Public Class IrsForm5498Uc
             Vm.CurrRecipientVm.ParentFilerVm = New FilerVm()
          End If
          ' TaxId is stored encrypted and is decrypted before it is shown.
-         Vm.CurrRecipientVm.ParentFilerVm.TaxId = CStr(DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString()))
+         Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
          Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
          Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
          txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
