@@ -131,7 +131,7 @@ Public Class CalvitroForms
         ' is "Company Name". It runs once per load, when the list still has four items.
         cboSort.Items.RemoveAt(3)
     End Sub
-    Private Sub Rest()
+    Private Sub ResetLists()
         filerList.Clear()
         cboPayer.DataSource = Nothing
         RecipientsToCalvitro.DataSource = Nothing
@@ -139,12 +139,12 @@ Public Class CalvitroForms
     End Sub
     ''' <summary>
     ''' CheckedChanged also fires on the button being cleared, so switching modes runs both handlers
-    ''' and Rest() runs twice.
+    ''' and ResetLists() runs twice.
     ''' </summary>
     Private Sub SinglePayer_CheckedChanged(sender As Object, e As EventArgs) Handles SinglePayer.CheckedChanged
-        Rest()
+        ResetLists()
         cboPayer.Enabled = True
-        ' Rest() must run first: Items.Clear throws while a DataSource is set, and Rest() sets it
+        ' ResetLists() must run first: Items.Clear throws while a DataSource is set, and ResetLists() sets it
         ' to Nothing.
         cboPayer.Items.Clear()
         cboSort.Enabled = True
@@ -181,7 +181,7 @@ Public Class CalvitroForms
 
     Private Sub MultiplePayer_CheckedChanged(sender As Object, e As EventArgs) Handles MultiplePayer.CheckedChanged
         cboPayer.Enabled = False
-        Rest()
+        ResetLists()
         cboSort.Enabled = False
         If Me.Text.Contains("Export") Then
             If MultiplePayer.Checked Then
@@ -193,7 +193,7 @@ Public Class CalvitroForms
             cboForm.Enabled = False
             labSelectToCalvitro.Text = Selected & _strFilers & ToExport
             labSelectEfiled.Text = _strFilers & Exported
-            ' Same order as in SinglePayer_CheckedChanged: Rest() already dropped the DataSource,
+            ' Same order as in SinglePayer_CheckedChanged: ResetLists() already dropped the DataSource,
             ' so clearing Items is allowed.
             cboPayer.Items.Clear()
 
@@ -260,16 +260,16 @@ Public Class CalvitroForms
 
         If SinglePayer.Checked Then
             If cboForm.SelectedItem IsNot Nothing Then
-                Dim dtknown As DataTable
-                dtknown = Vm.GetFilerByFormType(cboForm.SelectedItem.ToString, 2)
+                Dim payerTable As DataTable
+                payerTable = Vm.GetFilerByFormType(cboForm.SelectedItem.ToString, 2)
                 cboPayer.ValueMember = "Id"
-                cboPayer.DataSource = dtknown
+                cboPayer.DataSource = payerTable
                 cboPayer.DisplayMember = "EntityName1"
                 Dim currMdiHostVm As New MdiHostVm
                 cboPayer.DropDownWidth = currMdiHostVm.DropDownWidth(cboPayer)
 
                 ' Same as the export path: with no payers both lists are cleared here.
-                If dtknown.Rows.Count = 0 Then
+                If payerTable.Rows.Count = 0 Then
                     RecipientsToCalvitro.DataSource = Nothing
                     RecipientsEfiled.DataSource = Nothing
                     cboPayer.Text = ""

@@ -193,12 +193,12 @@ Partial Friend Class DataList
     ''' box.
     ''' </summary>
     Public Sub CopyVmToView()
-        Dim abc As New System.ComponentModel.BindingList(Of ViewModel.FilerVm)
+        Dim companies As New System.ComponentModel.BindingList(Of ViewModel.FilerVm)
         txtSearch.Text = String.Empty
 
         ' The blank FilerVm goes in first, so index 0 of the drop-down is an empty entry and no
         ' real company is preselected.
-        abc.Add(New ViewModel.FilerVm)
+        companies.Add(New ViewModel.FilerVm)
 
         Select Case SelectedIrsForm
             ' The 1095-C, 1095-B, 1094-C and 1095-B transmittal cases run the same country check,
@@ -211,7 +211,7 @@ Partial Friend Class DataList
                     ' A filer is kept only when the country-name query returns at least one row
                     ' for its CountryCode. Filers without a match never reach the list.
                     If (Not IsNothing(ds.Tables(0))) AndAlso (Not ds.Tables(0).Rows.Count = 0) Then
-                        abc.Add(filer)
+                        companies.Add(filer)
                     End If
                 Next
 
@@ -221,7 +221,7 @@ Partial Friend Class DataList
                     parameters(1) = New SQLite.SQLiteParameter("@CountryCode", filer.CountryCode.ToString)
                     Dim ds As DataSet = Utilities.DbUtils.ExecuteSqLiteDataset(ViewModel.Base.DataConnString, Utilities.QueryBuilder.GetAcaSelfCountryName, parameters)
                     If (Not IsNothing(ds.Tables(0))) AndAlso (Not ds.Tables(0).Rows.Count = 0) Then
-                        abc.Add(filer)
+                        companies.Add(filer)
                     End If
                 Next
 
@@ -231,7 +231,7 @@ Partial Friend Class DataList
                     parameters(1) = New SQLite.SQLiteParameter("@CountryCode", filer.CountryCode.ToString)
                     Dim ds As DataSet = Utilities.DbUtils.ExecuteSqLiteDataset(ViewModel.Base.DataConnString, Utilities.QueryBuilder.GetAcaSelfCountryName, parameters)
                     If (Not IsNothing(ds.Tables(0))) AndAlso (Not ds.Tables(0).Rows.Count = 0) Then
-                        abc.Add(filer)
+                        companies.Add(filer)
                     End If
                 Next
 
@@ -241,20 +241,20 @@ Partial Friend Class DataList
                     parameters(1) = New SQLite.SQLiteParameter("@CountryCode", filer.CountryCode.ToString)
                     Dim ds As DataSet = Utilities.DbUtils.ExecuteSqLiteDataset(ViewModel.Base.DataConnString, Utilities.QueryBuilder.GetAcaSelfCountryName, parameters)
                     If (Not IsNothing(ds.Tables(0))) AndAlso (Not ds.Tables(0).Rows.Count = 0) Then
-                        abc.Add(filer)
+                        companies.Add(filer)
                     End If
                 Next
 
             ' For non-ACA forms, every filer is listed without any country check.
             Case Else
                 For Each filer As ViewModel.FilerVm In _vm.Filers
-                    abc.Add(filer)
+                    companies.Add(filer)
                 Next
 
         End Select
         ' DataSource is bound before DisplayMember and ValueMember are set. The display name then
         ' comes from LocationAndName and the value from Id.
-        cboCompany.DataSource = abc
+        cboCompany.DataSource = companies
         ' The placeholder wording follows the current company label: SelectPayer for payer labels,
         ' and "Select Company" otherwise.
         If lblCompany.Text.Contains("Payer/Company") Then

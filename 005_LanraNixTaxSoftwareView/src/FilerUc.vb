@@ -58,7 +58,7 @@ Public Class FilerUc
                 ' Trailing blanks and commas from empty parts are removed, for example "12 Main
                 ' St, , " becomes "12 Main St".
                 addr12 = addr12.TrimEnd(" "c, ","c)
-                Dim newCountryCode As String = ""
+                Dim countryName As String = ""
                 Dim countryCode As String = .CountryCode
                 ' Doubling single quotes keeps a code containing an apostrophe inside the SQL
                 ' literal, for example O'X becomes 'O''X'. If no row matches, the country line
@@ -66,9 +66,9 @@ Public Class FilerUc
                 Dim q As String = "Select Name FROM lkupCountry WHERE Code = '" & Replace(countryCode, "'", "''") & "'"
                 Dim tbl As DataTable = CurrentMdiHostVm.GetDetails(q)
                 If tbl.Rows.Count > 0 Then
-                    newCountryCode = tbl.Rows(0)("Name").ToString
+                    countryName = tbl.Rows(0)("Name").ToString
                 End If
-                Dim cpp As String = .CityProvincePostal & vbCrLf & newCountryCode
+                Dim cpp As String = .CityProvincePostal & vbCrLf & countryName
                 ' An empty city, province and postal value formats with ", , ,". In that case the
                 ' whole line is dropped, including the country name.
                 If cpp.Contains(", , ,") Then

@@ -65,8 +65,8 @@ Partial Public Class IrsForm1095Buc
                 Dim newDate As DateTime = sender.text
                 dateString = newDate.ToString("MM/dd/yyyy")
                 Dim mDate As DateTime = DateTime.Parse("2024-12-31")
-                Dim bb = DateTime.TryParse(sender.text, parsedDate)
-                If bb = False Then
+                Dim isValidDate = DateTime.TryParse(sender.text, parsedDate)
+                If isValidDate = False Then
                     MsgBox("Please enter a valid Date of Birth - MM/DD/YYYY.", MsgBoxStyle.ApplicationModal, "1095-B")
                 ElseIf ((parsedDate.Year + 120 < BaseVm.SoftwareTaxYear) OrElse (parsedDate > mDate)) Then
                     Dim fromYear As Integer = BaseVm.SoftwareTaxYear - 120
@@ -153,17 +153,17 @@ Partial Public Class IrsForm1095Buc
     ''' </summary>
     Public Function GetSplitDate(mInLine As String) As String()
 
-        Dim lNull As Integer
+        Dim position As Integer
         Dim iCount As Integer
         Dim DateSplit(50) As String
 
         iCount = 1
 
-        For lNull = 1 To Len(mInLine)
-            If Mid$(mInLine, lNull, 1) = "/" Then
+        For position = 1 To Len(mInLine)
+            If Mid$(mInLine, position, 1) = "/" Then
                 iCount += 1
             Else
-                DateSplit(iCount) = DateSplit(iCount) + Mid$(mInLine, lNull, 1)
+                DateSplit(iCount) = DateSplit(iCount) + Mid$(mInLine, position, 1)
             End If
         Next
         Return DateSplit

@@ -134,12 +134,12 @@ Partial Public Class IrsForm1095Buc
                     If .dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                         .dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
 
-                        Dim you = .dgvRecipFormsNotReadyForFiling.SelectedRows(0).Cells(0).Value
+                        Dim recipientId = .dgvRecipFormsNotReadyForFiling.SelectedRows(0).Cells(0).Value
                         ' Column 0 of the selected row holds the recipient id.
                         Vm.RecipientId = .dgvRecipFormsNotReadyForFiling.SelectedRows(0).Cells(0).Value
 
                         .dgvRecipFormsNotReadyForFiling.CurrentCell = .dgvRecipFormsNotReadyForFiling(1, 0)
-                        Vm.RetrieveRecipientData(you, .SelectedFiler.Id)
+                        Vm.RetrieveRecipientData(recipientId, .SelectedFiler.Id)
                         FillData()
                     End If
 
@@ -166,10 +166,10 @@ Partial Public Class IrsForm1095Buc
                 parentList.dgvRecipFormsReadyForFiling.CurrentCell = parentList.dgvRecipFormsReadyForFiling(1,
                                                                                                         _readyFillNum)
 
-                Dim youForm = parentList.dgvRecipFormsReadyForFiling.SelectedRows(0).Cells(0).Value
+                Dim recipientId = parentList.dgvRecipFormsReadyForFiling.SelectedRows(0).Cells(0).Value
                 Vm.RecipientId = parentList.dgvRecipFormsReadyForFiling.SelectedRows(0).Cells(0).Value
 
-                Vm.RetrieveRecipientData(youForm, parentList.SelectedFiler.Id)
+                Vm.RetrieveRecipientData(recipientId, parentList.SelectedFiler.Id)
                 FillData()
 
             Else

@@ -45,11 +45,11 @@ Partial Public Class IrsForm1099Buc
                 ' 0 value is used as the recipient id.
                 If f.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     f.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
-                    Dim xx = f.dgvRecipFormsNotReadyForFiling.SelectedRows(0).Cells(0).Value
+                    Dim recipientId = f.dgvRecipFormsNotReadyForFiling.SelectedRows(0).Cells(0).Value
                     Vm.RecipientId = f.dgvRecipFormsNotReadyForFiling.SelectedRows(0).Cells(0).Value
                     f.dgvRecipFormsNotReadyForFiling.CurrentCell = f.dgvRecipFormsNotReadyForFiling(1, 0)
 
-                    Vm.RetrieveRecipientData(xx, f.SelectedFiler.Id)
+                    Vm.RetrieveRecipientData(recipientId, f.SelectedFiler.Id)
                     FillData()
 
 
@@ -82,9 +82,9 @@ Partial Public Class IrsForm1099Buc
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             s.dgvRecipFormsReadyForFiling.Rows(_readyFillNum).Selected = True
             s.dgvRecipFormsReadyForFiling.CurrentCell = s.dgvRecipFormsReadyForFiling(1, _readyFillNum)
-            Dim xx = s.dgvRecipFormsReadyForFiling.SelectedRows(0).Cells(0).Value
+            Dim recipientId = s.dgvRecipFormsReadyForFiling.SelectedRows(0).Cells(0).Value
             Vm.RecipientId = s.dgvRecipFormsReadyForFiling.SelectedRows(0).Cells(0).Value
-            Vm.RetrieveRecipientData(xx, s.SelectedFiler.Id)
+            Vm.RetrieveRecipientData(recipientId, s.SelectedFiler.Id)
 
             FillData()
         Else

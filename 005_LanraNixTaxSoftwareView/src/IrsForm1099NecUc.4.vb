@@ -338,8 +338,8 @@ Partial Public Class IrsForm1099NecUc
         Else
             ' The dialog result is ignored. Payer and recipient data are reloaded whether the edit
             ' was saved or cancelled.
-            Dim swTaxX = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
-            Dim fIrs1099EditForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, swTaxX, Filer.EntityTypeEnum.F1099Recipient)
+            Dim recipientToEdit = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
+            Dim fIrs1099EditForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientToEdit, Filer.EntityTypeEnum.F1099Recipient)
             ' Show edit Recipient form  with assigned values
             fIrs1099EditForm.ShowDialog()
             ' Reset the payer global values.

@@ -427,16 +427,16 @@ Partial Friend Class MdiHost
             dlgTutorial.MdiParent = Me
             dlgTutorial.Show()
             'update the preprarer table to show the tutorial was viewed
-            Dim Qy1 As String
+            Dim updateSql As String
             ' The flag is stored as the text 'TRUE'. It is written only when a new tutorial
             ' window is created, not when an existing one is shown again.
             Dim ChangeYes = "TRUE"
 
             ' The statement has no WHERE clause, so every row in Preparer is marked.
-            Qy1 = "UPDATE Preparer SET " &
+            updateSql = "UPDATE Preparer SET " &
                  "hasTutorials = '" & ChangeYes & "'"
 
-            CurrMdiHostVm.UpdateDetails(Qy1)
+            CurrMdiHostVm.UpdateDetails(updateSql)
         Else
             dlgTutorial.Show()
         End If

@@ -12,18 +12,18 @@ Partial Friend Class TaxPrint
         Dim bShow As Boolean = False
         ' E-filing is offered only when copy A is selected.
         If chkA.CheckState = 1 Then
-            Dim asx As String
+            Dim softwarePrefix As String
             ' ACA software offers e-filing for every form. Other software offers it only for the
             ' W-2 family, W-2G, G-2C and W-2AG, matched by the combo's text against each enum
             ' description.
             If _currMdiHostVm.TaxSoftware.Contains("ACA Software") Then
-                asx = "ACA"
+                softwarePrefix = "ACA"
             Else
                 ' TaxSoftware must be at least three characters long here, or Substring throws.
-                asx = _currMdiHostVm.TaxSoftware.Substring(0, 3)
+                softwarePrefix = _currMdiHostVm.TaxSoftware.Substring(0, 3)
             End If
 
-            If asx = "ACA" Then
+            If softwarePrefix = "ACA" Then
                 bShow = True
             Else
                 If (Me.cboTaxForm.Text = EnumUtil.GetEnumDescription(IrsFormType.W2)) Then
@@ -70,16 +70,16 @@ Partial Friend Class TaxPrint
 
     Private Sub btCallView_Click(sender As Object, e As EventArgs) Handles btCallView.Click
         _vm.RemoveTempPdf()
-        Dim asa As DialogResult
+        Dim encourageResult As DialogResult
         ' CheckCalvitroShow reads chkA here, before the ACA option buttons are copied into the copy
         ' checkboxes further down.
         If _currMdiHostVm.IsCalvitroAvailable AndAlso _currMdiHostVm.CheckCalvitroPopUp() AndAlso CheckCalvitroShow() Then
             Dim calvitroEncourage As New CalvitroEncourage With {.Left = Me.Width + 1}
-            asa = calvitroEncourage.ShowDialog()
+            encourageResult = calvitroEncourage.ShowDialog()
         End If
-        ' asa stays DialogResult.None when the e-file prompt is not shown, so the view goes ahead.
+        ' encourageResult stays DialogResult.None when the e-file prompt is not shown, so the view goes ahead.
         ' Choosing OK in the prompt cancels the view.
-        If asa = DialogResult.OK Then
+        If encourageResult = DialogResult.OK Then
             Exit Sub
         End If
         Dim strSSN As String
