@@ -12,7 +12,7 @@ Partial Friend Class DataList
   Public Sub cboCompany_SelectedIndexChanged(eventSender As System.Object, eventArgs As System.EventArgs) Handles cboCompany.SelectedValueChanged
     Dim canChangeSelection = True
     'check for unsaved record
-    If UnsavedPopup() = 6 Then
+    If UnsavedPopup() = MsgBoxResult.Yes Then
       If (TryCast(cboCompany.SelectedItem, FilerVm)).Id <> CurrentFilerId Then
         'Set the Combobox back to the current selected value if the user wants to check another payer
         RemoveHandler cboCompany.SelectedValueChanged, AddressOf cboCompany_SelectedIndexChanged

@@ -17,7 +17,7 @@ Partial Friend Class DataList
             ' When UnsavedPopup returns 6, the click is undone. The previous recipient is
             ' reselected and nothing is loaded. If that recipient is not in this grid, the clicked
             ' row stays current.
-            If UnsavedPopup() = 6 Then
+            If UnsavedPopup() = MsgBoxResult.Yes Then
                 For Each row As DataGridViewRow In dgvRecipFormsNotReadyForFiling.Rows
                     ' Column 0 holds the recipient Id. This works because _selectedRecipientId
                     ' still holds the previous recipient, since it is only updated below.
@@ -120,7 +120,7 @@ Partial Friend Class DataList
     Private Sub dgvRecipFormsReadyForFiling_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvRecipFormsReadyForFiling.CellClick
         If e.RowIndex >= 0 Then dgvRecipFormsReadyForFiling.Rows(e.RowIndex).Selected = True ' as above: the clicked row, for dgvClientIdVM
         If SelectedFiler Is Nothing OrElse SelectedFiler.Id = 0 OrElse dgvClientIdVM(sender) Is Nothing OrElse _transmittals.Contains(SelectedIrsForm) Then Return
-        If UnsavedPopup() = 6 Then
+        If UnsavedPopup() = MsgBoxResult.Yes Then
             For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
                 If row.Cells(0).Value = _selectedRecipientId AndAlso row.Cells(5).Value = _selectedtransId Then dgvRecipFormsReadyForFiling.CurrentCell = row.Cells(1)
             Next

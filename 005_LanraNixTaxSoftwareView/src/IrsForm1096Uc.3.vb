@@ -19,7 +19,7 @@ Partial Public Class IrsForm1096Uc
 
         ' CheckState 1 is Checked and 0 is Unchecked. The sender is late-bound, so these members
         ' are resolved at run time.
-        If sender.CheckState = 1 Then
+        If sender.CheckState = CheckState.Checked Then
 
             ' Set the form checkbox numbers            
             GetFormType = sender.Name
@@ -77,7 +77,7 @@ Partial Public Class IrsForm1096Uc
             End Select
 
 
-        ElseIf sender.CheckState = 0 AndAlso sender.name = GetFormType Then
+        ElseIf sender.CheckState = CheckState.Unchecked AndAlso sender.name = GetFormType Then
             sender.checkstate = 0
             ' This runs only when the current selection is unchecked. Unchecking any other box
             ' leaves the grid and totals alone.

@@ -6,12 +6,12 @@ Partial Public Class IrsForm1099Buc
     ''' raises TextChanged or CheckedChanged, so BChange ends up True after a reset.
     ''' </summary>
     Private Sub ResetTaxData()
-        Me.chkIsCorrected.CheckState = 0
+        Me.chkIsCorrected.CheckState = CheckState.Unchecked
         ' Void is only offered for a saved record. FillTaxData turns it back on when a row is
         ' loaded.
         chkIsVoid.Enabled = False
         Cbb8949.SelectedIndex = 0
-        Me.chkIsVoid.CheckState = 0
+        Me.chkIsVoid.CheckState = CheckState.Unchecked
         Me.txtPropertyDescription.Text = String.Empty
         Me.txtAccountNumber.Text = String.Empty
         Me.txtCUSIP.Text = String.Empty
@@ -34,18 +34,18 @@ Partial Public Class IrsForm1099Buc
         Me.txtStateTaxWithheld1.Text = String.Empty
         Me.txtStateTaxWithheld2.Text = String.Empty
         Me.txtFORM8949CodeDescription.Text = String.Empty
-        Me.chkIsSecondTaxIdNoted.CheckState = 0
-        Me.chkIsIrsReported.CheckState = 0
-        Me.chkIsLongTerm.CheckState = 0
-        Me.chkIsOrdinary.CheckState = 0
-        Me.chkIsShortTerm.CheckState = 0
-        Me.chkIsNoncovered.CheckState = 0
-        Me.chkIsLossNotAllowed.CheckState = 0
-        Me.chkIsGrossProceeds.CheckState = 0
-        Me.chkIsNetProceeds.CheckState = 0
-        Me.chkIsCollectibles.CheckState = 0
-        Me.chkIsQOF.CheckState = 0
-        Me.chkIsFATCA.CheckState = 0
+        Me.chkIsSecondTaxIdNoted.CheckState = CheckState.Unchecked
+        Me.chkIsIrsReported.CheckState = CheckState.Unchecked
+        Me.chkIsLongTerm.CheckState = CheckState.Unchecked
+        Me.chkIsOrdinary.CheckState = CheckState.Unchecked
+        Me.chkIsShortTerm.CheckState = CheckState.Unchecked
+        Me.chkIsNoncovered.CheckState = CheckState.Unchecked
+        Me.chkIsLossNotAllowed.CheckState = CheckState.Unchecked
+        Me.chkIsGrossProceeds.CheckState = CheckState.Unchecked
+        Me.chkIsNetProceeds.CheckState = CheckState.Unchecked
+        Me.chkIsCollectibles.CheckState = CheckState.Unchecked
+        Me.chkIsQOF.CheckState = CheckState.Unchecked
+        Me.chkIsFATCA.CheckState = CheckState.Unchecked
         ' Dropping TransId detaches the form from any saved record, so the next save is treated as
         ' a new one.
         Me.Vm.TransId = String.Empty
@@ -57,7 +57,7 @@ Partial Public Class IrsForm1099Buc
     ''' </summary>
     Private Sub ResetTaxDataForCorrection()
         chkIsVoid.Enabled = False
-        Me.chkIsVoid.CheckState = 0
+        Me.chkIsVoid.CheckState = CheckState.Unchecked
         Cbb8949.SelectedIndex = 0
         Me.txtPropertyDescription.Text = String.Empty
         Me.txtCUSIP.Text = String.Empty
@@ -80,18 +80,18 @@ Partial Public Class IrsForm1099Buc
         Me.txtStateTaxWithheld1.Text = String.Empty
         Me.txtStateTaxWithheld2.Text = String.Empty
         Me.txtFORM8949CodeDescription.Text = String.Empty
-        Me.chkIsSecondTaxIdNoted.CheckState = 0
-        Me.chkIsIrsReported.CheckState = 0
-        Me.chkIsLongTerm.CheckState = 0
-        Me.chkIsOrdinary.CheckState = 0
-        Me.chkIsShortTerm.CheckState = 0
-        Me.chkIsNoncovered.CheckState = 0
-        Me.chkIsLossNotAllowed.CheckState = 0
-        Me.chkIsGrossProceeds.CheckState = 0
-        Me.chkIsNetProceeds.CheckState = 0
-        Me.chkIsCollectibles.CheckState = 0
-        Me.chkIsQOF.CheckState = 0
-        Me.chkIsFATCA.CheckState = 0
+        Me.chkIsSecondTaxIdNoted.CheckState = CheckState.Unchecked
+        Me.chkIsIrsReported.CheckState = CheckState.Unchecked
+        Me.chkIsLongTerm.CheckState = CheckState.Unchecked
+        Me.chkIsOrdinary.CheckState = CheckState.Unchecked
+        Me.chkIsShortTerm.CheckState = CheckState.Unchecked
+        Me.chkIsNoncovered.CheckState = CheckState.Unchecked
+        Me.chkIsLossNotAllowed.CheckState = CheckState.Unchecked
+        Me.chkIsGrossProceeds.CheckState = CheckState.Unchecked
+        Me.chkIsNetProceeds.CheckState = CheckState.Unchecked
+        Me.chkIsCollectibles.CheckState = CheckState.Unchecked
+        Me.chkIsQOF.CheckState = CheckState.Unchecked
+        Me.chkIsFATCA.CheckState = CheckState.Unchecked
     End Sub
     'to open help
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click

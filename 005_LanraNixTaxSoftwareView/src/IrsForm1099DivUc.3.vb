@@ -190,10 +190,10 @@ Partial Public Class IrsForm1099DivUc
     End Sub
     Private Sub ResetTaxData()
         ' A CheckState of 0 is Unchecked.
-        chkIsCorrected.CheckState = 0
+        chkIsCorrected.CheckState = CheckState.Unchecked
         ' The void box stays disabled after a reset. Nothing in this file enables it again.
         chkIsVoid.Enabled = False
-        chkIsVoid.CheckState = 0
+        chkIsVoid.CheckState = CheckState.Unchecked
         txtAccountNumber.Text = String.Empty
         txtAmtTotalDividends.Text = String.Empty
         txtAmtQualifiedDividends.Text = String.Empty
@@ -220,8 +220,8 @@ Partial Public Class IrsForm1099DivUc
         txtStateIDNo2.Text = String.Empty
         txtStateTaxWithheld1.Text = String.Empty
         txtStateTaxWithheld2.Text = String.Empty
-        chkIsFatcaFilingRequirement.CheckState = 0
-        chkIsSecondTaxIdNotice.CheckState = 0
+        chkIsFatcaFilingRequirement.CheckState = CheckState.Unchecked
+        chkIsSecondTaxIdNotice.CheckState = CheckState.Unchecked
         Vm.TransId = String.Empty
     End Sub
 
@@ -231,7 +231,7 @@ Partial Public Class IrsForm1099DivUc
     ''' </summary>
     Private Sub ResetTaxDataForCorrection()
         chkIsVoid.Enabled = False
-        chkIsVoid.CheckState = 0
+        chkIsVoid.CheckState = CheckState.Unchecked
         txtAmtTotalDividends.Text = String.Empty
         txtAmtQualifiedDividends.Text = String.Empty
         txtAmtTotalCapital.Text = String.Empty
@@ -257,8 +257,8 @@ Partial Public Class IrsForm1099DivUc
         txtStateIDNo2.Text = String.Empty
         txtStateTaxWithheld1.Text = String.Empty
         txtStateTaxWithheld2.Text = String.Empty
-        chkIsFatcaFilingRequirement.CheckState = 0
-        chkIsSecondTaxIdNotice.CheckState = 0
+        chkIsFatcaFilingRequirement.CheckState = CheckState.Unchecked
+        chkIsSecondTaxIdNotice.CheckState = CheckState.Unchecked
     End Sub
 
     ''' <summary>

@@ -204,8 +204,8 @@ Partial Public Class IrsForm1099GUc
         Vm.CurrFilerId = _payerId
         ' CheckState <> 0 treats both Checked and Indeterminate as true; only Unchecked gives
         ' False.
-        Vm.IsVoid = (chkIsVoid.CheckState <> 0)
-        Vm.IsCorrected = (chkIsCorrected.CheckState <> 0)
+        Vm.IsVoid = (chkIsVoid.CheckState <> CheckState.Unchecked)
+        Vm.IsCorrected = (chkIsCorrected.CheckState <> CheckState.Unchecked)
         Vm.AccountNumber = txtAccountNumber.Text.ToUpper.Trim
         Vm.AmtUnemployment = ValidationList.TrimCommaSeparator(txtAmtUnemployment.Text)
         Vm.AmtStateRefunds = ValidationList.TrimCommaSeparator(txtAmtStateRefunds.Text)
@@ -221,7 +221,7 @@ Partial Public Class IrsForm1099GUc
         Vm.StateIdNo2 = txtStateIDNo2.Text.ToUpper.Trim
         Vm.StateTaxWithheld1 = ValidationList.TrimCommaSeparator(txtStateTaxWithheld1.Text)
         Vm.StateTaxWithheld2 = ValidationList.TrimCommaSeparator(txtStateTaxWithheld2.Text)
-        Vm.IsTradeIncome = (chkIsTradeIncome.CheckState <> 0)
+        Vm.IsTradeIncome = (chkIsTradeIncome.CheckState <> CheckState.Unchecked)
         ' Stored as the CheckState number as text, e.g. Checked gives "1" and Indeterminate gives
         ' "2".
         Vm.IsSecondTaxIdNotice = CStr(chkIsSecondTaxIdNotice.CheckState)

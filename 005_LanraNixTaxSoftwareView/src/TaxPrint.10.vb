@@ -173,18 +173,18 @@ Partial Friend Class TaxPrint
 
         ' For a visible 1096 summary or a W3/W3C, Print is allowed only once txtCount equals
         ' txtPrinted. The two are compared as text, so "10" and "010" count as different.
-        If (opt1096.CheckState = 1 AndAlso fra96Info.Visible = True) OrElse (optW3.Checked Or optW3C.Checked) Then
+        If (opt1096.CheckState = CheckState.Checked AndAlso fra96Info.Visible = True) OrElse (optW3.Checked Or optW3C.Checked) Then
             If txtCount.Text <> txtPrinted.Text Then
                 cmdPrint.Enabled = False
             ElseIf txtCount.Text = txtPrinted.Text Then
                 cmdPrint.Enabled = True
             End If
-        ElseIf (opt1096.CheckState = 0 AndAlso fra96Info.Visible = False) OrElse (Not optW3.Checked = True Or Not optW3C.Checked = True) Then
+        ElseIf (opt1096.CheckState = CheckState.Unchecked AndAlso fra96Info.Visible = False) OrElse (Not optW3.Checked = True Or Not optW3C.Checked = True) Then
             cmdPrint.Enabled = True
         End If
         ' The 1094 forms get no 1096 summary, so the option is cleared and locked.
         If opt1094B.Checked Or opt1094C.Checked Then
-            opt1096.CheckState = 0
+            opt1096.CheckState = CheckState.Unchecked
             opt1096.Enabled = False
         End If
         ' ACA forms use fixed copy labels, clear copy A and lock the format frame. All other forms

@@ -73,17 +73,17 @@ Partial Friend Class TaxPrint
             ' CheckState values are compared as numbers: 1 is Checked and 0 is Unchecked. An
             ' Indeterminate box (2) matches none of the four cases below, so nothing is shown and
             ' no message appears.
-            If (chkB.CheckState = 1 And chkC.CheckState = 1) Then
+            If (chkB.CheckState = CheckState.Checked And chkC.CheckState = CheckState.Checked) Then
                 _vm1099R.Print1099RInstructions("View", "B")
                 _vm1099R.Print1099RInstructions("View", "C")
             End If
-            If (chkB.CheckState = 1 And chkC.CheckState = 0) Then
+            If (chkB.CheckState = CheckState.Checked And chkC.CheckState = CheckState.Unchecked) Then
                 _vm1099R.Print1099RInstructions("View", "B")
             End If
-            If (chkB.CheckState = 0 And chkC.CheckState = 1) Then
+            If (chkB.CheckState = CheckState.Unchecked And chkC.CheckState = CheckState.Checked) Then
                 _vm1099R.Print1099RInstructions("View", "C")
             End If
-            If (chkB.CheckState = 0 And chkC.CheckState = 0) Then
+            If (chkB.CheckState = CheckState.Unchecked And chkC.CheckState = CheckState.Unchecked) Then
                 MsgBox("Please select Copy B or C to view/print tax instructions for 1099-R.", MsgBoxStyle.Information, "Print Tax Form")
                 Exit Sub
             End If
@@ -102,17 +102,17 @@ Partial Friend Class TaxPrint
         End If
         If optW2.Checked Then
             If opt2Up.Checked Then
-                If (chkB.CheckState = 1 And chkC.CheckState = 1) Then
+                If (chkB.CheckState = CheckState.Checked And chkC.CheckState = CheckState.Checked) Then
                     _vmw2.PrintW2Instructions("View", "B")
                     _vmw2.PrintW2Instructions("View", "C")
                 End If
-                If (chkB.CheckState = 1 And chkC.CheckState = 0) Then
+                If (chkB.CheckState = CheckState.Checked And chkC.CheckState = CheckState.Unchecked) Then
                     _vmw2.PrintW2Instructions("View", "B")
                 End If
-                If (chkB.CheckState = 0 And chkC.CheckState = 1) Then
+                If (chkB.CheckState = CheckState.Unchecked And chkC.CheckState = CheckState.Checked) Then
                     _vmw2.PrintW2Instructions("View", "C")
                 End If
-                If (chkB.CheckState = 0 And chkC.CheckState = 0) Then
+                If (chkB.CheckState = CheckState.Unchecked And chkC.CheckState = CheckState.Unchecked) Then
                     MsgBox("Please select Copy B or C to view/print tax instructions for W-2.", MsgBoxStyle.Information, "Print Tax Form")
                     Exit Sub
                 End If
@@ -272,7 +272,7 @@ Partial Friend Class TaxPrint
         ' Form 1094-B, or page 1 of an uncorrected 1094-C, prints from the payee list. The print
         ' and preview buttons therefore follow whether the list has any items, and moving down is
         ' always disabled.
-        If opt1094B.Checked OrElse (opt1094C.Checked AndAlso optPage1.Checked AndAlso chkCorrected.CheckState = 0) Then
+        If opt1094B.Checked OrElse (opt1094C.Checked AndAlso optPage1.Checked AndAlso chkCorrected.CheckState = CheckState.Unchecked) Then
             If lstPayees.Items.Count > 0 Then
                 cmdPreview.Enabled = True
                 btCallView.Enabled = True

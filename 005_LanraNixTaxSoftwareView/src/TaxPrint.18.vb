@@ -11,7 +11,7 @@ Partial Friend Class TaxPrint
     Private Function CheckCalvitroShow() As Boolean
         Dim bShow As Boolean = False
         ' E-filing is offered only when copy A is selected.
-        If chkA.CheckState = 1 Then
+        If chkA.CheckState = CheckState.Checked Then
             Dim softwarePrefix As String
             ' ACA software offers e-filing for every form. Other software offers it only for the
             ' W-2 family, W-2G, G-2C and W-2AG, matched by the combo's text against each enum
@@ -100,7 +100,7 @@ Partial Friend Class TaxPrint
             Me.lstPayees.ClearSelected()
             Me.lstPrinted.ClearSelected()
             TaxFormInstructions()
-            Me.chkPrintInstructions.CheckState = 0
+            Me.chkPrintInstructions.CheckState = CheckState.Unchecked
             Me.cmdSelectAll.Text = _vm.SelectAllRecipients
             Return
         End If
@@ -130,10 +130,10 @@ Partial Friend Class TaxPrint
                 lstSSN.Items.Add(strTemp)
             Next
             If opt2Up.Checked AndAlso Not optW2C.Checked AndAlso Not optW3.Checked _
-                           AndAlso Not optW3C.Checked AndAlso opt1096.CheckState = 0 _
+                           AndAlso Not optW3C.Checked AndAlso opt1096.CheckState = CheckState.Unchecked _
                            AndAlso Not opt1095B.Checked AndAlso Not opt1095C.Checked _
                            AndAlso Not opt1094B.Checked AndAlso Not opt1094C.Checked _
-                           AndAlso chkTotal.CheckState = 1 Then
+                           AndAlso chkTotal.CheckState = CheckState.Checked Then
                 ' "99999" is the recipient id that marks the totals and void rows, which are not
                 ' real recipients.
                 lstSSN.Items.Add("99999" + strSep + prntFrms.ValueOfTransIdForTotals)
@@ -163,10 +163,10 @@ Partial Friend Class TaxPrint
                 lstSSN.Items.Add(strTemp)
             Next
             If opt2Up.Checked AndAlso Not optW2C.Checked AndAlso Not optW3.Checked _
-               AndAlso Not optW3C.Checked AndAlso opt1096.CheckState = 0 _
+               AndAlso Not optW3C.Checked AndAlso opt1096.CheckState = CheckState.Unchecked _
                AndAlso Not opt1095B.Checked AndAlso Not opt1095C.Checked _
                AndAlso Not opt1094B.Checked AndAlso Not opt1094C.Checked _
-               AndAlso chkTotal.CheckState = 1 Then
+               AndAlso chkTotal.CheckState = CheckState.Checked Then
                 lstSSN.Items.Add("99999" + strSep + prntFrms.ValueOfTransIdForTotals)
             End If
             If opt3Up.Checked AndAlso Not optW2.Checked Then
@@ -210,19 +210,19 @@ Partial Friend Class TaxPrint
         ' into the checkboxes before the copy check below, which reads only the checkboxes.
         If opt1095B.Checked OrElse opt1095C.Checked OrElse opt1094B.Checked OrElse opt1094C.Checked Then
             If optA.Checked = True Then
-                chkA.CheckState = 1
-                chkB.CheckState = 0
-                chkC.CheckState = 0
+                chkA.CheckState = CheckState.Checked
+                chkB.CheckState = CheckState.Unchecked
+                chkC.CheckState = CheckState.Unchecked
             End If
             If optB.Checked = True Then
-                chkA.CheckState = 0
-                chkB.CheckState = 1
-                chkC.CheckState = 0
+                chkA.CheckState = CheckState.Unchecked
+                chkB.CheckState = CheckState.Checked
+                chkC.CheckState = CheckState.Unchecked
             End If
             If optC.Checked = True Then
-                chkA.CheckState = 0
-                chkB.CheckState = 0
-                chkC.CheckState = 1
+                chkA.CheckState = CheckState.Unchecked
+                chkB.CheckState = CheckState.Unchecked
+                chkC.CheckState = CheckState.Checked
             End If
         End If
         If (chkA.CheckState = Windows.Forms.CheckState.Unchecked And chkB.CheckState = Windows.Forms.CheckState.Unchecked And chkC.CheckState = Windows.Forms.CheckState.Unchecked And chkD.CheckState = Windows.Forms.CheckState.Unchecked And chk1.CheckState = Windows.Forms.CheckState.Unchecked And chk2.CheckState = Windows.Forms.CheckState.Unchecked And chkB2.CheckState = Windows.Forms.CheckState.Unchecked) Then
@@ -240,7 +240,7 @@ Partial Friend Class TaxPrint
             End If
         End If
         cmdPreview_Click(e, New EventArgs)
-        chkSecondForm.CheckState = 0
+        chkSecondForm.CheckState = CheckState.Unchecked
         ResetListboxes()
         cmdSelectAll.Text = prntFrms.SelectAllRecipients
         txtRecipId.Text = ""
@@ -252,13 +252,13 @@ Partial Friend Class TaxPrint
         PrintTaxForms.PrintIndex = 0
     End Sub
     Private Sub chkD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkD.CheckedChanged
-        If chkD.CheckState = 1 Then
+        If chkD.CheckState = CheckState.Checked Then
             ' The totals checkbox follows chkD only for optW2, opt99R and optW2G.
             If (optW2.Checked = True OrElse opt99R.Checked = True OrElse optW2G.Checked = True) Then
                 Me.chkTotal.Visible = True
             End If
         Else
-            chkD.CheckState = 0
+            chkD.CheckState = CheckState.Unchecked
             If (optW2.Checked = True OrElse opt99R.Checked = True OrElse optW2G.Checked = True) Then
                 Me.chkTotal.Visible = False
             End If
@@ -366,7 +366,7 @@ Partial Friend Class TaxPrint
             ' Reset at the start of every run.
             PrintTax1098.BPrintError = False
             Dim strType As String
-            If chkA.CheckState = 1 Then
+            If chkA.CheckState = CheckState.Checked Then
                 strType = "A"
                 If CDbl(count) > 0 Then
                     Dim iArrPos As Integer
@@ -394,7 +394,7 @@ Partial Friend Class TaxPrint
                 End If
                 _vm1098.Print1098(output, strType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
-            If chkB.CheckState = 1 Then
+            If chkB.CheckState = CheckState.Checked Then
                 strType = "B"
                 If CDbl(count) > 0 Then
                     Dim iArrPos As Integer

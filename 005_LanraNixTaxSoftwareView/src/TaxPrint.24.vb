@@ -21,7 +21,7 @@ Partial Friend Class TaxPrint
             Dim intI As Integer
 
             ' CheckState 1 is Checked. Each checked copy runs its own prepare, print pass.
-            If chkA.CheckState = 1 Then
+            If chkA.CheckState = CheckState.Checked Then
                 areaTaxType = "A"
                 If CDbl(count) > 0 Then
                     ' lstTemp is rebuilt from the first count entries for every copy, so each copy
@@ -55,7 +55,7 @@ Partial Friend Class TaxPrint
                 _vm1099S.Print1099S(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chkB.CheckState = 1 Then
+            If chkB.CheckState = CheckState.Checked Then
                 areaTaxType = "B"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -86,7 +86,7 @@ Partial Friend Class TaxPrint
                 _vm1099S.Print1099S(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chkC.CheckState = 1 Then
+            If chkC.CheckState = CheckState.Checked Then
                 areaTaxType = "C"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -167,7 +167,7 @@ Partial Friend Class TaxPrint
             Dim areaTaxType As String
             Dim intI As Integer
 
-            If chkA.CheckState = 1 Then
+            If chkA.CheckState = CheckState.Checked Then
                 areaTaxType = "A"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -196,7 +196,7 @@ Partial Friend Class TaxPrint
                 _vm5498.Print5498(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, txtTwip2ndForm.Text, printType)
             End If
 
-            If chkB.CheckState = 1 Then
+            If chkB.CheckState = CheckState.Checked Then
                 areaTaxType = "B"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -261,7 +261,7 @@ Partial Friend Class TaxPrint
             Dim areaTaxType As String
             Dim intI As Integer
 
-            If chkA.CheckState = 1 Then
+            If chkA.CheckState = CheckState.Checked Then
                 areaTaxType = "A"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -287,7 +287,7 @@ Partial Friend Class TaxPrint
                 _vmW2G.PrintW2G(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chkB.CheckState = 1 Then
+            If chkB.CheckState = CheckState.Checked Then
                 areaTaxType = "B"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -318,7 +318,7 @@ Partial Friend Class TaxPrint
                 _vmW2G.PrintW2G(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chkC.CheckState = 1 Then
+            If chkC.CheckState = CheckState.Checked Then
                 areaTaxType = "C"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -347,7 +347,7 @@ Partial Friend Class TaxPrint
                 _vmW2G.PrintW2G(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chkD.CheckState = 1 Then
+            If chkD.CheckState = CheckState.Checked Then
                 areaTaxType = "D"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -391,7 +391,7 @@ Partial Friend Class TaxPrint
                 _vmW2G.PrintW2G(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chk1.CheckState = 1 Then
+            If chk1.CheckState = CheckState.Checked Then
                 areaTaxType = "1"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()
@@ -417,7 +417,7 @@ Partial Friend Class TaxPrint
                 _vmW2G.PrintW2G(output, areaTaxType, txtTwipUpDown1.Text, txtTwipLeftRight.Text, printType, printYear)
             End If
 
-            If chk2.CheckState = 1 Then
+            If chk2.CheckState = CheckState.Checked Then
                 areaTaxType = "2"
                 If CDbl(count) > 0 Then
                     lstTemp.Items.Clear()

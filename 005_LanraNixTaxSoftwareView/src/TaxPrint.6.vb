@@ -200,7 +200,7 @@ Partial Friend Class TaxPrint
                 End If
             End If
             ' A CheckState of 0 is Unchecked, so at least one copy box must be set.
-            If chkA.CheckState = 0 And chkB.CheckState = 0 And chkC.CheckState = 0 And chkD.CheckState = 0 And chk1.CheckState = 0 And chk2.CheckState = 0 And chkB2.CheckState = 0 Then
+            If chkA.CheckState = CheckState.Unchecked And chkB.CheckState = CheckState.Unchecked And chkC.CheckState = CheckState.Unchecked And chkD.CheckState = CheckState.Unchecked And chk1.CheckState = CheckState.Unchecked And chk2.CheckState = CheckState.Unchecked And chkB2.CheckState = CheckState.Unchecked Then
                 MsgBox("Please select Copy option to print.", MsgBoxStyle.Information, "Tax Form Printing")
                 Exit Sub
             End If
@@ -422,59 +422,59 @@ Partial Friend Class TaxPrint
             ' Each of these forms prints only while 1096 is unchecked; with 1096 checked, the
             ' 1096 block below runs instead. Each form type goes to either the 2-up or the
             ' 3-up layout.
-            If optW2G.Checked = True And opt1096.CheckState = 0 Then
+            If optW2G.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt99A.Checked = True And opt1096.CheckState = 0 Then
+            If opt99A.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt99B.Checked = True And opt1096.CheckState = 0 Then
+            If opt99B.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt99C.Checked = True And opt1096.CheckState = 0 Then
+            If opt99C.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt99DIV.Checked = True And opt1096.CheckState = 0 Then
+            If opt99DIV.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt99G.Checked = True And opt1096.CheckState = 0 Then
+            If opt99G.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt99INT.Checked = True And opt1096.CheckState = 0 Then
+            If opt99INT.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt99MISC.Checked = True And opt1096.CheckState = 0 Then
+            If opt99MISC.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt99NEC.Checked = True And opt1096.CheckState = 0 Then
+            If opt99NEC.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt99PATR.Checked = True And opt1096.CheckState = 0 Then
+            If opt99PATR.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt99R.Checked = True And opt1096.CheckState = 0 Then
+            If opt99R.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt99S.Checked = True And opt1096.CheckState = 0 Then
+            If opt99S.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
 
-            If opt98.Checked = True And opt1096.CheckState = 0 Then
+            If opt98.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
-            If opt98E.Checked = True And opt1096.CheckState = 0 Then
+            If opt98E.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt98T.Checked = True And opt1096.CheckState = 0 Then
+            If opt98T.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm3Up("Print")
             End If
-            If opt5498.Checked = True And opt1096.CheckState = 0 Then
+            If opt5498.Checked = True And opt1096.CheckState = CheckState.Unchecked Then
                 PrintForm2Up("Print", "")
             End If
 
 
             ' A CheckState of 1 is Checked. IsCorrection is passed on as 1 or 0.
-            If opt1096.CheckState = 1 Then
+            If opt1096.CheckState = CheckState.Checked Then
                 Dim IsCorrection As Integer = 0
                 If chkCorrected.CheckState = CheckState.Checked Then
 

@@ -186,7 +186,7 @@ Partial Public Class IrsFormw3Uc
             Else
                 txtControlNumber.Text = String.Empty
                 ' A CheckState of 0 is Unchecked.
-                _cbIsThirdPartySickPay.CheckState = 0
+                _cbIsThirdPartySickPay.CheckState = CheckState.Unchecked
                 txtTotalNumber.Text = String.Empty
                 txtEstablishmentNumber.Text = String.Empty
                 txtWages.Text = String.Empty
