@@ -88,8 +88,7 @@ Partial Public Class IrsForm1099Buc
         ' Assumes the sender is a TextBox. CType throws InvalidCastException for any other
         ' control.
         Dim tBox As TextBox = CType(sender, TextBox)
-        Dim text As String = tBox.Text
-        tBox.Text = UCase(text)
+        tBox.Text = UCase(tBox.Text)
     End Sub
 
     Public Function Save() As Dictionary(Of String, String)

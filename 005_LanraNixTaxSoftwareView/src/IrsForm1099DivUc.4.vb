@@ -136,8 +136,7 @@ Partial Public Class IrsForm1099DivUc
     ''' </summary>
     Private Sub StateBox_Leave(sender As Object, e As System.EventArgs)
         Dim t As TextBox = CType(sender, TextBox)
-        Dim sName As String = CType(sender, TextBox).Text
-        t.Text = UCase(sName)
+        t.Text = UCase(t.Text)
     End Sub
 
     Private Sub IrsForm1099intUC_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt897Capital.KeyPress, txt897Ordinary.KeyPress, txtAmtBondInterest.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtCollectibles.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtTotalDividends.KeyPress, MyBase.KeyPress

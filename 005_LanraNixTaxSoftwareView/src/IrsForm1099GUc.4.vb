@@ -102,8 +102,7 @@ Partial Public Class IrsForm1099GUc
     ''' </summary>
     Private Sub StateBox_Leave(sender As Object, e As EventArgs)
         Dim mt As TextBox = DirectCast(sender, TextBox)
-        Dim mtStateTxt As String = mt.Text
-        mt.Text = UCase(mtStateTxt)
+        mt.Text = UCase(mt.Text)
     End Sub
 
     ''' <summary>

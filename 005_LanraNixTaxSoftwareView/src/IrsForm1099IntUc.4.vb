@@ -125,10 +125,8 @@ Partial Public Class IrsForm1099IntUc
     ''' The sender must be a TextBox; CType throws for any other control.
     ''' </summary>
     Private Sub StateBox_Leave(sender As Object, e As EventArgs)
-        Dim objStr As String
         Dim tb = CType(sender, TextBox)
-        objStr = tb.Text
-        tb.Text = UCase(objStr)
+        tb.Text = UCase(tb.Text)
     End Sub
     ''' <summary>
     ''' This also handles the control's own KeyPress. Only letters, backspace, space and apostrophe

@@ -72,9 +72,7 @@ Partial Public Class IrsForm1099NecUc
     Private Sub StateBox_Leave(sender As Object, e As EventArgs)
         ' The sender must be a TextBox, or DirectCast throws.
         Dim txt1 As TextBox = DirectCast(sender, TextBox)
-        Dim txt As String = txt1.Text
-
-        txt1.Text = UCase(txt)
+        txt1.Text = UCase(txt1.Text)
     End Sub
 
 
