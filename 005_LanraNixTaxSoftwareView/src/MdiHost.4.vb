@@ -209,7 +209,6 @@ Partial Friend Class MdiHost
                     Me.mnuTotals.Visible = False
                 End If
             End If
-            'RS-1779 Changing the name of User Guide
             mnuUserGuide.Text = String.Format("{0} User Guide", BaseVm.SoftwareTitle)
             'First start the copy of tutorial-On screen
 
