@@ -30,26 +30,26 @@ Namespace ViewModel
 
         Public Property CdSoftware As String
 
-        Public Sub CollectRecipientsOfPayerToExport(arg1 As String)
-            TableList.Add(Query(ExportColumns(QueryBuilder.CollectRecipientsOfPayerToExport(CInt(arg1)))))
+        Public Sub CollectRecipientsOfPayerToExport(payer As String)
+            TableList.Add(Query(ExportColumns(QueryBuilder.CollectRecipientsOfPayerToExport(CInt(payer)))))
         End Sub
 
-        Public Sub CollectRecipientsToExport(arg1 As String)
-            TableList.Add(Query(ExportColumns(QueryBuilder.CollectRecipientsToExport(CInt(arg1)))))
+        Public Sub CollectRecipientsToExport(recipient As String)
+            TableList.Add(Query(ExportColumns(QueryBuilder.CollectRecipientsToExport(CInt(recipient)))))
         End Sub
 
-        Public Sub Get1094CByFiler(arg1 As String, payer As String, arg3 As Integer)
+        Public Sub Get1094CByFiler(formType As String, payer As String, corrected As Integer)
             TableListFor94C.Add(Query("SELECT * FROM IrsFormData1094C WHERE FilerId = @filer AND IsCorrected = @corrected;",
-                                      New SQLiteParameter("@filer", payer), New SQLiteParameter("@corrected", arg3)))
+                                      New SQLiteParameter("@filer", payer), New SQLiteParameter("@corrected", corrected)))
         End Sub
 
         ''' <summary>The recipients of a payer with forms of this type, e-filed (1) or not (0): fid and "TIN-name".</summary>
-        Public Function GetEmployeeByFormType(form As String, arg2 As Integer, payer As String, text As String) As Object
+        Public Function GetEmployeeByFormType(form As String, efiled As Integer, payer As String, text As String) As Object
             Dim recipients = Query($"SELECT r.Id AS fid, CAST(bus.TaxId AS TEXT) AS TaxId, bus.PersNameFirst, bus.PersNameMiddle, bus.PersNameLast, bus.EntityName2
                 FROM Recipient r INNER JOIN {FormTables(form)} frm ON frm.RecipientId = r.Id
                 INNER JOIN BusinessEntity bus ON bus.Id = r.RecipientEntityId
                 WHERE r.FilerId = @filer AND frm.IsVoid = 0 AND frm.IsCorrected = 0 AND frm.IsCalviTro = @efiled GROUP BY r.Id;",
-                New SQLiteParameter("@filer", payer), New SQLiteParameter("@efiled", arg2))
+                New SQLiteParameter("@filer", payer), New SQLiteParameter("@efiled", efiled))
             recipients.Columns.Add("TIN")
             recipients.Columns.Add("TaxIdAndEntityName")
             For Each row As DataRow In recipients.Rows
@@ -63,8 +63,8 @@ Namespace ViewModel
         End Function
 
         ''' <summary>The payer's recipients to export (0) or exported (1); the stored TIN that starts each line is shown decrypted.</summary>
-        Public Function GetEmployeeToExport(arg1 As Integer, payer As String, arg3 As String) As Object
-            Dim employees = Query(QueryBuilder.GetEmployeeToExport(CInt(payer), arg1, arg3))
+        Public Function GetEmployeeToExport(isExport As Integer, payer As String, sort As String) As Object
+            Dim employees = Query(QueryBuilder.GetEmployeeToExport(CInt(payer), isExport, sort))
             For Each row As DataRow In employees.Rows
                 Dim parts = row("TaxIdAndEntityName").ToString().Split({"-"c}, 2)
                 row("TaxIdAndEntityName") = DataEncryption.Decrypt(parts(0)) & "-" & parts.Last()
@@ -72,34 +72,34 @@ Namespace ViewModel
             Return employees
         End Function
 
-        Public Function GetFilerByFormType(form As String, arg2 As Integer) As DataTable
-            Return Query(QueryBuilder.GetPayerByFormType(form, arg2))
+        Public Function GetFilerByFormType(form As String, isCalvitro As Integer) As DataTable
+            Return Query(QueryBuilder.GetPayerByFormType(form, isCalvitro))
         End Function
 
-        Public Function GetPayersToExport(arg1 As Integer) As DataTable
-            Return Query(QueryBuilder.GetPayersToExport(arg1))
+        Public Function GetPayersToExport(isExport As Integer) As DataTable
+            Return Query(QueryBuilder.GetPayersToExport(isExport))
         End Function
 
-        Public Sub GetRecipientsOfPayersToExport(arg1 As String, arg2 As Integer)
-            TableList.Add(Query(QueryBuilder.GetRecipientsOfPayersToExport(CInt(arg1), arg2)))
+        Public Sub GetRecipientsOfPayersToExport(payer As String, isExport As Integer)
+            TableList.Add(Query(QueryBuilder.GetRecipientsOfPayersToExport(CInt(payer), isExport)))
         End Sub
 
-        Public Sub GetRecipientToExport(arg1 As String)
-            TableList.Add(Query(QueryBuilder.CollectRecipientsToExport(CInt(arg1))))
+        Public Sub GetRecipientToExport(recipient As String)
+            TableList.Add(Query(QueryBuilder.CollectRecipientsToExport(CInt(recipient))))
         End Sub
 
-        Public Sub GetSinglePayerToExport(payer As String, arg2 As Integer)
-            TableList.Add(Query(QueryBuilder.GetSinglePayerToExport(CInt(payer), arg2)))
+        Public Sub GetSinglePayerToExport(payer As String, isExport As Integer)
+            TableList.Add(Query(QueryBuilder.GetSinglePayerToExport(CInt(payer), isExport)))
         End Sub
 
         ''' <summary>All forms of this type of a payer's recipients, e-filed (1) or not (0).</summary>
-        Public Sub GetTaxDataByFiler(form As String, arg2 As String, arg3 As Integer)
+        Public Sub GetTaxDataByFiler(form As String, payer As String, efiled As Integer)
             TableList.Add(Query(TaxDataQuery(form) & " AND r.FilerId = @filer AND frm.IsCalviTro = @efiled;",
-                                New SQLiteParameter("@filer", arg2), New SQLiteParameter("@efiled", arg3)))
+                                New SQLiteParameter("@filer", payer), New SQLiteParameter("@efiled", efiled)))
         End Sub
 
-        Public Sub GetTaxDataByRecipient(form As String, arg2 As String)
-            TableList.Add(Query(TaxDataQuery(form) & " AND r.Id = @recipient;", New SQLiteParameter("@recipient", arg2)))
+        Public Sub GetTaxDataByRecipient(form As String, recipient As String)
+            TableList.Add(Query(TaxDataQuery(form) & " AND r.Id = @recipient;", New SQLiteParameter("@recipient", recipient)))
         End Sub
 
         Public Property Is1095C As Boolean
@@ -184,12 +184,12 @@ Namespace ViewModel
             Return CalvitroResult
         End Function
 
-        Public Sub UpdateOptionToCalvitro(arg1 As String)
-            Execute("UPDATE Preparer SET OptionToCalvitro = @option;", New SQLiteParameter("@option", arg1))
+        Public Sub UpdateOptionToCalvitro(answer As String)
+            Execute("UPDATE Preparer SET OptionToCalvitro = @option;", New SQLiteParameter("@option", answer))
         End Sub
 
-        Public Sub Wait(arg1 As Integer)
-            Threading.Thread.Sleep(arg1)
+        Public Sub Wait(milliseconds As Integer)
+            Threading.Thread.Sleep(milliseconds)
         End Sub
 
         Private Sub Transmit(formType As String, forms As List(Of Object))

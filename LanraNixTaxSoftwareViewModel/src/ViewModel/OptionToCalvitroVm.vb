@@ -5,8 +5,8 @@ Imports LanraNix.Utilities
 
 Namespace ViewModel
     Public Class OptionToCalvitroVm
-        Public Sub UpdateOptionToCalvitro(arg1 As String)
-            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET OptionToCalvitro = @option;", {New SQLiteParameter("@option", arg1)})
+        Public Sub UpdateOptionToCalvitro(answer As String)
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET OptionToCalvitro = @option;", {New SQLiteParameter("@option", answer)})
         End Sub
     End Class
 End Namespace

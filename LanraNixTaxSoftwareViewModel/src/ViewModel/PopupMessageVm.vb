@@ -13,8 +13,8 @@ Namespace ViewModel
             Return IsFlagOn("IsTestPrint")
         End Function
 
-        Public Sub UpdateCorrectMsg(cFlag As String)
-            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET isCorrectMessage = @Flag;", {New SQLiteParameter("@Flag", CInt(cFlag))})
+        Public Sub UpdateCorrectMsg(isShowCorrection As String)
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET isCorrectMessage = @Flag;", {New SQLiteParameter("@Flag", CInt(isShowCorrection))})
         End Sub
 
         Public Sub UpdateTestPrintMsg(isShowTestPrint As String)

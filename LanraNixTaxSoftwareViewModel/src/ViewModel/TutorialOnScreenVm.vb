@@ -19,8 +19,8 @@ Namespace ViewModel
         End Function
 
         ''' <summary>"1" keeps the tutorial showing at start, "0" stops it.</summary>
-        Public Sub UpdateDisplayTutorial(tmpVal As String)
-            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET hasTutorials = @show;", {New SQLiteParameter("@show", CInt(tmpVal))})
+        Public Sub UpdateDisplayTutorial(show As String)
+            DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Preparer SET hasTutorials = @show;", {New SQLiteParameter("@show", CInt(show))})
         End Sub
     End Class
 End Namespace
