@@ -26,8 +26,8 @@ Namespace ViewModel
             Next
         End Sub
 
-        Public Sub Print1094B(arg1 As String, arg2 As String, twipUpDown As String, twipLeftRight As String, prtOption As String)
-            Print(arg1, arg2, twipUpDown, twipLeftRight, prtOption)
+        Public Sub Print1094B(output As String, copy As String, twipUpDown As String, twipLeftRight As String, prtOption As String)
+            Print(output, copy, twipUpDown, twipLeftRight, prtOption)
         End Sub
 
         Public Sub SetNotPrinted1094B(recipId As String, trans As String)

@@ -24,14 +24,14 @@ Namespace ViewModel
         End Function
 
         ''' <summary>The filer's 1094-C with the number of 1095-C forms chosen to go with it (all of them for a correction).</summary>
-        Public Sub Prepare1094C(compID As String, items As Integer, arg3 As Boolean)
+        Public Sub Prepare1094C(compID As String, items As Integer, isCorrected As Boolean)
             For Each r As DataRow In AddSummary("SELECT * FROM viewForm1094CPerRecipientPerFiler WHERE COMPFEDID = @CompId", New SQLiteParameter("@CompId", compID)).Rows
-                If Not arg3 Then r("TotalFormCount") = items
+                If Not isCorrected Then r("TotalFormCount") = items
             Next
         End Sub
 
-        Public Sub Print1094C(arg1 As String, twipUpDown As String, twipLeftRight As String, prtOption As String, opt As String)
-            Print(arg1, "A", twipUpDown, twipLeftRight, prtOption)
+        Public Sub Print1094C(output As String, twipUpDown As String, twipLeftRight As String, prtOption As String, opt As String)
+            Print(output, "A", twipUpDown, twipLeftRight, prtOption)
         End Sub
 
         Public Sub SetNotPrinted1094C(recipId As String, trans As String)

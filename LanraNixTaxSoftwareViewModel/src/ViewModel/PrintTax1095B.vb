@@ -36,7 +36,7 @@ Namespace ViewModel
             Print(output, If(backPrint = "", "A", backPrint), twipUpDown, twipLeftRight, printType, port = "Landscape")
         End Sub
 
-        Public Sub Print1095BInstructions(arg1 As String)
+        Public Sub Print1095BInstructions(orientation As String)
             PrintInstructions("View", "i109495b.pdf")
         End Sub
 

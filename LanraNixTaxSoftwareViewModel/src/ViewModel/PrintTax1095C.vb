@@ -36,8 +36,8 @@ Namespace ViewModel
             Print(output, If(backPrint = "", "A", backPrint), twipUpDown, twipLeftRight, printType, port = "Landscape")
         End Sub
 
-        Public Sub Print1095CInstructions(arg1 As String, arg2 As String, arg3 As String)
-            PrintInstructions(arg1, "i109495c.pdf")
+        Public Sub Print1095CInstructions(output As String, copy As String, orientation As String)
+            PrintInstructions(output, "i109495c.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

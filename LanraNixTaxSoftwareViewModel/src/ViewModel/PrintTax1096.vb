@@ -38,8 +38,8 @@ Namespace ViewModel
                 QueryBuilder.Get1096DataForPrint(CInt(compID), taxFormTable, corrected, getFillingMethod).Trim().TrimEnd(";"c) & ")")
         End Sub
 
-        Public Sub Print1096(arg1 As String, twipUpDown As String, twipLeftRight As String)
-            Print(arg1, "A", twipUpDown, twipLeftRight, "PrePrinted")
+        Public Sub Print1096(output As String, twipUpDown As String, twipLeftRight As String)
+            Print(output, "A", twipUpDown, twipLeftRight, "PrePrinted")
         End Sub
 
         ''' <summary>The totals the Print Forms screen shows for the payer's forms of the table.</summary>

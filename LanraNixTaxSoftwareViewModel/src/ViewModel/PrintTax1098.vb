@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, type, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub Print1098Instructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1098.pdf")
+        Public Sub Print1098Instructions(output As String, copy As String)
+            PrintInstructions(output, "i1098.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

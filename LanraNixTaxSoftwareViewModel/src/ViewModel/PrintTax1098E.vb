@@ -24,12 +24,12 @@ Namespace ViewModel
             Prepare(compID, recipId, trans)
         End Sub
 
-        Public Sub Print1098E(output As String, arg2 As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
-            Print(output, arg2, twipUpDown, twipLeftRight, printType)
+        Public Sub Print1098E(output As String, copy As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
+            Print(output, copy, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print1098EInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1098e and 1098t.pdf")
+        Public Sub Print1098EInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1098e and 1098t.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -24,12 +24,12 @@ Namespace ViewModel
             Prepare(compID, recipId, trans)
         End Sub
 
-        Public Sub Print1099A(output As String, arg2 As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
-            Print(output, arg2, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
+        Public Sub Print1099A(output As String, copy As String, twipUpDown As String, twipLeftRight As String, printType As String, printYear As Integer)
+            Print(output, copy, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub Print1099AInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099a and 1099c.pdf")
+        Public Sub Print1099AInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099a and 1099c.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -24,8 +24,8 @@ Namespace ViewModel
             Print(output, copy, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print1099BInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099b.pdf")
+        Public Sub Print1099BInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099b.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, copy, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub Print1099CInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099a and 1099c.pdf")
+        Public Sub Print1099CInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099a and 1099c.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -24,8 +24,8 @@ Namespace ViewModel
             Print(output, copy, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print1099DivInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099div.pdf")
+        Public Sub Print1099DivInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099div.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

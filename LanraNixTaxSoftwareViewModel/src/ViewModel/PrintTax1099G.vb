@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, formType, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub Print1099GInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099g.pdf")
+        Public Sub Print1099GInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099g.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -24,8 +24,8 @@ Namespace ViewModel
             Print(output, formType, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print1099IntInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099int.pdf")
+        Public Sub Print1099IntInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099int.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, formType, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print1099NecInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099msc.pdf")
+        Public Sub Print1099NecInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099msc.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

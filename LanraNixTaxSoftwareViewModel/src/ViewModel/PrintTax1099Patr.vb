@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, boxNum, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub Print1099PatrInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099patr.pdf")
+        Public Sub Print1099PatrInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099patr.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, boxNum, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print1099RInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099r and 5498.pdf")
+        Public Sub Print1099RInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099r and 5498.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -28,8 +28,8 @@ Namespace ViewModel
             Print(output, areaTaxType, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub Print1099SInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099s.pdf")
+        Public Sub Print1099SInstructions(output As String, copy As String)
+            PrintInstructions(output, "i1099s.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -24,8 +24,8 @@ Namespace ViewModel
             Print(output, areaTaxType, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub Print5498Instructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "i1099r and 5498.pdf")
+        Public Sub Print5498Instructions(output As String, copy As String)
+            PrintInstructions(output, "i1099r and 5498.pdf")
         End Sub
 
         Public Sub PrintLast4Ssn()

@@ -154,20 +154,20 @@ Namespace ViewModel
                                    "Tax Form Printing", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes
         End Function
 
-        Public Shared Function List1095BToView(items As Integer, arg2 As String) As String
-            Return "You have selected " & items & " policy holder(s) to " & arg2 & "." & vbNewLine & "Click Yes to " & arg2 & " only the selected, No for all." 
+        Public Shared Function List1095BToView(items As Integer, action As String) As String
+            Return "You have selected " & items & " policy holder(s) to " & action & "." & vbNewLine & "Click Yes to " & action & " only the selected, No for all." 
         End Function
 
-        Public Shared Function List1095CToView(items As Integer, arg2 As String) As String
-            Return "You have selected " & items & " employee(s) to " & arg2 & "." & vbNewLine & "Click Yes to " & arg2 & " only the selected, No for all." 
+        Public Shared Function List1095CToView(items As Integer, action As String) As String
+            Return "You have selected " & items & " employee(s) to " & action & "." & vbNewLine & "Click Yes to " & action & " only the selected, No for all." 
         End Function
 
-        Public Shared Function ListEmployeesToView(items As Integer, arg2 As String) As String
-            Return "You have selected " & items & " employee(s) to " & arg2 & "." & vbNewLine & "Click Yes to " & arg2 & " only the selected, No for all." 
+        Public Shared Function ListEmployeesToView(items As Integer, action As String) As String
+            Return "You have selected " & items & " employee(s) to " & action & "." & vbNewLine & "Click Yes to " & action & " only the selected, No for all." 
         End Function
 
-        Public Shared Function ListRecipientsToView(items As Integer, arg2 As String) As String
-            Return "You have selected " & items & " recipient(s) to " & arg2 & "." & vbNewLine & "Click Yes to " & arg2 & " only the selected, No for all." 
+        Public Shared Function ListRecipientsToView(items As Integer, action As String) As String
+            Return "You have selected " & items & " recipient(s) to " & action & "." & vbNewLine & "Click Yes to " & action & " only the selected, No for all." 
         End Function
 
         Public Shared ReadOnly Property NoAdditionalPrinting As String

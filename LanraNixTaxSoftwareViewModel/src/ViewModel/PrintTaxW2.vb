@@ -36,12 +36,12 @@ Namespace ViewModel
             AddTotal()
         End Sub
 
-        Public Sub PrintW2(arg1 As String, arg2 As String, arg3 As String, arg4 As String, arg5 As String, arg6 As String, arg7 As String)
-            Print(arg2, arg3, arg4, arg5, arg7)
+        Public Sub PrintW2(format As String, output As String, copy As String, twipUpDown As String, twipLeftRight As String, twip2ndForm As String, printType As String)
+            Print(output, copy, twipUpDown, twipLeftRight, printType)
         End Sub
 
-        Public Sub PrintW2Instructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "iw2-w3-w2c-w3c.pdf")
+        Public Sub PrintW2Instructions(output As String, copy As String)
+            PrintInstructions(output, "iw2-w3-w2c-w3c.pdf")
         End Sub
 
         Public Sub SetNotPrintedW2(recipId As String, trans As String)

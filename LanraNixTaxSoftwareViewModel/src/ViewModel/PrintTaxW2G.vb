@@ -40,8 +40,8 @@ Namespace ViewModel
             Print(output, areaTaxType, twipUpDown, twipLeftRight, printType, yearWidth:=printYear)
         End Sub
 
-        Public Sub PrintW2GInstructions(arg1 As String, arg2 As String)
-            PrintInstructions(arg1, "iw2g.pdf")
+        Public Sub PrintW2GInstructions(output As String, copy As String)
+            PrintInstructions(output, "iw2g.pdf")
         End Sub
 
         Public Sub SetNotPrintedW2G(recipId As String, trans As String)

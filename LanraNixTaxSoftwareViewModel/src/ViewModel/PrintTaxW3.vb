@@ -55,8 +55,8 @@ Namespace ViewModel
             AddSummary(Sums, Params(compID, state, stateId, 2))
         End Sub
 
-        Public Sub PrintW3(arg1 As String, arg2 As String, twipUpDown As String, twipLeftRight As String, prtOption As String)
-            Print(arg1, arg2, twipUpDown, twipLeftRight, prtOption)
+        Public Sub PrintW3(output As String, copy As String, twipUpDown As String, twipLeftRight As String, prtOption As String)
+            Print(output, copy, twipUpDown, twipLeftRight, prtOption)
         End Sub
 
         Public Sub RetrieveTaxData(compID As Object, notCalvitroFiling As Integer)

@@ -40,8 +40,8 @@ Namespace ViewModel
                 New SQLiteParameter("@StateIdCorrect", If(tmpStateCodeCorrectID, "")), New SQLiteParameter("@State", If(tmpStateCode, "")), New SQLiteParameter("@StateId", If(tmpStateCodeID, "")))
         End Sub
 
-        Public Sub PrintW3C(arg1 As String, arg2 As String, twipUpDown As String, twipLeftRight As String, prtOption As String)
-            Print(arg1, arg2, twipUpDown, twipLeftRight, prtOption)
+        Public Sub PrintW3C(output As String, copy As String, twipUpDown As String, twipLeftRight As String, prtOption As String)
+            Print(output, copy, twipUpDown, twipLeftRight, prtOption)
         End Sub
 
         ''' <summary>The states of the filer's W-2c forms for the year (Id, StateCodeCorrect, StateIdCorrect, StateCode, StateId).</summary>
