@@ -66,9 +66,9 @@ Namespace ViewModel
         End Function
 
         ''' <summary>An amount read from the database as the boxes show it ("1,234.50"); empty for none.</summary>
-        Public Shared Function GetNumEmpty(arg1 As String) As String
+        Public Shared Function GetNumEmpty(amountText As String) As String
             Dim amount As Decimal
-            If Not Decimal.TryParse(arg1, NumberStyles.Any, CultureInfo.InvariantCulture, amount) Then Return If(arg1, String.Empty).Trim()
+            If Not Decimal.TryParse(amountText, NumberStyles.Any, CultureInfo.InvariantCulture, amount) Then Return If(amountText, String.Empty).Trim()
             Return amount.ToString("#,##0.00", CultureInfo.InvariantCulture)
         End Function
 

@@ -111,9 +111,9 @@ Namespace ViewModel
             Filled(selectedFilerId, recipFormsReadyForFiling, String.Empty, getFillingMethod, colName)
         End Sub
 
-        Public Sub SetRecordCount(recipFormsNotReadyForFiling As DataGridView, lCount As Label, recipFormsReadyForFiling As DataGridView, arg4 As Label)
+        Public Sub SetRecordCount(recipFormsNotReadyForFiling As DataGridView, lCount As Label, recipFormsReadyForFiling As DataGridView, readyCount As Label)
             lCount.Text = recipFormsNotReadyForFiling.Rows.Count.ToString()
-            arg4.Text = recipFormsReadyForFiling.Rows.Count.ToString()
+            readyCount.Text = recipFormsReadyForFiling.Rows.Count.ToString()
         End Sub
     End Class
 End Namespace

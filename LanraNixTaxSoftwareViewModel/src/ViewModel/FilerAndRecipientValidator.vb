@@ -165,24 +165,24 @@ Namespace ViewModel
             Return [Enum].GetValues(GetType(DirectStateFilingList)).Cast(Of DirectStateFilingList)().Any(Function(s) EnumUtil.GetEnumDescription(s) = stateCode)
         End Function
 
-        Public Function StateFilingDirectForW2(arg1 As String) As Boolean
-            Return IsDirectFilingState(arg1)
+        Public Function StateFilingDirectForW2(stateCode As String) As Boolean
+            Return IsDirectFilingState(stateCode)
         End Function
 
-        Public Function StateFilingDirectINT(arg1 As String) As Boolean
-            Return IsDirectFilingState(arg1)
+        Public Function StateFilingDirectINT(stateCode As String) As Boolean
+            Return IsDirectFilingState(stateCode)
         End Function
 
-        Public Function StateFilingDirectMISC(arg1 As String) As Boolean
-            Return IsDirectFilingState(arg1)
+        Public Function StateFilingDirectMISC(stateCode As String) As Boolean
+            Return IsDirectFilingState(stateCode)
         End Function
 
-        Public Function StateFilingDirectNEC(arg1 As String) As Boolean
-            Return IsDirectFilingState(arg1)
+        Public Function StateFilingDirectNEC(stateCode As String) As Boolean
+            Return IsDirectFilingState(stateCode)
         End Function
 
-        Public Function StateFilingDirectR(arg1 As String) As Boolean
-            Return IsDirectFilingState(arg1)
+        Public Function StateFilingDirectR(stateCode As String) As Boolean
+            Return IsDirectFilingState(stateCode)
         End Function
 
         Public Function UtahID(stateId As String) As Boolean

@@ -32,8 +32,8 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Sub AutoCompleteCombo_KeyUp(country As ComboBox, arg2 As KeyEventArgs)
-            Select Case arg2.KeyCode
+        Public Sub AutoCompleteCombo_KeyUp(country As ComboBox, e As KeyEventArgs)
+            Select Case e.KeyCode
                 Case Keys.Back, Keys.Left, Keys.Right, Keys.Up, Keys.Down, Keys.Delete, Keys.Home, Keys.End, Keys.Tab, Keys.Enter
                     Return
             End Select

@@ -511,11 +511,11 @@ Namespace ViewModel
 
         Public Property is34Sep As Boolean
 
-        Public Function IsEfiled1095B(arg1 As String) As String
+        Public Function IsEfiled1095B(formType As String) As String
             Return FormFlag("IsCalviTro", "IrsFormData1095B", _formId)
         End Function
 
-        Public Function IsPrinted1095B(arg1 As String) As String
+        Public Function IsPrinted1095B(formType As String) As String
             Return FormFlag("IsPrinted", "IrsFormData1095B", _formId)
         End Function
 

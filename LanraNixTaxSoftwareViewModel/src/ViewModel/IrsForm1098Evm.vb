@@ -20,7 +20,7 @@ Namespace ViewModel
 
         Public Property IsFeeIncluded As Boolean
 
-        Public Function IsPrinted1098E(arg1 As String) As String
+        Public Function IsPrinted1098E(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
     End Class

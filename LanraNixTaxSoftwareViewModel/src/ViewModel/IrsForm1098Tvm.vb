@@ -28,7 +28,7 @@ Namespace ViewModel
 
         Public Property IsBegininJanuary As Boolean
 
-        Public Function IsEfiled1098T(arg1 As String) As String
+        Public Function IsEfiled1098T(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
@@ -36,7 +36,7 @@ Namespace ViewModel
 
         Public Property IsHalfTime As Boolean
 
-        Public Function IsPrinted1098T(arg1 As String) As String
+        Public Function IsPrinted1098T(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

@@ -20,11 +20,11 @@ Namespace ViewModel
 
         Public Property HasSameAddress As Boolean
 
-        Public Function IsEfiled1098(arg1 As String) As String
+        Public Function IsEfiled1098(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
-        Public Function IsPrinted1098(arg1 As String) As String
+        Public Function IsPrinted1098(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

@@ -30,7 +30,7 @@ Namespace ViewModel
 
         Public Property IsLiabilities As Boolean
 
-        Public Function IsPrinted1099A(arg1 As String) As String
+        Public Function IsPrinted1099A(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
     End Class

@@ -78,7 +78,7 @@ Namespace ViewModel
 
         Public Property IsCollectibles As Boolean
 
-        Public Function IsEfiled1099B(arg1 As String) As String
+        Public Function IsEfiled1099B(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
@@ -98,7 +98,7 @@ Namespace ViewModel
 
         Public Property IsOrdinary As Boolean
 
-        Public Function IsPrinted1099B(arg1 As String) As String
+        Public Function IsPrinted1099B(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

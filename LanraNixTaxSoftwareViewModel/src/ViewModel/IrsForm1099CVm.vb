@@ -30,13 +30,13 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function IsEfiled1099C(arg1 As String) As String
+        Public Function IsEfiled1099C(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsLiable As Boolean
 
-        Public Function IsPrinted1099C(arg1 As String) As String
+        Public Function IsPrinted1099C(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
     End Class

@@ -34,13 +34,13 @@ Namespace ViewModel
 
         Public Property ForeignTax As String
 
-        Public Function IsEfiled1099Div(arg1 As String) As String
+        Public Function IsEfiled1099Div(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatcaFilingRequirement As Boolean
 
-        Public Function IsPrinted1099Div(arg1 As String) As String
+        Public Function IsPrinted1099Div(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

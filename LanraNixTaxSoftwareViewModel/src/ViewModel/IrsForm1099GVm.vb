@@ -32,7 +32,7 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function IsPrinted1099G(arg1 As String) As String
+        Public Function IsPrinted1099G(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

@@ -34,13 +34,13 @@ Namespace ViewModel
 
         Public Property Investment As String
 
-        Public Function IsEfiled1099Int(arg1 As String) As String
+        Public Function IsEfiled1099Int(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatcaFilingRequirement As Boolean
 
-        Public Function IsPrinted1099Int(arg1 As String) As String
+        Public Function IsPrinted1099Int(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

@@ -26,13 +26,13 @@ Namespace ViewModel
 
         Public Property HasPayerMadeDirectSalesGt5000 As Boolean
 
-        Public Function IsEfiled1099Misc(arg1 As String) As String
+        Public Function IsEfiled1099Misc(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsFatcaFilingRequirement As Boolean
 
-        Public Function IsPrinted1099Misc(arg1 As String) As String
+        Public Function IsPrinted1099Misc(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

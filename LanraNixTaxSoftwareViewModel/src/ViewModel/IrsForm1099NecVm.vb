@@ -20,11 +20,11 @@ Namespace ViewModel
 
         Public Property HasPayerMadeDirectSalesGt5000 As Boolean
 
-        Public Function IsEfiled1099Nec(arg1 As String) As String
+        Public Function IsEfiled1099Nec(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
-        Public Function IsPrinted1099Nec(arg1 As String) As String
+        Public Function IsPrinted1099Nec(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

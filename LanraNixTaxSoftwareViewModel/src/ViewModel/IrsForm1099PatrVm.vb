@@ -42,7 +42,7 @@ Namespace ViewModel
 
         Public Property IsCoop As Boolean
 
-        Public Function IsPrinted1099Patr(arg1 As String) As String
+        Public Function IsPrinted1099Patr(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

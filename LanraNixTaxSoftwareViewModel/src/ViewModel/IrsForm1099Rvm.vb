@@ -44,7 +44,7 @@ Namespace ViewModel
 
         Public Property FirstYearOfRoth As String
 
-        Public Function IsEfiled1099R(arg1 As String) As String
+        Public Function IsEfiled1099R(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
@@ -54,7 +54,7 @@ Namespace ViewModel
 
         Public Property IsNotDetermined As Boolean
 
-        Public Function IsPrinted1099R(arg1 As String) As String
+        Public Function IsPrinted1099R(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

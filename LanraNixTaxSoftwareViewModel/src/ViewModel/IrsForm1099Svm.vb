@@ -34,13 +34,13 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function IsEfiled1099S(arg1 As String) As String
+        Public Function IsEfiled1099S(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
         Public Property IsForeigner As Boolean
 
-        Public Function IsPrinted1099S(arg1 As String) As String
+        Public Function IsPrinted1099S(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

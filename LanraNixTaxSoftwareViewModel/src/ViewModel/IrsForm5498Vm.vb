@@ -52,7 +52,7 @@ Namespace ViewModel
 
         Public Property IsIra As Boolean
 
-        Public Function IsPrinted5498(arg1 As String) As String
+        Public Function IsPrinted5498(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

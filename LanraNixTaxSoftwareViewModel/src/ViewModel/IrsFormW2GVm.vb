@@ -28,7 +28,7 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function IsPrintedW2G(arg1 As String) As String
+        Public Function IsPrintedW2G(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

@@ -40,11 +40,11 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Function IsEfiledW2(arg1 As String) As String
+        Public Function IsEfiledW2(formType As String) As String
             Return FormFlag("IsCalviTro")
         End Function
 
-        Public Function IsPrintedW2(arg1 As String) As String
+        Public Function IsPrintedW2(formType As String) As String
             Return FormFlag("IsPrinted")
         End Function
 

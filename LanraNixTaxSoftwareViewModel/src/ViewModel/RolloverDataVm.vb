@@ -49,10 +49,10 @@ Namespace ViewModel
             End Get
         End Property
 
-        Public Sub UpdatePriorYearImportWhenExit(path As String, arg2 As String)
+        Public Sub UpdatePriorYearImportWhenExit(path As String, status As String)
             Dim directory = If(path = String.Empty, SettingRow()("PriorVersion_DirectoryName").ToString(), IO.Path.GetDirectoryName(path))
             DbUtils.ExecuteSqLiteNonQuery(Base.DataConnString, "UPDATE Setting SET PriorVersion_DirectoryName = @Directory, Status = @Status;",
-                                          {New SQLiteParameter("@Directory", directory), New SQLiteParameter("@Status", arg2)})
+                                          {New SQLiteParameter("@Directory", directory), New SQLiteParameter("@Status", status)})
         End Sub
 
         Private Shared ReadOnly Property CurrentDbFile As String
