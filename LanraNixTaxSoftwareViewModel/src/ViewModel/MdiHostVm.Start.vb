@@ -260,7 +260,7 @@ Namespace ViewModel
 
         ''' <summary>002's update-source registry value: 1 = the QA update site.</summary>
         Public Function IsQAUpdateSite() As Boolean
-            Return CInt(Registry.GetValue("HKEY_CURRENT_USER\Software\Lorvirel\AutoUpdate\31", "AutoUpdateSource", 0)) = UpdateCheckerURLSource.QaURL
+            Return CInt(Registry.GetValue("HKEY_CURRENT_USER\Software\Lorvirel\AutoUpdate\31", "AutoUpdateSource", UpdateCheckerURLSource.MainURL)) = UpdateCheckerURLSource.QaURL
         End Function
 
         Public ReadOnly Property ProductIdLaserlink As Object = ConfigurationManager.AppSettings("ProductIdLaserlink")
