@@ -6,7 +6,7 @@ Public Class AcaFormsTests
 
     <Fact>
     Public Sub Form1095B_TwoCoveredIndividuals_SavedAndReopened()
-        ' IrsForm1095Buc's constructor reads BaseVm.SoftwareTaxYear (start issue), so the VM is driven as the control's Save does.
+        ' IrsForm1095Buc's constructor reads BaseVm.SoftwareTaxYear, so the VM is driven as the control's Save does.
         Using db As New ProgramDatabase()
             Dim ids = AcaData.FilerAndRecipient(db)
             Dim vm As New IrsForm1095BVm(Nothing) With {.CurrFilerId = ids.Filer, .RecipientId = ids.Recipient, .OriginCoverage = "B", .EmployerName = "Acme",
