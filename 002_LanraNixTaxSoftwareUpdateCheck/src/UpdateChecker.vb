@@ -5,11 +5,11 @@ Imports System.Net.Sockets
 Public Class UpdateChecker
 
     Private webService As WebService
-    Private cs_ProductId As Integer
+    Private _productId As Integer
     Private _version As String
     Private serviceUrl As String
     Private refreshWait As TimeSpan = New TimeSpan(0, 0, 2)
-    Private waitUnil As DateTime = DateTime.Now
+    Private waitUntil As DateTime = DateTime.Now
     Private client As WebClient
 
     Event DownloadFileStarted(sender As Object)
@@ -23,8 +23,8 @@ Public Class UpdateChecker
     ''' <param name="e">The <see cref="System.Net.DownloadProgressChangedEventArgs" /> instance containing the event data.</param>
     Protected Sub OnDownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs)
 
-        If DateTime.Now > waitUnil Then
-            waitUnil = DateTime.Now + refreshWait
+        If DateTime.Now > waitUntil Then
+            waitUntil = DateTime.Now + refreshWait
             RaiseEvent DownloadProgressChanged(Me, e)
         End If
 
@@ -42,7 +42,7 @@ Public Class UpdateChecker
     Public Property NewVersionFile As String
 
     Public Sub New(version As String, productId As Integer)
-        cs_ProductId = productId
+        _productId = productId
         _version = version
         NewVersionFile = String.Empty
 
@@ -66,7 +66,7 @@ Public Class UpdateChecker
         If CanPerformCheck() Then
             Try
                 AddHandler webService.CheckForInvokeCompleted, AddressOf webservice_CheckForUpdateCompleted
-                webService.InvokeAsync(cs_ProductId, _version)
+                webService.InvokeAsync(_productId, _version)
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -88,7 +88,7 @@ Public Class UpdateChecker
                     ClearFolder(startPath)
                     Dim url_path As Object = startPath & "\" & fileName
 
-                    waitUnil = DateTime.Now + refreshWait
+                    waitUntil = DateTime.Now + refreshWait
                     _download = Task.Run(Function()
                                              client = New WebClient
                                              AddHandler client.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
@@ -110,7 +110,7 @@ Public Class UpdateChecker
         NewVersionFile = String.Empty
         If CanPerformCheck() Then
             Try
-                Dim Version As ReturnInformation = webService.Invoke(cs_ProductId, _version)
+                Dim Version As ReturnInformation = webService.Invoke(_productId, _version)
                 If Version.NEW_VERSION_AVAILABLE Then
                     Dim uri As New Uri(Version.PAGE_URL)
                     NewVersionFile = Path.GetFileName(uri.LocalPath)
