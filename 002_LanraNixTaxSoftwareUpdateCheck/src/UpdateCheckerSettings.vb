@@ -24,8 +24,7 @@ Public Class UpdateCheckerSettings
     End Sub
 
     Public Sub LoadSettings()
-        Dim DoNotCheckUntil As Date = Date.Today.AddDays(-1)
-        Me.DoNotCheckUntil = DoNotCheckUntil
+        DoNotCheckUntil = Date.Today.AddDays(-1)
         _autoupdatesource = Registry.GetValue(CsUserRoot & CsKeybase & CsProductId, CsAutoUpdateSource, UpdateCheckerURLSource.MainURL)
         AutoUpdateUrl = AutoUpdateURLs(Convert.ToInt32(_autoupdatesource))
     End Sub

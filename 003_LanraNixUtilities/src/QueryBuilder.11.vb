@@ -97,12 +97,9 @@ Partial Public Class QueryBuilder
     ''' apart, never the row count.
     ''' </summary>
     Public Shared Function Check1094Ctable() As String
-        Dim testing94C As String
         'This is a query to check if the IrsFormData1094C table had the columns added to push the Form 94C information 
 
-        testing94C = "Select FilerContactFirstName from IrsFormData1094C;"
-
-        Return testing94C
+        Return "Select FilerContactFirstName from IrsFormData1094C;"
     End Function
     ''' <summary>
     ''' Builds the script that replaces IrsFormData1094C with the layout carrying the filer contact

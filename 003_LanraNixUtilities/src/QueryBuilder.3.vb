@@ -23,8 +23,7 @@ Partial Public Class QueryBuilder
     ''' CreateNewStateIdTable builds has one.
     ''' </summary>
     Public Shared Function CheckStateIdStatus() As String
-        Dim command As String = $"Select Status from StateCode;"
-        Return command
+        Return $"Select Status from StateCode;"
     End Function
 
     ''' <summary>
@@ -193,16 +192,14 @@ Partial Public Class QueryBuilder
             Case "1095-C"
                 formTable = "IrsFormData1095C"
         End Select
-        Dim query As String = "select * FROM " + formTable + " WHERE RecipientId = " & recipientId
-        Return query
+        Return "select * FROM " + formTable + " WHERE RecipientId = " & recipientId
     End Function
 
     ''' <summary>
     ''' Errors when IrsFormData1098 has no AcquisitionDate column, the column CreateTable1098 adds.
     ''' </summary>
     Public Shared Function Check1098Table() As String
-        Dim command As String = $"Select AcquisitionDate from IrsFormData1098;"
-        Return command
+        Return $"Select AcquisitionDate from IrsFormData1098;"
     End Function
 
     ''' <summary>

@@ -66,8 +66,7 @@ Public Module StringUtil
 
 	Public Function GetLeft2(ByVal value As String, ByVal length As Integer) As String
 		If length > value.Length Then length = value.Length
-		Dim strReturn As String = value.Substring(0, length)
-		Return strReturn
+		Return value.Substring(0, length)
 	End Function
 
 	''' <summary>
@@ -222,16 +221,14 @@ Public Module StringUtil
 	''' characters throw.
 	''' </summary>
 	Public Function ShowFedId(strIn As String) As String
-		Dim strTmp As String = strIn.Substring(0, 2) & "-" & strIn.Substring(strIn.Length - 7, 7)
-		Return strTmp
+		Return strIn.Substring(0, 2) & "-" & strIn.Substring(strIn.Length - 7, 7)
 	End Function
 
 	''' <summary>
 	''' "123456789" becomes "123-45-6789", and input shorter than five characters throws.
 	''' </summary>
 	Public Function ShowSsn(strIn As String) As String
-		Dim strTmp As String = strIn.Substring(0, 3) & "-" & strIn.Substring(3, 2) & "-" & strIn.Substring(strIn.Length - 4, 4)
-		Return strTmp
+		Return strIn.Substring(0, 3) & "-" & strIn.Substring(3, 2) & "-" & strIn.Substring(strIn.Length - 4, 4)
 	End Function
 
 	''' <summary>
@@ -294,8 +291,7 @@ Public Module StringUtil
 	Public Function TrimComma(text As String) As String
 		Dim strOldchar As String = ","
 		Dim strNewchar As String = ""
-		Dim newText = Replace(CType(text, String), strOldchar, strNewchar)
-		Return newText
+		Return Replace(CType(text, String), strOldchar, strNewchar)
 	End Function
 
 	Public Function TrimSymbol(text As String) As String
@@ -464,8 +460,7 @@ Public Module StringUtil
 	''' space. A lone tab is kept.
 	''' </summary>
 	Public Function RemoveDupSpaces(ByVal text As String) As String
-		Dim NewText As String = Regex.Replace(text, "\s{2,}", " ")
-		Return NewText
+		Return Regex.Replace(text, "\s{2,}", " ")
 	End Function
 
 End Module
