@@ -19,7 +19,7 @@ Public Module StringUtil
 		' An all-digit ID of nine characters is at most 999999999, which fits in Integer, so it
 		' always parses. Nine digits become "123-45-6789" for an SSN or "12-3456789" otherwise.
 		' Fewer digits come back without hyphens.
-		If (Integer.TryParse(strOldTaxId.ToString, convertedValue)) Then
+		If (Integer.TryParse(strOldTaxId, convertedValue)) Then
 			If (strOldTaxId.Length < 9) Then
 				strNewTaxIdRtn = strOldTaxId
 			ElseIf (isTaxIdSsn) Then
@@ -119,25 +119,25 @@ Public Module StringUtil
 	''' </summary>
 	Public Function FormatPhone(strIn As String) As String
 		If strIn.Length = 3 Then
-			strIn = strIn.ToString() & "-"
+			strIn = strIn & "-"
 		ElseIf strIn.Length = 7 Then
-			strIn = strIn.ToString() & "-"
+			strIn = strIn & "-"
 		End If
 		Return strIn
 	End Function
 
 	Public Function FormatZipCode(strIn As String) As String
 		If strIn.Length = 5 Then
-			strIn = strIn.ToString() & "-"
+			strIn = strIn & "-"
 		End If
 		Return strIn
 	End Function
 
 	Public Function FormatDate(strIn As String) As String
 		If strIn.Length = 2 Then
-			strIn = strIn.ToString() & "/"
+			strIn = strIn & "/"
 		ElseIf strIn.Length = 5 Then
-			strIn = strIn.ToString() & "/"
+			strIn = strIn & "/"
 		End If
 
 		Return strIn
@@ -148,9 +148,9 @@ Public Module StringUtil
 	''' </summary>
 	Public Function FormatSsn(strIn As String) As String
 		If strIn.Length = 3 Then
-			strIn = strIn.ToString() & "-"
+			strIn = strIn & "-"
 		ElseIf strIn.Length = 6 Then
-			strIn = strIn.ToString() & "-"
+			strIn = strIn & "-"
 		End If
 		Return strIn
 	End Function
@@ -173,7 +173,7 @@ Public Module StringUtil
 
 	Public Function FormatFedId(strIn As String) As String
 		If strIn.Length = 2 Then
-			strIn = strIn.ToString() & "-"
+			strIn = strIn & "-"
 		End If
 		Return strIn
 	End Function
@@ -291,7 +291,7 @@ Public Module StringUtil
 	Public Function TrimComma(text As String) As String
 		Dim strOldchar As String = ","
 		Dim strNewchar As String = ""
-		Return Replace(CType(text, String), strOldchar, strNewchar)
+		Return Replace(text, strOldchar, strNewchar)
 	End Function
 
 	Public Function TrimSymbol(text As String) As String
