@@ -109,10 +109,10 @@ Partial Public Class QueryBuilder
     Public Shared Function GetExportedPayerList() As String
         Return "SELECT PId, PName from TempExportPayer GROUP BY PId;"
     End Function
-    Public Shared Function GetExportedRecipientList(ByVal filterId As Integer) As String
+    Public Shared Function GetExportedRecipientList(ByVal payerId As Integer) As String
         ' Grouping on Id collapses a recipient stored more than once for this payer into one
         ' row. The quoted aliases keep the spaces in the column headings.
-        Return "SELECT RFIN AS TIN, RName1 AS 'Full Name', RName2 AS 'Alternate Name' from TempExportPayer WHERE PId = " & filterId & " GROUP BY Id;"
+        Return "SELECT RFIN AS TIN, RName1 AS 'Full Name', RName2 AS 'Alternate Name' from TempExportPayer WHERE PId = " & payerId & " GROUP BY Id;"
     End Function
     Public Shared Function GetPayersToExport(ByVal isExport As Integer) As String
         Dim query As String = "Select f.Id, bus.EntityName1 from Filer f "
@@ -226,7 +226,7 @@ Partial Public Class QueryBuilder
     ''' Lists the recipients of one filer whose forms of this type are flagged for e-filing. The
     ''' seven columns match TempCalvitroList by name and order.
     ''' </summary>
-    Public Shared Function GetEmployeeCalvitroByFilter(ByRef formType As String, ByVal filterId As Integer) As String
+    Public Shared Function GetEmployeeCalvitroByFilter(ByRef formType As String, ByVal filerId As Integer) As String
         Dim strQuery As String = String.Empty
         If formType = "W-2" Then
             ' Quotes are doubled so the label stays a single SQL string literal. It comes back
@@ -237,7 +237,7 @@ Partial Public Class QueryBuilder
             INNER JOIN IrsFormDataW2 frm ON r.Id = frm.RecipientId 
             INNER JOIN BusinessEntity bus ON bus.Id = r.RecipientEntityId 
             INNER JOIN BusinessEntity bus2 ON  bus2.Id = f.FilerEntityId 
-            WHERE f.id = " & filterId & " And frm.IsCalvitro = 1;"
+            WHERE f.id = " & filerId & " And frm.IsCalvitro = 1;"
         End If
 
         If formType <> "W-2" Then
@@ -285,7 +285,7 @@ Partial Public Class QueryBuilder
             ' Unlike the W-2 branch, this branch leaves out corrected forms.
             strQuery += " INNER JOIN BusinessEntity bus ON bus.Id = r.RecipientEntityId 
                     INNER JOIN BusinessEntity bus2 ON  bus2.Id = f.FilerEntityId 
-                    WHERE f.id = " & filterId & " And frm.IsCorrected = 0 and frm.IsCalvitro = 1;"
+                    WHERE f.id = " & filerId & " And frm.IsCorrected = 0 and frm.IsCalvitro = 1;"
         End If
 
         Return strQuery

@@ -19,7 +19,7 @@ Partial Public Class QueryBuilder
     Public Shared Function Get1099PatrDataForAll(ByRef filingMethod As String) As String
         ' filingMethod "0" keeps only e-filed forms and "1" only paper forms. Any other value, an
         ' empty string included, adds no filter and counts both. The caller must bind @FilerId.
-        Dim filerStr As String = String.Empty
+        Dim strFilterByFilingMethod As String = String.Empty
         ' IfNull sits inside each SUM so one NULL amount does not blank the total. For example,
         ' Patronage 100, NonPatronage NULL and PerUnit 25.50 give a TotalAmount of 125.50. With no
         ' matching forms the query still returns one row, with a NULL Id, totalForms 0 and NULL
@@ -36,13 +36,13 @@ Partial Public Class QueryBuilder
                                             INNER JOIN IrsFormData1099PATR frm ON r.Id = frm.RecipientId
                                             WHERE f.Id = @FilerId "
         If filingMethod = "0" Then
-            filerStr = " and frm.IsCalviTro = 1 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 1 "
         ElseIf filingMethod = "1" Then
-            filerStr = " and frm.IsCalviTro = 0 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 0 "
         End If
         ' The filter is appended after the WHERE clause, so nothing may follow @FilerId in strSql
         ' unless the fragment moves with it.
-        Return strSql & filerStr
+        Return strSql & strFilterByFilingMethod
 
     End Function
     ''' <summary>
@@ -137,7 +137,7 @@ Partial Public Class QueryBuilder
     ''' Same shape as the 1099-PATR query; here TotalAmount is the gross distribution only.
     ''' </summary>
     Public Shared Function Get1099RDataForAll(ByRef filingMethod As String) As String
-        Dim filerStr As String = String.Empty
+        Dim strFilterByFilingMethod As String = String.Empty
         Dim strSql As String = "SELECT f.Id As Id, COUNT(1) AS totalForms,
                                             SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalIncomeTaxWithheld,
                                             SUM(IfNull(frm.AmtGrossDistribution, 0)) AS TotalAmount,
@@ -147,11 +147,11 @@ Partial Public Class QueryBuilder
                                             INNER JOIN IrsFormData1099R frm ON r.Id = frm.RecipientId
                                             WHERE f.Id = @FilerId "
         If filingMethod = "0" Then
-            filerStr = " and frm.IsCalviTro = 1 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 1 "
         ElseIf filingMethod = "1" Then
-            filerStr = " and frm.IsCalviTro = 0 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 0 "
         End If
-        Return strSql & filerStr
+        Return strSql & strFilterByFilingMethod
     End Function
     ''' <summary>
     ''' DROP VIEW has no IF EXISTS, so the view must already exist before this runs. Grouping on
@@ -195,7 +195,7 @@ Partial Public Class QueryBuilder
     ''' same columns as the other form queries.
     ''' </summary>
     Public Shared Function Get1099SDataForAll(ByRef filingMethod As String) As String
-        Dim filerStr As String = String.Empty
+        Dim strFilterByFilingMethod As String = String.Empty
         Dim strSql As String = "SELECT f.Id As Id, COUNT(1) AS totalForms,
                                             SUM(IfNull(0, 0)) AS FederalIncomeTaxWithheld,
                                             SUM(IfNull(frm.AmtGrossProceeds, 0)) AS TotalAmount,
@@ -205,11 +205,11 @@ Partial Public Class QueryBuilder
                                             INNER JOIN IrsFormData1099S frm ON r.Id = frm.RecipientId
                                             WHERE f.Id = @FilerId "
         If filingMethod = "0" Then
-            filerStr = " and frm.IsCalviTro = 1 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 1 "
         ElseIf filingMethod = "1" Then
-            filerStr = " and frm.IsCalviTro = 0 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 0 "
         End If
-        Return strSql & filerStr
+        Return strSql & strFilterByFilingMethod
     End Function
     ''' <summary>
     ''' Same grouping, IsFinished filter and FormCount rule as the 1099-R view.
@@ -240,7 +240,7 @@ Partial Public Class QueryBuilder
     ''' 1099-S.
     ''' </summary>
     Public Shared Function Get5498DataForAll(ByRef filingMethod As String) As String
-        Dim filerStr As String = String.Empty
+        Dim strFilterByFilingMethod As String = String.Empty
         Dim strSql As String = "SELECT f.Id As Id, COUNT(1) AS totalForms,
                                             SUM(IfNull(0, 0)) AS FederalIncomeTaxWithheld,
                                             SUM(IfNull(frm.AmtIraContributions, 0)) +
@@ -260,11 +260,11 @@ Partial Public Class QueryBuilder
                                             INNER JOIN IrsFormData5498 frm ON r.Id = frm.RecipientId
                                             WHERE f.Id = @FilerId "
         If filingMethod = "0" Then
-            filerStr = " and frm.IsCalviTro = 1 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 1 "
         ElseIf filingMethod = "1" Then
-            filerStr = " and frm.IsCalviTro = 0 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 0 "
         End If
-        Return strSql & filerStr
+        Return strSql & strFilterByFilingMethod
     End Function
 
     ''' <summary>
@@ -303,7 +303,7 @@ Partial Public Class QueryBuilder
     ''' TotalAmount is AmtReportWinnings alone; wager, state and local winnings are not added in.
     ''' </summary>
     Public Shared Function GetW2GDataForAll(ByRef filingMethod As String) As String
-        Dim filerStr As String = String.Empty
+        Dim strFilterByFilingMethod As String = String.Empty
         Dim strSql As String = "SELECT f.Id As Id, COUNT(1) AS totalForms,
                                             SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalIncomeTaxWithheld,
                                             SUM(IfNull(frm.AmtReportWinnings, 0)) AS TotalAmount,
@@ -313,11 +313,11 @@ Partial Public Class QueryBuilder
                                             INNER JOIN IrsFormDataW2G frm ON r.Id = frm.RecipientId
                                             WHERE f.Id = @FilerId "
         If filingMethod = "0" Then
-            filerStr = " and frm.IsCalviTro = 1 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 1 "
         ElseIf filingMethod = "1" Then
-            filerStr = " and frm.IsCalviTro = 0 "
+            strFilterByFilingMethod = " and frm.IsCalviTro = 0 "
         End If
-        Return strSql & filerStr
+        Return strSql & strFilterByFilingMethod
     End Function
 
     ''' <summary>
