@@ -159,12 +159,12 @@ Public Module MyMsg
             End If
         End If
 
-        Dim VBForm As Integer
+        Dim hInstance As Integer
         Dim MyThread As Integer
 
         ' user32/kernel32 exist only on Windows; elsewhere (Mono) WinForms shows the box.
         If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return WinFormsMsgBox(sPrompt, sTitle, lStyle, sText1, sText2, sText3)
-        VBForm = GetWindowLong(hwndThreadOwner, GWL_HINSTANCE)
+        hInstance = GetWindowLong(hwndThreadOwner, GWL_HINSTANCE)
         MyThread = GetCurrentThreadId()
 
         ' The desktop is the owner, so the box is not tied to any application form.
@@ -172,7 +172,7 @@ Public Module MyMsg
         MSGHOOK.HwndOwner = hwndOwner
         ' The hook is installed for this thread only, just before MessageBox, so it sees the box
         ' being activated.
-        MSGHOOK.HHook = SetWindowsHookEx(HCBT_ACTIVATE, AddressOf MsgBoxHookProc, VBForm, MyThread)
+        MSGHOOK.HHook = SetWindowsHookEx(WH_CBT, AddressOf MsgBoxHookProc, hInstance, MyThread)
         ' MessageBox blocks until the box closes, and its return code maps directly onto
         ' MsgBoxResult.
         XMsgBox = CType(MessageBox(hwndOwner, sPrompt, sTitle, lStyle), MsgBoxResult)
