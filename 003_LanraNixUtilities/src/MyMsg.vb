@@ -98,10 +98,9 @@ Public Module MyMsg
     ''' </summary>
     Public Sub SetFormIcon(ByVal hwnd As Integer, ByVal sIcon As String)
         Dim nImage As Integer
-        Dim nResult As Integer
         nImage = LoadImage(0, sIcon, ImageCursor, LR_LOADFROMFILE, LR_LOADFROMFILE, LR_LOADFROMFILE)
         If nImage <> 0 Then
-            nResult = SendMessage(hwnd, WM_SETICON, ICON_SMALL, nImage)
+            SendMessage(hwnd, WM_SETICON, ICON_SMALL, nImage)
         End If
     End Sub
 
@@ -210,7 +209,6 @@ Public Module MyMsg
         Dim ClassName As String
         Dim mWidth, mHeight As Integer
         Dim lWindowHWND As Integer
-        Dim lResult As Integer
         Dim tW As WINDOWPLACEMENT
 
         ' Only activation is handled; any other code falls through and returns 0.
@@ -226,19 +224,18 @@ Public Module MyMsg
             ' The default 0,0 leaves the box where Windows places it; for example, 100,-100 also
             ' sums to 0 and is not moved.
             If _mLeft + _mTop > 0 Then
-                lResult = GetWindowPlacement(lWindowHWND, tW)
+                GetWindowPlacement(lWindowHWND, tW)
                 ' For example, Left 100 and Right 420 give a width of 320; the box keeps its size
                 ' and only its position changes.
                 mWidth = tW.rcNormalPosition.Right_Renamed - tW.rcNormalPosition.Left_Renamed
                 mHeight = tW.rcNormalPosition.Bottom - tW.rcNormalPosition.Top
-                lResult = MoveWindow(lWindowHWND, _mLeft, _mTop, mWidth, mHeight, -1)
+                MoveWindow(lWindowHWND, _mLeft, _mTop, mWidth, mHeight, -1)
             End If
             If Len(_sIcon) > 0 Then
                 Dim nImage As Integer
-                Dim nResult As Integer
                 nImage = LoadImage(0, _sIcon, ImageCursor, LR_LOADFROMFILE, LR_LOADFROMFILE, LR_LOADFROMFILE)
                 If nImage <> 0 Then
-                    nResult = SendMessage(lWindowHWND, WM_SETICON, ICON_SMALL, nImage)
+                    SendMessage(lWindowHWND, WM_SETICON, ICON_SMALL, nImage)
                 End If
             End If
             ' The hook unhooks itself on the first activation, so it customises the box once per
