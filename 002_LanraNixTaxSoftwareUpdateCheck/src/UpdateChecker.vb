@@ -86,7 +86,7 @@ Public Class UpdateChecker
                 If Not String.IsNullOrEmpty(fileName) Then
                     Dim startPath As String = My.Application.Info.DirectoryPath & "\" & path
                     ClearFolder(startPath)
-                    Dim url_path As Object = startPath & "\" & fileName
+                    Dim downloadPath As Object = startPath & "\" & fileName
 
                     waitUntil = DateTime.Now + refreshWait
                     _download = Task.Run(Function()
@@ -95,7 +95,7 @@ Public Class UpdateChecker
                                              AddHandler client.DownloadFileCompleted, AddressOf OnDownloadFileCompleted
 
                                              RaiseEvent DownloadFileStarted(Me)
-                                             client.DownloadFileAsync(New Uri(Information.PAGE_URL), url_path)
+                                             client.DownloadFileAsync(New Uri(Information.PAGE_URL), downloadPath)
                                          End Function)
                 End If
             End If
@@ -110,9 +110,9 @@ Public Class UpdateChecker
         NewVersionFile = String.Empty
         If CanPerformCheck() Then
             Try
-                Dim Version As ReturnInformation = webService.Invoke(_productId, _version)
-                If Version.NEW_VERSION_AVAILABLE Then
-                    Dim uri As New Uri(Version.PAGE_URL)
+                Dim information As ReturnInformation = webService.Invoke(_productId, _version)
+                If information.NEW_VERSION_AVAILABLE Then
+                    Dim uri As New Uri(information.PAGE_URL)
                     NewVersionFile = Path.GetFileName(uri.LocalPath)
                 End If
 
