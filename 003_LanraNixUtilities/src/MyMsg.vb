@@ -98,10 +98,9 @@ Public Module MyMsg
     ''' </summary>
     Public Sub SetFormIcon(ByVal hwnd As Integer, ByVal sIcon As String)
         Dim nImage As Integer
-        Dim nResult As Integer
         nImage = LoadImage(0, sIcon, ImageCursor, LR_LOADFROMFILE, LR_LOADFROMFILE, LR_LOADFROMFILE)
         If nImage <> 0 Then
-            nResult = SendMessage(hwnd, WM_SETICON, ICON_SMALL, nImage)
+            SendMessage(hwnd, WM_SETICON, ICON_SMALL, nImage)
         End If
     End Sub
 
@@ -159,12 +158,12 @@ Public Module MyMsg
             End If
         End If
 
-        Dim VBForm As Integer
+        Dim hInstance As Integer
         Dim MyThread As Integer
 
         ' user32/kernel32 exist only on Windows; elsewhere (Mono) WinForms shows the box.
         If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Return WinFormsMsgBox(sPrompt, sTitle, lStyle, sText1, sText2, sText3)
-        VBForm = GetWindowLong(hwndThreadOwner, GWL_HINSTANCE)
+        hInstance = GetWindowLong(hwndThreadOwner, GWL_HINSTANCE)
         MyThread = GetCurrentThreadId()
 
         ' The desktop is the owner, so the box is not tied to any application form.
@@ -172,7 +171,7 @@ Public Module MyMsg
         MSGHOOK.HwndOwner = hwndOwner
         ' The hook is installed for this thread only, just before MessageBox, so it sees the box
         ' being activated.
-        MSGHOOK.HHook = SetWindowsHookEx(HCBT_ACTIVATE, AddressOf MsgBoxHookProc, VBForm, MyThread)
+        MSGHOOK.HHook = SetWindowsHookEx(WH_CBT, AddressOf MsgBoxHookProc, hInstance, MyThread)
         ' MessageBox blocks until the box closes, and its return code maps directly onto
         ' MsgBoxResult.
         XMsgBox = CType(MessageBox(hwndOwner, sPrompt, sTitle, lStyle), MsgBoxResult)
@@ -210,7 +209,6 @@ Public Module MyMsg
         Dim ClassName As String
         Dim mWidth, mHeight As Integer
         Dim lWindowHWND As Integer
-        Dim lResult As Integer
         Dim tW As WINDOWPLACEMENT
 
         ' Only activation is handled; any other code falls through and returns 0.
@@ -226,19 +224,18 @@ Public Module MyMsg
             ' The default 0,0 leaves the box where Windows places it; for example, 100,-100 also
             ' sums to 0 and is not moved.
             If _mLeft + _mTop > 0 Then
-                lResult = GetWindowPlacement(lWindowHWND, tW)
+                GetWindowPlacement(lWindowHWND, tW)
                 ' For example, Left 100 and Right 420 give a width of 320; the box keeps its size
                 ' and only its position changes.
                 mWidth = tW.rcNormalPosition.Right_Renamed - tW.rcNormalPosition.Left_Renamed
                 mHeight = tW.rcNormalPosition.Bottom - tW.rcNormalPosition.Top
-                lResult = MoveWindow(lWindowHWND, _mLeft, _mTop, mWidth, mHeight, -1)
+                MoveWindow(lWindowHWND, _mLeft, _mTop, mWidth, mHeight, -1)
             End If
             If Len(_sIcon) > 0 Then
                 Dim nImage As Integer
-                Dim nResult As Integer
                 nImage = LoadImage(0, _sIcon, ImageCursor, LR_LOADFROMFILE, LR_LOADFROMFILE, LR_LOADFROMFILE)
                 If nImage <> 0 Then
-                    nResult = SendMessage(lWindowHWND, WM_SETICON, ICON_SMALL, nImage)
+                    SendMessage(lWindowHWND, WM_SETICON, ICON_SMALL, nImage)
                 End If
             End If
             ' The hook unhooks itself on the first activation, so it customises the box once per
