@@ -28,8 +28,8 @@ namespace ImportExport.Calvitro
             new ExcelTemplate().CreateTemplate(types, fileNameAndPath, excluded, supplementalTabs);
             SpreadsheetDocument spreadsheetDocument = this.LoadExcelFile(fileNameAndPath);
             this.WriteData(spreadsheetDocument.WorkbookPart, types, data);
-            ((OpenXmlPartRootElement)spreadsheetDocument.WorkbookPart.Workbook).Save();
-            ((OpenXmlPackage)spreadsheetDocument).Dispose();
+            spreadsheetDocument.WorkbookPart.Workbook.Save();
+            spreadsheetDocument.Dispose();
         }
 
         private List<Type> GetTypes(List<object> data)
@@ -42,7 +42,7 @@ namespace ImportExport.Calvitro
                 if (!dictionary.ContainsKey(dataInterfaceType))
                     dictionary.Add(dataInterfaceType, dataInterfaceType);
             }
-            return dictionary.Select<KeyValuePair<Type, Type>, Type>((Func<KeyValuePair<Type, Type>, Type>)(q => q.Key)).ToList<Type>();
+            return dictionary.Select<KeyValuePair<Type, Type>, Type>(q => q.Key).ToList<Type>();
         }
 
         /// <summary>
@@ -52,8 +52,8 @@ namespace ImportExport.Calvitro
         private Type GetDataInterfaceType(Type type)
         {
             Type dataInterfaceType = type;
-            Type interfaceType = type.GetInterfaces().FirstOrDefault<Type>((Func<Type, bool>)(q => q.CustomAttributes.Where<CustomAttributeData>((Func<CustomAttributeData, bool>)(r => r.AttributeType.Name.Equals("DataInterfaceAttribute"))).Any<CustomAttributeData>()));
-            if (interfaceType != (Type)null)
+            Type interfaceType = type.GetInterfaces().FirstOrDefault<Type>(q => q.CustomAttributes.Where<CustomAttributeData>(r => r.AttributeType.Name.Equals("DataInterfaceAttribute")).Any<CustomAttributeData>());
+            if (interfaceType != null)
                 return interfaceType;
             return dataInterfaceType;
         }
@@ -64,13 +64,13 @@ namespace ImportExport.Calvitro
           WorkbookPart workbookpart,
           Sheet sheet)
         {
-            return ((WorksheetPart)((OpenXmlPartContainer)workbookpart).GetPartById((string)sheet.Id)).Worksheet;
+            return ((WorksheetPart)workbookpart.GetPartById(sheet.Id)).Worksheet;
         }
 
         public static Dictionary<string, Worksheet> GetNamedWorksheets(
           WorkbookPart workbookpart)
         {
-            return ((IEnumerable<Sheet>)((OpenXmlElement)workbookpart.Workbook.Sheets).Elements<Sheet>()).Select<Sheet, KeyValuePair<string, Worksheet>>((Func<Sheet, KeyValuePair<string, Worksheet>>)(sheet => new KeyValuePair<string, Worksheet>((string)sheet.Name, ExportExcelData.GetWorkSheetFromSheet(workbookpart, sheet)))).ToDictionary<KeyValuePair<string, Worksheet>, string, Worksheet>((Func<KeyValuePair<string, Worksheet>, string>)(kvp => kvp.Key), (Func<KeyValuePair<string, Worksheet>, Worksheet>)(kvp => kvp.Value));
+            return workbookpart.Workbook.Sheets.Elements<Sheet>().Select<Sheet, KeyValuePair<string, Worksheet>>(sheet => new KeyValuePair<string, Worksheet>(sheet.Name, ExportExcelData.GetWorkSheetFromSheet(workbookpart, sheet))).ToDictionary<KeyValuePair<string, Worksheet>, string, Worksheet>(kvp => kvp.Key, kvp => kvp.Value);
         }
 
         /// <summary>
@@ -98,13 +98,13 @@ namespace ImportExport.Calvitro
             foreach (Type type1 in types)
             {
                 Type type = type1;
-                List<object> list1 = data.Where<object>((Func<object, bool>)(q => type.IsInstanceOfType(q))).ToList<object>();
+                List<object> list1 = data.Where<object>(q => type.IsInstanceOfType(q)).ToList<object>();
                 TabData tabData = TypeToTabData.Extract(type);
                 // Throws if the template has no tab whose name equals the type's display name.
                 SheetData firstChild = namedWorksheets[tabData.DisplayName].GetFirstChild<SheetData>();
                 // Header cells in the column-name row hold property names; their order sets column
                 // order. A missing header row throws here.
-                List<Cell> list2 = ((IEnumerable<Cell>)firstChild.Elements<Row>().FirstOrDefault<Row>((Func<Row, bool>)(r => (uint)r.RowIndex == ImportConstants.ColumnNameRow)).Elements<Cell>()).ToList<Cell>();
+                List<Cell> list2 = firstChild.Elements<Row>().FirstOrDefault<Row>(r => (uint)r.RowIndex == ImportConstants.ColumnNameRow).Elements<Cell>().ToList<Cell>();
                 uint num = ImportConstants.DataStartRow;
                 foreach (object obj in list1)
                 {
@@ -129,7 +129,7 @@ namespace ImportExport.Calvitro
                         PropertyInfo property = obj.GetType().GetProperty(str1);
                         // Headers with no matching property are skipped without advancing
                         // columnNumber, so later cells shift left of their header.
-                        if (!(property == (PropertyInfo)null))
+                        if (!(property == null))
                         {
                             Type type2 = property.PropertyType;
                             object obj1 = property.GetValue(obj);
@@ -141,11 +141,11 @@ namespace ImportExport.Calvitro
                                 if (obj1 != null)
                                 {
                                     cell1.CellValue = new CellValue(this.ValueToString(obj1));
-                                    cell1.DataType = (EnumValue<CellValues>)this.CellValueForType(obj1);
+                                    cell1.DataType = this.CellValueForType(obj1);
                                 }
                                 cell1.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
                                 ++columnNumber;
-                                ((OpenXmlCompositeElement)row).AppendChild<Cell>(cell1);
+                                row.AppendChild<Cell>(cell1);
                             }
                             else
                             {
@@ -158,15 +158,15 @@ namespace ImportExport.Calvitro
                                     cell1.CellValue = new CellValue("TRUE");
                                     // The type passed is the enum, which maps to String, so TRUE
                                     // is stored as text.
-                                    cell1.DataType = (EnumValue<CellValues>)this.CellValueForType(obj1);
+                                    cell1.DataType = this.CellValueForType(obj1);
                                 }
                                 cell1.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
                                 ++columnNumber;
-                                ((OpenXmlCompositeElement)row).AppendChild<Cell>(cell1);
+                                row.AppendChild<Cell>(cell1);
                             }
                         }
                     }
-                    ((OpenXmlCompositeElement)firstChild).AppendChild<Row>(row);
+                    firstChild.AppendChild<Row>(row);
                     ++num;
                 }
             }
@@ -222,7 +222,7 @@ namespace ImportExport.Calvitro
                     str = !(bool)obj ? "FALSE" : "TRUE";
                     break;
                 case "Decimal":
-                    str = ((Decimal)obj).ToString((IFormatProvider)CultureInfo.CurrentCulture);
+                    str = ((Decimal)obj).ToString(CultureInfo.CurrentCulture);
                     break;
                 case "DateTime":
                     str = ((DateTime)obj).ToShortDateString();
