@@ -79,15 +79,15 @@ namespace ImportExport.Calvitro
         /// </summary>
         private string GetExcelColumnName(uint columnNumber)
         {
-            uint num1 = columnNumber;
+            uint dividend = columnNumber;
             string excelColumnName = string.Empty;
-            while (num1 > 0U)
+            while (dividend > 0U)
             {
-                uint num2 = (num1 - 1U) % 26U;
-                excelColumnName = Convert.ToChar(65U + num2).ToString() + excelColumnName;
+                uint modulo = (dividend - 1U) % 26U;
+                excelColumnName = Convert.ToChar(65U + modulo).ToString() + excelColumnName;
                 // Subtracting the remainder before dividing keeps 26 at Z instead of rolling to A
                 // plus a carry.
-                num1 = (num1 - num2) / 26U;
+                dividend = (dividend - modulo) / 26U;
             }
             return excelColumnName;
         }
@@ -98,76 +98,76 @@ namespace ImportExport.Calvitro
             foreach (Type type1 in types)
             {
                 Type type = type1;
-                List<object> list1 = data.Where<object>(q => type.IsInstanceOfType(q)).ToList<object>();
+                List<object> records = data.Where<object>(q => type.IsInstanceOfType(q)).ToList<object>();
                 TabData tabData = TypeToTabData.Extract(type);
                 // Throws if the template has no tab whose name equals the type's display name.
-                SheetData firstChild = namedWorksheets[tabData.DisplayName].GetFirstChild<SheetData>();
+                SheetData sheetData = namedWorksheets[tabData.DisplayName].GetFirstChild<SheetData>();
                 // Header cells in the column-name row hold property names; their order sets column
                 // order. A missing header row throws here.
-                List<Cell> list2 = firstChild.Elements<Row>().FirstOrDefault<Row>(r => (uint)r.RowIndex == ImportConstants.ColumnNameRow).Elements<Cell>().ToList<Cell>();
-                uint num = ImportConstants.DataStartRow;
-                foreach (object obj in list1)
+                List<Cell> headerCells = sheetData.Elements<Row>().FirstOrDefault<Row>(r => (uint)r.RowIndex == ImportConstants.ColumnNameRow).Elements<Cell>().ToList<Cell>();
+                uint rowIndex = ImportConstants.DataStartRow;
+                foreach (object record in records)
                 {
                     Row row = new Row();
-                    row.RowIndex = num;
+                    row.RowIndex = rowIndex;
                     uint columnNumber = 1;
-                    foreach (Cell cell in list2)
+                    foreach (Cell cell in headerCells)
                     {
-                        bool flag = false;
-                        string str1 = cell.CellValue.InnerText;
-                        string str2 = string.Empty;
+                        bool isOptionColumn = false;
+                        string propertyName = cell.CellValue.InnerText;
+                        string enumMemberName = string.Empty;
                         // A header like Name.Value marks an option column: the part after the dot
                         // is an enum member, and the cell reads TRUE only when the property holds
                         // that member.
-                        if (str1.Contains('.'))
+                        if (propertyName.Contains('.'))
                         {
-                            string[] strArray = str1.Split('.');
-                            str1 = strArray[0];
-                            str2 = strArray[1];
-                            flag = true;
+                            string[] strArray = propertyName.Split('.');
+                            propertyName = strArray[0];
+                            enumMemberName = strArray[1];
+                            isOptionColumn = true;
                         }
-                        PropertyInfo property = obj.GetType().GetProperty(str1);
+                        PropertyInfo property = record.GetType().GetProperty(propertyName);
                         // Headers with no matching property are skipped without advancing
                         // columnNumber, so later cells shift left of their header.
                         if (!(property == null))
                         {
-                            Type type2 = property.PropertyType;
-                            object obj1 = property.GetValue(obj);
-                            if (!flag)
+                            Type propertyType = property.PropertyType;
+                            object propertyValue = property.GetValue(record);
+                            if (!isOptionColumn)
                             {
-                                Cell cell1 = new Cell();
+                                Cell dataCell = new Cell();
                                 // A null value still writes an empty cell so the column position
                                 // is kept.
-                                if (obj1 != null)
+                                if (propertyValue != null)
                                 {
-                                    cell1.CellValue = new CellValue(this.ValueToString(obj1));
-                                    cell1.DataType = this.CellValueForType(obj1);
+                                    dataCell.CellValue = new CellValue(this.ValueToString(propertyValue));
+                                    dataCell.DataType = this.CellValueForType(propertyValue);
                                 }
-                                cell1.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
+                                dataCell.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
                                 ++columnNumber;
-                                row.AppendChild<Cell>(cell1);
+                                row.AppendChild<Cell>(dataCell);
                             }
                             else
                             {
                                 // Compares as int, so the property must be an int-backed enum; a
                                 // null value or an unknown member name throws.
-                                bool flag1 = (int)Enum.Parse(type2, str2) == (int)obj1;
-                                Cell cell1 = new Cell();
-                                if (flag1)
+                                bool isSelected = (int)Enum.Parse(propertyType, enumMemberName) == (int)propertyValue;
+                                Cell dataCell = new Cell();
+                                if (isSelected)
                                 {
-                                    cell1.CellValue = new CellValue("TRUE");
+                                    dataCell.CellValue = new CellValue("TRUE");
                                     // The type passed is the enum, which maps to String, so TRUE
                                     // is stored as text.
-                                    cell1.DataType = this.CellValueForType(obj1);
+                                    dataCell.DataType = this.CellValueForType(propertyValue);
                                 }
-                                cell1.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
+                                dataCell.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
                                 ++columnNumber;
-                                row.AppendChild<Cell>(cell1);
+                                row.AppendChild<Cell>(dataCell);
                             }
                         }
                     }
-                    firstChild.AppendChild<Row>(row);
-                    ++num;
+                    sheetData.AppendChild<Row>(row);
+                    ++rowIndex;
                 }
             }
         }
