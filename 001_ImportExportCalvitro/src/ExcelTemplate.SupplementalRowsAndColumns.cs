@@ -150,12 +150,11 @@ public partial class ExcelTemplate
     Column AddColumn(ColumnInfo info, uint columnNumber)
     {
         // The width comes from content length, and CustomWidth is set so the spreadsheet keeps it.
-        double maxWidth = GetColumnWidth(info);
         return new Column()
         {
             Min = columnNumber,
             Max = columnNumber,
-            Width = maxWidth,
+            Width = GetColumnWidth(info),
             BestFit = true,
             CustomWidth = true
         };

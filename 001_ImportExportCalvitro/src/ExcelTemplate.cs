@@ -85,7 +85,6 @@ namespace ImportExport.Calvitro
                         }
                         else
                         {
-                            var maxEnumValueLength = GetColumnWidth(column);
                             // An enum column becomes one spreadsheet column per value, with
                             // "NoSelection" left out. This filter and its ordering must match the
                             // three row generators, or widths and cells fall on the wrong columns.

@@ -51,11 +51,10 @@ namespace ImportExport.Calvitro
         /// </summary>
         private Type GetDataInterfaceType(Type type)
         {
-            Type dataInterfaceType = type;
             Type interfaceType = type.GetInterfaces().FirstOrDefault<Type>(q => q.CustomAttributes.Where<CustomAttributeData>(r => r.AttributeType.Name.Equals("DataInterfaceAttribute")).Any<CustomAttributeData>());
             if (interfaceType != null)
                 return interfaceType;
-            return dataInterfaceType;
+            return type;
         }
 
         private SpreadsheetDocument LoadExcelFile(string fileNameAndPath) => SpreadsheetDocument.Open(fileNameAndPath, true);
@@ -95,9 +94,8 @@ namespace ImportExport.Calvitro
         private void WriteData(WorkbookPart workbookpart, List<Type> types, List<object> data)
         {
             Dictionary<string, Worksheet> namedWorksheets = ExportExcelData.GetNamedWorksheets(workbookpart);
-            foreach (Type type1 in types)
+            foreach (Type type in types)
             {
-                Type type = type1;
                 List<object> records = data.Where<object>(q => type.IsInstanceOfType(q)).ToList<object>();
                 TabData tabData = TypeToTabData.Extract(type);
                 // Throws if the template has no tab whose name equals the type's display name.
