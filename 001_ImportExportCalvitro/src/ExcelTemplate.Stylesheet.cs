@@ -30,19 +30,19 @@ namespace ImportExport.Calvitro
                 Box(true, false, false, true), Box(false, false, false, true), Box(false, true, false, true));
 
             var xfs = Enumerable.Range(0, 40).Select(_ => Xf(0, 0, 0)).ToArray();
-            xfs[2] = Xf(1, 3, 1);
-            xfs[4] = Xf(1, 2, 1);
-            xfs[13] = Xf(2, 0, 1);
-            xfs[17] = Xf(0, 0, 1);
-            xfs[19] = Xf(1, 4, 1);
-            xfs[26] = Xf(3, 0, 1);
-            xfs[28] = Xf(1, 0, 1);
+            xfs[DataDividerRowStyleId] = Xf(1, 3, 1);
+            xfs[DataColumnRowStyleId] = Xf(1, 2, 1);
+            xfs[ExampleDataRowStyleId] = Xf(2, 0, 1);
+            xfs[SuppDataRowStyleId] = Xf(0, 0, 1);
+            xfs[SuppDataHeaderStyleId] = Xf(1, 4, 1);
+            xfs[FriendlyNameRequiredStyleId] = Xf(3, 0, 1);
+            xfs[FriendlyNameStyleId] = Xf(1, 0, 1);
             uint[] box = { 2, 3, 4, 5, 0, 6, 7, 8, 9 };
             for (var i = 0; i < box.Length; i++)
             {
-                xfs[31 + i] = Xf(0, 5, box[i]);
+                xfs[SuppNotesStyleId + i] = Xf(0, 5, box[i]);
             }
-            xfs[31].Append(new Alignment { WrapText = true, Vertical = VerticalAlignmentValues.Top });
+            xfs[SuppNotesStyleId].Append(new Alignment { WrapText = true, Vertical = VerticalAlignmentValues.Top });
 
             return new Stylesheet(
                 fonts, fills, borders,

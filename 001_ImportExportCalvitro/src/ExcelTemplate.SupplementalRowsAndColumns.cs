@@ -61,7 +61,7 @@ public partial class ExcelTemplate
                 cell.CellReference = GetExcelColumnName(columnIndex) + rowIndex;
                 // Style ids 31 to 39 are fixed indices into the workbook's stylesheet and must
                 // stay in step with it.
-                cell.StyleIndex = 31;
+                cell.StyleIndex = SuppNotesStyleId;
                 calvitroRow.AppendChild(cell);
                 columnIndex++;
 
