@@ -175,14 +175,14 @@ public partial class ExcelTemplate
     }
     double GetColumnWidth(ColumnInfo colInfo)
     {
-        const double MAX_WIDTH = 18;
+        const double MIN_WIDTH = 18;
         int length = colInfo.MaxLength;
         if (length > 40)
         {
             length = 40;
         }
         // Widths are clamped to 18..40. Example: MaxLength 10 gives 18, 25 gives 25, 60 gives 40.
-        return Math.Max(MAX_WIDTH, length);
+        return Math.Max(MIN_WIDTH, length);
     }
     string GetExcelColumnName(uint columnNumber)
     {

@@ -19,10 +19,10 @@ namespace ImportExport.Calvitro
                                           .Select(q => new
                                           {
                                               Interface = q,
-                                              DisplayOrderAttrbibute = q.GetCustomAttributes()
+                                              DisplayOrderAttribute = q.GetCustomAttributes()
                                                   .FirstOrDefault(a => a.GetType().Name.Equals("DisplayOrderAttribute"))
                                           })
-                                          .Select(q => new { Interface = q.Interface, DisplayOrder = q.DisplayOrderAttrbibute == null ? 0 : (int)q.DisplayOrderAttrbibute.GetType().GetProperty("DisplayOrder").GetValue(q.DisplayOrderAttrbibute) })
+                                          .Select(q => new { Interface = q.Interface, DisplayOrder = q.DisplayOrderAttribute == null ? 0 : (int)q.DisplayOrderAttribute.GetType().GetProperty("DisplayOrder").GetValue(q.DisplayOrderAttribute) })
                                           .OrderBy(o => o.DisplayOrder)
                                           .Select(q => q.Interface)
                                           .ToList())
@@ -137,17 +137,17 @@ namespace ImportExport.Calvitro
                     // SheetProperties is appended first so it comes before Columns and SheetData,
                     // as the worksheet schema requires.
                     var sheetProperties = new SheetProperties();
-                    var tabColor1 = new TabColor() { Theme = 5U, Tint = -0.249977111117893D };
-                    sheetProperties.Append(new OpenXmlElement[] { tabColor1 });
+                    var tabColor = new TabColor() { Theme = 5U, Tint = -0.249977111117893D };
+                    sheetProperties.Append(new OpenXmlElement[] { tabColor });
                     worksheet.Append(new OpenXmlElement[] { sheetProperties });
-                    var mergeCells1 = new MergeCells() { Count = 1U };
+                    var mergeCells = new MergeCells() { Count = 1U };
                     // Places the merged note area on the supplemental sheet: rows 2 to 11,
                     // starting one blank column past the last header column and spanning eight
                     // columns. With 3 headers, column 5 is E and column 12 is L, which gives
                     // "E2:L11".
-                    var cell1 = $"{GetExcelColumnName((uint)(suppTab.DataHeader.Length + 2))}2:{GetExcelColumnName((uint)(suppTab.DataHeader.Length + 9))}11";
-                    var mergeCell1 = new MergeCell() { Reference = cell1 };
-                    mergeCells1.Append(new OpenXmlElement[] { mergeCell1 });
+                    var notesRange = $"{GetExcelColumnName((uint)(suppTab.DataHeader.Length + 2))}2:{GetExcelColumnName((uint)(suppTab.DataHeader.Length + 9))}11";
+                    var mergeCell = new MergeCell() { Reference = notesRange };
+                    mergeCells.Append(new OpenXmlElement[] { mergeCell });
 
 
                     for (int i = 0; i < suppTab.DataHeader.Length; i++)
@@ -163,7 +163,7 @@ namespace ImportExport.Calvitro
 
                     // MergeCells is appended after SheetData, following the order the worksheet
                     // schema requires.
-                    worksheet.Append(new OpenXmlElement[] { mergeCells1 });
+                    worksheet.Append(new OpenXmlElement[] { mergeCells });
 
                     var sheet = new Sheet()
                     {
