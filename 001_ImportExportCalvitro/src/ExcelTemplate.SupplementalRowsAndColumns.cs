@@ -61,7 +61,7 @@ public partial class ExcelTemplate
                 cell.CellReference = GetExcelColumnName(columnIndex) + rowIndex;
                 // Style ids 31 to 39 are fixed indices into the workbook's stylesheet and must
                 // stay in step with it.
-                cell.StyleIndex = 31;
+                cell.StyleIndex = SuppNotesStyleId;
                 calvitroRow.AppendChild(cell);
                 columnIndex++;
 
@@ -150,12 +150,11 @@ public partial class ExcelTemplate
     Column AddColumn(ColumnInfo info, uint columnNumber)
     {
         // The width comes from content length, and CustomWidth is set so the spreadsheet keeps it.
-        double maxWidth = GetColumnWidth(info);
         return new Column()
         {
             Min = columnNumber,
             Max = columnNumber,
-            Width = maxWidth,
+            Width = GetColumnWidth(info),
             BestFit = true,
             CustomWidth = true
         };
@@ -176,14 +175,14 @@ public partial class ExcelTemplate
     }
     double GetColumnWidth(ColumnInfo colInfo)
     {
-        const double MAX_WIDTH = 18;
+        const double MIN_WIDTH = 18;
         int length = colInfo.MaxLength;
         if (length > 40)
         {
             length = 40;
         }
         // Widths are clamped to 18..40. Example: MaxLength 10 gives 18, 25 gives 25, 60 gives 40.
-        return Math.Max(MAX_WIDTH, length);
+        return Math.Max(MIN_WIDTH, length);
     }
     string GetExcelColumnName(uint columnNumber)
     {
