@@ -122,9 +122,8 @@ namespace ImportExport.Calvitro
                     var columnNames = columnNameCells.Select(q => GetCellValue(q, shareTablePart)).ToList();
                     var columnNameCellLookup = columnNameCells.ToDictionary(q => GetCellValue(q, shareTablePart), q => q);
 
-                    // Rows are taken after the divider row, but cells are addressed with a counter
-                    // starting at the data start row, so the two constants must agree and data
-                    // rows must be contiguous; a skipped row shifts every later row's references.
+                    // Rows are taken after the divider row, and cells are addressed with each
+                    // row's own index, so rows omitted from the sheet do not shift references.
                     var dataRows = sheetData.Elements<Row>().Where(q => q.RowIndex > ImportConstants.DataDividerRow).ToList();
                     uint rowIndex = ImportConstants.DataStartRow;                                     
                     var concreteType = interfaceToConcreteTypes[intType];
@@ -136,6 +135,7 @@ namespace ImportExport.Calvitro
                     var itemId = 0;
                     foreach (var dataRow in dataRows)
                     {
+                        rowIndex = dataRow.RowIndex.Value;
                         var exceptionList = new List<ImportException>();
                         var item = Activator.CreateInstance(concreteType);
                         var atLeastOneCellPopulated = false;
@@ -322,7 +322,7 @@ namespace ImportExport.Calvitro
                     }
                     break;
                 case "System.Decimal":
-                    if (decimal.TryParse(cellValue, out decimal d))
+                    if (decimal.TryParse(cellValue, NumberStyles.Number, CultureInfo.InvariantCulture, out decimal d))
                     {
                         // Amounts keep two decimals with halves rounded away from zero: 2.345
                         // becomes 2.35, -2.345 becomes -2.35.
@@ -368,9 +368,15 @@ namespace ImportExport.Calvitro
 
                     break;
                 case "System.Guid":
-                    // Guid.Parse throws on malformed text, which is not collected as a message and
-                    // aborts the import.
-                    info.SetValue(item, Guid.Parse(cellValue));
+                    // Malformed text is collected as a message for the row.
+                    if (Guid.TryParse(cellValue, out Guid g))
+                    {
+                        info.SetValue(item, g);
+                    }
+                    else
+                    {
+                        exceptionList.Add(new ImportException(type.Name, info.Name, $"Please enter a valid value."));
+                    }
                     break;
             }
             return atLeastOneCellPopulated;
