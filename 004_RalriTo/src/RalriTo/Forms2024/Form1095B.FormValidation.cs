@@ -1998,130 +1998,130 @@ namespace RalriTo.Forms2024
                 "Only one letter is allowed in Middle initial field in Part IV Covered Individuals.",
                 nameof(Covered_MiddleInitial18_)
             );
-            // Validate Covered_DOB1_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB1_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB1_ is not empty.
-                !Covered_DOB1_.IsEmpty() && !Covered_DOB1_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 23c. 'Covered Individual 1 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB1_.IsEmpty() && !Covered_DOB1_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 23c. 'Covered Individual 1 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB1_)
             );
-            // Validate Covered_DOB2_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB2_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB2_ is not empty.
-                !Covered_DOB2_.IsEmpty() && !Covered_DOB2_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 24c. 'Covered Individual 2 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB2_.IsEmpty() && !Covered_DOB2_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 24c. 'Covered Individual 2 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB2_)
             );
-            // Validate Covered_DOB3_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB3_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB3_ is not empty.
-                !Covered_DOB3_.IsEmpty() && !Covered_DOB3_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 25c. 'Covered Individual 3 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB3_.IsEmpty() && !Covered_DOB3_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 25c. 'Covered Individual 3 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB3_)
             );
-            // Validate Covered_DOB4_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB4_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB4_ is not empty.
-                !Covered_DOB4_.IsEmpty() && !Covered_DOB4_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 26c. 'Covered Individual 4 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB4_.IsEmpty() && !Covered_DOB4_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 26c. 'Covered Individual 4 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB4_)
             );
-            // Validate Covered_DOB5_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB5_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB5_ is not empty.
-                !Covered_DOB5_.IsEmpty() && !Covered_DOB5_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 27c. 'Covered Individual 5 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB5_.IsEmpty() && !Covered_DOB5_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 27c. 'Covered Individual 5 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB5_)
             );
-            // Validate Covered_DOB6_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB6_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB6_ is not empty.
-                !Covered_DOB6_.IsEmpty() && !Covered_DOB6_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 28c. 'Covered Individual 6 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB6_.IsEmpty() && !Covered_DOB6_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 28c. 'Covered Individual 6 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB6_)
             );
-            // Validate Covered_DOB7_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB7_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB7_ is not empty.
-                !Covered_DOB7_.IsEmpty() && !Covered_DOB7_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 29c. 'Covered Individual 7 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB7_.IsEmpty() && !Covered_DOB7_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 29c. 'Covered Individual 7 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB7_)
             );
-            // Validate Covered_DOB8_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB8_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB8_ is not empty.
-                !Covered_DOB8_.IsEmpty() && !Covered_DOB8_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 30c. 'Covered Individual 8 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB8_.IsEmpty() && !Covered_DOB8_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 30c. 'Covered Individual 8 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB8_)
             );
-            // Validate Covered_DOB9_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB9_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB9_ is not empty.
-                !Covered_DOB9_.IsEmpty() && !Covered_DOB9_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 31c. 'Covered Individual 9 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB9_.IsEmpty() && !Covered_DOB9_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 31c. 'Covered Individual 9 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB9_)
             );
-            // Validate Covered_DOB10_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB10_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB10_ is not empty.
-                !Covered_DOB10_.IsEmpty() && !Covered_DOB10_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 32c. 'Covered Individual 10 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB10_.IsEmpty() && !Covered_DOB10_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 32c. 'Covered Individual 10 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB10_)
             );
-            // Validate Covered_DOB11_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB11_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB11_ is not empty.
-                !Covered_DOB11_.IsEmpty() && !Covered_DOB11_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 33c. 'Covered Individual 11 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB11_.IsEmpty() && !Covered_DOB11_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 33c. 'Covered Individual 11 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB11_)
             );
-            // Validate Covered_DOB12_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB12_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB12_ is not empty.
-                !Covered_DOB12_.IsEmpty() && !Covered_DOB12_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 34c. 'Covered Individual 12 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB12_.IsEmpty() && !Covered_DOB12_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 34c. 'Covered Individual 12 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB12_)
             );
-            // Validate Covered_DOB13_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB13_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB13_ is not empty.
-                !Covered_DOB13_.IsEmpty() && !Covered_DOB13_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 35c. 'Covered Individual 13 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB13_.IsEmpty() && !Covered_DOB13_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 35c. 'Covered Individual 13 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB13_)
             );
-            // Validate Covered_DOB14_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB14_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB14_ is not empty.
-                !Covered_DOB14_.IsEmpty() && !Covered_DOB14_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 36c. 'Covered Individual 14 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB14_.IsEmpty() && !Covered_DOB14_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 36c. 'Covered Individual 14 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB14_)
             );
-            // Validate Covered_DOB15_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB15_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB15_ is not empty.
-                !Covered_DOB15_.IsEmpty() && !Covered_DOB15_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 37c. 'Covered Individual 15 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB15_.IsEmpty() && !Covered_DOB15_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 37c. 'Covered Individual 15 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB15_)
             );
-            // Validate Covered_DOB16_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB16_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB16_ is not empty.
-                !Covered_DOB16_.IsEmpty() && !Covered_DOB16_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 38c. 'Covered Individual 16 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB16_.IsEmpty() && !Covered_DOB16_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 38c. 'Covered Individual 16 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB16_)
             );
-            // Validate Covered_DOB17_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB17_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB17_ is not empty.
-                !Covered_DOB17_.IsEmpty() && !Covered_DOB17_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 39c. 'Covered Individual 17 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB17_.IsEmpty() && !Covered_DOB17_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 39c. 'Covered Individual 17 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB17_)
             );
-            // Validate Covered_DOB18_ to only accept dates between 1903 and 2023.
+            // Validate Covered_DOB18_ to only accept dates between 1903 and 2024.
             ValidateTrue(
                 // Only validate if Covered_DOB18_ is not empty.
-                !Covered_DOB18_.IsEmpty() && !Covered_DOB18_.IsBetween("1-1-1903", "12-31-2023"),
-                "Please enter a valid date between the years 1903 and 2023 in Box 40c. 'Covered Individual 18 DOB (if SSN or other TIN is not available)'.",
+                !Covered_DOB18_.IsEmpty() && !Covered_DOB18_.IsBetween("1-1-1903", "12-31-2024"),
+                "Please enter a valid date between the years 1903 and 2024 in Box 40c. 'Covered Individual 18 DOB (if SSN or other TIN is not available)'.",
                 nameof(Covered_DOB18_)
             );
         }
