@@ -65,6 +65,7 @@ Public Class UpdateChecker
 
         If CanPerformCheck() Then
             Try
+                RemoveHandler webService.CheckForInvokeCompleted, AddressOf webservice_CheckForUpdateCompleted
                 AddHandler webService.CheckForInvokeCompleted, AddressOf webservice_CheckForUpdateCompleted
                 webService.InvokeAsync(_productId, _version)
 
