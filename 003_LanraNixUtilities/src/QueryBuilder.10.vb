@@ -12,7 +12,7 @@ Partial Public Class QueryBuilder
     ''' </summary>
     Public Shared Function CreateTable1095C() As String
         Return "BEGIN TRANSACTION;				
-                DROP TABLE IrsFormData1095C;
+                DROP TABLE IF EXISTS IrsFormData1095C;
                 CREATE TABLE IrsFormData1095C (
                     Id                     INTEGER        PRIMARY KEY AUTOINCREMENT NOT NULL,
                     RecipientId            INTEGER        NOT NULL,
