@@ -208,7 +208,7 @@ Partial Public Class QueryBuilder
         If formType <> "W-2" Then
             strQuery += " and frm.IsCorrected = 0 "
         Else
-            strQuery += " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
+            strQuery += " and (frm.AmtWages NOT NULL AND frm.AmtWages <> '') "
         End If
 
         If (isCalvitro = 0) Then
