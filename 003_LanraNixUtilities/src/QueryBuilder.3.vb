@@ -458,7 +458,7 @@ Partial Public Class QueryBuilder
                                     AmtProceeds, AmtCost, AmtMarketDiscount, AmtWashSales, IsShortTerm, IsLongTerm, IsOrdinary,
                                     IsIrsReported, AmtFederalTax, IsNoncovered, IsGrossProceeds, IsNetProceeds, IsLossNotAllowed,
                                     AmtCurrentClosedContract, AmtPriorOpenContract, AmtCurrentOpenContract, AmtAggregateProfit,
-                                    IsCollectibles, IsQOF, AmtBartering,
+                                    IsCollectibles, 0, AmtBartering,
                                     State1, State2, StateIdNo1, StateIdNo2, StateTaxWithheld1, StateTaxWithheld2,
                                     IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsCalviTro, IsFinished
                                FROM sqlitestudio_temp_table;
