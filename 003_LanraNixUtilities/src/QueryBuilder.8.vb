@@ -39,10 +39,18 @@ Partial Public Class QueryBuilder
             sSQL &= "'" & EscapeSqlText(statecode) & "' as StateCodeReported, '" & EscapeSqlText(stateid) & "' as StateIdReported, "
         End If
 
-        ' Each state and local total adds slot 1 and slot 2, so both boxes on a statement count.
-        ' SUM of a column that is NULL in every row gives NULL, and NULL plus a number stays NULL.
+        Dim stateSlot1 As String = "1"
+        Dim stateSlot2 As String = "1"
+        If statecodeCorrected.Length > 0 Then
+            stateSlot1 = "(w2c.StateCode1Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode1Reported = '" & EscapeSqlText(statecode) & "')"
+            stateSlot2 = "(w2c.StateCode2Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode2Reported = '" & EscapeSqlText(statecode) & "')"
+        End If
+
+        ' Each state and local total adds slot 1 and slot 2; with a state filter, a state slot
+        ' counts only when its state codes match the filter.
+        ' A slot whose sum is NULL in every row counts as 0 in the total.
         ' Example: a StateTax1 sum of 500 and a StateTax2 sum of 300 give SumStateTaxReported 800,
-        ' but if every AmtStateTax2Reported is NULL the total is NULL.
+        ' and if every AmtStateTax2Reported is NULL the total is 500.
         sSQL &= "SUM(w2c.WagesReported) as SumWagesReported, 
                 SUM(w2c.FederalTaxReported) as SumFedTaxTWHReported, 
                 SUM(w2c.SSWagesReported) as SumSSWagesReported, 
@@ -53,10 +61,10 @@ Partial Public Class QueryBuilder
                 SUM(w2c.AllocatedTipsReported) as SumAllocatedTipsReported, 
                 SUM(w2c.DependentCareReported) as SumDependentCareBenefitsReported, 
                 SUM(w2c.NonqualifiedPlansReported) as SumNonqualifiedPlansReported, 
-                SUM(w2c.AmtStateTax1Reported) + SUM(w2c.AmtStateTax2Reported) as SumStateTaxReported, 
-                SUM(w2c.AmtStateWages1Reported) + SUM(w2c.AmtStateWages2Reported) as SumStateWagesReported, 
-                SUM(w2c.AmtLocalWages1Reported) + SUM(w2c.AmtLocalWages2Reported) as SumLocalWagesReported, 
-                SUM(w2c.AmtLocalTax1Reported) + SUM(w2c.AmtLocalTax2Reported) as SumLocalTaxReported,  
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateTax1Reported end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateTax2Reported end), 0) as SumStateTaxReported, 
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateWages1Reported end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateWages2Reported end), 0) as SumStateWagesReported, 
+                IFNULL(SUM(w2c.AmtLocalWages1Reported), 0) + IFNULL(SUM(w2c.AmtLocalWages2Reported), 0) as SumLocalWagesReported, 
+                IFNULL(SUM(w2c.AmtLocalTax1Reported), 0) + IFNULL(SUM(w2c.AmtLocalTax2Reported), 0) as SumLocalTaxReported,  
                 SUM(w2c.WagesCorrect) as SumWagesCorrect, 
                 SUM(w2c.FederalTaxCorrect) as SumFedTaxTWHCorrect, 
                 SUM(w2c.SSWagesCorrect) as SumSSWagesCorrect, 
@@ -67,10 +75,10 @@ Partial Public Class QueryBuilder
                 SUM(w2c.AllocatedTipsCorrect) as SumAllocatedTipsCorrect, 
                 SUM(w2c.DependentCareCorrect) as SumDependentCareBenefitsCorrect, 
                 SUM(w2c.NonqualifiedPlansCorrect) as SumNonqualifiedPlansCorrect, 
-                SUM(w2c.AmtStateTax1Correct) + SUM(w2c.AmtStateTax2Correct) as SumStateTaxCorrect, 
-                SUM(w2c.AmtStateWages1Correct) + SUM(w2c.AmtStateWages2Correct) as SumStateWagesCorrect, 
-                SUM(w2c.AmtLocalWages1Correct) + SUM(w2c.AmtLocalWages2Correct) as SumLocalWagesCorrect, 
-                SUM(w2c.AmtLocalTax1Correct) + SUM(w2c.AmtLocalTax2Correct) as SumLocalTaxCorrect  
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateTax1Correct end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateTax2Correct end), 0) as SumStateTaxCorrect, 
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateWages1Correct end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateWages2Correct end), 0) as SumStateWagesCorrect, 
+                IFNULL(SUM(w2c.AmtLocalWages1Correct), 0) + IFNULL(SUM(w2c.AmtLocalWages2Correct), 0) as SumLocalWagesCorrect, 
+                IFNULL(SUM(w2c.AmtLocalTax1Correct), 0) + IFNULL(SUM(w2c.AmtLocalTax2Correct), 0) as SumLocalTaxCorrect  
                 
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2CPerRecipientPerFiler w2c on r.Id = w2c.PERSID 
