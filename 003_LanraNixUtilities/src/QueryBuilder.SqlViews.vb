@@ -75,9 +75,8 @@ Partial Public Class QueryBuilder
 		' totalled. IsFinished is in the GROUP BY, so a payer's finished and unfinished forms
 		' fall into separate groups instead of being summed together. NumberMortgage counts a
 		' form with a NULL NumberOfMortgage as one mortgage, so forms holding 2, NULL and 3
-		' give 6. CountOfCOMPFEDID counts the rows where the payer Phone is not NULL. Phone is
-		' the same in every row of a group, so this equals the number of finished forms, or 0
-		' when the payer has no phone. Printf returns text, so the amount columns compare and
+		' give 6. CountOfCOMPFEDID counts the finished forms in the group.
+		' Printf returns text, so the amount columns compare and
 		' sort as strings. With a format such as '%.2f', amounts of 1000 and 234.5 sum to the
 		' text '1234.50'. A SUM over only NULL amounts stays NULL. This script joins neither
 		' lkupCountry nor the recipient BusinessEntity, so it also counts forms whose
@@ -94,7 +93,7 @@ Partial Public Class QueryBuilder
                Printf(" & DecimalString & ", SUM(t1098.AmtInsurance)) AS INSURANCE,
                Printf(" & DecimalString & ", SUM(t1098.AmtPointPaid)) AS POINTPAID,
                SUM(IfNull(t1098.NumberOfMortgage, 1)) AS NumberMortgage,
-               COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+               COUNT(t1098.Id) AS CountOfCOMPFEDID
             FROM Filer
                INNER JOIN
                Recipient ON Filer.Id = Recipient.FilerId
