@@ -158,7 +158,7 @@ Public Module StringUtil
 	Public Function CorrectFormatSsn(strIn As String) As String
 		Dim strTmp As String = strIn
 		Dim sNewchar As String = "-"
-		Dim sOldchar As String = ""
+		Dim sOldchar As String = If(InStr(strIn, "/") > 0, "/", If(InStr(strIn, ".") > 0, ".", ""))
 		CorrectFormatSsn = strIn
 		If Len(strIn) = 0 Then Exit Function
 
