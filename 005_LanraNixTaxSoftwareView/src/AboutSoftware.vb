@@ -59,6 +59,7 @@ Friend Class AboutSoftware
             }
             fXlKey.lbXLkey.Text = Vm.KeyTestEntry
             fXlKey.ShowDialog()
+            fXlKey.Dispose()
             ' This window closes once the modal dialog returns, whatever its result.
             Me.Close()
         End If
