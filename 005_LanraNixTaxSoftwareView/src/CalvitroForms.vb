@@ -289,7 +289,7 @@ Public Class CalvitroForms
                     Dim i As Integer
                     ' cboPayer gets its ValueMember before its DataSource, so SelectedValue is the Id
                     ' as soon as the box is bound (under Mono no later change event would load the lists).
-                    If Integer.TryParse(cboPayer.SelectedValue.ToString, i) Then                 ' when filter kicks in the selected value goes to null and crashes. added the check.
+                    If cboPayer.SelectedValue IsNot Nothing AndAlso Integer.TryParse(cboPayer.SelectedValue.ToString, i) Then                 ' when filter kicks in the selected value goes to null and crashes. added the check.
 
                         RemoveHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
                         RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
@@ -331,6 +331,7 @@ Public Class CalvitroForms
                         RecipientsEfiled.SelectedIndex = -1
 
                         AddHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
+                        AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                     End If
                 Else
                     cboPayer.Text = ""
@@ -360,12 +361,12 @@ Public Class CalvitroForms
                 Exit Sub
             End If
         End If
-        If cboForm.SelectedItem Is Nothing Then
+        If cboForm.SelectedItem Is Nothing AndAlso Not Me.Text.Contains("Export") Then
             MsgBox("Please select a tax form type.", MsgBoxStyle.Exclamation, "E-file My Forms")
             Exit Sub
         End If
         Dim frm As CalvitroProgress
-        Vm.ResetDataTable(cboForm.SelectedItem.ToString)
+        If cboForm.SelectedItem IsNot Nothing Then Vm.ResetDataTable(cboForm.SelectedItem.ToString)
         Vm.BaseUrl = BaseUrl
         Vm.PartnerSite = PartnerSite
         Vm.CalvitroResult = String.Empty
@@ -690,11 +691,16 @@ Public Class CalvitroForms
                     RecipientsEfiled.ValueMember = "id"
                     RecipientsToCalvitro.DisplayMember = "EntityName1"
                     RecipientsToCalvitro.ValueMember = "id"
+                    RemoveHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
+                    RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                     RecipientsToCalvitro.DataSource = Vm.GetPayersToExport(0)
                     RecipientsEfiled.DataSource = Vm.GetPayersToExport(1)
 
                     RecipientsToCalvitro.SelectedIndex = -1
                     RecipientsEfiled.SelectedIndex = -1
+
+                    AddHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
+                    AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                 End If
 
             End If
@@ -738,11 +744,16 @@ Public Class CalvitroForms
                         RecipientsEfiled.ValueMember = "id"
                         RecipientsToCalvitro.DisplayMember = "EntityName1"
                         RecipientsToCalvitro.ValueMember = "id"
+                        RemoveHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
+                        RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                         RecipientsToCalvitro.DataSource = Vm.GetFilerByFormType(cboForm.SelectedItem.ToString, 0)
                         RecipientsEfiled.DataSource = Vm.GetFilerByFormType(cboForm.SelectedItem.ToString, 1)
 
                         RecipientsToCalvitro.SelectedIndex = -1
                         RecipientsEfiled.SelectedIndex = -1
+
+                        AddHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
+                        AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                     End If
                 End If
             End If
