@@ -49,6 +49,7 @@ Partial Public Class CalvitroReport
     End Sub
 
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
+        If cboPayer.SelectedValue Is Nothing Then Return
         ''' initialize report
         With _Viewer
             .StrTaxForm = _form
