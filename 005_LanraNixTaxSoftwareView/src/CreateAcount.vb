@@ -131,7 +131,6 @@ Public Class CreateAcount
                     CalvitroMenu(True)
                 ElseIf v = "ValidUser" Then
                     Vm.CreateNewCalvitroAccount(eSend, currCalvitroSite, True, $"{currCalvitroSite}/forgot-password", True)
-                    GetLoginin = "getchange"
                     CreateAccountStep31.Label6.Text = "Valid E-File Account"
                     CreateAccountStep31.lblAccountMsg.Visible = False
                     CreateAccountStep31.lbCreateAcct.Visible = False
@@ -146,6 +145,7 @@ Public Class CreateAcount
                     Else
                         btnNextStep.Text = "E-file My Forms"
                     End If
+                    GetLoginin = "getchange"
                 ElseIf v = "InValidUser" Then
                     Dim gToken As String = GetToken(mAuthorization, baseUrl, currCalvitroSite)
                     ' With String, "= Nothing" is also true for an empty string, so an empty token
