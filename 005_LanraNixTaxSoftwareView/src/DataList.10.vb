@@ -102,7 +102,7 @@ Partial Friend Class DataList
                     End If
                 End If
             Case IrsFormType.IrsFormW3c
-                Dim w3cUc As New IrsFormW3CUc
+                Dim w3cUc As IrsFormW3CUc = IrsFormW3Cuc1
                 If cboCompany.SelectedIndex > 0 Then
                     ' Unlike W-3, the W-3C grid is always refilled, whatever IsFilingMethodChanged
                     ' says.
