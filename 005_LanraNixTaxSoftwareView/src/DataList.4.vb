@@ -97,7 +97,7 @@ Partial Friend Class DataList
           Select Case payerFiler.StateOrProvince
             Case "GU", "PR", "MP", "VI", "AS" 'Guam, Puerto Rico, Northern Mariana Islands, Virgin Islands, and American Samoa.
               MsgBox("Form W-2 cannot be filed with these states: American Samoa, Guam, Northern Mariana Islands, Puerto Rico, and Virgin Islands.", MsgBoxStyle.Critical, "W-2")
-              Exit Sub
+              canChangeSelection = False
           End Select
         Case IrsFormType.Form1098
           IrsForm1098Uc1.ResetWithoutRecipient()
