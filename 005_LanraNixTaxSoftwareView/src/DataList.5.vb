@@ -11,8 +11,8 @@ Friend Partial Class DataList
     Inherits Form
 
     Private Sub Set1094B()
-        IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod())
         If SelectedFiler IsNot Nothing Then
+            IrsForm1094Bvb1.SetTaxForm(IrsForm1094Bvb1.GetFormType, SelectedFiler.Id, GetFillingMethod())
             ' Printing needs both a chosen payer and at least one row in the ready-for-filing
             ' grid.
             If txtCompList.Text <> SelectPayer AndAlso dgvRecipFormsReadyForFiling.RowCount <> 0 Then
