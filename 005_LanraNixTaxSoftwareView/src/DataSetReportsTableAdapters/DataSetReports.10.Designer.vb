@@ -191,11 +191,11 @@ Namespace DataSetReportsTableAdapters
                 "                         FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, "& _ 
                 "FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, "& _ 
                 "FilerEntity.AddressStateOrProvince AS FilerState, "& _ 
-                "FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "& _ 
+                "FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "& _ 
                 "                         RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, "& _ 
                 "RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, "& _ 
                 "RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, "& _ 
-                "RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, "& _ 
+                "RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, "& _ 
                 "RecipientEntity.PersNameMiddle AS R_MNAME, "& _ 
                 "                         RecipientEntity.PersNameSuffix AS R_SUFFIX, cap99.ClientId AS ID_CLIENT, "& _ 
                 "cap99.AccountNumber AS ACCT_NO, ifnull(cap99.ExchangeDate, '') AS ExchangeDate, cap99.AmtAggregate, "& _ 
@@ -392,7 +392,7 @@ Namespace DataSetReportsTableAdapters
             Me._commandCollection(0).CommandText = "SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, Cap99.IsFinished AS FINISHED, "& _ 
                 "FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, Filer"& _ 
                 "Entity.TaxId AS FEDERALID, SUM(Cap99.AmtAggregate) AS AmtAggregate, SUM(Cap99.Nu"& _ 
-                "mberOfShares) AS NumberOfShares, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID"& vbCrLf & _ 
+                "mberOfShares) AS NumberOfShares, COUNT(*) AS CountOfCOMPFEDID"& vbCrLf & _ 
                 "FROM            Filer INNER JOIN"& vbCrLf & _ 
                 "                         Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"& vbCrLf & _ 
                 "                         BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"& vbCrLf & _ 
