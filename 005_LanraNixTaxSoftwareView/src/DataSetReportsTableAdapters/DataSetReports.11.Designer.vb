@@ -411,8 +411,8 @@ Namespace DataSetReportsTableAdapters
                 "StateRefunds) AS StateRefunds, SUM(g99.AmtFederalTax) AS FederalTax, SUM(g99.Amt"& _ 
                 "RTAA) AS RTAA, SUM(g99.AmtGrants) AS Grants, SUM(g99.AmtAgriculture) AS Agricultu"& _ 
                 "re, SUM(g99.AmtMarketGain) AS MarketGain, SUM(g99.StateTaxWithheld1) AS StateTaxW"& _ 
-                "ithheld1, SUM(g99.StateTaxWithheld2) AS StateTaxWithheld2, COUNT(FilerEntity.Pho"& _ 
-                "ne) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id"& _ 
+                "ithheld1, SUM(g99.StateTaxWithheld2) AS StateTaxWithheld2, COUNT(g99.Recipi"& _ 
+                "entId) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id"& _ 
                 " = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerEntity ON Filer.Filer"& _ 
                 "EntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         IrsFormData1099G AS g99 ON Recipient.Id = "& _ 
                 "g99.RecipientId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"GROUP BY FilerEntity.EntityName1, FilerEntity.EntityName2, FilerEntity.Comp"& _ 
