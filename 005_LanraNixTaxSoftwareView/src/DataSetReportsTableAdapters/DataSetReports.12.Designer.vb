@@ -186,12 +186,12 @@ Namespace DataSetReportsTableAdapters
                 "FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, "& _ 
                 "FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, "& _ 
                 "FilerEntity.AddressStateOrProvince AS FilerState, "& _ 
-                "FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, "& _ 
+                "FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, "& _ 
                 "FilerEntity.Phone,                          "& _ 
                 "RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, "& _ 
                 "RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, "& _ 
                 "RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, "& _ 
-                "RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, "& _ 
+                "RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, "& _ 
                 "RecipientEntity.PersNameMiddle AS R_MNAME,                          "& _ 
                 "RecipientEntity.PersNameSuffix AS R_SUFFIX, a99.ClientId AS ID_CLIENT, "& _ 
                 "a99.AccountNumber AS ACCT_NO, ifnull(a99.AcquisitionDate, '') AS AcquisitionDate, "& _ 
