@@ -193,13 +193,13 @@ Namespace DataSetReportsTableAdapters
                 "iceCode AS Location, FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLi"& _ 
                 "ne1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
                 "     FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS"& _ 
-                " FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostal"& _ 
+                " FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostal"& _ 
                 "Code AS FilerZip, FilerEntity.Phone, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity"& _ 
                 ".PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetL"& _ 
                 "ine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, Recipien"& _ 
                 "tEntity.AddressCity AS RecCity, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity"& _ 
-                ".AddressStateOrProvince AS RecState, RecipientEntity.AddressCountryCode + ',  ' "& _ 
-                "+ RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS"& _ 
+                ".AddressStateOrProvince AS RecState, RecipientEntity.AddressCountryCode || ',  ' "& _ 
+                "|| RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS"& _ 
                 " R_MNAME, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.PersNameSuffix AS R_SUFFIX, L99.C"& _ 
                 "lientId AS ID_CLIENT, L99.AccountNumber AS ACCT_NO, L99.IsQualifiedContract, L99."& _ 
                 "AmtGrossBenefits AS GrossBenefits, L99.AmtDeathBenefits AS DeathBenefits, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"     "& _ 
@@ -400,7 +400,7 @@ Namespace DataSetReportsTableAdapters
             Me._commandCollection(0).CommandText = "SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, ltc99.IsFinished AS FINISHED,"& _ 
                 " FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, Fil"& _ 
                 "erEntity.TaxId AS FEDERALID, SUM(ltc99.AmtGrossBenefits) AS GrossBenefits, SUM(l"& _ 
-                "tc99.AmtDeathBenefits) AS DeathBenefits, COUNT(FilerEntity.Phone) AS CountOfCOMP"& _ 
+                "tc99.AmtDeathBenefits) AS DeathBenefits, COUNT(Filer.Id) AS CountOfCOMP"& _ 
                 "FEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         BusinessEntity AS FilerEntity ON Filer.FilerEntityId = Fi"& _ 
