@@ -201,12 +201,12 @@ Namespace DataSetReportsTableAdapters
                 "2, FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, Filer"& _ 
                 "Entity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRL"& _ 
                 "N2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS "& _ 
-                "FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCo"& _ 
+                "FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCo"& _ 
                 "de AS FilerZip, FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNAME, Reci"& _ 
                 "pient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, Recipient"& _ 
                 "Entity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity"& _ 
                 ", RecipientEntity.AddressStateOrProvince AS RecState, RecipientEntity.AddressCou"& _ 
-                "ntryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, RecipientEnt"& _ 
+                "ntryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, RecipientEnt"& _ 
                 "ity.PersNameMiddle AS R_MNAME, RecipientEntity.PersNameSuffix AS R_SUFFIX, O99.C"& _ 
                 "lientId AS ID_CLIENT, O99.AccountNumber AS ACCT_NO, O99.IsFATCA, O99.IsSecondTax"& _ 
                 "IdNoticed AS IsSecondNoticed, O99.AmtOriginalIssue AS OriginalIssue, O99.AmtPerio"& _ 
@@ -423,7 +423,7 @@ Namespace DataSetReportsTableAdapters
                 "id.AmtAcquisition) AS Acquisition, SUM(Oid.AmtUsTreasury) AS UsTreasury, SUM(Oid"& _ 
                 ".AmtExpenses) AS Expenses, SUM(Oid.AmtBondPremium) AS BondPremium, SUM(Oid.AmtEx"& _ 
                 "emptOID) AS ExemptOID, SUM(Oid.StateTaxWithheld1) AS StateTaxWithheld1, SUM(Oid."& _ 
-                "StateTaxWithheld2) AS StateTaxWithheld2, COUNT(FilerEntity.Phone) AS CountOfCOMP"& _ 
+                "StateTaxWithheld2) AS StateTaxWithheld2, COUNT(Recipient.Id) AS CountOfCOMP"& _ 
                 "FEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.I"& _ 
                 "d = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerE"& _ 
                 "ntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         I"& _ 
