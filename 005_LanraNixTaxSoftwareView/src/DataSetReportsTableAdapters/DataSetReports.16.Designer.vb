@@ -186,11 +186,11 @@ Namespace DataSetReportsTableAdapters
                 " FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, F"& _ 
                 "ilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity"& _ 
                 ", FilerEntity.AddressStateOrProvince AS FilerState, FilerEntity.AddressCountryCo"& _ 
-                "de + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "& "                        "& _ 
+                "de || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "& "                        "& _ 
                 " RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntit"& _ 
                 "y.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAd"& _ 
                 "dress2, RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrPr"& _ 
-                "ovince AS RecState, RecipientEntity.AddressCountryCode + ',  ' + RecipientEntit"& _ 
+                "ovince AS RecState, RecipientEntity.AddressCountryCode || ',  ' || RecipientEntit"& _ 
                 "y.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME, "& "                        "& _ 
                 " RecipientEntity.PersNameSuffix AS R_SUFFIX, sa99.ClientId AS ID_CLIENT, sa99.Ac"& _ 
                 "countNumber AS ACCT_NO, sa99.AmtGrossDistribution AS GrossDistribution, sa99.Amt"& _ 
@@ -391,7 +391,7 @@ Namespace DataSetReportsTableAdapters
                 "FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, Filer"& _ 
                 "Entity.TaxId AS FEDERALID, SUM(sa99.AmtGrossDistribution) AS GrossDistribution, "& _ 
                 "SUM(sa99.AmtEarnings) AS Earnings, SUM(sa99.AmtFairMaket) AS FairMaket, COUNT(Fi"& _ 
-                "lerEntity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                "& _ 
+                "ler.Id) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                "& _ 
                 "         Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"         "& _ 
                 "                BusinessEntity AS FilerEntity ON Filer.FilerEntityId = Filer"& _ 
                 "Entity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         IrsFormData1099Sa AS sa99 O"& _ 
