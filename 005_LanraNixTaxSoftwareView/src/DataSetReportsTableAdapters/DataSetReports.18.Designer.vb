@@ -186,13 +186,13 @@ Namespace DataSetReportsTableAdapters
                 "                         FilerEntity.TaxId AS FEDERALID, FilerEntity.Addres"& _ 
                 "sStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEnti"& _ 
                 "ty.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS FilerState, F"& _ 
-                "ilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, Fil"& _ 
+                "ilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, Fil"& _ 
                 "erEntity.Phone, "& _ 
                 "                         RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id"& _ 
                 " AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.A"& _ 
                 "ddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, Recipie"& _ 
                 "ntEntity.AddressStateOrProvince AS RecState, RecipientEntity.AddressCountryCode "& _ 
-                "+ ',  ' + RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle"& _ 
+                "|| ',  ' || RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle"& _ 
                 " AS R_MNAME, "& _ 
                 "                         RecipientEntity.PersNameSuffix AS R_SUFFIX, f22.Clien"& _ 
                 "tId AS ID_CLIENT, f22.AccountNumber AS ACCT_NO, ifnull(f22.Dategranted, '') AS Da"& _ 
@@ -396,7 +396,7 @@ Namespace DataSetReportsTableAdapters
                 "Entity.TaxId AS FEDERALID, SUM(f22.AmtFMVGrant) AS FMVGrant, SUM(f22.AmtFMVExerc"& _ 
                 "ise) AS FMVExercise, SUM(f22.AmtExercisePrice) AS ExercisePrice, SUM(f22.NumberO"& _ 
                 "fShares) AS Shares, SUM(f22.AmtDeterminedOption) AS DeterminedOption, COUNT(Filer"& _ 
-                "Entity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      "& _ 
+                ".Id) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      "& _ 
                 "   Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS Filer"& _ 
                 "Entity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         IrsFormD"& _ 
                 "ata3922 AS f22 ON Recipient.Id = f22.RecipientId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"GROUP BY FilerEntity.EntityName1, FilerEntity.EntityN"& _ 
