@@ -198,12 +198,12 @@ Namespace DataSetReportsTableAdapters
                 ", FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, FilerE"& _ 
                 "ntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRL"& _ 
                 "N2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS "& _ 
-                "FilerState,            FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPost"& _ 
+                "FilerState,            FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPost"& _ 
                 "alCode AS FilerZip, FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNAME, "& _ 
                 "Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, Recip"& _ 
                 "ientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS Rec"& _ 
                 "City,            RecipientEntity.AddressStateOrProvince AS RecState, Recipien"& _ 
-                "tEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, Rec"& _ 
+                "tEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, Rec"& _ 
                 "ipientEntity.PersNameMiddle AS R_MNAME,            "& _ 
                 "RecipientEntity.PersNameSuffix AS R_SUFFIX, w2g.ClientId AS ID_CLIENT, w2g.AmtRe"& _ 
                 "portWinnings AS ReportWinnings, ifnull(w2g.DateWon, '') AS DateWon, w2g.WagerType"& _ 
@@ -412,7 +412,7 @@ Namespace DataSetReportsTableAdapters
                 "FederalTax) AS FederalTax, SUM(w2g.AmtWagerWinnings) AS WagerWinnings, SUM(w2g.St"& _ 
                 "ateWinnings) AS StateWinnings, SUM(w2g.StateTaxWithheld) AS StateTaxWithheld, SUM"& _ 
                 "(w2g.LocalWinnings) AS LocalWinnings, SUM(w2g.LocalTaxWithheld) AS LocalTaxWithhe"& _ 
-                "ld, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            Filer INNER JOI"& _ 
+                "ld, COUNT(*) AS CountOfCOMPFEDID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            Filer INNER JOI"& _ 
                 "N  Recipient ON Filer.Id = Recipient.FilerId INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         B"& _ 
                 "usinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER "& _ 
                 "JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         IrsFormDataW2g AS w2g ON Recipient.Id = w2g.Recipi"& _ 
