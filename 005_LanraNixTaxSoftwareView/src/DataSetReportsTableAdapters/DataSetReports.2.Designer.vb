@@ -433,10 +433,10 @@ Namespace DataSetReportsTableAdapters
             Me._commandCollection(0).CommandText =  _
                 "SELECT        Filer.Id AS COMPFEDID, FilerEntity.EntityName1 AS P_NAME, FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, " & _ 
                 "FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS FilerState, " & _ 
-                "FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, RecipientEntity.TaxId AS R_SSN, RecipientEntity.PersNameFirst AS R_FNAME, " & _ 
+                "FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, RecipientEntity.TaxId AS R_SSN, RecipientEntity.PersNameFirst AS R_FNAME, " & _ 
                 "RecipientEntity.PersNameLast AS R_LNAME, RecipientEntity.PersNameMiddle AS R_MNAME, RecipientEntity.PersNameSuffix AS R_SUFFIX, Recipient.Id AS PERSID, " & _ 
                 "RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, " & _ 
-                "RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, W2.IsFinished AS FINISHED, W2.ClientId AS ID_CLIENT, W2.ControlNo AS ACCT_NO, " & _ 
+                "RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, W2.IsFinished AS FINISHED, W2.ClientId AS ID_CLIENT, W2.ControlNo AS ACCT_NO, " & _ 
                 "W2.AmtWages AS Wages, W2.AmtFedIncomeTWH AS FEDTX_WH, W2.AmtSSWages AS SS_WAGES, W2.AmtSSTWH AS SSTX_WH, W2.AmtMedicareWagesTips AS MED_WAGES, W2.AmtMedicareTWH AS MEDTX_WH, " & _ 
                 "W2.AmtSSTips AS SS_TIPS, W2.AmtAllocatedTips AS ALLOC_TIPS, W2.AmtDependentCareBenefits AS DEP_BENF, W2.AmtNonqualifiedPlans AS NON_PLAN, W2.VerificationCode, " & _ 
                 "W2.CodeA, W2.CodeB, W2.CodeC, W2.CodeD, W2.AmtA, W2.AmtB, W2.AmtC, W2.AmtD, W2.CodeAyear, W2.CodeBYear, W2.CodeCYear, W2.CodeDYear, " & _ 
