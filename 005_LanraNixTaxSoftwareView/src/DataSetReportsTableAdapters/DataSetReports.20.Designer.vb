@@ -201,12 +201,12 @@ Namespace DataSetReportsTableAdapters
                 ", FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, FilerE"& _ 
                 "ntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRL"& _ 
                 "N2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS "& _ 
-                "FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalC"& _ 
+                "FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalC"& _ 
                 "ode AS FilerZip, FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNAME, Rec"& _ 
                 "ipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, Recipien"& _ 
                 "tEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCit"& _ 
                 "y, RecipientEntity.AddressStateOrProvince AS RecState, RecipientEntity.AddressCo"& _ 
-                "untryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, RecipientEn"& _ 
+                "untryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, RecipientEn"& _ 
                 "tity.PersNameMiddle AS R_MNAME, RecipientEntity.PersNameSuffix AS R_SUFFIX, f98."& _ 
                 "ClientId AS ID_CLIENT, f98.AccountNumber AS ACCT_NO, f98.AmtIraContributions AS I"& _ 
                 "raContributions, f98.AmtRollover AS Rollover, f98.AmtRothIraConversion AS RothIra"& _ 
@@ -427,7 +427,7 @@ Namespace DataSetReportsTableAdapters
                 ") AS SEP, SUM(f5498.AmtSIMPLE) AS AmtSIMPLE, SUM(f5498.AmtRothIRA) AS RothIRA, SU"& _ 
                 "M(f5498.AmtRMD) AS AmtRMD, SUM(f5498.AmtPostponed) AS Postponed, SUM(f5498.AmtRep"& _ 
                 "ayments) AS Repayments, SUM(f5498.AmtAssetFairMarket) AS AssetFairMarket, COUNT("& _ 
-                "FilerEntity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM       "& _ 
+                "f5498.RecipientId) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM       "& _ 
                 "     Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipien"& _ 
                 "t ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"         "& _ 
                 "                BusinessEntity AS FilerEntity ON Filer.FilerEntityId = Filer"& _ 
