@@ -181,13 +181,13 @@ Public Class viewForm5498EsaPerRecipientPerFilerTableAdapter
             "                         Filer"& _ 
             "Entity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEnt"& _ 
             "ity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, Filer"& _ 
-            "Entity.AddressStateOrProvince AS FilerState, FilerEntity.AddressCountryCode + ',"& _ 
-            "  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "& _ 
+            "Entity.AddressStateOrProvince AS FilerState, FilerEntity.AddressCountryCode || ',"& _ 
+            "  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "& _ 
             "                         "& _ 
             "RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, Recipie"& _ 
             "ntEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 A"& _ 
             "S RecAddress2, RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressSt"& _ 
-            "ateOrProvince AS RecState, RecipientEntity.AddressCountryCode + ',  ' + Recipien"& _ 
+            "ateOrProvince AS RecState, RecipientEntity.AddressCountryCode || ',  ' || Recipien"& _ 
             "tEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME, "& _ 
             "                         RecipientEntity.PersNameSuffix AS R_SUFFIX, es"& _ 
             "a98.ClientId AS ID_CLIENT, esa98.AccountNumber AS ACCT_NO, esa98.AmtESA, esa98.A"& _ 
@@ -383,7 +383,7 @@ Public Class IrsForm5498EsaTotalsTableAdapter
         Me._commandCollection(0).CommandText = "SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, esa98.IsFinished AS FINISHED"& _ 
             ", FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, Fi"& _ 
             "lerEntity.TaxId AS FEDERALID, SUM(esa98.AmtESA) AS AmtESA, SUM(esa98.AmtRollover"& _ 
-            ") AS Rollover, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            Filer"& _ 
+            ") AS Rollover, COUNT(*) AS CountOfCOMPFEDID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM            Filer"& _ 
             " INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" "& _ 
             "                        Recipient ON Filer.Id = Recipient.FilerId INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "              "& _ 
             "           BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LE"& _ 
