@@ -187,13 +187,13 @@ Namespace DataSetReportsTableAdapters
                 "                          "& _ 
                 "FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.Ad"& _ 
                 "dressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity"& _ 
-                ".AddressStateOrProvince AS FilerState, FilerEntity.AddressCountryCode + ',  ' + "& _ 
+                ".AddressStateOrProvince AS FilerState, FilerEntity.AddressCountryCode || ',  ' || "& _ 
                 "FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone,"& _ 
                 "                          "& _ 
                 "RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEn"& _ 
                 "tity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS Re"& _ 
                 "cAddress2, RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateO"& _ 
-                "rProvince AS RecState, RecipientEntity.AddressCountryCode + ',  ' + RecipientEnt"& _ 
+                "rProvince AS RecState, RecipientEntity.AddressCountryCode || ',  ' || RecipientEnt"& _ 
                 "ity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME,"& _ 
                 "                          "& _ 
                 "RecipientEntity.PersNameSuffix AS R_SUFFIX, sa98.ClientId AS ID_C"& _ 
@@ -400,7 +400,7 @@ Namespace DataSetReportsTableAdapters
                 "Entity.TaxId AS FEDERALID, SUM(sa98.AmtTotalContributions) AS TotalContributions"& _ 
                 ", SUM(sa98.AmtContributionCurrentYear) AS ContributionCurrentYear, SUM(sa98.AmtC"& _ 
                 "ontributionNextYear) AS ContributionNextYear, SUM(sa98.AmtRollover) AS Rollover,"& _ 
-                " SUM(sa98.AmtFairMarket) AS FairMarket, COUNT(FilerEntity.Phone) AS CountOfCOMPF"& _ 
+                " SUM(sa98.AmtFairMarket) AS FairMarket, COUNT(*) AS CountOfCOMPF"& _ 
                 "EDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
