@@ -414,13 +414,13 @@ Namespace DataSetReportsTableAdapters
                 "lerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, Filer"& _ 
                 "Entity.AddressStreetLine2 AS P_ADDRLN2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                     "& _ 
                 "    FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS Fil"& _ 
-                "erState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCod"& _ 
+                "erState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCod"& _ 
                 "e AS FilerZip, FilerEntity.Phone, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity"& _ 
                 ".AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAdd"& _ 
                 "ress2, RecipientEntity.AddressCity AS RecCity, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         "& _ 
                 "RecipientEntity.AddressStateOrProvince AS RecState, RecipientEntity.AddressCountry"& _ 
-                "Code + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMidd"& _ 
+                "Code || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMidd"& _ 
                 "le AS R_MNAME, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.PersNameSuffix AS R_SUFFIX, t1098t.ClientId AS ID_CLIENT, t1098t"& _ 
                 ".IsSolicitedTIN AS IsValidSsn, t1098t.ServiceProvider, t1098t.AccountNumber AS AC"& _ 
