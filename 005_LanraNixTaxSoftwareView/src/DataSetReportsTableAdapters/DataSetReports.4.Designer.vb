@@ -193,7 +193,7 @@ Namespace DataSetReportsTableAdapters
                 " AS P_NAME2, FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERA"& _ 
                 "LID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2"& _ 
                 " AS P_ADDRLN2,                FilerEntity.AddressCity AS FilerCity, FilerEntity.Add"& _ 
-                "ressStateOrProvince AS FilerState, FilerEntity.AddressCountryCode + ',  ' + Filer"& _ 
+                "ressStateOrProvince AS FilerState, FilerEntity.AddressCountryCode || ',  ' || Filer"& _ 
                 "Entity.AddressPostalCode AS FilerZip, FilerEntity.Phone,                         "& _ 
                 " RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntit"& _ 
                 "y.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAd"& _ 
