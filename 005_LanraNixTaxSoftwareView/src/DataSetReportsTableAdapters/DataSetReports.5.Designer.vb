@@ -415,7 +415,7 @@ Namespace DataSetReportsTableAdapters
                 "ent.Id AS PERSID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.Ad"& _ 
                 "dressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, Recipie"& _ 
                 "ntEntity.AddressStateOrProvince AS RecState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.Address"& _ 
-                "CountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, Recipien"& _ 
+                "CountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, Recipien"& _ 
                 "tEntity.PersNameMiddle AS R_MNAME,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.PersNameSuffix AS R_SUFFIX,"& _ 
                 " b99.ClientId AS ID_CLIENT, b99.AccountNumber AS ACCT_NO, b99.IsFATCA AS FATCA, "& _ 
                 "b99.IsSecondTaxIdNoted AS TIN_2, b99.CUSIP, b99.FORM8949Code, b99.FORM8949CodeDe"& _ 
