@@ -204,12 +204,12 @@ Namespace DataSetReportsTableAdapters
                 "_NAME2, FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, F"& _ 
                 "ilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_A"& _ 
                 "DDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince "& _ 
-                "AS FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostal"& _ 
+                "AS FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostal"& _ 
                 "Code AS FilerZip, FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNAME, Rec"& _ 
                 "ipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, Recipien"& _ 
                 "tEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity"& _ 
                 ",               RecipientEntity.AddressStateOrProvince AS RecState, RecipientEnt"& _ 
-                "ity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, Recip"& _ 
+                "ity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, Recip"& _ 
                 "ientEntity.PersNameMiddle AS R_MNAME,                          RecipientEntity.Pe"& _ 
                 "rsNameSuffix AS R_SUFFIX, d99.ClientId AS ID_CLIENT, d99.AccountNumber AS ACCT_NO"& _ 
                 ", d99.IsFATCA AS FATCA, d99.IsSecondTaxIdNoted AS TIN_2, d99.AmtTotalDividends, d9"& _ 
@@ -438,7 +438,7 @@ Namespace DataSetReportsTableAdapters
                 "M(div.AmtCashLiquidation) AS Cash, SUM(div.AmtNonCashLiquidation) AS NonCash, SUM"& _ 
                 "(div.AmtExemptInterest) AS ExemptInterest, SUM(div.AmtBondInterest) AS BondIntere"& _ 
                 "st, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         SUM(div.StateTaxWithheld1) AS StateTax1,"& _ 
-                " SUM(div.StateTaxWithheld2) AS StateTax2, COUNT(FilerEntity.Phone) AS CountOfCOMP"& _ 
+                " SUM(div.StateTaxWithheld2) AS StateTax2, COUNT(Recipient.Id) AS CountOfCOMP"& _ 
                 "FEDID, SUM(div.AmtSec897Ordinary) AS Sec897Ordinary, SUM(div.AmtSec897Capital) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"         "& _ 
                 "                AS Sec897Capital"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
                 "                     Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"         "& _ 
