@@ -421,7 +421,7 @@ Namespace DataSetReportsTableAdapters
                 "dPrivate) AS Private, SUM(int99.MarketDiscount) AS Market, SUM(int99.BondPremium"& _ 
                 ") AS BondPremium, SUM(int99.BondPremiumOnTreasury) AS Treasury, SUM(int99.BondPr"& _ 
                 "emiumOnTaxExempt) AS TaxExemptBond, SUM(int99.StateTaxWithheld1) AS StateTax1, "& _ 
-                "SUM(int99.StateTaxWithheld2) AS StateTax2, COUNT(FilerEntity.Phone) AS CountOfCO"& _ 
+                "SUM(int99.StateTaxWithheld2) AS StateTax2, COUNT(int99.RecipientId) AS CountOfCO"& _ 
                 "MPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.I"& _ 
                 "d = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerEnti"& _ 
                 "ty ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         IrsFormData1"& _ 
