@@ -181,13 +181,13 @@ Namespace DataSetReportsTableAdapters
                 "                         FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADD"& _ 
                 "RLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS Fi"& _ 
                 "lerCity, FilerEntity.AddressStateOrProvince AS FilerState, FilerEntity.AddressCo"& _ 
-                "untryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity"& _ 
+                "untryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity"& _ 
                 ".Phone, "& _ 
                 "                         RecipientEntity.PersNa"& _ 
                 "meLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS"& _ 
                 " RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity"& _ 
                 ".AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, Rec"& _ 
-                "ipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode"& _ 
+                "ipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode"& _ 
                 " AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME, "& _ 
                 "                         RecipientEntity.PersNameSuffix AS R_SUFFIX, t1098e.Clie"& _ 
                 "ntId AS ID_CLIENT, t1098e.AccountNumber AS ACCT_NO, t1098e.AmtLoanInterest AS INT"& _ 
@@ -383,8 +383,8 @@ Namespace DataSetReportsTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, t1098e.IsFinished AS FINISHED"& _ 
                 ", FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, Fil"& _ 
-                "erEntity.TaxId AS FEDERALID, SUM(t1098e.AmtLoanInterest) AS INTEREST, COUNT(Filer"& _ 
-                "Entity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JO"& _ 
+                "erEntity.TaxId AS FEDERALID, SUM(t1098e.AmtLoanInterest) AS INTEREST, COUNT(t1098e"& _ 
+                ".RecipientId) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JO"& _ 
                 "IN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id = Recipient.FilerId"& _ 
                 " INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerEntity ON Fi"& _ 
                 "ler.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
