@@ -409,12 +409,12 @@ Namespace DataSetReportsTableAdapters
                 " P_NAME2, FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID"& _ 
                 ", FilerEntity.AddressStreetLine1 AS P_ADDRLN1, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.AddressStreetLine2 AS "& _ 
                 "P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvi"& _ 
-                "nce AS FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPos"& _ 
+                "nce AS FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPos"& _ 
                 "talCode AS FilerZip, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNA"& _ 
                 "ME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, R"& _ 
                 "ecipientEntity.AddressStreetLine2 AS RecAddress2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressCity AS Rec"& _ 
                 "City, RecipientEntity.AddressStateOrProvince AS RecState, RecipientEntity.Addres"& _ 
-                "sCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         " & _ 
+                "sCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         " & _ 
                 "RecipientEntity.PersNameMiddle AS R_MNAME, RecipientEntity.PersNameSuffix AS R_SU"& _ 
                 "FFIX, Misc.ClientId AS ID_CLIENT, Misc.AccountNumber AS ACCT_NO, Misc.IsFATCA AS"& _ 
                 " FATCA, Misc.IsSecondTaxIdNoted AS TIN_2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Misc.AmtRent AS RENTS, Misc.AmtRoyalties AS"& _ 
