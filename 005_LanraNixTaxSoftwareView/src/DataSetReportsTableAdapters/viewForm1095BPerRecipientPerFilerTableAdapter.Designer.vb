@@ -532,7 +532,7 @@ Namespace DataSetReportsTableAdapters
                 "X,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS Re"& _ 
                 "cAddress1,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntit"& _ 
                 "y.AddressCity AS RecCity,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   RecipientEntity.AddressStateOrProvince AS R"& _ 
-                "ecState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity."& _ 
+                "ecState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity."& _ 
                 "AddressPostalCode AS RecZip,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   IfNull(b95.RecipientDob, '') AS RecipientDob,"& _ 
                 " b95.OriginCoverage,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   b95.EmployerName, b95.EmployerEin, b95.EmployerStreet, b"& _ 
                 "95.EmployerCity,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   b95.EmployerState, b95.EmployerPostal,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        "& _ 
