@@ -485,7 +485,7 @@ Namespace DataSetReportsTableAdapters
                 " FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS"& _ 
                 " P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProv"& _ 
                 "ince AS FilerState, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
-                " FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode "& _ 
+                " FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode "& _ 
                 "AS FilerZip, FilerEntity.Phone, RecipientEntity.TaxId AS R_SSN, RecipientEntity."& _ 
                 "EntityName2 AS R_NAME2, RecipientEntity.PersNameFirst AS R_FNAME, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.PersNameLast AS R_LNAME, RecipientEntity.PersNameMiddle AS R_M"& _ 
@@ -493,7 +493,7 @@ Namespace DataSetReportsTableAdapters
                 "ine1 AS RecAddress1, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity"& _ 
                 " AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
-                " RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostal"& _ 
+                " RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostal"& _ 
                 "Code AS RecZip, Recipient.Id AS PERSID, c95.IsCOVERAGE, c95.CurrentAge, c95.Star"& _ 
                 "tMonth, c95.CoverageAllMonths, c95.CoverageJan, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " c95.CoverageFeb, c95.CoverageMar, c95.CoverageApril, c95.CoverageMay, c95.Covera"& _ 
