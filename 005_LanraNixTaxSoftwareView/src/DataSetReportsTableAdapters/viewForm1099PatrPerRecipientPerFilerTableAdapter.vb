@@ -223,13 +223,13 @@ Namespace DataSetReportsTableAdapters
                 "ntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntit"& _ 
                 "y.AddressStreetLine2 AS P_ADDRLN2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS Filer"& _ 
-                "State, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode"& _ 
+                "State, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode"& _ 
                 " AS FilerZip, FilerEntity.Phone, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity"& _ 
                 ".AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAdd"& _ 
                 "ress2, RecipientEntity.AddressCity AS RecCity, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.AddressStateOrProvince AS RecState, RecipientEntity.AddressCountr"& _ 
-                "yCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddl"& _ 
+                "yCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddl"& _ 
                 "e AS R_MNAME, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " RecipientEntity.PersNameSuffix AS R_SUFFIX, p99.ClientId AS ID_CLIENT, p99.Accoun"& _ 
                 "tNumber AS ACCT_NO, p99.IsSecondTaxIdNoticed AS IsSecondNoticed, p99.AmtPatronage"& _ 
