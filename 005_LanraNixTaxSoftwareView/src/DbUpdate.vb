@@ -6,6 +6,8 @@ Imports LanraNix.Utilities.View.WinForms
 Public Class DbUpdate 
     Private _update As DbUpdateVm
     Private _finished As Boolean = False
+    ''' <summary>The upgrade's exception when it failed; the host throws it once the dialog has closed.</summary>
+    Public UpdateError As Exception
     Public Sub New()
         'This is required by the Windows From Designer.
         Me.InitializeComponent()
@@ -35,7 +37,12 @@ Public Class DbUpdate
         ProgressBar1.MarqueeAnimationSpeed = 10
         ProgressBar1.Visible = True
         ' Perform your database operations here without freezing the UI
-        Await GetDataAsync()
+        Try
+            Await GetDataAsync()
+        Catch ex As Exception
+            UpdateError = ex
+        End Try
+        _finished = True
         ProgressBar1.Visible = False
         ' Hide rather than Close, because hiding does not raise FormClosing and so is not
         ' cancelled.

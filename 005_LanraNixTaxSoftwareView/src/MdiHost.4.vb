@@ -141,6 +141,7 @@ Partial Friend Class MdiHost
             If blnUpdateTable Then
                 Dim dbUpdateForm As New View.DbUpdate
                 dbUpdateForm.ShowDialog()
+                If dbUpdateForm.UpdateError IsNot Nothing Then Throw dbUpdateForm.UpdateError
             End If
 
             ' Run the database version here
