@@ -159,7 +159,7 @@ Partial Friend Class ExcelImport
                 End If
 
             Case EnumUtil.GetEnumDescription(IrsFormType.IRSW2)
-                Dim stateGetValue As String = _currFilerVm.StateOrProvince
+                Dim stateGetValue As String = If(_currFilerVm IsNot Nothing, _currFilerVm.StateOrProvince, String.Empty)
                 If _currFilerVm IsNot Nothing Then
                     ' W-2 checks run in this order: US country, EIN rather than SSN, Kind of Payer
                     ' and Kind of Employer present, then the payer state.
@@ -270,7 +270,7 @@ Partial Friend Class ExcelImport
                 YearEnabled(False)
 
             Case EnumUtil.GetEnumDescription(IrsFormType.IRSW2C)
-                Dim stateGetValue As String = _currFilerVm.StateOrProvince
+                Dim stateGetValue As String = If(_currFilerVm IsNot Nothing, _currFilerVm.StateOrProvince, String.Empty)
                 If _currFilerVm IsNot Nothing Then
                     If _currFilerVm.IsTaxIdSsn Then
                         MsgBox("This Payer is set up with an SSN and Form W-2C cannot be filed with an SSN; a payer EIN is required to file Form W-2C.", MsgBoxStyle.Information, "Reminder")
