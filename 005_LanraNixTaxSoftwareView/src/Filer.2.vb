@@ -82,7 +82,7 @@ Partial Friend Class Filer
             btnDelete.Enabled = False
             btnSaveAndSetNew.Enabled = False
             entityType = EntityTypeEnum.Recipient
-            GetFormType = "ACA"
+            GetFormType = "ACARecipient"
         ElseIf entityType = EntityTypeEnum.FRecipient Then
             btnDelete.Enabled = False
             btnSaveAndSetNew.Enabled = False

@@ -314,7 +314,7 @@ Partial Friend Class Filer
             Dim resultChk = DbUtils.ExecuteSqLiteDataset(ViewModel.Base.DataConnString, QueryBuilder.GetW298TFormByRecipient, sqlParam)
 
             If resultChk.Tables(0).Rows.Count > 0 And Integer.Parse(resultChk.Tables(0).Rows(0)("W298tcount").ToString()) > 0 Then
-                If (GetFormType = "w2" Or GetFormType = "w2c" Or GetFormType = "ACA") = True Then
+                If (GetFormType = "w2" Or GetFormType = "w2c" Or GetFormType = "ACA" Or GetFormType = "ACARecipient") = True Then
                     ' Flags tax IDs that start with 9, 000 or 666, or end in 00-0000, because
                     ' existing forms may not be fileable with them.
                     If _vm.TaxId.StartsWith("9") = True Or _vm.TaxId.StartsWith("000") Or _vm.TaxId.StartsWith("666") Or _vm.TaxId.EndsWith("00-0000") Then
@@ -354,6 +354,8 @@ Partial Friend Class Filer
             Dim validationchecksr = New ViewModel.FilerAndRecipientValidator
             If (GetFormType = "w2" Or GetFormType = "w2c" Or GetFormType = "ACA") = True Then
                 FormError = validationchecksr.RecipientValid(_vm, GetFormType)
+            ElseIf GetFormType = "ACARecipient" Then
+                FormError = validationchecksr.RecipientValid(_vm, "ACA")
             Else
                 FormError = validationchecksr.RecipientValid(_vm, Nothing)
             End If
