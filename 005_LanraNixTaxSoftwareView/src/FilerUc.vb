@@ -80,9 +80,9 @@ Public Class FilerUc
                 dgvRecipients.AutoGenerateColumns = False
                 ' The current search text is reapplied so a refresh keeps the user's filter.
                 SetListOfRecipients(txtSearch.Text)
-                ' The search box appears only when more than 8 rows are shown. The count is taken
-                ' after filtering.
-                If dgvRecipients.RowCount > 8 Then
+                ' The search box appears when more than 8 rows are shown or a search text is
+                ' applied. The count is taken after filtering.
+                If dgvRecipients.RowCount > 8 OrElse txtSearch.Text <> String.Empty Then
                     lbSearch.Visible = True
                     txtSearch.Visible = True
                 Else
@@ -117,7 +117,7 @@ Public Class FilerUc
 
             End With
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
@@ -158,6 +158,7 @@ Public Class FilerUc
         newFiler.Width = 475
         newFiler.StartPosition = FormStartPosition.CenterParent
         newFiler.ShowDialog(Me)
+        newFiler.Dispose()
 
         ' The list is refreshed only when Reload is 1 after the dialog closes.
         If _vm.Reload = 1 Then
@@ -179,6 +180,7 @@ Public Class FilerUc
     Private Sub cmdImport_Click(sender As Object, e As EventArgs) Handles cmdImport.Click
         Dim frmImportFromExcel As New ExcelImport(_currMdiHostVm, _vm)
         frmImportFromExcel.ShowDialog()
+        frmImportFromExcel.Dispose()
         ' The DataSource must be cleared first, because Rows.Clear throws on a data-bound grid.
         dgvRecipients.DataSource = Nothing
         dgvRecipients.Rows.Clear()
@@ -227,6 +229,7 @@ Public Class FilerUc
             x.ShowDialog() 'you have to WaitOnChildClosing.
             CopyVmToView()
         End If
+        x.Dispose()
 
     End Sub
 
@@ -267,6 +270,7 @@ Public Class FilerUc
                         txtSearch.Visible = False
                     End If
                 End If
+                x.Dispose()
             End If
         End If
     End Sub
