@@ -165,7 +165,7 @@ Friend Class Instructions
 		' effect in the other editions.
 		Select Case SelectedIrsForm
 			Case Enums.IrsFormType.MISC1099 : opt1099MISC.Checked = True
-			Case Enums.IrsFormType.W2G : optW2W3.Checked = True
+			Case Enums.IrsFormType.W2G : optW2G.Checked = True
 			Case Enums.IrsFormType.F1098 : opt1098.Checked = True
 			Case Enums.IrsFormType.F1098ET : opt1098ET.Checked = True
 			Case Enums.IrsFormType.INT1099 : opt1099INT.Checked = True
