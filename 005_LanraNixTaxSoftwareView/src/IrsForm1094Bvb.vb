@@ -155,7 +155,8 @@ Public Class IrsForm1094Bvb
 
     ''' <summary>
     ''' Returns "1" when the filer has no tax rows, otherwise an empty string. If ParentForm is not
-    ''' a DataList, dl is Nothing, the exception is caught, and the method returns an empty string.
+    ''' a DataList, dl is Nothing; the exception, like any lookup failure, is shown, and the method
+    ''' returns an empty string.
     ''' </summary>
     Public Function SetTaxForm(formType As String, filerId As String, Optional findAll As Integer = 2) As String
         Dim msg As String = String.Empty
@@ -175,7 +176,7 @@ Public Class IrsForm1094Bvb
             ResetTaxData()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1094-B")
         End Try
         Return msg
     End Function
@@ -190,8 +191,8 @@ Public Class IrsForm1094Bvb
     End Sub
 
     ''' <summary>
-    ''' Lists only finished, non-void 1095-B forms of this filer. Any failure is swallowed and
-    ''' leaves the grid's earlier data source in place.
+    ''' Lists only finished, non-void 1095-B forms of this filer. Any failure is reported and
+    ''' clears the grid's data source.
     ''' </summary>
     Public Sub PopulateFilledRecipientsChange(id As Integer, dgv As DataGridView)
         Try
@@ -206,7 +207,8 @@ Public Class IrsForm1094Bvb
             dgv.DataSource = dt
             dgv.ClearSelection()
         Catch ex As Exception
-
+            If dgv IsNot Nothing Then dgv.DataSource = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1094-B")
         End Try
     End Sub
 
