@@ -47,14 +47,14 @@ Partial Public Class IrsForm1094Cuc
             Dim dt As DataTable = Me.Vm.RetrieveTaxData(filerId)
 
             If dt.Rows.Count = 0 Then
-                ' "1" means the filer has no transmittal rows yet. In every other case, including
-                ' when any step above throws, the result stays empty.
+                ' "1" means the filer has no transmittal rows yet. In every other case the result
+                ' stays empty; an exception from any step above is shown.
                 SetTaxForm = "1"
             End If
 
             Me.ResetTaxData()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1094-C")
         End Try
 
     End Function
@@ -80,7 +80,7 @@ Partial Public Class IrsForm1094Cuc
             dgv.DataSource = dtResult
             dgv.ClearSelection()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "1094-C")
         End Try
 
 
