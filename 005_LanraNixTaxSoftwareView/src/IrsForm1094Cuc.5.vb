@@ -161,8 +161,8 @@ Partial Public Class IrsForm1094Cuc
             IsReserved.Checked = False
             Is4980h.Checked = False
             ' Unlike the string comparisons around it, CBool needs a parseable value. "True" and
-            ' "False" work, but an empty or null column makes it throw InvalidCastException.
-            If (CBool(Vm.RetrieveTaxData(filerId).Rows(0)("Is98percent").ToString())) Then
+            ' "False" work, and an empty or null column is skipped, leaving the box unticked.
+            If (Not String.IsNullOrEmpty(Vm.RetrieveTaxData(filerId).Rows(0)("Is98percent").ToString()) AndAlso CBool(Vm.RetrieveTaxData(filerId).Rows(0)("Is98percent").ToString())) Then
                 Is98percent.Checked = True
             End If
             ContactTitle.Text = Vm.RetrieveTaxData(filerId).Rows(0)("ContactTitle").ToString().Trim()
