@@ -12,7 +12,7 @@ Partial Public Class IrsForm1095Buc
         ' Change code 8 turns off all typing filters and auto-dashes in this box, so text can be
         ' entered freely.
         If _changeCode = 8 Then Exit Sub
-        If Not Char.IsNumber(e.KeyChar) Then
+        If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
         '1775
@@ -44,8 +44,6 @@ Partial Public Class IrsForm1095Buc
         If chkIsVoid.Checked Then
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
@@ -64,7 +62,7 @@ Partial Public Class IrsForm1095Buc
                 ' shows the message.
                 Dim newDate As DateTime = sender.text
                 dateString = newDate.ToString("MM/dd/yyyy")
-                Dim mDate As DateTime = DateTime.Parse("2024-12-31")
+                Dim mDate As DateTime = New DateTime(CInt(BaseVm.SoftwareTaxYear), 12, 31)
                 Dim isValidDate = DateTime.TryParse(sender.text, parsedDate)
                 If isValidDate = False Then
                     MsgBox("Please enter a valid Date of Birth - MM/DD/YYYY.", MsgBoxStyle.ApplicationModal, "1095-B")
@@ -212,8 +210,8 @@ Partial Public Class IrsForm1095Buc
                 sMonth = DateArr(1)
             End If
             sYear = DateArr(3)
-            If Trim(sDay) <> "" Or Trim(sDay) <> "" Or Trim(sYear) <> "" Then
-                If Not (IsNumeric(sDay) Or IsNumeric(sDay) Or IsNumeric(sYear)) Then
+            If Trim(sDay) <> "" AndAlso Trim(sMonth) <> "" AndAlso Trim(sYear) <> "" Then
+                If Not (IsNumeric(sDay) AndAlso IsNumeric(sMonth) AndAlso IsNumeric(sYear)) Then
                     retValue = False
                 End If
             Else
@@ -251,6 +249,7 @@ Partial Public Class IrsForm1095Buc
             End If
 
         Catch ex As Exception
+            retValue = False
             If retValue = False Then
                 If (dateFormatIndian) Then
                     '2579
