@@ -68,6 +68,8 @@ Partial Public Class IrsForm1095Buc
                 ' recipient's names and the id does not contain "0000".
                 If Vm.currrecipientvm.taxid.Contains("0000") = False Then
                     childF.txtSSN.Text = Vm.currrecipientvm.taxid
+                Else
+                    childF.txtSSN.Text = String.Empty
                 End If
 
             Else
