@@ -154,11 +154,13 @@ Partial Public Class IrsForm1096Uc
                 Vm.CurrRecipientVm.ParentFilerVm.Phone = New PhoneNumberVm()
             End If
             ' The flag arrives as a boolean rendered as text. The decrypted tax number goes into
-            ' only one of the two boxes, and the other box is left as it was.
+            ' only one of the two boxes, and the other box is cleared.
             If DtFiler.Rows(0).Item("IsTaxIdSSN").ToString = "True" Then
                 Me.txtSSN.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
+                Me.txtTaxpayerNo.Text = String.Empty
             Else
                 Me.txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
+                Me.txtSSN.Text = String.Empty
             End If
 
             Vm.CurrRecipientVm.ParentFilerVm.Phone.Number = DtFiler.Rows(0).Item("Phone").ToString
@@ -256,8 +258,8 @@ Partial Public Class IrsForm1096Uc
                     ' With two or more tax rows, only the first two are summed. For example,
                     ' totalForms of 3 and 2 shows 5.
                     Dim number1 As Integer = DtTax.Rows(0)("totalForms") + DtTax.Rows(1)("totalForms")
-                    Dim number2 As Integer = DtTax.Rows(0)("FederalIncomeTaxWithheld") + DtTax.Rows(1)("FederalIncomeTaxWithheld")
-                    Dim number3 As Integer = DtTax.Rows(0)("TotalAmount") + DtTax.Rows(1)("TotalAmount")
+                    Dim number2 As Decimal = DtTax.Rows(0)("FederalIncomeTaxWithheld") + DtTax.Rows(1)("FederalIncomeTaxWithheld")
+                    Dim number3 As Decimal = DtTax.Rows(0)("TotalAmount") + DtTax.Rows(1)("TotalAmount")
                     Me.txtTotalForm.Text = number1
                     Me.txtFederal.Text = number2
                     Me.txtTotalAmout.Text = number3
