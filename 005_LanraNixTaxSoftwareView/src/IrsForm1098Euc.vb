@@ -418,6 +418,7 @@ Public Class IrsForm1098Euc
                     FillData()
                 End If
             End If
+            addRecipient.Dispose()
 
         Else
             ' Edits the shown recipient, then reloads payer and recipient data so the screen
@@ -427,6 +428,7 @@ Public Class IrsForm1098Euc
 
             showRecipientName.txtRecipientNameAlternate.Enabled = False
             showRecipientName.ShowDialog()
+            showRecipientName.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
 
@@ -468,8 +470,9 @@ Public Class IrsForm1098Euc
 
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
 
-        If String.IsNullOrEmpty(Me.txtRecipientNameFirst.Text) Then
+        If String.IsNullOrEmpty(Me.txtRecipientNameLast.Text) AndAlso String.IsNullOrEmpty(Me.txtRecipientAddressCityStateZip.Text) Then
             SetNewViewModelByBtn(Vm.CurrRecipientVm.ParentFilerVm.Id)
         Else
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -562,8 +565,6 @@ Public Class IrsForm1098Euc
 
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
 
         End If
