@@ -132,7 +132,12 @@ Partial Public Class IrsForm1098Tuc
                 _fillNum = dataListForm.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataListForm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then
+                'if no record select the first row
+                _readyFillNum = 0
+            Else
+                _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            End If
         End If
 
         ' With no last name and no city line shown, no recipient is loaded, so the dialog
@@ -172,6 +177,7 @@ Partial Public Class IrsForm1098Tuc
             Dim filerForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipient, Filer.EntityTypeEnum.F1099Recipient)
             filerForm.txtRecipientNameAlternate.Enabled = False
             filerForm.ShowDialog()
+            filerForm.Dispose()
             ' Payer and recipient are read again whatever the dialog returns, because the
             ' dialog may have saved changes.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -215,6 +221,7 @@ Partial Public Class IrsForm1098Tuc
         filerForm.GetData()
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
         ' When no recipient is shown, only the payer is reloaded, and the recipient and tax
         ' fields are cleared.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then
@@ -327,6 +334,7 @@ Partial Public Class IrsForm1098Tuc
             ResetTaxDataForCorrection()
             Dim msg As New CorrectMessage
             msg.ShowDialog(Me)
+            msg.Dispose()
         Else
             ' The saved amounts come back only for a stored form. Otherwise the values cleared
             ' for correction remain.
