@@ -83,8 +83,8 @@ Partial Public Class IrsForm1098Uc
          txtRecipientAddressCityStateZip.Click,
          txtCompanyName.Click
 
-        ' If the parent is not a DataList or a grid has no current cell, the exception is
-        ' swallowed. The remembered row then keeps its previous value.
+        ' If the parent is not a DataList, the exception is swallowed. The remembered row then
+        ' keeps its previous value. A grid with no current cell gives row 0.
         Dim dataListForm As DataList = TryCast(ParentForm, DataList)
         Try
             If String.IsNullOrEmpty(Vm.TransId) Then
@@ -96,7 +96,11 @@ Partial Public Class IrsForm1098Uc
                 End If
             Else
                 ' remember readyfiling form to be selected
-                _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+                If dataListForm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then
+                    _readyFillNum = 0
+                Else
+                    _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -133,6 +137,7 @@ Partial Public Class IrsForm1098Uc
                     FillData()
                 End If
             End If
+            filerFrmVm.Dispose()
         Else
             ' An existing recipient is edited. Payer and recipient are then re-read before
             ' FillData, so the screen shows the saved values.
@@ -140,6 +145,7 @@ Partial Public Class IrsForm1098Uc
             Dim filerFrmVm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, catRecipientVm, Filer.EntityTypeEnum.F1099Recipient)
 
             filerFrmVm.ShowDialog()
+            filerFrmVm.Dispose()
 
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -187,6 +193,7 @@ Partial Public Class IrsForm1098Uc
         ' Display the filer form.
         filerFrmVm.StartPosition = FormStartPosition.CenterParent
         filerFrmVm.ShowDialog(Me)
+        filerFrmVm.Dispose()
 
         ' With no recipient first name and no company name, the form counts as new. The payer is
         ' reloaded and the recipient and tax fields are cleared.
