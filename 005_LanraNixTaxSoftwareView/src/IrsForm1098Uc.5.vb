@@ -57,8 +57,9 @@ Partial Public Class IrsForm1098Uc
     Private Sub chkIsCorrected_Click(sender As Object, e As EventArgs) Handles chkIsCorrected.Click
         If chkIsCorrected.Checked = True Then
             ResetTaxDataForCorrection()
-            Dim frm As New CorrectMessage()
-            frm.ShowDialog(Me)
+            Using frm As New CorrectMessage()
+                frm.ShowDialog(Me)
+            End Using
         Else
             ' Unchecking restores saved data only for a form that already has a TransId.
             If Not String.IsNullOrEmpty(Vm.TransId) Then
@@ -97,8 +98,9 @@ Partial Public Class IrsForm1098Uc
                     ' chkIsCorrected_Click are repeated here.
                     chkIsCorrected.Checked = True
                     ResetTaxDataForCorrection()
-                    Dim frm As New CorrectMessage
-                    frm.ShowDialog(Me)
+                    Using frm As New CorrectMessage
+                        frm.ShowDialog(Me)
+                    End Using
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     canRemove = False
