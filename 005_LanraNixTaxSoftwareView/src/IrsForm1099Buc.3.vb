@@ -34,7 +34,7 @@ Partial Public Class IrsForm1099Buc
         ' boxes below.
         Vm.AmtProceeds = Replace(Vm.AmtProceeds, ")", "")
         Vm.AmtProceeds = Replace(Vm.AmtProceeds, "(", "-")
-        Vm.AmtCost = txtAmtCost.Text
+        Vm.AmtCost = ValidationList.TrimCommaSeparator(txtAmtCost.Text)
         Vm.AmtMarketDiscount = ValidationList.TrimCommaSeparator(txtAmtMarketDiscount.Text)
         Vm.AmtWashSales = ValidationList.TrimCommaSeparator(txtAmtWashSales.Text)
         Vm.AmtFederalTax = ValidationList.TrimCommaSeparator(txtAmtFederalTax.Text)
@@ -47,7 +47,7 @@ Partial Public Class IrsForm1099Buc
         Vm.AmtCurrentOpenContract = ValidationList.TrimCommaSeparator(txtAmtCurrentOpenContract.Text)
         Vm.AmtCurrentOpenContract = Replace(Vm.AmtCurrentOpenContract, ")", "")
         Vm.AmtCurrentOpenContract = Replace(Vm.AmtCurrentOpenContract, "(", "-")
-        Vm.AmtAggregateProfit = txtAmtAggregateProfit.Text
+        Vm.AmtAggregateProfit = ValidationList.TrimCommaSeparator(txtAmtAggregateProfit.Text)
         Vm.AmtAggregateProfit = Replace(Vm.AmtAggregateProfit, ")", "")
         Vm.AmtAggregateProfit = Replace(Vm.AmtAggregateProfit, "(", "-")
 
@@ -169,7 +169,7 @@ Partial Public Class IrsForm1099Buc
             Vm.CurrRecipientVm.Id = DtTax.Rows(0)("Id").ToString()
 
             Vm.CurrRecipientVm.Phone.Number = DtTax.Rows(0)("Phone").ToString
-            Dim dtState As DataTable = (New StateCodeVm).GetStateByStateCode(DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim, DtFiler.Rows(0)("filerId").ToString)
+            Dim dtState As DataTable = (New StateCodeVm).GetStateByStateCode(DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim, If(DtFiler.Rows.Count > 0, DtFiler.Rows(0)("filerId").ToString, _payerId.ToString))
             ' State 1 is filled only when its box is blank, the state-code lookup for this filer
             ' found a row, and the recipient's country is US. A state the user already typed is
             ' never overwritten.
