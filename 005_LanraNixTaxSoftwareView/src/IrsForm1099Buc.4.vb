@@ -112,6 +112,10 @@ Partial Public Class IrsForm1099Buc
     ''' branches leaves the description box as it was.
     ''' </summary>
     Private Sub ComboBox_SelectedValueChanged(sender As Object, e As EventArgs)
+        If Cbb8949.SelectedValue Is Nothing Then
+            BChange = True
+            Exit Sub
+        End If
         If Cbb8949.SelectedValue.ToString() = "A" Then
             txtFORM8949CodeDescription.Visible = True
             txtFORM8949CodeDescription.Text = Vm.CodeA
