@@ -76,8 +76,8 @@ Partial Public Class IrsForm1099Buc
 
         Dim s As DataList = TryCast(ParentForm, DataList)
 
-        ' CollectingRecipients rebuilds the grids. The row index saved at the top of the handler
-        ' must still exist afterwards, or indexing Rows fails.
+        ' CollectingRecipients rebuilds the grids. The ready grid's row index saved at the top of
+        ' the handler must still exist afterwards, or indexing Rows fails.
         s.CollectingRecipients()
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             s.dgvRecipFormsReadyForFiling.Rows(_readyFillNum).Selected = True
@@ -88,7 +88,9 @@ Partial Public Class IrsForm1099Buc
 
             FillData()
         Else
-            s.dgvRecipFormsNotReadyForFiling.Rows(_fillNum).Selected = True
+            If _fillNum < s.dgvRecipFormsNotReadyForFiling.Rows.Count Then
+                s.dgvRecipFormsNotReadyForFiling.Rows(_fillNum).Selected = True
+            End If
         End If
     End Sub
 
