@@ -53,7 +53,7 @@ Partial Public Class IrsForm1099Cuc
         ResetTaxData()
         ResetPayerAndRecipientData()
         BChange = False
-        mainForm.IrsForm1098Uc1.Enabled = False
+        Me.Enabled = False
         mainForm.btnSave.Enabled = False
         Me.Enabled = False
         BChange = False
