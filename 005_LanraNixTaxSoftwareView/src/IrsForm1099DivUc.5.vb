@@ -250,6 +250,7 @@ Partial Public Class IrsForm1099DivUc
                     If StringUtil.RetVar = MsgBoxResult.No Then
                         canDel = True
                         Delete()
+                        dl.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         canDel = False
