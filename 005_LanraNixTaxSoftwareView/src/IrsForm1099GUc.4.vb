@@ -19,7 +19,9 @@ Partial Public Class IrsForm1099GUc
             Vm.RecipientId = BaseIrsFormVm.DtTax.Rows(0)("RecipientId").ToString()
             chkIsCorrected.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0)("IsCorrected")), CheckState.Checked, CheckState.Unchecked)
             Vm.TransId = BaseIrsFormVm.DtTax.Rows(0)("ClientId").ToString()
+            RemoveHandler chkIsVoid.CheckedChanged, AddressOf chkIsVoid_CheckedChanged
             chkIsVoid.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0)("IsVoid")), CheckState.Checked, CheckState.Unchecked)
+            AddHandler chkIsVoid.CheckedChanged, AddressOf chkIsVoid_CheckedChanged
             txtAccountNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("AccountNumber").ToString()
             txtAmtUnemployment.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0)("AmtUnemployment").ToString()) 'Box 1
             txtAmtStateRefunds.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0)("AmtStateRefunds").ToString())
@@ -172,12 +174,14 @@ Partial Public Class IrsForm1099GUc
                     FillData()
                 End If
             End If
+            frm1.Dispose()
 
         Else
             Dim objRecipient As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim frmFilerAndRecipient2 = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, objRecipient, Filer.EntityTypeEnum.F1099Recipient)
 
             frmFilerAndRecipient2.ShowDialog()
+            frmFilerAndRecipient2.Dispose()
 
             ' Payer and recipient are both read again after the dialog because either may have
             ' changed.
@@ -226,6 +230,7 @@ Partial Public Class IrsForm1099GUc
 
         frmFilerAndRecipient.StartPosition = FormStartPosition.CenterParent
         frmFilerAndRecipient.ShowDialog(Me)
+        frmFilerAndRecipient.Dispose()
 
         ' With no recipient first name and no company name, the form is reset to a blank return
         ' for this payer. Otherwise payer and recipient are read again.
@@ -268,7 +273,7 @@ Partial Public Class IrsForm1099GUc
             Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0)("TaxId").ToString())
             Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName1").ToString()
             Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0)("EntityName2").ToString()
-            txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
+            txtFederalNum.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
             txtFilerName.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityName1 & " " & Vm.CurrRecipientVm.ParentFilerVm.EntityName2
             Vm.CurrRecipientVm.ParentFilerVm.AddressLine1 = BaseIrsFormVm.DtFiler.Rows(0)("AddressStreetLine1").ToString()
             txtFilerAddressLine1.Text = Vm.CurrRecipientVm.ParentFilerVm.AddressLine1
