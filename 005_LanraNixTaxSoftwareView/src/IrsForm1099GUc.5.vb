@@ -33,8 +33,9 @@ Partial Public Class IrsForm1099GUc
             MsgBox("Please create State Id list for this payer in the State ID form.", MsgBoxStyle.Information, "State ID List")
             txtState1.Text = ""
             txtStateIDNo1.Text = ""
-            Dim s1 As New StateId(_payerId, txtFederalNum.Text)
-            s1.ShowDialog(Me)
+            Using s1 As New StateId(_payerId, txtFederalNum.Text)
+                s1.ShowDialog(Me)
+            End Using
         End If
 
         ' This fills only an empty ID, so a typed ID is kept. A mismatch is reported when the ID
@@ -150,8 +151,9 @@ Partial Public Class IrsForm1099GUc
                         ' directly here.
                         chkIsCorrected.Checked = True
                         ResetTaxDataForCorrection()
-                        Dim cm = New CorrectMessage
-                        cm.ShowDialog(Me)
+                        Using cm As New CorrectMessage
+                            cm.ShowDialog(Me)
+                        End Using
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
