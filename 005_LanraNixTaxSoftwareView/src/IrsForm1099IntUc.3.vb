@@ -102,11 +102,11 @@ Partial Public Class IrsForm1099IntUc
             Vm.CurrRecipientVm.Id = CInt(BaseIrsFormVm.DtTax.Rows(0)("Id").ToString)
             Vm.CurrRecipientVm.Phone.Number = BaseIrsFormVm.DtTax.Rows(0)("Phone").ToString
             ' The state lookup is keyed by both the recipient's state code and the filer's id.
-            Dim currTable = (New StateCodeVm).GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.Trim, CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString))
+            Dim currTable = If(BaseIrsFormVm.DtFiler.Rows.Count > 0, (New StateCodeVm).GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.Trim, CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString)), Nothing)
             ' The state and state ID are filled in only when the first state box is blank, the
             ' lookup found a row, and the recipient is in the US. A state the user already typed
             ' is never overwritten.
-            If txtState1.Text.Trim = "" AndAlso currTable.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString.ToUpper.Trim = "US" Then
+            If txtState1.Text.Trim = "" AndAlso currTable IsNot Nothing AndAlso currTable.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString.ToUpper.Trim = "US" Then
                 txtState1.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.ToUpper.Trim
                 txtStateIDNo1.Text = currTable.Rows(0)("StateID").ToString.Trim
             End If
