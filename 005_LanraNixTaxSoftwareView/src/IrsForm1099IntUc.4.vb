@@ -152,7 +152,11 @@ Partial Public Class IrsForm1099IntUc
             End If
         Else
 
-            _readyFillNum = dt.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dt.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then
+                _readyFillNum = 0
+            Else
+                _readyFillNum = dt.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            End If
         End If
 
         ' An empty last name together with an empty city/state/zip means no recipient is loaded,
