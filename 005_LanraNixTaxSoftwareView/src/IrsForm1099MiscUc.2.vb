@@ -165,10 +165,10 @@ Partial Public Class IrsForm1099MiscUc
 		End If
 
 		Vm.AccountNumber = txtAccountNumber.Text.ToUpper.Trim
-		' These three amounts are copied with any commas kept, unlike the amounts below.
-		Vm.Rents = txtRents.Text
-		Vm.Royalties = txtRoyalties.Text
-		Vm.OtherIncome = txtOtherIncome.Text
+		' These three amounts are copied with any commas removed, like the amounts below.
+		Vm.Rents = ValidationList.TrimCommaSeparator(txtRents.Text)
+		Vm.Royalties = ValidationList.TrimCommaSeparator(txtRoyalties.Text)
+		Vm.OtherIncome = ValidationList.TrimCommaSeparator(txtOtherIncome.Text)
 
 		Vm.CropInsuranceProceeds = ValidationList.TrimCommaSeparator(txtCropInsuranceProceeds.Text)
 		Vm.FederalTaxWithheld = ValidationList.TrimCommaSeparator(txtFederalTaxWithheld.Text)
