@@ -32,7 +32,9 @@ Partial Public Class IrsForm1099MiscUc
             aFormRecip.CheckSave = "return"
             ' A non-empty result from SaveData returns here, before the recipient lists are
             ' reloaded.
-            If aFormRecip.SaveData().Count <> 0 Then
+            Dim saveCount As Integer = aFormRecip.SaveData().Count
+            aFormRecip.Dispose()
+            If saveCount <> 0 Then
                 Return
             End If
             frm.CollectingRecipients()
@@ -52,6 +54,7 @@ Partial Public Class IrsForm1099MiscUc
             Dim aFromRecip As RecipientVm = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim aForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, aFromRecip, Filer.EntityTypeEnum.F1099Recipient)
             aForm.ShowDialog()
+            aForm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -84,6 +87,7 @@ Partial Public Class IrsForm1099MiscUc
         aFormPayer.GetData()
         aFormPayer.StartPosition = FormStartPosition.CenterParent
         aFormPayer.ShowDialog(Me)
+        aFormPayer.Dispose()
         ' With no recipient first name or company shown, the view model is rebuilt for the payer
         ' instead of reloading a recipient.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -104,8 +108,6 @@ Partial Public Class IrsForm1099MiscUc
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
-            Else
-                Me.Delete()
             End If
         End If
     End Sub
