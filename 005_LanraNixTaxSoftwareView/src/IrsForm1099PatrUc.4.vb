@@ -93,7 +93,11 @@ Partial Public Class IrsForm1099PatrUc
             _fillNum = CType(TryCast(ParentForm, DataList).dgvRecipFormsNotReadyForFiling.CurrentCell, DataGridViewCell).RowIndex
          End If
       Else
-         _readyFillNum = CType(TryCast(ParentForm, DataList).dgvRecipFormsReadyForFiling.CurrentCell, DataGridViewCell).RowIndex
+         If CType(TryCast(ParentForm, DataList).dgvRecipFormsReadyForFiling.CurrentCell, DataGridViewCell) Is Nothing Then
+            _readyFillNum = 0
+         Else
+            _readyFillNum = CType(TryCast(ParentForm, DataList).dgvRecipFormsReadyForFiling.CurrentCell, DataGridViewCell).RowIndex
+         End If
 
       End If
 
@@ -138,6 +142,7 @@ Partial Public Class IrsForm1099PatrUc
          Dim rEntry As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipVm, Filer.EntityTypeEnum.F1099Recipient)
          ' Payer and recipient are reloaded after the dialog whatever its result was.
          rEntry.ShowDialog()
+         rEntry.Dispose()
          Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
          Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
 
@@ -186,6 +191,7 @@ Partial Public Class IrsForm1099PatrUc
       filerEntry.GetData()
       filerEntry.StartPosition = FormStartPosition.CenterScreen
       filerEntry.ShowDialog(Me)
+      filerEntry.Dispose()
 
 
       ' No first name and no company means no recipient is shown, so only the payer is reloaded
@@ -288,8 +294,6 @@ Partial Public Class IrsForm1099PatrUc
       If chkIsVoid.Checked Then
          If CanDelete() = False Then
             chkIsVoid.CheckState = CheckState.Unchecked
-         Else
-            Delete()
          End If
       End If
    End Sub
