@@ -110,12 +110,12 @@ Partial Public Class IrsForm1099Ruc
 
                 '-------------------------state id-------------------------------------------
                 Dim objstate As New StateCodeVm()
-                ' This reads DtFiler.Rows(0) inside the DtTax check only, so it needs at least one
-                ' filer row. The check at the filer block does not cover this line.
-                Dim dt As DataTable = objstate.GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
+                ' This reads DtFiler.Rows(0), so the lookup runs only when a filer row exists.
+                Dim dt As DataTable = Nothing
+                If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then dt = objstate.GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
                 ' The state ID is suggested only when the box is still blank, a match was found,
                 ' and the recipient country is US. A value already entered is never overwritten.
-                If txtStateIdNo1.Text = "" AndAlso dt.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US" Then
+                If txtStateIdNo1.Text = "" AndAlso dt IsNot Nothing AndAlso dt.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US" Then
                     txtStateIdNo1.Text = dt.Rows(0)("StateID").ToString().Trim()
                     txtState1.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().ToUpper().Trim()
                 End If
