@@ -157,8 +157,8 @@ Partial Public Class IrsForm1099Ruc
         End If
     End Sub
     Private Sub IrsForm1099RUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles txtState2.KeyPress, txtState1.KeyPress
-        ' Every key Char.IsLetter rejects is swallowed, control keys included.
-        If Not Char.IsLetter(e.KeyChar) Then
+        ' Every key Char.IsLetter rejects is swallowed, except Backspace.
+        If Not Char.IsLetter(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -231,6 +231,7 @@ Partial Public Class IrsForm1099Ruc
             ' The dialog result is not checked, so payer and recipient data are reloaded even
             ' after a cancel.
             recipientDlg.ShowDialog()
+            recipientDlg.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -271,6 +272,7 @@ Partial Public Class IrsForm1099Ruc
         payer.GetData()
         payer.StartPosition = FormStartPosition.CenterParent
         payer.ShowDialog(Me)
+        payer.Dispose()
         ' Without a recipient first name or company name the form is treated as new: the payer is
         ' reloaded and the recipient and tax fields are cleared. Otherwise both payer and
         ' recipient are reloaded into the form.
