@@ -49,7 +49,7 @@ Partial Public Class IrsForm1099Suc
             ' the grids. They are used afterwards to select the same row again.
             If gInitialStartup.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then _fillNum = 0 Else _fillNum = gInitialStartup.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
         Else
-            _readyFillNum = gInitialStartup.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If gInitialStartup.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = gInitialStartup.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' A blank last name and city/state/zip mean no recipient is loaded, so the editor
         ' opens with no recipient model to create one.
@@ -84,6 +84,7 @@ Partial Public Class IrsForm1099Suc
             ' The dialog result is ignored here; payer and recipient are reloaded either way,
             ' so edits made in the editor appear on the form.
             rec.ShowDialog()
+            rec.Dispose()
 
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
