@@ -56,6 +56,7 @@ Partial Public Class IrsForm1099Cuc
                     FillData()
                 End If
             End If
+            filerFm.Dispose()
             Exit Sub
         End If
 
@@ -63,6 +64,7 @@ Partial Public Class IrsForm1099Cuc
 
         Dim dlg As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recip, Filer.EntityTypeEnum.F1099Recipient)
         dlg.ShowDialog()
+        dlg.Dispose()
         ' The dialog may have changed payer or recipient, so both are reloaded before the grids
         ' are refreshed.
         Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -94,6 +96,7 @@ Partial Public Class IrsForm1099Cuc
         dlg.GetData()
         dlg.StartPosition = FormStartPosition.CenterParent
         dlg.ShowDialog(Me)
+        dlg.Dispose()
         ' With no recipient on screen, only the payer is reloaded and the rest of the form is
         ' reset blank.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -221,8 +224,6 @@ Partial Public Class IrsForm1099Cuc
         If chkIsVoid.Checked Then
             If CanDelete() = False Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
