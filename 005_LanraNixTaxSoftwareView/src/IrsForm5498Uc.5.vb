@@ -83,8 +83,6 @@ Partial Public Class IrsForm5498Uc
          ' again, but Checked is then False, so nothing more runs.
          If CanDelete() = False Then
             chkIsVoid.CheckState = CheckState.Unchecked
-         Else
-            Delete()
          End If
       End If
    End Sub
@@ -206,7 +204,7 @@ Partial Public Class IrsForm5498Uc
 #Region "KeyPress event"
    'Accepts numbers 0-9 letters c,d,e,f,l,p,o,s only
    Private Sub txtCodePostponed_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodePostponed.KeyPress
-      e.Handled = Not New Regex("[cdeflpos-]|[CDEFPOS]|[0-9\b]").IsMatch(e.KeyChar)
+      e.Handled = Not New Regex("[cdeflpos-]|[CDEFLPOS]|[0-9\b]").IsMatch(e.KeyChar)
    End Sub
 #End Region
 
