@@ -280,6 +280,7 @@ Partial Public Class IrsFormW2GUc
             Dim filerForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, tmpRecip, Filer.EntityTypeEnum.F1099Recipient)
             filerForm.txtRecipientNameAlternate.Enabled = False
             filerForm.ShowDialog()
+            filerForm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -319,6 +320,7 @@ Partial Public Class IrsFormW2GUc
 
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
         ' No recipient shown means the form is reset to a blank one for this payer instead of
         ' reloading the recipient.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then
