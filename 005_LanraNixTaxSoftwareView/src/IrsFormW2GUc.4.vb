@@ -91,7 +91,6 @@ Partial Public Class IrsFormW2GUc
                 Me.chkIsVoid.CheckState = False
                 Exit Sub
             End If
-            Delete()
 
         End If
     End Sub
