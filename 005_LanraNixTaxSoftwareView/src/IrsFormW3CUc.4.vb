@@ -326,8 +326,8 @@ Partial Public Class IrsFormW3CUc
                 ' This is the only branch that persists the data. Every other branch only shows a
                 ' message.
                 Vm.UpdateTaxData()
+                BChange = False
             End If
-            BChange = False
         End If
         Return errorCol
     End Function
@@ -410,7 +410,7 @@ Partial Public Class IrsFormW3CUc
         Vm.DependentCareCorrect = txtDependentCareCorrect.Text
         Vm.NonqualifiedPlansCorrect = txtNonqualifiedPlansCorrect.Text
 
-        Vm.StateIdCorrect = txtStateReported.SelectedText
+        Vm.StateIdCorrect = txtStateIdCorrect.Text
         Vm.AmtStateWagesCorrect = txtAmtStateWagesCorrect.Text
         Vm.AmtStateTaxCorrect = txtAmtStateTaxCorrect.Text
         Vm.AmtLocalWagesCorrect = txtAmtLocalWagesCorrect.Text
