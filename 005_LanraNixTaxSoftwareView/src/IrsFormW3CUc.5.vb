@@ -53,14 +53,14 @@ Partial Public Class IrsFormW3CUc
     End Sub
     Public Sub ResetKindOfPayer(Optional ByVal checkedCb As CheckBox = Nothing)
         For Each cb As CheckBox In _kindOfPayers
-            If checkedCb Is Nothing OrElse cb.Text = checkedCb.Text Then
+            If checkedCb Is Nothing OrElse cb.Text <> checkedCb.Text Then
                 cb.CheckState = CheckState.Unchecked
             End If
         Next
     End Sub
     Public Sub ResetKindOfEmployers(Optional ByVal checkedCb As CheckBox = Nothing)
         For Each cb As CheckBox In _kindOfEmployers
-            If checkedCb Is Nothing OrElse cb.Text = checkedCb.Text Then
+            If checkedCb Is Nothing OrElse cb.Text <> checkedCb.Text Then
                 cb.CheckState = CheckState.Unchecked
             End If
         Next
