@@ -4,7 +4,7 @@ Partial Public Class IrsFormw3Uc
     Inherits System.Windows.Forms.UserControl
 
     ''' <summary>
-    ''' Two separate Try blocks swallow every error, so the filing-method step below still runs when
+    ''' Two separate Try blocks keep an error from ending the method, so the filing-method step below still runs when
     ''' the state lookup throws.
     ''' </summary>
     Private Sub cbbState_SelectedValueChanged(ByVal sender As Object,
@@ -51,6 +51,7 @@ Partial Public Class IrsFormw3Uc
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "W-3")
         End Try
 
         Try
