@@ -112,14 +112,17 @@ Partial Public Class IrsFormw2Uc
             Vm.CurrRecipientVm.Id = BaseIrsFormVm.DtTax.Rows(0)("Id").ToString()
 
             Dim stateCodeVM As StateCodeVm = New StateCodeVm()
-            ' This reads filerId from DtFiler.Rows(0), so this block needs at least one filer
-            ' row even though it sits under the DtTax check.
-            Dim dt As DataTable = stateCodeVM.GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString())
+            ' This reads filerId from DtFiler.Rows(0), so the lookup runs only when there is at
+            ' least one filer row even though it sits under the DtTax check.
+            Dim dt As DataTable = Nothing
+            If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then
+                dt = stateCodeVM.GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString())
+            End If
 
             ' State 1 is filled only when it is still blank, the state lookup found a row, and
             ' the employee's country is US. A state the user already entered is never
             ' overwritten.
-            If Me.txtStateCode1.Text = "" AndAlso dt.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US" Then
+            If Me.txtStateCode1.Text = "" AndAlso dt IsNot Nothing AndAlso dt.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US" Then
                 Me.txtStateCode1.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().ToUpper().Trim()
                 Me.txtStateId1.Text = dt.Rows(0)("StateID").ToString().Trim()
             End If
@@ -132,10 +135,10 @@ Partial Public Class IrsFormw2Uc
             End If
         End If
 
-        ' Form W-2 needs both classifications. If either is blank, the employer editor opens
+        ' Form W-2 needs both classifications. If there is an employer and either is blank, the employer editor opens
         ' modally. Afterwards the payer data is reloaded so any values saved there reach this
         ' form, however the dialog was closed.
-        If String.IsNullOrWhiteSpace(Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer) OrElse String.IsNullOrWhiteSpace(Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer) Then
+        If Vm.CurrRecipientVm.ParentFilerVm IsNot Nothing AndAlso (String.IsNullOrWhiteSpace(Vm.CurrRecipientVm.ParentFilerVm.KindOfPayer) OrElse String.IsNullOrWhiteSpace(Vm.CurrRecipientVm.ParentFilerVm.KindOfEmployer)) Then
             MsgBox("'Kind of Payer' and 'Kind of Employer' are required to file Form W-2.", MsgBoxStyle.Critical, "W-2")
             Dim filerVm As FilerVm = New FilerVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm.Id, String.Empty)
             Dim editFilerForm As Filer = New Filer(_currMdiHostVm, filerVm, Nothing, Filer.EntityTypeEnum.FFiler)
@@ -150,6 +153,7 @@ Partial Public Class IrsFormw2Uc
             editFilerForm.GetData()
             editFilerForm.StartPosition = FormStartPosition.CenterParent
             editFilerForm.ShowDialog(Me)
+            editFilerForm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillPayerData()
         End If
