@@ -105,9 +105,10 @@ Partial Class IrsFormw2Uc
                 If sender.Name = "txtSSTips" AndAlso Not String.IsNullOrEmpty(sender.text) Then
                     Dim txtSSWagesAmount As Decimal
                     Dim txtSSTipsAMount As Decimal
-                    ' If Box 3 is empty, Decimal.Parse throws. The sum check is then skipped with
-                    ' no reminder.
-                    txtSSWagesAmount = CDec(ValidationList.FormatNumber(Decimal.Parse(txtSSWages.Text.Replace(",", String.Empty)), False))
+                    ' An empty Box 3 counts as zero in the sum check.
+                    If Not String.IsNullOrWhiteSpace(txtSSWages.Text) Then
+                        txtSSWagesAmount = CDec(ValidationList.FormatNumber(Decimal.Parse(txtSSWages.Text.Replace(",", String.Empty)), False))
+                    End If
                     txtSSTipsAMount = CDec(sInput)
                     If Not String.IsNullOrWhiteSpace(sInput) Then
                         ' Box 3 plus Box 7 is tested against the same limit used for Box 3 alone.
