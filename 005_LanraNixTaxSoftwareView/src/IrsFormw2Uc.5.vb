@@ -80,8 +80,6 @@ Partial Public Class IrsFormw2Uc
         If cbIsVoid.Checked Then
             If CanDelete() = False Then
                 cbIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Me.Delete()
             End If
 
         End If
@@ -127,6 +125,7 @@ Partial Public Class IrsFormw2Uc
             txtStateId1.Text = ""
             Dim StateId = New StateId(_payerId, txtFilerEIN.Text)
             StateId.ShowDialog(Me)
+            StateId.Dispose()
         End If
 
         If objState.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
@@ -172,6 +171,7 @@ Partial Public Class IrsFormw2Uc
             txtStateId2.Text = ""
             Dim StateId = New StateId(_payerId, txtFilerEIN.Text)
             StateId.ShowDialog(Me)
+            StateId.Dispose()
         End If
 
         If objState.GetStateByStateCode(txtStateCode2.Text, _payerId).Rows.Count > 0 Then
