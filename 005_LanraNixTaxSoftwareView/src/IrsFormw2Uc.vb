@@ -118,9 +118,11 @@ Partial Public Class IrsFormw2Uc
         End If
 
         If (rtnDic.Count = 0) Then
-            ' BChange is cleared whatever UpdateTaxData returns.
+            ' BChange is cleared only when UpdateTaxData reports no errors.
             rtnDic = Vm.UpdateTaxData()
-            BChange = False
+            If (rtnDic Is Nothing OrElse rtnDic.Count = 0) Then
+                BChange = False
+            End If
         End If
 
         Return rtnDic
