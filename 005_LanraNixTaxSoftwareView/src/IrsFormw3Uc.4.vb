@@ -164,7 +164,7 @@ Partial Public Class IrsFormw3Uc
         Vm.DependentCareBenefits = Me.txtDependentCareBenefits.Text
         Vm.NonqualifiedPlans = Me.txtNonqualifiedPlans.Text
         Vm.DeferredCompensation = Me.txtDeferredCompensation.Text
-        Vm.IncomeBySickPay = Me.txtIncomeBySickPay.Text
+        Vm.IncomeBySickPay = If(Vm.IsThirdPartySickPay, Me.txtIncomeBySickPay.Text, String.Empty)
 
         Vm.StateCode = Me.cbbState.SelectedText
         Vm.StateWages = Me.txtStateWages.Text
@@ -260,9 +260,9 @@ Partial Public Class IrsFormw3Uc
 
         Dim cb As New CheckBox
         cb = CType(sender, CheckBox)
-        ' This unchecks only boxes whose Text equals the clicked box's Text, then rechecks it. A
-        ' clicked box always ends up checked.
-        ResetKindOfPayer(cb)
+        ' This unchecks every payer box, then rechecks the clicked one. A clicked box always ends
+        ' up checked.
+        ResetKindOfPayer()
         cb.CheckState = CheckState.Checked
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class IrsFormw3Uc
 
         Dim cb As New CheckBox
         cb = CType(sender, CheckBox)
-        ResetKindOfEmployers(cb)
+        ResetKindOfEmployers()
         cb.CheckState = CheckState.Checked
     End Sub
 
@@ -289,11 +289,13 @@ Partial Public Class IrsFormw3Uc
         End If
 
         ' The income box is unlocked only when the checkbox is enabled and checked. Unchecking it
-        ' does not lock the box again.
+        ' locks the box again.
         If Me.cbIsThirdPartySickPay.Enabled Then
             If Me.cbIsThirdPartySickPay.CheckState <> CheckState.Unchecked Then
                 Me.txtIncomeBySickPay.ReadOnly = False
                 Me.txtIncomeBySickPay.Enabled = True
+            Else
+                Me.txtIncomeBySickPay.ReadOnly = True
             End If
         Else
             Me.txtIncomeBySickPay.ReadOnly = True
@@ -359,7 +361,8 @@ Partial Public Class IrsFormw3Uc
     End Sub
 
     ''' <summary>
-    ''' A click on any of these fields locks or unlocks all eight together. They stay read-only
+    ''' A click on any of these fields locks or unlocks all eight together, except that the sick-pay
+    ''' income box stays locked while Third-party sick pay is unchecked. They stay read-only
     ''' until one is clicked while Paper is selected.
     ''' </summary>
     Private Sub ReadOnly_Click(sender As Object, e As EventArgs)
@@ -384,8 +387,6 @@ Partial Public Class IrsFormw3Uc
             Me.txtEstablishmentNumber.ReadOnly = True
             Me.txtControlNumber.ReadOnly = True
             Me.txtIncomeBySickPay.ReadOnly = True
-            ' A refused edit leaves the screen marked unchanged.
-            BChange = False
             Exit Sub
         Else
             Me.txtContactPerson.ReadOnly = False
@@ -395,7 +396,7 @@ Partial Public Class IrsFormw3Uc
             Me.txtOtherEIN.ReadOnly = False
             Me.txtEstablishmentNumber.ReadOnly = False
             Me.txtControlNumber.ReadOnly = False
-            Me.txtIncomeBySickPay.ReadOnly = False
+            Me.txtIncomeBySickPay.ReadOnly = (Me.cbIsThirdPartySickPay.CheckState = CheckState.Unchecked)
             Me.txtContactPerson.Enabled = True
             Me.txtPhoneNum.Enabled = True
             Me.txtFaxNum.Enabled = True
