@@ -170,12 +170,18 @@ Public Class LoginIn
                                                     {.ClientId = "<client-id>",
                                                      .Secret = "<client-secret>",
                                                      .Scope = "connect_software"}, baseUrl, sitePartner)
-                    ' Any exception from the first attempt is discarded. The outcome is judged
-                    ' only by LoginMessage, which keeps its previous value if Login threw.
+                    ' An exception from the first attempt is recorded in LoginMessage as an error.
+                    ' The outcome is judged only by LoginMessage.
                     Try
                         LoginProcess(baseUrl, sitePartner, token, Me.txtEmail.Text, Me.txtPassword.Text, Me.ProductKey)
-                    Catch
+                    Catch loginEx As Exception
+                        LoginMessage = "Error: " & loginEx.Message
                     End Try
+                    ' A "bad request" error gets one retry with the same token, and the retry's
+                    ' LoginMessage is judged below.
+                    If Not String.IsNullOrEmpty(LoginMessage) AndAlso LoginMessage.Contains("Error:") AndAlso LoginMessage.ToLower().Contains("bad request") Then
+                        LoginProcess(baseUrl, sitePartner, token, Me.txtEmail.Text, Me.txtPassword.Text, Me.ProductKey)
+                    End If
                     ' Login reports its result as text. Empty means nothing happens, text
                     ' containing "Error:" means failure, and any other text is treated as a
                     ' successful sign-in.
@@ -183,17 +189,10 @@ Public Class LoginIn
 
                         If (LoginMessage.Contains("Error:")) Then
 
-                            ' A "bad request" error gets one retry with the same token. The
-                            ' retry's LoginMessage is not examined on this click, so nothing is
-                            ' opened or reported until the user clicks again.
-                            If LoginMessage.ToLower().Contains("bad request") Then
-                                LoginProcess(baseUrl, sitePartner, token, Me.txtEmail.Text, Me.txtPassword.Text, Me.ProductKey)
-                            Else
-                                IsSameEmail = True
-                                MsgBox(LoginMessage, MsgBoxStyle.Critical, "E-file Log In")
-                                txtError.Text = LoginMessage
-                                txtError.ForeColor = Color.Red
-                            End If
+                            IsSameEmail = True
+                            MsgBox(LoginMessage, MsgBoxStyle.Critical, "E-file Log In")
+                            txtError.Text = LoginMessage
+                            txtError.ForeColor = Color.Red
 
                         Else
 
@@ -431,6 +430,7 @@ Public Class LoginIn
 
 
             Catch ex As Exception
+                MsgBox("Unknown Calvitro Error." & vbCrLf & ex.Message, vbApplicationModal, "E-filing Error")
             End Try
         End If
 
