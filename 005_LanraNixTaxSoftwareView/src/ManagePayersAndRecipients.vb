@@ -75,6 +75,7 @@ Friend Class ManagePayersAndRecipients
         ent.StartPosition = Windows.Forms.FormStartPosition.CenterParent
         ent.lbPhone.Font = New Font(ent.lbPhone.Font, FontStyle.Bold)
         ent.ShowDialog()
+        ent.Dispose()
 
         ' The dialog's outcome is not checked. The details panel is reset to an empty FilerVm with
         ' its recipient buttons disabled until a payer row is clicked.
