@@ -57,13 +57,15 @@ Partial Friend Class MdiHost
             Me.Cursor = Cursors.Default
 
             Dim updaterProcess As New Process
-            updaterProcess.StartInfo.FileName = "msiexec"
-            updaterProcess.StartInfo.Arguments = " /i """ & updateFile.FullName & """"
+            Dim isExe As Boolean = updateFile.Extension.ToLower = ".exe"
+            updaterProcess.StartInfo.FileName = If(isExe, updateFile.FullName, "msiexec")
+            updaterProcess.StartInfo.Arguments = If(isExe, String.Empty, " /i """ & updateFile.FullName & """")
 
             updaterProcess.Start()
             Process.GetCurrentProcess.Kill()
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical, BaseVm.SoftwareTitle)
         End Try
     End Sub
 
@@ -156,6 +158,7 @@ Partial Friend Class MdiHost
             Dim bApp As String = CurrMdiHostVm.CheckRegistration()
             If bApp = "None" Then
                 MsgBox("Error! No database is found.", MsgBoxStyle.Critical, "Program Closed")
+                Throw New Exception("No database is found.")
             End If
 
             If (Me.CurrMdiHostVm.BInitial) Then
@@ -333,7 +336,7 @@ Partial Friend Class MdiHost
         End If
         If Me.MdiChildren.Where(Function(child) child.Name.ToLower.Contains("datalist")).Select(Function(child) 1).Count <= 0 Then
             Try
-                Dim existedForm As Form = Me.MdiChildren.FirstOrDefault(Function(f) f Is ManagePayersAndRecipients.GetType())
+                Dim existedForm As Form = Me.MdiChildren.FirstOrDefault(Function(f) TypeOf f Is ManagePayersAndRecipients)
                 If existedForm IsNot Nothing Then
                     existedForm.Show()
                 Else

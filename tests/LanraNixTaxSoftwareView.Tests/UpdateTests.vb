@@ -78,12 +78,13 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub RunUpdater_BacksUpTheDatabaseFirst_AndWithoutMsiexecTheProgramStaysOpen()
-        Using db As New ProgramDatabase(), host = UpdateHost.Create()
+        Using db As New ProgramDatabase(), dialogs As New MessageBoxes(), host = UpdateHost.Create()
             Dim backups = Function() Directory.GetFiles(Path.GetDirectoryName(db.Path), Path.GetFileNameWithoutExtension(db.Path) & "_*.bak")
             UpdateHost.Run(host, "RunUpdater", New FileInfo(Path.Combine(BaseVm.UpdateFolderPath, "LanraNixSetup.msi")))
 
             Dim backup = Assert.Single(backups())
             File.Delete(backup)
+            Assert.Equal({BaseVm.SoftwareTitle()}, dialogs.Titles)
         End Using
     End Sub
 
