@@ -321,6 +321,7 @@ Partial Class MdiHost
             .StartInfo = psi
         }
         proc.Start()
+        proc.Dispose()
     End Sub
 
     Private Sub UninstallOldTR()
@@ -334,6 +335,7 @@ Partial Class MdiHost
             .StartInfo = psi
         }
         proc.Start()
+        proc.Dispose()
     End Sub
 
     Private Sub UninstallOldACA()
@@ -347,6 +349,7 @@ Partial Class MdiHost
             .StartInfo = psi
         }
         proc.Start()
+        proc.Dispose()
     End Sub
 
     Private Sub mnuVideo_Click(sender As Object, e As EventArgs) Handles mnuVideo.Click
