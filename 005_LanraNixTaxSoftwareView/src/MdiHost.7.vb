@@ -384,7 +384,7 @@ Partial Friend Class MdiHost
                         MsgBox("Unable to connect to the Internet." & vbCrLf & "Please check your Internet connection and try again.", MsgBoxStyle.Information, "Reminder")
                         Exit Sub
                     End If
-                Else
+                End If
                     ' The first preparer row decides the path. If IsUsed reads "True", an account
                     ' exists and the login form opens. Otherwise account creation opens, tagged
                     ' "getexport". An empty Preparer table throws here, and nothing in this
@@ -405,7 +405,6 @@ Partial Friend Class MdiHost
                         calvitroAcct.StartPosition = FormStartPosition.CenterScreen
                         calvitroAcct.ShowDialog()
                     End If
-                End If
         End Select
     End Sub
 
