@@ -53,8 +53,8 @@ Public Class MenuBuilder
         End If
 
         ' This block runs after the IsUsed block and sets Progress, Site and Settings again.
-        ' The final state of those three menus comes from here, not from the IsUsed result.
-        If drow.Rows(0)("PartnerWebsite").ToString IsNot Nothing Then
+        ' The final state of those three menus comes from here and needs both IsUsed and a partner website.
+        If drow.Rows(0)("IsUsed").ToString = "True" AndAlso Not String.IsNullOrEmpty(drow.Rows(0)("PartnerWebsite").ToString) Then
             MdiHost.mnuCalvitroProgress.Enabled = True
             MdiHost.mnuCalvitroSite.Enabled = True
             MdiHost.mnuCalvitroSettings.Enabled = True
@@ -186,7 +186,7 @@ Public Class MenuBuilder
         End If
 
         ' Runs after the IsUsed block and has the final say over Progress, Site and Settings.
-        If oDs.Tables(0).Rows(0)("PartnerWebsite").ToString IsNot Nothing Then
+        If oDs.Tables(0).Rows(0)("IsUsed").ToString = "True" AndAlso Not String.IsNullOrEmpty(oDs.Tables(0).Rows(0)("PartnerWebsite").ToString) Then
             MdiHost.mnuCalvitroProgress.Enabled = True
             MdiHost.mnuCalvitroSite.Enabled = True
             MdiHost.mnuCalvitroSettings.Enabled = True
@@ -339,7 +339,7 @@ Public Class MenuBuilder
         End If
 
         ' Runs last, so Progress, Site and Settings end up set by this block.
-        If oDs.Tables(0).Rows(0)("PartnerWebsite").ToString IsNot Nothing Then
+        If oDs.Tables(0).Rows(0)("IsUsed").ToString = "True" AndAlso Not String.IsNullOrEmpty(oDs.Tables(0).Rows(0)("PartnerWebsite").ToString) Then
             MdiHost.mnuCalvitroProgress.Enabled = True
             MdiHost.mnuCalvitroSite.Enabled = True
             MdiHost.mnuCalvitroSettings.Enabled = True
