@@ -48,7 +48,7 @@ Friend Class Print1094Cmsg
         CurrMdiHostVm.GetData()
         CurrMdiHostVm.GetFilers()
         ' Matches the exact runtime type, so DataList subclasses are not found.
-        Dim f As DataList = DirectCast(MdiChildren.FirstOrDefault(Function(frm) frm.GetType() Is My.Forms.DataList.GetType()), DataList)
+        Dim f As DataList = DirectCast(MdiHost.MdiChildren.FirstOrDefault(Function(frm) frm.GetType() Is My.Forms.DataList.GetType()), DataList)
         If f IsNot Nothing Then
             If f.SelectedIrsForm = IrsFormType.Form1095B Then
                 f.Focus()
