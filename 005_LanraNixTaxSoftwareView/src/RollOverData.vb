@@ -31,7 +31,7 @@ Friend Class RollOverData
         MainCommonDialogOpen.Filter = "Data File (*.db) |*.db| Backup File (*.bak) |*.bak"
         MainCommonDialogOpen.FilterIndex = 1
         MainCommonDialogOpen.FileName = ""
-        ' Errors from the dialog or the reload end the handler without changing the form.
+        ' Errors from the dialog or the reload are shown to the user and end the handler.
         On Error GoTo ErrHandler
         MainCommonDialogOpen.ShowDialog()
         If MainCommonDialogOpen.FileName <> String.Empty Then
@@ -46,6 +46,7 @@ Friend Class RollOverData
         Exit Sub
 ErrHandler:
         Dim myMsg As String = Err.Number.ToString
+        MsgBox(Err.Description & vbCrLf & vbCrLf & "Please select the previous year database.", MsgBoxStyle.Critical, "Import Prior Year Data")
     End Sub
 
     Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
