@@ -280,12 +280,21 @@ BadEntry:
         End If
         ' Nothing is deleted unless GetStateCode returns rows. The grid is reloaded either way.
         If _vm.GetStateCode().Rows.Count > 0 Then
-            ' The record deleted is keyed by hidden column 0 of the grid's current row, not by the
+            ' The record deleted is keyed by hidden column 0 of the grid row whose code matches the
             ' state shown in the combo.
-            _vm.SId = Integer.Parse(Me.GridList.CurrentRow.Cells(0).Value.ToString())
-            _vm.Delete()
-            txtStateId.Clear()
-            Me.BtSave.Text = "Save"
+            Dim targetRow As DataGridViewRow = Nothing
+            For Each row As DataGridViewRow In GridList.Rows
+                If row.Cells(1).Value.ToString().Trim().Equals(cboState.Text.Trim()) Then
+                    targetRow = row
+                    Exit For
+                End If
+            Next
+            If targetRow IsNot Nothing Then
+                _vm.SId = Integer.Parse(targetRow.Cells(0).Value.ToString())
+                _vm.Delete()
+                txtStateId.Clear()
+                Me.BtSave.Text = "Save"
+            End If
         End If
         StateList()
     End Sub
