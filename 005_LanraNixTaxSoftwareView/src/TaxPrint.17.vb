@@ -194,6 +194,7 @@ Partial Friend Class TaxPrint
             chkD.CheckState = CheckState.Unchecked
             If optW2.Checked Or opt99R.Checked Or optW2G.Checked Then
                 chkTotal.Visible = False
+                chkTotal.CheckState = CheckState.Unchecked
             End If
         End If
     End Sub
@@ -347,15 +348,15 @@ Partial Friend Class TaxPrint
             Dim amt As Decimal
             If (PrintTax1096.DtTax.Rows.Count > 1) Then
                 ' With two or more rows, only rows 0 and 1 are added and the other rows are
-                ' ignored. Unlike the single-row branch below, this branch does no DBNull check.
-                count = CInt(PrintTax1096.DtTax.Rows(0).Item("TotalFormCount") +
-                         PrintTax1096.DtTax.Rows(1).Item("TotalFormCount"))
-                fileCount = CInt(PrintTax1096.DtTax.Rows(0).Item("TotalPrinted") +
-                             PrintTax1096.DtTax.Rows(1).Item("TotalPrinted"))
-                tax = CDec(PrintTax1096.DtTax.Rows(0).Item("FederalTaxWithheld") +
-                       PrintTax1096.DtTax.Rows(1).Item("FederalTaxWithheld"))
-                amt = CDec(PrintTax1096.DtTax.Rows(0).Item("TotalReportedAmount") +
-                       PrintTax1096.DtTax.Rows(1).Item("TotalReportedAmount"))
+                ' ignored. A DBNull value in either row counts as zero.
+                count = CInt(AddNullAsZero(PrintTax1096.DtTax.Rows(0).Item("TotalFormCount"),
+                         PrintTax1096.DtTax.Rows(1).Item("TotalFormCount")))
+                fileCount = CInt(AddNullAsZero(PrintTax1096.DtTax.Rows(0).Item("TotalPrinted"),
+                             PrintTax1096.DtTax.Rows(1).Item("TotalPrinted")))
+                tax = CDec(AddNullAsZero(PrintTax1096.DtTax.Rows(0).Item("FederalTaxWithheld"),
+                       PrintTax1096.DtTax.Rows(1).Item("FederalTaxWithheld")))
+                amt = CDec(AddNullAsZero(PrintTax1096.DtTax.Rows(0).Item("TotalReportedAmount"),
+                       PrintTax1096.DtTax.Rows(1).Item("TotalReportedAmount")))
             End If
             ' A DBNull column in the single row leaves its total at zero. A zero then shows as
             ' "0.00" because GetNumEmpty only blanks empty text.
@@ -482,5 +483,12 @@ Partial Friend Class TaxPrint
             Return ""
         End If
         Return CDec(dbDataNum).ToString("#,###,###,##0.00")
+    End Function
+
+    Private Shared Function AddNullAsZero(first As Object, second As Object) As Decimal
+        Dim total As Decimal = 0D
+        If Not IsDBNull(first) Then total += CDec(first)
+        If Not IsDBNull(second) Then total += CDec(second)
+        Return total
     End Function
 End Class
