@@ -107,9 +107,9 @@ Partial Friend Class TaxPrint
                 ' entry order in lstSSN decides whether totals are printed.
                 If chkTotal.Checked AndAlso txtTrans.Text = _vm.ValueOfTransIdForTotals Then
                     Dim i As Integer = 0
-                    ' This loop runs over every entry in lstSSN, not just the first count. The
-                    ' 1099-NEC totals loop stops at count.
-                    Do While Not i = lstSSN.Items.Count
+                    ' This loop combines only the first count entries, as the 1099-NEC totals
+                    ' loop does.
+                    Do While Not i = count
                         txtRecipId.Text = Trim(StringUtil.GetLeft(lstSSN.Items(i).ToString(), 9))
                         txtTrans.Text = Trim(StringUtil.GetRight(lstSSN.Items(i).ToString(), 3))
                         Dim compId As String = txtCompID.Text, recipId As String = txtRecipId.Text, transId As String = txtTrans.Text
@@ -222,8 +222,8 @@ Partial Friend Class TaxPrint
         End Try
     End Sub
     ''' <summary>
-    ''' Same sequence as Print1099Misc, but for the 1099-NEC. Here the totals and B2 loops cover
-    ''' only the first count entries, and extra printing goes through PrintOnBlankForm.
+    ''' Same sequence as Print1099Misc, but for the 1099-NEC. Here the B2 loop covers only the
+    ''' first count entries, and extra printing goes through PrintOnBlankForm.
     ''' </summary>
     Private Sub Print1099Nec(ByRef output As String, ByRef count As String, ByRef printType As String, ByRef addPrint As String)
         Try
@@ -317,8 +317,8 @@ Partial Friend Class TaxPrint
                 ' With count at 0, it is whatever an earlier copy or the caller left in txtTrans.
                 If chkTotal.Checked AndAlso txtTrans.Text = _vm.ValueOfTransIdForTotals Then
                     Dim i As Integer = 0
-                    ' This loop combines only the first count entries, unlike the 1099-MISC totals
-                    ' loop, which walks the whole list.
+                    ' This loop combines only the first count entries, as the 1099-MISC totals
+                    ' loop does.
                     Do While Not i = count
                         txtRecipId.Text = Trim(StringUtil.GetLeft(lstSSN.Items(i).ToString(), 9))
                         txtTrans.Text = Trim(StringUtil.GetRight(lstSSN.Items(i).ToString(), 3))
