@@ -9,6 +9,7 @@ Partial Friend Class TaxPrint
         ' always receive "PrePrinted".
         Dim _inpacaPrintedOption As String = "PrePrinted"
         Dim _copy As String = String.Empty
+        Dim _printerChanged As Boolean = False
 
         Try
             _vm.RemoveTempPdf()
@@ -235,6 +236,7 @@ Partial Friend Class TaxPrint
             If prndlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 If prndlg.PrinterSettings.IsDefaultPrinter = False Then
                     SetDefaultPrinter(prndlg.PrinterSettings.PrinterName)
+                    _printerChanged = True
                 End If
             Else
                 Exit Sub
@@ -549,6 +551,10 @@ Partial Friend Class TaxPrint
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Printing Issue")
                 Exit Sub
+            End If
+        Finally
+            If _printerChanged Then
+                SetDefaultPrinter(_currMdiHostVm.DefaultPrinter)
             End If
         End Try
     End Sub
