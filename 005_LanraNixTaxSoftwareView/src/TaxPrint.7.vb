@@ -315,12 +315,13 @@ Partial Friend Class TaxPrint
 
     ''' <summary>
     ''' Prints health coverage statements (1095-B and/or 1095-C). Each one runs prepare, optional
-    ''' SSN masking, then print. Exceptions inside the Try are caught with no message shown.
+    ''' SSN masking, then print. Exceptions inside the Try are caught and shown in a message box.
     ''' </summary>
     Private Sub PrintAca(ByRef output As String)
         Dim intCount As Integer
         Dim printType As String = String.Empty
         Dim backPrint As String = String.Empty
+        Dim printFailed As Boolean = False
 
         If opt1095B.Checked Then
             PrintTax1095B.BPrintError = False
@@ -369,11 +370,12 @@ Partial Friend Class TaxPrint
                 ' Boolean.
                 _vm1095B.Print1095B(output, strPort, printType, backPrint, strCont, txtTwipUpDown1.Text, txtTwipLeftRight.Text)
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Tax Forms")
+                printFailed = True
             End Try
-            ' Marking sits after the Try block, so it runs whether or not preparing or printing
-            ' raised. Only the "View" output skips it.
-            If output <> "View" Then
+            ' Marking sits after the Try block and is skipped when preparing or printing
+            ' raised. The "View" output also skips it.
+            If output <> "View" AndAlso Not printFailed Then
                 For I As Integer = 0 To lstSSN.Items.Count - 1
                     txtRecipId.Text = Trim(StringUtil.GetLeft(lstSSN.Items(I).ToString, 9))
                     txtTrans.Text = Trim(StringUtil.GetRight(lstSSN.Items(I).ToString, 3))
@@ -386,6 +388,7 @@ Partial Friend Class TaxPrint
         ' are prepared, printed and marked, in B-then-C order.
         If opt1095C.Checked Then
             PrintTax1095C.BPrintError = False
+            printFailed = False
             Try
                 intCount = 0
                 While intCount <> lstSSN.Items.Count
@@ -427,9 +430,10 @@ Partial Friend Class TaxPrint
                 End If
                 _vm1095C.Print1095C(output, strPort, printType, backPrint, strCont, txtTwipUpDown1.Text, txtTwipLeftRight.Text)
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Tax Forms")
+                printFailed = True
             End Try
-            If output <> "View" Then
+            If output <> "View" AndAlso Not printFailed Then
                 For I As Integer = 0 To lstSSN.Items.Count - 1
                     txtRecipId.Text = Trim(StringUtil.GetLeft(lstSSN.Items(I).ToString, 9))
                     txtTrans.Text = Trim(StringUtil.GetRight(lstSSN.Items(I).ToString, 3))
