@@ -140,9 +140,8 @@ Partial Public Class IrsFormw3Uc
                 If BaseIrsFormVm.DtTax.Rows(0)("FilerId").ToString <> String.Empty Then
                     Vm.Id = BaseIrsFormVm.DtTax.Rows(0)("FilerId").ToString
                     txtControlNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("ControlNo").ToString
-                    ' CBool throws on a null IsSickPay. The catch below then shows the message,
-                    ' and the boxes after this line keep their old values.
-                    _cbIsThirdPartySickPay.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0)("IsSickPay")), CheckState.Checked, CheckState.Unchecked)
+                    ' A null IsSickPay leaves the box unchecked.
+                    _cbIsThirdPartySickPay.CheckState = If(Not IsDBNull(BaseIrsFormVm.DtTax.Rows(0)("IsSickPay")) AndAlso CBool(BaseIrsFormVm.DtTax.Rows(0)("IsSickPay")), CheckState.Checked, CheckState.Unchecked)
                     txtTotalNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("W2Num").ToString
 
                     txtEstablishmentNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("Establishment").ToString
