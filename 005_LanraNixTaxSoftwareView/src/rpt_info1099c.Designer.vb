@@ -852,7 +852,7 @@ Class rpt_info1099c
         Me.GroupHeaderBand1.HeightF = 65.0!
         Me.GroupHeaderBand1.KeepTogether = True
         Me.GroupHeaderBand1.Name = "GroupHeaderBand1"
-        Me.GroupHeaderBand1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBand
+        Me.GroupHeaderBand1.PageBreak = DevExpress.XtraReports.UI.PageBreak.None
         Me.GroupHeaderBand1.RepeatEveryPage = True
         '
         'Rectangle1
