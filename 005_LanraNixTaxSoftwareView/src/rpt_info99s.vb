@@ -1,6 +1,6 @@
 ''' <summary>
-''' Groups rows on P_NAME ascending, not FEDERALID, so filers sharing a name are merged into one
-''' group and counted together.
+''' Groups rows on P_NAME ascending, then FEDERALID, so filers sharing a name each get their own
+''' group and count.
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Public Class rpt_info99s
@@ -829,7 +829,7 @@ Public Class rpt_info99s
         'GroupHeaderBand1
         '
         Me.GroupHeaderBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Line1, Me.XrLabel2, Me.FEDERALID, Me.P_NAME, Me.TxtTitle2})
-        Me.GroupHeaderBand1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("P_NAME", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        Me.GroupHeaderBand1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("P_NAME", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending), New DevExpress.XtraReports.UI.GroupField("FEDERALID", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
         Me.GroupHeaderBand1.GroupUnion = DevExpress.XtraReports.UI.GroupUnion.WithFirstDetail
         Me.GroupHeaderBand1.HeightF = 65.0!
         Me.GroupHeaderBand1.KeepTogether = True
