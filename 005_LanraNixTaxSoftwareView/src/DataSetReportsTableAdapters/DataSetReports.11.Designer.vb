@@ -197,12 +197,12 @@ Namespace DataSetReportsTableAdapters
                 "erEntity.CompOfficeCode AS Location, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.TaxId AS FEDERA"& _ 
                 "LID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2"& _ 
                 " AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.AddressSt"& _ 
-                "ateOrProvince AS FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEnt"& _ 
+                "ateOrProvince AS FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEnt"& _ 
                 "ity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.PersNameLast AS"& _ 
                 " R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddre"& _ 
                 "ss1, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEnti"& _ 
                 "ty.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, "& _ 
-                Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPos"& _ 
+                Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPos"& _ 
                 "talCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntit"& _ 
                 "y.PersNameSuffix AS R_SUFFIX, g99.ClientId AS ID_CLIENT, g99.AccountNumber AS ACC"& _ 
                 "T_NO, g99.AmtUnemployment AS Unemployment, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         g99.AmtStateRefunds AS StateRefun"& _ 
