@@ -190,11 +190,11 @@ Namespace DataSetReportsTableAdapters
                 "FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location,                          "& _ 
                 "FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, "& _ 
                 "FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS FilerState, "& _ 
-                "FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone,                          "& _ 
+                "FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone,                          "& _ 
                 "RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddress1, "& _ 
                 "RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, "& _ 
                 "RecipientEntity.AddressStateOrProvince AS RecState, "& _ 
-                "RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME,                          "& _ 
+                "RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME,                          "& _ 
                 "RecipientEntity.PersNameSuffix AS R_SUFFIX, q99.ClientId AS ID_CLIENT, q99.AccountNumber AS ACCT_NO, "& _ 
                 "q99.AmtGrossDistribution AS GrossDistribution, q99.AmtEarnings AS Earnings, q99.AmtBasis AS Basis, q99.IsTrustee, "& _ 
                 "q99.IsPrivate, q99.IsState, q99.IsCoverdell, q99.IsBeneficiary, q99.IsVoid, q99.IsCorrected,                     "& _ 
