@@ -198,7 +198,7 @@ Namespace DataSetReportsTableAdapters
                 " RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntit"& _ 
                 "y.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAd"& _ 
                 "dress2, RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrPr"& _ 
-                "ovince AS RecState, RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity"& _ 
+                "ovince AS RecState, RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity"& _ 
                 ".AddressPostalCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME, Recipie"& _ 
                 "ntEntity.PersNameSuffix AS R_SUFFIX, t1098.ClientId AS ID_CLIENT, t1098.AccountNu"& _ 
                 "mber AS ACCT_NO, t1098.AmtMortgageInterest AS INTEREST, t1098.AmtOutstanding AS O"& _ 
