@@ -410,7 +410,7 @@ Namespace DataSetReportsTableAdapters
                 ","&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, F"& _ 
                 "ilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_"& _ 
                 "ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvinc"& _ 
-                "e AS FilerState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode"& _ 
+                "e AS FilerState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode"& _ 
                 " AS FilerZip, FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNAME, Recipi"& _ 
                 "ent.Id AS PERSID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.Ad"& _ 
                 "dressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, Recipie"& _ 
