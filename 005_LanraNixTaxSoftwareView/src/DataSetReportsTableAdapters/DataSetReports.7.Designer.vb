@@ -197,14 +197,14 @@ Namespace DataSetReportsTableAdapters
                 "ntity.TaxId AS FEDERALID,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.AddressStreetLine1 AS P_ADDRL"& _ 
                 "N1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.Addr"& _ 
                 "essCity AS FilerCity, FilerEntity.AddressStateOrProvince AS FilerState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           Fil"& _ 
-                "erEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"  "& _ 
+                "erEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"  "& _ 
                 "         FilerEntity.Phone,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.TaxId AS R_SSN, RecipientEn"& _ 
                 "tity.PersNameFirst AS R_FNAME,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.PersNameMiddle AS R_MNA"& _ 
                 "ME, RecipientEntity.PersNameLast AS R_LNAME,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.Pers"& _ 
                 "NameSuffix AS R_SUFFIX, RecipientEntity.EntityName2 AS R_NAME2,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           Recipi"& _ 
                 "entEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           Recipi"& _ 
                 "entEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           Recipi"& _ 
-                "entEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
+                "entEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
                 "       Recipient.Id AS PERSID, i99.ClientId AS ID_CLIENT, i99.AccountNumber AS ACCT_NO, i99."& _ 
                 "IsFATCA AS FATCA, i99.IsSecondTaxIdNoted AS TIN_2, i99.Pay"& _ 
                 "erRTN,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           i99.InterestIncome, i99.EarlyWithdrawal, i99.USSavingsAndTreas,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           i99."& _ 
