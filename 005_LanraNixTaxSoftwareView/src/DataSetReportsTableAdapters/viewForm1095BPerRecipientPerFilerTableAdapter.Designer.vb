@@ -524,7 +524,7 @@ Namespace DataSetReportsTableAdapters
                 "Location,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS"& _ 
                 " P_ADDRLN1,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS"& _ 
                 " FilerCity,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   FilerEntity.AddressStateOrProvince AS FilerState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  "& _ 
-                " FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS "& _ 
+                " FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS "& _ 
                 "FilerZip,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   FilerEntity.Phone,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   RecipientEntity.Ta"& _ 
                 "xId AS R_SSN, RecipientEntity.EntityName2 AS R_NAME2,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   RecipientEntity."& _ 
                 "PersNameFirst AS R_FNAME, RecipientEntity.PersNameLast AS R_LNAME,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   R"& _ 
