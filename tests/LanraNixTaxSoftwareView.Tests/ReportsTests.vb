@@ -86,6 +86,23 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub Summary1099S_TwoPayersOfOneName_EachGetTheirOwnHeadingAndCount()
+        Dim table As New DataTable("Table1")
+        For Each column In {"P_NAME", "FEDERALID", "R_SSN"}
+            table.Columns.Add(column)
+        Next
+        table.Rows.Add("Acme", "12-3456789", "111-22-3333")
+        table.Rows.Add("Acme", "12-3456789", "999-88-7777")
+        table.Rows.Add("Acme", "98-7654321", "555-44-3333")
+        Dim report As New rpt_info99s() With {.DataSource = table}
+
+        report.CreateDocument()
+
+        Dim headings = report.PreviewLines.Where(Function(l) l.Contains("FEDERALID: ") OrElse l.Contains("Record Count")).ToList()
+        Assert.Equal({"  FEDERALID: 12-3456789", "  XrLabel2: Record Counts:  2", "  FEDERALID: 98-7654321", "  XrLabel2: Record Count:  1"}, headings)
+    End Sub
+
+    <Fact>
     Public Sub Summary_KeepsToTheChosenPayerAndRecipient()
         Using db = ReportsData.TwoPayers()
             Dim vm As New ReportContainerVm() With {.StrReport = "Summary Report", .StrTaxForm = "1099-MISC", .StrWhere = ReportsData.Acme.ToString(), .StrRecipient = ReportsData.Adams.ToString()}
