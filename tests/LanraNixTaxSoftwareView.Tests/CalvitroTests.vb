@@ -232,6 +232,21 @@ Public Class CalvitroTests
     End Sub
 
     <Fact>
+    Public Sub EfiledList_OfAFormNoPayerEfiled_PrintShowsNothing()
+        Using db As New ProgramDatabase(), dialogs As New MessageBoxes()
+            SeedTwoForms(db)
+            Using report As New CalvitroReport("1099-NEC")
+                Assert.Equal(0, report.cboPayer.Items.Count)
+
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(report.cmdPrint, {EventArgs.Empty})
+
+                Assert.Null(report.clientReport)
+                Assert.Empty(dialogs.Titles)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SessionRefresh_RefusedSessionExpires_LiveSessionRenews()
         SignIn("Secret#1")
         Dim vm As New CalvitroFormsVm()
