@@ -397,12 +397,12 @@ Namespace DataSetReportsTableAdapters
                 "CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressS"& _ 
                 "treetLine1 AS P_ADDRLN1, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.AddressStreetLine2 AS"& _ 
                 " P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProv"& _ 
-                "ince AS FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPo"& _ 
+                "ince AS FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPo"& _ 
                 "stalCode AS FilerZip, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.Phone, RecipientEntity.P"& _ 
                 "ersNameLast AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLin"& _ 
                 "e1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"               "& _ 
                 "          RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvi"& _ 
-                "nce AS RecState, RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.Add"& _ 
+                "nce AS RecState, RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.Add"& _ 
                 "ressPostalCode AS RecZip, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.PersNameMiddle AS R_M"& _ 
                 "NAME, RecipientEntity.PersNameSuffix AS R_SUFFIX, Nec.ClientId AS ID_CLIENT, Nec."& _ 
                 "AccountNumber AS ACCT_NO, Nec.IsSecondTaxIdNoted AS TIN_2, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         "& _ 
