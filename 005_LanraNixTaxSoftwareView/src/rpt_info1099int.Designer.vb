@@ -1428,7 +1428,7 @@ Partial Public Class rpt_info1099int
         'GroupHeaderBand1
         '
         GroupHeaderBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Rectangle1})
-        GroupHeaderBand1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("P_NAME", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        GroupHeaderBand1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("P_NAME", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending), New DevExpress.XtraReports.UI.GroupField("FEDERALID", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
         GroupHeaderBand1.GroupUnion = DevExpress.XtraReports.UI.GroupUnion.WithFirstDetail
         GroupHeaderBand1.HeightF = 65.0!
         GroupHeaderBand1.KeepTogether = True
