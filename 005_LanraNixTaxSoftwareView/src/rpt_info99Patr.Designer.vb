@@ -1138,7 +1138,7 @@ Partial Class rpt_info99Patr
         'GroupHeaderBand1
         '
         GroupHeaderBand1.Controls.AddRange(New XRControl() {XrLabel2, Line1, TxtTitle2, P_NAME, FEDERALID})
-        GroupHeaderBand1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("P_NAME", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        GroupHeaderBand1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("P_NAME", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending), New DevExpress.XtraReports.UI.GroupField("FEDERALID", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
         GroupHeaderBand1.GroupUnion = DevExpress.XtraReports.UI.GroupUnion.WithFirstDetail
         GroupHeaderBand1.HeightF = 65.0!
         GroupHeaderBand1.KeepTogether = True
