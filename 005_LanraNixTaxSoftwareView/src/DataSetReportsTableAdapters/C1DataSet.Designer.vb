@@ -166,7 +166,7 @@ Namespace DataSetReportsTableAdapters
                 "AmtNonECompensation) AS NonECompensation, SUM(Nec.AmtFederalIncomeTaxWithheld) A"& _ 
                 "S FEDTX_WH, SUM(Nec.AmtTaxWithheldState01) AS STATETX1, SUM(Nec.AmtTaxWithheldSt"& _ 
                 "ate02) AS STATETX2, SUM(Nec.AmtIncomeState01) AS STATEINC1, SUM(Nec.AmtIncomeSta"& _ 
-                "te02) AS STATEINC2, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM "& _ 
+                "te02) AS STATEINC2, COUNT(Nec.RecipientId) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM "& _ 
                 "           Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id ="& _ 
                 " Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS Fil"& _ 
                 "erEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"      "& _ 
