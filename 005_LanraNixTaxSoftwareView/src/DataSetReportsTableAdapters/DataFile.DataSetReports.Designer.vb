@@ -174,7 +174,7 @@ Namespace DataSetReportsTableAdapters
                 "S CurrentClosedContract, SUM(b99.AmtPriorOpenContract) AS PriorOpenContract, SUM"& _ 
                 "(b99.AmtCurrentOpenContract) AS CurrentOpenContract, SUM(b99.AmtAggregateProfit) "& _ 
                 "AS AggregateProfit, SUM(b99.AmtBartering) AS Bartering, SUM(b99.StateTaxWithheld1"& _ 
-                ") AS StateTax1, SUM(b99.StateTaxWithheld2) AS StateTax2, COUNT(FilerEntity.Phone)"& _ 
+                ") AS StateTax1, SUM(b99.StateTaxWithheld2) AS StateTax2, COUNT(b99.RecipientId)"& _ 
                 " AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER J"& _ 
                 "OIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id = Recipient.FilerId INNER "& _ 
                 "JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerEntity ON Filer.Filer"& _ 
