@@ -324,7 +324,6 @@ Partial Public Class IrsForm1098Tuc
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-            Delete()
         End If
     End Sub
 
