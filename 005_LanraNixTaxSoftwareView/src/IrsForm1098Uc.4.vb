@@ -328,8 +328,6 @@ Partial Public Class IrsForm1098Uc
         If chkIsVoid.Checked Then
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
