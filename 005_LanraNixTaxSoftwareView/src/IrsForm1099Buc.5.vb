@@ -275,13 +275,11 @@ Partial Public Class IrsForm1099Buc
     Private Sub chkIsVoid_CheckedChanged(sender As Object, e As EventArgs) Handles chkIsVoid.CheckedChanged
         If Me.chkIsVoid.Checked = True Then
             If Not CanDelete() Then
-                ' Unchecking raises CheckedChanged again, but Checked is then False, so Delete is
-                ' not reached. Delete runs only when CanDelete allows it.
+                ' Unchecking raises CheckedChanged again, but Checked is then False, so nothing
+                ' more runs. CanDelete itself deletes when it allows it.
                 Me.chkIsVoid.CheckState = False
                 Exit Sub
             End If
-
-            Delete()
 
         End If
     End Sub
