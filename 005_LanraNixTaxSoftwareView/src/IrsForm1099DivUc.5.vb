@@ -75,7 +75,6 @@ Partial Public Class IrsForm1099DivUc
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-            Delete()
         End If
     End Sub
 
