@@ -288,7 +288,6 @@ Partial Public Class IrsForm1099Suc
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-            Delete()
         End If
 
     End Sub
