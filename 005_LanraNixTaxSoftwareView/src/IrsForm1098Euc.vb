@@ -379,8 +379,8 @@ Public Class IrsForm1098Euc
         Dim container = TryCast(Me.ParentForm, DataList)
 
         ' The grid row is captured before the dialog opens, because CollectingRecipients rebuilds
-        ' the grids and the selection is restored from these indexes afterward. When TransId is
-        ' set, the ready grid must have a current cell.
+        ' the grids and the selection is restored from these indexes afterward. With no current
+        ' cell in either grid, row 0 is used.
         If String.IsNullOrEmpty(Vm.TransId) Then
             If container.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then
                 _fillNum = 0
@@ -388,7 +388,7 @@ Public Class IrsForm1098Euc
                 _fillNum = container.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = container.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If container.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = container.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' An empty name and address means no recipient is loaded, so a new-recipient dialog opens
