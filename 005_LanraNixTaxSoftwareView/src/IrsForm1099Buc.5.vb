@@ -13,8 +13,8 @@ Partial Public Class IrsForm1099Buc
         Dim f = TryCast(Me.ParentForm, DataList)
 
         ' An empty TransId means the form is in the not-ready grid, so that grid's row is
-        ' remembered. Otherwise the ready grid's row is remembered, and it must have a current
-        ' cell.
+        ' remembered. Otherwise the ready grid's row is remembered. With no current cell, row 0
+        ' is used.
         If String.IsNullOrEmpty(Vm.TransId) Then
             If (f.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing) Then
                 _fillNum = 0
@@ -22,7 +22,7 @@ Partial Public Class IrsForm1099Buc
                 _fillNum = f.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = f.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If f.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = f.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' With no last name and no city/state/ZIP, no recipient is loaded, so a blank recipient
