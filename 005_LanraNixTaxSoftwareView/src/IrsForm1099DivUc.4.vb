@@ -173,8 +173,8 @@ Partial Public Class IrsForm1099DivUc
                 _fillNum = frmDataList.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' The ready grid must have a current cell whenever TransId is set.
-            _readyFillNum = frmDataList.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used too.
+            If frmDataList.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = frmDataList.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         Dim currRecipientId
         ' An empty last name together with an empty city/state/zip means no recipient is loaded.
