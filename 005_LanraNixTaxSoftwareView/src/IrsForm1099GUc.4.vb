@@ -139,7 +139,7 @@ Partial Public Class IrsForm1099GUc
                 _fillNum = dataListForm.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataListForm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' No last name and no city/state/zip is taken to mean no recipient is loaded, so the
