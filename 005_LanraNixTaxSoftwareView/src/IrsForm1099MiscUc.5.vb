@@ -11,7 +11,7 @@ Partial Public Class IrsForm1099MiscUc
         ' When TransId is set, the row is read from the ready-for-filing grid. Otherwise it is
         ' read from the not-ready grid.
         If Not String.IsNullOrEmpty(vm.TransId) Then
-            _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If frm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         Else
             ' If nothing is selected, row 0 is used, so the later reselect still has a row.
             If frm.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then
