@@ -187,7 +187,7 @@ Partial Public Class IrsForm1099Ruc
                 _fillNum = parent.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = parent.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If parent.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = parent.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' An empty last name together with an empty city/state/zip line is taken to mean no
         ' recipient exists yet, so a blank recipient dialog opens instead of an edit dialog.
