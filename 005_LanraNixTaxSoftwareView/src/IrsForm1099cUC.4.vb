@@ -26,7 +26,7 @@ Partial Public Class IrsForm1099Cuc
                 _fillNum = dataform.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = dataform.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataform.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = dataform.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' An empty last name and city line means no recipient is loaded, so the dialog creates a
