@@ -349,6 +349,7 @@ Partial Public Class IrsForm1095Buc
                     If StringUtil.RetVar = MsgBoxResult.No Then
                         bIsVoid = True
                         Delete()
+                        mDataList.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         bIsVoid = False
