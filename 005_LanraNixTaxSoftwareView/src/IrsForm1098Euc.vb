@@ -660,6 +660,7 @@ Public Class IrsForm1098Euc
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     bolDelete = True
                     Delete()
+                    container.IsDeleted = True
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     bolDelete = False
