@@ -116,6 +116,7 @@ Partial Public Class IrsForm1098Uc
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     canRemove = True
                     Delete()
+                    dataList.IsDeleted = True
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     canRemove = False
