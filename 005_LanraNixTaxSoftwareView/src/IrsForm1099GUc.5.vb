@@ -167,6 +167,7 @@ Partial Public Class IrsForm1099GUc
                     Case MsgBoxResult.No
                         CanDelete = True
                         Delete()
+                        parentDataList.IsDeleted = True
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
