@@ -317,6 +317,7 @@ Partial Public Class IrsForm1099MiscUc
                         Case StringUtil.RetVar = vbNo
                             CanDelete = True
                             Me.Delete()
+                            frm.IsDeleted = True
                         Case Else
                             chkIsVoid.CheckState = CheckState.Unchecked
                             CanDelete = False
