@@ -376,6 +376,7 @@ Partial Public Class IrsForm1099PatrUc
                Case MsgBoxResult.No 'Delete
                   IsDeleted = True
                   Delete()
+                  dataListForm.IsDeleted = IsDeleted
                Case Else
                   chkIsVoid.CheckState = CheckState.Unchecked
                   IsDeleted = False
