@@ -305,6 +305,7 @@ Partial Public Class IrsForm1099Cuc
                     If StringUtil.RetVar = MsgBoxResult.No Then
                         CanDelete = True
                         Delete()
+                        dataForm.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
