@@ -327,6 +327,7 @@ Partial Public Class IrsForm1095Buc
                     ResetTaxDataForCorrection()
                     Dim correct As New CorrectMessage
                     correct.ShowDialog(Me)
+                    correct.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     bIsVoid = False
