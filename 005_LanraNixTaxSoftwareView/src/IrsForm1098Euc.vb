@@ -645,6 +645,7 @@ Public Class IrsForm1098Euc
                     ResetTaxDataForCorrection()
                     Dim msg As CorrectMessage = New CorrectMessage()
                     msg.ShowDialog(Me)
+                    msg.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     bolDelete = False
