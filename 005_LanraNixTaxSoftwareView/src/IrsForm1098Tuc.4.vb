@@ -156,7 +156,9 @@ Partial Public Class IrsForm1098Tuc
                 'Disabling the Recipient section to settle focus on submitting the Recipient information.
             End If
             filerForm.CheckSave = "return"
-            If filerForm.SaveData().Count = 0 Then
+            Dim saveCount As Integer = filerForm.SaveData().Count
+            filerForm.Dispose()
+            If saveCount = 0 Then
 
                 dataListForm.CollectingRecipients()
                 If dataListForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
