@@ -39,6 +39,7 @@ Partial Public Class IrsForm1099Buc
 
             frm.CheckSave = "return"
             Dim countErr = frm.SaveData().Count
+            frm.Dispose()
             If countErr = 0 Then
                 f.CollectingRecipients()
                 ' After a successful save, the first not-ready row becomes current, and its column
@@ -66,6 +67,7 @@ Partial Public Class IrsForm1099Buc
         Dim fm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, r, Filer.EntityTypeEnum.F1099Recipient)
 
         fm.ShowDialog()
+        fm.Dispose()
 
         ' The editor may have changed payer or recipient, so both are reloaded before the form is
         ' refilled.
@@ -116,6 +118,7 @@ Partial Public Class IrsForm1099Buc
 
         ''show
         frm.ShowDialog(Me)
+        frm.Dispose()
 
 
         ' With neither first name nor company name, there is no recipient to reload, so only the
@@ -310,6 +313,7 @@ Partial Public Class IrsForm1099Buc
             '' call state id form
             Dim f As New StateId(_payerId, txtFederalNum.Text)
             f.ShowDialog(Me)
+            f.Dispose()
 
         End If
 
@@ -352,6 +356,7 @@ Partial Public Class IrsForm1099Buc
             txtStateIdNo2.Text = ""
             Dim f As New StateId(_payerId, txtFederalNum.Text)
             f.ShowDialog(Me)
+            f.Dispose()
 
         End If
 
@@ -391,6 +396,7 @@ Partial Public Class IrsForm1099Buc
             ResetTaxDataForCorrection()
             Dim frm As New CorrectMessage
             frm.ShowDialog(Me)
+            frm.Dispose()
         Else
             ' Unchecking restores tax data only for a form that has a TransId. Otherwise the
             ' values cleared for correction stay cleared.
