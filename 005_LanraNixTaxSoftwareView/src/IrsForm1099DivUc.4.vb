@@ -195,6 +195,7 @@ Partial Public Class IrsForm1099DivUc
             ' returns an empty collection.
             vf1099.CheckSave = "return"
             Dim rets = vf1099.SaveData()
+            vf1099.Dispose()
 
             If rets.Count = 0 Then
                 frmDataList.CollectingRecipients()
@@ -218,6 +219,7 @@ Partial Public Class IrsForm1099DivUc
             Dim currRecipientVm As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim vf1099 As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, currRecipientVm, Filer.EntityTypeEnum.F1099Recipient)
             vf1099.ShowDialog()
+            vf1099.Dispose()
             ' Payer data is reloaded before recipient data, so the recipient lookup uses the
             ' current payer id.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -260,6 +262,7 @@ Partial Public Class IrsForm1099DivUc
         vf1099.GetData()
         vf1099.StartPosition = FormStartPosition.CenterScreen
         vf1099.ShowDialog(Me)
+        vf1099.Dispose()
 
         ' With no first name and no company name, there is no recipient to reload, so the panel
         ' resets to a payer-only view.
