@@ -115,6 +115,7 @@ Partial Public Class IrsForm1099DivUc
             ResetTaxDataForCorrection()
             Dim msg As New CorrectMessage
             msg.ShowDialog(Me)
+            msg.Dispose()
         Else
             ' Tax data is reloaded only for a form with a TransId.
             If Not String.IsNullOrEmpty(Vm.TransId) Then
@@ -140,6 +141,7 @@ Partial Public Class IrsForm1099DivUc
                 txtStateIDNo1.Text = ""
                 Dim si As New StateId(_payerId, txtTaxpayerNo.Text)
                 si.ShowDialog(Me)
+                si.Dispose()
             End If
             If objState.GetStateByStateCode(txtState1.Text, _payerId).Rows.Count > 0 Then
                 ' The looked-up ID fills only an empty box, so an ID typed by hand is kept.
@@ -162,6 +164,7 @@ Partial Public Class IrsForm1099DivUc
                 txtStateIDNo2.Text = ""
                 Dim si As New StateId(_payerId, txtTaxpayerNo.Text)
                 si.ShowDialog(Me)
+                si.Dispose()
             End If
             If objState.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then
                 If txtStateIDNo2.Text.Trim = "" Then
@@ -230,6 +233,7 @@ Partial Public Class IrsForm1099DivUc
                     ResetTaxDataForCorrection()
                     Dim msg As New CorrectMessage
                     msg.ShowDialog(Me)
+                    msg.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     canDel = False
