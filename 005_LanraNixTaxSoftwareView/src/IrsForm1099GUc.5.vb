@@ -71,8 +71,9 @@ Partial Public Class IrsForm1099GUc
             MsgBox("Please create State Id list for this payer in the State ID form.", MsgBoxStyle.Information, "State ID List")
             txtState2.Text = ""
             txtStateIDNo2.Text = ""
-            Dim s1 As New StateId(_payerId, txtFederalNum.Text)
-            s1.ShowDialog(Me)
+            Using s1 As New StateId(_payerId, txtFederalNum.Text)
+                s1.ShowDialog(Me)
+            End Using
         End If
 
         If state1.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then
