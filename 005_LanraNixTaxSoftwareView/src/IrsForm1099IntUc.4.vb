@@ -177,7 +177,9 @@ Partial Public Class IrsForm1099IntUc
             ' again; an empty result is treated as a saved recipient.
             recip.CheckSave = "return"
 
-            If recip.SaveData().Count = 0 Then
+            Dim saveCount As Integer = recip.SaveData().Count
+            recip.Dispose()
+            If saveCount = 0 Then
                 dt.CollectingRecipients()
 
                 ' After a new recipient is saved, the first not-ready row is selected and loaded,
@@ -203,6 +205,7 @@ Partial Public Class IrsForm1099IntUc
             ' The dialog result is ignored here, so payer and recipient data are reloaded even
             ' when the edit was cancelled.
             recip.ShowDialog()
+            recip.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -242,6 +245,7 @@ Partial Public Class IrsForm1099IntUc
         filerForm.GetData()
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
 
         ' No recipient first name and no company name means no recipient is shown, so the form is
         ' reset for this payer rather than reloaded.
