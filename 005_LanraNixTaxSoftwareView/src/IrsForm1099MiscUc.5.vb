@@ -142,6 +142,7 @@ Partial Public Class IrsForm1099MiscUc
             ResetTaxDataForCorrection()
             Dim aViewCorrect As New CorrectMessage()
             aViewCorrect.ShowDialog(Me)
+            aViewCorrect.Dispose()
         Else
             If Not String.IsNullOrEmpty(Vm.TransId) Then
                 FillTaxData()
@@ -168,6 +169,7 @@ Partial Public Class IrsForm1099MiscUc
                 txtStateId1.Text = ""
                 Dim aForm As New StateId(_payerId, txtFilerFederalTaxId.Text)
                 aForm.ShowDialog(Me)
+                aForm.Dispose()
             End If
             If aVm.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
                 ' The stored ID is filled in only when the box is empty, so an ID that is already
@@ -202,6 +204,7 @@ Partial Public Class IrsForm1099MiscUc
                 txtStateId2.Text = ""
                 Dim aForm As New StateId(_payerId, txtFilerFederalTaxId.Text)
                 aForm.ShowDialog(Me)
+                aForm.Dispose()
             End If
 
             If aVm.GetStateByStateCode(txtStateCode2.Text, _payerId).Rows.Count > 0 Then
@@ -296,6 +299,7 @@ Partial Public Class IrsForm1099MiscUc
                         ResetTaxDataForCorrection()
                         Dim aViewCorrect As New CorrectMessage()
                         aViewCorrect.ShowDialog(Me)
+                        aViewCorrect.Dispose()
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
