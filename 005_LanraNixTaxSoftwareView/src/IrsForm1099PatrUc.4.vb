@@ -119,6 +119,7 @@ Partial Public Class IrsForm1099PatrUc
          ' not-ready row.
          recipientEntry.CheckSave = "return"
          Dim save = recipientEntry.SaveData()
+         recipientEntry.Dispose()
 
          If save.Count = 0 Then
             Dim f As DataList = TryCast(ParentForm, DataList)
@@ -362,6 +363,7 @@ Partial Public Class IrsForm1099PatrUc
                   ResetTaxDataForCorrection()
                   Dim correctMessageForm As CorrectMessage = New CorrectMessage()
                   correctMessageForm.ShowDialog(Me)
+                  correctMessageForm.Dispose()
                Case Else
                   chkIsVoid.CheckState = CheckState.Unchecked
                   IsDeleted = False
