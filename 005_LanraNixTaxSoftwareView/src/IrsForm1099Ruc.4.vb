@@ -207,7 +207,9 @@ Partial Public Class IrsForm1099Ruc
             ' The same dialog is asked to save again in "return" mode. An empty result means
             ' nothing is left to save, so the first not-ready row is loaded into the form.
             recipientFormDlg.CheckSave = "return"
-            If recipientFormDlg.SaveData().Count = 0 Then
+            Dim saveCount As Integer = recipientFormDlg.SaveData().Count
+            recipientFormDlg.Dispose()
+            If saveCount = 0 Then
                 parent.CollectingRecipients()
                 If parent.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     parent.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
