@@ -66,7 +66,9 @@ Partial Public Class IrsForm1099Suc
             rec.CheckSave = "return"
             ' When SaveData returns an empty collection, the lists are reloaded and the first
             ' not-ready row is shown. Cell 0 of that row supplies the recipient id.
-            If rec.SaveData().Count = 0 Then
+            Dim saveCount As Integer = rec.SaveData().Count
+            rec.Dispose()
+            If saveCount = 0 Then
                 gInitialStartup.CollectingRecipients()
                 If gInitialStartup.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     gInitialStartup.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -141,6 +143,7 @@ Partial Public Class IrsForm1099Suc
         filr.GetData()
         filr.StartPosition = FormStartPosition.CenterParent
         filr.ShowDialog(Me)
+        filr.Dispose()
         ' With no recipient first name or company shown, the form counts as new: the payer is
         ' reloaded and the recipient and tax fields are cleared.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -303,6 +306,7 @@ Partial Public Class IrsForm1099Suc
             ResetTaxDataForCorrection()
             Dim correctMsg As CorrectMessage = New CorrectMessage
             correctMsg.ShowDialog(Me)
+            correctMsg.Dispose()
         Else
             If Not String.IsNullOrEmpty(Vm.TransId) Then FillTaxData()
             chkIsCorrected.CheckState = CheckState.Unchecked
