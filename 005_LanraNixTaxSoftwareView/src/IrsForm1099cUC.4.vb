@@ -237,6 +237,7 @@ Partial Public Class IrsForm1099Cuc
             ResetTaxDataForCorrection()
             Dim c As New CorrectMessage
             c.ShowDialog(Me)
+            c.Dispose()
         Else
             ' Saved tax values exist only for forms with a TransId; others keep the fields cleared
             ' for correction.
@@ -288,6 +289,7 @@ Partial Public Class IrsForm1099Cuc
                     ResetTaxDataForCorrection()
                     Dim c As New CorrectMessage
                     c.ShowDialog(Me)
+                    c.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     CanDelete = False
