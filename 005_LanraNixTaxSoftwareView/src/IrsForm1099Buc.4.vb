@@ -415,8 +415,8 @@ Partial Public Class IrsForm1099Buc
     End Sub
 
     Private Sub IrsForm1099BUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles txtState2.KeyPress, txtState1.KeyPress
-        ' State boxes accept letters only.
-        If Not Char.IsLetter(e.KeyChar) Then
+        ' State boxes accept letters and Backspace only.
+        If Not Char.IsLetter(e.KeyChar) AndAlso e.KeyChar <> Microsoft.VisualBasic.ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
