@@ -92,6 +92,22 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    ''' <summary>A recipient with a last name only (as AddRecipient makes) stays on screen, typed amount included, after the payer dialog.</summary>
+    <Fact>
+    Public Sub Form1098E_PayerEdited_KeepsARecipientWithoutFirstName()
+        Using db As New ProgramDatabase()
+            Dim filer = AddFiler(db)
+            Dim uc = OnForm(New IrsForm1098Euc() With {.CurrentMdiHostVm = New MdiHostVm() With {.TaxSoftware = "1099"}})
+            uc.Vm.CurrRecipientVm = New RecipientVm() With {.Phone = New PhoneNumberVm()}
+            uc.SetNewViewModel(AddRecipient(db, filer, "Doe"), filer)
+            uc.txtAmtLoanInterest.Text = "321.50"
+            Using New DialogAnswer("Cancel")
+                Ui.Run(uc, "Payer_Click", uc.txtFilerName, EventArgs.Empty)
+            End Using
+            Assert.Equal(Tuple.Create("Doe", "321.50"), Tuple.Create(uc.txtRecipientNameLast.Text, uc.txtAmtLoanInterest.Text))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub W3_ShowsTheTotalsOfTwoSavedW2s_AndSavesIt()
         Using db As New ProgramDatabase()
