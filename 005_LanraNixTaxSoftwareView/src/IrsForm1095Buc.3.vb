@@ -104,7 +104,7 @@ Partial Public Class IrsForm1095Buc
                 _fillNum = parentList.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = parentList.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If parentList.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = parentList.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' Treated as no recipient yet only when both first name and city are empty. The editor
