@@ -20,8 +20,8 @@ Partial Public Class IrsForm1099Auc
                 _fillNum = dtl.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' This assumes the ready grid has a current cell whenever TransId is set.
-            _readyFillNum = dtl.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used too.
+            If dtl.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = dtl.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         Dim recId As Object
