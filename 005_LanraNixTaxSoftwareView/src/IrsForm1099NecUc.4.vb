@@ -283,11 +283,10 @@ Partial Public Class IrsForm1099NecUc
         ' check, so this control must be hosted in a DataList.
         Dim frm As DataList = TryCast(Me.ParentForm, DataList)
 
-        ' With saved data loaded, the ready grid must have a current cell here, since its row
-        ' index is read directly.
+        ' With saved data loaded, the ready grid's row is kept; with no current cell, row 0.
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             ' If you have reran tax data, add data to the next empty or Not Ready for Filing row. 
-            _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If frm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         Else
             ' Get the row number to select after the data is collected.
             If frm.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then
