@@ -249,8 +249,6 @@ Partial Public Class IrsForm1099Auc
             ' CheckedChanged again, but Checked is then false, so it does not loop.
             If CanDelete() = False Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
