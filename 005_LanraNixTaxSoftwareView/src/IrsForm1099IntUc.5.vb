@@ -87,8 +87,6 @@ Partial Public Class IrsForm1099IntUc
                 ' only acts when the box is checked, so it does not loop.
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Return
-            Else
-                Delete()
             End If
         End If
     End Sub
