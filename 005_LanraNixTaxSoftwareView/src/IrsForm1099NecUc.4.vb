@@ -416,10 +416,6 @@ Partial Public Class IrsForm1099NecUc
                 ' Unchecking raises CheckedChanged again, but Checked is then False, so this does
                 ' not recurse.
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                ' Deletion happens only on the change to checked. Unchecking afterwards does not
-                ' restore anything.
-                Delete()
             End If
         End If
     End Sub
