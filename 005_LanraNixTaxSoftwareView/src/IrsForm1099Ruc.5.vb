@@ -89,9 +89,6 @@ Partial Public Class IrsForm1099Ruc
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Return
-            Else
-                '   DELETE RECORD(S)
-                Delete()
             End If
         End If
     End Sub
