@@ -71,6 +71,7 @@ Partial Public Class IrsForm1098Tuc
                     If StringUtil.RetVar = MsgBoxResult.No Then
                         CanDelete = True 'Returns True if user choose to delete Regular Form
                         delete()
+                        vf.IsDeleted = True
                     Else
                         Me.chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
