@@ -338,6 +338,7 @@ Partial Public Class IrsForm1099Auc
                         CanDelete = True
 
                         Delete()
+                        dtl.IsDeleted = True
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
