@@ -118,6 +118,7 @@ Partial Public Class IrsForm1099Buc
                 If StringUtil.RetVar = MsgBoxResult.No = True Then
                     isOkToDelete = True
                     Delete()
+                    fc.IsDeleted = True
                 Else
                     Me.chkIsVoid.CheckState = CheckState.Unchecked
                     isOkToDelete = False
