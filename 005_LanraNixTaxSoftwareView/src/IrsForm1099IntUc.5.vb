@@ -287,6 +287,7 @@ Partial Public Class IrsForm1099IntUc
                     If StringUtil.RetVar = vbNo Then
                         canDeleteNow = True
                         Delete()
+                        pForm.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         canDeleteNow = False
