@@ -106,6 +106,7 @@ Partial Public Class IrsForm1099NecUc
                     Case MsgBoxResult.No
                         CanDelete = True
                         Delete()
+                        form.IsDeleted = True
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
