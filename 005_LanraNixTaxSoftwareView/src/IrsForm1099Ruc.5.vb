@@ -323,6 +323,7 @@ Partial Public Class IrsForm1099Ruc
                     Case MsgBoxResult.No       ' DELETE
                         CanDelete = True
                         Delete()
+                        frmList.IsDeleted = True
 
 
                     Case Else
