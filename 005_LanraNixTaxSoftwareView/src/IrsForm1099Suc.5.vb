@@ -78,6 +78,7 @@ Partial Public Class IrsForm1099Suc
                     If result = MsgBoxResult.No Then
                         RetVal = True
                         Delete()
+                        objDataList.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         RetVal = False
