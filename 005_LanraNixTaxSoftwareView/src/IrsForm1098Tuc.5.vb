@@ -49,6 +49,7 @@ Partial Public Class IrsForm1098Tuc
                     Call ResetTaxDataForCorrection()
                     Dim msg As New CorrectMessage
                     msg.ShowDialog(Me)
+                    msg.Dispose()
                 Else
                     'option is Cancel; Leave it open
                     Me.chkIsVoid.CheckState = CheckState.Unchecked
