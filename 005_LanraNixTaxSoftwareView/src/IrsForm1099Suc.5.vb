@@ -53,6 +53,7 @@ Partial Public Class IrsForm1099Suc
                     ResetTaxDataForCorrection()
                     Dim frm1 As New CorrectMessage
                     frm1.ShowDialog(Me)
+                    frm1.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     RetVal = False
