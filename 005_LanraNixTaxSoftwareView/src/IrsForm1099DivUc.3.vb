@@ -61,7 +61,7 @@ Partial Public Class IrsForm1099DivUc
         End If
 
         ' Everything in this block comes from the first tax row only. The state lookup below also
-        ' reads DtFiler row 0, so a filer row is expected whenever a tax row exists.
+        ' reads DtFiler row 0, so it runs only when a filer row exists.
         If BaseIrsFormVm.DtTax.Rows.Count > 0 Then
             Vm.CurrRecipientVm.ParentCompany = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString()
             Vm.CurrRecipientVm.EntityName2 = BaseIrsFormVm.DtTax.Rows(0)("EntityName2").ToString()
@@ -122,12 +122,12 @@ Partial Public Class IrsForm1099DivUc
             Vm.CurrRecipientVm.Phone.Number = BaseIrsFormVm.DtTax.Rows(0)("Phone").ToString()
 
             '' PP-3376 Begin changes
-            Dim dtState = New StateCodeVm().GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
+            Dim dtState = If(BaseIrsFormVm.DtFiler.Rows.Count > 0, New StateCodeVm().GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString())), Nothing)
 
             ' Fills the first state slot only when it is still blank, so a state already on the
             ' form is kept. It also needs a US address and at least one row from the state lookup,
             ' which reads the first filer row for its filerId.
-            If txtState1.Text.Trim() = "" AndAlso dtState.Rows.Count > 0 AndAlso
+            If txtState1.Text.Trim() = "" AndAlso dtState IsNot Nothing AndAlso dtState.Rows.Count > 0 AndAlso
                 BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US" Then
 
                 txtState1.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().ToUpper().Trim()
