@@ -98,13 +98,14 @@ Partial Public Class IrsForm1099GUc
 
             Dim stateVm As New StateCodeVm
             Dim stateCode = BaseIrsFormVm.DtTax.Rows(0).Item("AddressStateOrProvince").ToString().Trim()
-            ' This reads the filer row even though only DtTax was checked, so DtFiler must have at
-            ' least one row when DtTax does. CInt throws if filerId is not an integer.
-            Dim dtState As DataTable = stateVm.GetStateByStateCode(stateCode, CInt(BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString()))
+            ' This reads the filer row, so the lookup runs only when DtFiler has a row. CInt throws
+            ' if filerId is not an integer.
+            Dim dtState As DataTable = Nothing
+            If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then dtState = stateVm.GetStateByStateCode(stateCode, CInt(BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString()))
 
             ' State and state ID are filled only for US addresses whose trimmed state code finds a
             ' record; other addresses leave both boxes as they were.
-            If (dtState.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0).Item("AddressCountryCode").ToString().ToUpper().Trim() = "US") Then
+            If (dtState IsNot Nothing AndAlso dtState.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0).Item("AddressCountryCode").ToString().ToUpper().Trim() = "US") Then
                 txtState1.Text = BaseIrsFormVm.DtTax.Rows(0).Item("AddressStateOrProvince").ToString().ToUpper().Trim()
                 txtStateIDNo1.Text = dtState.Rows(0).Item("StateID").ToString().Trim()
             End If
