@@ -127,14 +127,14 @@ Partial Public Class IrsForm1099MiscUc
             Vm.CurrRecipientVm.Id = CInt(BaseIrsFormVm.DtTax.Rows(0)("Id").ToString())
             'Account Number (requested for optional use by filer)
             If String.IsNullOrEmpty(txtAccountNumber.Text) Then txtAccountNumber.Text = BaseIrsFormVm.DtTax.Rows(0)("ControlId").ToString()
-            ' The filer id is read from the first DtFiler row, so this branch expects DtFiler to
-            ' hold a row even though only DtTax is checked above. The lookup is keyed by the
-            ' trimmed recipient state and that filer id.
-            Dim dtState As DataTable = New StateCodeVm().GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
+            ' The filer id is read from the first DtFiler row, so the lookup runs only when DtFiler
+            ' holds a row. The lookup is keyed by the trimmed recipient state and that filer id.
+            Dim dtState As DataTable = Nothing
+            If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then dtState = New StateCodeVm().GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
             ' State code and state id are filled only when the code box is blank, the lookup found
             ' a row and the recipient is in the US. A code already typed is kept, and so is its
             ' id.
-            If txtStateCode1.Text.Trim() = "" AndAlso dtState.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper.Trim = "US" Then
+            If txtStateCode1.Text.Trim() = "" AndAlso dtState IsNot Nothing AndAlso dtState.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper.Trim = "US" Then
                 txtStateCode1.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().ToUpper().Trim
                 txtStateId1.Text = dtState.Rows(0)("StateID").ToString().Trim
             End If
