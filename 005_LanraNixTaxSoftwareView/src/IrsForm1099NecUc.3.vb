@@ -134,13 +134,13 @@ Partial Public Class IrsForm1099NecUc
 
             Dim geo = New StateCodeVm()
 
-            ' This also reads filer row 0 for the filer id, so the block expects DtFiler to hold a
-            ' row whenever DtTax does.
-            Dim dtGeo = geo.GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString))
+            ' This also reads filer row 0 for the filer id, so the lookup runs only when DtFiler
+            ' holds a row.
+            Dim dtGeo = If(BaseIrsFormVm.DtFiler.Rows.Count > 0, geo.GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.Trim(), CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString)), Nothing)
 
             ' The state code and state id are filled only when the box is still blank, the state
             ' lookup found a row and the country is US, so a code the user already typed is kept.
-            If txtStateCode1.Text.Trim() = "" AndAlso dtGeo.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString.ToUpper.Trim() = "US" Then
+            If txtStateCode1.Text.Trim() = "" AndAlso dtGeo IsNot Nothing AndAlso dtGeo.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString.ToUpper.Trim() = "US" Then
                 txtStateCode1.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.ToUpper.Trim()
                 txtStateId1.Text = dtGeo.Rows(0)("StateID").ToString.Trim()
             End If
