@@ -180,10 +180,11 @@ Partial Public Class IrsFormW2GUc
             ' Removes " ," left by an empty state or province. For example, "Paris, , 75001"
             ' becomes "Paris, 75001".
             txtRecipientAddressCityStateZip.Text = Replace(txtRecipientAddressCityStateZip.Text, " ,", "")
-            Dim dt As DataTable = (New StateCodeVm).GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim, CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
+            Dim dt As DataTable = Nothing
+            If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then dt = (New StateCodeVm).GetStateByStateCode(BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim, CInt(BaseIrsFormVm.DtFiler.Rows(0)("filerId").ToString()))
             ' Fills in a default state from the recipient's address only when no state has
             ' been entered, a matching state row exists, and the country is US.
-            If txtStateName.Text = "" AndAlso dt.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper.Trim() = "US" Then
+            If txtStateName.Text = "" AndAlso dt IsNot Nothing AndAlso dt.Rows.Count > 0 AndAlso BaseIrsFormVm.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper.Trim() = "US" Then
                 txtStateName.Text = BaseIrsFormVm.DtTax.Rows(0)("AddressStateOrProvince").ToString.ToUpper.Trim()
                 txtStateId.Text = dt.Rows(0)("StateID").ToString.Trim()
             End If
