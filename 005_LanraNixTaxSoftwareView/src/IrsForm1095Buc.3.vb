@@ -127,7 +127,9 @@ Partial Public Class IrsForm1095Buc
 
             ' Nothing compares as zero here, so this branch runs when SaveData returns an
             ' empty collection. The first not-ready row is then selected and loaded.
-            If filerForm.SaveData().Count = Nothing Then
+            Dim saveCount As Integer = filerForm.SaveData().Count
+            filerForm.Dispose()
+            If saveCount = Nothing Then
                 With parentList
                     .CollectingRecipients()
 
@@ -152,6 +154,7 @@ Partial Public Class IrsForm1095Buc
             Dim recipientVm = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim filerForm = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientVm, Filer.EntityTypeEnum.FacaRecipient)
             filerForm.ShowDialog()
+            filerForm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -214,6 +217,7 @@ Partial Public Class IrsForm1095Buc
         payer.Size = New Size(435, 405)
         payer.StartPosition = FormStartPosition.CenterScreen
         payer.ShowDialog(Me)
+        payer.Dispose()
 
 
         ' Reloads only when a recipient is shown, judged by a non-empty first name.
