@@ -41,7 +41,9 @@ Partial Public Class IrsForm1099Auc
             fInst.CheckSave = "return"
             ' When SaveData returns an empty collection, the lists are reloaded and the first
             ' not-ready row is selected and loaded.
-            If fInst.SaveData().Count = 0 Then
+            Dim saveCount As Integer = fInst.SaveData().Count
+            fInst.Dispose()
+            If saveCount = 0 Then
 
                 dtl.CollectingRecipients()
 
@@ -63,6 +65,7 @@ Partial Public Class IrsForm1099Auc
             Dim rvm As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim fInst As Filer = (New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, rvm, Filer.EntityTypeEnum.F1099Recipient))
             fInst.ShowDialog()
+            fInst.Dispose()
 
             ' Payer and recipient are reloaded however the editor was closed, so the screen shows
             ' whatever was saved there.
@@ -106,6 +109,7 @@ Partial Public Class IrsForm1099Auc
         payer.GetData()
         payer.StartPosition = FormStartPosition.CenterParent
         payer.ShowDialog(Me)
+        payer.Dispose()
 
         ' With neither a first name nor a company name, the screen holds no recipient. Only the
         ' payer is reloaded and the rest is cleared for a new form.
@@ -323,6 +327,7 @@ Partial Public Class IrsForm1099Auc
                         ResetTaxDataForCorrection()
                         Dim cm = New CorrectMessage
                         cm.ShowDialog(Me)
+                        cm.Dispose()
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
