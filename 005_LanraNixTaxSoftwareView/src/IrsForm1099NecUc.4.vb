@@ -318,7 +318,9 @@ Partial Public Class IrsForm1099NecUc
             ' leads to reloading the grids and the form.
             f.CheckSave = "return"
             ' If data is collected then get new recipientId and show it.
-            If f.SaveData().Count = 0 Then
+            Dim saveCount As Integer = f.SaveData().Count
+            f.Dispose()
+            If saveCount = 0 Then
                 frm.CollectingRecipients()
 
                 If frm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -341,6 +343,7 @@ Partial Public Class IrsForm1099NecUc
             Dim fIrs1099EditForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientToEdit, Filer.EntityTypeEnum.F1099Recipient)
             ' Show edit Recipient form  with assigned values
             fIrs1099EditForm.ShowDialog()
+            fIrs1099EditForm.Dispose()
             ' Reset the payer global values.
             ' Get the Payer data from the database or RS if a rerun
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -391,6 +394,7 @@ Partial Public Class IrsForm1099NecUc
         fPayerEditForm.StartPosition = FormStartPosition.CenterParent
         ' Show edit payer form with assigned values
         fPayerEditForm.ShowDialog(Me)
+        fPayerEditForm.Dispose()
 
         ' If info not already given, add Recipient name and contact info
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -462,6 +466,7 @@ Partial Public Class IrsForm1099NecUc
             ResetTaxDataForCorrection()
             Dim f As New CorrectMessage()
             f.ShowDialog(Me)
+            f.Dispose()
         Else ' not modifying a corrected form (is/was newly visible).
             ' If there is data in the database (rerun) and form is being canceled ...
             If Not String.IsNullOrEmpty(Vm.TransId) Then
@@ -492,6 +497,7 @@ Partial Public Class IrsForm1099NecUc
                 Dim frmStateId = New StateId(_payerId, txtFilerFederalTaxId.Text)
 
                 frmStateId.ShowDialog(Me)
+                frmStateId.Dispose()
             End If
 
             If stateCodeVm.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
@@ -535,6 +541,7 @@ Partial Public Class IrsForm1099NecUc
                 txtStateId2.Text = ""
                 Dim frmStateId = New StateId(_payerId, txtFilerFederalTaxId.Text)
                 frmStateId.ShowDialog(Me)
+                frmStateId.Dispose()
             End If
 
             If stateCodeVm.GetStateByStateCode(txtStateCode2.Text, _payerId).Rows.Count > 0 Then
