@@ -87,6 +87,7 @@ Partial Public Class IrsForm1099NecUc
                         ResetTaxDataForCorrection()
                         Dim editView As New CorrectMessage
                         editView.ShowDialog(Me)
+                        editView.Dispose()
                         Exit Function
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
