@@ -100,6 +100,7 @@ Partial Public Class IrsForm1099Buc
                     'displaying correct message box as we reset the data
                     Dim correctform As New CorrectMessage()
                     correctform.ShowDialog(Me)
+                    correctform.Dispose()
                 Else
                     Me.chkIsVoid.CheckState = CheckState.Unchecked
                     isOkToDelete = False
