@@ -137,6 +137,7 @@ Partial Public Class IrsForm1099IntUc
             ResetTaxDataForCorrection()
             correct = New CorrectMessage
             correct.ShowDialog(Me)
+            correct.Dispose()
         Else
             ' When the box is cleared, the tax figures are reloaded only for a form that already
             ' has a TransId. A new form keeps whatever is on screen.
@@ -164,6 +165,7 @@ Partial Public Class IrsForm1099IntUc
                 txtStateIDNo1.Text = ""
                 Dim payerStateId = New StateId(_payerId, txtTaxpayerNo.Text)
                 payerStateId.ShowDialog(Me)
+                payerStateId.Dispose()
             End If
 
             If SC.GetStateByStateCode(txtState1.Text, _payerId).Rows.Count > 0 Then
@@ -200,6 +202,7 @@ Partial Public Class IrsForm1099IntUc
             txtStateIDNo2.Text = ""
             Dim payerStateId = New StateId(_payerId, txtTaxpayerNo.Text)
             payerStateId.ShowDialog(Me)
+            payerStateId.Dispose()
         End If
 
         If SC.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then
@@ -269,6 +272,7 @@ Partial Public Class IrsForm1099IntUc
                     ResetTaxDataForCorrection()
                     Dim correct = New CorrectMessage
                     correct.ShowDialog(Me)
+                    correct.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     canDeleteNow = False
