@@ -120,6 +120,7 @@ Partial Public Class IrsForm1099Ruc
             ResetTaxDataForCorrection()
             With New CorrectMessage
                 .ShowDialog(Me)
+                .Dispose()
             End With
         Else
             ' Saved data is reloaded only for a form that has a TransId. An unsaved form keeps
@@ -147,6 +148,7 @@ Partial Public Class IrsForm1099Ruc
             txtStateIdNo1.Text = ""
             With New StateId(_payerId, txtFederalNum.Text)
                 .ShowDialog(Me)
+                .Dispose()
             End With
         End If
         ' The query runs again after the dialog, which may have added IDs. An ID is filled only
@@ -178,6 +180,7 @@ Partial Public Class IrsForm1099Ruc
             txtStateIdNo2.Text = ""
             With New StateId(_payerId, txtFederalNum.Text)
                 .ShowDialog(Me)
+                .Dispose()
             End With
         End If
         If (stateCodes.GetStateByStateCode(txtState2.Text, _payerId)).Rows.Count > 0 AndAlso (txtStateIdNo2.Text.Trim()) = "" Then
@@ -304,6 +307,7 @@ Partial Public Class IrsForm1099Ruc
                         ResetTaxDataForCorrection()
                         With New CorrectMessage
                             .ShowDialog(Me)
+                            .Dispose()
                         End With
                     Case Else 'cancel
                         chkIsVoid.CheckState = CheckState.Unchecked
