@@ -43,6 +43,26 @@ Public Class Forms1099Tests
         End Using
     End Sub
 
+    ''' <summary>On Mono the unprinted form's prompt shows Yes = Cancel, No = Delete Form.</summary>
+    <Fact>
+    Public Sub Form1099Nec_DeletedAfterACancelledDelete_TurnsTheListButtonsOff()
+        Using db = Forms1099Db.Create(), dl = Forms1099Db.OpenDataList(IrsFormType.F1099Nec)
+            Dim uc As Control = Ui.Member(dl, "IrsForm1099NecUc1"), ready As DataGridView = Ui.Member(dl, "dgvRecipFormsReadyForFiling")
+            Ui.ClickRow(dl, Ui.Member(dl, "dgvRecipFormsNotReadyForFiling"), 0)
+            Ui.Fill(uc, "txtNonEmployeeCompensation=2,500.00")
+            Ui.Run(dl, "btnSave_Click", Nothing, EventArgs.Empty)
+            CObj(uc).ResetWithoutRecipient()
+            For Each answer In {"Yes", "No"}
+                Ui.ClickRow(dl, ready, 0)
+                Using New DialogAnswer(answer)
+                    Ui.Run(dl, "cmdDelete_Click", Nothing, EventArgs.Empty)
+                End Using
+            Next
+            Assert.Equal(0, ready.Rows.Count)
+            Assert.False(CType(Ui.Member(dl, "cmdDelete"), Button).Enabled)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Form1098_ReopenedFromTheReadyList_ShowsBox7Checked()
         Using db = Forms1099Db.Create(), dl = Forms1099Db.OpenDataList(IrsFormType.F1098)
