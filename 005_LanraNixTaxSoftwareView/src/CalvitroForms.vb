@@ -314,7 +314,7 @@ Public Class CalvitroForms
             ElseIf Me.Text.Contains("Export") Then
                 If cboPayer.Items.Count > 0 Then
                     Dim ipayerId As Integer ' did not need variable added the if to get value at integer level
-                    If Integer.TryParse(cboPayer.SelectedValue.ToString, ipayerId) Then
+                    If cboPayer.SelectedValue IsNot Nothing AndAlso Integer.TryParse(cboPayer.SelectedValue.ToString, ipayerId) Then
 
                         RemoveHandler RecipientsToCalvitro.SelectedIndexChanged, AddressOf RecipientsToCalvitro_SelectedIndexChanged
                         RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
