@@ -254,9 +254,7 @@ Partial Friend Class DataList
   End Sub
 
   Private Sub Set1094C()
-    ' SetTaxForm runs before the null check below, so SelectedFiler must already be set when this
-    ' is called.
-    IrsForm1094Cuc1.SetTaxForm(IrsForm1094Cuc1.GetFormType, SelectedFiler.Id, GetFillingMethod)
+    If SelectedFiler IsNot Nothing Then IrsForm1094Cuc1.SetTaxForm(IrsForm1094Cuc1.GetFormType, SelectedFiler.Id, GetFillingMethod)
     If SelectedFiler IsNot Nothing AndAlso txtCompList.Text <> SelectPayer AndAlso dgvRecipFormsReadyForFiling.RowCount > 0 Then
       IrsForm1094Cuc1.SetViewModel(SelectedFiler.Id)
       cmdCompPrint.Enabled = True
