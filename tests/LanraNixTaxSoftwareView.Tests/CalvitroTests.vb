@@ -176,6 +176,32 @@ Public Class CalvitroTests
     End Sub
 
     <Fact>
+    Public Sub ExportWindow_SinglePayer_ExportsTheSelectedRecipients()
+        Using db As New ProgramDatabase(), host As New Form With {.IsMdiContainer = True}, answer As New DialogAnswer("OK")
+            SeedTwoForms(db)
+            SignIn("Secret#1")
+            CalvitroForms.BaseUrl = MdiHostVm.CalvitroApiUrl
+            Dim vm As New MdiHostVm()
+            vm.CreateExportPayerTable()
+            host.Show()
+            Dim export As New CalvitroForms(vm, host) With {.MdiParent = host, .Text = "Export Payers & Recipients to E-file Site"}
+            export.Show()
+            export.SinglePayer.Checked = True
+            export.btnSelectNoCalvitro.PerformClick()
+            export.btnCalvitro.PerformClick()
+            Dim until = Date.Now.AddSeconds(30)
+            While Application.OpenForms.OfType(Of CalvitroProgress).Any() AndAlso Date.Now < until
+                Application.DoEvents()
+            End While
+
+            Assert.Empty(answer.Texts)
+            Assert.Equal("Completed", export.Vm.CalvitroResult)
+            Assert.Equal(2, db.Query("SELECT Id FROM TempExportPayer").Rows.Count)
+            export.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Efile1095C_SendsTheAutomatic1094C()
         Using db As New ProgramDatabase()
             Dim payer = SeedTwoForms(db).ToString()
