@@ -229,6 +229,27 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    ''' <summary>In DataList the filing method reloads the W-3C shown: Paper totals only the W-2Cs filed on paper.</summary>
+    <Fact>
+    Public Sub W3C_FilingMethodPaper_ShowsOnlyThePaperW2Cs()
+        Using db = Forms1099Db.Create()
+            For Each w2c In {(1, "1000"), (2, "2000")}
+                Dim vm As New IrsFormW2CVm(Nothing) With {.RecipientId = w2c.Item1, .YearCorrected = "2022"}
+                vm.Values("WagesReported") = w2c.Item2
+                vm.Values("WagesCorrect") = w2c.Item2 & "5"
+                vm.UpdateTaxData()
+            Next
+            db.Execute("UPDATE IrsFormDataW2C SET IsCalviTro = 1 WHERE RecipientId = 2;")
+            Using dl = Forms1099Db.OpenDataList(IrsFormType.W3C), answer As New DialogAnswer("OK")
+                CType(Ui.Member(dl, "cboCompany"), ComboBox).SelectedIndex = 1
+                CType(Ui.Member(dl, "cbGetCalvitro"), ComboBox).SelectedIndex = 1
+                Dim uc As Control = Ui.Member(dl, "IrsFormW3Cuc1")
+                CType(uc.Controls.Find("cbbYearCorrect", True)(0), ComboBox).SelectedIndex = 1
+                Assert.Equal(("Paper", "1,000.00"), (dl.Controls.Find("cbGetCalvitro", True)(0).Text, uc.Controls.Find("txtWagesReported", True)(0).Text))
+            End Using
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("2022", "100", "200", "")>
     <InlineData("2022", "100", "100.00", "NoChange")>
