@@ -66,6 +66,17 @@ Public Class ExcelImportTests
         End Using
     End Sub
 
+    <Theory, InlineData("W-2"), InlineData("W-2C")>
+    Public Sub W2Form_ChosenWithNoPayer_IsSetUpForImport(formText As String)
+        Using db As New ProgramDatabase(), dialogs As New MessageBoxes(), import As Form = Activator.CreateInstance(GetType(LanraNix.TaxSoftware.View.DbUpdate).Assembly.GetType("LanraNix.TaxSoftware.View.ExcelImport"), New MdiHostVm(), Nothing)
+            import.Show()
+            Dim forms As ComboBox = Ui.Member(import, "cboTaxForm")
+            forms.Items.Add(formText)
+            forms.SelectedIndex = 0
+            Assert.NotNull(Ui.Member(import, "_vm"))
+        End Using
+    End Sub
+
     <Theory, InlineData(True, 4, 2), InlineData(False, 2, 2)>
     Public Sub SecondImport_AddsToTheFormsOfTheSameRecipients_OrOverwritesThem(adding As Boolean, forms As Long, recipients As Long)
         Using db = ExcelImportDb.Create()
