@@ -54,6 +54,7 @@ Partial Friend Class DataList
           IrsForm1099NecUc1.ResetWithoutRecipient()
         Case IrsFormType.FormW2
           UcIrsFormW2.ResetWithoutRecipient()
+          If SelectedFiler Is Nothing Then Exit Select
           Dim payerFiler As New FilerVm(CurrentMdiHostVm, SelectedFiler.Id)
           payerFiler.GetTaxPayerData(SelectedFiler.Id)
           ' The address check is skipped when Id is 0 or below, but the ID check below still runs.
@@ -166,6 +167,7 @@ Partial Friend Class DataList
           btnSave.Enabled = True
         Case IrsFormType.Form1095B
           IrsForm1095Buc1.ResetWithoutRecipient()
+          If SelectedFiler Is Nothing Then Exit Select
           ' Unlike the W-2 case, the 1095 checks do not exit, so the handler goes on to set the
           ' grids' Enabled state.
           Dim filer As New FilerVm(CurrentMdiHostVm, SelectedFiler.Id)
@@ -181,6 +183,7 @@ Partial Friend Class DataList
           End If
         Case IrsFormType.Form1095C
           IrsForm1095Cuc1.ResetWithoutRecipient()
+          If SelectedFiler Is Nothing Then Exit Select
           Dim filer As New FilerVm(CurrentMdiHostVm, SelectedFiler.Id)
           filer.GetTaxPayerData(SelectedFiler.Id)
           If SelectedFiler.Id > 0 AndAlso
