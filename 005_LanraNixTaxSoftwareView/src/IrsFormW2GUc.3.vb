@@ -275,6 +275,7 @@ Partial Public Class IrsFormW2GUc
                     FillData()
                 End If
             End If
+            filerForm.Dispose()
         Else
             Dim tmpRecip As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim filerForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, tmpRecip, Filer.EntityTypeEnum.F1099Recipient)
