@@ -142,6 +142,7 @@ Partial Public Class IrsFormW2GUc
             Dim pform As StateId = New StateId(_payerId, txtFederalNum.Text)
 
             pform.ShowDialog(Me)
+            pform.Dispose()
         End If
         ' This runs again after the StateId dialog and fills the id only while the box is empty,
         ' so an id the user typed is kept.
