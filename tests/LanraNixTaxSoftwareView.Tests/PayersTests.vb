@@ -153,6 +153,21 @@ Public Class PayersTests
     End Sub
 
     <Fact>
+    Public Sub StateIdDialog_DeleteRemovesTheStateChosenInTheCombo()
+        Using db As New ProgramDatabase()
+            For Each state In {"CA", "NY"}
+                Call New StateCodeVm() With {.Filerld = 7, .StateCode = state, .StateId = "123456"}.SaveStateCode()
+            Next
+            Using dialog As New StateId(7, "12-3456789")
+                dialog.Show()
+                dialog.cboState.SelectedValue = "NY"
+                dialog.btDelete.PerformClick()
+            End Using
+            Assert.Equal("CA", Assert.Single(db.Query("SELECT StateCode FROM StateCode").Rows.Cast(Of DataRow)())(0))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PayerValid_RefusesBadEinMissingNameAndUsAddressWithoutStateOrZip()
         Using New ProgramDatabase()
             Dim payer = NewPayer(New MdiHostVm(), "")
