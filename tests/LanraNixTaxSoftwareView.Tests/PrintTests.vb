@@ -215,6 +215,27 @@ Public Class PrintTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Print1095BWithoutAPrinter_ShowsTheErrorAndLeavesTheFormUnprinted()
+        Using db As New ProgramDatabase(), dialogs As New MessageBoxes()
+            Dim filer = PrintData.Seed(db, "IrsFormData1095B", "OriginCoverage")
+            Dim payees = PrintData.List(), printed = PrintData.List()
+            Call New PrintTax1095B(New MdiHostVm()).PopulateRecipientsForPrinting(filer, payees, printed, "1095-B", "TIN", "", False, 2, False)
+            Using window As New TaxPrint(New MdiHostVm() With {.TaxSoftware = "2024 LaserLink Software by LanraNix"})
+                window.txtCompID.Text = filer.ToString()
+                window.opt1095B.Checked = True
+                For Each entry In PrintData.Entries(payees)
+                    window.lstSSN.Items.Add(entry.Item1 & New String(" "c, 10) & entry.Item2)
+                Next
+                Environment.SetEnvironmentVariable("LPDEST", "NoSuchPrinter")
+                Ui.Run(window, "PrintAca", "Print")
+                Environment.SetEnvironmentVariable("LPDEST", Nothing)
+            End Using
+            Assert.Equal(0, CInt(db.Query("SELECT IfNull(IsPrinted, 0) FROM IrsFormData1095B").Rows(0)(0)))
+            Assert.Equal({"Print Tax Forms"}, dialogs.Titles)
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>Test data for printing: one payer and one recipient with a finished form, the print view
