@@ -191,12 +191,14 @@ Partial Public Class IrsFormw2Uc
                     FillData()
                 End If
             End If
+            newRecipient.Dispose()
         Else
             'edit
             Dim rec As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Me.Vm.RecipientId)
             Dim recip As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, rec, Filer.EntityTypeEnum.Fw2Recipient) With {.FormLink = True}
             recip.txtRecipientNameAlternate.Enabled = False
             recip.ShowDialog()
+            recip.Dispose()
             ' The result of ShowDialog is ignored, so payer and recipient are always reloaded
             ' after the edit dialog, even when it was cancelled.
             Me.Vm.RetrievePayerData(Me.Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -230,6 +232,7 @@ Partial Public Class IrsFormw2Uc
         frmPayer.GetData()
         frmPayer.StartPosition = FormStartPosition.CenterParent
         frmPayer.ShowDialog(Me)
+        frmPayer.Dispose()
         ' Here "no recipient" is judged by first name and city/state/zip. In that case the payer
         ' is reloaded and the recipient and tax fields are cleared, instead of reloading the
         ' recipient.
