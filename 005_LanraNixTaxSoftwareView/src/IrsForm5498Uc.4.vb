@@ -189,11 +189,13 @@ Partial Public Class IrsForm5498Uc
                     FillData()
                 End If
             End If
+            dtl.Dispose()
         Else
             'They may have made some changes to the recipient: allow it
             Dim myRcpt = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim myDialog = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, myRcpt, Filer.EntityTypeEnum.F1099Recipient)
             myDialog.ShowDialog()
+            myDialog.Dispose()
             'display payer details
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
 
@@ -233,6 +235,7 @@ Partial Public Class IrsForm5498Uc
         myDialog.GetData()
         myDialog.StartPosition = FormStartPosition.CenterScreen
         myDialog.ShowDialog(Me)
+        myDialog.Dispose()
 
         ' An empty first name is treated as no recipient. The form is reset for a new record under
         ' this payer instead of reloading one.
