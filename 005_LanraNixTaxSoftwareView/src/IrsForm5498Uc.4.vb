@@ -158,8 +158,8 @@ Partial Public Class IrsForm5498Uc
                 _fillNum = myParent.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' This branch needs the ready grid to have a current cell.
-            _readyFillNum = myParent.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, the first row is used.
+            If myParent.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = myParent.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' A blank last name and address are treated as no recipient, so a new-recipient editor
         ' opens instead of an edit of the current one.
