@@ -246,9 +246,8 @@ Partial Public Class IrsFormW2GUc
                 _fillNum = ListFiler.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' CurrentCell is read here without the null check used above, so a cell must already
-            ' be selected in the ready grid.
-            _readyFillNum = ListFiler.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used, as above.
+            If ListFiler.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = ListFiler.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' Empty name and city mean no recipient is shown yet, so a new-recipient editor opens
         ' instead of an edit.
