@@ -299,6 +299,7 @@ Partial Public Class IrsForm5498Uc
                Case MsgBoxResult.No
                   CanDelete = True
                   Delete()
+                  frm.IsDeleted = True
                Case Else
                   chkIsVoid.CheckState = CheckState.Unchecked
                   CanDelete = False
