@@ -246,6 +246,7 @@ Partial Public Class IrsFormW2GUc
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     ret = True
                     Delete()
+                    frm.IsDeleted = True
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     ret = False
