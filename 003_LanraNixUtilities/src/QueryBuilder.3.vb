@@ -27,14 +27,14 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Drops and recreates StateCode, so every stored state ID is lost. DROP TABLE has no IF
-    ''' EXISTS, so the table must already exist. FilerID carries no foreign key.
+    ''' Drops and recreates StateCode, so every stored state ID is lost. A missing table is
+    ''' created. FilerID carries no foreign key.
     ''' </summary>
     Public Shared Function CreateNewStateIdTable() As String
         ' Also removes a leftover sqlitestudio_temp_table, the copy table ModifyTable1099B
         ' creates. If one remained, that method's CREATE TABLE ... AS would fail.
         Dim command As String = $"PRAGMA foreign_keys = 0;
-				DROP TABLE StateCode;
+				DROP TABLE IF EXISTS StateCode;
 				CREATE TABLE StateCode (
 					Id        INTEGER    PRIMARY KEY AUTOINCREMENT NOT NULL,
 					StateCode NCHAR (2)  COLLATE NOCASE,
