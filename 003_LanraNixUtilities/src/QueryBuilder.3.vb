@@ -261,14 +261,13 @@ Partial Public Class QueryBuilder
     ''' </summary>
     Public Shared Function ModifyView1098ETotals() As String
         ' Recipients with no 1098-E have a NULL IsFinished after the LEFT JOIN, so HAVING drops
-        ' them along with unfinished forms. COUNT(FilerEntity.Phone) counts joined rows whose
-        ' filer phone is not NULL.
+        ' them along with unfinished forms. CountOfCOMPFEDID counts the finished forms.
         Dim query As String = "BEGIN TRANSACTION;
 		    DROP VIEW IrsForm1098eTotals;
             CREATE VIEW IrsForm1098eTotals AS
             SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, t1098e.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
                         FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
-                        Printf(" + DecimalString + ", SUM(t1098e.AmtLoanInterest)) AS INTEREST, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                        Printf(" + DecimalString + ", SUM(t1098e.AmtLoanInterest)) AS INTEREST, COUNT(t1098e.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -353,7 +352,7 @@ Partial Public Class QueryBuilder
             SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, a99.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
                  FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
                  Printf(" + DecimalString + ", SUM(a99.AmtBalance)) AS Balance, Printf(" + DecimalString + ", SUM(a99.AmtFairMarket)) AS FairMarket, 
-                 COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                 COUNT(a99.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                  Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                  BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
