@@ -46,8 +46,8 @@ Partial Public Class QueryBuilder
             stateSlot2 = "(w2c.StateCode2Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode2Reported = '" & EscapeSqlText(statecode) & "')"
         End If
 
-        ' Each state and local total adds slot 1 and slot 2; with a state filter, a state slot
-        ' counts only when its state codes match the filter.
+        ' Each state and local total adds slot 1 and slot 2; with a state filter, a slot counts
+        ' only when its state codes match the filter.
         ' A slot whose sum is NULL in every row counts as 0 in the total.
         ' Example: a StateTax1 sum of 500 and a StateTax2 sum of 300 give SumStateTaxReported 800,
         ' and if every AmtStateTax2Reported is NULL the total is 500.
@@ -63,8 +63,8 @@ Partial Public Class QueryBuilder
                 SUM(w2c.NonqualifiedPlansReported) as SumNonqualifiedPlansReported, 
                 IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateTax1Reported end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateTax2Reported end), 0) as SumStateTaxReported, 
                 IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateWages1Reported end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateWages2Reported end), 0) as SumStateWagesReported, 
-                IFNULL(SUM(w2c.AmtLocalWages1Reported), 0) + IFNULL(SUM(w2c.AmtLocalWages2Reported), 0) as SumLocalWagesReported, 
-                IFNULL(SUM(w2c.AmtLocalTax1Reported), 0) + IFNULL(SUM(w2c.AmtLocalTax2Reported), 0) as SumLocalTaxReported,  
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtLocalWages1Reported end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtLocalWages2Reported end), 0) as SumLocalWagesReported, 
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtLocalTax1Reported end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtLocalTax2Reported end), 0) as SumLocalTaxReported,  
                 SUM(w2c.WagesCorrect) as SumWagesCorrect, 
                 SUM(w2c.FederalTaxCorrect) as SumFedTaxTWHCorrect, 
                 SUM(w2c.SSWagesCorrect) as SumSSWagesCorrect, 
@@ -77,8 +77,8 @@ Partial Public Class QueryBuilder
                 SUM(w2c.NonqualifiedPlansCorrect) as SumNonqualifiedPlansCorrect, 
                 IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateTax1Correct end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateTax2Correct end), 0) as SumStateTaxCorrect, 
                 IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtStateWages1Correct end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtStateWages2Correct end), 0) as SumStateWagesCorrect, 
-                IFNULL(SUM(w2c.AmtLocalWages1Correct), 0) + IFNULL(SUM(w2c.AmtLocalWages2Correct), 0) as SumLocalWagesCorrect, 
-                IFNULL(SUM(w2c.AmtLocalTax1Correct), 0) + IFNULL(SUM(w2c.AmtLocalTax2Correct), 0) as SumLocalTaxCorrect  
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtLocalWages1Correct end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtLocalWages2Correct end), 0) as SumLocalWagesCorrect, 
+                IFNULL(SUM(case when " & stateSlot1 & " then w2c.AmtLocalTax1Correct end), 0) + IFNULL(SUM(case when " & stateSlot2 & " then w2c.AmtLocalTax2Correct end), 0) as SumLocalTaxCorrect  
                 
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2CPerRecipientPerFiler w2c on r.Id = w2c.PERSID 
