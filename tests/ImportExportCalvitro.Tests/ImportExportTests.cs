@@ -80,6 +80,23 @@ namespace ImportExportCalvitro.Tests
         }
 
         [Fact]
+        public void RowAfterAnOmittedRowIsReadFromItsOwnRowNumber()
+        {
+            new ExportExcelData().Export(new List<object> { Ann(), new Employee { Name = "Bob", Age = 35 } }, path, null, null);
+            using (var doc = SpreadsheetDocument.Open(path, true))
+            {
+                var bob = ExportExcelData.GetNamedWorksheets(doc.WorkbookPart)["Employees"].Descendants<Row>().Single(r => r.RowIndex == 7);
+                bob.RowIndex = 9;
+                foreach (var cell in bob.Elements<Cell>())
+                    cell.CellReference = cell.CellReference.Value.Replace("7", "9");
+            }
+
+            var items = new ImportExcelData().Import(path, map).Cast<Employee>();
+
+            Assert.Equal(new[] { ("Ann", 41), ("Bob", 35) }, items.Select(e => (e.Name, e.Age)));
+        }
+
+        [Fact]
         public void BadValuesGiveImportExceptions()
         {
             var ann = Ann();
