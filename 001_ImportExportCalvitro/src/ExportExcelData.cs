@@ -202,8 +202,8 @@ namespace ImportExport.Calvitro
         }
 
         /// <summary>
-        /// Unlisted types, including enums and doubles, yield an empty string. Decimal and DateTime
-        /// follow the current culture, so output differs by machine locale.
+        /// Unlisted types, including enums and doubles, yield an empty string. Decimal is written
+        /// invariant; DateTime follows the current culture, so its text differs by machine locale.
         /// </summary>
         private string ValueToString(object obj)
         {
@@ -220,7 +220,7 @@ namespace ImportExport.Calvitro
                     str = !(bool)obj ? "FALSE" : "TRUE";
                     break;
                 case "Decimal":
-                    str = ((Decimal)obj).ToString(CultureInfo.CurrentCulture);
+                    str = ((Decimal)obj).ToString(CultureInfo.InvariantCulture);
                     break;
                 case "DateTime":
                     str = ((DateTime)obj).ToShortDateString();
