@@ -108,7 +108,7 @@ Partial Public Class QueryBuilder
                     Printf({DecimalString}, SUM(Patr.AmtDomestic)) AS Domestic, Printf({DecimalString}, SUM(Patr.AmtQualifiedPayment)) AS QualifiedPayements, 
                     Printf({DecimalString}, SUM(Patr.AmtInvestment)) AS Investment, Printf({DecimalString}, SUM(Patr.AmtWorkCredit)) AS WorkCredit, 
                     Printf({DecimalString}, SUM(Patr.AmtAdjustment)) AS Adjustment, Printf({DecimalString}, SUM(Patr.AmtOtherCredits)) AS OtherCredits, 
-                    Printf({DecimalString}, SUM(Patr.AmtNonqualified)) AS AmtNonqualified, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                    Printf({DecimalString}, SUM(Patr.AmtNonqualified)) AS AmtNonqualified, COUNT(Patr.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                      Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                      BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -215,14 +215,13 @@ Partial Public Class QueryBuilder
     ''' </summary>
     Public Shared Function ModifyView5498EsaTotals() As String
         ' This has the same shape as the 1099-PATR totals. HAVING esa98.IsFinished = 1 removes the
-        ' NULL rows the LEFT OUTER JOIN adds, and CountOfCOMPFEDID is 0 whenever the filer's Phone
-        ' is NULL.
+        ' NULL rows the LEFT OUTER JOIN adds, and CountOfCOMPFEDID counts the finished forms.
         Dim query As String = $"BEGIN TRANSACTION;
 				DROP VIEW IrsForm5498esaTotals;;
                 CREATE VIEW IrsForm5498esaTotals AS
                 SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, esa98.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2,
                     FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, Printf({DecimalString}, SUM(esa98.AmtESA)) AS AmtESA, 
-                    Printf({DecimalString}, SUM(esa98.AmtRollover)) AS Rollover, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                    Printf({DecimalString}, SUM(esa98.AmtRollover)) AS Rollover, COUNT(esa98.Id) AS CountOfCOMPFEDID
               FROM Filer
                    INNER JOIN
                    Recipient ON Filer.Id = Recipient.FilerId
