@@ -157,8 +157,7 @@ Partial Public Class QueryBuilder
     ''' DROP VIEW has no IF EXISTS, so the view must already exist before this runs. Grouping on
     ''' IsFinished and keeping only IsFinished = 1 leaves out unfinished forms. It also leaves out
     ''' recipients with no form, whose LEFT JOIN row has a NULL IsFinished. Printf returns text, so
-    ''' the amount columns sort and compare as strings. FormCount counts the group's rows whose
-    ''' filer Phone is non-NULL, so a filer without a phone shows 0.
+    ''' the amount columns sort and compare as strings. FormCount counts the finished forms.
     ''' </summary>
     Public Shared Function ModifyView1099RTotals() As String
         Return "BEGIN TRANSACTION;
@@ -179,7 +178,7 @@ Partial Public Class QueryBuilder
                         Printf(" + DecimalString + ", SUM(r99.LocalTaxWithheld2)) AS LocalTax2, 
                         Printf(" + DecimalString + ", SUM(r99.LocalDistribution1)) AS LocalDistrib1, 
                         Printf(" + DecimalString + ", SUM(r99.LocalDistribution2)) AS LocalDistrib2, 
-                        COUNT(FilerEntity.Phone) AS FormCount
+                        COUNT(r99.Id) AS FormCount
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -221,7 +220,7 @@ Partial Public Class QueryBuilder
                 SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, s99.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
                          FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
                         Printf(" + DecimalString + ", SUM(s99.AmtGrossProceeds)) AS Proceeds, Printf(" + DecimalString + ", SUM(s99.AmtRealEstateTax)) AS RealEstate, 
-                         COUNT(FilerEntity.Phone) AS FormCount
+                         COUNT(s99.Id) AS FormCount
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -268,8 +267,8 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Same pattern as the 1099-R view. The count column is named CountOfCOMPFEDID but counts filer
-    ''' Phone values.
+    ''' Same pattern as the 1099-R view. The count column is named CountOfCOMPFEDID and counts the
+    ''' finished forms.
     ''' </summary>
     Public Shared Function ModifyView5498Totals() As String
         Return "BEGIN TRANSACTION;
@@ -286,7 +285,7 @@ Partial Public Class QueryBuilder
                         Printf(" + DecimalString + ", SUM(f5498.AmtSIMPLE)) AS AmtSIMPLE, Printf(" + DecimalString + ", SUM(f5498.AmtRothIRA)) AS RothIRA, 
                         Printf(" + DecimalString + ", SUM(f5498.AmtRMD)) AS AmtRMD, Printf(" + DecimalString + ", SUM(f5498.AmtPostponed)) AS Postponed, 
                         Printf(" + DecimalString + ", SUM(f5498.AmtRepayments)) AS Repayments, 
-                        Printf(" + DecimalString + ", SUM(f5498.AmtAssetFairMarket)) AS AssetFairMarket, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                        Printf(" + DecimalString + ", SUM(f5498.AmtAssetFairMarket)) AS AssetFairMarket, COUNT(f5498.Id) AS CountOfCOMPFEDID
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -337,7 +336,7 @@ Partial Public Class QueryBuilder
                         Printf(" + DecimalString + ", SUM(w2g.StateTaxWithheld)) AS StateTaxWithheld, 
                         Printf(" + DecimalString + ", SUM(w2g.LocalWinnings)) AS LocalWinnings, 
                         Printf(" + DecimalString + ", SUM(w2g.LocalTaxWithheld)) AS LocalTaxWithheld, 
-                        COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                        COUNT(w2g.Id) AS CountOfCOMPFEDID
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
