@@ -8,9 +8,7 @@ Partial Public Class QueryBuilder
     ''' </summary>
     Public Shared Function ModifyView1099BTotals() As String
         ' DROP VIEW has no IF EXISTS, so the view must already exist or the script errors before
-        ' CREATE VIEW runs. COUNT(FilerEntity.Phone) counts joined recipient rows where the
-        ' filer's phone is not NULL. For example, three finished forms give 3 when a phone is
-        ' stored and 0 when it is NULL.
+        ' CREATE VIEW runs. CountOfCOMPFEDID counts the finished forms.
         Return "BEGIN TRANSACTION;
 			DROP VIEW IrsForm1099bTotals;
             CREATE VIEW IrsForm1099bTotals AS
@@ -25,7 +23,7 @@ Partial Public Class QueryBuilder
                          Printf(" + DecimalString + ", SUM(b99.AmtAggregateProfit)) AS AggregateProfit, 
                          Printf(" + DecimalString + ", SUM(b99.AmtBartering)) AS Bartering, 
                          Printf(" + DecimalString + ", SUM(b99.StateTaxWithheld1)) AS StateTax1, Printf(" + DecimalString + ", SUM(b99.StateTaxWithheld2)) AS StateTax2, 
-                         COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                         COUNT(b99.Id) AS CountOfCOMPFEDID
             FROM            Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -73,7 +71,7 @@ Partial Public Class QueryBuilder
                     FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
                     Printf(" + DecimalString + ", SUM(c99.AmtDebt)) AS Debt, Printf(" + DecimalString + ", SUM(c99.AmtInterest)) AS Interest, 
                     Printf(" + DecimalString + ", SUM(c99.AmtFairMarket)) AS FairMarket, 
-                    COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                    COUNT(c99.Id) AS CountOfCOMPFEDID
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -136,7 +134,7 @@ Partial Public Class QueryBuilder
                 Printf(" + DecimalString + ", SUM(div.AmtNonCashLiquidation)) AS NonCash, Printf(" + DecimalString + ", SUM(div.AmtExemptInterest)) AS ExemptInterest, 
                 Printf(" + DecimalString + ", SUM(div.AmtBondInterest)) AS BondInterest, Printf(" + DecimalString + ", SUM(div.StateTaxWithheld1)) AS StateTax1, 
                 Printf(" + DecimalString + ", SUM(div.StateTaxWithheld2)) AS StateTax2, 
-                COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID 
+                COUNT(div.Id) AS CountOfCOMPFEDID 
             FROM Filer INNER JOIN Recipient ON Filer.Id = Recipient.FilerId 
             INNER JOIN BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id 
             LEFT OUTER JOIN IrsFormData1099Div AS div ON Recipient.Id = div.RecipientId 
@@ -202,7 +200,7 @@ Partial Public Class QueryBuilder
                         Printf(" + DecimalString + ", SUM(g99.AmtGrants)) AS Grants, Printf(" + DecimalString + ", SUM(g99.AmtAgriculture)) AS Agriculture, 
                         Printf(" + DecimalString + ", SUM(g99.AmtMarketGain)) AS MarketGain, Printf(" + DecimalString + ", SUM(g99.StateTaxWithheld1)) AS StateTaxWithheld1, 
                         Printf(" + DecimalString + ", SUM(g99.StateTaxWithheld2)) AS StateTaxWithheld2, 
-                        COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                        COUNT(g99.Id) AS CountOfCOMPFEDID
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -349,7 +347,7 @@ Partial Public Class QueryBuilder
                  Printf(" + DecimalString + ", SUM(int99.MarketDiscount)) AS Market, Printf(" + DecimalString + ", SUM(int99.BondPremium)) AS BondPremium, 
                  Printf(" + DecimalString + ", SUM(int99.BondPremiumOnTreasury)) AS Treasury, Printf(" + DecimalString + ", SUM(int99.BondPremiumOnTaxExempt)) AS TaxExemptBond, 
                  Printf(" + DecimalString + ", SUM(int99.StateTaxWithheld1)) AS StateTax1, Printf(" + DecimalString + ", SUM(int99.StateTaxWithheld2)) AS StateTax2, 
-                 COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                 COUNT(int99.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -414,7 +412,7 @@ Partial Public Class QueryBuilder
                         Printf(" + DecimalString + ", SUM(Misc.AmtSection409AIncome)) AS Income409A, 
                         Printf(" + DecimalString + ", SUM(Misc.AmtTaxWithheldState01)) AS STATETX1, Printf(" + DecimalString + ", SUM(Misc.AmtTaxWithheldState02)) AS STATETX2, 
                         Printf(" + DecimalString + ", SUM(Misc.AmtIncomeState01)) AS STATEINC1, Printf(" + DecimalString + ", SUM(Misc.AmtIncomeState02)) AS STATEINC2, 
-                         COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                         COUNT(Misc.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -464,7 +462,7 @@ Partial Public Class QueryBuilder
                          Printf(" + DecimalString + ", SUM(Nec.AmtTaxWithheldState02)) AS STATETX2, 
                          Printf(" + DecimalString + ", SUM(Nec.AmtIncomeState01)) AS STATEINC1, 
                          Printf(" + DecimalString + ", SUM(Nec.AmtIncomeState02)) AS STATEINC2, 
-                         COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                         COUNT(Nec.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
