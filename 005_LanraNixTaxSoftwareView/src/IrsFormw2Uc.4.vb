@@ -153,7 +153,8 @@ Partial Public Class IrsFormw2Uc
                 _fillNum = parentNotReady.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = parentNotReady.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used, as above.
+            If parentNotReady.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = parentNotReady.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' A recipient counts as absent only when both last name and city/state/zip are empty. Then
