@@ -280,6 +280,7 @@ Partial Public Class IrsFormw2Uc
                 If STRINGUTIL.RetVar = vbNo Then
                     Delete()
                     CanDelete = True
+                    frmw2.IsDeleted = True
                 Else
                     cbIsVoid.CheckState = CheckState.Unchecked
                     CanDelete = False
