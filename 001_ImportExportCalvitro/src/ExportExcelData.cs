@@ -42,7 +42,7 @@ namespace ImportExport.Calvitro
                 if (!dictionary.ContainsKey(dataInterfaceType))
                     dictionary.Add(dataInterfaceType, dataInterfaceType);
             }
-            return dictionary.Select<KeyValuePair<Type, Type>, Type>(q => q.Key).ToList<Type>();
+            return dictionary.Select(q => q.Key).ToList();
         }
 
         /// <summary>
@@ -51,7 +51,7 @@ namespace ImportExport.Calvitro
         /// </summary>
         private Type GetDataInterfaceType(Type type)
         {
-            Type interfaceType = type.GetInterfaces().FirstOrDefault<Type>(q => q.CustomAttributes.Where<CustomAttributeData>(r => r.AttributeType.Name.Equals("DataInterfaceAttribute")).Any<CustomAttributeData>());
+            Type interfaceType = type.GetInterfaces().FirstOrDefault(q => q.CustomAttributes.Where(r => r.AttributeType.Name.Equals("DataInterfaceAttribute")).Any());
             if (interfaceType != null)
                 return interfaceType;
             return type;
@@ -69,7 +69,7 @@ namespace ImportExport.Calvitro
         public static Dictionary<string, Worksheet> GetNamedWorksheets(
           WorkbookPart workbookpart)
         {
-            return workbookpart.Workbook.Sheets.Elements<Sheet>().Select<Sheet, KeyValuePair<string, Worksheet>>(sheet => new KeyValuePair<string, Worksheet>(sheet.Name, ExportExcelData.GetWorkSheetFromSheet(workbookpart, sheet))).ToDictionary<KeyValuePair<string, Worksheet>, string, Worksheet>(kvp => kvp.Key, kvp => kvp.Value);
+            return workbookpart.Workbook.Sheets.Elements<Sheet>().Select(sheet => new KeyValuePair<string, Worksheet>(sheet.Name, ExportExcelData.GetWorkSheetFromSheet(workbookpart, sheet))).ToDictionary(kvp => kvp.Key, kvp => kvp.Value);
         }
 
         /// <summary>
@@ -96,13 +96,13 @@ namespace ImportExport.Calvitro
             Dictionary<string, Worksheet> namedWorksheets = ExportExcelData.GetNamedWorksheets(workbookpart);
             foreach (Type type in types)
             {
-                List<object> records = data.Where<object>(q => type.IsInstanceOfType(q)).ToList<object>();
+                List<object> records = data.Where(q => type.IsInstanceOfType(q)).ToList();
                 TabData tabData = TypeToTabData.Extract(type);
                 // Throws if the template has no tab whose name equals the type's display name.
                 SheetData sheetData = namedWorksheets[tabData.DisplayName].GetFirstChild<SheetData>();
                 // Header cells in the column-name row hold property names; their order sets column
                 // order. A missing header row throws here.
-                List<Cell> headerCells = sheetData.Elements<Row>().FirstOrDefault<Row>(r => (uint)r.RowIndex == ImportConstants.ColumnNameRow).Elements<Cell>().ToList<Cell>();
+                List<Cell> headerCells = sheetData.Elements<Row>().FirstOrDefault(r => (uint)r.RowIndex == ImportConstants.ColumnNameRow).Elements<Cell>().ToList();
                 uint rowIndex = ImportConstants.DataStartRow;
                 foreach (object record in records)
                 {
@@ -143,7 +143,7 @@ namespace ImportExport.Calvitro
                                 }
                                 dataCell.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
                                 ++columnNumber;
-                                row.AppendChild<Cell>(dataCell);
+                                row.AppendChild(dataCell);
                             }
                             else
                             {
@@ -160,11 +160,11 @@ namespace ImportExport.Calvitro
                                 }
                                 dataCell.CellReference = this.GetExcelColumnName(columnNumber) + row.RowIndex.ToString();
                                 ++columnNumber;
-                                row.AppendChild<Cell>(dataCell);
+                                row.AppendChild(dataCell);
                             }
                         }
                     }
-                    sheetData.AppendChild<Row>(row);
+                    sheetData.AppendChild(row);
                     ++rowIndex;
                 }
             }
