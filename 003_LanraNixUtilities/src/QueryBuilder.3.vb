@@ -368,8 +368,7 @@ Partial Public Class QueryBuilder
     ''' 0.
     ''' </summary>
     Public Shared Function Check1099Btable() As String
-        Dim command As String = $"Select IsQOF from IrsFormData1099b;"
-        Return command
+        Return $"Select IsQOF from IrsFormData1099b;"
     End Function
 
     ''' <summary>
