@@ -79,9 +79,7 @@ Partial Friend Class MdiHost
             MsgBox(ex.Message, , "Capturing Default Printer")
         End Try
 
-        GetDefaultPrinterName = defaultPrinter
-
-        Return GetDefaultPrinterName
+        Return defaultPrinter
 
     End Function
 
