@@ -32,7 +32,7 @@ Partial Public Class IrsForm1096Uc
                 ' again, and the empty name then fails the ElseIf test, so SetTaxForm is not run a
                 ' second time.
                 GetFormType = String.Empty
-                sender.CheckState = False
+                sender.CheckState = CheckState.Unchecked
             Else
                 TryCast(Me.ParentForm, DataList).cbGetCalvitro.Text = "All"
             End If
@@ -78,7 +78,7 @@ Partial Public Class IrsForm1096Uc
 
 
         ElseIf sender.CheckState = CheckState.Unchecked AndAlso sender.name = GetFormType Then
-            sender.checkstate = 0
+            sender.CheckState = CheckState.Unchecked
             ' This runs only when the current selection is unchecked. Unchecking any other box
             ' leaves the grid and totals alone.
             GetFormType = String.Empty

@@ -66,7 +66,7 @@ Partial Public Class IrsForm1098Uc
         ' Only digits and Backspace (8) pass. This applies to both date boxes, the
         ' mortgaged-properties count and the control itself.
         If Not Char.IsNumber(e.KeyChar) AndAlso
-           e.KeyChar <> ChrW(8) Then
+           e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub

@@ -280,7 +280,7 @@ Partial Public Class IrsForm1099Buc
             If Not CanDelete() Then
                 ' Unchecking raises CheckedChanged again, but Checked is then False, so nothing
                 ' more runs. CanDelete itself deletes when it allows it.
-                Me.chkIsVoid.CheckState = False
+                Me.chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
 

@@ -171,10 +171,9 @@ Partial Public Class IrsForm5498Uc
     Private Sub CopyViewToVm()
 
         Vm.CurrFilerId = _payerId
-        ' CheckState as Integer is Unchecked=0, Checked=1, Indeterminate=2, so an indeterminate
-        ' box also counts as set.
-        Vm.IsVoid = CType(Me.chkIsVoid.CheckState, Integer) <> 0
-        Vm.IsCorrected = CType(Me.chkIsCorrected.CheckState, Integer) <> 0
+        ' Both Checked and Indeterminate count as set; only Unchecked gives False.
+        Vm.IsVoid = Me.chkIsVoid.CheckState <> CheckState.Unchecked
+        Vm.IsCorrected = Me.chkIsCorrected.CheckState <> CheckState.Unchecked
         ' For example, " ab12 " is stored as "AB12".
         Vm.AccountNumber = Me.txtAccountNumber.Text.ToUpper.Trim
         Vm.AmtIraContributions = ValidationList.TrimCommaSeparator(Me.txtAmtIraContributions.Text)

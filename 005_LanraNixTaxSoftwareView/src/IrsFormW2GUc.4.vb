@@ -88,7 +88,7 @@ Partial Public Class IrsFormW2GUc
             If Not CanDelete() Then
                 ' Unchecking here raises CheckedChanged again, but Checked is then False, so the
                 ' handler does nothing more.
-                Me.chkIsVoid.CheckState = False
+                Me.chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
 
@@ -176,7 +176,7 @@ Partial Public Class IrsFormW2GUc
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             FillTaxData()
         End If
-        chkIsCorrected.CheckState = False
+        chkIsCorrected.CheckState = CheckState.Unchecked
     End Sub
 
     Private Sub dptDateWon_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dptDateWon.KeyPress

@@ -457,7 +457,7 @@ Public Class LoginIn
     ''' Enter submits from the password box.
     ''' </summary>
     Private Sub txtPassword_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPassword.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             btLogIn_Click(sender, Nothing)
         End If
     End Sub
@@ -466,7 +466,7 @@ Public Class LoginIn
     ''' Enter in the email box moves focus to the password instead of submitting.
     ''' </summary>
     Private Sub txtEmail_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmail.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPassword.Focus()
         End If
     End Sub

@@ -57,7 +57,7 @@ Namespace ViewModel
                 Label(cb, b.Key, x + 2, y - 6, 5.5F)
             End If
             Dim line = 0
-            For Each v In b.Value.Split(ChrW(10))
+            For Each v In b.Value.Split(ControlChars.Lf)
                 If v <> "" Then Label(cb, v, x + 4 + _dx, y - 14 - line * 9 - _dy, 8)
                 line += 1
             Next
