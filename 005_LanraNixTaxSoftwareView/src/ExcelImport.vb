@@ -384,8 +384,8 @@ Partial Friend Class ExcelImport
 
         End If
 
-        StringUtil.RetVar = MyMsg.XMsgBox(textSubject, "Import Data", CType(MsgBoxStyle.Question, MyMsg.FlagType),
-                                          CType(MsgBoxStyle.DefaultButton3, MyMsg.DefaultButton), 0, 0, "Overwrite", "Add", "Cancel", Nothing, 0)
+        StringUtil.RetVar = MyMsg.XMsgBox(textSubject, "Import Data", MyMsg.FlagType.Question,
+                                          MyMsg.DefaultButton.DefaultButton3, 0, 0, "Overwrite", "Add", "Cancel", Nothing, 0)
 
         ' A Yes result clears IsExcelAdded, and No sets it. Any other result keeps the value from
         ' the previous import.
@@ -508,8 +508,8 @@ Partial Friend Class ExcelImport
             _countOfImportRecords = dtExcel.Rows.Count
 
         Else
-            StringUtil.RetVar = MyMsg.XMsgBox(importResponse, "Errors Found", CType(MsgBoxStyle.Exclamation, MyMsg.FlagType),
-                                              CType(MsgBoxStyle.DefaultButton3, MyMsg.DefaultButton), 0, 0, Nothing, Nothing, "Close", Nothing, 0)
+            StringUtil.RetVar = MyMsg.XMsgBox(importResponse, "Errors Found", MyMsg.FlagType.Exclamation,
+                                              MyMsg.DefaultButton.DefaultButton3, 0, 0, Nothing, Nothing, "Close", Nothing, 0)
 
             lbPanel.Text = String.Empty
 
@@ -534,8 +534,8 @@ Partial Friend Class ExcelImport
             textSubject = "There were errors found during the import process.  "
             textSubject += "To view the specific errors, go to Payers & Recipients in the navigation bar, "
             textSubject += "select View Import Error List then select the Error List from the drop down menu."
-            StringUtil.RetVar = MyMsg.XMsgBox(textSubject, "Errors Found", CType(MsgBoxStyle.Exclamation, MyMsg.FlagType),
-                                              CType(MsgBoxStyle.DefaultButton3, MyMsg.DefaultButton), 0, 0, Nothing, Nothing,
+            StringUtil.RetVar = MyMsg.XMsgBox(textSubject, "Errors Found", MyMsg.FlagType.Exclamation,
+                                              MyMsg.DefaultButton.DefaultButton3, 0, 0, Nothing, Nothing,
                                        "Close", Nothing, 0)
         End If
 

@@ -196,13 +196,13 @@ Partial Public Class IrsForm1098Uc
         Vm.RefundOverpaid = ValidationList.TrimCommaSeparator(Me.txtRefundOverpaid.Text)
         Vm.MortgageIns = ValidationList.TrimCommaSeparator(Me.txtMortgageIns.Text)
         Vm.PointPaid = ValidationList.TrimCommaSeparator(Me.txtPointPaid.Text)
-        Vm.PropetyDescription1 = Me.txtPropetyDescription1.Text.ToString().Trim()
-        Vm.PropetyDescription2 = Me.txtPropetyDescription2.Text.ToString().Trim()
-        Vm.PropetyDescription3 = Me.txtPropetyDescription3.Text.ToString().Trim()
-        Vm.PropetyDescription4 = Me.txtPropetyDescription4.Text.ToString().Trim()
+        Vm.PropetyDescription1 = Me.txtPropetyDescription1.Text.Trim()
+        Vm.PropetyDescription2 = Me.txtPropetyDescription2.Text.Trim()
+        Vm.PropetyDescription3 = Me.txtPropetyDescription3.Text.Trim()
+        Vm.PropetyDescription4 = Me.txtPropetyDescription4.Text.Trim()
         Vm.MortgagedNum = Me.txtMortgagedNum.Text
-        Vm.Other1 = Me.txtOther1.Text.ToString().Trim()
-        Vm.Other2 = Me.txtOther2.Text.ToString().Trim()
+        Vm.Other1 = Me.txtOther1.Text.Trim()
+        Vm.Other2 = Me.txtOther2.Text.Trim()
         Vm.AcquisitionDate = Me.dtpAcquisition.Text
 
     End Sub

@@ -144,7 +144,7 @@ Partial Public Class IrsForm1099DivUc
         ' Allows digits, backspace and the period and drops every other typed key, so a minus sign
         ' or thousands separator cannot be typed. Char.IsNumber also admits non-ASCII numeric
         ' characters. Text set from code does not pass through here.
-        If Not Char.IsNumber(CChar(e.KeyChar)) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(46) Then
+        If Not Char.IsNumber(e.KeyChar) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(46) Then
             e.Handled = True
         End If
     End Sub
@@ -152,7 +152,7 @@ Partial Public Class IrsForm1099DivUc
     Private Sub IrsForm1099intUC_KeyPressletter(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountryPossession.KeyPress, MyBase.KeyPress
         ' Allows letters, backspace, space and the apostrophe, so digits cannot be typed into the
         ' country box.
-        If Not Char.IsLetter(CChar(e.KeyChar)) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(32) AndAlso Not e.KeyChar = Chr(39) Then
+        If Not Char.IsLetter(e.KeyChar) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(32) AndAlso Not e.KeyChar = Chr(39) Then
             e.Handled = True
         End If
     End Sub

@@ -71,7 +71,7 @@ Partial Public Class IrsFormW3CUc
 
             ' If deferred compensation is zero in both columns, both boxes are shown blank instead
             ' of "0.00".
-            If (txtDeferredCompCorrect.Text.ToString() = "0.00" AndAlso txtDeferredCompReported.Text.ToString() = "0.00") Then
+            If (txtDeferredCompCorrect.Text = "0.00" AndAlso txtDeferredCompReported.Text = "0.00") Then
                 txtDeferredCompCorrect.Text = String.Empty
                 txtDeferredCompReported.Text = String.Empty
             End If

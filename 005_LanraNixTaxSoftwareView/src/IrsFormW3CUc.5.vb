@@ -120,7 +120,7 @@ Partial Public Class IrsFormW3CUc
                 Vm.RetrieveTaxData(_filer, _notCalvitroFiling, cbbStateCorrect.Text, txtStateIdCorrect.Text, txtStateReported.Text, txtStateIdReported.Text, cbbYearCorrect.Text)
                 FillTaxData()
                 If Not cbbStateCorrect.Text.Equals("X") Then
-                    LoadReadyForFilling("irs.YearCorrected=" & cbbYearCorrect.Text & " and ((irs.StateCode1Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode1Reported ='" & txtStateReported.Text.ToString().Replace("'", "''") & "' ) or (irs.StateCode2Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode2Reported = '" & txtStateReported.Text.ToString().Replace("'", "''") & "' ))")
+                    LoadReadyForFilling("irs.YearCorrected=" & cbbYearCorrect.Text & " and ((irs.StateCode1Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode1Reported ='" & txtStateReported.Text.Replace("'", "''") & "' ) or (irs.StateCode2Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode2Reported = '" & txtStateReported.Text.Replace("'", "''") & "' ))")
                 Else
                     LoadReadyForFilling("irs.YearCorrected=" & cbbYearCorrect.Text)
                 End If
