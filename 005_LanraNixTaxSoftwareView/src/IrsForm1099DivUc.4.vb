@@ -139,7 +139,7 @@ Partial Public Class IrsForm1099DivUc
         t.Text = UCase(t.Text)
     End Sub
 
-    Private Sub IrsForm1099intUC_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt897Capital.KeyPress, txt897Ordinary.KeyPress, txtAmtBondInterest.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtCollectibles.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtTotalDividends.KeyPress, MyBase.KeyPress
+    Private Sub IrsForm1099DivUC_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt897Capital.KeyPress, txt897Ordinary.KeyPress, txtAmtBondInterest.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtCollectibles.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtTotalDividends.KeyPress, MyBase.KeyPress
 
         ' Allows digits, backspace and the period and drops every other typed key, so a minus sign
         ' or thousands separator cannot be typed. Char.IsNumber also admits non-ASCII numeric
@@ -149,7 +149,7 @@ Partial Public Class IrsForm1099DivUc
         End If
     End Sub
 
-    Private Sub IrsForm1099intUC_KeyPressletter(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountryPossession.KeyPress, MyBase.KeyPress
+    Private Sub IrsForm1099DivUC_KeyPressletter(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountryPossession.KeyPress, MyBase.KeyPress
         ' Allows letters, backspace, space and the apostrophe, so digits cannot be typed into the
         ' country box.
         If Not Char.IsLetter(e.KeyChar) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(32) AndAlso Not e.KeyChar = Chr(39) Then

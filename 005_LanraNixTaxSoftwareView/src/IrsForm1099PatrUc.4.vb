@@ -65,7 +65,7 @@ Partial Public Class IrsForm1099PatrUc
    ''' punctuation are swallowed by setting Handled. Char.IsLetter also accepts accented and
    ''' other Unicode letters.
    ''' </summary>
-   Private Sub IrsForm1099ptarUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+   Private Sub IrsForm1099PatrUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
       If Not Char.IsLetter(e.KeyChar) AndAlso Not e.KeyChar = ControlChars.Back AndAlso Not e.KeyChar = " "c AndAlso Not e.KeyChar = "'"c Then
          e.Handled = True
       End If
