@@ -13,7 +13,7 @@ Public Class StateId
         ' Add any initialization after the InitializeComponent() call.
         Fid = filerId
         Fein = filerEin
-        _vm.Filerld = filerId
+        _vm.FilerId = filerId
         _vm.FilerEin = filerEin
         ' The grid is filled here, before Load binds the state combo.
         Call StateList()
@@ -82,7 +82,7 @@ Public Class StateId
         ' The ID is trimmed and upper-cased before both validation and storage.
         _vm.StateId = txtStateId.Text.Trim().ToUpper()
         _vm.StateCode = cboState.Text.Trim()
-        _vm.Filerld = Fid
+        _vm.FilerId = Fid
         ' Only the states listed below get a format check. Any other state saves any nonblank text
         ' up to the 20-character limit of the text box. The combo text must equal the enum
         ' description exactly to match a branch.

@@ -119,7 +119,7 @@ Public Class PayersTests
             Dim john = NewRecipient(host, payer, "John", "345-67-8901")
             john.Update()
             db.Execute("INSERT INTO IrsFormDataW2 (RecipientId) VALUES (@Id)", New SQLiteParameter("@Id", john.Id))
-            Dim stateId As New StateCodeVm() With {.Filerld = payer.Id, .StateCode = "KY", .StateId = "123456"}
+            Dim stateId As New StateCodeVm() With {.FilerId = payer.Id, .StateCode = "KY", .StateId = "123456"}
             stateId.SaveStateCode()
 
             payer.Delete()
@@ -136,13 +136,13 @@ Public Class PayersTests
     Public Sub StateIdOfNewPayer_MovesToThePayerWhenSaved()
         Using New ProgramDatabase()
             Dim host As New MdiHostVm()
-            Dim stateId As New StateCodeVm() With {.Filerld = 0, .FilerEin = "12-3456789", .StateCode = "IA", .StateId = "123456789001"}
+            Dim stateId As New StateCodeVm() With {.FilerId = 0, .FilerEin = "12-3456789", .StateCode = "IA", .StateId = "123456789001"}
             stateId.SaveStateCode()
             Dim payer = NewPayer(host, "Acme Inc")
             payer.Update()
             payer.SaveTempStateCode(payer.Id)
 
-            Dim saved As New StateCodeVm() With {.Filerld = payer.Id, .StateCode = "IA", .StateId = "123456789002"}
+            Dim saved As New StateCodeVm() With {.FilerId = payer.Id, .StateCode = "IA", .StateId = "123456789002"}
             saved.UpdateStateCode()
             saved.UpdateStateIdTaxForms()
             Assert.Equal("123456789002", saved.GetStateByStateCode("IA", payer.Id).Rows(0)("StateID").ToString().Trim())
@@ -156,7 +156,7 @@ Public Class PayersTests
     Public Sub StateIdDialog_DeleteRemovesTheStateChosenInTheCombo()
         Using db As New ProgramDatabase()
             For Each state In {"CA", "NY"}
-                Call New StateCodeVm() With {.Filerld = 7, .StateCode = state, .StateId = "123456"}.SaveStateCode()
+                Call New StateCodeVm() With {.FilerId = 7, .StateCode = state, .StateId = "123456"}.SaveStateCode()
             Next
             Using dialog As New StateId(7, "12-3456789")
                 dialog.Show()

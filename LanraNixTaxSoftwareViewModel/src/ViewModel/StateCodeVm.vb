@@ -12,7 +12,7 @@ Namespace ViewModel
 
         Public Property FilerEin As String
 
-        Public Property Filerld As Integer
+        Public Property FilerId As Integer
 
         Public Function GetStateByStateCode(state As String, payerId As Object) As DataTable
             Return Query("SELECT Id, StateCode, StateID FROM StateCode WHERE StateCode = @StateCode AND FilerID = @FilerId;",
@@ -24,12 +24,12 @@ Namespace ViewModel
         End Function
 
         Public Function GetStateTaxData() As DataTable
-            Return Query("SELECT Id, StateCode, StateID FROM StateCode WHERE FilerID = @FilerId ORDER BY StateCode;", New SQLiteParameter("@FilerId", Filerld))
+            Return Query("SELECT Id, StateCode, StateID FROM StateCode WHERE FilerID = @FilerId ORDER BY StateCode;", New SQLiteParameter("@FilerId", FilerId))
         End Function
 
         Public Sub SaveStateCode()
             Execute("INSERT INTO StateCode (StateCode, StateID, FilerID) VALUES (@StateCode, @StateId, @FilerId);",
-                    New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateId", StateId), New SQLiteParameter("@FilerId", Filerld))
+                    New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateId", StateId), New SQLiteParameter("@FilerId", FilerId))
         End Sub
 
         Public Property SId As Integer
@@ -53,7 +53,7 @@ Namespace ViewModel
 
         Public Sub UpdateStateCode()
             Execute("UPDATE StateCode SET StateID = @StateId WHERE StateCode = @StateCode AND FilerID = @FilerId;",
-                    New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateId", StateId), New SQLiteParameter("@FilerId", Filerld))
+                    New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateId", StateId), New SQLiteParameter("@FilerId", FilerId))
         End Sub
 
         Public Sub UpdateStateIdTaxForms()
