@@ -108,7 +108,7 @@ Namespace ViewModel
         End Function
 
         ''' <summary>Payer: name, tax id, address and phone required; e-mail checked by EmailValid.</summary>
-        Public Function PayerValid(vm As BaseBusinessEntityVm, arg2 As String) As Dictionary(Of String, String)
+        Public Function PayerValid(vm As BaseBusinessEntityVm, entityType As String) As Dictionary(Of String, String)
             If String.IsNullOrWhiteSpace(vm.EntityName1) Then _errors("Validation payer name|fname") = "Payer/Company name is required."
             ValidTaxIdAndAddress(vm)
             If Regex.Replace(If(vm.Phone?.Number, String.Empty), "\D", "").Length < 10 Then

@@ -16,15 +16,15 @@ Namespace ViewModel
 
         Friend Shared Property SessionExpired As Boolean
 
-        Public Shared Function GetToken(arg1 As WebApiCall.AuthorizationRequest, arg2 As String, arg3 As String) As String
-            Dim answer = Post(arg2, "connect/token", New With {arg1.ClientId, arg1.Secret, arg1.Scope}, Nothing)
+        Public Shared Function GetToken(request As WebApiCall.AuthorizationRequest, baseUrl As String, partnerSite As String) As String
+            Dim answer = Post(baseUrl, "connect/token", New With {request.ClientId, request.Secret, request.Scope}, Nothing)
             If Not answer.ContainsKey("access_token") Then Return String.Empty
             _accessToken = answer("access_token").ToString()
             Return _accessToken
         End Function
 
-        Public Shared Function LandingPage(sitePartner As String, token As String, arg3 As String, sessionToken As Object) As Object
-            Return Post(_baseUrl, "api/landing", New With {.Site = sitePartner, .Path = arg3, .SessionToken = sessionToken}, token)("Url")
+        Public Shared Function LandingPage(sitePartner As String, token As String, path As String, sessionToken As Object) As Object
+            Return Post(_baseUrl, "api/landing", New With {.Site = sitePartner, .Path = path, .SessionToken = sessionToken}, token)("Url")
         End Function
 
         Public Shared Function Login(apisite As String, clientsite As String, usertoken As String, email As String, password As String, softwarekey As String) As String
@@ -63,8 +63,8 @@ Namespace ViewModel
             Return String.Empty
         End Function
 
-        Public Shared Function RegisterNewUser(arg1 As String, arg2 As String, arg3 As String, arg4 As String, arg5 As String, arg6 As String, arg7 As String, arg8 As String, arg9 As String) As Object
-            Return Send(arg1, "api/account/register", New With {.Site = arg2, .Email = arg4, .ProductKey = arg5, .Password = arg6, .FirstName = arg7, .LastName = arg8, .Company = arg9}, arg3)
+        Public Shared Function RegisterNewUser(baseUrl As String, sitePartner As String, token As String, email As String, productKey As String, password As String, firstName As String, lastName As String, company As String) As Object
+            Return Send(baseUrl, "api/account/register", New With {.Site = sitePartner, .Email = email, .ProductKey = productKey, .Password = password, .FirstName = firstName, .LastName = lastName, .Company = company}, token)
         End Function
 
         Public Shared ReadOnly Property SessionToken As Object
