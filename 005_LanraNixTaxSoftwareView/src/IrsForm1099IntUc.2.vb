@@ -47,8 +47,8 @@ Partial Public Class IrsForm1099IntUc
     Public Sub New()
         Vm = New IrsForm1099IntVm(_currentRecipientVm)
         InitializeComponent()
-        ' Set BChange to false here because when the example gets loaded for UpdateInCheck Issue,
-        ' the textbox TextChanged method gets in which is setting the BChange to true.
+        ' Set BChange to false here because when the example gets loaded, the textbox
+        ' TextChanged method gets in which is setting the BChange to true.
         BChange = False
     End Sub
 #End Region
