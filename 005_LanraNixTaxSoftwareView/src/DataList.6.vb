@@ -37,13 +37,13 @@ Partial Friend Class DataList
         If UnsavedPopup() = MsgBoxResult.Yes Then
 
             'This code corresponds to the Selected Form either recently added or already edited data is displayed
-            For Each selectedrowIndex As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
+            For Each row As DataGridViewRow In dgvRecipFormsReadyForFiling.Rows
                 ' A row matches only when both the recipient id (column 0) and the transaction id
                 ' (column 5) agree. One recipient can have several forms, so the recipient alone
                 ' is not enough.
-                If selectedrowIndex.Cells(0).Value = _selectedRecipientId _
-                                    AndAlso selectedrowIndex.Cells(5).Value = _selectedtransId Then
-                    dgvRecipFormsReadyForFiling.CurrentCell = selectedrowIndex.Cells(1) 'NAME
+                If row.Cells(0).Value = _selectedRecipientId _
+                                    AndAlso row.Cells(5).Value = _selectedtransId Then
+                    dgvRecipFormsReadyForFiling.CurrentCell = row.Cells(1) 'NAME
                     ' Only the ready grid should show a selection after the reselect.
                     dgvRecipFormsNotReadyForFiling.ClearSelection()
                     Exit For

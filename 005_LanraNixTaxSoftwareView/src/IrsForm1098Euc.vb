@@ -44,15 +44,15 @@ Public Class IrsForm1098Euc
     ''' recipient is loaded again.
     ''' </summary>
     Public Sub Delete()
-        Dim contanier = TryCast(Me.ParentForm, DataList)
+        Dim parentList = TryCast(Me.ParentForm, DataList)
         Vm.Delete()
-        contanier.CollectingRecipients()
+        parentList.CollectingRecipients()
         ResetTaxData()
         ResetPayerAndRecipientData()
         BChange = False
 
-        contanier.IrsForm1098Euc1.Enabled = False
-        contanier.btnSave.Enabled = False
+        parentList.IrsForm1098Euc1.Enabled = False
+        parentList.btnSave.Enabled = False
         Me.Enabled = False
         BChange = False
     End Sub

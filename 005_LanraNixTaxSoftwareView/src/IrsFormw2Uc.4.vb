@@ -176,8 +176,8 @@ Partial Public Class IrsFormw2Uc
 
             'delete data first time when autofill
             newRecipient.CheckSave = "return"
-            Dim errorMsgRetrun As Dictionary(Of String, String) = newRecipient.SaveData()
-            If errorMsgRetrun.Count = 0 Then
+            Dim errorMsgReturn As Dictionary(Of String, String) = newRecipient.SaveData()
+            If errorMsgReturn.Count = 0 Then
                 parentNotReady.CollectingRecipients() 'set again Recipient
                 ' This runs only when the reloaded grid has rows. The first row is selected, and
                 ' its first cell is read as the recipient id that drives the reload.

@@ -20,7 +20,7 @@ Public Class LoginIn
     ''' Reads the first preparer row, which must exist because Rows(0) throws on an empty table. It
     ''' derives the partner site name and the forgot-password link, and prefills the email.
     ''' </summary>
-    Public Sub New(currentMdiHostVm As ViewModel.MdiHostVm, host As Form, muneTitle As String)
+    Public Sub New(currentMdiHostVm As ViewModel.MdiHostVm, host As Form, menuTitle As String)
         Me.InitializeComponent()
         Me._currMdiHostVm = currentMdiHostVm
         Me._host = host
@@ -43,7 +43,7 @@ Public Class LoginIn
         Me.txtEmail.Text = ds.Tables(0).Rows(0)("PreparerEmail").ToString()
         Me.txtEmail.ReadOnly = False
         Me.txtPassword.UseSystemPasswordChar = True
-        Me.MenuTitle = muneTitle
+        Me.MenuTitle = menuTitle
         ' Replaces the designer's default notice with the season message from the host.
         Me.txtError.Text = _currMdiHostVm.CalvitroSeasonMessage
 
@@ -206,8 +206,8 @@ Public Class LoginIn
 
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "filings/inprogress", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "filings/inprogress", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
 
                                     Catch timeoutEx As TimeoutException
                                         ' A timeout is reported as queued forms, not as an error,
@@ -243,8 +243,8 @@ Public Class LoginIn
                                 Case "EfiledStatus"
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "filings/filed", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "filings/filed", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
                                     Catch ex As Exception
                                         Dim msg As String
                                         IsSameEmail = True
@@ -267,8 +267,8 @@ Public Class LoginIn
                                 Case "CalvitroSite"
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "dashboard", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "dashboard", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
                                     Catch ex As Exception
                                         Dim msg As String
                                         IsSameEmail = True
@@ -293,8 +293,8 @@ Public Class LoginIn
 
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "account/user", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "account/user", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
                                     Catch ex As Exception
                                         Dim msg As String
                                         IsSameEmail = True

@@ -274,13 +274,13 @@ Partial Friend Class MdiHost
 
 
     Private Sub frmMain_FormClosing(sender As Object, e As CancelEventArgs) Handles Me.FormClosing
-        Dim bInitail As Boolean = False
+        Dim bInitial As Boolean = False
         If Me.CurrMdiHostVm.BInitial Then
             MsgBox("Initializing ...  Please wait.", MsgBoxStyle.Information, BaseVm.SoftwareTitle)
             e.Cancel = True
-            bInitail = True
+            bInitial = True
         End If
-        If mnuHelp.Enabled AndAlso Not bInitail Then
+        If mnuHelp.Enabled AndAlso Not bInitial Then
             For Each child As Form In Me.MdiChildren
                 child.Close()
             Next

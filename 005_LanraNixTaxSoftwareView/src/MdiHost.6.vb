@@ -301,13 +301,13 @@ Partial Class MdiHost
 
     Private Function GetCurrentVersion() As String
         ' Returned when reading the assembly version throws, after the error has been shown.
-        Dim curentVersion As String = "0.0.0.0"
+        Dim currentVersion As String = "0.0.0.0"
         Try
-            curentVersion = My.Application.Info.Version.ToString()
+            currentVersion = My.Application.Info.Version.ToString()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        Return curentVersion
+        Return currentVersion
     End Function
 
     Private Sub UninstallOldLSL()

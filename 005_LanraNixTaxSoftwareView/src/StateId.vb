@@ -88,161 +88,161 @@ Public Class StateId
         ' description exactly to match a branch.
         If _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.OR) Then
 
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.OregonStateID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.OregonStateID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Oregon) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.Colorado) Then
 
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.ColoradoStateID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.ColoradoStateID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Colorado) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.DC) Then
 
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.WashingtonDcID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.WashingtonDcID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.WashingtonDc) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.GA) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.GeorgiaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.GeorgiaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Georgia) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.IA) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
+            Dim validator As New FilerAndRecipientValidator
             ' This check also takes the filer EIN. If the form was opened without one, the empty
             ' default is passed.
-            If varv_state_id.IowaID(_vm.StateId, _vm.FilerEin) = False Then
+            If validator.IowaID(_vm.StateId, _vm.FilerEin) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Iowa) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.IL) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.IllinoisID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.IllinoisID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Illinois) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.KS) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
+            Dim validator As New FilerAndRecipientValidator
             ' Unlike the Iowa, Virginia and South Carolina checks, this one passes the form's Fein
             ' field instead of _vm.FilerEin. Both are set from the same constructor argument.
-            If varv_state_id.KansasID(_vm.StateId, Fein) = False Then
+            If validator.KansasID(_vm.StateId, Fein) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Kansas) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.KY) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.KentuckyID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.KentuckyID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Kentucky) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.LA) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.LouisianaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.LouisianaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Louisiana) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.MA) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.MassachusettsID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.MassachusettsID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Massachusetts) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.MI) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.MichiganID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.MichiganID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Michigan) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.MN) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.MinnesotaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.MinnesotaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Minnesota) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.MS) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.MississippiStateID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.MississippiStateID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Mississippi) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.MT) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.MontanaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.MontanaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Montana) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.NC) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.NorthCarolinaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.NorthCarolinaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.NorthCarolina) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.ND) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.NorthDakotaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.NorthDakotaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.NorthDakota) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.NE) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.NebraskaID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.NebraskaID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Nebraska) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.RI) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.RhodeIslandID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.RhodeIslandID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.RhodeIsland) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.UT) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.UtahID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.UtahID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Utah) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.VA) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.VirginiaID(_vm.StateId, _vm.FilerEin) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.VirginiaID(_vm.StateId, _vm.FilerEin) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Virginia) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.VT) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.VermontID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.VermontID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Vermont) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.WI) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.WisconsinID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.WisconsinID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Wisconsin) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.AR) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
+            Dim validator As New FilerAndRecipientValidator
             ' The Arkansas check gets a lower-cased copy, but the upper-cased value is what gets
             ' saved.
             Dim lowerStateId = _vm.StateId.ToLower
-            If varv_state_id.ArkansasStateID(lowerStateId) = False Then
+            If validator.ArkansasStateID(lowerStateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Arkansas) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.DE) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.DelawareStateID(_vm.StateId) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.DelawareStateID(_vm.StateId) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.Delaware) & _vm.StateIdErrorTitle)
                 Return
             End If
         ElseIf _vm.StateCode = EnumUtil.GetEnumDescription(DirectStateFilingList.SC) Then
-            Dim varv_state_id As New FilerAndRecipientValidator
-            If varv_state_id.SouthCarolinaStateID(_vm.StateId, _vm.FilerEin) = False Then
+            Dim validator As New FilerAndRecipientValidator
+            If validator.SouthCarolinaStateID(_vm.StateId, _vm.FilerEin) = False Then
                 MsgBox(_vm.StateIdErrorMsg, MsgBoxStyle.Exclamation, EnumUtil.GetEnumDescription(UsaStateEnum.SouthCarolina) & _vm.StateIdErrorTitle)
                 Return
             End If

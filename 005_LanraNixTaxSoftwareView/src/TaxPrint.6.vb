@@ -93,14 +93,14 @@ Partial Friend Class TaxPrint
             lstSSN.Items.Clear()
             txtLink.Text = StrFormLink
             If _bList1 = True Then
-                For Each DataRowView1 As DataRowView In Me.lstPayees.SelectedItems
-                    _strSSN = DataRowView1.Item(0).ToString
+                For Each selectedRow As DataRowView In Me.lstPayees.SelectedItems
+                    _strSSN = selectedRow.Item(0).ToString
                     ' Only the last two characters of the second column are kept, which is the
                     ' id GetRight(…, 3) later reads back.
-                    _strRecipId = Trim(StringUtil.GetRight(DataRowView1.Item(1).ToString, 2))
+                    _strRecipId = Trim(StringUtil.GetRight(selectedRow.Item(1).ToString, 2))
                     stremp = _strSSN & SSNo & _strRecipId
                     lstSSN.Items.Add(stremp)
-                Next DataRowView1
+                Next selectedRow
 
                 If opt2Up.Checked = True And optW2C.Checked = False And optW3.Checked = False And optW3C.Checked = False _
                                         And opt1096.CheckState = CheckState.Unchecked And opt1095B.Checked = False _
@@ -135,13 +135,13 @@ Partial Friend Class TaxPrint
                 End If
 
             ElseIf _bList2 = True Then
-                For Each DataRowView1 As DataRowView In Me.lstPrinted.SelectedItems
-                    _strSSN = DataRowView1.Item(0).ToString
-                    _strRecipId = Trim(StringUtil.GetRight(DataRowView1.Item(1).ToString, 2))
+                For Each selectedRow As DataRowView In Me.lstPrinted.SelectedItems
+                    _strSSN = selectedRow.Item(0).ToString
+                    _strRecipId = Trim(StringUtil.GetRight(selectedRow.Item(1).ToString, 2))
 
                     stremp = _strSSN & SSNo & _strRecipId
                     lstSSN.Items.Add(stremp)
-                Next DataRowView1
+                Next selectedRow
 
                 If opt2Up.Checked = True And optW2C.Checked = False And optW3.Checked = False And optW3C.Checked = False _
                                         And opt1096.CheckState = CheckState.Unchecked And opt1095B.Checked = False _
