@@ -27,14 +27,14 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Drops and recreates StateCode, so every stored state ID is lost. DROP TABLE has no IF
-    ''' EXISTS, so the table must already exist. FilerID carries no foreign key.
+    ''' Drops and recreates StateCode, so every stored state ID is lost. A missing table is
+    ''' created. FilerID carries no foreign key.
     ''' </summary>
     Public Shared Function CreateNewStateIdTable() As String
         ' Also removes a leftover sqlitestudio_temp_table, the copy table ModifyTable1099B
         ' creates. If one remained, that method's CREATE TABLE ... AS would fail.
         Dim command As String = $"PRAGMA foreign_keys = 0;
-				DROP TABLE StateCode;
+				DROP TABLE IF EXISTS StateCode;
 				CREATE TABLE StateCode (
 					Id        INTEGER    PRIMARY KEY AUTOINCREMENT NOT NULL,
 					StateCode NCHAR (2)  COLLATE NOCASE,
@@ -261,14 +261,13 @@ Partial Public Class QueryBuilder
     ''' </summary>
     Public Shared Function ModifyView1098ETotals() As String
         ' Recipients with no 1098-E have a NULL IsFinished after the LEFT JOIN, so HAVING drops
-        ' them along with unfinished forms. COUNT(FilerEntity.Phone) counts joined rows whose
-        ' filer phone is not NULL.
+        ' them along with unfinished forms. CountOfCOMPFEDID counts the finished forms.
         Dim query As String = "BEGIN TRANSACTION;
 		    DROP VIEW IrsForm1098eTotals;
             CREATE VIEW IrsForm1098eTotals AS
             SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, t1098e.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
                         FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
-                        Printf(" + DecimalString + ", SUM(t1098e.AmtLoanInterest)) AS INTEREST, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                        Printf(" + DecimalString + ", SUM(t1098e.AmtLoanInterest)) AS INTEREST, COUNT(t1098e.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                          BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -353,7 +352,7 @@ Partial Public Class QueryBuilder
             SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, a99.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
                  FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
                  Printf(" + DecimalString + ", SUM(a99.AmtBalance)) AS Balance, Printf(" + DecimalString + ", SUM(a99.AmtFairMarket)) AS FairMarket, 
-                 COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
+                 COUNT(a99.Id) AS CountOfCOMPFEDID
             FROM Filer INNER JOIN
                  Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
                  BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN
@@ -369,8 +368,7 @@ Partial Public Class QueryBuilder
     ''' 0.
     ''' </summary>
     Public Shared Function Check1099Btable() As String
-        Dim command As String = $"Select IsQOF from IrsFormData1099b;"
-        Return command
+        Return $"Select IsQOF from IrsFormData1099b;"
     End Function
 
     ''' <summary>
@@ -458,7 +456,7 @@ Partial Public Class QueryBuilder
                                     AmtProceeds, AmtCost, AmtMarketDiscount, AmtWashSales, IsShortTerm, IsLongTerm, IsOrdinary,
                                     IsIrsReported, AmtFederalTax, IsNoncovered, IsGrossProceeds, IsNetProceeds, IsLossNotAllowed,
                                     AmtCurrentClosedContract, AmtPriorOpenContract, AmtCurrentOpenContract, AmtAggregateProfit,
-                                    IsCollectibles, IsQOF, AmtBartering,
+                                    IsCollectibles, 0, AmtBartering,
                                     State1, State2, StateIdNo1, StateIdNo2, StateTaxWithheld1, StateTaxWithheld2,
                                     IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsCalviTro, IsFinished
                                FROM sqlitestudio_temp_table;

@@ -54,6 +54,7 @@ Partial Friend Class DataList
           IrsForm1099NecUc1.ResetWithoutRecipient()
         Case IrsFormType.FormW2
           UcIrsFormW2.ResetWithoutRecipient()
+          If SelectedFiler Is Nothing Then Exit Select
           Dim payerFiler As New FilerVm(CurrentMdiHostVm, SelectedFiler.Id)
           payerFiler.GetTaxPayerData(SelectedFiler.Id)
           ' The address check is skipped when Id is 0 or below, but the ID check below still runs.
@@ -97,7 +98,7 @@ Partial Friend Class DataList
           Select Case payerFiler.StateOrProvince
             Case "GU", "PR", "MP", "VI", "AS" 'Guam, Puerto Rico, Northern Mariana Islands, Virgin Islands, and American Samoa.
               MsgBox("Form W-2 cannot be filed with these states: American Samoa, Guam, Northern Mariana Islands, Puerto Rico, and Virgin Islands.", MsgBoxStyle.Critical, "W-2")
-              Exit Sub
+              canChangeSelection = False
           End Select
         Case IrsFormType.Form1098
           IrsForm1098Uc1.ResetWithoutRecipient()
@@ -166,6 +167,7 @@ Partial Friend Class DataList
           btnSave.Enabled = True
         Case IrsFormType.Form1095B
           IrsForm1095Buc1.ResetWithoutRecipient()
+          If SelectedFiler Is Nothing Then Exit Select
           ' Unlike the W-2 case, the 1095 checks do not exit, so the handler goes on to set the
           ' grids' Enabled state.
           Dim filer As New FilerVm(CurrentMdiHostVm, SelectedFiler.Id)
@@ -181,6 +183,7 @@ Partial Friend Class DataList
           End If
         Case IrsFormType.Form1095C
           IrsForm1095Cuc1.ResetWithoutRecipient()
+          If SelectedFiler Is Nothing Then Exit Select
           Dim filer As New FilerVm(CurrentMdiHostVm, SelectedFiler.Id)
           filer.GetTaxPayerData(SelectedFiler.Id)
           If SelectedFiler.Id > 0 AndAlso
@@ -254,9 +257,7 @@ Partial Friend Class DataList
   End Sub
 
   Private Sub Set1094C()
-    ' SetTaxForm runs before the null check below, so SelectedFiler must already be set when this
-    ' is called.
-    IrsForm1094Cuc1.SetTaxForm(IrsForm1094Cuc1.GetFormType, SelectedFiler.Id, GetFillingMethod)
+    If SelectedFiler IsNot Nothing Then IrsForm1094Cuc1.SetTaxForm(IrsForm1094Cuc1.GetFormType, SelectedFiler.Id, GetFillingMethod)
     If SelectedFiler IsNot Nothing AndAlso txtCompList.Text <> SelectPayer AndAlso dgvRecipFormsReadyForFiling.RowCount > 0 Then
       IrsForm1094Cuc1.SetViewModel(SelectedFiler.Id)
       cmdCompPrint.Enabled = True

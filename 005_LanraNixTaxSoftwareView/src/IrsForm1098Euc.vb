@@ -44,15 +44,15 @@ Public Class IrsForm1098Euc
     ''' recipient is loaded again.
     ''' </summary>
     Public Sub Delete()
-        Dim contanier = TryCast(Me.ParentForm, DataList)
+        Dim parentList = TryCast(Me.ParentForm, DataList)
         Vm.Delete()
-        contanier.CollectingRecipients()
+        parentList.CollectingRecipients()
         ResetTaxData()
         ResetPayerAndRecipientData()
         BChange = False
 
-        contanier.IrsForm1098Euc1.Enabled = False
-        contanier.btnSave.Enabled = False
+        parentList.IrsForm1098Euc1.Enabled = False
+        parentList.btnSave.Enabled = False
         Me.Enabled = False
         BChange = False
     End Sub
@@ -379,8 +379,8 @@ Public Class IrsForm1098Euc
         Dim container = TryCast(Me.ParentForm, DataList)
 
         ' The grid row is captured before the dialog opens, because CollectingRecipients rebuilds
-        ' the grids and the selection is restored from these indexes afterward. When TransId is
-        ' set, the ready grid must have a current cell.
+        ' the grids and the selection is restored from these indexes afterward. With no current
+        ' cell in either grid, row 0 is used.
         If String.IsNullOrEmpty(Vm.TransId) Then
             If container.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then
                 _fillNum = 0
@@ -388,7 +388,7 @@ Public Class IrsForm1098Euc
                 _fillNum = container.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = container.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If container.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = container.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' An empty name and address means no recipient is loaded, so a new-recipient dialog opens
@@ -418,6 +418,7 @@ Public Class IrsForm1098Euc
                     FillData()
                 End If
             End If
+            addRecipient.Dispose()
 
         Else
             ' Edits the shown recipient, then reloads payer and recipient data so the screen
@@ -427,6 +428,7 @@ Public Class IrsForm1098Euc
 
             showRecipientName.txtRecipientNameAlternate.Enabled = False
             showRecipientName.ShowDialog()
+            showRecipientName.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
 
@@ -468,8 +470,9 @@ Public Class IrsForm1098Euc
 
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
 
-        If String.IsNullOrEmpty(Me.txtRecipientNameFirst.Text) Then
+        If String.IsNullOrEmpty(Me.txtRecipientNameLast.Text) AndAlso String.IsNullOrEmpty(Me.txtRecipientAddressCityStateZip.Text) Then
             SetNewViewModelByBtn(Vm.CurrRecipientVm.ParentFilerVm.Id)
         Else
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -562,8 +565,6 @@ Public Class IrsForm1098Euc
 
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
 
         End If
@@ -644,6 +645,7 @@ Public Class IrsForm1098Euc
                     ResetTaxDataForCorrection()
                     Dim msg As CorrectMessage = New CorrectMessage()
                     msg.ShowDialog(Me)
+                    msg.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     bolDelete = False
@@ -659,6 +661,7 @@ Public Class IrsForm1098Euc
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     bolDelete = True
                     Delete()
+                    container.IsDeleted = True
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     bolDelete = False

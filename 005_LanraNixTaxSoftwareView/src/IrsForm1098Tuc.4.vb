@@ -132,7 +132,12 @@ Partial Public Class IrsForm1098Tuc
                 _fillNum = dataListForm.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataListForm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then
+                'if no record select the first row
+                _readyFillNum = 0
+            Else
+                _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            End If
         End If
 
         ' With no last name and no city line shown, no recipient is loaded, so the dialog
@@ -151,7 +156,9 @@ Partial Public Class IrsForm1098Tuc
                 'Disabling the Recipient section to settle focus on submitting the Recipient information.
             End If
             filerForm.CheckSave = "return"
-            If filerForm.SaveData().Count = 0 Then
+            Dim saveCount As Integer = filerForm.SaveData().Count
+            filerForm.Dispose()
+            If saveCount = 0 Then
 
                 dataListForm.CollectingRecipients()
                 If dataListForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -172,6 +179,7 @@ Partial Public Class IrsForm1098Tuc
             Dim filerForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipient, Filer.EntityTypeEnum.F1099Recipient)
             filerForm.txtRecipientNameAlternate.Enabled = False
             filerForm.ShowDialog()
+            filerForm.Dispose()
             ' Payer and recipient are read again whatever the dialog returns, because the
             ' dialog may have saved changes.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -215,6 +223,7 @@ Partial Public Class IrsForm1098Tuc
         filerForm.GetData()
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
         ' When no recipient is shown, only the payer is reloaded, and the recipient and tax
         ' fields are cleared.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then
@@ -317,7 +326,6 @@ Partial Public Class IrsForm1098Tuc
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-            Delete()
         End If
     End Sub
 
@@ -327,6 +335,7 @@ Partial Public Class IrsForm1098Tuc
             ResetTaxDataForCorrection()
             Dim msg As New CorrectMessage
             msg.ShowDialog(Me)
+            msg.Dispose()
         Else
             ' The saved amounts come back only for a stored form. Otherwise the values cleared
             ' for correction remain.

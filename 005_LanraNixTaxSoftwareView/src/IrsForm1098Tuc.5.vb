@@ -49,6 +49,7 @@ Partial Public Class IrsForm1098Tuc
                     Call ResetTaxDataForCorrection()
                     Dim msg As New CorrectMessage
                     msg.ShowDialog(Me)
+                    msg.Dispose()
                 Else
                     'option is Cancel; Leave it open
                     Me.chkIsVoid.CheckState = CheckState.Unchecked
@@ -71,6 +72,7 @@ Partial Public Class IrsForm1098Tuc
                     If StringUtil.RetVar = MsgBoxResult.No Then
                         CanDelete = True 'Returns True if user choose to delete Regular Form
                         delete()
+                        vf.IsDeleted = True
                     Else
                         Me.chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False

@@ -20,8 +20,8 @@ Partial Public Class IrsForm1099Auc
                 _fillNum = dtl.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' This assumes the ready grid has a current cell whenever TransId is set.
-            _readyFillNum = dtl.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used too.
+            If dtl.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = dtl.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         Dim recId As Object
@@ -41,7 +41,9 @@ Partial Public Class IrsForm1099Auc
             fInst.CheckSave = "return"
             ' When SaveData returns an empty collection, the lists are reloaded and the first
             ' not-ready row is selected and loaded.
-            If fInst.SaveData().Count = 0 Then
+            Dim saveCount As Integer = fInst.SaveData().Count
+            fInst.Dispose()
+            If saveCount = 0 Then
 
                 dtl.CollectingRecipients()
 
@@ -63,6 +65,7 @@ Partial Public Class IrsForm1099Auc
             Dim rvm As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim fInst As Filer = (New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, rvm, Filer.EntityTypeEnum.F1099Recipient))
             fInst.ShowDialog()
+            fInst.Dispose()
 
             ' Payer and recipient are reloaded however the editor was closed, so the screen shows
             ' whatever was saved there.
@@ -106,6 +109,7 @@ Partial Public Class IrsForm1099Auc
         payer.GetData()
         payer.StartPosition = FormStartPosition.CenterParent
         payer.ShowDialog(Me)
+        payer.Dispose()
 
         ' With neither a first name nor a company name, the screen holds no recipient. Only the
         ' payer is reloaded and the rest is cleared for a new form.
@@ -249,8 +253,6 @@ Partial Public Class IrsForm1099Auc
             ' CheckedChanged again, but Checked is then false, so it does not loop.
             If CanDelete() = False Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
@@ -325,6 +327,7 @@ Partial Public Class IrsForm1099Auc
                         ResetTaxDataForCorrection()
                         Dim cm = New CorrectMessage
                         cm.ShowDialog(Me)
+                        cm.Dispose()
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
@@ -340,6 +343,7 @@ Partial Public Class IrsForm1099Auc
                         CanDelete = True
 
                         Delete()
+                        dtl.IsDeleted = True
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False

@@ -13,8 +13,8 @@ Partial Public Class IrsForm1099Buc
         Dim f = TryCast(Me.ParentForm, DataList)
 
         ' An empty TransId means the form is in the not-ready grid, so that grid's row is
-        ' remembered. Otherwise the ready grid's row is remembered, and it must have a current
-        ' cell.
+        ' remembered. Otherwise the ready grid's row is remembered. With no current cell, row 0
+        ' is used.
         If String.IsNullOrEmpty(Vm.TransId) Then
             If (f.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing) Then
                 _fillNum = 0
@@ -22,7 +22,7 @@ Partial Public Class IrsForm1099Buc
                 _fillNum = f.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = f.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If f.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = f.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' With no last name and no city/state/ZIP, no recipient is loaded, so a blank recipient
@@ -39,6 +39,7 @@ Partial Public Class IrsForm1099Buc
 
             frm.CheckSave = "return"
             Dim countErr = frm.SaveData().Count
+            frm.Dispose()
             If countErr = 0 Then
                 f.CollectingRecipients()
                 ' After a successful save, the first not-ready row becomes current, and its column
@@ -66,6 +67,7 @@ Partial Public Class IrsForm1099Buc
         Dim fm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, r, Filer.EntityTypeEnum.F1099Recipient)
 
         fm.ShowDialog()
+        fm.Dispose()
 
         ' The editor may have changed payer or recipient, so both are reloaded before the form is
         ' refilled.
@@ -76,8 +78,8 @@ Partial Public Class IrsForm1099Buc
 
         Dim s As DataList = TryCast(ParentForm, DataList)
 
-        ' CollectingRecipients rebuilds the grids. The row index saved at the top of the handler
-        ' must still exist afterwards, or indexing Rows fails.
+        ' CollectingRecipients rebuilds the grids. The ready grid's row index saved at the top of
+        ' the handler must still exist afterwards, or indexing Rows fails.
         s.CollectingRecipients()
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             s.dgvRecipFormsReadyForFiling.Rows(_readyFillNum).Selected = True
@@ -88,7 +90,9 @@ Partial Public Class IrsForm1099Buc
 
             FillData()
         Else
-            s.dgvRecipFormsNotReadyForFiling.Rows(_fillNum).Selected = True
+            If _fillNum < s.dgvRecipFormsNotReadyForFiling.Rows.Count Then
+                s.dgvRecipFormsNotReadyForFiling.Rows(_fillNum).Selected = True
+            End If
         End If
     End Sub
 
@@ -114,6 +118,7 @@ Partial Public Class IrsForm1099Buc
 
         ''show
         frm.ShowDialog(Me)
+        frm.Dispose()
 
 
         ' With neither first name nor company name, there is no recipient to reload, so only the
@@ -273,13 +278,11 @@ Partial Public Class IrsForm1099Buc
     Private Sub chkIsVoid_CheckedChanged(sender As Object, e As EventArgs) Handles chkIsVoid.CheckedChanged
         If Me.chkIsVoid.Checked = True Then
             If Not CanDelete() Then
-                ' Unchecking raises CheckedChanged again, but Checked is then False, so Delete is
-                ' not reached. Delete runs only when CanDelete allows it.
-                Me.chkIsVoid.CheckState = False
+                ' Unchecking raises CheckedChanged again, but Checked is then False, so nothing
+                ' more runs. CanDelete itself deletes when it allows it.
+                Me.chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-
-            Delete()
 
         End If
     End Sub
@@ -310,6 +313,7 @@ Partial Public Class IrsForm1099Buc
             '' call state id form
             Dim f As New StateId(_payerId, txtFederalNum.Text)
             f.ShowDialog(Me)
+            f.Dispose()
 
         End If
 
@@ -352,6 +356,7 @@ Partial Public Class IrsForm1099Buc
             txtStateIdNo2.Text = ""
             Dim f As New StateId(_payerId, txtFederalNum.Text)
             f.ShowDialog(Me)
+            f.Dispose()
 
         End If
 
@@ -391,6 +396,7 @@ Partial Public Class IrsForm1099Buc
             ResetTaxDataForCorrection()
             Dim frm As New CorrectMessage
             frm.ShowDialog(Me)
+            frm.Dispose()
         Else
             ' Unchecking restores tax data only for a form that has a TransId. Otherwise the
             ' values cleared for correction stay cleared.

@@ -139,20 +139,20 @@ Partial Public Class IrsForm1099DivUc
         t.Text = UCase(t.Text)
     End Sub
 
-    Private Sub IrsForm1099intUC_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt897Capital.KeyPress, txt897Ordinary.KeyPress, txtAmtBondInterest.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtCollectibles.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtTotalDividends.KeyPress, MyBase.KeyPress
+    Private Sub IrsForm1099DivUC_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txt897Capital.KeyPress, txt897Ordinary.KeyPress, txtAmtBondInterest.KeyPress, txtAmtCashLiquidation.KeyPress, txtAmtCollectibles.KeyPress, txtAmtExemptInterest.KeyPress, txtAmtExpenses.KeyPress, txtAmtFederalTax.KeyPress, txtAmtForeignTax.KeyPress, txtAmtNonCashLiquidation.KeyPress, txtAmtQualifiedDividends.KeyPress, txtAmtSec1202Gain.KeyPress, txtAmtSec1250Gain.KeyPress, txtAmtTotalCapital.KeyPress, txtAmtTotalDividends.KeyPress, MyBase.KeyPress
 
         ' Allows digits, backspace and the period and drops every other typed key, so a minus sign
         ' or thousands separator cannot be typed. Char.IsNumber also admits non-ASCII numeric
         ' characters. Text set from code does not pass through here.
-        If Not Char.IsNumber(CChar(e.KeyChar)) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(46) Then
+        If Not Char.IsNumber(e.KeyChar) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(46) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub IrsForm1099intUC_KeyPressletter(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountryPossession.KeyPress, MyBase.KeyPress
+    Private Sub IrsForm1099DivUC_KeyPressletter(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountryPossession.KeyPress, MyBase.KeyPress
         ' Allows letters, backspace, space and the apostrophe, so digits cannot be typed into the
         ' country box.
-        If Not Char.IsLetter(CChar(e.KeyChar)) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(32) AndAlso Not e.KeyChar = Chr(39) Then
+        If Not Char.IsLetter(e.KeyChar) AndAlso Not e.KeyChar = vbBack AndAlso Not e.KeyChar = Chr(32) AndAlso Not e.KeyChar = Chr(39) Then
             e.Handled = True
         End If
     End Sub
@@ -173,8 +173,8 @@ Partial Public Class IrsForm1099DivUc
                 _fillNum = frmDataList.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' The ready grid must have a current cell whenever TransId is set.
-            _readyFillNum = frmDataList.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used too.
+            If frmDataList.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = frmDataList.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         Dim currRecipientId
         ' An empty last name together with an empty city/state/zip means no recipient is loaded.
@@ -195,6 +195,7 @@ Partial Public Class IrsForm1099DivUc
             ' returns an empty collection.
             vf1099.CheckSave = "return"
             Dim rets = vf1099.SaveData()
+            vf1099.Dispose()
 
             If rets.Count = 0 Then
                 frmDataList.CollectingRecipients()
@@ -218,6 +219,7 @@ Partial Public Class IrsForm1099DivUc
             Dim currRecipientVm As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim vf1099 As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, currRecipientVm, Filer.EntityTypeEnum.F1099Recipient)
             vf1099.ShowDialog()
+            vf1099.Dispose()
             ' Payer data is reloaded before recipient data, so the recipient lookup uses the
             ' current payer id.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -260,6 +262,7 @@ Partial Public Class IrsForm1099DivUc
         vf1099.GetData()
         vf1099.StartPosition = FormStartPosition.CenterScreen
         vf1099.ShowDialog(Me)
+        vf1099.Dispose()
 
         ' With no first name and no company name, there is no recipient to reload, so the panel
         ' resets to a payer-only view.

@@ -87,8 +87,6 @@ Partial Public Class IrsForm1099IntUc
                 ' only acts when the box is checked, so it does not loop.
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Return
-            Else
-                Delete()
             End If
         End If
     End Sub
@@ -139,6 +137,7 @@ Partial Public Class IrsForm1099IntUc
             ResetTaxDataForCorrection()
             correct = New CorrectMessage
             correct.ShowDialog(Me)
+            correct.Dispose()
         Else
             ' When the box is cleared, the tax figures are reloaded only for a form that already
             ' has a TransId. A new form keeps whatever is on screen.
@@ -166,6 +165,7 @@ Partial Public Class IrsForm1099IntUc
                 txtStateIDNo1.Text = ""
                 Dim payerStateId = New StateId(_payerId, txtTaxpayerNo.Text)
                 payerStateId.ShowDialog(Me)
+                payerStateId.Dispose()
             End If
 
             If SC.GetStateByStateCode(txtState1.Text, _payerId).Rows.Count > 0 Then
@@ -202,6 +202,7 @@ Partial Public Class IrsForm1099IntUc
             txtStateIDNo2.Text = ""
             Dim payerStateId = New StateId(_payerId, txtTaxpayerNo.Text)
             payerStateId.ShowDialog(Me)
+            payerStateId.Dispose()
         End If
 
         If SC.GetStateByStateCode(txtState2.Text, _payerId).Rows.Count > 0 Then
@@ -271,6 +272,7 @@ Partial Public Class IrsForm1099IntUc
                     ResetTaxDataForCorrection()
                     Dim correct = New CorrectMessage
                     correct.ShowDialog(Me)
+                    correct.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     canDeleteNow = False
@@ -289,6 +291,7 @@ Partial Public Class IrsForm1099IntUc
                     If StringUtil.RetVar = vbNo Then
                         canDeleteNow = True
                         Delete()
+                        pForm.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         canDeleteNow = False

@@ -11,7 +11,7 @@ Partial Public Class IrsForm1099MiscUc
         ' When TransId is set, the row is read from the ready-for-filing grid. Otherwise it is
         ' read from the not-ready grid.
         If Not String.IsNullOrEmpty(vm.TransId) Then
-            _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If frm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         Else
             ' If nothing is selected, row 0 is used, so the later reselect still has a row.
             If frm.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then
@@ -32,7 +32,9 @@ Partial Public Class IrsForm1099MiscUc
             aFormRecip.CheckSave = "return"
             ' A non-empty result from SaveData returns here, before the recipient lists are
             ' reloaded.
-            If aFormRecip.SaveData().Count <> 0 Then
+            Dim saveCount As Integer = aFormRecip.SaveData().Count
+            aFormRecip.Dispose()
+            If saveCount <> 0 Then
                 Return
             End If
             frm.CollectingRecipients()
@@ -52,6 +54,7 @@ Partial Public Class IrsForm1099MiscUc
             Dim aFromRecip As RecipientVm = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim aForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, aFromRecip, Filer.EntityTypeEnum.F1099Recipient)
             aForm.ShowDialog()
+            aForm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -84,6 +87,7 @@ Partial Public Class IrsForm1099MiscUc
         aFormPayer.GetData()
         aFormPayer.StartPosition = FormStartPosition.CenterParent
         aFormPayer.ShowDialog(Me)
+        aFormPayer.Dispose()
         ' With no recipient first name or company shown, the view model is rebuilt for the payer
         ' instead of reloading a recipient.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -104,8 +108,6 @@ Partial Public Class IrsForm1099MiscUc
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
-            Else
-                Me.Delete()
             End If
         End If
     End Sub
@@ -140,6 +142,7 @@ Partial Public Class IrsForm1099MiscUc
             ResetTaxDataForCorrection()
             Dim aViewCorrect As New CorrectMessage()
             aViewCorrect.ShowDialog(Me)
+            aViewCorrect.Dispose()
         Else
             If Not String.IsNullOrEmpty(Vm.TransId) Then
                 FillTaxData()
@@ -166,6 +169,7 @@ Partial Public Class IrsForm1099MiscUc
                 txtStateId1.Text = ""
                 Dim aForm As New StateId(_payerId, txtFilerFederalTaxId.Text)
                 aForm.ShowDialog(Me)
+                aForm.Dispose()
             End If
             If aVm.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
                 ' The stored ID is filled in only when the box is empty, so an ID that is already
@@ -200,6 +204,7 @@ Partial Public Class IrsForm1099MiscUc
                 txtStateId2.Text = ""
                 Dim aForm As New StateId(_payerId, txtFilerFederalTaxId.Text)
                 aForm.ShowDialog(Me)
+                aForm.Dispose()
             End If
 
             If aVm.GetStateByStateCode(txtStateCode2.Text, _payerId).Rows.Count > 0 Then
@@ -294,6 +299,7 @@ Partial Public Class IrsForm1099MiscUc
                         ResetTaxDataForCorrection()
                         Dim aViewCorrect As New CorrectMessage()
                         aViewCorrect.ShowDialog(Me)
+                        aViewCorrect.Dispose()
                     Case Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False
@@ -315,6 +321,7 @@ Partial Public Class IrsForm1099MiscUc
                         Case StringUtil.RetVar = vbNo
                             CanDelete = True
                             Me.Delete()
+                            frm.IsDeleted = True
                         Case Else
                             chkIsVoid.CheckState = CheckState.Unchecked
                             CanDelete = False

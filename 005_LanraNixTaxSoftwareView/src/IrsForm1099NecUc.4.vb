@@ -283,11 +283,10 @@ Partial Public Class IrsForm1099NecUc
         ' check, so this control must be hosted in a DataList.
         Dim frm As DataList = TryCast(Me.ParentForm, DataList)
 
-        ' With saved data loaded, the ready grid must have a current cell here, since its row
-        ' index is read directly.
+        ' With saved data loaded, the ready grid's row is kept; with no current cell, row 0.
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             ' If you have reran tax data, add data to the next empty or Not Ready for Filing row. 
-            _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If frm.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = frm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         Else
             ' Get the row number to select after the data is collected.
             If frm.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then
@@ -319,7 +318,9 @@ Partial Public Class IrsForm1099NecUc
             ' leads to reloading the grids and the form.
             f.CheckSave = "return"
             ' If data is collected then get new recipientId and show it.
-            If f.SaveData().Count = 0 Then
+            Dim saveCount As Integer = f.SaveData().Count
+            f.Dispose()
+            If saveCount = 0 Then
                 frm.CollectingRecipients()
 
                 If frm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -342,6 +343,7 @@ Partial Public Class IrsForm1099NecUc
             Dim fIrs1099EditForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientToEdit, Filer.EntityTypeEnum.F1099Recipient)
             ' Show edit Recipient form  with assigned values
             fIrs1099EditForm.ShowDialog()
+            fIrs1099EditForm.Dispose()
             ' Reset the payer global values.
             ' Get the Payer data from the database or RS if a rerun
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -392,6 +394,7 @@ Partial Public Class IrsForm1099NecUc
         fPayerEditForm.StartPosition = FormStartPosition.CenterParent
         ' Show edit payer form with assigned values
         fPayerEditForm.ShowDialog(Me)
+        fPayerEditForm.Dispose()
 
         ' If info not already given, add Recipient name and contact info
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -417,10 +420,6 @@ Partial Public Class IrsForm1099NecUc
                 ' Unchecking raises CheckedChanged again, but Checked is then False, so this does
                 ' not recurse.
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                ' Deletion happens only on the change to checked. Unchecking afterwards does not
-                ' restore anything.
-                Delete()
             End If
         End If
     End Sub
@@ -467,6 +466,7 @@ Partial Public Class IrsForm1099NecUc
             ResetTaxDataForCorrection()
             Dim f As New CorrectMessage()
             f.ShowDialog(Me)
+            f.Dispose()
         Else ' not modifying a corrected form (is/was newly visible).
             ' If there is data in the database (rerun) and form is being canceled ...
             If Not String.IsNullOrEmpty(Vm.TransId) Then
@@ -497,6 +497,7 @@ Partial Public Class IrsForm1099NecUc
                 Dim frmStateId = New StateId(_payerId, txtFilerFederalTaxId.Text)
 
                 frmStateId.ShowDialog(Me)
+                frmStateId.Dispose()
             End If
 
             If stateCodeVm.GetStateByStateCode(txtStateCode1.Text, _payerId).Rows.Count > 0 Then
@@ -540,6 +541,7 @@ Partial Public Class IrsForm1099NecUc
                 txtStateId2.Text = ""
                 Dim frmStateId = New StateId(_payerId, txtFilerFederalTaxId.Text)
                 frmStateId.ShowDialog(Me)
+                frmStateId.Dispose()
             End If
 
             If stateCodeVm.GetStateByStateCode(txtStateCode2.Text, _payerId).Rows.Count > 0 Then

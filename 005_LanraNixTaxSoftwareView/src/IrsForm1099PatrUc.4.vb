@@ -65,7 +65,7 @@ Partial Public Class IrsForm1099PatrUc
    ''' punctuation are swallowed by setting Handled. Char.IsLetter also accepts accented and
    ''' other Unicode letters.
    ''' </summary>
-   Private Sub IrsForm1099ptarUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+   Private Sub IrsForm1099PatrUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
       If Not Char.IsLetter(e.KeyChar) AndAlso Not e.KeyChar = ControlChars.Back AndAlso Not e.KeyChar = " "c AndAlso Not e.KeyChar = "'"c Then
          e.Handled = True
       End If
@@ -93,7 +93,11 @@ Partial Public Class IrsForm1099PatrUc
             _fillNum = CType(TryCast(ParentForm, DataList).dgvRecipFormsNotReadyForFiling.CurrentCell, DataGridViewCell).RowIndex
          End If
       Else
-         _readyFillNum = CType(TryCast(ParentForm, DataList).dgvRecipFormsReadyForFiling.CurrentCell, DataGridViewCell).RowIndex
+         If CType(TryCast(ParentForm, DataList).dgvRecipFormsReadyForFiling.CurrentCell, DataGridViewCell) Is Nothing Then
+            _readyFillNum = 0
+         Else
+            _readyFillNum = CType(TryCast(ParentForm, DataList).dgvRecipFormsReadyForFiling.CurrentCell, DataGridViewCell).RowIndex
+         End If
 
       End If
 
@@ -115,6 +119,7 @@ Partial Public Class IrsForm1099PatrUc
          ' not-ready row.
          recipientEntry.CheckSave = "return"
          Dim save = recipientEntry.SaveData()
+         recipientEntry.Dispose()
 
          If save.Count = 0 Then
             Dim f As DataList = TryCast(ParentForm, DataList)
@@ -138,6 +143,7 @@ Partial Public Class IrsForm1099PatrUc
          Dim rEntry As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipVm, Filer.EntityTypeEnum.F1099Recipient)
          ' Payer and recipient are reloaded after the dialog whatever its result was.
          rEntry.ShowDialog()
+         rEntry.Dispose()
          Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
          Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
 
@@ -186,6 +192,7 @@ Partial Public Class IrsForm1099PatrUc
       filerEntry.GetData()
       filerEntry.StartPosition = FormStartPosition.CenterScreen
       filerEntry.ShowDialog(Me)
+      filerEntry.Dispose()
 
 
       ' No first name and no company means no recipient is shown, so only the payer is reloaded
@@ -288,8 +295,6 @@ Partial Public Class IrsForm1099PatrUc
       If chkIsVoid.Checked Then
          If CanDelete() = False Then
             chkIsVoid.CheckState = CheckState.Unchecked
-         Else
-            Delete()
          End If
       End If
    End Sub
@@ -358,6 +363,7 @@ Partial Public Class IrsForm1099PatrUc
                   ResetTaxDataForCorrection()
                   Dim correctMessageForm As CorrectMessage = New CorrectMessage()
                   correctMessageForm.ShowDialog(Me)
+                  correctMessageForm.Dispose()
                Case Else
                   chkIsVoid.CheckState = CheckState.Unchecked
                   IsDeleted = False
@@ -372,6 +378,7 @@ Partial Public Class IrsForm1099PatrUc
                Case MsgBoxResult.No 'Delete
                   IsDeleted = True
                   Delete()
+                  dataListForm.IsDeleted = IsDeleted
                Case Else
                   chkIsVoid.CheckState = CheckState.Unchecked
                   IsDeleted = False

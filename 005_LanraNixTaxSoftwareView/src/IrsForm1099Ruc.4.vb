@@ -157,8 +157,8 @@ Partial Public Class IrsForm1099Ruc
         End If
     End Sub
     Private Sub IrsForm1099RUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles txtState2.KeyPress, txtState1.KeyPress
-        ' Every key Char.IsLetter rejects is swallowed, control keys included.
-        If Not Char.IsLetter(e.KeyChar) Then
+        ' Every key Char.IsLetter rejects is swallowed, except Backspace.
+        If Not Char.IsLetter(e.KeyChar) AndAlso e.KeyChar <> ChrW(Keys.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class IrsForm1099Ruc
                 _fillNum = parent.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = parent.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If parent.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = parent.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' An empty last name together with an empty city/state/zip line is taken to mean no
         ' recipient exists yet, so a blank recipient dialog opens instead of an edit dialog.
@@ -207,7 +207,9 @@ Partial Public Class IrsForm1099Ruc
             ' The same dialog is asked to save again in "return" mode. An empty result means
             ' nothing is left to save, so the first not-ready row is loaded into the form.
             recipientFormDlg.CheckSave = "return"
-            If recipientFormDlg.SaveData().Count = 0 Then
+            Dim saveCount As Integer = recipientFormDlg.SaveData().Count
+            recipientFormDlg.Dispose()
+            If saveCount = 0 Then
                 parent.CollectingRecipients()
                 If parent.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     parent.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -231,6 +233,7 @@ Partial Public Class IrsForm1099Ruc
             ' The dialog result is not checked, so payer and recipient data are reloaded even
             ' after a cancel.
             recipientDlg.ShowDialog()
+            recipientDlg.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -271,6 +274,7 @@ Partial Public Class IrsForm1099Ruc
         payer.GetData()
         payer.StartPosition = FormStartPosition.CenterParent
         payer.ShowDialog(Me)
+        payer.Dispose()
         ' Without a recipient first name or company name the form is treated as new: the payer is
         ' reloaded and the recipient and tax fields are cleared. Otherwise both payer and
         ' recipient are reloaded into the form.

@@ -89,9 +89,6 @@ Partial Public Class IrsForm1099Ruc
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Return
-            Else
-                '   DELETE RECORD(S)
-                Delete()
             End If
         End If
     End Sub
@@ -123,6 +120,7 @@ Partial Public Class IrsForm1099Ruc
             ResetTaxDataForCorrection()
             With New CorrectMessage
                 .ShowDialog(Me)
+                .Dispose()
             End With
         Else
             ' Saved data is reloaded only for a form that has a TransId. An unsaved form keeps
@@ -150,6 +148,7 @@ Partial Public Class IrsForm1099Ruc
             txtStateIdNo1.Text = ""
             With New StateId(_payerId, txtFederalNum.Text)
                 .ShowDialog(Me)
+                .Dispose()
             End With
         End If
         ' The query runs again after the dialog, which may have added IDs. An ID is filled only
@@ -181,6 +180,7 @@ Partial Public Class IrsForm1099Ruc
             txtStateIdNo2.Text = ""
             With New StateId(_payerId, txtFederalNum.Text)
                 .ShowDialog(Me)
+                .Dispose()
             End With
         End If
         If (stateCodes.GetStateByStateCode(txtState2.Text, _payerId)).Rows.Count > 0 AndAlso (txtStateIdNo2.Text.Trim()) = "" Then
@@ -307,6 +307,7 @@ Partial Public Class IrsForm1099Ruc
                         ResetTaxDataForCorrection()
                         With New CorrectMessage
                             .ShowDialog(Me)
+                            .Dispose()
                         End With
                     Case Else 'cancel
                         chkIsVoid.CheckState = CheckState.Unchecked
@@ -326,6 +327,7 @@ Partial Public Class IrsForm1099Ruc
                     Case MsgBoxResult.No       ' DELETE
                         CanDelete = True
                         Delete()
+                        frmList.IsDeleted = True
 
 
                     Case Else

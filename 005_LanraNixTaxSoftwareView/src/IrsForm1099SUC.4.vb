@@ -49,7 +49,7 @@ Partial Public Class IrsForm1099Suc
             ' the grids. They are used afterwards to select the same row again.
             If gInitialStartup.dgvRecipFormsNotReadyForFiling.CurrentCell Is Nothing Then _fillNum = 0 Else _fillNum = gInitialStartup.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
         Else
-            _readyFillNum = gInitialStartup.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If gInitialStartup.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = gInitialStartup.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' A blank last name and city/state/zip mean no recipient is loaded, so the editor
         ' opens with no recipient model to create one.
@@ -66,7 +66,9 @@ Partial Public Class IrsForm1099Suc
             rec.CheckSave = "return"
             ' When SaveData returns an empty collection, the lists are reloaded and the first
             ' not-ready row is shown. Cell 0 of that row supplies the recipient id.
-            If rec.SaveData().Count = 0 Then
+            Dim saveCount As Integer = rec.SaveData().Count
+            rec.Dispose()
+            If saveCount = 0 Then
                 gInitialStartup.CollectingRecipients()
                 If gInitialStartup.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     gInitialStartup.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -84,6 +86,7 @@ Partial Public Class IrsForm1099Suc
             ' The dialog result is ignored here; payer and recipient are reloaded either way,
             ' so edits made in the editor appear on the form.
             rec.ShowDialog()
+            rec.Dispose()
 
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -140,6 +143,7 @@ Partial Public Class IrsForm1099Suc
         filr.GetData()
         filr.StartPosition = FormStartPosition.CenterParent
         filr.ShowDialog(Me)
+        filr.Dispose()
         ' With no recipient first name or company shown, the form counts as new: the payer is
         ' reloaded and the recipient and tax fields are cleared.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -287,7 +291,6 @@ Partial Public Class IrsForm1099Suc
                 chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-            Delete()
         End If
 
     End Sub
@@ -303,6 +306,7 @@ Partial Public Class IrsForm1099Suc
             ResetTaxDataForCorrection()
             Dim correctMsg As CorrectMessage = New CorrectMessage
             correctMsg.ShowDialog(Me)
+            correctMsg.Dispose()
         Else
             If Not String.IsNullOrEmpty(Vm.TransId) Then FillTaxData()
             chkIsCorrected.CheckState = CheckState.Unchecked

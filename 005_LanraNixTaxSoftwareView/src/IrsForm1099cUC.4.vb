@@ -26,7 +26,7 @@ Partial Public Class IrsForm1099Cuc
                 _fillNum = dataform.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = dataform.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            If dataform.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = dataform.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' An empty last name and city line means no recipient is loaded, so the dialog creates a
@@ -56,6 +56,7 @@ Partial Public Class IrsForm1099Cuc
                     FillData()
                 End If
             End If
+            filerFm.Dispose()
             Exit Sub
         End If
 
@@ -63,6 +64,7 @@ Partial Public Class IrsForm1099Cuc
 
         Dim dlg As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recip, Filer.EntityTypeEnum.F1099Recipient)
         dlg.ShowDialog()
+        dlg.Dispose()
         ' The dialog may have changed payer or recipient, so both are reloaded before the grids
         ' are refreshed.
         Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -94,6 +96,7 @@ Partial Public Class IrsForm1099Cuc
         dlg.GetData()
         dlg.StartPosition = FormStartPosition.CenterParent
         dlg.ShowDialog(Me)
+        dlg.Dispose()
         ' With no recipient on screen, only the payer is reloaded and the rest of the form is
         ' reset blank.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
@@ -221,8 +224,6 @@ Partial Public Class IrsForm1099Cuc
         If chkIsVoid.Checked Then
             If CanDelete() = False Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
@@ -236,6 +237,7 @@ Partial Public Class IrsForm1099Cuc
             ResetTaxDataForCorrection()
             Dim c As New CorrectMessage
             c.ShowDialog(Me)
+            c.Dispose()
         Else
             ' Saved tax values exist only for forms with a TransId; others keep the fields cleared
             ' for correction.
@@ -287,6 +289,7 @@ Partial Public Class IrsForm1099Cuc
                     ResetTaxDataForCorrection()
                     Dim c As New CorrectMessage
                     c.ShowDialog(Me)
+                    c.Dispose()
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     CanDelete = False
@@ -304,6 +307,7 @@ Partial Public Class IrsForm1099Cuc
                     If StringUtil.RetVar = MsgBoxResult.No Then
                         CanDelete = True
                         Delete()
+                        dataForm.IsDeleted = True
                     Else
                         chkIsVoid.CheckState = CheckState.Unchecked
                         CanDelete = False

@@ -246,9 +246,8 @@ Partial Public Class IrsFormW2GUc
                 _fillNum = ListFiler.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            ' CurrentCell is read here without the null check used above, so a cell must already
-            ' be selected in the ready grid.
-            _readyFillNum = ListFiler.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used, as above.
+            If ListFiler.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = ListFiler.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
         ' Empty name and city mean no recipient is shown yet, so a new-recipient editor opens
         ' instead of an edit.
@@ -275,11 +274,13 @@ Partial Public Class IrsFormW2GUc
                     FillData()
                 End If
             End If
+            filerForm.Dispose()
         Else
             Dim tmpRecip As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim filerForm As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, tmpRecip, Filer.EntityTypeEnum.F1099Recipient)
             filerForm.txtRecipientNameAlternate.Enabled = False
             filerForm.ShowDialog()
+            filerForm.Dispose()
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -319,6 +320,7 @@ Partial Public Class IrsFormW2GUc
 
         filerForm.StartPosition = FormStartPosition.CenterParent
         filerForm.ShowDialog(Me)
+        filerForm.Dispose()
         ' No recipient shown means the form is reset to a blank one for this payer instead of
         ' reloading the recipient.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then

@@ -88,10 +88,9 @@ Partial Public Class IrsFormW2GUc
             If Not CanDelete() Then
                 ' Unchecking here raises CheckedChanged again, but Checked is then False, so the
                 ' handler does nothing more.
-                Me.chkIsVoid.CheckState = False
+                Me.chkIsVoid.CheckState = CheckState.Unchecked
                 Exit Sub
             End If
-            Delete()
 
         End If
     End Sub
@@ -143,6 +142,7 @@ Partial Public Class IrsFormW2GUc
             Dim pform As StateId = New StateId(_payerId, txtFederalNum.Text)
 
             pform.ShowDialog(Me)
+            pform.Dispose()
         End If
         ' This runs again after the StateId dialog and fills the id only while the box is empty,
         ' so an id the user typed is kept.
@@ -176,7 +176,7 @@ Partial Public Class IrsFormW2GUc
         If Not String.IsNullOrEmpty(Vm.TransId) Then
             FillTaxData()
         End If
-        chkIsCorrected.CheckState = False
+        chkIsCorrected.CheckState = CheckState.Unchecked
     End Sub
 
     Private Sub dptDateWon_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dptDateWon.KeyPress
@@ -246,6 +246,7 @@ Partial Public Class IrsFormW2GUc
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     ret = True
                     Delete()
+                    frm.IsDeleted = True
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     ret = False

@@ -71,7 +71,7 @@ Partial Public Class IrsFormW3CUc
 
             ' If deferred compensation is zero in both columns, both boxes are shown blank instead
             ' of "0.00".
-            If (txtDeferredCompCorrect.Text.ToString() = "0.00" AndAlso txtDeferredCompReported.Text.ToString() = "0.00") Then
+            If (txtDeferredCompCorrect.Text = "0.00" AndAlso txtDeferredCompReported.Text = "0.00") Then
                 txtDeferredCompCorrect.Text = String.Empty
                 txtDeferredCompReported.Text = String.Empty
             End If
@@ -326,8 +326,8 @@ Partial Public Class IrsFormW3CUc
                 ' This is the only branch that persists the data. Every other branch only shows a
                 ' message.
                 Vm.UpdateTaxData()
+                BChange = False
             End If
-            BChange = False
         End If
         Return errorCol
     End Function
@@ -410,7 +410,7 @@ Partial Public Class IrsFormW3CUc
         Vm.DependentCareCorrect = txtDependentCareCorrect.Text
         Vm.NonqualifiedPlansCorrect = txtNonqualifiedPlansCorrect.Text
 
-        Vm.StateIdCorrect = txtStateReported.SelectedText
+        Vm.StateIdCorrect = txtStateIdCorrect.Text
         Vm.AmtStateWagesCorrect = txtAmtStateWagesCorrect.Text
         Vm.AmtStateTaxCorrect = txtAmtStateTaxCorrect.Text
         Vm.AmtLocalWagesCorrect = txtAmtLocalWagesCorrect.Text

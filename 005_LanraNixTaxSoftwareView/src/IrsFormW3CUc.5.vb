@@ -53,14 +53,14 @@ Partial Public Class IrsFormW3CUc
     End Sub
     Public Sub ResetKindOfPayer(Optional ByVal checkedCb As CheckBox = Nothing)
         For Each cb As CheckBox In _kindOfPayers
-            If checkedCb Is Nothing OrElse cb.Text = checkedCb.Text Then
+            If checkedCb Is Nothing OrElse cb.Text <> checkedCb.Text Then
                 cb.CheckState = CheckState.Unchecked
             End If
         Next
     End Sub
     Public Sub ResetKindOfEmployers(Optional ByVal checkedCb As CheckBox = Nothing)
         For Each cb As CheckBox In _kindOfEmployers
-            If checkedCb Is Nothing OrElse cb.Text = checkedCb.Text Then
+            If checkedCb Is Nothing OrElse cb.Text <> checkedCb.Text Then
                 cb.CheckState = CheckState.Unchecked
             End If
         Next
@@ -120,7 +120,7 @@ Partial Public Class IrsFormW3CUc
                 Vm.RetrieveTaxData(_filer, _notCalvitroFiling, cbbStateCorrect.Text, txtStateIdCorrect.Text, txtStateReported.Text, txtStateIdReported.Text, cbbYearCorrect.Text)
                 FillTaxData()
                 If Not cbbStateCorrect.Text.Equals("X") Then
-                    LoadReadyForFilling("irs.YearCorrected=" & cbbYearCorrect.Text & " and ((irs.StateCode1Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode1Reported ='" & txtStateReported.Text.ToString().Replace("'", "''") & "' ) or (irs.StateCode2Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode2Reported = '" & txtStateReported.Text.ToString().Replace("'", "''") & "' ))")
+                    LoadReadyForFilling("irs.YearCorrected=" & cbbYearCorrect.Text & " and ((irs.StateCode1Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode1Reported ='" & txtStateReported.Text.Replace("'", "''") & "' ) or (irs.StateCode2Correct ='" & cbbStateCorrect.Text.Replace("'", "''") & "' and irs.StateCode2Reported = '" & txtStateReported.Text.Replace("'", "''") & "' ))")
                 Else
                     LoadReadyForFilling("irs.YearCorrected=" & cbbYearCorrect.Text)
                 End If

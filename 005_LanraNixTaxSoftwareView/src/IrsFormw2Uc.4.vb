@@ -153,7 +153,8 @@ Partial Public Class IrsFormw2Uc
                 _fillNum = parentNotReady.dgvRecipFormsNotReadyForFiling.CurrentCell.RowIndex
             End If
         Else
-            _readyFillNum = parentNotReady.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
+            ' With no current cell in the ready grid, row 0 is used, as above.
+            If parentNotReady.dgvRecipFormsReadyForFiling.CurrentCell Is Nothing Then _readyFillNum = 0 Else _readyFillNum = parentNotReady.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
         ' A recipient counts as absent only when both last name and city/state/zip are empty. Then
@@ -175,8 +176,8 @@ Partial Public Class IrsFormw2Uc
 
             'delete data first time when autofill
             newRecipient.CheckSave = "return"
-            Dim errorMsgRetrun As Dictionary(Of String, String) = newRecipient.SaveData()
-            If errorMsgRetrun.Count = 0 Then
+            Dim errorMsgReturn As Dictionary(Of String, String) = newRecipient.SaveData()
+            If errorMsgReturn.Count = 0 Then
                 parentNotReady.CollectingRecipients() 'set again Recipient
                 ' This runs only when the reloaded grid has rows. The first row is selected, and
                 ' its first cell is read as the recipient id that drives the reload.
@@ -191,12 +192,14 @@ Partial Public Class IrsFormw2Uc
                     FillData()
                 End If
             End If
+            newRecipient.Dispose()
         Else
             'edit
             Dim rec As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Me.Vm.RecipientId)
             Dim recip As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, rec, Filer.EntityTypeEnum.Fw2Recipient) With {.FormLink = True}
             recip.txtRecipientNameAlternate.Enabled = False
             recip.ShowDialog()
+            recip.Dispose()
             ' The result of ShowDialog is ignored, so payer and recipient are always reloaded
             ' after the edit dialog, even when it was cancelled.
             Me.Vm.RetrievePayerData(Me.Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -230,6 +233,7 @@ Partial Public Class IrsFormw2Uc
         frmPayer.GetData()
         frmPayer.StartPosition = FormStartPosition.CenterParent
         frmPayer.ShowDialog(Me)
+        frmPayer.Dispose()
         ' Here "no recipient" is judged by first name and city/state/zip. In that case the payer
         ' is reloaded and the recipient and tax fields are cleared, instead of reloading the
         ' recipient.

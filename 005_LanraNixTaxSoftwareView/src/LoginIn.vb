@@ -20,7 +20,7 @@ Public Class LoginIn
     ''' Reads the first preparer row, which must exist because Rows(0) throws on an empty table. It
     ''' derives the partner site name and the forgot-password link, and prefills the email.
     ''' </summary>
-    Public Sub New(currentMdiHostVm As ViewModel.MdiHostVm, host As Form, muneTitle As String)
+    Public Sub New(currentMdiHostVm As ViewModel.MdiHostVm, host As Form, menuTitle As String)
         Me.InitializeComponent()
         Me._currMdiHostVm = currentMdiHostVm
         Me._host = host
@@ -43,7 +43,7 @@ Public Class LoginIn
         Me.txtEmail.Text = ds.Tables(0).Rows(0)("PreparerEmail").ToString()
         Me.txtEmail.ReadOnly = False
         Me.txtPassword.UseSystemPasswordChar = True
-        Me.MenuTitle = muneTitle
+        Me.MenuTitle = menuTitle
         ' Replaces the designer's default notice with the season message from the host.
         Me.txtError.Text = _currMdiHostVm.CalvitroSeasonMessage
 
@@ -170,12 +170,18 @@ Public Class LoginIn
                                                     {.ClientId = "<client-id>",
                                                      .Secret = "<client-secret>",
                                                      .Scope = "connect_software"}, baseUrl, sitePartner)
-                    ' Any exception from the first attempt is discarded. The outcome is judged
-                    ' only by LoginMessage, which keeps its previous value if Login threw.
+                    ' An exception from the first attempt is recorded in LoginMessage as an error.
+                    ' The outcome is judged only by LoginMessage.
                     Try
                         LoginProcess(baseUrl, sitePartner, token, Me.txtEmail.Text, Me.txtPassword.Text, Me.ProductKey)
-                    Catch
+                    Catch loginEx As Exception
+                        LoginMessage = "Error: " & loginEx.Message
                     End Try
+                    ' A "bad request" error gets one retry with the same token, and the retry's
+                    ' LoginMessage is judged below.
+                    If Not String.IsNullOrEmpty(LoginMessage) AndAlso LoginMessage.Contains("Error:") AndAlso LoginMessage.ToLower().Contains("bad request") Then
+                        LoginProcess(baseUrl, sitePartner, token, Me.txtEmail.Text, Me.txtPassword.Text, Me.ProductKey)
+                    End If
                     ' Login reports its result as text. Empty means nothing happens, text
                     ' containing "Error:" means failure, and any other text is treated as a
                     ' successful sign-in.
@@ -183,17 +189,10 @@ Public Class LoginIn
 
                         If (LoginMessage.Contains("Error:")) Then
 
-                            ' A "bad request" error gets one retry with the same token. The
-                            ' retry's LoginMessage is not examined on this click, so nothing is
-                            ' opened or reported until the user clicks again.
-                            If LoginMessage.ToLower().Contains("bad request") Then
-                                LoginProcess(baseUrl, sitePartner, token, Me.txtEmail.Text, Me.txtPassword.Text, Me.ProductKey)
-                            Else
-                                IsSameEmail = True
-                                MsgBox(LoginMessage, MsgBoxStyle.Critical, "E-file Log In")
-                                txtError.Text = LoginMessage
-                                txtError.ForeColor = Color.Red
-                            End If
+                            IsSameEmail = True
+                            MsgBox(LoginMessage, MsgBoxStyle.Critical, "E-file Log In")
+                            txtError.Text = LoginMessage
+                            txtError.ForeColor = Color.Red
 
                         Else
 
@@ -207,8 +206,8 @@ Public Class LoginIn
 
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "filings/inprogress", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "filings/inprogress", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
 
                                     Catch timeoutEx As TimeoutException
                                         ' A timeout is reported as queued forms, not as an error,
@@ -244,8 +243,8 @@ Public Class LoginIn
                                 Case "EfiledStatus"
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "filings/filed", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "filings/filed", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
                                     Catch ex As Exception
                                         Dim msg As String
                                         IsSameEmail = True
@@ -268,8 +267,8 @@ Public Class LoginIn
                                 Case "CalvitroSite"
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "dashboard", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "dashboard", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
                                     Catch ex As Exception
                                         Dim msg As String
                                         IsSameEmail = True
@@ -294,8 +293,8 @@ Public Class LoginIn
 
                                     Try
                                         Vm.Wait(2000)
-                                        Dim redirectUlr = WebApiCall.LandingPage(sitePartner, token, "account/user", WebApiCall.SessionToken)
-                                        OpenSite(redirectUlr)
+                                        Dim redirectUrl = WebApiCall.LandingPage(sitePartner, token, "account/user", WebApiCall.SessionToken)
+                                        OpenSite(redirectUrl)
                                     Catch ex As Exception
                                         Dim msg As String
                                         IsSameEmail = True
@@ -431,6 +430,7 @@ Public Class LoginIn
 
 
             Catch ex As Exception
+                MsgBox("Unknown Calvitro Error." & vbCrLf & ex.Message, vbApplicationModal, "E-filing Error")
             End Try
         End If
 
@@ -457,7 +457,7 @@ Public Class LoginIn
     ''' Enter submits from the password box.
     ''' </summary>
     Private Sub txtPassword_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPassword.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             btLogIn_Click(sender, Nothing)
         End If
     End Sub
@@ -466,7 +466,7 @@ Public Class LoginIn
     ''' Enter in the email box moves focus to the password instead of submitting.
     ''' </summary>
     Private Sub txtEmail_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtEmail.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             txtPassword.Focus()
         End If
     End Sub

@@ -57,13 +57,15 @@ Partial Friend Class MdiHost
             Me.Cursor = Cursors.Default
 
             Dim updaterProcess As New Process
-            updaterProcess.StartInfo.FileName = "msiexec"
-            updaterProcess.StartInfo.Arguments = " /i """ & updateFile.FullName & """"
+            Dim isExe As Boolean = updateFile.Extension.ToLower = ".exe"
+            updaterProcess.StartInfo.FileName = If(isExe, updateFile.FullName, "msiexec")
+            updaterProcess.StartInfo.Arguments = If(isExe, String.Empty, " /i """ & updateFile.FullName & """")
 
             updaterProcess.Start()
             Process.GetCurrentProcess.Kill()
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical, BaseVm.SoftwareTitle)
         End Try
     End Sub
 
@@ -77,9 +79,7 @@ Partial Friend Class MdiHost
             MsgBox(ex.Message, , "Capturing Default Printer")
         End Try
 
-        GetDefaultPrinterName = defaultPrinter
-
-        Return GetDefaultPrinterName
+        Return defaultPrinter
 
     End Function
 
@@ -141,6 +141,7 @@ Partial Friend Class MdiHost
             If blnUpdateTable Then
                 Dim dbUpdateForm As New View.DbUpdate
                 dbUpdateForm.ShowDialog()
+                If dbUpdateForm.UpdateError IsNot Nothing Then Throw dbUpdateForm.UpdateError
             End If
 
             ' Run the database version here
@@ -155,6 +156,7 @@ Partial Friend Class MdiHost
             Dim bApp As String = CurrMdiHostVm.CheckRegistration()
             If bApp = "None" Then
                 MsgBox("Error! No database is found.", MsgBoxStyle.Critical, "Program Closed")
+                Throw New Exception("No database is found.")
             End If
 
             If (Me.CurrMdiHostVm.BInitial) Then
@@ -272,13 +274,13 @@ Partial Friend Class MdiHost
 
 
     Private Sub frmMain_FormClosing(sender As Object, e As CancelEventArgs) Handles Me.FormClosing
-        Dim bInitail As Boolean = False
+        Dim bInitial As Boolean = False
         If Me.CurrMdiHostVm.BInitial Then
             MsgBox("Initializing ...  Please wait.", MsgBoxStyle.Information, BaseVm.SoftwareTitle)
             e.Cancel = True
-            bInitail = True
+            bInitial = True
         End If
-        If mnuHelp.Enabled AndAlso Not bInitail Then
+        If mnuHelp.Enabled AndAlso Not bInitial Then
             For Each child As Form In Me.MdiChildren
                 child.Close()
             Next
@@ -332,7 +334,7 @@ Partial Friend Class MdiHost
         End If
         If Me.MdiChildren.Where(Function(child) child.Name.ToLower.Contains("datalist")).Select(Function(child) 1).Count <= 0 Then
             Try
-                Dim existedForm As Form = Me.MdiChildren.FirstOrDefault(Function(f) f Is ManagePayersAndRecipients.GetType())
+                Dim existedForm As Form = Me.MdiChildren.FirstOrDefault(Function(f) TypeOf f Is ManagePayersAndRecipients)
                 If existedForm IsNot Nothing Then
                     existedForm.Show()
                 Else

@@ -9,6 +9,7 @@ Partial Friend Class TaxPrint
         ' always receive "PrePrinted".
         Dim _inpacaPrintedOption As String = "PrePrinted"
         Dim _copy As String = String.Empty
+        Dim _printerChanged As Boolean = False
 
         Try
             _vm.RemoveTempPdf()
@@ -92,14 +93,14 @@ Partial Friend Class TaxPrint
             lstSSN.Items.Clear()
             txtLink.Text = StrFormLink
             If _bList1 = True Then
-                For Each DataRowView1 As DataRowView In Me.lstPayees.SelectedItems
-                    _strSSN = DataRowView1.Item(0).ToString
+                For Each selectedRow As DataRowView In Me.lstPayees.SelectedItems
+                    _strSSN = selectedRow.Item(0).ToString
                     ' Only the last two characters of the second column are kept, which is the
                     ' id GetRight(…, 3) later reads back.
-                    _strRecipId = Trim(StringUtil.GetRight(DataRowView1.Item(1).ToString, 2))
+                    _strRecipId = Trim(StringUtil.GetRight(selectedRow.Item(1).ToString, 2))
                     stremp = _strSSN & SSNo & _strRecipId
                     lstSSN.Items.Add(stremp)
-                Next DataRowView1
+                Next selectedRow
 
                 If opt2Up.Checked = True And optW2C.Checked = False And optW3.Checked = False And optW3C.Checked = False _
                                         And opt1096.CheckState = CheckState.Unchecked And opt1095B.Checked = False _
@@ -134,13 +135,13 @@ Partial Friend Class TaxPrint
                 End If
 
             ElseIf _bList2 = True Then
-                For Each DataRowView1 As DataRowView In Me.lstPrinted.SelectedItems
-                    _strSSN = DataRowView1.Item(0).ToString
-                    _strRecipId = Trim(StringUtil.GetRight(DataRowView1.Item(1).ToString, 2))
+                For Each selectedRow As DataRowView In Me.lstPrinted.SelectedItems
+                    _strSSN = selectedRow.Item(0).ToString
+                    _strRecipId = Trim(StringUtil.GetRight(selectedRow.Item(1).ToString, 2))
 
                     stremp = _strSSN & SSNo & _strRecipId
                     lstSSN.Items.Add(stremp)
-                Next DataRowView1
+                Next selectedRow
 
                 If opt2Up.Checked = True And optW2C.Checked = False And optW3.Checked = False And optW3C.Checked = False _
                                         And opt1096.CheckState = CheckState.Unchecked And opt1095B.Checked = False _
@@ -235,6 +236,7 @@ Partial Friend Class TaxPrint
             If prndlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 If prndlg.PrinterSettings.IsDefaultPrinter = False Then
                     SetDefaultPrinter(prndlg.PrinterSettings.PrinterName)
+                    _printerChanged = True
                 End If
             Else
                 Exit Sub
@@ -549,6 +551,10 @@ Partial Friend Class TaxPrint
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Printing Issue")
                 Exit Sub
+            End If
+        Finally
+            If _printerChanged Then
+                SetDefaultPrinter(_currMdiHostVm.DefaultPrinter)
             End If
         End Try
     End Sub

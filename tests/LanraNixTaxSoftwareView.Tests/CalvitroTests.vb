@@ -176,6 +176,32 @@ Public Class CalvitroTests
     End Sub
 
     <Fact>
+    Public Sub ExportWindow_SinglePayer_ExportsTheSelectedRecipients()
+        Using db As New ProgramDatabase(), host As New Form With {.IsMdiContainer = True}, answer As New DialogAnswer("OK")
+            SeedTwoForms(db)
+            SignIn("Secret#1")
+            CalvitroForms.BaseUrl = MdiHostVm.CalvitroApiUrl
+            Dim vm As New MdiHostVm()
+            vm.CreateExportPayerTable()
+            host.Show()
+            Dim export As New CalvitroForms(vm, host) With {.MdiParent = host, .Text = "Export Payers & Recipients to E-file Site"}
+            export.Show()
+            export.SinglePayer.Checked = True
+            export.btnSelectNoCalvitro.PerformClick()
+            export.btnCalvitro.PerformClick()
+            Dim until = Date.Now.AddSeconds(30)
+            While Application.OpenForms.OfType(Of CalvitroProgress).Any() AndAlso Date.Now < until
+                Application.DoEvents()
+            End While
+
+            Assert.Empty(answer.Texts)
+            Assert.Equal("Completed", export.Vm.CalvitroResult)
+            Assert.Equal(2, db.Query("SELECT Id FROM TempExportPayer").Rows.Count)
+            export.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Efile1095C_SendsTheAutomatic1094C()
         Using db As New ProgramDatabase()
             Dim payer = SeedTwoForms(db).ToString()
@@ -227,6 +253,21 @@ Public Class CalvitroTests
                 timer.Stop()
                 Assert.Contains("000000002", preview)
                 Assert.Contains("Acme Tools", preview)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EfiledList_OfAFormNoPayerEfiled_PrintShowsNothing()
+        Using db As New ProgramDatabase(), dialogs As New MessageBoxes()
+            SeedTwoForms(db)
+            Using report As New CalvitroReport("1099-NEC")
+                Assert.Equal(0, report.cboPayer.Items.Count)
+
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(report.cmdPrint, {EventArgs.Empty})
+
+                Assert.Null(report.clientReport)
+                Assert.Empty(dialogs.Titles)
             End Using
         End Using
     End Sub

@@ -92,6 +92,22 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    ''' <summary>A recipient with a last name only (as AddRecipient makes) stays on screen, typed amount included, after the payer dialog.</summary>
+    <Fact>
+    Public Sub Form1098E_PayerEdited_KeepsARecipientWithoutFirstName()
+        Using db As New ProgramDatabase()
+            Dim filer = AddFiler(db)
+            Dim uc = OnForm(New IrsForm1098Euc() With {.CurrentMdiHostVm = New MdiHostVm() With {.TaxSoftware = "1099"}})
+            uc.Vm.CurrRecipientVm = New RecipientVm() With {.Phone = New PhoneNumberVm()}
+            uc.SetNewViewModel(AddRecipient(db, filer, "Doe"), filer)
+            uc.txtAmtLoanInterest.Text = "321.50"
+            Using New DialogAnswer("Cancel")
+                Ui.Run(uc, "Payer_Click", uc.txtFilerName, EventArgs.Empty)
+            End Using
+            Assert.Equal(Tuple.Create("Doe", "321.50"), Tuple.Create(uc.txtRecipientNameLast.Text, uc.txtAmtLoanInterest.Text))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub W3_ShowsTheTotalsOfTwoSavedW2s_AndSavesIt()
         Using db As New ProgramDatabase()
@@ -210,6 +226,27 @@ Public Class RecipientFormsTests
             vm.UpdateTaxData()
             vm.Getw3COtherDataByYear(filer, "2022")
             Assert.Equal("Wages were understated", vm.DtOtherData.Rows(0)("Explanation1"))
+        End Using
+    End Sub
+
+    ''' <summary>In DataList the filing method reloads the W-3C shown: Paper totals only the W-2Cs filed on paper.</summary>
+    <Fact>
+    Public Sub W3C_FilingMethodPaper_ShowsOnlyThePaperW2Cs()
+        Using db = Forms1099Db.Create()
+            For Each w2c In {(1, "1000"), (2, "2000")}
+                Dim vm As New IrsFormW2CVm(Nothing) With {.RecipientId = w2c.Item1, .YearCorrected = "2022"}
+                vm.Values("WagesReported") = w2c.Item2
+                vm.Values("WagesCorrect") = w2c.Item2 & "5"
+                vm.UpdateTaxData()
+            Next
+            db.Execute("UPDATE IrsFormDataW2C SET IsCalviTro = 1 WHERE RecipientId = 2;")
+            Using dl = Forms1099Db.OpenDataList(IrsFormType.W3C), answer As New DialogAnswer("OK")
+                CType(Ui.Member(dl, "cboCompany"), ComboBox).SelectedIndex = 1
+                CType(Ui.Member(dl, "cbGetCalvitro"), ComboBox).SelectedIndex = 1
+                Dim uc As Control = Ui.Member(dl, "IrsFormW3Cuc1")
+                CType(uc.Controls.Find("cbbYearCorrect", True)(0), ComboBox).SelectedIndex = 1
+                Assert.Equal(("Paper", "1,000.00"), (dl.Controls.Find("cbGetCalvitro", True)(0).Text, uc.Controls.Find("txtWagesReported", True)(0).Text))
+            End Using
         End Using
     End Sub
 

@@ -197,12 +197,12 @@ Namespace DataSetReportsTableAdapters
                 "erEntity.CompOfficeCode AS Location, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.TaxId AS FEDERA"& _ 
                 "LID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2"& _ 
                 " AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         FilerEntity.AddressSt"& _ 
-                "ateOrProvince AS FilerState, FilerEntity.AddressCountryCode + ',  ' + FilerEnt"& _ 
+                "ateOrProvince AS FilerState, FilerEntity.AddressCountryCode || ',  ' || FilerEnt"& _ 
                 "ity.AddressPostalCode AS FilerZip, FilerEntity.Phone, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.PersNameLast AS"& _ 
                 " R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS RecAddre"& _ 
                 "ss1, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEnti"& _ 
                 "ty.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, "& _ 
-                Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPos"& _ 
+                Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPos"& _ 
                 "talCode AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         RecipientEntit"& _ 
                 "y.PersNameSuffix AS R_SUFFIX, g99.ClientId AS ID_CLIENT, g99.AccountNumber AS ACC"& _ 
                 "T_NO, g99.AmtUnemployment AS Unemployment, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         g99.AmtStateRefunds AS StateRefun"& _ 
@@ -411,8 +411,8 @@ Namespace DataSetReportsTableAdapters
                 "StateRefunds) AS StateRefunds, SUM(g99.AmtFederalTax) AS FederalTax, SUM(g99.Amt"& _ 
                 "RTAA) AS RTAA, SUM(g99.AmtGrants) AS Grants, SUM(g99.AmtAgriculture) AS Agricultu"& _ 
                 "re, SUM(g99.AmtMarketGain) AS MarketGain, SUM(g99.StateTaxWithheld1) AS StateTaxW"& _ 
-                "ithheld1, SUM(g99.StateTaxWithheld2) AS StateTaxWithheld2, COUNT(FilerEntity.Pho"& _ 
-                "ne) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id"& _ 
+                "ithheld1, SUM(g99.StateTaxWithheld2) AS StateTaxWithheld2, COUNT(g99.Recipi"& _ 
+                "entId) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id"& _ 
                 " = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerEntity ON Filer.Filer"& _ 
                 "EntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         IrsFormData1099G AS g99 ON Recipient.Id = "& _ 
                 "g99.RecipientId"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"GROUP BY FilerEntity.EntityName1, FilerEntity.EntityName2, FilerEntity.Comp"& _ 

@@ -186,12 +186,12 @@ Namespace DataSetReportsTableAdapters
                 "FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, "& _ 
                 "FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, "& _ 
                 "FilerEntity.AddressStateOrProvince AS FilerState, "& _ 
-                "FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, "& _ 
+                "FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, "& _ 
                 "FilerEntity.Phone,                          "& _ 
                 "RecipientEntity.PersNameLast AS R_LNAME, Recipient.Id AS PERSID, "& _ 
                 "RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, "& _ 
                 "RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, "& _ 
-                "RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, "& _ 
+                "RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, "& _ 
                 "RecipientEntity.PersNameMiddle AS R_MNAME,                          "& _ 
                 "RecipientEntity.PersNameSuffix AS R_SUFFIX, a99.ClientId AS ID_CLIENT, "& _ 
                 "a99.AccountNumber AS ACCT_NO, ifnull(a99.AcquisitionDate, '') AS AcquisitionDate, "& _ 
@@ -389,7 +389,7 @@ Namespace DataSetReportsTableAdapters
             Me._commandCollection(0).CommandText = "SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, a99.IsFinished AS FINISHED, "& _ 
                 "FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, "& _ 
                 "FilerEntity.TaxId AS FEDERALID, SUM(a99.AmtBalance) AS Balance, SUM(a99.AmtFairMarket) AS FairMarket, "& _ 
-                "COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "COUNT(a99.RecipientId) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM            Filer INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Recipient ON Filer.Id = Recipient.FilerId INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         BusinessEntity AS FilerEntity ON Filer.FilerEntityId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 

@@ -176,7 +176,7 @@ Namespace DataSetReportsTableAdapters
                 "                         SUM(Misc.AmtRoyalties) AS ROYALTY, SUM(Misc.AmtOtherIncome) AS OTHER_INC, SUM(Misc.AmtFederalIncomeTaxWithheld) AS FEDTX_WH, SUM(Misc.AmtFishingBoatProceeds) AS FISH_BOAT, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                         SUM(Misc.AmtMedicalPayments) AS MED_PMTS, SUM(Misc.AmtSubstitutePayInLieuDivOrInt) AS SUB_PMTS, SUM(Misc.AmtCropInsuranceProceeds) AS CROP_INS, SUM(Misc.AmtExcessGoldParachutePmt) AS PARACHUTE, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                         SUM(Misc.AmtGrossProceedsPaidAttorney) AS ATTORNEYPAID, SUM(Misc.AmtSection409ADeferrals) AS Deferral409A, SUM(Misc.AmtSection409AIncome) AS Income409A, SUM(Misc.AmtTaxWithheldState01) AS STATETX1, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                         SUM(Misc.AmtTaxWithheldState02) AS STATETX2, SUM(Misc.AmtIncomeState01) AS STATEINC1, SUM(Misc.AmtIncomeState02) AS STATEINC2, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID, SUM(Misc.AmtFishPurchased) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                         SUM(Misc.AmtTaxWithheldState02) AS STATETX2, SUM(Misc.AmtIncomeState01) AS STATEINC1, SUM(Misc.AmtIncomeState02) AS STATEINC2, COUNT(Misc.RecipientId) AS CountOfCOMPFEDID, SUM(Misc.AmtFishPurchased) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                         AS FishPurchased" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "FROM            Filer INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                         Recipient ON Filer.Id = Recipient.FilerId INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
@@ -433,10 +433,10 @@ Namespace DataSetReportsTableAdapters
             Me._commandCollection(0).CommandText =  _
                 "SELECT        Filer.Id AS COMPFEDID, FilerEntity.EntityName1 AS P_NAME, FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, " & _ 
                 "FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS FilerState, " & _ 
-                "FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, RecipientEntity.TaxId AS R_SSN, RecipientEntity.PersNameFirst AS R_FNAME, " & _ 
+                "FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode AS FilerZip, FilerEntity.Phone, RecipientEntity.TaxId AS R_SSN, RecipientEntity.PersNameFirst AS R_FNAME, " & _ 
                 "RecipientEntity.PersNameLast AS R_LNAME, RecipientEntity.PersNameMiddle AS R_MNAME, RecipientEntity.PersNameSuffix AS R_SUFFIX, Recipient.Id AS PERSID, " & _ 
                 "RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, " & _ 
-                "RecipientEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, W2.IsFinished AS FINISHED, W2.ClientId AS ID_CLIENT, W2.ControlNo AS ACCT_NO, " & _ 
+                "RecipientEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, W2.IsFinished AS FINISHED, W2.ClientId AS ID_CLIENT, W2.ControlNo AS ACCT_NO, " & _ 
                 "W2.AmtWages AS Wages, W2.AmtFedIncomeTWH AS FEDTX_WH, W2.AmtSSWages AS SS_WAGES, W2.AmtSSTWH AS SSTX_WH, W2.AmtMedicareWagesTips AS MED_WAGES, W2.AmtMedicareTWH AS MEDTX_WH, " & _ 
                 "W2.AmtSSTips AS SS_TIPS, W2.AmtAllocatedTips AS ALLOC_TIPS, W2.AmtDependentCareBenefits AS DEP_BENF, W2.AmtNonqualifiedPlans AS NON_PLAN, W2.VerificationCode, " & _ 
                 "W2.CodeA, W2.CodeB, W2.CodeC, W2.CodeD, W2.AmtA, W2.AmtB, W2.AmtC, W2.AmtD, W2.CodeAyear, W2.CodeBYear, W2.CodeCYear, W2.CodeDYear, " & _ 

@@ -410,12 +410,12 @@ Namespace DataSetReportsTableAdapters
                 ","&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, F"& _ 
                 "ilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_"& _ 
                 "ADDRLN2, FilerEntity.AddressCity AS FilerCity, FilerEntity.AddressStateOrProvinc"& _ 
-                "e AS FilerState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode"& _ 
+                "e AS FilerState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           FilerEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode"& _ 
                 " AS FilerZip, FilerEntity.Phone, RecipientEntity.PersNameLast AS R_LNAME, Recipi"& _ 
                 "ent.Id AS PERSID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.AddressStreetLine1 AS RecAddress1, RecipientEntity.Ad"& _ 
                 "dressStreetLine2 AS RecAddress2, RecipientEntity.AddressCity AS RecCity, Recipie"& _ 
                 "ntEntity.AddressStateOrProvince AS RecState,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.Address"& _ 
-                "CountryCode + ',  ' + RecipientEntity.AddressPostalCode AS RecZip, Recipien"& _ 
+                "CountryCode || ',  ' || RecipientEntity.AddressPostalCode AS RecZip, Recipien"& _ 
                 "tEntity.PersNameMiddle AS R_MNAME,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           RecipientEntity.PersNameSuffix AS R_SUFFIX,"& _ 
                 " b99.ClientId AS ID_CLIENT, b99.AccountNumber AS ACCT_NO, b99.IsFATCA AS FATCA, "& _ 
                 "b99.IsSecondTaxIdNoted AS TIN_2, b99.CUSIP, b99.FORM8949Code, b99.FORM8949CodeDe"& _ 
