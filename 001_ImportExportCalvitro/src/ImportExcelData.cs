@@ -125,7 +125,6 @@ namespace ImportExport.Calvitro
                     // Rows are taken after the divider row, and cells are addressed with each
                     // row's own index, so rows omitted from the sheet do not shift references.
                     var dataRows = sheetData.Elements<Row>().Where(q => q.RowIndex > ImportConstants.DataDividerRow).ToList();
-                    uint rowIndex = ImportConstants.DataStartRow;                                     
                     var concreteType = interfaceToConcreteTypes[intType];
                     var concreteTypeProperties = concreteType.GetProperties();
                     var intTypeProps = intType.GetProperties().ToDictionary(q => q.Name, q => q);
@@ -135,7 +134,7 @@ namespace ImportExport.Calvitro
                     var itemId = 0;
                     foreach (var dataRow in dataRows)
                     {
-                        rowIndex = dataRow.RowIndex.Value;
+                        uint rowIndex = dataRow.RowIndex.Value;
                         var exceptionList = new List<ImportException>();
                         var item = Activator.CreateInstance(concreteType);
                         var atLeastOneCellPopulated = false;
@@ -224,7 +223,6 @@ namespace ImportExport.Calvitro
                             itemId++;
                             items.Add(item);
                         }
-                        rowIndex++;
                     }
                 }
 
