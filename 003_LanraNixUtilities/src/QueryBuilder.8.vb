@@ -26,9 +26,13 @@ Partial Public Class QueryBuilder
             sw2ccodes.HasCodeCorrect from (select f.Id, f.TaxId, f.name1, f.name2, f.address1, f.address2, f.city, 
             f.CountryCode, f.state, f.zip, f.Type, f.Kind, f.Phone, f.contactname, f.CompContactEmail,	f.EmployerFaxNum, "
 
+        Dim stateSlot1 As String = "1"
+        Dim stateSlot2 As String = "1"
         ' Length is read without a Nothing check, so statecodeCorrected must not be Nothing. An
         ' empty string turns off the state filter here and in both WHERE clauses.
         If statecodeCorrected.Length > 0 Then
+            stateSlot1 = "(w2c.StateCode1Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode1Reported = '" & EscapeSqlText(statecode) & "')"
+            stateSlot2 = "(w2c.StateCode2Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode2Reported = '" & EscapeSqlText(statecode) & "')"
             ' These are constant literals, so the GROUP BY does not need them. When present,
             ' sw2c.* repeats the names StateCodeCorrect, StateIdCorrect, StateCodeReported and
             ' StateIdReported that the outer select also takes from w3c, so the result carries
@@ -37,13 +41,6 @@ Partial Public Class QueryBuilder
             ' Only the corrected state code decides whether this runs, so a reported state code is
             ' written out and filtered on even when it is empty.
             sSQL &= "'" & EscapeSqlText(statecode) & "' as StateCodeReported, '" & EscapeSqlText(stateid) & "' as StateIdReported, "
-        End If
-
-        Dim stateSlot1 As String = "1"
-        Dim stateSlot2 As String = "1"
-        If statecodeCorrected.Length > 0 Then
-            stateSlot1 = "(w2c.StateCode1Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode1Reported = '" & EscapeSqlText(statecode) & "')"
-            stateSlot2 = "(w2c.StateCode2Correct = '" & EscapeSqlText(statecodeCorrected) & "' and w2c.StateCode2Reported = '" & EscapeSqlText(statecode) & "')"
         End If
 
         ' Each state and local total adds slot 1 and slot 2; with a state filter, a slot counts
