@@ -20,6 +20,8 @@ Public Module MyMsg
     Private Const GWL_HINSTANCE As Short = (-6)
     Private Const HCBT_ACTIVATE As Short = 5
     Private MSGHOOK As MSGBOX_HOOK_PARAMS
+    ' Held here so the collector keeps the hook's delegate alive while the native hook can call it.
+    Private ReadOnly _hookProc As MsgBoxHookProcDelegate = AddressOf MsgBoxHookProc
     Private _mLeft As Integer
     Private _mTop As Integer
     Private _sIcon As String
@@ -171,7 +173,7 @@ Public Module MyMsg
         MSGHOOK.HwndOwner = hwndOwner
         ' The hook is installed for this thread only, just before MessageBox, so it sees the box
         ' being activated.
-        MSGHOOK.HHook = SetWindowsHookEx(WH_CBT, AddressOf MsgBoxHookProc, hInstance, MyThread)
+        MSGHOOK.HHook = SetWindowsHookEx(WH_CBT, _hookProc, hInstance, MyThread)
         ' MessageBox blocks until the box closes, and its return code maps directly onto
         ' MsgBoxResult.
         XMsgBox = CType(MessageBox(hwndOwner, sPrompt, sTitle, lStyle), MsgBoxResult)
@@ -332,7 +334,7 @@ Public Module MyMsg
         Dim HHook As Integer
     End Structure
 
-    Public Delegate Sub MsgBoxHookProcDelegate(ByVal uMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+    Public Delegate Function MsgBoxHookProcDelegate(ByVal uMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
 #End Region
 
