@@ -47,7 +47,7 @@ Partial Friend Class Filer
                     txtAddressLine2.Text = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStreetLine2").ToString), "", dRecipient.Rows(0).Item("AddressStreetLine2"))
                     cboCountry.SelectedValue = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressCountryCode").ToString), "", dRecipient.Rows(0).Item("AddressCountryCode"))
                     If cboCountry.SelectedValue <> "US" Then
-                        cboStateOrProvince.DisplayMember = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStateOrProvince").ToString), "", dRecipient.Rows(0).Item("AddressStateOrProvince"))
+                        SetStateOrProvince(IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStateOrProvince").ToString), "", dRecipient.Rows(0).Item("AddressStateOrProvince")))
                     Else
                         ' For US addresses, the stored code selects an entry from the state list
                         ' by value.
@@ -83,10 +83,8 @@ Partial Friend Class Filer
             _vm.Reload = 1
 
             Cursor = Cursors.Default
+            Me.Close()
         End If
-
-        ' Runs whether the user answered Yes or No, so the dialog closes either way.
-        Me.Close()
 
 	End Sub
 
@@ -137,9 +135,9 @@ Partial Friend Class Filer
             End If
             'Search for Recipient with the same Tax Id
             If Not txtTaxId.Text = "000-00-0000" Then
-                ' This lookup runs for any recipient, whatever the form title, and passes the tax
-                ' ID as displayed.
-                If _entityType = EntityTypeEnum.Recipient Then
+                ' Like the prefill on the SSN/EIN choice, this runs only while the form title
+                ' contains "New", and passes the tax ID as displayed.
+                If _entityType = EntityTypeEnum.Recipient AndAlso Me.Text.Contains("New") Then
                     _currentRecipientVm = New RecipientVm()
                     Dim dRecipient As DataTable = _currentRecipientVm.GetRecipientByTaxId(txtTaxId.Text, _businessId)
                     If dRecipient.Rows.Count > 0 Then
@@ -152,7 +150,7 @@ Partial Friend Class Filer
                         txtAddressLine2.Text = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStreetLine2").ToString), "", dRecipient.Rows(0).Item("AddressStreetLine2"))
                         cboCountry.SelectedValue = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressCountryCode").ToString), "", dRecipient.Rows(0).Item("AddressCountryCode"))
                         If cboCountry.SelectedValue <> "US" Then
-                            cboStateOrProvince.DisplayMember = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStateOrProvince").ToString), "", dRecipient.Rows(0).Item("AddressStateOrProvince"))
+                            SetStateOrProvince(IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStateOrProvince").ToString), "", dRecipient.Rows(0).Item("AddressStateOrProvince")))
                         Else
                             cboStateOrProvince.SelectedValue = IIf(String.IsNullOrEmpty(dRecipient.Rows(0).Item("AddressStateOrProvince").ToString), "", dRecipient.Rows(0).Item("AddressStateOrProvince"))
                         End If
