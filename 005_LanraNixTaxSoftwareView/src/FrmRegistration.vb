@@ -153,8 +153,14 @@ Partial Class FrmRegistration
             LanraNix.TaxSoftware.ViewModel.WebApiCall.OpenSite(_currMdiHostVm.RegisterSite)
             Threading.Thread.Sleep(500)
             Dim rolloverDataVm = New RolloverDataVm
-            rolloverDataVm.CheckLastYearDataImport()
+            Dim IsLastYearData As String = rolloverDataVm.CheckLastYearDataImport()
             Me.Hide()
+            ' As on the Close path, last year's data is offered before the form closes.
+            If IsLastYearData <> "NoAction" Then
+                Dim dataRollover As New RollOverData
+                dataRollover.txtPath.Text = IsLastYearData
+                dataRollover.ShowDialog()
+            End If
             Me.Close()
         Catch e As Exception
             ' Any exception in the block, not only a browser failure, ends up showing this
