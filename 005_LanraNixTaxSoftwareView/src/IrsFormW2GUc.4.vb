@@ -158,7 +158,7 @@ Partial Public Class IrsFormW2GUc
 
         If (mystate.GetStateByStateCode(txtStateName.Text, _payerId).Rows.Count > 0 _
             AndAlso txtStateId.Text.Trim <> "" _
-            And txtStateId.Text.Trim <> mystate.GetStateByStateCode(txtStateName.Text, _payerId).Rows(0).Item("StateID").ToString.Trim) Then
+            AndAlso txtStateId.Text.Trim <> mystate.GetStateByStateCode(txtStateName.Text, _payerId).Rows(0).Item("StateID").ToString.Trim) Then
 
             ' Only warns; the differing id is left in the box.
             MsgBox("Please use the same State ID for this state.", MsgBoxStyle.Exclamation, "State ID")
