@@ -147,9 +147,9 @@ namespace ImportExport.Calvitro
                             }
                             else
                             {
-                                // Compares as int, so the property must be an int-backed enum; a
-                                // null value or an unknown member name throws.
-                                bool isSelected = (int)Enum.Parse(propertyType, enumMemberName) == (int)propertyValue;
+                                // Compares the boxed members, so any enum, nullable or not, works and a
+                                // null value selects nothing; an unknown member name throws.
+                                bool isSelected = Equals(Enum.Parse(Nullable.GetUnderlyingType(propertyType) ?? propertyType, enumMemberName), propertyValue);
                                 Cell dataCell = new Cell();
                                 if (isSelected)
                                 {

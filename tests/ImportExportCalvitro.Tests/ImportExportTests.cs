@@ -35,6 +35,9 @@ namespace ImportExportCalvitro.Tests
         public Grade Grade { get; set; }
     }
 
+    [ImportExportTitle("Shifts")]
+    public class Shift { public string Name { get; set; } public Grade? Grade { get; set; } }
+
     [ImportExportTitle("Notes"), DisplayOrder(1)]
     public interface INote { string Text { get; set; } }
 
@@ -94,6 +97,17 @@ namespace ImportExportCalvitro.Tests
             var items = new ImportExcelData().Import(path, map).Cast<Employee>();
 
             Assert.Equal(new[] { ("Ann", 41), ("Bob", 35) }, items.Select(e => (e.Name, e.Age)));
+        }
+
+        [Fact]
+        public void NullableEnumOptionColumns_TickTheSetMemberAndLeaveANullValueBlank()
+        {
+            new ExportExcelData().Export(new List<object> { new Shift { Name = "Cy", Grade = Grade.Senior }, new Shift { Name = "Di" } }, path, null, null);
+            using (var doc = SpreadsheetDocument.Open(path, false))
+            {
+                var cells = ExportExcelData.GetNamedWorksheets(doc.WorkbookPart).Values.Single().Descendants<Cell>().Where(c => c.CellValue != null);
+                Assert.Equal(new[] { "A6=Cy", "C6=TRUE", "A7=Di" }, cells.Where(c => c.CellReference.Value.EndsWith("6") || c.CellReference.Value.EndsWith("7")).Select(c => c.CellReference.Value + "=" + c.CellValue.Text));
+            }
         }
 
         [Fact]
