@@ -168,6 +168,54 @@ Public Class PayersTests
     End Sub
 
     <Fact>
+    Public Sub PayerDialog_DeleteAnsweredNo_StaysOpenAndKeepsThePayer()
+        Using New ProgramDatabase()
+            Dim host As New MdiHostVm() With {.TaxSoftware = "1099"}
+            Dim payer = NewPayer(host, "Acme Inc")
+            payer.Update()
+            Using dialog As New Filer(host, New FilerVm(host, payer.Id), Nothing, Filer.EntityTypeEnum.Filer), answer As New DialogAnswer("No")
+                dialog.Show()
+                dialog.btnDelete.PerformClick()
+                Assert.Equal({"Delete?"}, answer.Texts)
+                Assert.False(dialog.IsDisposed)
+            End Using
+            Assert.Equal(1, host.GetFilers())
+        End Using
+    End Sub
+
+    ''' <summary>Leaving the tax ID box finds the stored recipient of that SSN: a new recipient is prefilled, its foreign province
+    ''' shown; one being edited keeps what was typed.</summary>
+    <Fact>
+    Public Sub RecipientTaxIdLeft_PrefillsANewRecipientWithItsProvince_AndLeavesAnEditedOne()
+        Using New ProgramDatabase()
+            Dim host As New MdiHostVm() With {.TaxSoftware = "1099"}
+            Dim payer = NewPayer(host, "Acme Inc")
+            payer.Update()
+            Dim other = NewPayer(host, "Other Co")
+            other.Update()
+            Dim edited = NewRecipient(host, other, "John", "234-56-7890")
+            edited.Update()
+            Dim stored = NewRecipient(host, payer, "Jane", "234-56-7890")
+            stored.CountryCode = "DE" : stored.StateOrProvince = "Bavaria" : stored.PostalCode = "80331"
+            stored.Update()
+            For Each recipient In {Nothing, New RecipientVm(host, other, edited.Id)}
+                Using dialog As New Filer(host, other, recipient, Filer.EntityTypeEnum.Recipient), answer As New DialogAnswer("OK")
+                    dialog.Show()
+                    dialog.optSSN.Checked = True
+                    dialog.txtRecipientNameFirst.Text = "Typed"
+                    dialog.txtTaxId.Text = "234567890"
+                    Ui.Run(dialog, "txtTaxId_Leave", dialog.txtTaxId, EventArgs.Empty)
+                    If recipient Is Nothing Then
+                        Assert.Equal(("Jane", "Bavaria", True), (dialog.txtRecipientNameFirst.Text, dialog.tbProvince.Text, dialog.tbProvince.Visible))
+                    Else
+                        Assert.Equal(("Typed", "US"), (dialog.txtRecipientNameFirst.Text, CStr(dialog.cboCountry.SelectedValue)))
+                    End If
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PayerValid_RefusesBadEinMissingNameAndUsAddressWithoutStateOrZip()
         Using New ProgramDatabase()
             Dim payer = NewPayer(New MdiHostVm(), "")

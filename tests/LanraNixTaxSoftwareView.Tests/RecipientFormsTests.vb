@@ -108,6 +108,18 @@ Public Class RecipientFormsTests
         End Using
     End Sub
 
+    ''' <summary>Leaving W-2G's state ID box compares it with the payer's stored ID of the state; a state with none stored passes quietly.</summary>
+    <Fact>
+    Public Sub W2GStateIdLeft_ForAStateWithNoStoredId_ShowsNothing()
+        Using db As New ProgramDatabase(), answer As New DialogAnswer("OK")
+            Dim uc = OnForm(New IrsFormW2GUc())
+            uc.txtStateName.Text = "CA"
+            uc.txtStateId.Text = "123456"
+            Ui.Run(uc, "txtStateId_Leave", uc.txtStateId, EventArgs.Empty)
+            Assert.Empty(answer.Texts)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub W3_ShowsTheTotalsOfTwoSavedW2s_AndSavesIt()
         Using db As New ProgramDatabase()
